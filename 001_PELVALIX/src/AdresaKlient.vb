@@ -1,0 +1,6 @@
+''' <summary>
+''' Icons sit on a third row beside the permanent-residence note label.
+''' </summary>
+Public Class AdresaKlient
+
+End Class

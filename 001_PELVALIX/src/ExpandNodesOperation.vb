@@ -1,0 +1,15 @@
+Class ExpandNodesOperation
+    Inherits DevExpress.XtraTreeList.Nodes.Operations.TreeListOperation
+    Private agenda As TypAgendy
+    Public Sub New(ByVal agenda As TypAgendy)
+        MyBase.New()
+        Me.agenda = agenda
+    End Sub
+    Public Overrides Sub Execute(ByVal node As DevExpress.XtraTreeList.Nodes.TreeListNode)
+        ' Is compares references, so only this exact TypAgendy instance matches; a non-TypAgendy
+        ' value throws InvalidCastException.
+        If node.Level = 0 AndAlso node.GetValue("INFOPANEL") IsNot Nothing AndAlso DirectCast(node.GetValue("INFOPANEL"), TypAgendy) Is agenda Then
+            node.ExpandAll()
+        End If
+    End Sub
+End Class

@@ -1,0 +1,495 @@
+Imports System.Data.Linq.SqlClient
+Imports DevExpress.XtraBars
+Imports DevExpress.XtraGrid
+Imports System.Data.Linq
+Imports DevExpress.XtraGrid.Views.Grid
+Partial Public Class frmBeginKlient2
+    Inherits System.Windows.Forms.Form
+
+    Private myContext As DDataContext
+    Private myConfig As clsKonfigurace
+    Private myuserSettings As clsKonfiguraceUser
+
+    Public Property Agenda As TypAgendy
+    Public Property Filtr As ObecnyFiltr
+
+    ''' <summary>
+    ''' Builds one invoice per marked client ("K") or civilian ("C") row with a positive amount due,
+    ''' then shows all of them in one report. Duskutecneni is used as the issue date and the taxable
+    ''' date, and the due date is counted from it.
+    ''' </summary>
+    Private Sub TiskFakturObedy(SkutecnyFiltr As ObedFiltr, Duskutecneni As Date)
+
+        Dim seznamFaktur As New List(Of FAKTURA)
+
+        ' Only rows marked in the grid are passed, keyed by ENTITA_A_ID. Rows of any other entity,
+        ' and rows with BUDEPLATIT zero or below, get no invoice.
+        Dim seznam = myContext.SpPS9BeginObedNEW(SkutecnyFiltr.prvniho, SkutecnyFiltr.posledniho,
+                                                 myConfig.ZpusobZaokrouhlovani, SkutecnyFiltr.Trasa, SkutecnyFiltr.Okrsek,
+                                                 True, 0, modDevExpress.SeznamIDdevx(grdTabulka, modul.MetodaVyberuEnum.Oznacene, "ENTITA_A_ID")).ToList().Where(Function(x) If((x.ENTITA = "K" Or x.ENTITA = "C"), x.BUDEPLATIT > 0, False)).
+                                                                                                                                             Select(Function(x) x).ToList()
+        For Each KLIENT In seznam
+            Dim novaFaktura = New FAKTURA
+            ' "MMyy" gives month then two-digit year, so March of a year ending in 24 becomes
+            ' "0324".
+            novaFaktura.MesicRok = SkutecnyFiltr.Mesic.ToString("MMyy")
+            ' The supplier (D*) fields come from configuration and are the same on every invoice.
+            novaFaktura.DNAZEV = myConfig.fnazev
+            novaFaktura.DPRIJMENI = myConfig.fprijmeni
+            novaFaktura.DJMENO = myConfig.fjmeno
+            novaFaktura.DULICE = myConfig.fulice
+            novaFaktura.DPSC = myConfig.fpsc
+            novaFaktura.DMESTO = myConfig.fmesto
+            novaFaktura.DICO = myConfig.fico
+            novaFaktura.DDIC = myConfig.fdic
+            novaFaktura.DBANKA = myConfig.fbanka
+            novaFaktura.DUCET = myConfig.fucet
+            If KLIENT.ENTITA = "K" Then
+                Dim vlastnikKlient As KLIENT = FindKlient(KLIENT.ID, myContext)
+                novaFaktura.ID = vlastnikKlient.ID
+                novaFaktura.OSCIS = vlastnikKlient.OSCIS
+                novaFaktura.RODNE = vlastnikKlient.RODNE
+                novaFaktura.OKRSEK = vlastnikKlient.OKRSEK
+                ' IIf evaluates both branches; a client with no TRASAVS gets route 0.
+                novaFaktura.IDTRASY = IIf(vlastnikKlient.TRASAVS.HasValue, vlastnikKlient.TRASAVS, 0)
+                ' With a title, the name is built from title, surname and first name. Without one,
+                ' PRAJM is used as it is.
+                If vlastnikKlient.TITUL <> "" Then
+                    novaFaktura.ONAZEV = $"{vlastnikKlient.TITUL} {KLIENT.PRIJMENI} {KLIENT.JMENO}"
+                Else
+                    novaFaktura.ONAZEV = KLIENT.PRAJM
+                End If
+                novaFaktura.OULICE = KLIENT.ULICE
+                novaFaktura.OPSC = KLIENT.PSC
+                novaFaktura.OMESTO = KLIENT.MESTO
+                ' Any exception while reading the payment method falls back to "převodem".
+                Try
+                    novaFaktura.Zpusobuhrady = vlastnikKlient.PLACENI.PLACENI1
+                Catch ex As Exception
+                    novaFaktura.Zpusobuhrady = "převodem"
+                End Try
+
+            ElseIf KLIENT.ENTITA = "C" Then
+                'CIVILISTÉ
+                novaFaktura.ID = KLIENT.ID
+                novaFaktura.ONAZEV = KLIENT.PRAJM
+                novaFaktura.OULICE = KLIENT.ULICE
+                novaFaktura.OPSC = KLIENT.PSC
+                novaFaktura.OMESTO = KLIENT.MESTO
+                ' Civilians have no OSCIS, so an "OC" placeholder in their symbols becomes "0".
+                novaFaktura.OSCIS = 0
+                novaFaktura.Typ = "C"
+                novaFaktura.Zpusobuhrady = "převodem"
+            End If
+            novaFaktura.KS = myConfig.fks
+            novaFaktura.DVYSTAVENI = Duskutecneni
+            novaFaktura.DUSKUTECNENI = Duskutecneni
+            ' The due date is fsplatnost days after Duskutecneni; with fsplatnost 14 it falls two
+            ' weeks later.
+            novaFaktura.DSPLATNOSTI = DateAdd(DateInterval.Day, myuserSettings.fsplatnost, Duskutecneni)
+            ' The month name is formatted with the current culture.
+            novaFaktura.Zneni = "Fakturujeme Vám za stravu v měsíci " & SkutecnyFiltr.prvniho.ToString("MMMM yyyy")
+            ' Must run after ID, OSCIS, OKRSEK and Typ are set, because the templates read them.
+            ' It also writes the resulting VS to the database.
+            NahradVSSS(novaFaktura, SkutecnyFiltr.prvniho, myContext)
+            ' The invoice total is BUDEPLATIT from the summary, not a sum of the detail lines
+            ' below.
+            novaFaktura.SDPH = KLIENT.BUDEPLATIT
+            If KLIENT.ENTITA = "K" Then
+                'SPECIFIKA Klient
+                Dim seznamObedu = myContext.SpSeznamObeduNaStvrzence(KLIENT.ID, SkutecnyFiltr.prvniho, SkutecnyFiltr.posledniho)
+                For Each OBED In seznamObedu
+                    Dim novaPolozka As New FAKDETAIL
+                    novaPolozka.POPIS = OBED.NAZEV
+                    novaPolozka.POCET = OBED.POCETX
+                    novaPolozka.BEZDPH1 = OBED.CENAX
+                    ' The same price and total go into both the without-VAT and with-VAT fields,
+                    ' so no VAT is added on the lines.
+                    novaPolozka.BEZDPH = OBED.CELKEM
+                    novaPolozka.SDPH1 = OBED.CENAX
+                    novaPolozka.SDPH = OBED.CELKEM
+                    novaFaktura.FAKDETAILs.Add(novaPolozka)
+                Next
+            ElseIf KLIENT.ENTITA = "C" Then
+                'SPECIFIKA Civilisti
+                Dim seznamObedu = myContext.SpSeznamObeduNaStvrzenceC(KLIENT.ID, SkutecnyFiltr.prvniho, SkutecnyFiltr.posledniho)
+                For Each OBED In seznamObedu
+                    Dim novaPolozka As New FAKDETAIL
+                    novaPolozka.POPIS = OBED.NAZEV
+                    novaPolozka.POCET = OBED.POCETX
+                    novaPolozka.BEZDPH1 = OBED.CENAX
+                    novaPolozka.BEZDPH = OBED.CELKEM
+                    novaPolozka.SDPH1 = OBED.CENAX
+                    novaPolozka.SDPH = OBED.CELKEM
+                    ' Only civilian lines get an empty unit.
+                    novaPolozka.JEDNOTKA = ""
+                    novaFaktura.FAKDETAILs.Add(novaPolozka)
+                Next
+            End If
+            seznamFaktur.Add(novaFaktura)
+
+
+        Next
+        Dim NovyTisk As New rptFaktura(SkutecnyFiltr.prvniho, SkutecnyFiltr.posledniho, 0, False) With {.ReportName = "Faktura"}
+        mod9.ZobrazReport(NovyTisk, seznamFaktur)
+    End Sub
+
+    ''' <summary>
+    ''' Fills VS and SS from the configured templates by replacing placeholders. yyyy, yy and mm
+    ''' come from Prvniho, OC is OSCIS, OK is the district number, and RA/RB is the series number.
+    ''' </summary>
+    Private Sub NahradVSSS(ByRef myFaktura As FAKTURA, Prvniho As Date, myContext As DDataContext)
+        Dim sVS = myFaktura.VS & myConfig.VsFaktury
+        Dim sSS = myFaktura.SS & myConfig.SSFaktury
+        ' Any exception here is swallowed. The symbols keep the replacements made before it, and
+        ' they are still stored below.
+        Try
+            ' "yyyy" must be replaced before "yy"; otherwise "yyyy" would turn into the two-digit
+            ' year written twice.
+            sVS = Replace(sVS, "yyyy", Prvniho.ToString("yyyy"))
+            sVS = Replace(sVS, "yy", Prvniho.ToString("yy"))
+            ' The lowercase "mm" in the template means month, written as two digits.
+            sVS = Replace(sVS, "mm", Prvniho.ToString("MM"))
+            sVS = Replace(sVS, "OC", myFaktura.OSCIS.ToString)
+            ' The district's CISLO is looked up only when the template contains "OK".
+            If sVS.Contains("OK") Then sVS = Replace(sVS, "OK", NTS(Udaj(myFaktura.OKRSEK, "CISLO", "OKRSEK")))
+            If myFaktura.Typ = "K" Then
+                ' RA inserts the series number as is. RB pads it to four digits, so 7 becomes
+                ' "0007". Clients pass their ID first, and civilians pass it second.
+                If InStr(sVS, "RA") > 0 Then sVS = Replace(sVS, "RA", NajdiRACislo(myFaktura.ID, 0, Prvniho, myContext).Value)
+                If InStr(sVS, "RB") > 0 Then sVS = Replace(sVS, "RB", String.Format("{0:0000}", NajdiRACislo(myFaktura.ID, 0, Prvniho, myContext)))
+            ElseIf myFaktura.Typ = "C" Then
+                If InStr(sVS, "RA") > 0 Then sVS = Replace(sVS, "RA", NajdiRACislo(0, myFaktura.ID, Prvniho, myContext).Value)
+                If InStr(sVS, "RB") > 0 Then sVS = Replace(sVS, "RB", String.Format("{0:0000}", NajdiRACislo(0, myFaktura.ID, Prvniho, myContext)))
+            End If
+            sSS = Replace(sSS, "yyyy", Prvniho.ToString("yyyy"))
+            sSS = Replace(sSS, "yy", Prvniho.ToString("yy"))
+            sSS = Replace(sSS, "mm", Prvniho.ToString("MM"))
+            sSS = Replace(sSS, "OC", myFaktura.OSCIS.ToString)
+            sVS = Replace(sVS, "OC", myFaktura.OKRSEK.ToString)
+            If myFaktura.Typ = "K" Then
+                If InStr(sSS, "RA") > 0 Then sSS = Replace(sSS, "RA", NajdiRACislo(myFaktura.ID, 0, Prvniho, myContext).Value)
+                If InStr(sSS, "RB") > 0 Then sSS = Replace(sSS, "RB", String.Format("{0:0000}", NajdiRACislo(myFaktura.ID, 0, Prvniho, myContext)))
+            ElseIf myFaktura.Typ = "C" Then
+                If InStr(sSS, "RA") > 0 Then sSS = Replace(sSS, "RA", NajdiRACislo(0, myFaktura.ID, Prvniho, myContext).Value)
+                If InStr(sSS, "RB") > 0 Then sSS = Replace(sSS, "RB", String.Format("{0:0000}", NajdiRACislo(0, myFaktura.ID, Prvniho, myContext)))
+            End If
+            ' Spaces, hyphens, dots and slashes are removed from both symbols, so "12-34/5"
+            ' becomes "12345".
+            sVS = Replace(sVS, " ", "")
+            sVS = Replace(sVS, "-", "")
+            sVS = Replace(sVS, ".", "")
+            sVS = Replace(sVS, "/", "")
+            sSS = Replace(sSS, " ", "")
+            sSS = Replace(sSS, "-", "")
+            sSS = Replace(sSS, ".", "")
+            sSS = Replace(sSS, "/", "")
+        Catch ex As Exception
+
+        End Try
+        ' The prefix is added only when it is above zero; prefix 9 and "12345" give "912345".
+        If myConfig.PrefixFaktury > 0 Then
+            myFaktura.VS = myConfig.PrefixFaktury.ToString & sVS
+        Else
+            myFaktura.VS = sVS
+        End If
+        ' Stores the final VS for this invoice's ID and period.
+        myContext.SpRadaAktualizujVS(myFaktura.ID, 0, Prvniho, myFaktura.VS)
+        myFaktura.SS = sSS
+    End Sub
+
+    ''' <summary>
+    ''' Exports the whole grid to a temp file and opens it with the program associated with the
+    ''' extension. GetTempFileName creates an empty .tmp file, and the export goes to a new name
+    ''' with ".xls" appended.
+    ''' </summary>
+    Public Sub mnuExcel_Click(sender As Object, e As EventArgs)
+        Dim soubor As String
+        Try
+            soubor = System.IO.Path.GetTempFileName() & ".xls"
+            ' PrintSelectedRowsOnly stays set on the view, so every export handler sets it
+            ' explicitly before exporting.
+            grdTabulkaView.OptionsPrint.PrintSelectedRowsOnly = False
+            grdTabulka.ExportToXls(soubor)
+            System.Diagnostics.Process.Start(soubor)
+        Catch ex As Exception
+            ChyboveHlaseni(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub mnuExcelVybrane_Click(sender As Object, e As EventArgs)
+        Dim soubor As String
+        Try
+            soubor = System.IO.Path.GetTempFileName() & ".xls"
+            ' True limits the export to the selected rows.
+            grdTabulkaView.OptionsPrint.PrintSelectedRowsOnly = True
+            grdTabulka.ExportToXls(soubor)
+            System.Diagnostics.Process.Start(soubor)
+        Catch ex As Exception
+            ChyboveHlaseni(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub toolExportHTML_Click(sender As Object, e As EventArgs)
+        Dim soubor As String
+        Try
+            soubor = System.IO.Path.GetTempFileName() & ".html"
+            grdTabulkaView.OptionsPrint.PrintSelectedRowsOnly = False
+            grdTabulka.ExportToHtml(soubor)
+            System.Diagnostics.Process.Start(soubor)
+        Catch ex As Exception
+            ChyboveHlaseni(ex.Message)
+        End Try
+    End Sub
+
+    Private Sub toolExportHTMLVybrane_Click(sender As Object, e As EventArgs)
+        Dim soubor As String
+        Try
+            soubor = System.IO.Path.GetTempFileName() & ".html"
+            grdTabulkaView.OptionsPrint.PrintSelectedRowsOnly = True
+            grdTabulka.ExportToHtml(soubor)
+            System.Diagnostics.Process.Start(soubor)
+        Catch ex As Exception
+            ChyboveHlaseni(ex.Message)
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' The second argument of each exporter selects all rows (False) or only the selected rows
+    ''' (True), matching the paired menu items.
+    ''' </summary>
+    Public Sub mnuOds_Click(sender As Object, e As EventArgs)
+        modOO.ExportDxGrid(grdTabulkaView, False)
+    End Sub
+
+    Public Sub mnuOdsVybrane_Click(sender As Object, e As EventArgs)
+        modOO.ExportDxGrid(grdTabulkaView, True)
+    End Sub
+
+    Public Sub mnuJSON_Click(sender As Object, e As EventArgs)
+        ExportJsonXml.ExportGridViewToJSON(grdTabulkaView, False)
+    End Sub
+
+    Public Sub mnuJSONVybrane_Click(sender As Object, e As EventArgs)
+        ExportJsonXml.ExportGridViewToJSON(grdTabulkaView, True)
+    End Sub
+
+    Public Sub mnuXML_Click(sender As Object, e As EventArgs)
+        ExportJsonXml.ExportGridViewToXML(grdTabulkaView, False)
+    End Sub
+
+    Public Sub mnuXMLVybrane_Click(sender As Object, e As EventArgs)
+        ExportJsonXml.ExportGridViewToXML(grdTabulkaView, True)
+    End Sub
+
+    Public Sub mnuCSV_Click(sender As Object, e As EventArgs)
+        ExportJsonXml.ExportGridViewToCSV(grdTabulkaView, False)
+    End Sub
+
+    Public Sub mnuCSVVybrane_Click(sender As Object, e As EventArgs)
+        ExportJsonXml.ExportGridViewToCSV(grdTabulkaView, True)
+    End Sub
+
+    ''' <summary>
+    ''' Saves the grid layout first, then opens the filter dialog for the current agenda. The
+    ''' dialog's result is not checked; its Filtr is copied back whether it was confirmed or
+    ''' cancelled.
+    ''' </summary>
+    Private Sub cmdFiltr_Click(sender As Object, e As EventArgs) Handles cmdFiltr.Click
+        UlozLayoutDB()
+        Select Case Agenda
+            Case TypAgendy.Zavislost
+                Dim frm As New frmZavislostFiltr
+                frm.Filtr = Filtr
+                frm.ShowDialog()
+                Filtr = frm.Filtr
+                Exit Sub
+            Case TypAgendy.IPP
+                Dim frm As New frmIPPFiltr
+                frm.Filtr = Filtr
+                frm.ShowDialog()
+                Filtr = frm.Filtr
+                Exit Sub
+            Case TypAgendy.Pracovnici
+                Dim frm As New frmPracovnikFiltr
+                frm.Filtr = Filtr
+                frm.ShowDialog()
+                Filtr = frm.Filtr
+                Exit Sub
+            Case TypAgendy.Smeny
+                Dim frm As New frmOdpracFiltr
+                frm.Filtr = Filtr
+                frm.ShowDialog()
+                Filtr = frm.Filtr
+                Exit Sub
+            Case TypAgendy.PlanKlienti
+                Dim frm As New frmPlanKlientiFiltr
+                frm.Filtr = Filtr
+                frm.ShowDialog()
+                Filtr = frm.Filtr
+                Exit Sub
+            Case TypAgendy.Dokumenty
+                Dim frm As New frmDokumentyFiltr
+                frm.Filtr = Filtr
+                frm.ShowDialog()
+                Filtr = frm.Filtr
+                Exit Sub
+            Case TypAgendy.Tankovani
+                Dim frm As New frmTankovaniFiltr
+                frm.Filtr = Filtr
+                frm.ShowDialog()
+                Filtr = frm.Filtr
+                Exit Sub
+            Case TypAgendy.Zapujcky
+                Dim frm As New frmPrevodkaFiltr
+                frm.Filtr = Filtr
+                frm.ShowDialog()
+                Filtr = frm.Filtr
+                Exit Sub
+            Case TypAgendy.Vydejky
+                Dim frm As New frmVydejkaFiltr
+                frm.Filtr = Filtr
+                frm.ShowDialog()
+                Filtr = frm.Filtr
+                Exit Sub
+            Case TypAgendy.Prijemky
+                Dim frm As New frmPrijemkaFiltr
+                frm.Filtr = Filtr
+                frm.ShowDialog()
+                Filtr = frm.Filtr
+                Exit Sub
+            Case TypAgendy.KSS
+                Dim frm As New frmKSSFiltr
+                frm.Filtr = Filtr
+                frm.ShowDialog()
+                Filtr = frm.Filtr
+                Exit Sub
+            Case TypAgendy.VzdelavaciAktivita
+                Dim frm As New frmVzdelavaniFiltr
+                frm.Filtr = Filtr
+                frm.ShowDialog()
+                Filtr = frm.Filtr
+                Exit Sub
+            Case TypAgendy.Stiznosti
+                Dim frm As New frmStiznostFiltr
+                frm.Filtr = Filtr
+                frm.ShowDialog()
+                Filtr = frm.Filtr
+                Exit Sub
+            Case TypAgendy.HistoriePrihlaseni
+                Dim frm As New frmHistoriePrihlaseniFiltr
+                frm.Filtr = Filtr
+                frm.ShowDialog()
+                Filtr = frm.Filtr
+                Exit Sub
+            Case TypAgendy.HistorieZaznamu
+                Dim frm As New frmHistorieZaznamuFiltr
+                frm.Filtr = Filtr
+                frm.ShowDialog()
+                Filtr = frm.Filtr
+                Exit Sub
+            ' Print history uses the same filter dialog as record history.
+            Case TypAgendy.HistorieTisku
+                Dim frm As New frmHistorieZaznamuFiltr
+                frm.Filtr = Filtr
+                frm.ShowDialog()
+                Filtr = frm.Filtr
+                Exit Sub
+            Case TypAgendy.TestySobestacnosti
+                Dim frm As New frmTestSobestacnostFiltr
+                frm.Filtr = Filtr
+                frm.ShowDialog()
+                Filtr = frm.Filtr
+                Exit Sub
+            Case TypAgendy.Smlouvy
+                Dim frm As New frmSmlouvaFiltr
+                frm.Filtr = Filtr
+                frm.ShowDialog()
+                Filtr = frm.Filtr
+                Exit Sub
+            Case TypAgendy.UkonySmlouvy
+                Dim frm As New frmUkonyFiltr
+                frm.Filtr = Filtr
+                frm.ShowDialog()
+                Filtr = frm.Filtr
+                Exit Sub
+            Case TypAgendy.Klienti
+                Dim frm As New frmKlientFiltr
+                frm.Filtr = Filtr
+                frm.ShowDialog()
+                Filtr = frm.Filtr
+                Exit Sub
+            ' Contacts use the client filter dialog.
+            Case TypAgendy.Kontakty
+                Dim frm As New frmKlientFiltr
+                frm.Filtr = Filtr
+                frm.ShowDialog()
+                Filtr = frm.Filtr
+                Exit Sub
+            Case TypAgendy.KnihaDPS
+                Dim frm As New frmKnihaDPSFiltr
+                frm.Filtr = Filtr
+                frm.ShowDialog()
+                Filtr = frm.Filtr
+                Exit Sub
+            Case TypAgendy.Kontroly
+                Dim frm As New frmKontrolaFiltr
+                frm.Filtr = Filtr
+                frm.ShowDialog()
+                Filtr = frm.Filtr
+                Exit Sub
+            Case TypAgendy.Ukony
+                Dim frm As New frmUkonFiltr
+                frm.Filtr = Filtr
+                frm.ShowDialog()
+                Filtr = frm.Filtr
+                Exit Sub
+            Case TypAgendy.Obedy
+                Dim frm As New frmObedFiltr
+                frm.Filtr = Filtr
+                frm.ShowDialog()
+                ' The flag is set only for meals, care, all-clients cash desk and payment agendas,
+                ' after the dialog closes. Nothing here resets it.
+                pouzitFiltrDialog = True
+                Filtr = frm.Filtr
+                Exit Sub
+            Case TypAgendy.Pece2023
+                Dim frm As New frmPeceFiltr
+                frm.Filtr = Filtr
+                frm.ShowDialog()
+                pouzitFiltrDialog = True
+                Filtr = frm.Filtr
+                Exit Sub
+            Case TypAgendy.Pokladna_VsichniKlienti
+                Dim frm As New frmPokladnaFiltr
+                frm.Filtr = Filtr
+                frm.ShowDialog()
+                pouzitFiltrDialog = True
+                Filtr = frm.Filtr
+                Exit Sub
+            Case TypAgendy.Pokladna_JedenKlient
+                Dim frm As New frmPokladnaFiltrJedenKlient
+                frm.Filtr = Filtr
+                frm.ShowDialog()
+                Filtr = frm.Filtr
+                Exit Sub
+            Case TypAgendy.Platba_Klasicky, TypAgendy.Platba_Spojeny, TypAgendy.Platba_Spojeny_Dopredu, TypAgendy.Platba_Spojeny_Dopredu_Vratka
+                Dim frm As New frmPlatbaFiltr
+                frm.Filtr = Filtr
+                frm.ShowDialog()
+                pouzitFiltrDialog = True
+                Filtr = frm.Filtr
+                Exit Sub
+            ' These agendas have no filter dialog; only the layout save above happens. Agendas not
+            ' listed in any case also do nothing further.
+            Case TypAgendy.KontrolyTexty, TypAgendy.KontrolyDokumenty, TypAgendy.Trasy, TypAgendy.Setreni, TypAgendy.Pece, TypAgendy.SmenyZamek, TypAgendy.CiloveSkupiny,
+                    TypAgendy.Zamky, TypAgendy.ZamkyKlienti, TypAgendy.ZamkyKontroly, TypAgendy.ZamkyIPP,
+                    TypAgendy.Klienti_Smlouvy, TypAgendy.Klienti_Zavislost, TypAgendy.Klienti_Kontrola, TypAgendy.Klienti_Kontakty, TypAgendy.Klienti_IPP, TypAgendy.Klienti_Udalosti, TypAgendy.Klienti_Dokumenty, TypAgendy.Klienti_Zapujcky, TypAgendy.Klienti_Zamky,
+                    TypAgendy.Pracovnici_Dokumenty, TypAgendy.Pracovnici_Udalosti,
+                    TypAgendy.Civilisti, TypAgendy.Cisobeda, TypAgendy.PolozkySkladu, TypAgendy.Sklady, TypAgendy.UkonyMimoEvid
+                Exit Sub
+        End Select
+    End Sub
+
+
+End Class

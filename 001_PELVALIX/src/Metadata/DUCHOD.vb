@@ -1,0 +1,13 @@
+Imports System.ComponentModel.DataAnnotations
+
+Namespace Metadata
+    Public Class DUCHOD
+
+        ''' <summary>
+        ''' Null, empty or whitespace-only names fail; any other text passes.
+        ''' </summary>
+        <Required(ErrorMessage:="Název důchodu musí být zadán.")>
+        Public Property NAZEV As String
+
+    End Class
+End Namespace

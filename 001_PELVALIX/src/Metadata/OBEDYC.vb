@@ -1,0 +1,9 @@
+Namespace Metadata
+    ''' <summary>
+    ''' No validation attributes are declared here, so this class adds no rules.
+    ''' </summary>
+    Public Class OBEDYC
+
+
+    End Class
+End Namespace

@@ -1,0 +1,15 @@
+Imports System.ComponentModel.DataAnnotations
+
+Namespace Metadata
+
+Public Class OKRSEK
+
+    ''' <summary>
+    ''' Null, empty or whitespace-only names fail; any other text passes.
+    ''' </summary>
+    <Required(ErrorMessage:="Název okrsku musí být zadán.")>
+    Public Property NAZEV As String
+
+End Class
+
+End Namespace

@@ -1,0 +1,11 @@
+Namespace Metadata
+
+''' <summary>
+''' No validation attributes are declared here, so this class adds no rules.
+''' </summary>
+Public Class PECE
+
+
+End Class
+
+End Namespace

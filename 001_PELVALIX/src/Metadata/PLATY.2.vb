@@ -1,0 +1,5 @@
+Imports System.ComponentModel.DataAnnotations
+
+Namespace Metadata
+
+End Namespace

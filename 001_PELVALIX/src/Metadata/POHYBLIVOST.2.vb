@@ -1,0 +1,3 @@
+Namespace Metadata
+
+End Namespace

@@ -1,0 +1,18 @@
+Imports System.ComponentModel.DataAnnotations
+
+Namespace Metadata
+
+Public Class PRACOVNIK
+
+    ''' <summary>
+    ''' Both name parts are required; whitespace-only text counts as missing.
+    ''' </summary>
+    <Required(ErrorMessage:="Jméno pracovníka musí být zadáno.")>
+    Public Property JMENO As String
+
+    <Required(ErrorMessage:="Příjmení pracovníka musí být zadáno.")>
+    Public Property PRIJMENI As String
+
+End Class
+
+End Namespace

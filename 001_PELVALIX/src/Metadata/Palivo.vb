@@ -1,0 +1,14 @@
+Imports System.ComponentModel.DataAnnotations
+
+Namespace Metadata
+Public Class Palivo
+
+
+    ''' <summary>
+    ''' Null, empty or whitespace-only names fail; any other text passes.
+    ''' </summary>
+    <Required(ErrorMessage:="Název pohonné hmoty musí být zadán.")>
+    Public Property NAZEV As String
+
+End Class
+End Namespace

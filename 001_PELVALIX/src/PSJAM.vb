@@ -1,0 +1,6 @@
+Partial Public Class PECE
+
+End Class
+
+Partial Public Class PLACENI
+End Class

@@ -1,0 +1,523 @@
+''' <summary>
+''' One row returned by the staff sheet procedure. LINQ to SQL fills each property from the column
+''' given in its ColumnAttribute, or from the property name when no Name is set. Renaming ID, PRAJM
+''' or CELKEM therefore changes which column is read.
+''' </summary>
+Public Class SpPlachtaCivilistuTiskResult
+    Private _ID As Global.System.Nullable(Of Integer)
+
+    Private _PRAJM As String
+
+    Private _CELKEM As Global.System.Nullable(Of Decimal)
+
+    ''' <summary>
+    ''' Storage fields for the day columns. They need the double underscore because Visual Basic
+    ''' names are not case sensitive and the public properties already use _1 to _31, so a field
+    ''' named _1 would clash with the property.
+    ''' </summary>
+    Private __1 As Global.System.Nullable(Of Decimal)
+
+    Private __2 As Global.System.Nullable(Of Decimal)
+
+    Private __3 As Global.System.Nullable(Of Decimal)
+
+    Private __4 As Global.System.Nullable(Of Decimal)
+
+    Private __5 As Global.System.Nullable(Of Decimal)
+
+    Private __6 As Global.System.Nullable(Of Decimal)
+
+    Private __7 As Global.System.Nullable(Of Decimal)
+
+    Private __8 As Global.System.Nullable(Of Decimal)
+
+    Private __9 As Global.System.Nullable(Of Decimal)
+
+    Private __10 As Global.System.Nullable(Of Decimal)
+
+    Private __11 As Global.System.Nullable(Of Decimal)
+
+    Private __12 As Global.System.Nullable(Of Decimal)
+
+    Private __13 As Global.System.Nullable(Of Decimal)
+
+    Private __14 As Global.System.Nullable(Of Decimal)
+
+    Private __15 As Global.System.Nullable(Of Decimal)
+
+    Private __16 As Global.System.Nullable(Of Decimal)
+
+    Private __17 As Global.System.Nullable(Of Decimal)
+
+    Private __18 As Global.System.Nullable(Of Decimal)
+
+    Private __19 As Global.System.Nullable(Of Decimal)
+
+    Private __20 As Global.System.Nullable(Of Decimal)
+
+    Private __21 As Global.System.Nullable(Of Decimal)
+
+    Private __22 As Global.System.Nullable(Of Decimal)
+
+    Private __23 As Global.System.Nullable(Of Decimal)
+
+    Private __24 As Global.System.Nullable(Of Decimal)
+
+    Private __25 As Global.System.Nullable(Of Decimal)
+
+    Private __26 As Global.System.Nullable(Of Decimal)
+
+    Private __27 As Global.System.Nullable(Of Decimal)
+
+    Private __28 As Global.System.Nullable(Of Decimal)
+
+    Private __29 As Global.System.Nullable(Of Decimal)
+
+    Private __30 As Global.System.Nullable(Of Decimal)
+
+    ''' <summary>
+    ''' There are exactly 31 day fields, so one type serves every month length. Nothing in this
+    ''' class ties a day field to the calendar; a row for a 30-day month still has _31.
+    ''' </summary>
+    Private __31 As Global.System.Nullable(Of Decimal)
+
+    ''' <summary>
+    ''' LINQ to SQL creates result rows through this parameterless constructor and then sets the
+    ''' mapped members, so it must stay public and take no parameters.
+    ''' </summary>
+    Public Sub New()
+        MyBase.New
+    End Sub
+
+    ''' <summary>
+    ''' Storage names the private field, so LINQ to SQL writes _ID directly when it reads rows and
+    ''' skips the setter. Renaming the field without updating this string breaks the mapping.
+    ''' </summary>
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_ID", DbType:="Int")>
+    Public Property ID As Global.System.Nullable(Of Integer)
+        Get
+            Return Me._ID
+        End Get
+        Set
+            ' Nullable Equals treats two Nothing values as equal and Nothing as unequal to any
+            ' value. Setting Nothing over Nothing, or 5 over 5, leaves the field untouched.
+            If (Me._ID.Equals(value) = false) Then
+                Me._ID = value
+            End If
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' VarChar(101) describes the database column. The setter does not check length, so a longer
+    ''' string set in code is kept as it is.
+    ''' </summary>
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_PRAJM", DbType:="VarChar(101)")>
+    Public Property PRAJM As String
+        Get
+            Return Me._PRAJM
+        End Get
+        Set
+            ' The shared String.Equals accepts Nothing on either side and compares ordinally with
+            ' case. Setting "ABC" over "abc" counts as a change and is stored.
+            If (String.Equals(Me._PRAJM, value) = false) Then
+                Me._PRAJM = value
+            End If
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Money has four decimal places, and Decimal holds them exactly, so a value such as 1250.1234
+    ''' arrives unrounded. This class does not link CELKEM to the day columns, so it cannot be
+    ''' relied on to equal their sum.
+    ''' </summary>
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_CELKEM", DbType:="Money")>
+    Public Property CELKEM As Global.System.Nullable(Of Decimal)
+        Get
+            Return Me._CELKEM
+        End Get
+        Set
+            If (Me._CELKEM.Equals(value) = false) Then
+                Me._CELKEM = value
+            End If
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' The database column is named "1", which is not a valid Visual Basic identifier, so Name maps
+    ''' it to _1. Days 2 to 31 follow the same pattern with the same type and setter.
+    ''' </summary>
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="1", Storage:="__1", DbType:="Money")>
+    Public Property _1 As Global.System.Nullable(Of Decimal)
+        Get
+            Return Me.__1
+        End Get
+        Set
+            ' When day values are added in code, a single Nothing turns the whole result into
+            ' Nothing: 100D + Nothing gives Nothing, not 100. Use GetValueOrDefault where a
+            ' missing day should count as zero.
+            If (Me.__1.Equals(value) = false) Then
+                Me.__1 = value
+            End If
+        End Set
+    End Property
+
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="2", Storage:="__2", DbType:="Money")>
+    Public Property _2 As Global.System.Nullable(Of Decimal)
+        Get
+            Return Me.__2
+        End Get
+        Set
+            If (Me.__2.Equals(value) = false) Then
+                Me.__2 = value
+            End If
+        End Set
+    End Property
+
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="3", Storage:="__3", DbType:="Money")>
+    Public Property _3 As Global.System.Nullable(Of Decimal)
+        Get
+            Return Me.__3
+        End Get
+        Set
+            If (Me.__3.Equals(value) = false) Then
+                Me.__3 = value
+            End If
+        End Set
+    End Property
+
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="4", Storage:="__4", DbType:="Money")>
+    Public Property _4 As Global.System.Nullable(Of Decimal)
+        Get
+            Return Me.__4
+        End Get
+        Set
+            If (Me.__4.Equals(value) = false) Then
+                Me.__4 = value
+            End If
+        End Set
+    End Property
+
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="5", Storage:="__5", DbType:="Money")>
+    Public Property _5 As Global.System.Nullable(Of Decimal)
+        Get
+            Return Me.__5
+        End Get
+        Set
+            If (Me.__5.Equals(value) = false) Then
+                Me.__5 = value
+            End If
+        End Set
+    End Property
+
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="6", Storage:="__6", DbType:="Money")>
+    Public Property _6 As Global.System.Nullable(Of Decimal)
+        Get
+            Return Me.__6
+        End Get
+        Set
+            If (Me.__6.Equals(value) = false) Then
+                Me.__6 = value
+            End If
+        End Set
+    End Property
+
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="7", Storage:="__7", DbType:="Money")>
+    Public Property _7 As Global.System.Nullable(Of Decimal)
+        Get
+            Return Me.__7
+        End Get
+        Set
+            If (Me.__7.Equals(value) = false) Then
+                Me.__7 = value
+            End If
+        End Set
+    End Property
+
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="8", Storage:="__8", DbType:="Money")>
+    Public Property _8 As Global.System.Nullable(Of Decimal)
+        Get
+            Return Me.__8
+        End Get
+        Set
+            If (Me.__8.Equals(value) = false) Then
+                Me.__8 = value
+            End If
+        End Set
+    End Property
+
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="9", Storage:="__9", DbType:="Money")>
+    Public Property _9 As Global.System.Nullable(Of Decimal)
+        Get
+            Return Me.__9
+        End Get
+        Set
+            If (Me.__9.Equals(value) = false) Then
+                Me.__9 = value
+            End If
+        End Set
+    End Property
+
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="10", Storage:="__10", DbType:="Money")>
+    Public Property _10 As Global.System.Nullable(Of Decimal)
+        Get
+            Return Me.__10
+        End Get
+        Set
+            If (Me.__10.Equals(value) = false) Then
+                Me.__10 = value
+            End If
+        End Set
+    End Property
+
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="11", Storage:="__11", DbType:="Money")>
+    Public Property _11 As Global.System.Nullable(Of Decimal)
+        Get
+            Return Me.__11
+        End Get
+        Set
+            If (Me.__11.Equals(value) = false) Then
+                Me.__11 = value
+            End If
+        End Set
+    End Property
+
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="12", Storage:="__12", DbType:="Money")>
+    Public Property _12 As Global.System.Nullable(Of Decimal)
+        Get
+            Return Me.__12
+        End Get
+        Set
+            If (Me.__12.Equals(value) = false) Then
+                Me.__12 = value
+            End If
+        End Set
+    End Property
+
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="13", Storage:="__13", DbType:="Money")>
+    Public Property _13 As Global.System.Nullable(Of Decimal)
+        Get
+            Return Me.__13
+        End Get
+        Set
+            If (Me.__13.Equals(value) = false) Then
+                Me.__13 = value
+            End If
+        End Set
+    End Property
+
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="14", Storage:="__14", DbType:="Money")>
+    Public Property _14 As Global.System.Nullable(Of Decimal)
+        Get
+            Return Me.__14
+        End Get
+        Set
+            If (Me.__14.Equals(value) = false) Then
+                Me.__14 = value
+            End If
+        End Set
+    End Property
+
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="15", Storage:="__15", DbType:="Money")>
+    Public Property _15 As Global.System.Nullable(Of Decimal)
+        Get
+            Return Me.__15
+        End Get
+        Set
+            If (Me.__15.Equals(value) = false) Then
+                Me.__15 = value
+            End If
+        End Set
+    End Property
+
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="16", Storage:="__16", DbType:="Money")>
+    Public Property _16 As Global.System.Nullable(Of Decimal)
+        Get
+            Return Me.__16
+        End Get
+        Set
+            If (Me.__16.Equals(value) = false) Then
+                Me.__16 = value
+            End If
+        End Set
+    End Property
+
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="17", Storage:="__17", DbType:="Money")>
+    Public Property _17 As Global.System.Nullable(Of Decimal)
+        Get
+            Return Me.__17
+        End Get
+        Set
+            If (Me.__17.Equals(value) = false) Then
+                Me.__17 = value
+            End If
+        End Set
+    End Property
+
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="18", Storage:="__18", DbType:="Money")>
+    Public Property _18 As Global.System.Nullable(Of Decimal)
+        Get
+            Return Me.__18
+        End Get
+        Set
+            If (Me.__18.Equals(value) = false) Then
+                Me.__18 = value
+            End If
+        End Set
+    End Property
+
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="19", Storage:="__19", DbType:="Money")>
+    Public Property _19 As Global.System.Nullable(Of Decimal)
+        Get
+            Return Me.__19
+        End Get
+        Set
+            If (Me.__19.Equals(value) = false) Then
+                Me.__19 = value
+            End If
+        End Set
+    End Property
+
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="20", Storage:="__20", DbType:="Money")>
+    Public Property _20 As Global.System.Nullable(Of Decimal)
+        Get
+            Return Me.__20
+        End Get
+        Set
+            If (Me.__20.Equals(value) = false) Then
+                Me.__20 = value
+            End If
+        End Set
+    End Property
+
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="21", Storage:="__21", DbType:="Money")>
+    Public Property _21 As Global.System.Nullable(Of Decimal)
+        Get
+            Return Me.__21
+        End Get
+        Set
+            If (Me.__21.Equals(value) = false) Then
+                Me.__21 = value
+            End If
+        End Set
+    End Property
+
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="22", Storage:="__22", DbType:="Money")>
+    Public Property _22 As Global.System.Nullable(Of Decimal)
+        Get
+            Return Me.__22
+        End Get
+        Set
+            If (Me.__22.Equals(value) = false) Then
+                Me.__22 = value
+            End If
+        End Set
+    End Property
+
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="23", Storage:="__23", DbType:="Money")>
+    Public Property _23 As Global.System.Nullable(Of Decimal)
+        Get
+            Return Me.__23
+        End Get
+        Set
+            If (Me.__23.Equals(value) = false) Then
+                Me.__23 = value
+            End If
+        End Set
+    End Property
+
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="24", Storage:="__24", DbType:="Money")>
+    Public Property _24 As Global.System.Nullable(Of Decimal)
+        Get
+            Return Me.__24
+        End Get
+        Set
+            If (Me.__24.Equals(value) = false) Then
+                Me.__24 = value
+            End If
+        End Set
+    End Property
+
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="25", Storage:="__25", DbType:="Money")>
+    Public Property _25 As Global.System.Nullable(Of Decimal)
+        Get
+            Return Me.__25
+        End Get
+        Set
+            If (Me.__25.Equals(value) = false) Then
+                Me.__25 = value
+            End If
+        End Set
+    End Property
+
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="26", Storage:="__26", DbType:="Money")>
+    Public Property _26 As Global.System.Nullable(Of Decimal)
+        Get
+            Return Me.__26
+        End Get
+        Set
+            If (Me.__26.Equals(value) = false) Then
+                Me.__26 = value
+            End If
+        End Set
+    End Property
+
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="27", Storage:="__27", DbType:="Money")>
+    Public Property _27 As Global.System.Nullable(Of Decimal)
+        Get
+            Return Me.__27
+        End Get
+        Set
+            If (Me.__27.Equals(value) = false) Then
+                Me.__27 = value
+            End If
+        End Set
+    End Property
+
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="28", Storage:="__28", DbType:="Money")>
+    Public Property _28 As Global.System.Nullable(Of Decimal)
+        Get
+            Return Me.__28
+        End Get
+        Set
+            If (Me.__28.Equals(value) = false) Then
+                Me.__28 = value
+            End If
+        End Set
+    End Property
+
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="29", Storage:="__29", DbType:="Money")>
+    Public Property _29 As Global.System.Nullable(Of Decimal)
+        Get
+            Return Me.__29
+        End Get
+        Set
+            If (Me.__29.Equals(value) = false) Then
+                Me.__29 = value
+            End If
+        End Set
+    End Property
+
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="30", Storage:="__30", DbType:="Money")>
+    Public Property _30 As Global.System.Nullable(Of Decimal)
+        Get
+            Return Me.__30
+        End Get
+        Set
+            If (Me.__30.Equals(value) = false) Then
+                Me.__30 = value
+            End If
+        End Set
+    End Property
+
+    <Global.System.Data.Linq.Mapping.ColumnAttribute(Name:="31", Storage:="__31", DbType:="Money")>
+    Public Property _31 As Global.System.Nullable(Of Decimal)
+        Get
+            Return Me.__31
+        End Get
+        Set
+            If (Me.__31.Equals(value) = false) Then
+                Me.__31 = value
+            End If
+        End Set
+    End Property
+End Class

@@ -1,0 +1,29 @@
+Option Explicit On
+
+Imports System
+
+
+Public Class SpReadConfigResult
+	
+	Private _DATA As String
+	
+	Public Sub New()
+		MyBase.New
+	End Sub
+	
+	''' <summary>
+	''' Text has no declared length, so the whole stored configuration arrives as one String. It
+	''' is Nothing when the column is NULL.
+	''' </summary>
+	<Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_DATA", DbType:="Text")>  _
+	Public Property DATA() As String
+		Get
+			Return Me._DATA
+		End Get
+		Set
+			If (String.Equals(Me._DATA, value) = false) Then
+				Me._DATA = value
+			End If
+		End Set
+	End Property
+End Class

@@ -1,0 +1,24 @@
+Partial Public Class SpSeznamKlientuComboCheckSumResult2
+	
+	''' <summary>
+	''' A NULL sum arrives as Nothing, so callers must check HasValue before comparing or using
+	''' it.
+	''' </summary>
+	Private _CHECK_SUM As System.Nullable(Of Integer)
+	
+	Public Sub New()
+		MyBase.New
+	End Sub
+	
+	<Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_CHECK_SUM", DbType:="Int")>  _
+	Public Property CHECK_SUM() As System.Nullable(Of Integer)
+		Get
+			Return Me._CHECK_SUM
+		End Get
+		Set
+			If (Me._CHECK_SUM.Equals(value) = false) Then
+				Me._CHECK_SUM = value
+			End If
+		End Set
+	End Property
+End Class

@@ -1,0 +1,580 @@
+Imports System.ComponentModel
+Imports System.Data.Linq
+Imports System.Data.Linq.Mapping
+Imports PELVALIX.Metadata
+
+
+''' <summary>
+''' Qualified as Metadata.VZDELAVANI so the attribute points at the empty metadata class, not at
+''' this entity of the same name.
+''' </summary>
+<Global.System.ComponentModel.DataAnnotations.MetadataType(GetType(Metadata.VZDELAVANI))> _
+<Table(Name:="dbo.VZDELAVANI")> _
+Public Class VZDELAVANI
+	Inherits BaseBusiness
+	Implements INotifyPropertyChanging, INotifyPropertyChanged
+
+	Private _ID As Integer
+	Private _NAZEV As String
+	Private _FORMA As Integer
+	''' <summary>
+	''' STAV is the only nullable column; ToString reads STAV.Value, so a null state ends in its
+	''' catch branch.
+	''' </summary>
+	Private _STAV As Nullable(Of Short)
+	Private _DATUM As Date
+	Private _VZDELAVATEL As String
+	Private _POPIS As String
+	Private _CIL_SKUPINA As String
+	Private _POZNAMKA As String
+	Private _CENA As Decimal
+	Private _CENA_AKCE As Boolean
+	Private _KREDITY As Short
+	Private _DNY As Integer
+	Private _HODINY As Decimal
+	Private _AKREDITACE As String
+	Private _VZDELAVANI_PRACOVNIKs As EntitySet(Of VZDELAVANI_PRACOVNIK)
+
+	''' <summary>
+	''' One shared instance with an empty property name is raised for every change, so
+	''' PropertyChanging listeners cannot tell which property is about to change.
+	''' </summary>
+	Private Shared emptyChangingEventArgs As PropertyChangingEventArgs = New PropertyChangingEventArgs(String.Empty)
+
+	#Region "Misc"
+
+	''' <summary>
+	''' Cena za jeden termín, kdy se nerozlišuje počet účastníků.
+	''' </summary>
+	Public Property CenaZaAkci As Boolean
+		Get
+			' Alias of CENA_AKCE; change notifications are raised under "CENA_AKCE", not under
+			' this name.
+			Return CENA_AKCE
+		End Get
+		Set(value As Boolean)
+			CENA_AKCE = value
+		End Set
+	End Property 'CenaZaAkci
+
+	''' <summary>
+	''' Cena, která se vztahuje na každého účastníka.
+	''' </summary>
+	Public Property CenaZaUcastnika As Boolean
+		Get
+			' Always the negation of CenaZaAkci; both share the one bit column, so setting
+			' either one flips the other.
+			Return Not CENA_AKCE
+		End Get
+		Set(value As Boolean)
+			CENA_AKCE = Not value
+		End Set
+	End Property
+
+	''' <summary>
+	''' Any failure returns the class name: an unknown FORMA key, a null STAV, or a failure
+	''' while building the lists. Date and price use the current culture's "d" and "c" formats.
+	''' </summary>
+	Public Overrides Function ToString() As String
+		Try
+			Dim format As String = "Vzdělávací akce - {0}, Datum={1:d}, Forma={2}, Cena={3:c}, Stav={4}"
+			Dim formy As Dictionary(Of Integer, String) = CreateVzdelavaciAktivityDictionary(GetContext(False))
+			Dim stavy As Dictionary(Of Short, String) = CreateVzdelavaciAktivityStavDictionary()
+			Return String.Format(format, NAZEV, DATUM, formy(FORMA), CENA, stavy(STAV.Value))
+		Catch ex As Exception
+			' vrátíme alespoň název třídy
+			Return [GetType]().Name
+		End Try
+	End Function 'ToString
+
+	Private Sub OnValidate(ByVal action As System.Data.Linq.ChangeAction)
+		' LINQ to SQL finds this method by its name and its ChangeAction parameter during
+		' SubmitChanges. Only inserts and updates are checked, and only when validuj is set;
+		' deletes skip it.
+		If (action <> System.Data.Linq.ChangeAction.None) And (action <> System.Data.Linq.ChangeAction.Delete) AndAlso validuj Then
+			ValidujDleAnotaci()
+
+			' specialní pravidla
+			If action = System.Data.Linq.ChangeAction.Insert Then
+				' With a null STAV the comparison gives Nothing, which If treats as False, so
+				' a new event with no state passes this rule.
+				If STAV = VzdelavaciAktivityStavy.Rusena Then
+					PridejValidacniChybu("Nová vzdělávací aktivita nemůže mít stav 'Zrušená'.", "STAV")
+				End If
+			End If
+
+			' určení validity
+			VyhodChyby()
+		End If
+	End Sub 'OnValidate
+
+	''' <summary>
+	''' Nastavuje výchozí hodnoty vlastnostem.
+	''' </summary>
+	Private Sub OnCreated()
+		' Also runs when LINQ to SQL materializes a row, which then overwrites these defaults
+		' with the stored values.
+		NAZEV = "(zvolte název vzdělávací aktivity)"
+		FORMA = VzdelavaciAktivityFormy.Skolici
+		STAV = VzdelavaciAktivityStavy.Predvolena
+		' Date only; the time of day is dropped.
+		DATUM = Now.Date
+		' The text columns are NOT NULL, so they start as empty strings rather than Nothing.
+		VZDELAVATEL = ""
+		POPIS = ""
+		CIL_SKUPINA = ""
+		POZNAMKA = ""
+
+		CENA = 0.0
+		' A new event is priced per event, not per attendee.
+		CENA_AKCE = True
+		KREDITY = 0
+		DNY = 1
+		HODINY = 1.0
+		AKREDITACE = ""
+	End Sub 'OnCreated
+	#End Region
+
+	Public Sub New()
+		MyBase.New()
+		' The set has to exist before OnCreated runs; the attach and detach callbacks keep
+		' each row's back-reference to this event.
+		Me._VZDELAVANI_PRACOVNIKs = New EntitySet(Of VZDELAVANI_PRACOVNIK)(AddressOf Me.attach_VZDELAVANI_PRACOVNIKs, AddressOf Me.detach_VZDELAVANI_PRACOVNIKs)
+		OnCreated()
+	End Sub
+
+	''' <summary>
+	''' Generated by the database and read back after insert; it stays 0 until the first submit.
+	''' </summary>
+	<Column(Storage:="_ID", AutoSync:=AutoSync.OnInsert, DbType:="Int NOT NULL IDENTITY", IsPrimaryKey:=True, IsDbGenerated:=True, UpdateCheck:=UpdateCheck.Never)> _
+	Public Property ID() As Integer
+		Get
+			Return Me._ID
+		End Get
+		Set(value As Integer)
+			If ((Me._ID = value) = False) Then
+				Me.SendPropertyChanging()
+				Me._ID = value
+				Me.SendPropertyChanged("ID")
+			End If
+		End Set
+	End Property
+
+	''' <summary>
+	''' UpdateCheck.Never on every column means updates do not compare original values, so the
+	''' last submitted write wins.
+	''' </summary>
+	<Column(Storage:="_NAZEV", DbType:="VarChar(128) NOT NULL", CanBeNull:=False, UpdateCheck:=UpdateCheck.Never)> _
+	Public Property NAZEV() As String
+		Get
+			Return Me._NAZEV
+		End Get
+		Set(value As String)
+			If (String.Equals(Me._NAZEV, value) = False) Then
+				Me.SendPropertyChanging()
+				Me._NAZEV = value
+				Me.SendPropertyChanged("NAZEV")
+			End If
+		End Set
+	End Property
+
+	<Column(Storage:="_FORMA", DbType:="Int NOT NULL", UpdateCheck:=UpdateCheck.Never)> _
+	Public Property FORMA() As Integer
+		Get
+			Return Me._FORMA
+		End Get
+		Set(value As Integer)
+			If ((Me._FORMA = value) = False) Then
+				Me.SendPropertyChanging()
+				Me._FORMA = value
+				Me.SendPropertyChanged("FORMA")
+			End If
+		End Set
+	End Property
+
+	<Column(Storage:="_STAV", DbType:="SmallInt", UpdateCheck:=UpdateCheck.Never)> _
+	Public Property STAV() As Nullable(Of Short)
+		Get
+			Return Me._STAV
+		End Get
+		Set(value As Nullable(Of Short))
+			If (Me._STAV.Equals(value) = False) Then
+				Me.SendPropertyChanging()
+				Me._STAV = value
+				Me.SendPropertyChanged("STAV")
+			End If
+		End Set
+	End Property
+
+	<Column(Storage:="_DATUM", DbType:="DateTime NOT NULL", UpdateCheck:=UpdateCheck.Never)> _
+	Public Property DATUM() As Date
+		Get
+			Return Me._DATUM
+		End Get
+		Set(value As Date)
+			If ((Me._DATUM = value) = False) Then
+				Me.SendPropertyChanging()
+				Me._DATUM = value
+				Me.SendPropertyChanged("DATUM")
+			End If
+		End Set
+	End Property
+
+	<Column(Storage:="_VZDELAVATEL", DbType:="VarChar(255) NOT NULL", CanBeNull:=False, UpdateCheck:=UpdateCheck.Never)> _
+	Public Property VZDELAVATEL() As String
+		Get
+			Return Me._VZDELAVATEL
+		End Get
+		Set(value As String)
+			If (String.Equals(Me._VZDELAVATEL, value) = False) Then
+				Me.SendPropertyChanging()
+				Me._VZDELAVATEL = value
+				Me.SendPropertyChanged("VZDELAVATEL")
+			End If
+		End Set
+	End Property
+
+	<Column(Storage:="_POPIS", DbType:="NText NOT NULL", CanBeNull:=False, UpdateCheck:=UpdateCheck.Never)> _
+	Public Property POPIS() As String
+		Get
+			Return Me._POPIS
+		End Get
+		Set(value As String)
+			If (String.Equals(Me._POPIS, value) = False) Then
+				Me.SendPropertyChanging()
+				Me._POPIS = value
+				Me.SendPropertyChanged("POPIS")
+			End If
+		End Set
+	End Property
+
+	<Column(Storage:="_CIL_SKUPINA", DbType:="NText NOT NULL", CanBeNull:=False, UpdateCheck:=UpdateCheck.Never)> _
+	Public Property CIL_SKUPINA() As String
+		Get
+			Return Me._CIL_SKUPINA
+		End Get
+		Set(value As String)
+			If (String.Equals(Me._CIL_SKUPINA, value) = False) Then
+				Me.SendPropertyChanging()
+				Me._CIL_SKUPINA = value
+				Me.SendPropertyChanged("CIL_SKUPINA")
+			End If
+		End Set
+	End Property
+
+	<Column(Storage:="_POZNAMKA", DbType:="NText NOT NULL", CanBeNull:=False, UpdateCheck:=UpdateCheck.Never)> _
+	Public Property POZNAMKA() As String
+		Get
+			Return Me._POZNAMKA
+		End Get
+		Set(value As String)
+			If (String.Equals(Me._POZNAMKA, value) = False) Then
+				Me.SendPropertyChanging()
+				Me._POZNAMKA = value
+				Me.SendPropertyChanged("POZNAMKA")
+			End If
+		End Set
+	End Property
+
+	<Column(Storage:="_CENA", DbType:="Money NOT NULL", UpdateCheck:=UpdateCheck.Never)> _
+	Public Property CENA() As Decimal
+		Get
+			Return Me._CENA
+		End Get
+		Set(value As Decimal)
+			If ((Me._CENA = value) = False) Then
+				Me.SendPropertyChanging()
+				Me._CENA = value
+				Me.SendPropertyChanged("CENA")
+			End If
+		End Set
+	End Property
+
+	<Column(Storage:="_CENA_AKCE", DbType:="Bit NOT NULL", UpdateCheck:=UpdateCheck.Never)> _
+	Public Property CENA_AKCE() As Boolean
+		Get
+			Return Me._CENA_AKCE
+		End Get
+		Set(value As Boolean)
+			If ((Me._CENA_AKCE = value) = False) Then
+				Me.SendPropertyChanging()
+				Me._CENA_AKCE = value
+				Me.SendPropertyChanged("CENA_AKCE")
+			End If
+		End Set
+	End Property
+
+	<Column(Storage:="_KREDITY", DbType:="SmallInt NOT NULL", UpdateCheck:=UpdateCheck.Never)> _
+	Public Property KREDITY() As Short
+		Get
+			Return Me._KREDITY
+		End Get
+		Set(value As Short)
+			If ((Me._KREDITY = value) = False) Then
+				Me.SendPropertyChanging()
+				Me._KREDITY = value
+				Me.SendPropertyChanged("KREDITY")
+			End If
+		End Set
+	End Property
+
+	<Column(Storage:="_DNY", DbType:="Int NOT NULL", UpdateCheck:=UpdateCheck.Never)> _
+	Public Property DNY() As Integer
+		Get
+			Return Me._DNY
+		End Get
+		Set(value As Integer)
+			If ((Me._DNY = value) = False) Then
+				Me.SendPropertyChanging()
+				Me._DNY = value
+				Me.SendPropertyChanged("DNY")
+			End If
+		End Set
+	End Property
+
+	''' <summary>
+	''' Holds two decimal places and up to seven integer digits, e.g. 9999999.99.
+	''' </summary>
+	<Column(Storage:="_HODINY", DbType:="Decimal(9,2) NOT NULL", UpdateCheck:=UpdateCheck.Never)> _
+	Public Property HODINY() As Decimal
+		Get
+			Return Me._HODINY
+		End Get
+		Set(value As Decimal)
+			If ((Me._HODINY = value) = False) Then
+				Me.SendPropertyChanging()
+				Me._HODINY = value
+				Me.SendPropertyChanged("HODINY")
+			End If
+		End Set
+	End Property
+
+	<Column(Storage:="_AKREDITACE", DbType:="VarChar(50) NOT NULL", CanBeNull:=False, UpdateCheck:=UpdateCheck.Never)> _
+	Public Property AKREDITACE() As String
+		Get
+			Return Me._AKREDITACE
+		End Get
+		Set(value As String)
+			If (String.Equals(Me._AKREDITACE, value) = False) Then
+				Me.SendPropertyChanging()
+				Me._AKREDITACE = value
+				Me.SendPropertyChanged("AKREDITACE")
+			End If
+		End Set
+	End Property
+
+	''' <summary>
+	''' With NO ACTION, attendance rows are not removed along with the event.
+	''' </summary>
+	<Association(Name:="FK_VZDELAVANI_PRACOVNIK_VZDEL", Storage:="_VZDELAVANI_PRACOVNIKs", ThisKey:="ID", OtherKey:="VZDELAVANI", DeleteRule:="NO ACTION")> _
+	Public Property VZDELAVANI_PRACOVNIKs() As EntitySet(Of VZDELAVANI_PRACOVNIK)
+		Get
+			Return Me._VZDELAVANI_PRACOVNIKs
+		End Get
+		Set(value As EntitySet(Of VZDELAVANI_PRACOVNIK))
+			' Assign replaces the contents of the existing set rather than swapping the
+			' instance, so attach and detach run for each row.
+			Me._VZDELAVANI_PRACOVNIKs.Assign(value)
+		End Set
+	End Property
+
+	Public Event PropertyChanging As PropertyChangingEventHandler Implements INotifyPropertyChanging.PropertyChanging
+
+	Public Event PropertyChanged As PropertyChangedEventHandler Implements INotifyPropertyChanged.PropertyChanged
+
+	Protected Overridable Sub SendPropertyChanging()
+		If ((Me.PropertyChangingEvent) Is Nothing) = False Then
+			RaiseEvent PropertyChanging(Me, emptyChangingEventArgs)
+		End If
+	End Sub
+
+	Protected Overridable Sub SendPropertyChanged(ByVal propertyName As String)
+		If ((Me.PropertyChangedEvent) Is Nothing) = False Then
+			RaiseEvent PropertyChanged(Me, New PropertyChangedEventArgs(propertyName))
+		End If
+	End Sub
+
+	''' <summary>
+	''' The row's setter also adds it to this set and copies ID into its VZDELAVANI key;
+	''' re-entry stops there because the reference already equals this event.
+	''' </summary>
+	Private Sub attach_VZDELAVANI_PRACOVNIKs(ByVal entity As VZDELAVANI_PRACOVNIK)
+		Me.SendPropertyChanging()
+		entity.VZDELAVANIVZDELAVANI = Me
+	End Sub
+
+	Private Sub detach_VZDELAVANI_PRACOVNIKs(ByVal entity As VZDELAVANI_PRACOVNIK)
+		Me.SendPropertyChanging()
+		entity.VZDELAVANIVZDELAVANI = Nothing
+	End Sub
+
+End Class 'VZDELAVANI
+
+
+<Table(Name:="dbo.VZDELAVANI_PRACOVNIK")> _
+Public Class VZDELAVANI_PRACOVNIK
+	Inherits BaseBusiness
+	Implements INotifyPropertyChanging, INotifyPropertyChanged
+
+	Private _ID As Integer
+	Private _VZDELAVANI As Integer
+	Private _PRACOVNIK As Integer
+	Private _PRACOVNIKPRACOVNIK As EntityRef(Of Global.PELVALIX.PRACOVNIK)
+	Private _VZDELAVANIVZDELAVANI As EntityRef(Of Global.PELVALIX.VZDELAVANI)
+
+	Private Shared emptyChangingEventArgs As PropertyChangingEventArgs = New PropertyChangingEventArgs(String.Empty)
+
+	''' <summary>
+	''' Vrací popis instance
+	''' </summary>
+	Public Overrides Function ToString() As String
+		Try
+			Dim format As String = "Vzdělávání pracovníka - Pracovník={0}, Vzdělávací akce={1}"
+			' Falls back to the raw key values when either related entity is missing.
+			If (Not PRACOVNIKPRACOVNIK Is Nothing) And (Not VZDELAVANIVZDELAVANI Is Nothing) Then
+				Return String.Format(format, PRACOVNIKPRACOVNIK.PRAJM, VZDELAVANIVZDELAVANI.NAZEV)
+			Else
+				Return String.Format(format, PRACOVNIK, VZDELAVANI)
+			End If
+		Catch ex As Exception
+			' vrátíme alespoň název třídy
+			Return [GetType]().Name
+		End Try
+	End Function 'ToString
+
+	Public Sub New()
+		MyBase.New()
+		' A default EntityRef has nothing loaded or assigned, so the raw keys can still be set
+		' directly.
+		Me._PRACOVNIKPRACOVNIK = CType(Nothing, EntityRef(Of Global.PELVALIX.PRACOVNIK))
+		Me._VZDELAVANIVZDELAVANI = CType(Nothing, EntityRef(Of Global.PELVALIX.VZDELAVANI))
+	End Sub
+
+	<Column(Storage:="_ID", AutoSync:=AutoSync.OnInsert, DbType:="Int NOT NULL IDENTITY", IsPrimaryKey:=True, IsDbGenerated:=True, UpdateCheck:=UpdateCheck.Never)> _
+	Public Property ID() As Integer
+		Get
+			Return Me._ID
+		End Get
+		Set(value As Integer)
+			If ((Me._ID = value) = False) Then
+				Me.SendPropertyChanging()
+				Me._ID = value
+				Me.SendPropertyChanged("ID")
+			End If
+		End Set
+	End Property
+
+	<Column(Storage:="_VZDELAVANI", DbType:="Int NOT NULL", UpdateCheck:=UpdateCheck.Never)> _
+	Public Property VZDELAVANI() As Integer
+		Get
+			Return Me._VZDELAVANI
+		End Get
+		Set(value As Integer)
+			If ((Me._VZDELAVANI = value) = False) Then
+				' Once the related event is loaded or assigned, the key may only change
+				' through VZDELAVANIVZDELAVANI; otherwise the two would disagree.
+				If Me._VZDELAVANIVZDELAVANI.HasLoadedOrAssignedValue Then
+					Throw New ForeignKeyReferenceAlreadyHasValueException()
+				End If
+				Me.SendPropertyChanging()
+				Me._VZDELAVANI = value
+				Me.SendPropertyChanged("VZDELAVANI")
+			End If
+		End Set
+	End Property
+
+	<Column(Storage:="_PRACOVNIK", DbType:="Int NOT NULL", UpdateCheck:=UpdateCheck.Never)> _
+	Public Property PRACOVNIK() As Integer
+		Get
+			Return Me._PRACOVNIK
+		End Get
+		Set(value As Integer)
+			If ((Me._PRACOVNIK = value) = False) Then
+				' Once the related employee is loaded or assigned, the key may only change
+				' through PRACOVNIKPRACOVNIK.
+				If Me._PRACOVNIKPRACOVNIK.HasLoadedOrAssignedValue Then
+					Throw New ForeignKeyReferenceAlreadyHasValueException()
+				End If
+				Me.SendPropertyChanging()
+				Me._PRACOVNIK = value
+				Me.SendPropertyChanged("PRACOVNIK")
+			End If
+		End Set
+	End Property
+
+	<Association(Name:="FK_VZDELAVANI_PRACOVNIK_PRAC", Storage:="_PRACOVNIKPRACOVNIK", ThisKey:="PRACOVNIK", OtherKey:="ID", IsForeignKey:=True)> _
+	Public Property PRACOVNIKPRACOVNIK() As Global.PELVALIX.PRACOVNIK
+		Get
+			Return Me._PRACOVNIKPRACOVNIK.Entity
+		End Get
+		Set(value As Global.PELVALIX.PRACOVNIK)
+			Dim previousValue As Global.PELVALIX.PRACOVNIK = Me._PRACOVNIKPRACOVNIK.Entity
+			' Also runs when nothing is loaded yet, so assigning Nothing still resets the key.
+			If ((Object.Equals(previousValue, value) = False) OrElse (Me._PRACOVNIKPRACOVNIK.HasLoadedOrAssignedValue = False)) Then
+				Me.SendPropertyChanging()
+				If ((previousValue Is Nothing) = False) Then
+					' The reference is cleared before Remove, so the detach callback, which
+					' sets this property to Nothing, finds nothing left to do and does not
+					' recurse.
+					Me._PRACOVNIKPRACOVNIK.Entity = Nothing
+					previousValue.VZDELAVANI_PRACOVNIKs.Remove(Me)
+				End If
+				Me._PRACOVNIKPRACOVNIK.Entity = value
+				If ((value Is Nothing) = False) Then
+					value.VZDELAVANI_PRACOVNIKs.Add(Me)
+					' For an employee that is not yet saved, ID is 0 here.
+					Me._PRACOVNIK = value.ID
+				Else
+					' With no employee the key becomes 0.
+					Me._PRACOVNIK = CType(Nothing, Integer)
+				End If
+				Me.SendPropertyChanged("PRACOVNIKPRACOVNIK")
+			End If
+		End Set
+	End Property
+
+	<Association(Name:="FK_VZDELAVANI_PRACOVNIK_VZDEL", Storage:="_VZDELAVANIVZDELAVANI", ThisKey:="VZDELAVANI", OtherKey:="ID", IsForeignKey:=True)> _
+	Public Property VZDELAVANIVZDELAVANI() As Global.PELVALIX.VZDELAVANI
+		Get
+			Return Me._VZDELAVANIVZDELAVANI.Entity
+		End Get
+		Set(value As Global.PELVALIX.VZDELAVANI)
+			Dim previousValue As Global.PELVALIX.VZDELAVANI = Me._VZDELAVANIVZDELAVANI.Entity
+			If ((Object.Equals(previousValue, value) = False) OrElse (Me._VZDELAVANIVZDELAVANI.HasLoadedOrAssignedValue = False)) Then
+				Me.SendPropertyChanging()
+				If ((previousValue Is Nothing) = False) Then
+					' The reference is cleared before Remove, so the detach callback finds it
+					' already empty and does not recurse.
+					Me._VZDELAVANIVZDELAVANI.Entity = Nothing
+					previousValue.VZDELAVANI_PRACOVNIKs.Remove(Me)
+				End If
+				Me._VZDELAVANIVZDELAVANI.Entity = value
+				If ((value Is Nothing) = False) Then
+					value.VZDELAVANI_PRACOVNIKs.Add(Me)
+					' For an event that is not yet saved, ID is 0 here.
+					Me._VZDELAVANI = value.ID
+				Else
+					Me._VZDELAVANI = CType(Nothing, Integer)
+				End If
+				Me.SendPropertyChanged("VZDELAVANIVZDELAVANI")
+			End If
+		End Set
+	End Property
+
+	Public Event PropertyChanging As PropertyChangingEventHandler Implements INotifyPropertyChanging.PropertyChanging
+
+	Public Event PropertyChanged As PropertyChangedEventHandler Implements INotifyPropertyChanged.PropertyChanged
+
+	Protected Overridable Sub SendPropertyChanging()
+		If ((Me.PropertyChangingEvent) Is Nothing) = False Then
+			RaiseEvent PropertyChanging(Me, emptyChangingEventArgs)
+		End If
+	End Sub
+
+	Protected Overridable Sub SendPropertyChanged(ByVal propertyName As String)
+		If ((Me.PropertyChangedEvent) Is Nothing) = False Then
+			RaiseEvent PropertyChanged(Me, New PropertyChangedEventArgs(propertyName))
+		End If
+	End Sub
+
+End Class 'VZDELAVANI_PRACOVNIK

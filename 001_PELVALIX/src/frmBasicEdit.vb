@@ -1,0 +1,264 @@
+Imports DevExpress.XtraEditors
+Imports System.Reflection
+
+Public Class frmBasicEdit
+    Public myContext As DDataContext
+    Protected ClosedByButton As Boolean = False
+    ''' <summary>
+    ''' A bound of 2 gives three elements. GetWindowSize fills only the first two.
+    ''' </summary>
+    Protected formSize(2) As Integer
+    'tyhle prvky se nenastavují, při režimu read only
+    Private ignoreButtonFormats() As String = New String() {"Tisk*", "Zrušit", "Storno", "Otevřít*", "Upravit*", "Upravit *", "Jen vybrané kódy*", "Čárové kódy*"}
+
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Public Sub New()
+
+        ' This call is required by the Windows.NET Form Designer.
+        InitializeComponent()
+
+        'Add any initialization after the InitializeComponent() call.
+        Me.MdiParent = frmStart
+
+    End Sub
+    ''' <summary>
+    ''' Přípravné funkce pro kontroly atd. - podkladová, do konkrétních forms přepsat
+    ''' Vrací True, pokud jsou podmínky splněny
+    ''' </summary>
+    Protected Overridable Function prepareToSave() As Boolean
+        ''tyto musíme mít informaci už v edit formu a současně ve frmStart (object je global entita, jejich refresh ma byt provaden ve vstupnich objektech,: tj. frmStart )
+        Return False
+    End Function
+
+    ''' <summary>
+    ''' Tuto metodu menit ve všech formsech, tj.:
+    ''' 1) vlastni ulozeni dat
+    ''' 2) vlozit kod do frmStart: Refresh() dat na akt. formu (nactene datove kolekce atd. )
+    ''' </summary>
+    Protected Overridable Function SaveData(Optional ByVal AndClose As Boolean = True) As Boolean
+        Return False
+    End Function
+    Protected Overridable Function SaveDataAndPDF(Optional ByVal AndClose As Boolean = True) As Boolean
+        Return False
+    End Function
+
+    Public Function CallSaveData(Optional ByVal AndClose As Boolean = True) As Boolean
+        Return SaveData(AndClose)
+    End Function
+
+
+    ''' <summary>
+    ''' The base form reports 0 and ignores assigned values.
+    ''' </summary>
+    Public Overridable Property ID As Integer
+        Get
+            Return 0
+        End Get
+        Set(value As Integer)
+
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Skipping the prompt when ClosedByButton is set leaves the save-or-discard decision to the
+    ''' button handler that started the close.
+    ''' </summary>
+    Protected Sub frmBasicEdit_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+        'Test dirty changes
+        Dim Anwser As MsgBoxResult
+        If Me.ClosedByButton Then
+            'zavřen stiskem tlačítka == rozhodnutí běží už v rámci tlačítka - většinou Zavřít, pokud nastal
+        Else
+            ' Runs before IsDirty so an override can bring pending input into the context first.
+            ' Its return value is ignored here.
+            Me.prepareToSave()
+            If IsDirty(Me.myContext) Then
+                Anwser = mod9.DotazovaciHlaseni("Chcete uložit změny do databáze, než toto okno zavřete?")
+                Select Case Anwser
+                    Case MsgBoxResult.Cancel
+                        e.Cancel = True
+                    Case MsgBoxResult.Yes
+                        ' Yes cancels this close. SaveData runs with AndClose = True, so whether
+                        ' the form then closes is up to the override.
+                        e.Cancel = True
+                        Me.SaveData()
+                    Case MsgBoxResult.No
+                        e.Cancel = False
+                        Exit Sub
+                End Select
+            End If
+        End If
+    End Sub
+    Protected Sub GetWindowSize()
+        formSize(0) = Me.Width
+        formSize(1) = Me.Height
+    End Sub
+
+    Private Sub frmBasicEdit_Load(sender As Object, e As EventArgs) Handles Me.Load
+    End Sub
+
+    Private Sub panCudliky_okClicked() Handles panCudliky.okClicked
+        If Me.Validate Then
+            ' Set before SaveData so a Close issued from SaveData skips the prompt. It is never
+            ' reset, so every later close of this form skips it too.
+            ClosedByButton = True
+            Me.SaveData()
+        End If
+    End Sub
+
+    Private Sub panCudliky_cancelClicked() Handles panCudliky.cancelClicked
+        ClosedByButton = True
+        Me.Close()
+    End Sub
+
+    Private Sub panCudliky_helpClicked() Handles panCudliky.helpClicked
+        'pozor! funguje jen, kdyz HelpProvider.SetHelpKeyword(Me, strTema) ve vazajici Form nastavi uroven uzivatele od ktere se znenina napovedy rozlisuje
+        Me.OnHelpRequested(New HelpEventArgs(New Point(0, 0)))
+    End Sub
+
+    Protected Overridable Sub HelpRequest(sender As Object, hlpevent As System.Windows.Forms.HelpEventArgs) Handles Me.HelpRequested
+        mod9.Napoveda("")
+    End Sub
+
+    Private Sub lnkHistorieZaznam_CLicked() Handles panCudliky.historieZaznamClicked
+        Dim c As Type = Me.GetType
+        Dim obj As BaseBusiness = Nothing
+
+        Try
+            ' Reads a non-public instance field named "tatoEntita" (case ignored) on the runtime
+            ' form type. A form without that field makes the cast fail, and the method exits
+            ' showing an error only inside the IDE.
+            obj = CType(c.GetField("tatoEntita", BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.IgnoreCase).GetValue(Me), BaseBusiness)
+        Catch ex As Exception
+            If IsIDE() Then
+                ChyboveHlaseni(ex.Message)
+            End If
+            Exit Sub
+        End Try
+        obj.ZobrazHistoriiZaznamu()
+    End Sub
+
+
+    Public Sub NastavReadOnly(ByVal control As Windows.Forms.Control, ByVal prava As UzivatelPrava)
+        'metoda nastavuje read only resp. enabled pro všechny textboxy, v daném kontejneru - TextBox.Readonly
+        Dim ReadOnlyVal As Boolean
+        Dim AllowOperations As Boolean
+        ' Any value outside these three cases leaves both flags False. Text boxes then stay
+        ' editable while the other inputs are disabled.
+        Select Case prava
+            Case UzivatelPrava.READ_ONLY
+                ReadOnlyVal = True
+                AllowOperations = False
+            Case UzivatelPrava.READ_WRITE
+                ReadOnlyVal = False : AllowOperations = True
+            Case UzivatelPrava.VOID
+                ReadOnlyVal = True : AllowOperations = False
+        End Select
+        If TypeOf control Is TextBox Then
+            DirectCast(control, TextBox).ReadOnly = ReadOnlyVal
+        ElseIf TypeOf control Is Button Then
+            Dim button As Button = DirectCast(control, Button)
+            ' Like patterns with * wildcards. A matching button keeps its current Enabled state.
+            For Each format As String In Me.ignoreButtonFormats
+                If button.Text Like format Then
+                    Exit Sub
+                End If
+            Next
+            button.Enabled = AllowOperations
+
+        ElseIf TypeOf control Is SimpleButton Then
+            Dim button As SimpleButton = DirectCast(control, SimpleButton)
+            For Each format As String In Me.ignoreButtonFormats
+                If button.Text Like format Then
+                    Exit Sub
+                End If
+            Next
+            button.Enabled = AllowOperations
+        ElseIf TypeOf control Is ComboBox Then
+            DirectCast(control, ComboBox).Enabled = AllowOperations
+        ElseIf TypeOf control Is CheckEdit Then
+            DirectCast(control, CheckEdit).Enabled = AllowOperations
+        ElseIf TypeOf control Is System.Windows.Forms.CheckBox Then
+            DirectCast(control, System.Windows.Forms.CheckBox).Enabled = AllowOperations
+        ElseIf TypeOf control Is System.Windows.Forms.RadioButton Then
+            DirectCast(control, System.Windows.Forms.RadioButton).Enabled = AllowOperations
+        ElseIf TypeOf control Is NumericUpDown Then
+            DirectCast(control, NumericUpDown).Enabled = AllowOperations
+        ElseIf TypeOf control Is DateTimePicker Then
+            DirectCast(control, DateTimePicker).Enabled = AllowOperations
+        ElseIf TypeOf control Is LookUpEdit Then
+            DirectCast(control, LookUpEdit).Enabled = AllowOperations
+        ElseIf TypeOf control Is DateEdit Then
+            DirectCast(control, DateEdit).Enabled = AllowOperations
+        ElseIf TypeOf control Is CheckedListBoxControl Then
+            DirectCast(control, CheckedListBoxControl).Enabled = AllowOperations
+        ElseIf TypeOf control Is DevExpress.XtraGrid.GridControl Then
+            Dim grid As DevExpress.XtraGrid.GridControl = DirectCast(control, DevExpress.XtraGrid.GridControl)
+            ' Only the first view is checked. A GridView becomes read-only but stays scrollable.
+            ' Any other view, or no view, disables the whole grid.
+            If grid.ViewCollection.Count > 0 Then
+                Dim view As DevExpress.XtraGrid.Views.Base.BaseView = grid.Views(0)
+                If TypeOf (view) Is DevExpress.XtraGrid.Views.Grid.GridView Then
+                    Dim gridView As DevExpress.XtraGrid.Views.Grid.GridView = CType(view, DevExpress.XtraGrid.Views.Grid.GridView)
+                    gridView.OptionsBehavior.ReadOnly = ReadOnlyVal
+                Else
+                    grid.Enabled = AllowOperations
+                End If
+            Else
+                grid.Enabled = AllowOperations
+            End If
+        ElseIf TypeOf control Is DataGridView Then 'konec dev express prvku
+
+            DirectCast(control, DataGridView).ReadOnly = ReadOnlyVal
+            'nedelešu tohle něco ničí ( možná checy1 a radcio) - neprecházej tyto kontejnery můj příteli
+        ElseIf TypeOf control Is System.Windows.Forms.ContainerControl Then
+            ''nemusim polevat v urovni container control: naposlecdy jsou to strany, v nich nehledat textboxy...
+            For Each child As Windows.Forms.Control In DirectCast(control, System.Windows.Forms.ContainerControl).Controls
+                NastavReadOnly(child, prava)
+            Next
+        ElseIf TypeOf control Is GroupBox Then
+            For Each child As Windows.Forms.Control In DirectCast(control, GroupBox).Controls
+                NastavReadOnly(child, prava)
+            Next
+        ElseIf TypeOf control Is ScrollableControl Then
+            For Each child As Windows.Forms.Control In DirectCast(control, ScrollableControl).Controls
+                NastavReadOnly(child, prava)
+            Next
+        ElseIf TypeOf control Is TabControl Then
+            ' Each TabPage is a ScrollableControl, so the recursion reaches its children.
+            For Each child As Windows.Forms.Control In DirectCast(control, TabControl).TabPages
+                NastavReadOnly(child, prava)
+            Next
+        End If
+    End Sub
+
+    Protected Friend Sub DisableControls()
+        ' Only direct children of the form are affected, not text boxes nested in panels or
+        ' groups.
+        For Each ctr As Object In Me.Controls
+            If TypeOf ctr Is TextBox Then _
+            DirectCast(ctr, TextBox).Enabled = False
+        Next
+    End Sub
+    Protected Sub enableControls(ByVal enable As Boolean)
+        ' This includes panCudliky, so passing False also disables OK, Cancel and Help.
+        For Each ctr As Control In Me.Controls
+            ctr.Enabled = enable
+        Next
+    End Sub
+
+    Private Sub frmBasicEdit_KeyUp(sender As Object, e As KeyEventArgs) Handles Me.KeyUp
+        ' Works for keys pressed in child controls because the designer sets KeyPreview = True.
+        ' Exit Sub keeps Ctrl+Enter from also running the Escape check.
+        If e.Control AndAlso e.KeyCode = Keys.Enter Then
+            panCudliky_okClicked()
+            Exit Sub
+        End If
+        If e.KeyCode = Keys.Escape Then
+            ' Button2 makes No the default answer, so pressing Enter does not discard changes.
+            If MessageBox.Show(Me, "Opravdu chcete zavřít okno bez uložení změn?", AplikaceVerze, MessageBoxButtons.YesNo, MessageBoxIcon.Question, MessageBoxDefaultButton.Button2, MessageBoxOptions.RightAlign) = DialogResult.Yes Then
+                panCudliky_cancelClicked()
+            End If
+        End If
+    End Sub
+End Class

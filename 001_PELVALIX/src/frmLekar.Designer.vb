@@ -1,0 +1,147 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class frmLekar
+    Inherits PELVALIX.frmBasicEdit
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container
+        Me.TabControl1 = New System.Windows.Forms.TabControl
+        Me.TabPage1 = New System.Windows.Forms.TabPage
+        Me.tpTelefon = New System.Windows.Forms.TextBox
+        Me.bsData = New System.Windows.Forms.BindingSource(Me.components)
+        Me.Label10 = New System.Windows.Forms.Label
+        Me.txtNazev = New System.Windows.Forms.TextBox
+        Me.Label2 = New System.Windows.Forms.Label
+        Me.eprError = New System.Windows.Forms.ErrorProvider(Me.components)
+        Me.TabControl1.SuspendLayout()
+        Me.TabPage1.SuspendLayout()
+        CType(Me.bsData, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.eprError, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
+        '
+        'TabControl1
+        '
+        Me.TabControl1.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
+                    Or System.Windows.Forms.AnchorStyles.Left) _
+                    Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        Me.TabControl1.Controls.Add(Me.TabPage1)
+        Me.TabControl1.Location = New System.Drawing.Point(12, 12)
+        Me.TabControl1.Name = "TabControl1"
+        Me.TabControl1.SelectedIndex = 0
+        Me.TabControl1.Size = New System.Drawing.Size(366, 97)
+        Me.TabControl1.TabIndex = 0
+        '
+        'TabPage1
+        '
+        Me.TabPage1.Controls.Add(Me.tpTelefon)
+        Me.TabPage1.Controls.Add(Me.Label10)
+        Me.TabPage1.Controls.Add(Me.txtNazev)
+        Me.TabPage1.Controls.Add(Me.Label2)
+        Me.TabPage1.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage1.Name = "TabPage1"
+        Me.TabPage1.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage1.Size = New System.Drawing.Size(358, 71)
+        Me.TabPage1.TabIndex = 0
+        Me.TabPage1.Text = "Základní údaje"
+        Me.TabPage1.UseVisualStyleBackColor = True
+        '
+        'tpTelefon
+        '
+        Me.tpTelefon.AcceptsReturn = True
+        Me.tpTelefon.BackColor = System.Drawing.SystemColors.Window
+        Me.tpTelefon.Cursor = System.Windows.Forms.Cursors.IBeam
+        Me.tpTelefon.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.bsData, "TELEFON", True))
+        Me.tpTelefon.ForeColor = System.Drawing.SystemColors.WindowText
+        Me.tpTelefon.Location = New System.Drawing.Point(102, 42)
+        Me.tpTelefon.Name = "tpTelefon"
+        Me.tpTelefon.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.tpTelefon.Size = New System.Drawing.Size(226, 20)
+        Me.tpTelefon.TabIndex = 3
+        '
+        'bsData
+        '
+        Me.bsData.DataSource = GetType(PELVALIX.LEKAR)
+        '
+        'Label10
+        '
+        Me.Label10.AutoSize = True
+        Me.Label10.BackColor = System.Drawing.Color.Transparent
+        Me.Label10.Cursor = System.Windows.Forms.Cursors.Default
+        Me.Label10.ForeColor = System.Drawing.SystemColors.ControlText
+        Me.Label10.Location = New System.Drawing.Point(6, 45)
+        Me.Label10.Name = "Label10"
+        Me.Label10.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.Label10.Size = New System.Drawing.Size(46, 13)
+        Me.Label10.TabIndex = 2
+        Me.Label10.Text = "Telefon:"
+        Me.Label10.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'txtNazev
+        '
+        Me.txtNazev.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.bsData, "NAZEV", True))
+        Me.txtNazev.Location = New System.Drawing.Point(102, 16)
+        Me.txtNazev.Name = "txtNazev"
+        Me.txtNazev.Size = New System.Drawing.Size(226, 20)
+        Me.txtNazev.TabIndex = 1
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.Label2.Location = New System.Drawing.Point(6, 19)
+        Me.Label2.Name = "Label2"
+        Me.Label2.Size = New System.Drawing.Size(47, 13)
+        Me.Label2.TabIndex = 0
+        Me.Label2.Text = "Jméno:"
+        '
+        'eprError
+        '
+        Me.eprError.BlinkStyle = System.Windows.Forms.ErrorBlinkStyle.NeverBlink
+        Me.eprError.ContainerControl = Me
+        Me.eprError.DataSource = Me.bsData
+        '
+        'frmLekar
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(390, 152)
+        Me.Controls.Add(Me.TabControl1)
+        Me.Name = "frmLekar"
+        Me.Text = "Lékař"
+        Me.Controls.SetChildIndex(Me.TabControl1, 0)
+        Me.TabControl1.ResumeLayout(False)
+        Me.TabPage1.ResumeLayout(False)
+        Me.TabPage1.PerformLayout()
+        CType(Me.bsData, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.eprError, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents txtNazev As System.Windows.Forms.TextBox
+    Friend WithEvents bsData As System.Windows.Forms.BindingSource
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents eprError As System.Windows.Forms.ErrorProvider
+    Public WithEvents tpTelefon As System.Windows.Forms.TextBox
+    Public WithEvents Label10 As System.Windows.Forms.Label
+
+End Class

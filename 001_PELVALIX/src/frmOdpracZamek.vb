@@ -1,0 +1,52 @@
+Public Class frmOdpracZamek
+    Implements IEditForm
+    Private tatoEntita As ODPRAC_ZAMEK
+    Public Overrides Property ID() As Integer Implements IEditForm.ID
+        Get
+            If tatoEntita Is Nothing Then
+                Return 0
+            Else
+                Return tatoEntita.ID
+            End If
+        End Get
+        Set(ByVal value As Integer)
+            myContext = GetAnotherContext()
+            ' Only new locks can be created: any nonzero ID throws, so existing lock records are
+            ' never opened for editing.
+            If value = 0 Then
+                tatoEntita = New ODPRAC_ZAMEK
+            Else
+                Throw New Exception("Nejde upravovat zámky docházky!")
+            End If
+        End Set
+    End Property
+
+    Private Sub frmOdpracZamek_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
+        panCudliky.SetVisibleHistorieZaznamy(False)
+        bsData.DataSource = tatoEntita
+        NastavMaxLength(Me)
+    End Sub
+
+    Protected Overrides Function prepareToSave() As Boolean
+
+        ' Returning False here stops the save when a lock already exists for this month, so a
+        ' month is never closed twice.
+        If myContext.FnOdpracZamekExists(Prvniho(tatoEntita.MESIC)) Then
+            ChyboveHlaseni("Docházka za měsíc {0:MMMM yyyy} je již uzavřena", tatoEntita.MESIC)
+            Return False
+        End If
+
+
+        Me.Validate()
+        bsData.EndEdit()
+
+        Return True
+
+    End Function
+
+
+
+    Private Sub frmOdpracZamek__Shown(sender As System.Object, e As System.EventArgs) Handles MyBase.Shown
+
+    End Sub
+End Class

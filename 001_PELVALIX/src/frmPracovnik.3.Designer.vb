@@ -1,0 +1,49 @@
+Partial Class frmPracovnik
+    Inherits PELVALIX.frmBasicEdit
+
+    Friend WithEvents tabProhlidky As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents tabNeodpracovano As DevExpress.XtraTab.XtraTabPage
+    Public WithEvents btnNeodpracNovy As DevExpress.XtraEditors.SimpleButton
+    Public WithEvents btnNeodpracOtevrit As DevExpress.XtraEditors.SimpleButton
+    Public WithEvents btnNeodpracOdstranit As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents cmbVzdelani As System.Windows.Forms.ComboBox
+    Friend WithEvents Label24 As System.Windows.Forms.Label
+    Friend WithEvents tabFotografie As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents FotografiePanel As PELVALIX.FotografiePanel
+    Friend WithEvents tabGrafy As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents chrMain As DevExpress.XtraCharts.ChartControl
+    Friend WithEvents cmbGrafMesice As System.Windows.Forms.ComboBox
+    Friend WithEvents conGrafy As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents ExportovatDoPDFToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExportovatDoPNGToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExportovatDoWorduToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmbGraf As System.Windows.Forms.ComboBox
+    Friend WithEvents tabDokumenty As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents btnOtevritDokument As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnVlastnostiDokument As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnOdstranitDokument As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnPridatDokument As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents tabVzdelavani As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents grdVzdelani As DevExpress.XtraGrid.GridControl
+    Friend WithEvents grdVzdelaniView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents btnVzdelaniOtevrit As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnVzdelaniOdebrat As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnVzdelaniPridat As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents tabUdalosti As DevExpress.XtraTab.XtraTabPage
+    Friend WithEvents ImageCollection As DevExpress.Utils.ImageCollection
+    Friend WithEvents cmbMsgFiltr As System.Windows.Forms.ComboBox
+    Friend WithEvents btnMsgSmazat As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnMsgOtevrit As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents btnMsgUdalosti As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents grdUdalosti As DevExpress.XtraGrid.GridControl
+    Friend WithEvents grdUdalostiView As DevExpress.XtraGrid.Views.Grid.GridView
+    Friend WithEvents btnMsgNova As DevExpress.XtraEditors.SimpleButton
+    Friend WithEvents conUdalosti As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents JakoPřečtenéToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents JakoNepřečtenéToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents DůležitéToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NedůležitéToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+End Class

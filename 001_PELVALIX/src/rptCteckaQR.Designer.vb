@@ -1,0 +1,481 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class rptCteckaQR
+    Inherits clsWelberioSeasonReport
+
+    Public Sub New()
+        MyBase.New()
+        'This call is required by the Active Reports Designer.
+        InitializeComponent()
+        'Add any initialization after the InitializeComponent() call.
+    End Sub
+
+    'Clean up any resources being used.
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'NOTE: The following procedure is required by the Active Reports Designer
+    'It can be modified using the Active Reports Designer.
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim Dsql As GrapeCity.ActiveReports.Data.OleDBDataSource = New GrapeCity.ActiveReports.Data.OleDBDataSource()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(rptCteckaQR))
+        Me.Detail = New GrapeCity.ActiveReports.SectionReportModel.Detail()
+        Me.txtDatum = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtNazev = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.TextBox1 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtPoloha = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtZpracovano = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.ReportHeader = New GrapeCity.ActiveReports.SectionReportModel.ReportHeader()
+        Me.ReportFooter = New GrapeCity.ActiveReports.SectionReportModel.ReportFooter()
+        Me.PageHeader = New GrapeCity.ActiveReports.SectionReportModel.PageHeader()
+        Me.Label1 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.lblNadpis = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Field3 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Field4 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label6 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label7 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Field5 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Field6 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.Label8 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label9 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label15 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label17 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label18 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.lblFiltr = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label2 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.PageFooter = New GrapeCity.ActiveReports.SectionReportModel.PageFooter()
+        Me.ReportInfo1 = New GrapeCity.ActiveReports.SectionReportModel.ReportInfo()
+        Me.lblZapati = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.ReportInfo2 = New GrapeCity.ActiveReports.SectionReportModel.ReportInfo()
+        CType(Me.txtDatum, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtNazev, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtPoloha, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtZpracovano, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblNadpis, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Field3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Field4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Field5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Field6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label9, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label15, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label17, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label18, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblFiltr, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ReportInfo1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblZapati, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ReportInfo2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'Detail
+        '
+        Me.Detail.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.txtDatum, Me.txtNazev, Me.TextBox1, Me.txtPoloha, Me.txtZpracovano})
+        Me.Detail.Height = 0.1968504!
+        Me.Detail.Name = "Detail"
+        '
+        'txtDatum
+        '
+        Me.txtDatum.DataField = "BC_TIMESTAMP"
+        Me.txtDatum.Height = 0.1968504!
+        Me.txtDatum.Left = 0.04094489!
+        Me.txtDatum.Name = "txtDatum"
+        Me.txtDatum.OutputFormat = resources.GetString("txtDatum.OutputFormat")
+        Me.txtDatum.Padding = New GrapeCity.ActiveReports.PaddingEx(1, 0, 1, 0)
+        Me.txtDatum.Style = "font-size: 9pt; vertical-align: middle"
+        Me.txtDatum.Text = "BC_TIMESTAMP"
+        Me.txtDatum.Top = 0.0!
+        Me.txtDatum.Width = 1.308055!
+        '
+        'txtNazev
+        '
+        Me.txtNazev.DataField = "BC_BARDATA"
+        Me.txtNazev.Height = 0.1968504!
+        Me.txtNazev.Left = 1.349!
+        Me.txtNazev.Name = "txtNazev"
+        Me.txtNazev.OutputFormat = resources.GetString("txtNazev.OutputFormat")
+        Me.txtNazev.Padding = New GrapeCity.ActiveReports.PaddingEx(1, 0, 1, 0)
+        Me.txtNazev.Style = "font-size: 9pt; text-align: left; vertical-align: middle"
+        Me.txtNazev.Text = "BC_BARDATA"
+        Me.txtNazev.Top = 0.0!
+        Me.txtNazev.Width = 1.381!
+        '
+        'TextBox1
+        '
+        Me.TextBox1.DataField = "PRAJM"
+        Me.TextBox1.Height = 0.1968504!
+        Me.TextBox1.Left = 2.73!
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.OutputFormat = resources.GetString("TextBox1.OutputFormat")
+        Me.TextBox1.Padding = New GrapeCity.ActiveReports.PaddingEx(1, 0, 1, 0)
+        Me.TextBox1.Style = "font-size: 9pt; text-align: left; vertical-align: middle"
+        Me.TextBox1.Text = "PRAJM"
+        Me.TextBox1.Top = 0.0!
+        Me.TextBox1.Width = 1.343!
+        '
+        'txtPoloha
+        '
+        Me.txtPoloha.Height = 0.1968504!
+        Me.txtPoloha.Left = 4.073!
+        Me.txtPoloha.Name = "txtPoloha"
+        Me.txtPoloha.OutputFormat = resources.GetString("txtPoloha.OutputFormat")
+        Me.txtPoloha.Padding = New GrapeCity.ActiveReports.PaddingEx(1, 0, 1, 0)
+        Me.txtPoloha.Style = "font-size: 9pt; text-align: left; vertical-align: middle"
+        Me.txtPoloha.Text = Nothing
+        Me.txtPoloha.Top = 0.0!
+        Me.txtPoloha.Width = 2.505!
+        '
+        'txtZpracovano
+        '
+        Me.txtZpracovano.Height = 0.1968504!
+        Me.txtZpracovano.Left = 6.578001!
+        Me.txtZpracovano.Name = "txtZpracovano"
+        Me.txtZpracovano.OutputFormat = resources.GetString("txtZpracovano.OutputFormat")
+        Me.txtZpracovano.Padding = New GrapeCity.ActiveReports.PaddingEx(1, 0, 1, 0)
+        Me.txtZpracovano.Style = "font-size: 9pt; text-align: left; vertical-align: middle"
+        Me.txtZpracovano.Text = Nothing
+        Me.txtZpracovano.Top = 0.0!
+        Me.txtZpracovano.Width = 0.5089993!
+        '
+        'ReportHeader
+        '
+        Me.ReportHeader.Height = 0.0!
+        Me.ReportHeader.Name = "ReportHeader"
+        '
+        'ReportFooter
+        '
+        Me.ReportFooter.Height = 0.0!
+        Me.ReportFooter.Name = "ReportFooter"
+        '
+        'PageHeader
+        '
+        Me.PageHeader.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Label1, Me.lblNadpis, Me.Field3, Me.Field4, Me.Label6, Me.Label7, Me.Field5, Me.Field6, Me.Label8, Me.Label9, Me.Label15, Me.Label17, Me.Label18, Me.lblFiltr, Me.Label2})
+        Me.PageHeader.Height = 1.023622!
+        Me.PageHeader.Name = "PageHeader"
+        '
+        'Label1
+        '
+        Me.Label1.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label1.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label1.ClassName = "Heading2"
+        Me.Label1.Height = 0.2362205!
+        Me.Label1.HyperLink = Nothing
+        Me.Label1.Left = 0.04094489!
+        Me.Label1.Name = "Label1"
+        Me.Label1.Padding = New GrapeCity.ActiveReports.PaddingEx(1, 0, 1, 0)
+        Me.Label1.Style = "font-family: Arial; font-size: 9.75pt; font-weight: bold; vertical-align: middle;" &
+    " ddo-char-set: 238"
+        Me.Label1.Tag = "C"
+        Me.Label1.Text = "Datum"
+        Me.Label1.Top = 0.7874014!
+        Me.Label1.Width = 1.308055!
+        '
+        'lblNadpis
+        '
+        Me.lblNadpis.ClassName = "Heading1"
+        Me.lblNadpis.Height = 0.2951389!
+        Me.lblNadpis.HyperLink = Nothing
+        Me.lblNadpis.Left = 0.0!
+        Me.lblNadpis.Name = "lblNadpis"
+        Me.lblNadpis.Style = "font-family: Arial; font-size: 12.75pt"
+        Me.lblNadpis.Text = "Přehled nasnímaných QR kódů"
+        Me.lblNadpis.Top = 0.0!
+        Me.lblNadpis.Width = 6.004168!
+        '
+        'Field3
+        '
+        Me.Field3.Height = 0.1965278!
+        Me.Field3.Left = 10.23611!
+        Me.Field3.Name = "Field3"
+        Me.Field3.Style = "text-align: right"
+        Me.Field3.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageCount
+        Me.Field3.Text = "999"
+        Me.Field3.Top = 0.0!
+        Me.Field3.Width = 0.2951389!
+        '
+        'Field4
+        '
+        Me.Field4.Height = 0.1965278!
+        Me.Field4.Left = 9.74375!
+        Me.Field4.Name = "Field4"
+        Me.Field4.Style = "text-align: right"
+        Me.Field4.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.All
+        Me.Field4.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageCount
+        Me.Field4.Text = "999"
+        Me.Field4.Top = 0.0!
+        Me.Field4.Width = 0.2958333!
+        '
+        'Label6
+        '
+        Me.Label6.Height = 0.1965278!
+        Me.Label6.HyperLink = Nothing
+        Me.Label6.Left = 10.03958!
+        Me.Label6.Name = "Label6"
+        Me.Label6.Style = "text-align: center"
+        Me.Label6.Text = "z"
+        Me.Label6.Top = 0.0!
+        Me.Label6.Width = 0.1965278!
+        '
+        'Label7
+        '
+        Me.Label7.Height = 0.1965278!
+        Me.Label7.HyperLink = Nothing
+        Me.Label7.Left = 9.153472!
+        Me.Label7.Name = "Label7"
+        Me.Label7.Style = "text-align: right"
+        Me.Label7.Text = "Strana"
+        Me.Label7.Top = 0.0!
+        Me.Label7.Width = 0.5902778!
+        '
+        'Field5
+        '
+        Me.Field5.Height = 0.1965278!
+        Me.Field5.Left = 10.23611!
+        Me.Field5.Name = "Field5"
+        Me.Field5.Style = "text-align: right"
+        Me.Field5.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageCount
+        Me.Field5.Text = "999"
+        Me.Field5.Top = 0.0!
+        Me.Field5.Width = 0.2951389!
+        '
+        'Field6
+        '
+        Me.Field6.Height = 0.1965278!
+        Me.Field6.Left = 9.74375!
+        Me.Field6.Name = "Field6"
+        Me.Field6.Style = "text-align: right"
+        Me.Field6.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.All
+        Me.Field6.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageCount
+        Me.Field6.Text = "999"
+        Me.Field6.Top = 0.0!
+        Me.Field6.Width = 0.2958333!
+        '
+        'Label8
+        '
+        Me.Label8.Height = 0.1965278!
+        Me.Label8.HyperLink = Nothing
+        Me.Label8.Left = 10.03958!
+        Me.Label8.Name = "Label8"
+        Me.Label8.Style = "text-align: center"
+        Me.Label8.Text = "z"
+        Me.Label8.Top = 0.0!
+        Me.Label8.Width = 0.1965278!
+        '
+        'Label9
+        '
+        Me.Label9.Height = 0.1965278!
+        Me.Label9.HyperLink = Nothing
+        Me.Label9.Left = 9.153472!
+        Me.Label9.Name = "Label9"
+        Me.Label9.Style = "text-align: right"
+        Me.Label9.Text = "Strana"
+        Me.Label9.Top = 0.0!
+        Me.Label9.Width = 0.5902778!
+        '
+        'Label15
+        '
+        Me.Label15.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label15.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label15.ClassName = "Heading2"
+        Me.Label15.Height = 0.2362205!
+        Me.Label15.HyperLink = Nothing
+        Me.Label15.Left = 1.349!
+        Me.Label15.Name = "Label15"
+        Me.Label15.Padding = New GrapeCity.ActiveReports.PaddingEx(1, 0, 1, 0)
+        Me.Label15.Style = "font-family: Arial; font-size: 9.75pt; font-weight: bold; text-align: left; verti" &
+    "cal-align: middle; ddo-char-set: 238"
+        Me.Label15.Tag = "C"
+        Me.Label15.Text = "Data"
+        Me.Label15.Top = 0.7870001!
+        Me.Label15.Width = 1.381!
+        '
+        'Label17
+        '
+        Me.Label17.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label17.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label17.ClassName = "Heading2"
+        Me.Label17.Height = 0.2362205!
+        Me.Label17.HyperLink = Nothing
+        Me.Label17.Left = 4.073!
+        Me.Label17.Name = "Label17"
+        Me.Label17.Padding = New GrapeCity.ActiveReports.PaddingEx(1, 0, 1, 0)
+        Me.Label17.Style = "font-family: Arial; font-size: 9.75pt; font-weight: bold; text-align: left; verti" &
+    "cal-align: middle; ddo-char-set: 238"
+        Me.Label17.Tag = "C"
+        Me.Label17.Text = "Poloha"
+        Me.Label17.Top = 0.7870001!
+        Me.Label17.Width = 2.505!
+        '
+        'Label18
+        '
+        Me.Label18.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label18.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label18.ClassName = "Heading2"
+        Me.Label18.Height = 0.2362205!
+        Me.Label18.HyperLink = Nothing
+        Me.Label18.Left = 2.73!
+        Me.Label18.Name = "Label18"
+        Me.Label18.Padding = New GrapeCity.ActiveReports.PaddingEx(1, 0, 1, 0)
+        Me.Label18.Style = "font-family: Arial; font-size: 9.75pt; font-weight: bold; text-align: left; verti" &
+    "cal-align: middle; ddo-char-set: 238"
+        Me.Label18.Tag = "C"
+        Me.Label18.Text = "Pracovník"
+        Me.Label18.Top = 0.7870001!
+        Me.Label18.Width = 1.343!
+        '
+        'lblFiltr
+        '
+        Me.lblFiltr.Height = 0.1965278!
+        Me.lblFiltr.HyperLink = Nothing
+        Me.lblFiltr.Left = 0.09861111!
+        Me.lblFiltr.Name = "lblFiltr"
+        Me.lblFiltr.Style = ""
+        Me.lblFiltr.Text = ""
+        Me.lblFiltr.Top = 0.39375!
+        Me.lblFiltr.Width = 6.889583!
+        '
+        'Label2
+        '
+        Me.Label2.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label2.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.Label2.ClassName = "Heading2"
+        Me.Label2.Height = 0.2362205!
+        Me.Label2.HyperLink = Nothing
+        Me.Label2.Left = 6.578001!
+        Me.Label2.Name = "Label2"
+        Me.Label2.Padding = New GrapeCity.ActiveReports.PaddingEx(1, 0, 1, 0)
+        Me.Label2.Style = "font-family: Arial; font-size: 9.75pt; font-weight: bold; text-align: left; verti" &
+    "cal-align: middle; ddo-char-set: 238"
+        Me.Label2.Tag = "C"
+        Me.Label2.Text = "Zprac."
+        Me.Label2.Top = 0.7870001!
+        Me.Label2.Width = 0.5049992!
+        '
+        'PageFooter
+        '
+        Me.PageFooter.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.ReportInfo1, Me.lblZapati, Me.ReportInfo2})
+        Me.PageFooter.Height = 0.1574803!
+        Me.PageFooter.Name = "PageFooter"
+        Me.PageFooter.Visible = False
+        '
+        'ReportInfo1
+        '
+        Me.ReportInfo1.FormatString = "Strana {PageNumber} z {PageCount}"
+        Me.ReportInfo1.Height = 0.1574803!
+        Me.ReportInfo1.Left = 4.72126!
+        Me.ReportInfo1.Name = "ReportInfo1"
+        Me.ReportInfo1.Style = "font-size: 8.25pt; text-align: right"
+        Me.ReportInfo1.Top = 0.0!
+        Me.ReportInfo1.Width = 2.362205!
+        '
+        'lblZapati
+        '
+        Me.lblZapati.Height = 0.1574803!
+        Me.lblZapati.HyperLink = Nothing
+        Me.lblZapati.Left = 0.0!
+        Me.lblZapati.Name = "lblZapati"
+        Me.lblZapati.Style = "font-size: 8.25pt"
+        Me.lblZapati.Text = "Vytvořeno programem ""Pečovatelská služba"""
+        Me.lblZapati.Top = 0.0!
+        Me.lblZapati.Width = 2.362205!
+        '
+        'ReportInfo2
+        '
+        Me.ReportInfo2.FormatString = "Dne: {RunDateTime:d.M.yyyy H:mm}"
+        Me.ReportInfo2.Height = 0.1574803!
+        Me.ReportInfo2.Left = 2.362205!
+        Me.ReportInfo2.Name = "ReportInfo2"
+        Me.ReportInfo2.Style = "font-size: 8.25pt; text-align: center"
+        Me.ReportInfo2.Top = 0.0!
+        Me.ReportInfo2.Width = 2.359055!
+        '
+        'rptCteckaQR
+        '
+        Me.MasterReport = False
+        Dsql.ConnectionString = ""
+        Dsql.SQL = ""
+        Me.DataSource = Dsql
+        Me.PageSettings.DefaultPaperSize = False
+        Me.PageSettings.Margins.Bottom = 0.5902778!
+        Me.PageSettings.Margins.Left = 0.5902778!
+        Me.PageSettings.Margins.Right = 0.5902778!
+        Me.PageSettings.Margins.Top = 0.5902778!
+        Me.PageSettings.Orientation = GrapeCity.ActiveReports.Document.Section.PageOrientation.Portrait
+        Me.PageSettings.PaperHeight = 11.69291!
+        Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4
+        Me.PageSettings.PaperWidth = 8.269444!
+        Me.PrintWidth = 7.087!
+        Me.ScriptLanguage = "VB.NET"
+        Me.Sections.Add(Me.ReportHeader)
+        Me.Sections.Add(Me.PageHeader)
+        Me.Sections.Add(Me.Detail)
+        Me.Sections.Add(Me.PageFooter)
+        Me.Sections.Add(Me.ReportFooter)
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule(resources.GetString("$this.StyleSheet"), "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: 'inherit'; font-style: inherit; font-variant: inherit; font-weight: bold; font" &
+            "-size: 16pt; font-size-adjust: inherit; font-stretch: inherit; ddo-char-set: 238", "Heading1", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: 'inherit'; font-style: normal; font-variant: inherit; font-weight: bold; font-" &
+            "size: 10pt; font-size-adjust: inherit; font-stretch: inherit; ddo-char-set: 238", "Heading2", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: 'inherit'; font-style: inherit; font-variant: inherit; font-weight: bold; font" &
+            "-size: 13pt; font-size-adjust: inherit; font-stretch: inherit; ddo-char-set: 238", "Heading3", "Normal"))
+        CType(Me.txtDatum, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtNazev, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtPoloha, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtZpracovano, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblNadpis, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Field3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Field4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Field5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Field6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label8, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label15, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label17, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label18, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblFiltr, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ReportInfo1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblZapati, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ReportInfo2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+    End Sub
+    Private WithEvents Detail As GrapeCity.ActiveReports.SectionReportModel.Detail
+    Private WithEvents txtDatum As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtNazev As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents ReportHeader As GrapeCity.ActiveReports.SectionReportModel.ReportHeader
+    Private WithEvents ReportFooter As GrapeCity.ActiveReports.SectionReportModel.ReportFooter
+    Private WithEvents PageHeader As GrapeCity.ActiveReports.SectionReportModel.PageHeader
+    Private WithEvents Label1 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblNadpis As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Field3 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Field4 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label6 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label7 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Field5 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Field6 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label8 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label9 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label15 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label17 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label18 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblFiltr As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents PageFooter As GrapeCity.ActiveReports.SectionReportModel.PageFooter
+    Private WithEvents ReportInfo1 As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+    Private WithEvents lblZapati As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents ReportInfo2 As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+    Private WithEvents Label2 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtPoloha As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtZpracovano As GrapeCity.ActiveReports.SectionReportModel.TextBox
+End Class

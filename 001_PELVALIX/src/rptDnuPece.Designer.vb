@@ -1,0 +1,467 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class rptDnuPece
+   Inherits clsWelberioSeasonReport
+   'UPOZORNĚNÍ: následující procedura je požadována Návrhářem sestav ActiveReports
+   'Může být upravována pomocí Návrháře sestav ActiveReports. 
+   'Nepoužívejte k úpravám editor kódu.
+   Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+      MyBase.Dispose(disposing)
+   End Sub
+   <System.Diagnostics.DebuggerStepThrough()> _
+   Private Sub InitializeComponent()
+      Dim OleDBDataSource1 As GrapeCity.ActiveReports.Data.OleDBDataSource = New GrapeCity.ActiveReports.Data.OleDBDataSource
+      Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(rptDnuPece))
+      Me.Detail = New GrapeCity.ActiveReports.SectionReportModel.Detail
+      Me.txtDatum = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+      Me.Field12 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+      Me.ReportHeader = New GrapeCity.ActiveReports.SectionReportModel.ReportHeader
+      Me.ReportFooter = New GrapeCity.ActiveReports.SectionReportModel.ReportFooter
+      Me.Line3 = New GrapeCity.ActiveReports.SectionReportModel.Line
+      Me.Label20 = New GrapeCity.ActiveReports.SectionReportModel.Label
+      Me.TextBox1 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+      Me.Label1 = New GrapeCity.ActiveReports.SectionReportModel.Label
+      Me.TextBox2 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+      Me.PageHeader = New GrapeCity.ActiveReports.SectionReportModel.PageHeader
+      Me.Line1 = New GrapeCity.ActiveReports.SectionReportModel.Line
+      Me.lblNadpis = New GrapeCity.ActiveReports.SectionReportModel.Label
+      Me.Line2 = New GrapeCity.ActiveReports.SectionReportModel.Line
+      Me.Field3 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+      Me.Field4 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+      Me.Label6 = New GrapeCity.ActiveReports.SectionReportModel.Label
+      Me.Label7 = New GrapeCity.ActiveReports.SectionReportModel.Label
+      Me.Field5 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+      Me.Field6 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+      Me.Label8 = New GrapeCity.ActiveReports.SectionReportModel.Label
+      Me.Label9 = New GrapeCity.ActiveReports.SectionReportModel.Label
+      Me.lblFiltr = New GrapeCity.ActiveReports.SectionReportModel.Label
+      Me.Label12 = New GrapeCity.ActiveReports.SectionReportModel.Label
+      Me.Label13 = New GrapeCity.ActiveReports.SectionReportModel.Label
+      Me.PageFooter = New GrapeCity.ActiveReports.SectionReportModel.PageFooter
+      Me.ReportInfo1 = New GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+      Me.lblZapati = New GrapeCity.ActiveReports.SectionReportModel.Label
+      Me.ReportInfo3 = New GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+      CType(Me.txtDatum, System.ComponentModel.ISupportInitialize).BeginInit()
+      CType(Me.Field12, System.ComponentModel.ISupportInitialize).BeginInit()
+      CType(Me.Label20, System.ComponentModel.ISupportInitialize).BeginInit()
+      CType(Me.TextBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+      CType(Me.Label1, System.ComponentModel.ISupportInitialize).BeginInit()
+      CType(Me.TextBox2, System.ComponentModel.ISupportInitialize).BeginInit()
+      CType(Me.lblNadpis, System.ComponentModel.ISupportInitialize).BeginInit()
+      CType(Me.Field3, System.ComponentModel.ISupportInitialize).BeginInit()
+      CType(Me.Field4, System.ComponentModel.ISupportInitialize).BeginInit()
+      CType(Me.Label6, System.ComponentModel.ISupportInitialize).BeginInit()
+      CType(Me.Label7, System.ComponentModel.ISupportInitialize).BeginInit()
+      CType(Me.Field5, System.ComponentModel.ISupportInitialize).BeginInit()
+      CType(Me.Field6, System.ComponentModel.ISupportInitialize).BeginInit()
+      CType(Me.Label8, System.ComponentModel.ISupportInitialize).BeginInit()
+      CType(Me.Label9, System.ComponentModel.ISupportInitialize).BeginInit()
+      CType(Me.lblFiltr, System.ComponentModel.ISupportInitialize).BeginInit()
+      CType(Me.Label12, System.ComponentModel.ISupportInitialize).BeginInit()
+      CType(Me.Label13, System.ComponentModel.ISupportInitialize).BeginInit()
+      CType(Me.ReportInfo1, System.ComponentModel.ISupportInitialize).BeginInit()
+      CType(Me.lblZapati, System.ComponentModel.ISupportInitialize).BeginInit()
+      CType(Me.ReportInfo3, System.ComponentModel.ISupportInitialize).BeginInit()
+      CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+      '
+      'Detail
+      '
+      Me.Detail.ColumnCount = 3
+      Me.Detail.ColumnSpacing = 0.1965278!
+      Me.Detail.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.txtDatum, Me.Field12})
+      Me.Detail.Height = 0.1981026!
+      Me.Detail.Name = "Detail"
+      '
+      'txtDatum
+      '
+      Me.txtDatum.DataField = "PRAJM"
+      Me.txtDatum.Height = 0.1965278!
+      Me.txtDatum.Left = 0.0!
+      Me.txtDatum.Name = "txtDatum"
+      Me.txtDatum.OutputFormat = resources.GetString("txtDatum.OutputFormat")
+      Me.txtDatum.Style = "font-size: 9pt; text-align: left"
+      Me.txtDatum.Text = "OKRSEK"
+      Me.txtDatum.Top = 0.0!
+      Me.txtDatum.Width = 1.848032!
+      '
+      'Field12
+      '
+      Me.Field12.DataField = "POCETDNU"
+      Me.Field12.Height = 0.1965278!
+      Me.Field12.Left = 1.848032!
+      Me.Field12.Name = "Field12"
+      Me.Field12.OutputFormat = resources.GetString("Field12.OutputFormat")
+      Me.Field12.Style = "font-size: 9pt; text-align: right"
+      Me.Field12.Text = "OKRSEK"
+      Me.Field12.Top = 0.001574803!
+      Me.Field12.Width = 0.4646654!
+      '
+      'ReportHeader
+      '
+      Me.ReportHeader.Height = 0.0!
+      Me.ReportHeader.Name = "ReportHeader"
+      '
+      'ReportFooter
+      '
+      Me.ReportFooter.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Line3, Me.Label20, Me.TextBox1, Me.Label1, Me.TextBox2})
+      Me.ReportFooter.Height = 0.3937719!
+      Me.ReportFooter.Name = "ReportFooter"
+      '
+      'Line3
+      '
+      Me.Line3.Height = 0.0!
+      Me.Line3.Left = 0.0!
+      Me.Line3.LineWeight = 1.0!
+      Me.Line3.Name = "Line3"
+      Me.Line3.Top = 0.09861111!
+      Me.Line3.Width = 7.480556!
+      Me.Line3.X1 = 0.0!
+      Me.Line3.X2 = 7.480556!
+      Me.Line3.Y1 = 0.09861111!
+      Me.Line3.Y2 = 0.09861111!
+      '
+      'Label20
+      '
+      Me.Label20.Height = 0.1972222!
+      Me.Label20.HyperLink = Nothing
+      Me.Label20.Left = 0.0!
+      Me.Label20.Name = "Label20"
+      Me.Label20.Style = "font-weight: bold"
+      Me.Label20.Tag = "C"
+      Me.Label20.Text = "Celkem"
+      Me.Label20.Top = 0.1965278!
+      Me.Label20.Width = 0.8861111!
+      '
+      'TextBox1
+      '
+      Me.TextBox1.DataField = "POCETDNU"
+      Me.TextBox1.Height = 0.1965278!
+      Me.TextBox1.Left = 0.9625986!
+      Me.TextBox1.Name = "TextBox1"
+      Me.TextBox1.OutputFormat = resources.GetString("TextBox1.OutputFormat")
+      Me.TextBox1.Style = "font-size: 9pt; text-align: right"
+      Me.TextBox1.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
+      Me.TextBox1.Text = Nothing
+      Me.TextBox1.Top = 0.1956693!
+      Me.TextBox1.Width = 0.631201!
+      '
+      'Label1
+      '
+      Me.Label1.Height = 0.1972222!
+      Me.Label1.HyperLink = Nothing
+      Me.Label1.Left = 2.569292!
+      Me.Label1.Name = "Label1"
+      Me.Label1.Style = "font-weight: bold"
+      Me.Label1.Tag = "C"
+      Me.Label1.Text = "Průměr"
+      Me.Label1.Top = 0.1957404!
+      Me.Label1.Width = 0.8861111!
+      '
+      'TextBox2
+      '
+      Me.TextBox2.DataField = "POCETDNU"
+      Me.TextBox2.Height = 0.1965278!
+      Me.TextBox2.Left = 3.531889!
+      Me.TextBox2.Name = "TextBox2"
+      Me.TextBox2.OutputFormat = resources.GetString("TextBox2.OutputFormat")
+      Me.TextBox2.Style = "font-size: 9pt; text-align: right"
+      Me.TextBox2.SummaryFunc = GrapeCity.ActiveReports.SectionReportModel.SummaryFunc.Avg
+      Me.TextBox2.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
+      Me.TextBox2.Text = Nothing
+      Me.TextBox2.Top = 0.1972441!
+      Me.TextBox2.Width = 0.631201!
+      '
+      'PageHeader
+      '
+      Me.PageHeader.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Line1, Me.lblNadpis, Me.Line2, Me.Field3, Me.Field4, Me.Label6, Me.Label7, Me.Field5, Me.Field6, Me.Label8, Me.Label9, Me.lblFiltr, Me.Label12, Me.Label13})
+      Me.PageHeader.Height = 0.9368055!
+      Me.PageHeader.Name = "PageHeader"
+      '
+      'Line1
+      '
+      Me.Line1.Height = 0.0!
+      Me.Line1.Left = 0.0!
+      Me.Line1.LineWeight = 2.0!
+      Me.Line1.Name = "Line1"
+      Me.Line1.Top = 0.4923611!
+      Me.Line1.Width = 7.480556!
+      Me.Line1.X1 = 0.0!
+      Me.Line1.X2 = 7.480556!
+      Me.Line1.Y1 = 0.4923611!
+      Me.Line1.Y2 = 0.4923611!
+      '
+      'lblNadpis
+      '
+      Me.lblNadpis.ClassName = "Heading1"
+      Me.lblNadpis.Height = 0.2951389!
+      Me.lblNadpis.HyperLink = Nothing
+      Me.lblNadpis.Left = 0.0!
+      Me.lblNadpis.Name = "lblNadpis"
+      Me.lblNadpis.Style = ""
+      Me.lblNadpis.Text = "Počet dnů s péčí"
+      Me.lblNadpis.Top = 0.0!
+      Me.lblNadpis.Width = 5.610417!
+      '
+      'Line2
+      '
+      Me.Line2.Height = 0.0!
+      Me.Line2.Left = 0.0!
+      Me.Line2.LineWeight = 1.0!
+      Me.Line2.Name = "Line2"
+      Me.Line2.Top = 0.8744097!
+      Me.Line2.Width = 7.480556!
+      Me.Line2.X1 = 0.0!
+      Me.Line2.X2 = 7.480556!
+      Me.Line2.Y1 = 0.8744097!
+      Me.Line2.Y2 = 0.8744097!
+      '
+      'Field3
+      '
+      Me.Field3.Height = 0.1965278!
+      Me.Field3.Left = 10.23611!
+      Me.Field3.Name = "Field3"
+      Me.Field3.Style = "text-align: right"
+      Me.Field3.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageCount
+      Me.Field3.Text = "999"
+      Me.Field3.Top = 0.0!
+      Me.Field3.Width = 0.2951389!
+      '
+      'Field4
+      '
+      Me.Field4.Height = 0.1965278!
+      Me.Field4.Left = 9.74375!
+      Me.Field4.Name = "Field4"
+      Me.Field4.Style = "text-align: right"
+      Me.Field4.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.All
+      Me.Field4.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageCount
+      Me.Field4.Text = "999"
+      Me.Field4.Top = 0.0!
+      Me.Field4.Width = 0.2958333!
+      '
+      'Label6
+      '
+      Me.Label6.Height = 0.1965278!
+      Me.Label6.HyperLink = Nothing
+      Me.Label6.Left = 10.03958!
+      Me.Label6.Name = "Label6"
+      Me.Label6.Style = "text-align: center"
+      Me.Label6.Text = "z"
+      Me.Label6.Top = 0.0!
+      Me.Label6.Width = 0.1965278!
+      '
+      'Label7
+      '
+      Me.Label7.Height = 0.1965278!
+      Me.Label7.HyperLink = Nothing
+      Me.Label7.Left = 9.153472!
+      Me.Label7.Name = "Label7"
+      Me.Label7.Style = "text-align: right"
+      Me.Label7.Text = "Strana"
+      Me.Label7.Top = 0.0!
+      Me.Label7.Width = 0.5902778!
+      '
+      'Field5
+      '
+      Me.Field5.Height = 0.1965278!
+      Me.Field5.Left = 10.23611!
+      Me.Field5.Name = "Field5"
+      Me.Field5.Style = "text-align: right"
+      Me.Field5.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageCount
+      Me.Field5.Text = "999"
+      Me.Field5.Top = 0.0!
+      Me.Field5.Width = 0.2951389!
+      '
+      'Field6
+      '
+      Me.Field6.Height = 0.1965278!
+      Me.Field6.Left = 9.74375!
+      Me.Field6.Name = "Field6"
+      Me.Field6.Style = "text-align: right"
+      Me.Field6.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.All
+      Me.Field6.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageCount
+      Me.Field6.Text = "999"
+      Me.Field6.Top = 0.0!
+      Me.Field6.Width = 0.2958333!
+      '
+      'Label8
+      '
+      Me.Label8.Height = 0.1965278!
+      Me.Label8.HyperLink = Nothing
+      Me.Label8.Left = 10.03958!
+      Me.Label8.Name = "Label8"
+      Me.Label8.Style = "text-align: center"
+      Me.Label8.Text = "z"
+      Me.Label8.Top = 0.0!
+      Me.Label8.Width = 0.1965278!
+      '
+      'Label9
+      '
+      Me.Label9.Height = 0.1965278!
+      Me.Label9.HyperLink = Nothing
+      Me.Label9.Left = 9.153472!
+      Me.Label9.Name = "Label9"
+      Me.Label9.Style = "text-align: right"
+      Me.Label9.Text = "Strana"
+      Me.Label9.Top = 0.0!
+      Me.Label9.Width = 0.5902778!
+      '
+      'lblFiltr
+      '
+      Me.lblFiltr.Height = 0.1972222!
+      Me.lblFiltr.HyperLink = Nothing
+      Me.lblFiltr.Left = 0.0!
+      Me.lblFiltr.MultiLine = False
+      Me.lblFiltr.Name = "lblFiltr"
+      Me.lblFiltr.Style = "font-size: 9pt; font-style: italic; vertical-align: middle"
+      Me.lblFiltr.Text = Nothing
+      Me.lblFiltr.Top = 0.2951389!
+      Me.lblFiltr.Width = 7.480556!
+      '
+      'Label12
+      '
+      Me.Label12.Height = 0.2270451!
+      Me.Label12.HyperLink = Nothing
+      Me.Label12.Left = 0.0!
+      Me.Label12.Name = "Label12"
+      Me.Label12.Style = "font-size: 10pt; font-weight: bold; vertical-align: middle; ddo-char-set: 1"
+      Me.Label12.Tag = "C"
+      Me.Label12.Text = "Klient"
+      Me.Label12.Top = 0.5902778!
+      Me.Label12.Width = 1.733465!
+      '
+      'Label13
+      '
+      Me.Label13.Height = 0.2271654!
+      Me.Label13.HyperLink = Nothing
+      Me.Label13.Left = 1.848032!
+      Me.Label13.Name = "Label13"
+      Me.Label13.Style = "font-size: 10pt; font-weight: bold; text-align: right; vertical-align: middle; d" & _
+          "do-char-set: 1"
+      Me.Label13.Tag = "C"
+      Me.Label13.Text = "Dnů"
+      Me.Label13.Top = 0.5901575!
+      Me.Label13.Width = 0.4645671!
+      '
+      'PageFooter
+      '
+      Me.PageFooter.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.ReportInfo1, Me.lblZapati, Me.ReportInfo3})
+      Me.PageFooter.Height = 0.1574803!
+      Me.PageFooter.Name = "PageFooter"
+      '
+      'ReportInfo1
+      '
+      Me.ReportInfo1.FormatString = "Strana {PageNumber} z {PageCount}"
+      Me.ReportInfo1.Height = 0.1574803!
+      Me.ReportInfo1.Left = 5.118505!
+      Me.ReportInfo1.Name = "ReportInfo1"
+      Me.ReportInfo1.Style = "font-size: 8.25pt; text-align: right"
+      Me.ReportInfo1.Top = 0.0!
+      Me.ReportInfo1.Width = 2.362205!
+      '
+      'lblZapati
+      '
+      Me.lblZapati.Height = 0.1574803!
+      Me.lblZapati.HyperLink = Nothing
+      Me.lblZapati.Left = 0.0!
+      Me.lblZapati.Name = "lblZapati"
+      Me.lblZapati.Style = "font-size: 8.25pt"
+      Me.lblZapati.Text = "Vytvořeno programem ""Pečovatelská služba"""
+      Me.lblZapati.Top = 0.0!
+      Me.lblZapati.Width = 2.362205!
+      '
+      'ReportInfo3
+      '
+      Me.ReportInfo3.FormatString = "Dne: {RunDateTime:d.M.yyyy H:mm}"
+      Me.ReportInfo3.Height = 0.1574803!
+      Me.ReportInfo3.Left = 2.362205!
+      Me.ReportInfo3.Name = "ReportInfo3"
+      Me.ReportInfo3.Style = "font-size: 8.25pt; text-align: center"
+      Me.ReportInfo3.Top = 0.0!
+      Me.ReportInfo3.Width = 2.7563!
+      '
+      'rptDnuPece
+      '
+      Me.MasterReport = False
+      OleDBDataSource1.ConnectionString = ""
+      OleDBDataSource1.SQL = ""
+      Me.DataSource = OleDBDataSource1
+      Me.PageSettings.DefaultPaperSize = False
+      Me.PageSettings.Margins.Bottom = 0.5902778!
+      Me.PageSettings.Margins.Left = 0.39375!
+      Me.PageSettings.Margins.Right = 0.39375!
+      Me.PageSettings.Margins.Top = 0.5902778!
+      Me.PageSettings.Orientation = GrapeCity.ActiveReports.Document.Section.PageOrientation.Portrait
+      Me.PageSettings.PaperHeight = 11.69291!
+      Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4
+      Me.PageSettings.PaperWidth = 8.269444!
+      Me.PrintWidth = 7.48125!
+      Me.ScriptLanguage = "VB.NET"
+      Me.Sections.Add(Me.ReportHeader)
+      Me.Sections.Add(Me.PageHeader)
+      Me.Sections.Add(Me.Detail)
+      Me.Sections.Add(Me.PageFooter)
+      Me.Sections.Add(Me.ReportFooter)
+      Me.StyleSheet.Add(New DDCssLib.StyleSheetRule(resources.GetString("$this.StyleSheet"), "Normal"))
+      Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: 'inherit'; font-style: inherit; font-variant: inherit; font-weight: bold; fo" & _
+              "nt-size: 16pt; font-size-adjust: inherit; font-stretch: inherit; ddo-char-set: 23" & _
+              "8", "Heading1", "Normal"))
+      Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: 'inherit'; font-style: normal; font-variant: inherit; font-weight: bold; fo" & _
+              "nt-size: 10pt; font-size-adjust: inherit; font-stretch: inherit; ddo-char-set: 23" & _
+              "8", "Heading2", "Normal"))
+      Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: 'inherit'; font-style: inherit; font-variant: inherit; font-weight: bold; fo" & _
+              "nt-size: 13pt; font-size-adjust: inherit; font-stretch: inherit; ddo-char-set: 23" & _
+              "8", "Heading3", "Normal"))
+      CType(Me.txtDatum, System.ComponentModel.ISupportInitialize).EndInit()
+      CType(Me.Field12, System.ComponentModel.ISupportInitialize).EndInit()
+      CType(Me.Label20, System.ComponentModel.ISupportInitialize).EndInit()
+      CType(Me.TextBox1, System.ComponentModel.ISupportInitialize).EndInit()
+      CType(Me.Label1, System.ComponentModel.ISupportInitialize).EndInit()
+      CType(Me.TextBox2, System.ComponentModel.ISupportInitialize).EndInit()
+      CType(Me.lblNadpis, System.ComponentModel.ISupportInitialize).EndInit()
+      CType(Me.Field3, System.ComponentModel.ISupportInitialize).EndInit()
+      CType(Me.Field4, System.ComponentModel.ISupportInitialize).EndInit()
+      CType(Me.Label6, System.ComponentModel.ISupportInitialize).EndInit()
+      CType(Me.Label7, System.ComponentModel.ISupportInitialize).EndInit()
+      CType(Me.Field5, System.ComponentModel.ISupportInitialize).EndInit()
+      CType(Me.Field6, System.ComponentModel.ISupportInitialize).EndInit()
+      CType(Me.Label8, System.ComponentModel.ISupportInitialize).EndInit()
+      CType(Me.Label9, System.ComponentModel.ISupportInitialize).EndInit()
+      CType(Me.lblFiltr, System.ComponentModel.ISupportInitialize).EndInit()
+      CType(Me.Label12, System.ComponentModel.ISupportInitialize).EndInit()
+      CType(Me.Label13, System.ComponentModel.ISupportInitialize).EndInit()
+      CType(Me.ReportInfo1, System.ComponentModel.ISupportInitialize).EndInit()
+      CType(Me.lblZapati, System.ComponentModel.ISupportInitialize).EndInit()
+      CType(Me.ReportInfo3, System.ComponentModel.ISupportInitialize).EndInit()
+      CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+   End Sub
+
+   Private WithEvents Detail As GrapeCity.ActiveReports.SectionReportModel.Detail
+   Private WithEvents txtDatum As GrapeCity.ActiveReports.SectionReportModel.TextBox
+   Private WithEvents Field12 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+   Private WithEvents ReportHeader As GrapeCity.ActiveReports.SectionReportModel.ReportHeader
+   Private WithEvents ReportFooter As GrapeCity.ActiveReports.SectionReportModel.ReportFooter
+   Private WithEvents Line3 As GrapeCity.ActiveReports.SectionReportModel.Line
+   Private WithEvents Label20 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents TextBox1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+   Private WithEvents Label1 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents TextBox2 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+   Private WithEvents PageHeader As GrapeCity.ActiveReports.SectionReportModel.PageHeader
+   Private WithEvents Line1 As GrapeCity.ActiveReports.SectionReportModel.Line
+   Private WithEvents lblNadpis As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents Line2 As GrapeCity.ActiveReports.SectionReportModel.Line
+   Private WithEvents Field3 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+   Private WithEvents Field4 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+   Private WithEvents Label6 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents Label7 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents Field5 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+   Private WithEvents Field6 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+   Private WithEvents Label8 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents Label9 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents lblFiltr As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents Label12 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents Label13 As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents PageFooter As GrapeCity.ActiveReports.SectionReportModel.PageFooter
+   Private WithEvents ReportInfo1 As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+   Private WithEvents lblZapati As GrapeCity.ActiveReports.SectionReportModel.Label
+   Private WithEvents ReportInfo3 As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+End Class

@@ -1,0 +1,329 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class rptNevyuzivaji
+    Inherits clsWelberioBimonthlyReport
+    Implements ICloneable
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        MyBase.Dispose(disposing)
+    End Sub
+
+    ''NOTE: The following procedure is required by the Designer
+    ''It can be modified using the Designer.  Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim OleDBDataSource1 As GrapeCity.ActiveReports.Data.OleDBDataSource = New GrapeCity.ActiveReports.Data.OleDBDataSource()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(rptNevyuzivaji))
+        Me.Detail = New GrapeCity.ActiveReports.SectionReportModel.Detail()
+        Me.txtPRAJM = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtPOCET = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.TextBox1 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.ReportHeader = New GrapeCity.ActiveReports.SectionReportModel.ReportHeader()
+        Me.ReportFooter = New GrapeCity.ActiveReports.SectionReportModel.ReportFooter()
+        Me.Line3 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label2 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.TextBox2 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.PageHeader = New GrapeCity.ActiveReports.SectionReportModel.PageHeader()
+        Me.Line1 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.lblNadpis = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Line2 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+        Me.Label12 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label13 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.Label1 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.PageFooter = New GrapeCity.ActiveReports.SectionReportModel.PageFooter()
+        Me.ReportInfo1 = New GrapeCity.ActiveReports.SectionReportModel.ReportInfo()
+        Me.lblZapati = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.ReportInfo2 = New GrapeCity.ActiveReports.SectionReportModel.ReportInfo()
+        CType(Me.txtPRAJM, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtPOCET, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblNadpis, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label12, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label13, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ReportInfo1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblZapati, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ReportInfo2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'Detail
+        '
+        Me.Detail.ColumnSpacing = 0!
+        Me.Detail.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.txtPRAJM, Me.txtPOCET, Me.TextBox1})
+        Me.Detail.Height = 0.1968504!
+        Me.Detail.Name = "Detail"
+        '
+        'txtPRAJM
+        '
+        Me.txtPRAJM.DataField = "PRAJM"
+        Me.txtPRAJM.Height = 0.1968504!
+        Me.txtPRAJM.Left = 0!
+        Me.txtPRAJM.Name = "txtPRAJM"
+        Me.txtPRAJM.Style = "font-size: 9pt; text-align: left; vertical-align: middle; ddo-char-set: 1"
+        Me.txtPRAJM.Text = "PRAJM"
+        Me.txtPRAJM.Top = 0!
+        Me.txtPRAJM.Width = 2.440945!
+        '
+        'txtPOCET
+        '
+        Me.txtPOCET.DataField = "NAZEVOKRSKU"
+        Me.txtPOCET.Height = 0.1968504!
+        Me.txtPOCET.Left = 2.598426!
+        Me.txtPOCET.Name = "txtPOCET"
+        Me.txtPOCET.OutputFormat = resources.GetString("txtPOCET.OutputFormat")
+        Me.txtPOCET.Style = "font-size: 9pt; text-align: left; vertical-align: middle; ddo-char-set: 1"
+        Me.txtPOCET.Text = "NAZEVOKRSKU"
+        Me.txtPOCET.Top = 0!
+        Me.txtPOCET.Width = 1.893701!
+        '
+        'TextBox1
+        '
+        Me.TextBox1.DataField = "DATUMSMLOUVY"
+        Me.TextBox1.Height = 0.1968504!
+        Me.TextBox1.Left = 4.605906!
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.OutputFormat = resources.GetString("TextBox1.OutputFormat")
+        Me.TextBox1.Style = "font-size: 9pt; text-align: left; vertical-align: middle; ddo-char-set: 1"
+        Me.TextBox1.Text = "DATUMSMLOUVY"
+        Me.TextBox1.Top = 0!
+        Me.TextBox1.Width = 1.102362!
+        '
+        'ReportHeader
+        '
+        Me.ReportHeader.Height = 0!
+        Me.ReportHeader.Name = "ReportHeader"
+        '
+        'ReportFooter
+        '
+        Me.ReportFooter.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Line3, Me.Label2, Me.TextBox2})
+        Me.ReportFooter.Height = 0.3196851!
+        Me.ReportFooter.Name = "ReportFooter"
+        '
+        'Line3
+        '
+        Me.Line3.Height = 0!
+        Me.Line3.Left = 0!
+        Me.Line3.LineWeight = 2.0!
+        Me.Line3.Name = "Line3"
+        Me.Line3.Top = 0!
+        Me.Line3.Width = 7.086611!
+        Me.Line3.X1 = 0!
+        Me.Line3.X2 = 7.086611!
+        Me.Line3.Y1 = 0!
+        Me.Line3.Y2 = 0!
+        '
+        'Label2
+        '
+        Me.Label2.ClassName = "Heading2"
+        Me.Label2.Height = 0.2362205!
+        Me.Label2.HyperLink = Nothing
+        Me.Label2.Left = 0!
+        Me.Label2.Name = "Label2"
+        Me.Label2.Style = "text-align: left; vertical-align: middle"
+        Me.Label2.Tag = "C"
+        Me.Label2.Text = "Celkem"
+        Me.Label2.Top = 0.08346459!
+        Me.Label2.Width = 2.440945!
+        '
+        'TextBox2
+        '
+        Me.TextBox2.DataField = "PRAJM"
+        Me.TextBox2.Height = 0.1968504!
+        Me.TextBox2.Left = 4.605906!
+        Me.TextBox2.Name = "TextBox2"
+        Me.TextBox2.Style = "font-size: 9pt; text-align: right; vertical-align: middle; ddo-char-set: 1"
+        Me.TextBox2.SummaryFunc = GrapeCity.ActiveReports.SectionReportModel.SummaryFunc.Count
+        Me.TextBox2.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.GrandTotal
+        Me.TextBox2.Text = "PRAJM"
+        Me.TextBox2.Top = 0.08346459!
+        Me.TextBox2.Width = 1.102362!
+        '
+        'PageHeader
+        '
+        Me.PageHeader.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Line1, Me.lblNadpis, Me.Line2, Me.Label12, Me.Label13, Me.Label1})
+        Me.PageHeader.Height = 0.8631945!
+        Me.PageHeader.Name = "PageHeader"
+        '
+        'Line1
+        '
+        Me.Line1.Height = 0!
+        Me.Line1.Left = 0!
+        Me.Line1.LineWeight = 2.0!
+        Me.Line1.Name = "Line1"
+        Me.Line1.Top = 0.3937007!
+        Me.Line1.Width = 7.086611!
+        Me.Line1.X1 = 0!
+        Me.Line1.X2 = 7.086611!
+        Me.Line1.Y1 = 0.3937007!
+        Me.Line1.Y2 = 0.3937007!
+        '
+        'lblNadpis
+        '
+        Me.lblNadpis.ClassName = "Heading1"
+        Me.lblNadpis.Height = 0.2951389!
+        Me.lblNadpis.HyperLink = Nothing
+        Me.lblNadpis.Left = 0!
+        Me.lblNadpis.Name = "lblNadpis"
+        Me.lblNadpis.Style = "font-size: 12pt"
+        Me.lblNadpis.Text = ""
+        Me.lblNadpis.Top = 0!
+        Me.lblNadpis.Width = 5.610417!
+        '
+        'Line2
+        '
+        Me.Line2.Height = 0!
+        Me.Line2.Left = 0!
+        Me.Line2.LineWeight = 1.0!
+        Me.Line2.Name = "Line2"
+        Me.Line2.Top = 0.8027562!
+        Me.Line2.Width = 7.086805!
+        Me.Line2.X1 = 0!
+        Me.Line2.X2 = 7.086805!
+        Me.Line2.Y1 = 0.8027562!
+        Me.Line2.Y2 = 0.8027562!
+        '
+        'Label12
+        '
+        Me.Label12.ClassName = "Heading2"
+        Me.Label12.Height = 0.2362205!
+        Me.Label12.HyperLink = Nothing
+        Me.Label12.Left = 0!
+        Me.Label12.Name = "Label12"
+        Me.Label12.Style = "text-align: left; vertical-align: middle"
+        Me.Label12.Tag = "C"
+        Me.Label12.Text = "Klient"
+        Me.Label12.Top = 0.472441!
+        Me.Label12.Width = 2.440945!
+        '
+        'Label13
+        '
+        Me.Label13.ClassName = "Heading2"
+        Me.Label13.Height = 0.2362205!
+        Me.Label13.HyperLink = Nothing
+        Me.Label13.Left = 2.598425!
+        Me.Label13.Name = "Label13"
+        Me.Label13.Style = "text-align: left; vertical-align: middle"
+        Me.Label13.Tag = "C"
+        Me.Label13.Text = "Okrsek"
+        Me.Label13.Top = 0.472441!
+        Me.Label13.Width = 1.894095!
+        '
+        'Label1
+        '
+        Me.Label1.ClassName = "Heading2"
+        Me.Label1.Height = 0.2362205!
+        Me.Label1.HyperLink = Nothing
+        Me.Label1.Left = 4.605906!
+        Me.Label1.Name = "Label1"
+        Me.Label1.Style = "text-align: left; vertical-align: middle"
+        Me.Label1.Tag = "C"
+        Me.Label1.Text = "Datum smlouvy"
+        Me.Label1.Top = 0.472441!
+        Me.Label1.Width = 1.102363!
+        '
+        'PageFooter
+        '
+        Me.PageFooter.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.ReportInfo1, Me.lblZapati, Me.ReportInfo2})
+        Me.PageFooter.Height = 0.1574803!
+        Me.PageFooter.Name = "PageFooter"
+        '
+        'ReportInfo1
+        '
+        Me.ReportInfo1.FormatString = "Strana {PageNumber} z {PageCount}"
+        Me.ReportInfo1.Height = 0.1574803!
+        Me.ReportInfo1.Left = 4.72126!
+        Me.ReportInfo1.Name = "ReportInfo1"
+        Me.ReportInfo1.Style = "font-size: 8.25pt; text-align: right"
+        Me.ReportInfo1.Top = 0!
+        Me.ReportInfo1.Width = 2.362205!
+        '
+        'lblZapati
+        '
+        Me.lblZapati.Height = 0.1574803!
+        Me.lblZapati.HyperLink = Nothing
+        Me.lblZapati.Left = 0!
+        Me.lblZapati.Name = "lblZapati"
+        Me.lblZapati.Style = "font-size: 8.25pt"
+        Me.lblZapati.Text = "Vytvořeno programem ""Pečovatelská služba"""
+        Me.lblZapati.Top = 0!
+        Me.lblZapati.Width = 2.362205!
+        '
+        'ReportInfo2
+        '
+        Me.ReportInfo2.FormatString = "Dne: {RunDateTime:d.M.yyyy H:mm}"
+        Me.ReportInfo2.Height = 0.1574803!
+        Me.ReportInfo2.Left = 2.362205!
+        Me.ReportInfo2.Name = "ReportInfo2"
+        Me.ReportInfo2.Style = "font-size: 8.25pt; text-align: center"
+        Me.ReportInfo2.Top = 0!
+        Me.ReportInfo2.Width = 2.359055!
+        '
+        'rptNevyuzivaji
+        '
+        Me.MasterReport = False
+        OleDBDataSource1.ConnectionString = ""
+        OleDBDataSource1.SQL = ""
+        Me.DataSource = OleDBDataSource1
+        Me.PageSettings.DefaultPaperSize = False
+        Me.PageSettings.Margins.Bottom = 0.5902778!
+        Me.PageSettings.Margins.Left = 0.5902778!
+        Me.PageSettings.Margins.Right = 0.5902778!
+        Me.PageSettings.Margins.Top = 0.5902778!
+        Me.PageSettings.Orientation = GrapeCity.ActiveReports.Document.Section.PageOrientation.Portrait
+        Me.PageSettings.PaperHeight = 11.69291!
+        Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4
+        Me.PageSettings.PaperWidth = 8.269444!
+        Me.PrintWidth = 7.086805!
+        Me.ScriptLanguage = "VB.NET"
+        Me.Sections.Add(Me.ReportHeader)
+        Me.Sections.Add(Me.PageHeader)
+        Me.Sections.Add(Me.Detail)
+        Me.Sections.Add(Me.PageFooter)
+        Me.Sections.Add(Me.ReportFooter)
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule(resources.GetString("$this.StyleSheet"), "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: 'inherit'; font-style: inherit; font-variant: inherit; font-weight: bo" &
+            "ld; font-size: 16pt; font-size-adjust: inherit; font-stretch: inherit; ddo-char-" &
+            "set: 238", "Heading1", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: 'inherit'; font-style: normal; font-variant: inherit; font-weight: bol" &
+            "d; font-size: 10pt; font-size-adjust: inherit; font-stretch: inherit; ddo-char-se" &
+            "t: 238", "Heading2", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: 'inherit'; font-style: inherit; font-variant: inherit; font-weight: bo" &
+            "ld; font-size: 13pt; font-size-adjust: inherit; font-stretch: inherit; ddo-char-" &
+            "set: 238", "Heading3", "Normal"))
+        CType(Me.txtPRAJM, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtPOCET, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblNadpis, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label12, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label13, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ReportInfo1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblZapati, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ReportInfo2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+    End Sub
+    Private WithEvents Detail As GrapeCity.ActiveReports.SectionReportModel.Detail
+    Private WithEvents txtPRAJM As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtPOCET As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents ReportHeader As GrapeCity.ActiveReports.SectionReportModel.ReportHeader
+    Private WithEvents ReportFooter As GrapeCity.ActiveReports.SectionReportModel.ReportFooter
+    Private WithEvents Line3 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label2 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox2 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents PageHeader As GrapeCity.ActiveReports.SectionReportModel.PageHeader
+    Private WithEvents Line1 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents lblNadpis As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line2 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label12 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label13 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label1 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents PageFooter As GrapeCity.ActiveReports.SectionReportModel.PageFooter
+    Private WithEvents ReportInfo1 As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+    Private WithEvents lblZapati As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents ReportInfo2 As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+End Class

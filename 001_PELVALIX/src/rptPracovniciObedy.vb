@@ -1,0 +1,551 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class rptPracovniciObedy
+    Inherits clsWelberioSeasonReport
+    Implements ICloneable
+
+    'NOTE: The following procedure is required by the ActiveReports Designer
+    'It can be modified using the ActiveReports Designer.
+    'Do not modify it using the code editor.
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        MyBase.Dispose(disposing)
+    End Sub
+    'NOTE: The following procedure is required by the ActiveReports Designer
+    'It can be modified using the ActiveReports Designer.
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim OleDBDataSource1 As GrapeCity.ActiveReports.Data.OleDBDataSource = New GrapeCity.ActiveReports.Data.OleDBDataSource
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(rptPracovniciObedy))
+        Me.Detail = New GrapeCity.ActiveReports.SectionReportModel.Detail
+        Me.txtPRAJM = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.txtCENA = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.TextBox1 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.TextBox2 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.ReportHeader = New GrapeCity.ActiveReports.SectionReportModel.ReportHeader
+        Me.lblNadpis = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.lblFiltr = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.ReportFooter = New GrapeCity.ActiveReports.SectionReportModel.ReportFooter
+        Me.TextBox3 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.Label3 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Line3 = New GrapeCity.ActiveReports.SectionReportModel.Line
+        Me.TextBox4 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.PageHeader = New GrapeCity.ActiveReports.SectionReportModel.PageHeader
+        Me.Label1 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Line1 = New GrapeCity.ActiveReports.SectionReportModel.Line
+        Me.Line2 = New GrapeCity.ActiveReports.SectionReportModel.Line
+        Me.Label4 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Field3 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.Field4 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.Label6 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Label7 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Field5 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.Field6 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.Label8 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Label9 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Label12 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Label2 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.PageFooter = New GrapeCity.ActiveReports.SectionReportModel.PageFooter
+        Me.ReportInfo1 = New GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+        Me.lblZapati = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.ReportInfo2 = New GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+        CType(Me.txtPRAJM, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtCENA, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblNadpis, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblFiltr, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.TextBox4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Field3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Field4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Field5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Field6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label9, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label12, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ReportInfo1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblZapati, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ReportInfo2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'Detail
+        '
+        Me.Detail.ColumnSpacing = 0!
+        Me.Detail.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.txtPRAJM, Me.txtCENA, Me.TextBox1, Me.TextBox2})
+        Me.Detail.Height = 0.1965278!
+        Me.Detail.Name = "Detail"
+        '
+        'txtPRAJM
+        '
+        Me.txtPRAJM.DataField = "PRAJM"
+        Me.txtPRAJM.Height = 0.1965278!
+        Me.txtPRAJM.Left = 0!
+        Me.txtPRAJM.Name = "txtPRAJM"
+        Me.txtPRAJM.Text = "PRAJM"
+        Me.txtPRAJM.Top = 0!
+        Me.txtPRAJM.Width = 2.193701!
+        '
+        'txtCENA
+        '
+        Me.txtCENA.CurrencyCulture = New System.Globalization.CultureInfo("cs-CZ")
+        Me.txtCENA.DataField = "CENA"
+        Me.txtCENA.Height = 0.1965278!
+        Me.txtCENA.Left = 2.302756!
+        Me.txtCENA.Name = "txtCENA"
+        Me.txtCENA.OutputFormat = resources.GetString("txtCENA.OutputFormat")
+        Me.txtCENA.Style = "text-align: right"
+        Me.txtCENA.Text = "CENA"
+        Me.txtCENA.Top = 0!
+        Me.txtCENA.Width = 1.102362!
+        '
+        'TextBox1
+        '
+        Me.TextBox1.CurrencyCulture = New System.Globalization.CultureInfo("cs-CZ")
+        Me.TextBox1.DataField = "CELKEM"
+        Me.TextBox1.Height = 0.1965278!
+        Me.TextBox1.Left = 4.426772!
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.OutputFormat = resources.GetString("TextBox1.OutputFormat")
+        Me.TextBox1.Style = "text-align: right"
+        Me.TextBox1.Text = "CELKEM"
+        Me.TextBox1.Top = 0!
+        Me.TextBox1.Width = 1.102363!
+        '
+        'TextBox2
+        '
+        Me.TextBox2.DataField = "POCET"
+        Me.TextBox2.Height = 0.1965278!
+        Me.TextBox2.Left = 3.487402!
+        Me.TextBox2.Name = "TextBox2"
+        Me.TextBox2.OutputFormat = resources.GetString("TextBox2.OutputFormat")
+        Me.TextBox2.Style = "text-align: right"
+        Me.TextBox2.Text = "POCET"
+        Me.TextBox2.Top = 0!
+        Me.TextBox2.Width = 0.839764!
+        '
+        'ReportHeader
+        '
+        Me.ReportHeader.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.lblNadpis, Me.lblFiltr})
+        Me.ReportHeader.Height = 0.5208662!
+        Me.ReportHeader.Name = "ReportHeader"
+        '
+        'lblNadpis
+        '
+        Me.lblNadpis.ClassName = "Heading1"
+        Me.lblNadpis.Height = 0.2951389!
+        Me.lblNadpis.HyperLink = Nothing
+        Me.lblNadpis.Left = 0!
+        Me.lblNadpis.Name = "lblNadpis"
+        Me.lblNadpis.Style = ""
+        Me.lblNadpis.Text = "Seznam odebraných obědů pracovníků"
+        Me.lblNadpis.Top = 0!
+        Me.lblNadpis.Width = 5.038189!
+        '
+        'lblFiltr
+        '
+        Me.lblFiltr.Height = 0.1574803!
+        Me.lblFiltr.HyperLink = Nothing
+        Me.lblFiltr.Left = 0!
+        Me.lblFiltr.Name = "lblFiltr"
+        Me.lblFiltr.Style = "font-style: italic; vertical-align: middle"
+        Me.lblFiltr.Text = Nothing
+        Me.lblFiltr.Top = 0.3633859!
+        Me.lblFiltr.Width = 6.692914!
+        '
+        'ReportFooter
+        '
+        Me.ReportFooter.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.TextBox3, Me.Label3, Me.Line3, Me.TextBox4})
+        Me.ReportFooter.Height = 0.2701499!
+        Me.ReportFooter.Name = "ReportFooter"
+        '
+        'TextBox3
+        '
+        Me.TextBox3.CurrencyCulture = New System.Globalization.CultureInfo("cs-CZ")
+        Me.TextBox3.DataField = "CELKEM"
+        Me.TextBox3.Height = 0.1965278!
+        Me.TextBox3.Left = 4.426772!
+        Me.TextBox3.Name = "TextBox3"
+        Me.TextBox3.OutputFormat = resources.GetString("TextBox3.OutputFormat")
+        Me.TextBox3.Style = "font-size: 9.75pt; font-weight: bold; text-align: right"
+        Me.TextBox3.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.All
+        Me.TextBox3.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
+        Me.TextBox3.Text = "CELKEM"
+        Me.TextBox3.Top = 0.07283465!
+        Me.TextBox3.Width = 1.102363!
+        '
+        'Label3
+        '
+        Me.Label3.ClassName = "Heading2"
+        Me.Label3.Height = 0.1972222!
+        Me.Label3.HyperLink = Nothing
+        Me.Label3.Left = 0!
+        Me.Label3.Name = "Label3"
+        Me.Label3.Style = "font-weight: bold; ddo-char-set: 238"
+        Me.Label3.Tag = "C"
+        Me.Label3.Text = "Celkem"
+        Me.Label3.Top = 0.07283465!
+        Me.Label3.Width = 2.193701!
+        '
+        'Line3
+        '
+        Me.Line3.Height = 0!
+        Me.Line3.Left = 0!
+        Me.Line3.LineWeight = 2.0!
+        Me.Line3.Name = "Line3"
+        Me.Line3.Top = 0!
+        Me.Line3.Width = 7.086805!
+        Me.Line3.X1 = 0!
+        Me.Line3.X2 = 7.086805!
+        Me.Line3.Y1 = 0!
+        Me.Line3.Y2 = 0!
+        '
+        'TextBox4
+        '
+        Me.TextBox4.DataField = "POCET"
+        Me.TextBox4.Height = 0.1965278!
+        Me.TextBox4.Left = 3.487402!
+        Me.TextBox4.Name = "TextBox4"
+        Me.TextBox4.OutputFormat = resources.GetString("TextBox4.OutputFormat")
+        Me.TextBox4.Style = "font-size: 9.75pt; font-weight: bold; text-align: right"
+        Me.TextBox4.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.All
+        Me.TextBox4.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
+        Me.TextBox4.Text = "POCET"
+        Me.TextBox4.Top = 0.07362211!
+        Me.TextBox4.Width = 0.8397639!
+        '
+        'PageHeader
+        '
+        Me.PageHeader.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Label1, Me.Line1, Me.Line2, Me.Label4, Me.Field3, Me.Field4, Me.Label6, Me.Label7, Me.Field5, Me.Field6, Me.Label8, Me.Label9, Me.Label12, Me.Label2})
+        Me.PageHeader.Height = 0.4006945!
+        Me.PageHeader.Name = "PageHeader"
+        '
+        'Label1
+        '
+        Me.Label1.ClassName = "Heading2"
+        Me.Label1.Height = 0.1972222!
+        Me.Label1.HyperLink = Nothing
+        Me.Label1.Left = 0!
+        Me.Label1.Name = "Label1"
+        Me.Label1.Style = "font-weight: bold; ddo-char-set: 238"
+        Me.Label1.Tag = "C"
+        Me.Label1.Text = "Příjmení a jméno"
+        Me.Label1.Top = 0.09861112!
+        Me.Label1.Width = 2.193701!
+        '
+        'Line1
+        '
+        Me.Line1.Height = 0!
+        Me.Line1.Left = 0!
+        Me.Line1.LineWeight = 2.0!
+        Me.Line1.Name = "Line1"
+        Me.Line1.Top = 0!
+        Me.Line1.Width = 7.086805!
+        Me.Line1.X1 = 0!
+        Me.Line1.X2 = 7.086805!
+        Me.Line1.Y1 = 0!
+        Me.Line1.Y2 = 0!
+        '
+        'Line2
+        '
+        Me.Line2.Height = 0!
+        Me.Line2.Left = 0!
+        Me.Line2.LineWeight = 1.0!
+        Me.Line2.Name = "Line2"
+        Me.Line2.Top = 0.39375!
+        Me.Line2.Width = 7.086805!
+        Me.Line2.X1 = 0!
+        Me.Line2.X2 = 7.086805!
+        Me.Line2.Y1 = 0.39375!
+        Me.Line2.Y2 = 0.39375!
+        '
+        'Label4
+        '
+        Me.Label4.ClassName = "Heading2"
+        Me.Label4.Height = 0.1972441!
+        Me.Label4.HyperLink = Nothing
+        Me.Label4.Left = 2.302756!
+        Me.Label4.Name = "Label4"
+        Me.Label4.Style = "font-weight: bold; text-align: right; ddo-char-set: 238"
+        Me.Label4.Tag = "C"
+        Me.Label4.Text = "Cena"
+        Me.Label4.Top = 0.09881891!
+        Me.Label4.Width = 1.102362!
+        '
+        'Field3
+        '
+        Me.Field3.Height = 0.1965278!
+        Me.Field3.Left = 10.23611!
+        Me.Field3.Name = "Field3"
+        Me.Field3.Style = "text-align: right"
+        Me.Field3.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageCount
+        Me.Field3.Text = "999"
+        Me.Field3.Top = 0!
+        Me.Field3.Width = 0.2951389!
+        '
+        'Field4
+        '
+        Me.Field4.Height = 0.1965278!
+        Me.Field4.Left = 9.74375!
+        Me.Field4.Name = "Field4"
+        Me.Field4.Style = "text-align: right"
+        Me.Field4.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.All
+        Me.Field4.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageCount
+        Me.Field4.Text = "999"
+        Me.Field4.Top = 0!
+        Me.Field4.Width = 0.2958333!
+        '
+        'Label6
+        '
+        Me.Label6.Height = 0.1965278!
+        Me.Label6.HyperLink = Nothing
+        Me.Label6.Left = 10.03958!
+        Me.Label6.Name = "Label6"
+        Me.Label6.Style = "text-align: center"
+        Me.Label6.Text = "z"
+        Me.Label6.Top = 0!
+        Me.Label6.Width = 0.1965278!
+        '
+        'Label7
+        '
+        Me.Label7.Height = 0.1965278!
+        Me.Label7.HyperLink = Nothing
+        Me.Label7.Left = 9.153472!
+        Me.Label7.Name = "Label7"
+        Me.Label7.Style = "text-align: right"
+        Me.Label7.Text = "Strana"
+        Me.Label7.Top = 0!
+        Me.Label7.Width = 0.5902778!
+        '
+        'Field5
+        '
+        Me.Field5.Height = 0.1965278!
+        Me.Field5.Left = 10.23611!
+        Me.Field5.Name = "Field5"
+        Me.Field5.Style = "text-align: right"
+        Me.Field5.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageCount
+        Me.Field5.Text = "999"
+        Me.Field5.Top = 0!
+        Me.Field5.Width = 0.2951389!
+        '
+        'Field6
+        '
+        Me.Field6.Height = 0.1965278!
+        Me.Field6.Left = 9.74375!
+        Me.Field6.Name = "Field6"
+        Me.Field6.Style = "text-align: right"
+        Me.Field6.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.All
+        Me.Field6.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageCount
+        Me.Field6.Text = "999"
+        Me.Field6.Top = 0!
+        Me.Field6.Width = 0.2958333!
+        '
+        'Label8
+        '
+        Me.Label8.Height = 0.1965278!
+        Me.Label8.HyperLink = Nothing
+        Me.Label8.Left = 10.03958!
+        Me.Label8.Name = "Label8"
+        Me.Label8.Style = "text-align: center"
+        Me.Label8.Text = "z"
+        Me.Label8.Top = 0!
+        Me.Label8.Width = 0.1965278!
+        '
+        'Label9
+        '
+        Me.Label9.Height = 0.1965278!
+        Me.Label9.HyperLink = Nothing
+        Me.Label9.Left = 9.153472!
+        Me.Label9.Name = "Label9"
+        Me.Label9.Style = "text-align: right"
+        Me.Label9.Text = "Strana"
+        Me.Label9.Top = 0!
+        Me.Label9.Width = 0.5902778!
+        '
+        'Label12
+        '
+        Me.Label12.ClassName = "Heading2"
+        Me.Label12.Height = 0.1972222!
+        Me.Label12.HyperLink = Nothing
+        Me.Label12.Left = 3.487402!
+        Me.Label12.Name = "Label12"
+        Me.Label12.Style = "font-weight: bold; text-align: right; ddo-char-set: 238"
+        Me.Label12.Tag = "C"
+        Me.Label12.Text = "Počet"
+        Me.Label12.Top = 0.0984252!
+        Me.Label12.Width = 0.8397639!
+        '
+        'Label2
+        '
+        Me.Label2.ClassName = "Heading2"
+        Me.Label2.Height = 0.1972441!
+        Me.Label2.HyperLink = Nothing
+        Me.Label2.Left = 4.426772!
+        Me.Label2.Name = "Label2"
+        Me.Label2.Style = "font-weight: bold; text-align: right; ddo-char-set: 238"
+        Me.Label2.Tag = "C"
+        Me.Label2.Text = "Celkem"
+        Me.Label2.Top = 0.09881891!
+        Me.Label2.Width = 1.102362!
+        '
+        'PageFooter
+        '
+        Me.PageFooter.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.ReportInfo1, Me.lblZapati, Me.ReportInfo2})
+        Me.PageFooter.Height = 0.1574803!
+        Me.PageFooter.Name = "PageFooter"
+        '
+        'ReportInfo1
+        '
+        Me.ReportInfo1.FormatString = "Strana {PageNumber} z {PageCount}"
+        Me.ReportInfo1.Height = 0.1574803!
+        Me.ReportInfo1.Left = 4.72126!
+        Me.ReportInfo1.Name = "ReportInfo1"
+        Me.ReportInfo1.Style = "font-size: 8.25pt; text-align: right"
+        Me.ReportInfo1.Top = 0!
+        Me.ReportInfo1.Width = 2.362205!
+        '
+        'lblZapati
+        '
+        Me.lblZapati.Height = 0.1574803!
+        Me.lblZapati.HyperLink = Nothing
+        Me.lblZapati.Left = 0!
+        Me.lblZapati.Name = "lblZapati"
+        Me.lblZapati.Style = "font-size: 8.25pt"
+        Me.lblZapati.Text = "Vytvořeno programem ""Pečovatelská služba"""
+        Me.lblZapati.Top = 0!
+        Me.lblZapati.Width = 2.362205!
+        '
+        'ReportInfo2
+        '
+        Me.ReportInfo2.FormatString = "Dne: {RunDateTime:d.M.yyyy H:mm}"
+        Me.ReportInfo2.Height = 0.1574803!
+        Me.ReportInfo2.Left = 2.362205!
+        Me.ReportInfo2.Name = "ReportInfo2"
+        Me.ReportInfo2.Style = "font-size: 8.25pt; text-align: center"
+        Me.ReportInfo2.Top = 0!
+        Me.ReportInfo2.Width = 2.359055!
+        '
+        'rptPracovniciObedy
+        '
+        Me.MasterReport = False
+        OleDBDataSource1.ConnectionString = ""
+        OleDBDataSource1.SQL = ""
+        Me.DataSource = OleDBDataSource1
+        Me.PageSettings.DefaultPaperSize = False
+        Me.PageSettings.Margins.Bottom = 0.5902778!
+        Me.PageSettings.Margins.Left = 0.5902778!
+        Me.PageSettings.Margins.Right = 0.5902778!
+        Me.PageSettings.Margins.Top = 0.5902778!
+        Me.PageSettings.Orientation = GrapeCity.ActiveReports.Document.Section.PageOrientation.Portrait
+        Me.PageSettings.PaperHeight = 11.69291!
+        Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4
+        Me.PageSettings.PaperWidth = 8.269444!
+        Me.PrintWidth = 7.0875!
+        Me.ScriptLanguage = "VB.NET"
+        Me.Sections.Add(Me.ReportHeader)
+        Me.Sections.Add(Me.PageHeader)
+        Me.Sections.Add(Me.Detail)
+        Me.Sections.Add(Me.PageFooter)
+        Me.Sections.Add(Me.ReportFooter)
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule(resources.GetString("$this.StyleSheet"), "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: inherit; font-style: inherit; font-variant: inherit; font-weight: bol" & _
+                    "d; font-size: 16pt; font-size-adjust: inherit; font-stretch: inherit; ddo-char-s" & _
+                    "et: 238", "Heading1", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: inherit; font-style: normal; font-variant: inherit; font-weight: bol" & _
+                    "d; font-size: 10pt; font-size-adjust: inherit; font-stretch: inherit; ddo-char-s" & _
+                    "et: 238", "Heading2", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: inherit; font-style: inherit; font-variant: inherit; font-weight: bol" & _
+                    "d; font-size: 13pt; font-size-adjust: inherit; font-stretch: inherit; ddo-char-s" & _
+                    "et: 238", "Heading3", "Normal"))
+        CType(Me.txtPRAJM, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtCENA, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblNadpis, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblFiltr, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.TextBox4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Field3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Field4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Field5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Field6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label8, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label12, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ReportInfo1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblZapati, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ReportInfo2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+    End Sub
+    Private WithEvents Detail As GrapeCity.ActiveReports.SectionReportModel.Detail
+    Private WithEvents txtPRAJM As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtCENA As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents ReportHeader As GrapeCity.ActiveReports.SectionReportModel.ReportHeader
+    Private WithEvents ReportFooter As GrapeCity.ActiveReports.SectionReportModel.ReportFooter
+    Private WithEvents PageHeader As GrapeCity.ActiveReports.SectionReportModel.PageHeader
+    Private WithEvents Label1 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line1 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents lblNadpis As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line2 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label4 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Field3 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Field4 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label6 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label7 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Field5 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Field6 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label8 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label9 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label12 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblFiltr As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents PageFooter As GrapeCity.ActiveReports.SectionReportModel.PageFooter
+    Private WithEvents ReportInfo1 As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+    Private WithEvents lblZapati As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents ReportInfo2 As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+    Private WithEvents TextBox1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox2 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label2 As GrapeCity.ActiveReports.SectionReportModel.Label
+    ''' <summary>
+    ''' TextBox3 and TextBox4 are report-wide running subtotals of CELKEM and POCET. They must keep
+    ''' the same DataField as TextBox1 and TextBox2 for the totals to match the rows.
+    ''' </summary>
+    Private WithEvents TextBox3 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label3 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line3 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents TextBox4 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+
+    Private Sub rptKSSBezUkonu_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
+        ' The designer leaves lblFiltr.Text as Nothing, so without this line the period line under
+        ' the title stays blank. It runs at ReportStart, before the header renders. "{0:d}" uses
+        ' the short date pattern of the current culture.
+        Me.lblFiltr.Text = String.Format("Období: {0:d} - {1:d}", Me.DatumOd, Me.DatumDo)
+    End Sub
+
+    ''' <summary>
+    ''' The designer leaves an empty connection string and SQL on the OleDB source, so the caller
+    ''' must supply the data before running.
+    ''' </summary>
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    ''' <summary>
+    ''' Returns a fresh layout rather than a copy: DatumOd, DatumDo and any data source set on this
+    ''' instance are not carried over, so the caller must set them again.
+    ''' </summary>
+    Public Function Clone() As Object Implements System.ICloneable.Clone
+        Return New rptPracovniciObedy
+    End Function
+End Class

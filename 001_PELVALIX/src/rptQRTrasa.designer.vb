@@ -1,0 +1,243 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class rptQRTrasa
+    Inherits PELVALIX.clsWelberioReport
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        MyBase.Dispose(disposing)
+    End Sub
+
+    Private WithEvents Detail As GrapeCity.ActiveReports.SectionReportModel.Detail
+    Private WithEvents shaCtverec As GrapeCity.ActiveReports.SectionReportModel.Shape
+    Private WithEvents txtUkon As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents ReportHeader1 As GrapeCity.ActiveReports.SectionReportModel.ReportHeader
+    Private WithEvents ReportFooter1 As GrapeCity.ActiveReports.SectionReportModel.ReportFooter
+    Private WithEvents PageHeader1 As GrapeCity.ActiveReports.SectionReportModel.PageHeader
+    Private WithEvents PageFooter1 As GrapeCity.ActiveReports.SectionReportModel.PageFooter
+    Private WithEvents ReportInfo1 As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+    Private WithEvents lblZapati As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents ReportInfo2 As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+    Private WithEvents grpTrasa As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents TextBox1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents GroupFooter2 As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents grpKlient As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents txtKLIENT As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents GroupFooter1 As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents Barcode1 As GrapeCity.ActiveReports.SectionReportModel.Barcode
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim OleDBDataSource1 As GrapeCity.ActiveReports.Data.OleDBDataSource = New GrapeCity.ActiveReports.Data.OleDBDataSource()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(rptQRTrasa))
+        Me.Detail = New GrapeCity.ActiveReports.SectionReportModel.Detail()
+        Me.ReportHeader1 = New GrapeCity.ActiveReports.SectionReportModel.ReportHeader()
+        Me.ReportFooter1 = New GrapeCity.ActiveReports.SectionReportModel.ReportFooter()
+        Me.PageHeader1 = New GrapeCity.ActiveReports.SectionReportModel.PageHeader()
+        Me.PageFooter1 = New GrapeCity.ActiveReports.SectionReportModel.PageFooter()
+        Me.grpTrasa = New GrapeCity.ActiveReports.SectionReportModel.GroupHeader()
+        Me.GroupFooter2 = New GrapeCity.ActiveReports.SectionReportModel.GroupFooter()
+        Me.grpKlient = New GrapeCity.ActiveReports.SectionReportModel.GroupHeader()
+        Me.GroupFooter1 = New GrapeCity.ActiveReports.SectionReportModel.GroupFooter()
+        Me.TextBox1 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.txtKLIENT = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.shaCtverec = New GrapeCity.ActiveReports.SectionReportModel.Shape()
+        Me.txtUkon = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.ReportInfo1 = New GrapeCity.ActiveReports.SectionReportModel.ReportInfo()
+        Me.lblZapati = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.ReportInfo2 = New GrapeCity.ActiveReports.SectionReportModel.ReportInfo()
+        Me.Barcode1 = New GrapeCity.ActiveReports.SectionReportModel.Barcode()
+        CType(Me.TextBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtKLIENT, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtUkon, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ReportInfo1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblZapati, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ReportInfo2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'Detail
+        '
+        Me.Detail.ColumnCount = 3
+        Me.Detail.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.shaCtverec, Me.txtUkon, Me.Barcode1})
+        Me.Detail.Height = 1.572917!
+        Me.Detail.KeepTogether = True
+        Me.Detail.Name = "Detail"
+        '
+        'ReportHeader1
+        '
+        Me.ReportHeader1.Height = 0!
+        Me.ReportHeader1.Name = "ReportHeader1"
+        Me.ReportHeader1.Visible = False
+        '
+        'ReportFooter1
+        '
+        Me.ReportFooter1.Height = 0!
+        Me.ReportFooter1.Name = "ReportFooter1"
+        Me.ReportFooter1.Visible = False
+        '
+        'PageHeader1
+        '
+        Me.PageHeader1.Height = 0!
+        Me.PageHeader1.Name = "PageHeader1"
+        '
+        'PageFooter1
+        '
+        Me.PageFooter1.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.ReportInfo1, Me.lblZapati, Me.ReportInfo2})
+        Me.PageFooter1.Height = 0.1574803!
+        Me.PageFooter1.Name = "PageFooter1"
+        '
+        'grpTrasa
+        '
+        Me.grpTrasa.ColumnLayout = False
+        Me.grpTrasa.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.TextBox1})
+        Me.grpTrasa.DataField = "TRASA"
+        Me.grpTrasa.Name = "grpTrasa"
+        Me.grpTrasa.RepeatStyle = GrapeCity.ActiveReports.SectionReportModel.RepeatStyle.OnPage
+        '
+        'GroupFooter2
+        '
+        Me.GroupFooter2.Height = 0.0625!
+        Me.GroupFooter2.Name = "GroupFooter2"
+        '
+        'grpKlient
+        '
+        Me.grpKlient.ColumnGroupKeepTogether = True
+        Me.grpKlient.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.txtKLIENT})
+        Me.grpKlient.DataField = "KLIENTID"
+        Me.grpKlient.GroupKeepTogether = GrapeCity.ActiveReports.SectionReportModel.GroupKeepTogether.All
+        Me.grpKlient.Height = 0.2305555!
+        Me.grpKlient.KeepTogether = True
+        Me.grpKlient.Name = "grpKlient"
+        Me.grpKlient.RepeatStyle = GrapeCity.ActiveReports.SectionReportModel.RepeatStyle.OnPage
+        '
+        'GroupFooter1
+        '
+        Me.GroupFooter1.Height = 0.21875!
+        Me.GroupFooter1.Name = "GroupFooter1"
+        '
+        'TextBox1
+        '
+        Me.TextBox1.DataField = "TRASA"
+        Me.TextBox1.Height = 0.2070866!
+        Me.TextBox1.Left = 0.2755906!
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Style = "font-size: 14pt; font-weight: bold; ddo-char-set: 1"
+        Me.TextBox1.Text = Nothing
+        Me.TextBox1.Top = 0!
+        Me.TextBox1.Width = 2.204724!
+        '
+        'txtKLIENT
+        '
+        Me.txtKLIENT.DataField = "PRAJM"
+        Me.txtKLIENT.Height = 0.1968504!
+        Me.txtKLIENT.Left = 0.2755906!
+        Me.txtKLIENT.Name = "txtKLIENT"
+        Me.txtKLIENT.Style = "font-size: 11pt; font-weight: bold; ddo-char-set: 1"
+        Me.txtKLIENT.Text = Nothing
+        Me.txtKLIENT.Top = 0!
+        Me.txtKLIENT.Width = 2.204724!
+        '
+        'shaCtverec
+        '
+        Me.shaCtverec.Height = 1.46963!
+        Me.shaCtverec.Left = 0.2755906!
+        Me.shaCtverec.Name = "shaCtverec"
+        Me.shaCtverec.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(New Single?(9.999999!), Nothing, Nothing, Nothing, Nothing)
+        Me.shaCtverec.Top = 0.03937007!
+        Me.shaCtverec.Width = 2.204724!
+        '
+        'txtUkon
+        '
+        Me.txtUkon.CanGrow = False
+        Me.txtUkon.DataField = "NAZEVUKONU"
+        Me.txtUkon.Height = 0.3559056!
+        Me.txtUkon.Left = 0.3543307!
+        Me.txtUkon.Name = "txtUkon"
+        Me.txtUkon.Style = "font-size: 9pt"
+        Me.txtUkon.Text = Nothing
+        Me.txtUkon.Top = 0.07874014!
+        Me.txtUkon.Width = 2.047245!
+        '
+        'ReportInfo1
+        '
+        Me.ReportInfo1.FormatString = "Strana {PageNumber} z {PageCount}"
+        Me.ReportInfo1.Height = 0.1574803!
+        Me.ReportInfo1.Left = 4.99685!
+        Me.ReportInfo1.Name = "ReportInfo1"
+        Me.ReportInfo1.Style = "font-size: 8.25pt; text-align: right"
+        Me.ReportInfo1.Top = 0!
+        Me.ReportInfo1.Width = 2.362205!
+        '
+        'lblZapati
+        '
+        Me.lblZapati.Height = 0.1574803!
+        Me.lblZapati.HyperLink = Nothing
+        Me.lblZapati.Left = 0.2755906!
+        Me.lblZapati.Name = "lblZapati"
+        Me.lblZapati.Style = "font-size: 8.25pt"
+        Me.lblZapati.Text = "Vytvořeno programem ""Pečovatelská služba"""
+        Me.lblZapati.Top = 0!
+        Me.lblZapati.Width = 2.362205!
+        '
+        'ReportInfo2
+        '
+        Me.ReportInfo2.FormatString = "Dne: {RunDateTime:d.M.yyyy H:mm}"
+        Me.ReportInfo2.Height = 0.1574803!
+        Me.ReportInfo2.Left = 2.637796!
+        Me.ReportInfo2.Name = "ReportInfo2"
+        Me.ReportInfo2.Style = "font-size: 8.25pt; text-align: center"
+        Me.ReportInfo2.Top = 0!
+        Me.ReportInfo2.Width = 2.359055!
+        '
+        'Barcode1
+        '
+        Me.Barcode1.Font = New System.Drawing.Font("Courier New", 8.0!)
+        Me.Barcode1.Height = 0.9842521!
+        Me.Barcode1.Left = 0.881!
+        Me.Barcode1.Name = "Barcode1"
+        Me.Barcode1.QuietZoneBottom = 0!
+        Me.Barcode1.QuietZoneLeft = 0!
+        Me.Barcode1.QuietZoneRight = 0!
+        Me.Barcode1.QuietZoneTop = 0!
+        Me.Barcode1.Style = GrapeCity.ActiveReports.SectionReportModel.BarCodeStyle.QRCode
+        Me.Barcode1.Top = 0.471!
+        Me.Barcode1.Width = 0.9842521!
+        '
+        'rptQRTrasa
+        '
+        Me.MasterReport = False
+        OleDBDataSource1.ConnectionString = ""
+        OleDBDataSource1.SQL = ""
+        Me.DataSource = OleDBDataSource1
+        Me.PageSettings.DefaultPaperSize = False
+        Me.PageSettings.Margins.Bottom = 0.5902778!
+        Me.PageSettings.Margins.Left = 0!
+        Me.PageSettings.Margins.Right = 0!
+        Me.PageSettings.Margins.Top = 0.5902778!
+        Me.PageSettings.Orientation = GrapeCity.ActiveReports.Document.Section.PageOrientation.Portrait
+        Me.PageSettings.PaperHeight = 11.69306!
+        Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4
+        Me.PageSettings.PaperWidth = 8.268056!
+        Me.PrintWidth = 8.267715!
+        Me.ScriptLanguage = "VB.NET"
+        Me.Sections.Add(Me.ReportHeader1)
+        Me.Sections.Add(Me.PageHeader1)
+        Me.Sections.Add(Me.grpTrasa)
+        Me.Sections.Add(Me.grpKlient)
+        Me.Sections.Add(Me.Detail)
+        Me.Sections.Add(Me.GroupFooter1)
+        Me.Sections.Add(Me.GroupFooter2)
+        Me.Sections.Add(Me.PageFooter1)
+        Me.Sections.Add(Me.ReportFooter1)
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule(resources.GetString("$this.StyleSheet"), "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: 'inherit'; font-style: inherit; font-variant: inherit; font-weight: bold; font-size: 16pt; font-size-adjust: inherit; font-stretch: inherit; ddo-char-set: 238", "Heading1", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: 'inherit'; font-style: normal; font-variant: inherit; font-weight: bold; font-size: 10pt; font-size-adjust: inherit; font-stretch: inherit; ddo-char-set: 238", "Heading2", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: 'inherit'; font-style: inherit; font-variant: inherit; font-weight: bold; font-size: 13pt; font-size-adjust: inherit; font-stretch: inherit; ddo-char-set: 238", "Heading3", "Normal"))
+        CType(Me.TextBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtKLIENT, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtUkon, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ReportInfo1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblZapati, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ReportInfo2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+    End Sub
+End Class

@@ -1,0 +1,502 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class rptSeznamUkonu
+    Inherits clsWelberioReport
+
+    'NOTE: The following procedure is required by the ActiveReports Designer
+    'It can be modified using the ActiveReports Designer.
+    'Do not modify it using the code editor.
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        MyBase.Dispose(disposing)
+    End Sub
+    Private WithEvents Detail As GrapeCity.ActiveReports.SectionReportModel.Detail
+    Private WithEvents txtNAZEV As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtBEZNACENA As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtLIMITCENA As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtJednotka As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents ReportHeader As GrapeCity.ActiveReports.SectionReportModel.ReportHeader
+    Private WithEvents ReportFooter As GrapeCity.ActiveReports.SectionReportModel.ReportFooter
+    Private WithEvents Line3 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label2 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtCelkem As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents PageHeader As GrapeCity.ActiveReports.SectionReportModel.PageHeader
+    Private WithEvents Line1 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents lblNadpis As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line2 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Field3 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Field4 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label6 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label7 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Field5 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Field6 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label8 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label9 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblFiltr As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label12 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label13 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label14 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label1 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents PageFooter As GrapeCity.ActiveReports.SectionReportModel.PageFooter
+    Private WithEvents ReportInfo1 As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+    Private WithEvents lblZapati As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents ReportInfo2 As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+    'NOTE: The following procedure is required by the ActiveReports Designer
+    'It can be modified using the ActiveReports Designer.
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim OleDBDataSource1 As New GrapeCity.ActiveReports.Data.OleDBDataSource()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(rptSeznamUkonu))
+        Me.Detail = New GrapeCity.ActiveReports.SectionReportModel.Detail
+        Me.txtNAZEV = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.txtBEZNACENA = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.txtLIMITCENA = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.txtJednotka = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.ReportHeader = New GrapeCity.ActiveReports.SectionReportModel.ReportHeader
+        Me.ReportFooter = New GrapeCity.ActiveReports.SectionReportModel.ReportFooter
+        Me.Line3 = New GrapeCity.ActiveReports.SectionReportModel.Line
+        Me.Label2 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.txtCelkem = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.PageHeader = New GrapeCity.ActiveReports.SectionReportModel.PageHeader
+        Me.Line1 = New GrapeCity.ActiveReports.SectionReportModel.Line
+        Me.lblNadpis = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Line2 = New GrapeCity.ActiveReports.SectionReportModel.Line
+        Me.Field3 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.Field4 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.Label6 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Label7 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Field5 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.Field6 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.Label8 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Label9 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.lblFiltr = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Label12 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Label13 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Label14 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Label1 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.PageFooter = New GrapeCity.ActiveReports.SectionReportModel.PageFooter
+        Me.ReportInfo1 = New GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+        Me.lblZapati = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.ReportInfo2 = New GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+        CType(Me.txtNAZEV, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtBEZNACENA, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtLIMITCENA, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtJednotka, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtCelkem, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblNadpis, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Field3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Field4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Field5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Field6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label9, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblFiltr, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label12, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label13, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label14, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ReportInfo1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblZapati, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ReportInfo2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'Detail
+        '
+        Me.Detail.ColumnSpacing = 0.0!
+        Me.Detail.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.txtNAZEV, Me.txtBEZNACENA, Me.txtLIMITCENA, Me.txtJednotka})
+        Me.Detail.Height = 0.1968504!
+        Me.Detail.Name = "Detail"
+        '
+        'txtNAZEV
+        '
+        Me.txtNAZEV.DataField = "NAZEV"
+        Me.txtNAZEV.Height = 0.1968504!
+        Me.txtNAZEV.Left = 0!
+        Me.txtNAZEV.Name = "txtNAZEV"
+        Me.txtNAZEV.Text = "NAZEV"
+        Me.txtNAZEV.Top = 0!
+        Me.txtNAZEV.Width = 3.822047!
+        '
+        'txtBEZNACENA
+        '
+        Me.txtBEZNACENA.DataField = "BEZNACENA"
+        Me.txtBEZNACENA.Height = 0.1965278!
+        Me.txtBEZNACENA.Left = 4.02126!
+        Me.txtBEZNACENA.Name = "txtBEZNACENA"
+        Me.txtBEZNACENA.OutputFormat = resources.GetString("txtBEZNACENA.OutputFormat")
+        Me.txtBEZNACENA.Style = "text-align: right"
+        Me.txtBEZNACENA.Text = "BEZNACENA"
+        Me.txtBEZNACENA.Top = 0!
+        Me.txtBEZNACENA.Width = 0.9840278!
+        '
+        'txtLIMITCENA
+        '
+        Me.txtLIMITCENA.DataField = "LIMITCENA"
+        Me.txtLIMITCENA.Height = 0.1965278!
+        Me.txtLIMITCENA.Left = 5.044882!
+        Me.txtLIMITCENA.Name = "txtLIMITCENA"
+        Me.txtLIMITCENA.OutputFormat = resources.GetString("txtLIMITCENA.OutputFormat")
+        Me.txtLIMITCENA.Style = "text-align: right"
+        Me.txtLIMITCENA.Text = "LIMITCENA"
+        Me.txtLIMITCENA.Top = 0!
+        Me.txtLIMITCENA.Width = 0.9840278!
+        '
+        'txtJednotka
+        '
+        Me.txtJednotka.DataField = "JEDNOTKA"
+        Me.txtJednotka.Height = 0.1965278!
+        Me.txtJednotka.Left = 6.099607!
+        Me.txtJednotka.Name = "txtJednotka"
+        Me.txtJednotka.OutputFormat = resources.GetString("txtJednotka.OutputFormat")
+        Me.txtJednotka.Style = "text-align: right"
+        Me.txtJednotka.Text = "JEDNOTKA"
+        Me.txtJednotka.Top = 0!
+        Me.txtJednotka.Width = 0.9840278!
+        '
+        'ReportHeader
+        '
+        Me.ReportHeader.Height = 0.0!
+        Me.ReportHeader.Name = "ReportHeader"
+        '
+        'ReportFooter
+        '
+        Me.ReportFooter.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Line3, Me.Label2, Me.txtCelkem})
+        Me.ReportFooter.Height = 0.395139!
+        Me.ReportFooter.Name = "ReportFooter"
+        '
+        'Line3
+        '
+        Me.Line3.Height = 0!
+        Me.Line3.Left = 0!
+        Me.Line3.LineWeight = 1.0!
+        Me.Line3.Name = "Line3"
+        Me.Line3.Top = 0!
+        Me.Line3.Width = 7.086805!
+        Me.Line3.X1 = 0!
+        Me.Line3.X2 = 7.086805!
+        Me.Line3.Y1 = 0!
+        Me.Line3.Y2 = 0!
+        '
+        'Label2
+        '
+        Me.Label2.ClassName = "Heading3"
+        Me.Label2.Height = 0.1972222!
+        Me.Label2.HyperLink = Nothing
+        Me.Label2.Left = 0!
+        Me.Label2.Name = "Label2"
+        Me.Label2.Style = ""
+        Me.Label2.Tag = "C"
+        Me.Label2.Text = "Celkem:"
+        Me.Label2.Top = 0.1145669!
+        Me.Label2.Width = 3.822047!
+        '
+        'txtCelkem
+        '
+        Me.txtCelkem.DataField = "NAZEV"
+        Me.txtCelkem.Height = 0.1968504!
+        Me.txtCelkem.Left = 6.103544!
+        Me.txtCelkem.Name = "txtCelkem"
+        Me.txtCelkem.Style = "text-align: right"
+        Me.txtCelkem.SummaryFunc = GrapeCity.ActiveReports.SectionReportModel.SummaryFunc.Count
+        Me.txtCelkem.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.GrandTotal
+        Me.txtCelkem.Text = "NAZEV"
+        Me.txtCelkem.Top = 0.1149606!
+        Me.txtCelkem.Width = 0.9838576!
+        '
+        'PageHeader
+        '
+        Me.PageHeader.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Line1, Me.lblNadpis, Me.Line2, Me.Field3, Me.Field4, Me.Label6, Me.Label7, Me.Field5, Me.Field6, Me.Label8, Me.Label9, Me.lblFiltr, Me.Label12, Me.Label13, Me.Label14, Me.Label1})
+        Me.PageHeader.Height = 0.8951389!
+        Me.PageHeader.Name = "PageHeader"
+        '
+        'Line1
+        '
+        Me.Line1.Height = 0!
+        Me.Line1.Left = 0!
+        Me.Line1.LineWeight = 2.0!
+        Me.Line1.Name = "Line1"
+        Me.Line1.Top = 0.4923611!
+        Me.Line1.Width = 7.086805!
+        Me.Line1.X1 = 0!
+        Me.Line1.X2 = 7.086805!
+        Me.Line1.Y1 = 0.4923611!
+        Me.Line1.Y2 = 0.4923611!
+        '
+        'lblNadpis
+        '
+        Me.lblNadpis.ClassName = "Heading1"
+        Me.lblNadpis.Height = 0.2951389!
+        Me.lblNadpis.HyperLink = Nothing
+        Me.lblNadpis.Left = 0!
+        Me.lblNadpis.Name = "lblNadpis"
+        Me.lblNadpis.Style = ""
+        Me.lblNadpis.Text = "Seznam úkonů"
+        Me.lblNadpis.Top = 0!
+        Me.lblNadpis.Width = 5.610417!
+        '
+        'Line2
+        '
+        Me.Line2.Height = 0!
+        Me.Line2.Left = 0!
+        Me.Line2.LineWeight = 1.0!
+        Me.Line2.Name = "Line2"
+        Me.Line2.Top = 0.8861111!
+        Me.Line2.Width = 7.086805!
+        Me.Line2.X1 = 0!
+        Me.Line2.X2 = 7.086805!
+        Me.Line2.Y1 = 0.8861111!
+        Me.Line2.Y2 = 0.8861111!
+        '
+        'Field3
+        '
+        Me.Field3.Height = 0.1965278!
+        Me.Field3.Left = 10.23611!
+        Me.Field3.Name = "Field3"
+        Me.Field3.Style = "text-align: right"
+        Me.Field3.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageCount
+        Me.Field3.Text = "999"
+        Me.Field3.Top = 0!
+        Me.Field3.Width = 0.2951389!
+        '
+        'Field4
+        '
+        Me.Field4.Height = 0.1965278!
+        Me.Field4.Left = 9.74375!
+        Me.Field4.Name = "Field4"
+        Me.Field4.Style = "text-align: right"
+        Me.Field4.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.All
+        Me.Field4.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageCount
+        Me.Field4.Text = "999"
+        Me.Field4.Top = 0!
+        Me.Field4.Width = 0.2958333!
+        '
+        'Label6
+        '
+        Me.Label6.Height = 0.1965278!
+        Me.Label6.HyperLink = Nothing
+        Me.Label6.Left = 10.03958!
+        Me.Label6.Name = "Label6"
+        Me.Label6.Style = "text-align: center"
+        Me.Label6.Text = "z"
+        Me.Label6.Top = 0!
+        Me.Label6.Width = 0.1965278!
+        '
+        'Label7
+        '
+        Me.Label7.Height = 0.1965278!
+        Me.Label7.HyperLink = Nothing
+        Me.Label7.Left = 9.153472!
+        Me.Label7.Name = "Label7"
+        Me.Label7.Style = "text-align: right"
+        Me.Label7.Text = "Strana"
+        Me.Label7.Top = 0!
+        Me.Label7.Width = 0.5902778!
+        '
+        'Field5
+        '
+        Me.Field5.Height = 0.1965278!
+        Me.Field5.Left = 10.23611!
+        Me.Field5.Name = "Field5"
+        Me.Field5.Style = "text-align: right"
+        Me.Field5.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageCount
+        Me.Field5.Text = "999"
+        Me.Field5.Top = 0!
+        Me.Field5.Width = 0.2951389!
+        '
+        'Field6
+        '
+        Me.Field6.Height = 0.1965278!
+        Me.Field6.Left = 9.74375!
+        Me.Field6.Name = "Field6"
+        Me.Field6.Style = "text-align: right"
+        Me.Field6.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.All
+        Me.Field6.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageCount
+        Me.Field6.Text = "999"
+        Me.Field6.Top = 0!
+        Me.Field6.Width = 0.2958333!
+        '
+        'Label8
+        '
+        Me.Label8.Height = 0.1965278!
+        Me.Label8.HyperLink = Nothing
+        Me.Label8.Left = 10.03958!
+        Me.Label8.Name = "Label8"
+        Me.Label8.Style = "text-align: center"
+        Me.Label8.Text = "z"
+        Me.Label8.Top = 0!
+        Me.Label8.Width = 0.1965278!
+        '
+        'Label9
+        '
+        Me.Label9.Height = 0.1965278!
+        Me.Label9.HyperLink = Nothing
+        Me.Label9.Left = 9.153472!
+        Me.Label9.Name = "Label9"
+        Me.Label9.Style = "text-align: right"
+        Me.Label9.Text = "Strana"
+        Me.Label9.Top = 0!
+        Me.Label9.Width = 0.5902778!
+        '
+        'lblFiltr
+        '
+        Me.lblFiltr.Height = 0.1972222!
+        Me.lblFiltr.HyperLink = Nothing
+        Me.lblFiltr.Left = 0!
+        Me.lblFiltr.MultiLine = False
+        Me.lblFiltr.Name = "lblFiltr"
+        Me.lblFiltr.Style = "font-size: 9pt; font-style: italic; vertical-align: middle"
+        Me.lblFiltr.Text = Nothing
+        Me.lblFiltr.Top = 0.2951389!
+        Me.lblFiltr.Width = 7.086805!
+        '
+        'Label12
+        '
+        Me.Label12.ClassName = "Heading3"
+        Me.Label12.Height = 0.1972222!
+        Me.Label12.HyperLink = Nothing
+        Me.Label12.Left = 0!
+        Me.Label12.Name = "Label12"
+        Me.Label12.Style = ""
+        Me.Label12.Tag = "C"
+        Me.Label12.Text = "Název"
+        Me.Label12.Top = 0.5902778!
+        Me.Label12.Width = 3.228347!
+        '
+        'Label13
+        '
+        Me.Label13.ClassName = "Heading3"
+        Me.Label13.Height = 0.1972441!
+        Me.Label13.HyperLink = Nothing
+        Me.Label13.Left = 4.02126!
+        Me.Label13.Name = "Label13"
+        Me.Label13.Style = "text-align: right"
+        Me.Label13.Tag = "C"
+        Me.Label13.Text = "Cena"
+        Me.Label13.Top = 0.5901575!
+        Me.Label13.Width = 0.9840278!
+        '
+        'Label14
+        '
+        Me.Label14.ClassName = "Heading3"
+        Me.Label14.Height = 0.1972441!
+        Me.Label14.HyperLink = Nothing
+        Me.Label14.Left = 5.044882!
+        Me.Label14.Name = "Label14"
+        Me.Label14.Style = "text-align: right"
+        Me.Label14.Tag = "C"
+        Me.Label14.Text = "Maximum"
+        Me.Label14.Top = 0.5901575!
+        Me.Label14.Width = 0.9840278!
+        '
+        'Label1
+        '
+        Me.Label1.ClassName = "Heading3"
+        Me.Label1.Height = 0.1972441!
+        Me.Label1.HyperLink = Nothing
+        Me.Label1.Left = 6.099607!
+        Me.Label1.Name = "Label1"
+        Me.Label1.Style = "text-align: right"
+        Me.Label1.Tag = "C"
+        Me.Label1.Text = "Jednotka"
+        Me.Label1.Top = 0.5901575!
+        Me.Label1.Width = 0.9840278!
+        '
+        'PageFooter
+        '
+        Me.PageFooter.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.ReportInfo1, Me.lblZapati, Me.ReportInfo2})
+        Me.PageFooter.Height = 0.1574803!
+        Me.PageFooter.Name = "PageFooter"
+        '
+        'ReportInfo1
+        '
+        Me.ReportInfo1.FormatString = "Strana {PageNumber} z {PageCount}"
+        Me.ReportInfo1.Height = 0.1574803!
+        Me.ReportInfo1.Left = 4.72126!
+        Me.ReportInfo1.Name = "ReportInfo1"
+        Me.ReportInfo1.Style = "font-size: 8.25pt; text-align: right"
+        Me.ReportInfo1.Top = 0!
+        Me.ReportInfo1.Width = 2.362205!
+        '
+        'lblZapati
+        '
+        Me.lblZapati.Height = 0.1574803!
+        Me.lblZapati.HyperLink = Nothing
+        Me.lblZapati.Left = 0!
+        Me.lblZapati.Name = "lblZapati"
+        Me.lblZapati.Style = "font-size: 8.25pt"
+        Me.lblZapati.Text = "Vytvořeno programem ""Pečovatelská služba"""
+        Me.lblZapati.Top = 0!
+        Me.lblZapati.Width = 2.362205!
+        '
+        'ReportInfo2
+        '
+        Me.ReportInfo2.FormatString = "Dne: {RunDateTime:d.M.yyyy H:mm}"
+        Me.ReportInfo2.Height = 0.1574803!
+        Me.ReportInfo2.Left = 2.362205!
+        Me.ReportInfo2.Name = "ReportInfo2"
+        Me.ReportInfo2.Style = "font-size: 8.25pt; text-align: center"
+        Me.ReportInfo2.Top = 0!
+        Me.ReportInfo2.Width = 2.359055!
+        '
+        'rptSeznamUkonu
+        '
+        Me.MasterReport = False
+        OleDBDataSource1.ConnectionString = ""
+        OleDBDataSource1.SQL = ""
+        Me.DataSource = OleDBDataSource1
+        Me.PageSettings.DefaultPaperSize = False
+        Me.PageSettings.Margins.Bottom = 0.5902778!
+        Me.PageSettings.Margins.Left = 0.5902778!
+        Me.PageSettings.Margins.Right = 0.5902778!
+        Me.PageSettings.Margins.Top = 0.5902778!
+        Me.PageSettings.Orientation = GrapeCity.ActiveReports.Document.Section.PageOrientation.Portrait
+        Me.PageSettings.PaperHeight = 11.69291!
+        Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4
+        Me.PageSettings.PaperWidth = 8.268056!
+        Me.PrintWidth = 7.0875!
+        Me.ScriptLanguage = "VB.NET"
+        Me.Sections.Add(Me.ReportHeader)
+        Me.Sections.Add(Me.PageHeader)
+        Me.Sections.Add(Me.Detail)
+        Me.Sections.Add(Me.PageFooter)
+        Me.Sections.Add(Me.ReportFooter)
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule(resources.GetString("$this.StyleSheet"), "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: inherit; font-style: inherit; font-variant: inherit; font-weight: bold; " & _
+                    "font-size-adjust: inherit; font-stretch: inherit; ddo-char-set: 238; font-size:" & _
+                    " 14pt", "Heading1", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: inherit; font-style: normal; font-variant: inherit; font-weight: bo" & _
+                    "ld; font-size-adjust: inherit; font-stretch: inherit; font-size: 13pt; ddo-char" & _
+                    "-set: 238", "Heading2", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: inherit; font-style: inherit; font-variant: inherit; font-weight: bold; " & _
+                    "font-size-adjust: inherit; font-stretch: inherit; font-size: 11pt; ddo-char-set:" & _
+                    " 238", "Heading3", "Normal"))
+        CType(Me.txtNAZEV, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtBEZNACENA, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtLIMITCENA, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtJednotka, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtCelkem, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblNadpis, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Field3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Field4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Field5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Field6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label8, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblFiltr, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label12, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label13, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label14, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ReportInfo1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblZapati, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ReportInfo2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+    End Sub
+
+End Class

@@ -1,0 +1,465 @@
+Imports GrapeCity.ActiveReports
+Imports GrapeCity.ActiveReports.Document.Section
+''' <summary>
+''' Sestava - přehled úkonů za určité období rozdělených podle druhu a okrsku
+''' </summary>
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Public Class rptUkonyPoOkrscich
+
+    Inherits clsWelberioSeasonReport
+    Implements System.ICloneable
+
+    Private WithEvents Detail As GrapeCity.ActiveReports.SectionReportModel.Detail
+    Private WithEvents txtPRAJM As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtOSCIS As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents ReportHeader As GrapeCity.ActiveReports.SectionReportModel.ReportHeader
+    Private WithEvents ReportFooter As GrapeCity.ActiveReports.SectionReportModel.ReportFooter
+    Private WithEvents PageHeader As GrapeCity.ActiveReports.SectionReportModel.PageHeader
+    Private WithEvents Label1 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line1 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents lblNadpis As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Line2 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents Label4 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Field3 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Field4 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label6 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label7 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Field5 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Field6 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label8 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label9 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblFiltr As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents PageFooter As GrapeCity.ActiveReports.SectionReportModel.PageFooter
+    ''' <summary>
+    ''' The group breaks whenever OKRSEK changes between consecutive rows, so rows must arrive
+    ''' sorted by OKRSEK or a district splits into several groups.
+    ''' </summary>
+    Private WithEvents GroupHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents Field9 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents GroupFooter1 As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents Line3 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents ReportInfo1 As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+    Private WithEvents lblZapati As GrapeCity.ActiveReports.SectionReportModel.Label
+    ''' <summary>
+    ''' The fixed d.M.yyyy H:mm pattern keeps the print date independent of culture, unlike the
+    ''' dates in lblFiltr.
+    ''' </summary>
+    Private WithEvents ReportInfo3 As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+
+    Public Sub New()
+        MyBase.New()
+
+        'This call is required by the Windows Form Designer.
+        InitializeComponent()
+    End Sub
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        MyBase.Dispose(disposing)
+    End Sub
+
+#Region "ActiveReports Designer generated code"
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim OleDBDataSource1 As GrapeCity.ActiveReports.Data.OleDBDataSource = New GrapeCity.ActiveReports.Data.OleDBDataSource
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(rptUkonyPoOkrscich))
+        Me.Detail = New GrapeCity.ActiveReports.SectionReportModel.Detail
+        Me.txtPRAJM = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.txtOSCIS = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.ReportHeader = New GrapeCity.ActiveReports.SectionReportModel.ReportHeader
+        Me.ReportFooter = New GrapeCity.ActiveReports.SectionReportModel.ReportFooter
+        Me.PageHeader = New GrapeCity.ActiveReports.SectionReportModel.PageHeader
+        Me.Label1 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Line1 = New GrapeCity.ActiveReports.SectionReportModel.Line
+        Me.lblNadpis = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Line2 = New GrapeCity.ActiveReports.SectionReportModel.Line
+        Me.Label4 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Field3 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.Field4 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.Label6 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Label7 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Field5 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.Field6 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.Label8 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.Label9 = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.lblFiltr = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.PageFooter = New GrapeCity.ActiveReports.SectionReportModel.PageFooter
+        Me.GroupHeader = New GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+        Me.Field9 = New GrapeCity.ActiveReports.SectionReportModel.TextBox
+        Me.GroupFooter1 = New GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+        Me.Line3 = New GrapeCity.ActiveReports.SectionReportModel.Line
+        Me.ReportInfo1 = New GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+        Me.lblZapati = New GrapeCity.ActiveReports.SectionReportModel.Label
+        Me.ReportInfo3 = New GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+        CType(Me.txtPRAJM, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.txtOSCIS, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblNadpis, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Field3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Field4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Field5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Field6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label8, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Label9, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblFiltr, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.Field9, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ReportInfo1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.lblZapati, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ReportInfo3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+        '
+        'Detail
+        '
+        Me.Detail.ColumnSpacing = 0!
+        Me.Detail.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.txtPRAJM, Me.txtOSCIS})
+        Me.Detail.Height = 0.1979167!
+        Me.Detail.Name = "Detail"
+        '
+        'txtPRAJM
+        '
+        Me.txtPRAJM.DataField = "UKON"
+        Me.txtPRAJM.Height = 0.1965278!
+        Me.txtPRAJM.Left = 0!
+        Me.txtPRAJM.Name = "txtPRAJM"
+        Me.txtPRAJM.Text = "NAZEV"
+        Me.txtPRAJM.Top = 0!
+        Me.txtPRAJM.Width = 4.724306!
+        '
+        'txtOSCIS
+        '
+        Me.txtOSCIS.DataField = "CELKEM"
+        Me.txtOSCIS.Height = 0.1965278!
+        Me.txtOSCIS.Left = 6.299213!
+        Me.txtOSCIS.Name = "txtOSCIS"
+        Me.txtOSCIS.Style = "text-align: right"
+        Me.txtOSCIS.Text = "POCET"
+        Me.txtOSCIS.Top = 0!
+        Me.txtOSCIS.Width = 0.7875!
+        '
+        'ReportHeader
+        '
+        Me.ReportHeader.Height = 0!
+        Me.ReportHeader.Name = "ReportHeader"
+        '
+        'ReportFooter
+        '
+        Me.ReportFooter.Height = 0!
+        Me.ReportFooter.Name = "ReportFooter"
+        '
+        'PageHeader
+        '
+        Me.PageHeader.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Label1, Me.Line1, Me.lblNadpis, Me.Line2, Me.Label4, Me.Field3, Me.Field4, Me.Label6, Me.Label7, Me.Field5, Me.Field6, Me.Label8, Me.Label9, Me.lblFiltr})
+        Me.PageHeader.Height = 1.010417!
+        Me.PageHeader.Name = "PageHeader"
+        '
+        'Label1
+        '
+        Me.Label1.ClassName = "Heading2"
+        Me.Label1.Height = 0.1972222!
+        Me.Label1.HyperLink = Nothing
+        Me.Label1.Left = 0!
+        Me.Label1.Name = "Label1"
+        Me.Label1.Style = "font-weight: bold; ddo-char-set: 238"
+        Me.Label1.Tag = "C"
+        Me.Label1.Text = "Název úkonu"
+        Me.Label1.Top = 0.6888889!
+        Me.Label1.Width = 1.672917!
+        '
+        'Line1
+        '
+        Me.Line1.Height = 0!
+        Me.Line1.Left = 0!
+        Me.Line1.LineWeight = 2.0!
+        Me.Line1.Name = "Line1"
+        Me.Line1.Top = 0.5902778!
+        Me.Line1.Width = 7.086805!
+        Me.Line1.X1 = 0!
+        Me.Line1.X2 = 7.086805!
+        Me.Line1.Y1 = 0.5902778!
+        Me.Line1.Y2 = 0.5902778!
+        '
+        'lblNadpis
+        '
+        Me.lblNadpis.ClassName = "Heading1"
+        Me.lblNadpis.Height = 0.2951389!
+        Me.lblNadpis.HyperLink = Nothing
+        Me.lblNadpis.Left = 0!
+        Me.lblNadpis.Name = "lblNadpis"
+        Me.lblNadpis.Style = ""
+        Me.lblNadpis.Text = "Úkony po okrscích"
+        Me.lblNadpis.Top = 0!
+        Me.lblNadpis.Width = 3.740278!
+        '
+        'Line2
+        '
+        Me.Line2.Height = 0!
+        Me.Line2.Left = 0!
+        Me.Line2.LineWeight = 1.0!
+        Me.Line2.Name = "Line2"
+        Me.Line2.Top = 0.9840278!
+        Me.Line2.Width = 7.086805!
+        Me.Line2.X1 = 0!
+        Me.Line2.X2 = 7.086805!
+        Me.Line2.Y1 = 0.9840278!
+        Me.Line2.Y2 = 0.9840278!
+        '
+        'Label4
+        '
+        Me.Label4.ClassName = "Heading2"
+        Me.Label4.Height = 0.1972222!
+        Me.Label4.HyperLink = Nothing
+        Me.Label4.Left = 5.905512!
+        Me.Label4.Name = "Label4"
+        Me.Label4.Style = "font-weight: bold; text-align: right; ddo-char-set: 238"
+        Me.Label4.Tag = "C"
+        Me.Label4.Text = "Počet v období"
+        Me.Label4.Top = 0.6901575!
+        Me.Label4.Width = 1.18125!
+        '
+        'Field3
+        '
+        Me.Field3.Height = 0.1965278!
+        Me.Field3.Left = 10.23611!
+        Me.Field3.Name = "Field3"
+        Me.Field3.Style = "text-align: right"
+        Me.Field3.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageCount
+        Me.Field3.Text = "999"
+        Me.Field3.Top = 0!
+        Me.Field3.Width = 0.2951389!
+        '
+        'Field4
+        '
+        Me.Field4.Height = 0.1965278!
+        Me.Field4.Left = 9.74375!
+        Me.Field4.Name = "Field4"
+        Me.Field4.Style = "text-align: right"
+        Me.Field4.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.All
+        Me.Field4.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageCount
+        Me.Field4.Text = "999"
+        Me.Field4.Top = 0!
+        Me.Field4.Width = 0.2958333!
+        '
+        'Label6
+        '
+        Me.Label6.Height = 0.1965278!
+        Me.Label6.HyperLink = Nothing
+        Me.Label6.Left = 10.03958!
+        Me.Label6.Name = "Label6"
+        Me.Label6.Style = "text-align: center"
+        Me.Label6.Text = "z"
+        Me.Label6.Top = 0!
+        Me.Label6.Width = 0.1965278!
+        '
+        'Label7
+        '
+        Me.Label7.Height = 0.1965278!
+        Me.Label7.HyperLink = Nothing
+        Me.Label7.Left = 9.153472!
+        Me.Label7.Name = "Label7"
+        Me.Label7.Style = "text-align: right"
+        Me.Label7.Text = "Strana"
+        Me.Label7.Top = 0!
+        Me.Label7.Width = 0.5902778!
+        '
+        'Field5
+        '
+        Me.Field5.Height = 0.1965278!
+        Me.Field5.Left = 10.23611!
+        Me.Field5.Name = "Field5"
+        Me.Field5.Style = "text-align: right"
+        Me.Field5.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageCount
+        Me.Field5.Text = "999"
+        Me.Field5.Top = 0!
+        Me.Field5.Width = 0.2951389!
+        '
+        'Field6
+        '
+        Me.Field6.Height = 0.1965278!
+        Me.Field6.Left = 9.74375!
+        Me.Field6.Name = "Field6"
+        Me.Field6.Style = "text-align: right"
+        Me.Field6.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.All
+        Me.Field6.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageCount
+        Me.Field6.Text = "999"
+        Me.Field6.Top = 0!
+        Me.Field6.Width = 0.2958333!
+        '
+        'Label8
+        '
+        Me.Label8.Height = 0.1965278!
+        Me.Label8.HyperLink = Nothing
+        Me.Label8.Left = 10.03958!
+        Me.Label8.Name = "Label8"
+        Me.Label8.Style = "text-align: center"
+        Me.Label8.Text = "z"
+        Me.Label8.Top = 0!
+        Me.Label8.Width = 0.1965278!
+        '
+        'Label9
+        '
+        Me.Label9.Height = 0.1965278!
+        Me.Label9.HyperLink = Nothing
+        Me.Label9.Left = 9.153472!
+        Me.Label9.Name = "Label9"
+        Me.Label9.Style = "text-align: right"
+        Me.Label9.Text = "Strana"
+        Me.Label9.Top = 0!
+        Me.Label9.Width = 0.5902778!
+        '
+        'lblFiltr
+        '
+        Me.lblFiltr.Height = 0.39375!
+        Me.lblFiltr.HyperLink = Nothing
+        Me.lblFiltr.Left = 0!
+        Me.lblFiltr.Name = "lblFiltr"
+        Me.lblFiltr.Style = "font-style: italic; vertical-align: middle"
+        Me.lblFiltr.Text = Nothing
+        Me.lblFiltr.Top = 0.2951389!
+        Me.lblFiltr.Width = 3.740278!
+        '
+        'PageFooter
+        '
+        Me.PageFooter.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.ReportInfo1, Me.lblZapati, Me.ReportInfo3})
+        Me.PageFooter.Height = 0.1574803!
+        Me.PageFooter.Name = "PageFooter"
+        '
+        'GroupHeader
+        '
+        Me.GroupHeader.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Field9})
+        Me.GroupHeader.DataField = "OKRSEK"
+        Me.GroupHeader.Height = 0.1875!
+        Me.GroupHeader.Name = "GroupHeader"
+        '
+        'Field9
+        '
+        Me.Field9.DataField = "OKRSEK"
+        Me.Field9.Height = 0.1965278!
+        Me.Field9.Left = 0!
+        Me.Field9.Name = "Field9"
+        Me.Field9.Text = "OKRSEK"
+        Me.Field9.Top = 0!
+        Me.Field9.Width = 4.724306!
+        '
+        'GroupFooter1
+        '
+        Me.GroupFooter1.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Line3})
+        Me.GroupFooter1.Height = 0.09375!
+        Me.GroupFooter1.Name = "GroupFooter1"
+        '
+        'Line3
+        '
+        Me.Line3.Height = 0!
+        Me.Line3.Left = 0!
+        Me.Line3.LineWeight = 1.0!
+        Me.Line3.Name = "Line3"
+        Me.Line3.Top = 0!
+        Me.Line3.Width = 7.086805!
+        Me.Line3.X1 = 0!
+        Me.Line3.X2 = 7.086805!
+        Me.Line3.Y1 = 0!
+        Me.Line3.Y2 = 0!
+        '
+        'ReportInfo1
+        '
+        Me.ReportInfo1.FormatString = "Strana {PageNumber} z {PageCount}"
+        Me.ReportInfo1.Height = 0.1574803!
+        Me.ReportInfo1.Left = 4.72126!
+        Me.ReportInfo1.Name = "ReportInfo1"
+        Me.ReportInfo1.Style = "font-size: 8.25pt; text-align: right"
+        Me.ReportInfo1.Top = 0!
+        Me.ReportInfo1.Width = 2.362205!
+        '
+        'lblZapati
+        '
+        Me.lblZapati.Height = 0.1574803!
+        Me.lblZapati.HyperLink = Nothing
+        Me.lblZapati.Left = 0!
+        Me.lblZapati.Name = "lblZapati"
+        Me.lblZapati.Style = "font-size: 8.25pt"
+        Me.lblZapati.Text = "Vytvořeno programem ""Pečovatelská služba"""
+        Me.lblZapati.Top = 0!
+        Me.lblZapati.Width = 2.362205!
+        '
+        'ReportInfo3
+        '
+        Me.ReportInfo3.FormatString = "Dne: {RunDateTime:d.M.yyyy H:mm}"
+        Me.ReportInfo3.Height = 0.1574803!
+        Me.ReportInfo3.Left = 2.362205!
+        Me.ReportInfo3.Name = "ReportInfo3"
+        Me.ReportInfo3.Style = "font-size: 8.25pt; text-align: center"
+        Me.ReportInfo3.Top = 0!
+        Me.ReportInfo3.Width = 2.359055!
+        '
+        'rptUkonyPoOkrscich
+        '
+        Me.MasterReport = False
+        OleDBDataSource1.ConnectionString = ""
+        OleDBDataSource1.SQL = ""
+        Me.DataSource = OleDBDataSource1
+        Me.PageSettings.DefaultPaperSize = False
+        Me.PageSettings.Margins.Bottom = 0.5902778!
+        Me.PageSettings.Margins.Left = 0.5902778!
+        Me.PageSettings.Margins.Right = 0.5902778!
+        Me.PageSettings.Margins.Top = 0.5902778!
+        Me.PageSettings.Orientation = GrapeCity.ActiveReports.Document.Section.PageOrientation.Portrait
+        Me.PageSettings.PaperHeight = 11.69291!
+        Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4
+        Me.PageSettings.PaperWidth = 8.269444!
+        Me.PrintWidth = 7.0875!
+        Me.ScriptLanguage = "VB.NET"
+        Me.Sections.Add(Me.ReportHeader)
+        Me.Sections.Add(Me.PageHeader)
+        Me.Sections.Add(Me.GroupHeader)
+        Me.Sections.Add(Me.Detail)
+        Me.Sections.Add(Me.GroupFooter1)
+        Me.Sections.Add(Me.PageFooter)
+        Me.Sections.Add(Me.ReportFooter)
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule(resources.GetString("$this.StyleSheet"), "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: 'inherit'; font-style: inherit; font-variant: inherit; font-weight: bold" & _
+                    "; font-size: 16pt; font-size-adjust: inherit; font-stretch: inherit; ddo-char-se" & _
+                    "t: 238", "Heading1", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: 'inherit'; font-style: normal; font-variant: inherit; font-weight: bold; f" & _
+                    "ont-size: 10pt; font-size-adjust: inherit; font-stretch: inherit; ddo-char-set:" & _
+                    " 238", "Heading2", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: 'inherit'; font-style: inherit; font-variant: inherit; font-weight: bold" & _
+                    "; font-size: 13pt; font-size-adjust: inherit; font-stretch: inherit; ddo-char-se" & _
+                    "t: 238", "Heading3", "Normal"))
+        CType(Me.txtPRAJM, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.txtOSCIS, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblNadpis, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Field3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Field4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Field5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Field6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label8, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Label9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblFiltr, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.Field9, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ReportInfo1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.lblZapati, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ReportInfo3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+    End Sub
+
+#End Region
+
+    Private Sub rptUkonyPoOkrscich_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
+        ' Set in ReportStart, before any page renders, so every page header shows the same range;
+        ' {0:d} follows the current culture's short date.
+        lblFiltr.Text = String.Format("Datum mezi {0:d} a {1:d}", Me.DatumOd, Me.DatumDo)
+    End Sub
+
+    ''' <summary>
+    ''' Returns a newly initialised report, not a copy, so DatumOd, DatumDo and any data source set
+    ''' on this instance are not carried over and must be set again on the clone.
+    ''' </summary>
+    Public Shadows Function Clone() As Object Implements System.ICloneable.Clone
+        Return New rptUkonyPoOkrscich()
+    End Function
+End Class

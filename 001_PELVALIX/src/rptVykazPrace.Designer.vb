@@ -1,0 +1,929 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class rptVykazPrace
+    Inherits clsWelberioMonthlyReport
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        MyBase.Dispose(disposing)
+    End Sub
+
+    'NOTE: The following procedure is required by the designer
+    'It can be modified using the designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+		Dim OleDBDataSource12 As GrapeCity.ActiveReports.Data.OleDBDataSource = New GrapeCity.ActiveReports.Data.OleDBDataSource()
+		Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(rptVykazPrace))
+		Me.Detail = New GrapeCity.ActiveReports.SectionReportModel.Detail()
+		Me.txtDatum = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+		Me.txtCasOd = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+		Me.txtCasDo = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+		Me.txtCelkem = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+		Me.txtPoznamka = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+		Me.TextBox1 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+		Me.TextBox3 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+		Me.TextBox4 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+		Me.TextBox5 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+		Me.ReportHeader = New GrapeCity.ActiveReports.SectionReportModel.ReportHeader()
+		Me.ReportFooter = New GrapeCity.ActiveReports.SectionReportModel.ReportFooter()
+		Me.PageHeader = New GrapeCity.ActiveReports.SectionReportModel.PageHeader()
+		Me.Label1 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.lblNadpis = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Field3 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+		Me.Field4 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+		Me.Label6 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Label7 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Field5 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+		Me.Field6 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+		Me.Label8 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Label9 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Label15 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Label16 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Label17 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Label18 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.lblFiltr = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Label2 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Label3 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Label4 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.PageFooter = New GrapeCity.ActiveReports.SectionReportModel.PageFooter()
+		Me.ReportInfo1 = New GrapeCity.ActiveReports.SectionReportModel.ReportInfo()
+		Me.lblZapati = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.ReportInfo2 = New GrapeCity.ActiveReports.SectionReportModel.ReportInfo()
+		Me.GroupHeader = New GrapeCity.ActiveReports.SectionReportModel.GroupHeader()
+		Me.CrossSectionBox1 = New GrapeCity.ActiveReports.SectionReportModel.CrossSectionBox()
+		Me.CrossSectionLine1 = New GrapeCity.ActiveReports.SectionReportModel.CrossSectionLine()
+		Me.CrossSectionLine2 = New GrapeCity.ActiveReports.SectionReportModel.CrossSectionLine()
+		Me.CrossSectionLine3 = New GrapeCity.ActiveReports.SectionReportModel.CrossSectionLine()
+		Me.CrossSectionLine4 = New GrapeCity.ActiveReports.SectionReportModel.CrossSectionLine()
+		Me.CrossSectionLine5 = New GrapeCity.ActiveReports.SectionReportModel.CrossSectionLine()
+		Me.CrossSectionLine6 = New GrapeCity.ActiveReports.SectionReportModel.CrossSectionLine()
+		Me.CrossSectionLine7 = New GrapeCity.ActiveReports.SectionReportModel.CrossSectionLine()
+		Me.CrossSectionLine8 = New GrapeCity.ActiveReports.SectionReportModel.CrossSectionLine()
+		Me.GroupFooter1 = New GrapeCity.ActiveReports.SectionReportModel.GroupFooter()
+		Me.Label19 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Label14 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Label13 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Label12 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Label11 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Label10 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.TextBox2 = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+		Me.Label21 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+		Me.Line3 = New GrapeCity.ActiveReports.SectionReportModel.Line()
+		CType(Me.txtDatum, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.txtCasOd, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.txtCasDo, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.txtCelkem, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.txtPoznamka, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.TextBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.TextBox3, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.TextBox4, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.TextBox5, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label1, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.lblNadpis, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Field3, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Field4, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label6, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label7, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Field5, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Field6, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label8, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label9, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label15, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label16, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label17, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label18, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.lblFiltr, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label2, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label3, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label4, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.ReportInfo1, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.lblZapati, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.ReportInfo2, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label19, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label14, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label13, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label12, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label11, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label10, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.TextBox2, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me.Label21, System.ComponentModel.ISupportInitialize).BeginInit()
+		CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
+		'
+		'Detail
+		'
+		Me.Detail.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.txtDatum, Me.txtCasOd, Me.txtCasDo, Me.txtCelkem, Me.txtPoznamka, Me.TextBox1, Me.TextBox3, Me.TextBox4, Me.TextBox5})
+		Me.Detail.Height = 0.2362205!
+		Me.Detail.Name = "Detail"
+		'
+		'txtDatum
+		'
+		Me.txtDatum.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.txtDatum.DataField = "DATUM"
+		Me.txtDatum.Height = 0.2362205!
+		Me.txtDatum.Left = 3.72529E-09!
+		Me.txtDatum.Name = "txtDatum"
+		Me.txtDatum.OutputFormat = resources.GetString("txtDatum.OutputFormat")
+		Me.txtDatum.Padding = New GrapeCity.ActiveReports.PaddingEx(1, 0, 1, 0)
+		Me.txtDatum.Style = "font-size: 9pt; vertical-align: middle"
+		Me.txtDatum.Text = "DATUM"
+		Me.txtDatum.Top = 0.0!
+		Me.txtDatum.Width = 0.8791339!
+		'
+		'txtCasOd
+		'
+		Me.txtCasOd.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.txtCasOd.DataField = "CASOD"
+		Me.txtCasOd.Height = 0.2362205!
+		Me.txtCasOd.Left = 0.8791339!
+		Me.txtCasOd.Name = "txtCasOd"
+		Me.txtCasOd.OutputFormat = resources.GetString("txtCasOd.OutputFormat")
+		Me.txtCasOd.Padding = New GrapeCity.ActiveReports.PaddingEx(1, 0, 1, 0)
+		Me.txtCasOd.Style = "font-size: 9pt; text-align: right; vertical-align: middle"
+		Me.txtCasOd.Text = "CASOD"
+		Me.txtCasOd.Top = 0.0!
+		Me.txtCasOd.Width = 0.6299213!
+		'
+		'txtCasDo
+		'
+		Me.txtCasDo.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.txtCasDo.DataField = "CASDO"
+		Me.txtCasDo.Height = 0.2362205!
+		Me.txtCasDo.Left = 1.509055!
+		Me.txtCasDo.Name = "txtCasDo"
+		Me.txtCasDo.OutputFormat = resources.GetString("txtCasDo.OutputFormat")
+		Me.txtCasDo.Padding = New GrapeCity.ActiveReports.PaddingEx(1, 0, 1, 0)
+		Me.txtCasDo.Style = "font-size: 9pt; text-align: right; vertical-align: middle"
+		Me.txtCasDo.Text = "CASDO"
+		Me.txtCasDo.Top = 0.0!
+		Me.txtCasDo.Width = 0.6299213!
+		'
+		'txtCelkem
+		'
+		Me.txtCelkem.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.txtCelkem.DataField = "CAS"
+		Me.txtCelkem.Height = 0.2362205!
+		Me.txtCelkem.Left = 2.138976!
+		Me.txtCelkem.Name = "txtCelkem"
+		Me.txtCelkem.OutputFormat = resources.GetString("txtCelkem.OutputFormat")
+		Me.txtCelkem.Padding = New GrapeCity.ActiveReports.PaddingEx(1, 0, 2, 0)
+		Me.txtCelkem.Style = "font-size: 9pt; text-align: right; vertical-align: middle"
+		Me.txtCelkem.Text = "CAS"
+		Me.txtCelkem.Top = 0.0!
+		Me.txtCelkem.Width = 0.6299217!
+		'
+		'txtPoznamka
+		'
+		Me.txtPoznamka.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.txtPoznamka.DataField = "POZNAMKA"
+		Me.txtPoznamka.Height = 0.2362205!
+		Me.txtPoznamka.Left = 3.315355!
+		Me.txtPoznamka.Name = "txtPoznamka"
+		Me.txtPoznamka.OutputFormat = resources.GetString("txtPoznamka.OutputFormat")
+		Me.txtPoznamka.Padding = New GrapeCity.ActiveReports.PaddingEx(1, 0, 1, 0)
+		Me.txtPoznamka.Style = "font-size: 9pt; text-align: left; vertical-align: middle"
+		Me.txtPoznamka.Text = "POZNAMKA"
+		Me.txtPoznamka.Top = 0.0!
+		Me.txtPoznamka.Width = 1.681645!
+		'
+		'TextBox1
+		'
+		Me.TextBox1.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.TextBox1.DataField = "HODIN"
+		Me.TextBox1.Height = 0.2362205!
+		Me.TextBox1.Left = 2.768898!
+		Me.TextBox1.Name = "TextBox1"
+		Me.TextBox1.OutputFormat = resources.GetString("TextBox1.OutputFormat")
+		Me.TextBox1.Padding = New GrapeCity.ActiveReports.PaddingEx(1, 0, 1, 0)
+		Me.TextBox1.Style = "font-size: 9pt; text-align: right; vertical-align: middle"
+		Me.TextBox1.Text = "HODIN"
+		Me.TextBox1.Top = 0.0!
+		Me.TextBox1.Width = 0.5464568!
+		'
+		'TextBox3
+		'
+		Me.TextBox3.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.TextBox3.Height = 0.2362205!
+		Me.TextBox3.Left = 4.997205!
+		Me.TextBox3.Name = "TextBox3"
+		Me.TextBox3.OutputFormat = resources.GetString("TextBox3.OutputFormat")
+		Me.TextBox3.Padding = New GrapeCity.ActiveReports.PaddingEx(1, 0, 1, 0)
+		Me.TextBox3.Style = "font-size: 9pt; text-align: left; vertical-align: middle"
+		Me.TextBox3.Text = Nothing
+		Me.TextBox3.Top = 0.0!
+		Me.TextBox3.Width = 0.6665354!
+		'
+		'TextBox4
+		'
+		Me.TextBox4.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.TextBox4.Height = 0.2362205!
+		Me.TextBox4.Left = 5.664206!
+		Me.TextBox4.Name = "TextBox4"
+		Me.TextBox4.OutputFormat = resources.GetString("TextBox4.OutputFormat")
+		Me.TextBox4.Padding = New GrapeCity.ActiveReports.PaddingEx(1, 0, 1, 0)
+		Me.TextBox4.Style = "font-size: 9pt; text-align: left; vertical-align: middle"
+		Me.TextBox4.Text = Nothing
+		Me.TextBox4.Top = 0.0!
+		Me.TextBox4.Width = 0.6877956!
+		'
+		'TextBox5
+		'
+		Me.TextBox5.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.TextBox5.Height = 0.2362205!
+		Me.TextBox5.Left = 6.352!
+		Me.TextBox5.Name = "TextBox5"
+		Me.TextBox5.OutputFormat = resources.GetString("TextBox5.OutputFormat")
+		Me.TextBox5.Padding = New GrapeCity.ActiveReports.PaddingEx(1, 0, 1, 0)
+		Me.TextBox5.Style = "font-size: 9pt; text-align: left; vertical-align: middle"
+		Me.TextBox5.Text = Nothing
+		Me.TextBox5.Top = 0.0!
+		Me.TextBox5.Width = 0.6519685!
+		'
+		'ReportHeader
+		'
+		Me.ReportHeader.Height = 0.0!
+		Me.ReportHeader.Name = "ReportHeader"
+		'
+		'ReportFooter
+		'
+		Me.ReportFooter.Height = 0.0!
+		Me.ReportFooter.Name = "ReportFooter"
+		'
+		'PageHeader
+		'
+		Me.PageHeader.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Label1, Me.lblNadpis, Me.Field3, Me.Field4, Me.Label6, Me.Label7, Me.Field5, Me.Field6, Me.Label8, Me.Label9, Me.Label15, Me.Label16, Me.Label17, Me.Label18, Me.lblFiltr, Me.Label2, Me.Label3, Me.Label4})
+		Me.PageHeader.Height = 1.023622!
+		Me.PageHeader.Name = "PageHeader"
+		'
+		'Label1
+		'
+		Me.Label1.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label1.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label1.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label1.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label1.ClassName = "Heading2"
+		Me.Label1.Height = 0.2362205!
+		Me.Label1.HyperLink = Nothing
+		Me.Label1.Left = 3.72529E-09!
+		Me.Label1.Name = "Label1"
+		Me.Label1.Padding = New GrapeCity.ActiveReports.PaddingEx(1, 0, 1, 0)
+		Me.Label1.Style = "font-family: Arial; font-size: 9.75pt; font-weight: bold; vertical-align: middle; " &
+    "ddo-char-set: 238"
+		Me.Label1.Tag = "C"
+		Me.Label1.Text = "Datum"
+		Me.Label1.Top = 0.7874014!
+		Me.Label1.Width = 0.8791339!
+		'
+		'lblNadpis
+		'
+		Me.lblNadpis.ClassName = "Heading1"
+		Me.lblNadpis.Height = 0.2951389!
+		Me.lblNadpis.HyperLink = Nothing
+		Me.lblNadpis.Left = 0.0!
+		Me.lblNadpis.Name = "lblNadpis"
+		Me.lblNadpis.Style = "font-family: Arial; font-size: 12.75pt"
+		Me.lblNadpis.Text = "Pracovní výkaz"
+		Me.lblNadpis.Top = 0.0!
+		Me.lblNadpis.Width = 6.004168!
+		'
+		'Field3
+		'
+		Me.Field3.Height = 0.1965278!
+		Me.Field3.Left = 10.23611!
+		Me.Field3.Name = "Field3"
+		Me.Field3.Style = "text-align: right"
+		Me.Field3.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageCount
+		Me.Field3.Text = "999"
+		Me.Field3.Top = 0.0!
+		Me.Field3.Width = 0.2951389!
+		'
+		'Field4
+		'
+		Me.Field4.Height = 0.1965278!
+		Me.Field4.Left = 9.74375!
+		Me.Field4.Name = "Field4"
+		Me.Field4.Style = "text-align: right"
+		Me.Field4.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.All
+		Me.Field4.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageCount
+		Me.Field4.Text = "999"
+		Me.Field4.Top = 0.0!
+		Me.Field4.Width = 0.2958333!
+		'
+		'Label6
+		'
+		Me.Label6.Height = 0.1965278!
+		Me.Label6.HyperLink = Nothing
+		Me.Label6.Left = 10.03958!
+		Me.Label6.Name = "Label6"
+		Me.Label6.Style = "text-align: center"
+		Me.Label6.Text = "z"
+		Me.Label6.Top = 0.0!
+		Me.Label6.Width = 0.1965278!
+		'
+		'Label7
+		'
+		Me.Label7.Height = 0.1965278!
+		Me.Label7.HyperLink = Nothing
+		Me.Label7.Left = 9.153472!
+		Me.Label7.Name = "Label7"
+		Me.Label7.Style = "text-align: right"
+		Me.Label7.Text = "Strana"
+		Me.Label7.Top = 0.0!
+		Me.Label7.Width = 0.5902778!
+		'
+		'Field5
+		'
+		Me.Field5.Height = 0.1965278!
+		Me.Field5.Left = 10.23611!
+		Me.Field5.Name = "Field5"
+		Me.Field5.Style = "text-align: right"
+		Me.Field5.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageCount
+		Me.Field5.Text = "999"
+		Me.Field5.Top = 0.0!
+		Me.Field5.Width = 0.2951389!
+		'
+		'Field6
+		'
+		Me.Field6.Height = 0.1965278!
+		Me.Field6.Left = 9.74375!
+		Me.Field6.Name = "Field6"
+		Me.Field6.Style = "text-align: right"
+		Me.Field6.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.All
+		Me.Field6.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageCount
+		Me.Field6.Text = "999"
+		Me.Field6.Top = 0.0!
+		Me.Field6.Width = 0.2958333!
+		'
+		'Label8
+		'
+		Me.Label8.Height = 0.1965278!
+		Me.Label8.HyperLink = Nothing
+		Me.Label8.Left = 10.03958!
+		Me.Label8.Name = "Label8"
+		Me.Label8.Style = "text-align: center"
+		Me.Label8.Text = "z"
+		Me.Label8.Top = 0.0!
+		Me.Label8.Width = 0.1965278!
+		'
+		'Label9
+		'
+		Me.Label9.Height = 0.1965278!
+		Me.Label9.HyperLink = Nothing
+		Me.Label9.Left = 9.153472!
+		Me.Label9.Name = "Label9"
+		Me.Label9.Style = "text-align: right"
+		Me.Label9.Text = "Strana"
+		Me.Label9.Top = 0.0!
+		Me.Label9.Width = 0.5902778!
+		'
+		'Label15
+		'
+		Me.Label15.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label15.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label15.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label15.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label15.ClassName = "Heading2"
+		Me.Label15.Height = 0.2362205!
+		Me.Label15.HyperLink = Nothing
+		Me.Label15.Left = 0.8791339!
+		Me.Label15.Name = "Label15"
+		Me.Label15.Padding = New GrapeCity.ActiveReports.PaddingEx(1, 0, 1, 0)
+		Me.Label15.Style = "font-family: Arial; font-size: 9.75pt; font-weight: bold; text-align: right; verti" &
+    "cal-align: middle; ddo-char-set: 238"
+		Me.Label15.Tag = "C"
+		Me.Label15.Text = "Čas od"
+		Me.Label15.Top = 0.7874014!
+		Me.Label15.Width = 0.6299214!
+		'
+		'Label16
+		'
+		Me.Label16.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label16.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label16.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label16.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label16.ClassName = "Heading2"
+		Me.Label16.Height = 0.2362205!
+		Me.Label16.HyperLink = Nothing
+		Me.Label16.Left = 1.509055!
+		Me.Label16.Name = "Label16"
+		Me.Label16.Padding = New GrapeCity.ActiveReports.PaddingEx(1, 0, 1, 0)
+		Me.Label16.Style = "font-family: Arial; font-size: 9.75pt; font-weight: bold; text-align: right; verti" &
+    "cal-align: middle; ddo-char-set: 238"
+		Me.Label16.Tag = "C"
+		Me.Label16.Text = "Čas do"
+		Me.Label16.Top = 0.7874014!
+		Me.Label16.Width = 0.6299213!
+		'
+		'Label17
+		'
+		Me.Label17.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label17.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label17.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label17.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label17.ClassName = "Heading2"
+		Me.Label17.Height = 0.2362205!
+		Me.Label17.HyperLink = Nothing
+		Me.Label17.Left = 2.138977!
+		Me.Label17.Name = "Label17"
+		Me.Label17.Padding = New GrapeCity.ActiveReports.PaddingEx(1, 0, 1, 0)
+		Me.Label17.Style = "font-family: Arial; font-size: 9.75pt; font-weight: bold; text-align: right; verti" &
+    "cal-align: middle; ddo-char-set: 238"
+		Me.Label17.Tag = "C"
+		Me.Label17.Text = "Celkem"
+		Me.Label17.Top = 0.7874014!
+		Me.Label17.Width = 1.176378!
+		'
+		'Label18
+		'
+		Me.Label18.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label18.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label18.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label18.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label18.ClassName = "Heading2"
+		Me.Label18.Height = 0.2362205!
+		Me.Label18.HyperLink = Nothing
+		Me.Label18.Left = 3.315355!
+		Me.Label18.Name = "Label18"
+		Me.Label18.Padding = New GrapeCity.ActiveReports.PaddingEx(1, 0, 1, 0)
+		Me.Label18.Style = "font-family: Arial; font-size: 9.75pt; font-weight: bold; text-align: left; vertic" &
+    "al-align: middle; ddo-char-set: 238"
+		Me.Label18.Tag = "C"
+		Me.Label18.Text = "Poznámka"
+		Me.Label18.Top = 0.7874014!
+		Me.Label18.Width = 1.680645!
+		'
+		'lblFiltr
+		'
+		Me.lblFiltr.Height = 0.1965278!
+		Me.lblFiltr.HyperLink = Nothing
+		Me.lblFiltr.Left = 0.09861111!
+		Me.lblFiltr.Name = "lblFiltr"
+		Me.lblFiltr.Style = ""
+		Me.lblFiltr.Text = ""
+		Me.lblFiltr.Top = 0.39375!
+		Me.lblFiltr.Width = 6.889583!
+		'
+		'Label2
+		'
+		Me.Label2.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label2.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label2.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label2.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label2.ClassName = "Heading2"
+		Me.Label2.Height = 0.2362205!
+		Me.Label2.HyperLink = Nothing
+		Me.Label2.Left = 4.996669!
+		Me.Label2.Name = "Label2"
+		Me.Label2.Padding = New GrapeCity.ActiveReports.PaddingEx(1, 0, 1, 0)
+		Me.Label2.Style = "font-family: Arial; font-size: 9.75pt; font-weight: bold; text-align: left; vertic" &
+    "al-align: middle; ddo-char-set: 238"
+		Me.Label2.Tag = "C"
+		Me.Label2.Text = ""
+		Me.Label2.Top = 0.7870001!
+		Me.Label2.Width = 0.6665354!
+		'
+		'Label3
+		'
+		Me.Label3.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label3.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label3.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label3.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label3.ClassName = "Heading2"
+		Me.Label3.Height = 0.2362205!
+		Me.Label3.HyperLink = Nothing
+		Me.Label3.Left = 5.663206!
+		Me.Label3.Name = "Label3"
+		Me.Label3.Padding = New GrapeCity.ActiveReports.PaddingEx(1, 0, 1, 0)
+		Me.Label3.Style = "font-family: Arial; font-size: 9.75pt; font-weight: bold; text-align: left; vertic" &
+    "al-align: middle; ddo-char-set: 238"
+		Me.Label3.Tag = "C"
+		Me.Label3.Text = ""
+		Me.Label3.Top = 0.7870001!
+		Me.Label3.Width = 0.6877956!
+		'
+		'Label4
+		'
+		Me.Label4.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label4.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label4.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label4.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label4.ClassName = "Heading2"
+		Me.Label4.Height = 0.2362205!
+		Me.Label4.HyperLink = Nothing
+		Me.Label4.Left = 6.351!
+		Me.Label4.Name = "Label4"
+		Me.Label4.Padding = New GrapeCity.ActiveReports.PaddingEx(1, 0, 1, 0)
+		Me.Label4.Style = "font-family: Arial; font-size: 9.75pt; font-weight: bold; text-align: left; vertic" &
+    "al-align: middle; ddo-char-set: 238"
+		Me.Label4.Tag = "C"
+		Me.Label4.Text = ""
+		Me.Label4.Top = 0.7870001!
+		Me.Label4.Width = 0.6519685!
+		'
+		'PageFooter
+		'
+		Me.PageFooter.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.ReportInfo1, Me.lblZapati, Me.ReportInfo2})
+		Me.PageFooter.Height = 0.1574803!
+		Me.PageFooter.Name = "PageFooter"
+		'
+		'ReportInfo1
+		'
+		Me.ReportInfo1.FormatString = "Strana {PageNumber} z {PageCount}"
+		Me.ReportInfo1.Height = 0.1574803!
+		Me.ReportInfo1.Left = 4.72126!
+		Me.ReportInfo1.Name = "ReportInfo1"
+		Me.ReportInfo1.Style = "font-size: 8.25pt; text-align: right"
+		Me.ReportInfo1.Top = 0.0!
+		Me.ReportInfo1.Width = 2.362205!
+		'
+		'lblZapati
+		'
+		Me.lblZapati.Height = 0.1574803!
+		Me.lblZapati.HyperLink = Nothing
+		Me.lblZapati.Left = 0.0!
+		Me.lblZapati.Name = "lblZapati"
+		Me.lblZapati.Style = "font-size: 8.25pt"
+		Me.lblZapati.Text = "Vytvořeno programem ""Pečovatelská služba"""
+		Me.lblZapati.Top = 0.0!
+		Me.lblZapati.Width = 2.362205!
+		'
+		'ReportInfo2
+		'
+		Me.ReportInfo2.FormatString = "Dne: {RunDateTime:d.M.yyyy H:mm}"
+		Me.ReportInfo2.Height = 0.1574803!
+		Me.ReportInfo2.Left = 2.362205!
+		Me.ReportInfo2.Name = "ReportInfo2"
+		Me.ReportInfo2.Style = "font-size: 8.25pt; text-align: center"
+		Me.ReportInfo2.Top = 0.0!
+		Me.ReportInfo2.Width = 2.359055!
+		'
+		'GroupHeader
+		'
+		Me.GroupHeader.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.CrossSectionBox1, Me.CrossSectionLine1, Me.CrossSectionLine2, Me.CrossSectionLine3, Me.CrossSectionLine4, Me.CrossSectionLine5, Me.CrossSectionLine6, Me.CrossSectionLine7, Me.CrossSectionLine8})
+		Me.GroupHeader.Height = 0.01041669!
+		Me.GroupHeader.Name = "GroupHeader"
+		'
+		'CrossSectionBox1
+		'
+		Me.CrossSectionBox1.Bottom = 0.0!
+		Me.CrossSectionBox1.Left = 0.0!
+		Me.CrossSectionBox1.LineWeight = 1.0!
+		Me.CrossSectionBox1.Name = "CrossSectionBox1"
+		Me.CrossSectionBox1.Radius = New GrapeCity.ActiveReports.Controls.CornersRadius(CType(0.0!, System.Nullable(Of Single)), Nothing, Nothing, Nothing, Nothing)
+		Me.CrossSectionBox1.Right = 7.004!
+		Me.CrossSectionBox1.Top = 0.0!
+		'
+		'CrossSectionLine1
+		'
+		Me.CrossSectionLine1.Bottom = 0.0!
+		Me.CrossSectionLine1.Left = 0.8790001!
+		Me.CrossSectionLine1.LineWeight = 1.0!
+		Me.CrossSectionLine1.Name = "CrossSectionLine1"
+		Me.CrossSectionLine1.Top = 0.0!
+		'
+		'CrossSectionLine2
+		'
+		Me.CrossSectionLine2.Bottom = 0.0!
+		Me.CrossSectionLine2.Left = 1.509!
+		Me.CrossSectionLine2.LineWeight = 1.0!
+		Me.CrossSectionLine2.Name = "CrossSectionLine2"
+		Me.CrossSectionLine2.Top = 0.0!
+		'
+		'CrossSectionLine3
+		'
+		Me.CrossSectionLine3.Bottom = 0.0!
+		Me.CrossSectionLine3.Left = 2.139!
+		Me.CrossSectionLine3.LineWeight = 1.0!
+		Me.CrossSectionLine3.Name = "CrossSectionLine3"
+		Me.CrossSectionLine3.Top = 0.0!
+		'
+		'CrossSectionLine4
+		'
+		Me.CrossSectionLine4.Bottom = 0.0!
+		Me.CrossSectionLine4.Left = 2.769!
+		Me.CrossSectionLine4.LineWeight = 1.0!
+		Me.CrossSectionLine4.Name = "CrossSectionLine4"
+		Me.CrossSectionLine4.Top = 0.0!
+		'
+		'CrossSectionLine5
+		'
+		Me.CrossSectionLine5.Bottom = 0.0!
+		Me.CrossSectionLine5.Left = 3.315!
+		Me.CrossSectionLine5.LineWeight = 1.0!
+		Me.CrossSectionLine5.Name = "CrossSectionLine5"
+		Me.CrossSectionLine5.Top = 0.0!
+		'
+		'CrossSectionLine6
+		'
+		Me.CrossSectionLine6.Bottom = 0.0!
+		Me.CrossSectionLine6.Left = 4.996!
+		Me.CrossSectionLine6.LineWeight = 1.0!
+		Me.CrossSectionLine6.Name = "CrossSectionLine6"
+		Me.CrossSectionLine6.Top = 0.0!
+		'
+		'CrossSectionLine7
+		'
+		Me.CrossSectionLine7.Bottom = 0.0!
+		Me.CrossSectionLine7.Left = 5.663!
+		Me.CrossSectionLine7.LineWeight = 1.0!
+		Me.CrossSectionLine7.Name = "CrossSectionLine7"
+		Me.CrossSectionLine7.Top = 0.0!
+		'
+		'CrossSectionLine8
+		'
+		Me.CrossSectionLine8.Bottom = 0.0!
+		Me.CrossSectionLine8.Left = 6.351!
+		Me.CrossSectionLine8.LineWeight = 1.0!
+		Me.CrossSectionLine8.Name = "CrossSectionLine8"
+		Me.CrossSectionLine8.Top = 0.0!
+		'
+		'GroupFooter1
+		'
+		Me.GroupFooter1.CanGrow = False
+		Me.GroupFooter1.ColumnLayout = False
+		Me.GroupFooter1.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.Label19, Me.Label14, Me.Label13, Me.Label12, Me.Label11, Me.Label10, Me.TextBox2, Me.Label21, Me.Line3})
+		Me.GroupFooter1.Height = 0.3405512!
+		Me.GroupFooter1.KeepTogether = True
+		Me.GroupFooter1.Name = "GroupFooter1"
+		'
+		'Label19
+		'
+		Me.Label19.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label19.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label19.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label19.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label19.ClassName = "Heading2"
+		Me.Label19.Height = 0.3405512!
+		Me.Label19.HyperLink = Nothing
+		Me.Label19.Left = 6.351!
+		Me.Label19.Name = "Label19"
+		Me.Label19.Style = "font-family: Arial; font-size: 9.75pt; font-weight: bold; vertical-align: middle; " &
+    "ddo-char-set: 238"
+		Me.Label19.Text = ""
+		Me.Label19.Top = 0.0!
+		Me.Label19.Width = 0.6519685!
+		'
+		'Label14
+		'
+		Me.Label14.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label14.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label14.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label14.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label14.ClassName = "Heading2"
+		Me.Label14.Height = 0.3405512!
+		Me.Label14.HyperLink = Nothing
+		Me.Label14.Left = 5.6633!
+		Me.Label14.Name = "Label14"
+		Me.Label14.Style = "font-family: Arial; font-size: 9.75pt; font-weight: bold; vertical-align: middle; " &
+    "ddo-char-set: 238"
+		Me.Label14.Text = ""
+		Me.Label14.Top = 0.0!
+		Me.Label14.Width = 0.6877956!
+		'
+		'Label13
+		'
+		Me.Label13.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label13.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label13.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label13.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label13.ClassName = "Heading2"
+		Me.Label13.Height = 0.3405512!
+		Me.Label13.HyperLink = Nothing
+		Me.Label13.Left = 4.996394!
+		Me.Label13.Name = "Label13"
+		Me.Label13.Style = "font-family: Arial; font-size: 9.75pt; font-weight: bold; vertical-align: middle; " &
+    "ddo-char-set: 238"
+		Me.Label13.Text = ""
+		Me.Label13.Top = 0.0!
+		Me.Label13.Width = 0.6665354!
+		'
+		'Label12
+		'
+		Me.Label12.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label12.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label12.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label12.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label12.ClassName = "Heading2"
+		Me.Label12.Height = 0.3405512!
+		Me.Label12.HyperLink = Nothing
+		Me.Label12.Left = 3.316!
+		Me.Label12.Name = "Label12"
+		Me.Label12.Style = "font-family: Arial; font-size: 9.75pt; font-weight: bold; vertical-align: middle; " &
+    "ddo-char-set: 238"
+		Me.Label12.Text = ""
+		Me.Label12.Top = 0.0!
+		Me.Label12.Width = 1.680645!
+		'
+		'Label11
+		'
+		Me.Label11.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label11.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label11.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label11.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label11.ClassName = "Heading2"
+		Me.Label11.Height = 0.3405512!
+		Me.Label11.HyperLink = Nothing
+		Me.Label11.Left = 1.509055!
+		Me.Label11.Name = "Label11"
+		Me.Label11.Style = "font-family: Arial; font-size: 9.75pt; font-weight: bold; vertical-align: middle; " &
+    "ddo-char-set: 238"
+		Me.Label11.Text = ""
+		Me.Label11.Top = 0.0!
+		Me.Label11.Width = 0.6299214!
+		'
+		'Label10
+		'
+		Me.Label10.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label10.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label10.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label10.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label10.ClassName = "Heading2"
+		Me.Label10.Height = 0.3405512!
+		Me.Label10.HyperLink = Nothing
+		Me.Label10.Left = 0.8791339!
+		Me.Label10.Name = "Label10"
+		Me.Label10.Style = "font-family: Arial; font-size: 9.75pt; font-weight: bold; vertical-align: middle; " &
+    "ddo-char-set: 238"
+		Me.Label10.Text = ""
+		Me.Label10.Top = 0.0!
+		Me.Label10.Width = 0.6299213!
+		'
+		'TextBox2
+		'
+		Me.TextBox2.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.TextBox2.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.TextBox2.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.TextBox2.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.TextBox2.DataField = "HODIN"
+		Me.TextBox2.Height = 0.3405512!
+		Me.TextBox2.Left = 2.138977!
+		Me.TextBox2.Name = "TextBox2"
+		Me.TextBox2.OutputFormat = resources.GetString("TextBox2.OutputFormat")
+		Me.TextBox2.Padding = New GrapeCity.ActiveReports.PaddingEx(1, 0, 1, 0)
+		Me.TextBox2.Style = "font-size: 9pt; text-align: right; vertical-align: middle"
+		Me.TextBox2.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
+		Me.TextBox2.Text = "HODIN"
+		Me.TextBox2.Top = 0.0!
+		Me.TextBox2.Width = 1.176377!
+		'
+		'Label21
+		'
+		Me.Label21.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label21.Border.LeftStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label21.Border.RightStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label21.Border.TopStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+		Me.Label21.ClassName = "Heading2"
+		Me.Label21.Height = 0.3405512!
+		Me.Label21.HyperLink = Nothing
+		Me.Label21.Left = 0.0!
+		Me.Label21.Name = "Label21"
+		Me.Label21.Padding = New GrapeCity.ActiveReports.PaddingEx(1, 0, 1, 0)
+		Me.Label21.Style = "font-family: Arial; font-size: 9.75pt; font-weight: bold; vertical-align: middle; " &
+    "ddo-char-set: 238"
+		Me.Label21.Tag = "C"
+		Me.Label21.Text = "Celkem"
+		Me.Label21.Top = 0.0!
+		Me.Label21.Width = 0.8791339!
+		'
+		'Line3
+		'
+		Me.Line3.Height = 0.0!
+		Me.Line3.Left = 0.0!
+		Me.Line3.LineWeight = 1.0!
+		Me.Line3.Name = "Line3"
+		Me.Line3.Top = 0.0!
+		Me.Line3.Width = 7.086611!
+		Me.Line3.X1 = 0.0!
+		Me.Line3.X2 = 7.086611!
+		Me.Line3.Y1 = 0.0!
+		Me.Line3.Y2 = 0.0!
+		'
+		'rptVykazPrace
+		'
+		Me.MasterReport = False
+		OleDBDataSource12.ConnectionString = ""
+		OleDBDataSource12.SQL = ""
+		Me.DataSource = OleDBDataSource12
+		Me.PageSettings.DefaultPaperSize = False
+		Me.PageSettings.Margins.Bottom = 0.5902778!
+		Me.PageSettings.Margins.Left = 0.5902778!
+		Me.PageSettings.Margins.Right = 0.5902778!
+		Me.PageSettings.Margins.Top = 0.5902778!
+		Me.PageSettings.Orientation = GrapeCity.ActiveReports.Document.Section.PageOrientation.Portrait
+		Me.PageSettings.PaperHeight = 11.69291!
+		Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4
+		Me.PageSettings.PaperWidth = 8.269444!
+		Me.PrintWidth = 7.004!
+		Me.ScriptLanguage = "VB.NET"
+		Me.Sections.Add(Me.ReportHeader)
+		Me.Sections.Add(Me.PageHeader)
+		Me.Sections.Add(Me.GroupHeader)
+		Me.Sections.Add(Me.Detail)
+		Me.Sections.Add(Me.GroupFooter1)
+		Me.Sections.Add(Me.PageFooter)
+		Me.Sections.Add(Me.ReportFooter)
+		Me.StyleSheet.Add(New DDCssLib.StyleSheetRule(resources.GetString("$this.StyleSheet"), "Normal"))
+		Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: 'inherit'; font-style: inherit; font-variant: inherit; font-weight: bold; f" &
+            "ont-size: 16pt; font-size-adjust: inherit; font-stretch: inherit; ddo-char-set: 23" &
+            "8", "Heading1", "Normal"))
+		Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: 'inherit'; font-style: normal; font-variant: inherit; font-weight: bold; fon" &
+            "t-size: 10pt; font-size-adjust: inherit; font-stretch: inherit; ddo-char-set: 238", "Heading2", "Normal"))
+		Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: 'inherit'; font-style: inherit; font-variant: inherit; font-weight: bold; f" &
+            "ont-size: 13pt; font-size-adjust: inherit; font-stretch: inherit; ddo-char-set: 23" &
+            "8", "Heading3", "Normal"))
+		CType(Me.txtDatum, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.txtCasOd, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.txtCasDo, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.txtCelkem, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.txtPoznamka, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.TextBox1, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.TextBox3, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.TextBox4, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.TextBox5, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label1, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.lblNadpis, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Field3, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Field4, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label6, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label7, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Field5, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Field6, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label8, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label9, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label15, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label16, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label17, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label18, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.lblFiltr, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label2, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label3, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label4, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.ReportInfo1, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.lblZapati, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.ReportInfo2, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label19, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label14, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label13, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label12, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label11, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label10, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.TextBox2, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me.Label21, System.ComponentModel.ISupportInitialize).EndInit()
+		CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
+
+	End Sub
+
+    Private WithEvents Detail As GrapeCity.ActiveReports.SectionReportModel.Detail
+    Private WithEvents txtDatum As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtCasOd As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtCasDo As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtCelkem As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents txtPoznamka As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents ReportHeader As GrapeCity.ActiveReports.SectionReportModel.ReportHeader
+    Private WithEvents ReportFooter As GrapeCity.ActiveReports.SectionReportModel.ReportFooter
+    Private WithEvents PageHeader As GrapeCity.ActiveReports.SectionReportModel.PageHeader
+    Private WithEvents Label1 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblNadpis As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Field3 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Field4 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label6 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label7 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Field5 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Field6 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label8 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label9 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label15 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label16 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label17 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label18 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents lblFiltr As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents PageFooter As GrapeCity.ActiveReports.SectionReportModel.PageFooter
+    Private WithEvents GroupHeader As GrapeCity.ActiveReports.SectionReportModel.GroupHeader
+    Private WithEvents GroupFooter1 As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
+    Private WithEvents Label21 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents TextBox2 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Line3 As GrapeCity.ActiveReports.SectionReportModel.Line
+    Private WithEvents ReportInfo1 As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+    Private WithEvents lblZapati As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents ReportInfo2 As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
+    Private WithEvents TextBox3 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox4 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents TextBox5 As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents Label2 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label3 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label4 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label10 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label11 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label12 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label13 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label14 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents Label19 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents CrossSectionBox1 As GrapeCity.ActiveReports.SectionReportModel.CrossSectionBox
+    Private WithEvents CrossSectionLine1 As GrapeCity.ActiveReports.SectionReportModel.CrossSectionLine
+    Private WithEvents CrossSectionLine2 As GrapeCity.ActiveReports.SectionReportModel.CrossSectionLine
+    Private WithEvents CrossSectionLine3 As GrapeCity.ActiveReports.SectionReportModel.CrossSectionLine
+    Private WithEvents CrossSectionLine4 As GrapeCity.ActiveReports.SectionReportModel.CrossSectionLine
+    Private WithEvents CrossSectionLine5 As GrapeCity.ActiveReports.SectionReportModel.CrossSectionLine
+    Private WithEvents CrossSectionLine6 As GrapeCity.ActiveReports.SectionReportModel.CrossSectionLine
+    Private WithEvents CrossSectionLine7 As GrapeCity.ActiveReports.SectionReportModel.CrossSectionLine
+    Private WithEvents CrossSectionLine8 As GrapeCity.ActiveReports.SectionReportModel.CrossSectionLine
+End Class

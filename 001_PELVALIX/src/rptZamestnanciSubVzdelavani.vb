@@ -1,0 +1,6 @@
+''' <summary>
+''' Columns, captions and data fields are all set in InitializeComponent.
+''' </summary>
+Public Class rptZamestnanciSubVzdelavani
+
+End Class

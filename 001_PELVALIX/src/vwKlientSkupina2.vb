@@ -1,0 +1,27 @@
+Imports System.Data.Linq.Mapping
+
+''' <summary>
+''' Read-only mapping with no primary key. SKUPINA2 may be Nothing, since the VarChar(255) column
+''' allows null.
+''' </summary>
+<Global.System.Data.Linq.Mapping.TableAttribute(Name:="dbo.vwKlientSkupina2")>  _
+Public Class VwKlientSkupina2
+	
+	Private _SKUPINA2 As String
+	
+	Public Sub New()
+		MyBase.New
+	End Sub
+	
+	<Global.System.Data.Linq.Mapping.ColumnAttribute(Storage:="_SKUPINA2", DbType:="VarChar(255)", UpdateCheck:=Global.System.Data.Linq.Mapping.UpdateCheck.Never)>  _
+	Public Property SKUPINA2() As String
+		Get
+			Return Me._SKUPINA2
+		End Get
+		Set
+			If (String.Equals(Me._SKUPINA2, value) = false) Then
+				Me._SKUPINA2 = value
+			End If
+		End Set
+	End Property
+End Class
