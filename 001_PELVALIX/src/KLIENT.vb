@@ -71,7 +71,7 @@ Partial Public Class KLIENT
             If NAROZENDNE Is Nothing Then Return Nothing
             ' DateDiff counts calendar-year boundaries, not birthdays. Someone born 31 Dec 1950
             ' gets 50 on 1 Jan 2000.
-            Return DateDiff(DateInterval.Year, NAROZENDNE, Now)
+            Return DateDiff(DateInterval.Year, NAROZENDNE.Value, Now)
         End Get
     End Property
 

@@ -1,7 +1,6 @@
 Imports System.IO.Directory
 Imports System.IO.Path
 Imports System.IO.DirectoryInfo
-Imports System.IO.FileInfo
 Imports System.Text
 Imports System.Collections.Generic
 Imports Microsoft.VisualBasic

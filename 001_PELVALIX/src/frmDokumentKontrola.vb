@@ -128,7 +128,7 @@ Public Class frmDokumentKontrola
                     txtPopis.Enabled = True
                     filePath = soubor
                     ' The description is cut to 260 characters.
-                    tatoEntita.POPIS = Left(Vysledek.popis, 260)
+                    tatoEntita.POPIS = Strings.Left(Vysledek.popis, 260)
                     tatoEntita.SOUBOR = Vysledek.dokument
                     ' VELIKOST in kB also sets the progress bar maximum below, rounded up to whole
                     ' buffers plus one. Example with a 4096-byte buffer: 10 kB gives (10240 \ 4096

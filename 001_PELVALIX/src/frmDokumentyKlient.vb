@@ -105,7 +105,7 @@ Public Class frmDokumentyKlient
                     txtPopis.Enabled = True
                     filePath = cest
                     ' Left cuts the description to at most 260 characters.
-                    tatoEntita.POPIS = Left(kontrola.popis, 260)
+                    tatoEntita.POPIS = Strings.Left(kontrola.popis, 260)
                     tatoEntita.SOUBOR = kontrola.dokument
                     tatoEntita.VELIKOST = kontrola.VelikostKb
                     tatoEntita.VLOZENO = Date.Now

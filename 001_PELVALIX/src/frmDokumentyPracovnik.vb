@@ -92,7 +92,7 @@ Partial Public Class frmDokumentyPracovnik
                     txtPopis.Enabled = True
                     filePath = file
                     ' Truncated to 260 characters.
-                    tatoEntita.POPIS = Left(result.popis, 260)
+                    tatoEntita.POPIS = Strings.Left(result.popis, 260)
                     tatoEntita.SOUBOR = result.dokument
                     tatoEntita.VELIKOST = result.VelikostKb
                     tatoEntita.VLOZENO = Date.Now

@@ -144,7 +144,7 @@ Partial Friend Class frmPracovnik
         MuZCiZena.Add(False, "Žena")
         MuZCiZena.Add(True, "Muž")
 
-        PripojCombo(Of Boolean)(cmbPohlavi, MuZCiZena, "key", "value", bsPracovnik, NameOf(tatoEntita.MUZ))
+        PripojCombo(cmbPohlavi, MuZCiZena, "key", "value", bsPracovnik, NameOf(tatoEntita.MUZ))
 
         ' The starting point comes from the home address as it stands before binding. Both address
         ' controls receive the same point.

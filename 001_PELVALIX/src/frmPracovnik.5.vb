@@ -199,7 +199,7 @@ Partial Friend Class frmPracovnik
         If vzorId > 0 Then
             ' The copy is made in its own context, so it does not touch pending changes in
             ' myContext.
-            Dim by As New DDataContext
+            Dim by As DDataContext = GetAnotherContext()
             Dim IDkopie = FindByID(Of MSG_UDALOST)(vzorId, by).VytvorKopii(by)
 
             ' Only a non-negative IDkopie opens the editor. The editor is flagged JeKopie so it
@@ -260,7 +260,7 @@ Partial Friend Class frmPracovnik
             ' the others.
             If cleUdalosti.ORIGINATOR = RealUser Then
                 'je uživatel tvurce==>může smazat událost i naprázdno
-                Dim by As New DDataContext
+                Dim by As DDataContext = GetAnotherContext()
 
                 Dim pocetOdberu = (From o In by.MSG_ODBERs
                                     Where o.UDALOST = cleUdalosti.ID And o.PRECTENO = True

@@ -294,27 +294,27 @@ Module modDevExpress
             Me.fieldName = fieldName
             Me.caption = caption
         End Sub
-        Public Sub New(fieldName As String, caption As String, align As HorzAlignment)
+        Public Sub New(fieldName As String, caption As String, HorzAlignment As HorzAlignment)
             Me.fieldName = fieldName
             Me.caption = caption
-            Me.align = align
+            Me.align = HorzAlignment
         End Sub
-        Public Sub New(fieldName As String, caption As String, align As HorzAlignment, wordWrap As Boolean)
+        Public Sub New(fieldName As String, caption As String, HorzAlignment As HorzAlignment, multiline As Boolean)
             Me.fieldName = fieldName
             Me.caption = caption
-            Me.align = align
-            Me.wordWrap = wordWrap
+            Me.align = HorzAlignment
+            Me.wordWrap = multiline
         End Sub
-        Public Sub New(fieldName As String, caption As String, align As HorzAlignment, format As String)
+        Public Sub New(fieldName As String, caption As String, HorzAlignment As HorzAlignment, FormatType As String)
             Me.fieldName = fieldName
             Me.caption = caption
-            Me.align = align
-            Me.format = format
+            Me.align = HorzAlignment
+            Me.format = FormatType
         End Sub
-        Public Sub New(fieldName As String, caption As String, format As String)
+        Public Sub New(fieldName As String, caption As String, FormatType As String)
             Me.fieldName = fieldName
             Me.caption = caption
-            Me.format = format
+            Me.format = FormatType
         End Sub
         Public Sub New(fieldName As String, caption As String, wordWrap As Boolean)
             Me.fieldName = fieldName

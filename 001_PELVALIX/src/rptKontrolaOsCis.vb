@@ -1,6 +1,6 @@
 Public Class rptKontrolaOsCis
     Private sudaLicha As Boolean
-    Public Sub New(ByVal filtr As String)
+    Public Sub New(Optional ByVal filtr As String = "")
 
         ' This call is required by the designer.
         InitializeComponent()

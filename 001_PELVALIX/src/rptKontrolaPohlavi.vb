@@ -15,7 +15,7 @@ Public Class rptKontrolaPohlavi
     ''' <summary>
     ''' filtr is printed unchanged in the page header on every page.
     ''' </summary>
-    Sub New(ByVal filtr As String)
+    Sub New(Optional ByVal filtr As String = "")
 
         ' This call is required by the designer.
         InitializeComponent()
