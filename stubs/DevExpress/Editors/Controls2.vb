@@ -1,0 +1,797 @@
+' Stand-in for the DevExpress XtraEditors plain controls (SimpleButton, CheckButton, LabelControl, PanelControl, GroupControl, SplitContainerControl, XtraForm, XtraUserControl, XtraMessageBox, XtraScrollableControl, DXErrorProvider): plain replacements built on WinForms controls, with only the members the programs call.
+Imports System.ComponentModel
+Imports System.Drawing
+Imports System.Windows.Forms
+Imports DevExpress.Utils
+Imports DevExpress.XtraEditors.Controls
+
+Namespace DevExpress.XtraEditors
+
+    ''' <summary>Base of the controls with one Appearance that applies to their font and colours.</summary>
+    Public Class BaseStyleControl
+        Inherits BaseControl
+
+        Private ReadOnly fAppearance As New AppearanceObject
+        Private ReadOnly fBinder As ControlAppearanceBinder
+
+        Public Sub New()
+            fBinder = New ControlAppearanceBinder(Me, fAppearance)
+            AddHandler fAppearance.Changed, AddressOf Appearance_Changed
+        End Sub
+
+        Public ReadOnly Property Appearance As AppearanceObject
+            Get
+                Return fAppearance
+            End Get
+        End Property
+
+        Private Sub Appearance_Changed(sender As Object, e As EventArgs)
+            OnAppearanceChanged()
+        End Sub
+
+        Protected Overridable Sub OnAppearanceChanged()
+            Invalidate()
+        End Sub
+
+        Private fBorderStyle As BorderStyles = BorderStyles.Default
+        Public Property BorderStyle As BorderStyles
+            Get
+                Return fBorderStyle
+            End Get
+            Set(value As BorderStyles)
+                fBorderStyle = value
+                Invalidate()
+            End Set
+        End Property
+    End Class
+
+    ''' <summary>A push button over a WinForms Button: Image with ImageLocation, DialogResult, Appearance (font, colour, alignment).</summary>
+    Public Class SimpleButton
+        Inherits BaseStyleControl
+        Implements IButtonControl
+
+        Private ReadOnly fButton As ButtonBase
+        Private fImageLocation As ImageLocation = ImageLocation.Default
+        Private fDialogResult As DialogResult = DialogResult.None
+        Private fAllowFocus As Boolean = True
+
+        Public Sub New()
+            fButton = CreateButton()
+            fButton.UseVisualStyleBackColor = True
+            fButton.UseMnemonic = True
+            SetInnerControl(fButton)
+            Size = New Size(75, 23)
+        End Sub
+
+        Protected Overridable Function CreateButton() As ButtonBase
+            Return New Button
+        End Function
+
+        Protected ReadOnly Property Button As ButtonBase
+            Get
+                Return fButton
+            End Get
+        End Property
+
+        <Bindable(True)>
+        Public Overrides Property Text As String
+            Get
+                Return fButton.Text
+            End Get
+            Set(value As String)
+                fButton.Text = value
+                OnTextChanged(EventArgs.Empty)
+            End Set
+        End Property
+
+        Public Property Image As Image
+            Get
+                Return fButton.Image
+            End Get
+            Set(value As Image)
+                fButton.Image = value
+                UpdateLayout()
+            End Set
+        End Property
+
+        Public Property ImageIndex As Integer
+            Get
+                Return fButton.ImageIndex
+            End Get
+            Set(value As Integer)
+                fButton.ImageIndex = value
+                UpdateLayout()
+            End Set
+        End Property
+
+        Private fImageList As Object
+        ''' <summary>An ImageList or ImageCollection the ImageIndex points into.</summary>
+        Public Property ImageList As Object
+            Get
+                Return fImageList
+            End Get
+            Set(value As Object)
+                fImageList = value
+                Dim ic = TryCast(value, ImageCollection)
+                fButton.ImageList = If(ic IsNot Nothing, ic.ToImageList(), TryCast(value, ImageList))
+            End Set
+        End Property
+
+        Public Property ImageLocation As ImageLocation
+            Get
+                Return fImageLocation
+            End Get
+            Set(value As ImageLocation)
+                fImageLocation = value
+                UpdateLayout()
+            End Set
+        End Property
+
+        Public Property ImageAlignment As HorzAlignment
+        Public Property ButtonStyle As BorderStyles
+        Public Property ShowFocusRectangle As DefaultBoolean = DefaultBoolean.Default
+        Public Property AllowHtmlDraw As DefaultBoolean = DefaultBoolean.Default
+        Public Property AutoWidthInLayoutControl As Boolean
+
+        Public Property AllowFocus As Boolean
+            Get
+                Return fAllowFocus
+            End Get
+            Set(value As Boolean)
+                fAllowFocus = value
+                fButton.TabStop = value
+                SetStyle(ControlStyles.Selectable, value)
+            End Set
+        End Property
+
+        Protected Overrides Sub OnAppearanceChanged()
+            MyBase.OnAppearanceChanged()
+            UpdateLayout()
+        End Sub
+
+        Private Sub UpdateLayout()
+            Dim opts = Appearance.TextOptions
+            Dim textAlign = ContentAlignment.MiddleCenter
+            If Appearance.Options.UseTextOptions Then
+                If opts.HAlignment = HorzAlignment.Near Then textAlign = ContentAlignment.MiddleLeft
+                If opts.HAlignment = HorzAlignment.Far Then textAlign = ContentAlignment.MiddleRight
+            End If
+            fButton.TextAlign = textAlign
+            Select Case fImageLocation
+                Case ImageLocation.MiddleCenter
+                    fButton.ImageAlign = ContentAlignment.MiddleCenter
+                    fButton.TextImageRelation = If(fButton.Text = "", TextImageRelation.Overlay, TextImageRelation.ImageBeforeText)
+                Case ImageLocation.MiddleRight
+                    fButton.ImageAlign = ContentAlignment.MiddleRight
+                    fButton.TextImageRelation = TextImageRelation.TextBeforeImage
+                Case ImageLocation.TopCenter
+                    fButton.ImageAlign = ContentAlignment.TopCenter
+                    fButton.TextImageRelation = TextImageRelation.ImageAboveText
+                Case ImageLocation.BottomCenter
+                    fButton.ImageAlign = ContentAlignment.BottomCenter
+                    fButton.TextImageRelation = TextImageRelation.TextAboveImage
+                Case Else
+                    fButton.ImageAlign = ContentAlignment.MiddleLeft
+                    fButton.TextImageRelation = TextImageRelation.ImageBeforeText
+            End Select
+        End Sub
+
+        Public Property DialogResult As DialogResult Implements IButtonControl.DialogResult
+            Get
+                Return fDialogResult
+            End Get
+            Set(value As DialogResult)
+                fDialogResult = value
+                Dim b = TryCast(fButton, Button)
+                If b IsNot Nothing Then b.DialogResult = value
+            End Set
+        End Property
+
+        Public Sub NotifyDefault(value As Boolean) Implements IButtonControl.NotifyDefault
+            Dim b = TryCast(fButton, Button)
+            If b IsNot Nothing Then b.NotifyDefault(value)
+        End Sub
+
+        ''' <summary>Clicks the button (as Enter on a form whose AcceptButton it is does).</summary>
+        Public Sub PerformClick() Implements IButtonControl.PerformClick
+            If Not CanSelect AndAlso Not (Enabled AndAlso Visible) Then Return
+            OnClick(EventArgs.Empty)
+            If fDialogResult <> DialogResult.None Then
+                Dim f = FindForm()
+                If f IsNot Nothing Then f.DialogResult = fDialogResult
+            End If
+        End Sub
+    End Class
+
+    ''' <summary>A toggle button: Checked flips on click; buttons of one parent with the same GroupIndex (above -1) exclude each other.</summary>
+    Public Class CheckButton
+        Inherits SimpleButton
+
+        Private fChecked As Boolean
+        Private fGroupIndex As Integer = -1
+
+        Public Event CheckedChanged As EventHandler
+
+        Public Sub New()
+            AddHandler Button.Click, AddressOf Box_Click
+        End Sub
+
+        Protected Overrides Function CreateButton() As ButtonBase
+            Return New CheckBox With {.Appearance = System.Windows.Forms.Appearance.Button, .AutoCheck = False, .TextAlign = ContentAlignment.MiddleCenter}
+        End Function
+
+        <Bindable(True)>
+        Public Property Checked As Boolean
+            Get
+                Return fChecked
+            End Get
+            Set(value As Boolean)
+                If fChecked = value Then Return
+                fChecked = value
+                DirectCast(Button, CheckBox).Checked = value
+                If value AndAlso fGroupIndex >= 0 AndAlso Parent IsNot Nothing Then
+                    For Each c As Control In Parent.Controls
+                        Dim other = TryCast(c, CheckButton)
+                        If other IsNot Nothing AndAlso other IsNot Me AndAlso other.GroupIndex = fGroupIndex Then other.Checked = False
+                    Next
+                End If
+                RaiseEvent CheckedChanged(Me, EventArgs.Empty)
+            End Set
+        End Property
+
+        Public Property GroupIndex As Integer
+            Get
+                Return fGroupIndex
+            End Get
+            Set(value As Integer)
+                fGroupIndex = value
+            End Set
+        End Property
+
+        Public Property AllowAllUnchecked As Boolean
+
+        Private Sub Box_Click(sender As Object, e As EventArgs)
+            If fGroupIndex >= 0 AndAlso fChecked AndAlso Not AllowAllUnchecked Then Return
+            Checked = Not fChecked
+        End Sub
+    End Class
+
+    ''' <summary>A text label over a WinForms Label: Appearance (font, colours, alignment, wrap), AutoSizeMode, html tags shown as plain text.</summary>
+    Public Class LabelControl
+        Inherits BaseStyleControl
+
+        Private ReadOnly fLabel As Label
+        Private fText As String = ""
+        Private fAutoSizeMode As LabelAutoSizeMode = LabelAutoSizeMode.Default
+        Private fAllowHtml As Boolean
+
+        Public Event HyperlinkClick As EventHandler
+
+        Public Sub New()
+            fLabel = New Label With {.BackColor = Color.Transparent, .AutoEllipsis = False, .UseMnemonic = True}
+            SetInnerControl(fLabel)
+            BackColor = Color.Transparent
+            SetStyle(ControlStyles.Selectable, False)
+            TabStop = False
+        End Sub
+
+        <Bindable(True)>
+        Public Overrides Property Text As String
+            Get
+                Return fText
+            End Get
+            Set(value As String)
+                fText = If(value, "")
+                fLabel.Text = If(fAllowHtml, ToolTipController.StripHtml(fText), fText)
+                OnTextChanged(EventArgs.Empty)
+                FitSize()
+            End Set
+        End Property
+
+        Public Property AllowHtmlString As Boolean
+            Get
+                Return fAllowHtml
+            End Get
+            Set(value As Boolean)
+                fAllowHtml = value
+                Text = fText
+            End Set
+        End Property
+
+        Public Shadows Property AutoSizeMode As LabelAutoSizeMode
+            Get
+                Return fAutoSizeMode
+            End Get
+            Set(value As LabelAutoSizeMode)
+                fAutoSizeMode = value
+                FitSize()
+            End Set
+        End Property
+
+        Public Property LineVisible As Boolean
+        Public Property ShowLineShadow As Boolean
+        Public Property ImageAlignToText As ImageAlignToText
+
+        Public Property Image As Image
+            Get
+                Return fLabel.Image
+            End Get
+            Set(value As Image)
+                fLabel.Image = value
+            End Set
+        End Property
+
+        Public Property ImageList As Object
+        Public Property ImageIndex As Integer = -1
+
+        Protected Overrides Sub OnAppearanceChanged()
+            MyBase.OnAppearanceChanged()
+            Dim o = Appearance.TextOptions
+            fLabel.TextAlign = o.ToContentAlignment()
+            If Appearance.Options.UseBackColor OrElse Not Appearance.BackColor.IsEmpty Then fLabel.BackColor = Appearance.BackColor
+            FitSize()
+        End Sub
+
+        Protected Overrides Sub OnFontChanged(e As EventArgs)
+            MyBase.OnFontChanged(e)
+            FitSize()
+        End Sub
+
+        Protected Overrides Sub OnResize(e As EventArgs)
+            MyBase.OnResize(e)
+            If fAutoSizeMode = LabelAutoSizeMode.Vertical Then FitSize()
+        End Sub
+
+        Private fFitting As Boolean
+
+        ''' <summary>Grows or shrinks to the text: the width by default and in Horizontal mode, the height (wrapping at the width) in Vertical mode.</summary>
+        Private Sub FitSize()
+            If fLabel Is Nothing OrElse fFitting Then Return
+            If Not AutoSize AndAlso fAutoSizeMode <> LabelAutoSizeMode.Vertical AndAlso fAutoSizeMode <> LabelAutoSizeMode.Horizontal Then Return
+            fFitting = True
+            Try
+                Dim t = fLabel.Text
+                Select Case fAutoSizeMode
+                    Case LabelAutoSizeMode.Vertical
+                        Dim s = TextRenderer.MeasureText(If(t = "", " ", t), Font, New Size(Math.Max(1, Width), Integer.MaxValue), TextFormatFlags.WordBreak)
+                        Height = s.Height + 2
+                    Case LabelAutoSizeMode.None
+                    Case Else
+                        Dim s = TextRenderer.MeasureText(If(t = "", " ", t), Font)
+                        Size = New Size(s.Width + 2, s.Height + 2)
+                End Select
+            Finally
+                fFitting = False
+            End Try
+        End Sub
+
+        Public Overrides Property AutoSize As Boolean
+            Get
+                Return MyBase.AutoSize
+            End Get
+            Set(value As Boolean)
+                MyBase.AutoSize = value
+                FitSize()
+            End Set
+        End Property
+
+        Protected Sub RaiseHyperlinkClick()
+            RaiseEvent HyperlinkClick(Me, EventArgs.Empty)
+        End Sub
+    End Class
+
+    ''' <summary>A container panel with an optional border; Appearance.BackColor colours it.</summary>
+    Public Class PanelControl
+        Inherits BaseStyleControl
+
+        Public Sub New()
+            SetStyle(ControlStyles.ContainerControl Or ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer, True)
+            SetStyle(ControlStyles.Selectable, False)
+            Size = New Size(200, 100)
+        End Sub
+
+        Public Property ContentImage As Image
+        Public Property AutoScroll As Boolean
+
+        Protected Overrides Sub OnAppearanceChanged()
+            MyBase.OnAppearanceChanged()
+            If Not Appearance.BackColor.IsEmpty Then BackColor = Appearance.BackColor
+        End Sub
+
+        Public Overrides ReadOnly Property DisplayRectangle As Rectangle
+            Get
+                Dim r = MyBase.DisplayRectangle
+                If BorderStyle <> BorderStyles.NoBorder Then r.Inflate(-1, -1)
+                Return r
+            End Get
+        End Property
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If BorderStyle <> BorderStyles.NoBorder Then
+                Dim c = If(Appearance.BorderColor.IsEmpty, SystemColors.ControlDark, Appearance.BorderColor)
+                ControlPaint.DrawBorder(e.Graphics, ClientRectangle, c, ButtonBorderStyle.Solid)
+            End If
+        End Sub
+    End Class
+
+    ''' <summary>A panel with a caption bar (Text) on top.</summary>
+    Public Class GroupControl
+        Inherits PanelControl
+
+        Public Property ShowCaption As Boolean = True
+        Public Property CaptionLocation As Locations = Locations.Top
+        Public Property AppearanceCaption As New AppearanceObject
+        Public Property CaptionImage As Image
+
+        Private ReadOnly Property CaptionHeight As Integer
+            Get
+                If Not ShowCaption Then Return 0
+                Return CaptionFont.Height + 6
+            End Get
+        End Property
+
+        Private ReadOnly Property CaptionFont As Font
+            Get
+                Return If(AppearanceCaption.HasFont, AppearanceCaption.Font, Font)
+            End Get
+        End Property
+
+        Public Overrides ReadOnly Property DisplayRectangle As Rectangle
+            Get
+                Dim r = MyBase.DisplayRectangle
+                Dim h = CaptionHeight
+                Return New Rectangle(r.X, r.Y + h, r.Width, Math.Max(0, r.Height - h))
+            End Get
+        End Property
+
+        Protected Overrides Sub OnTextChanged(e As EventArgs)
+            MyBase.OnTextChanged(e)
+            Invalidate()
+        End Sub
+
+        Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            MyBase.OnPaint(e)
+            If Not ShowCaption Then Return
+            Dim r As New Rectangle(0, 0, Width, CaptionHeight)
+            Using b As New SolidBrush(SystemColors.ControlLight)
+                e.Graphics.FillRectangle(b, r)
+            End Using
+            TextRenderer.DrawText(e.Graphics, Text, CaptionFont, New Rectangle(4, 0, Width - 8, r.Height), If(AppearanceCaption.ForeColor.IsEmpty, SystemColors.ControlText, AppearanceCaption.ForeColor), TextFormatFlags.VerticalCenter Or TextFormatFlags.Left Or TextFormatFlags.EndEllipsis)
+            ControlPaint.DrawBorder(e.Graphics, ClientRectangle, SystemColors.ControlDark, ButtonBorderStyle.Solid)
+        End Sub
+    End Class
+
+    ''' <summary>A scrolling panel (AutoScroll on).</summary>
+    Public Class XtraScrollableControl
+        Inherits ScrollableControl
+
+        Private ReadOnly fAppearance As New AppearanceObject
+        Private ReadOnly fBinder As ControlAppearanceBinder
+
+        Public Sub New()
+            AutoScroll = True
+            fBinder = New ControlAppearanceBinder(Me, fAppearance)
+        End Sub
+
+        Public ReadOnly Property Appearance As AppearanceObject
+            Get
+                Return fAppearance
+            End Get
+        End Property
+
+        Public Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
+        Public Property AlwaysScrollActiveControlIntoView As Boolean = True
+        Public Property FireScrollEventOnMouseWheel As Boolean
+    End Class
+
+    ''' <summary>A panel of a SplitContainerControl (its Text is the caption the panel would show).</summary>
+    Public Class SplitGroupPanel
+        Inherits XtraScrollableControl
+
+        Public Sub New()
+            AutoScroll = False
+            Dock = DockStyle.Fill
+        End Sub
+
+        Public Property ShowCaption As Boolean
+        Public Property AppearanceCaption As New AppearanceObject
+    End Class
+
+    Public Enum SplitFixedPanel
+        None = 0
+        Panel1 = 1
+        Panel2 = 2
+    End Enum
+
+    Public Enum SplitPanelVisibility
+        Both = 0
+        Panel1 = 1
+        Panel2 = 2
+    End Enum
+
+    ''' <summary>Two panels with a movable splitter, over a WinForms SplitContainer. Horizontal = panels side by side.</summary>
+    Public Class SplitContainerControl
+        Inherits BaseControl
+        Implements ISupportInitialize
+
+        Private ReadOnly fSplit As SplitContainer
+        Private ReadOnly fPanel1 As New SplitGroupPanel
+        Private ReadOnly fPanel2 As New SplitGroupPanel
+        Private fHorizontal As Boolean = True
+        Private fSplitterPosition As Integer = 100
+        Private fFixedPanel As SplitFixedPanel = SplitFixedPanel.Panel1
+        Private fVisibility As SplitPanelVisibility = SplitPanelVisibility.Both
+
+        Public Event SplitterPositionChanged As EventHandler
+        Public Event SplitterMoved As EventHandler
+
+        Public Sub New()
+            fSplit = New SplitContainer With {.Orientation = Orientation.Vertical}
+            fSplit.Panel1.Controls.Add(fPanel1)
+            fSplit.Panel2.Controls.Add(fPanel2)
+            SetInnerControl(fSplit)
+            AddHandler fSplit.SplitterMoved, AddressOf Split_Moved
+            Size = New Size(300, 200)
+        End Sub
+
+        Public ReadOnly Property Panel1 As SplitGroupPanel
+            Get
+                Return fPanel1
+            End Get
+        End Property
+
+        Public ReadOnly Property Panel2 As SplitGroupPanel
+            Get
+                Return fPanel2
+            End Get
+        End Property
+
+        Public Property Horizontal As Boolean
+            Get
+                Return fHorizontal
+            End Get
+            Set(value As Boolean)
+                fHorizontal = value
+                fSplit.Orientation = If(value, Orientation.Vertical, Orientation.Horizontal)
+                ApplyPosition()
+            End Set
+        End Property
+
+        ''' <summary>Size of the fixed panel (Panel1 unless FixedPanel says Panel2).</summary>
+        Public Property SplitterPosition As Integer
+            Get
+                Return fSplitterPosition
+            End Get
+            Set(value As Integer)
+                fSplitterPosition = value
+                ApplyPosition()
+                RaiseEvent SplitterPositionChanged(Me, EventArgs.Empty)
+            End Set
+        End Property
+
+        Public Property FixedPanel As SplitFixedPanel
+            Get
+                Return fFixedPanel
+            End Get
+            Set(value As SplitFixedPanel)
+                fFixedPanel = value
+                fSplit.FixedPanel = If(value = SplitFixedPanel.Panel2, System.Windows.Forms.FixedPanel.Panel2, If(value = SplitFixedPanel.Panel1, System.Windows.Forms.FixedPanel.Panel1, System.Windows.Forms.FixedPanel.None))
+                ApplyPosition()
+            End Set
+        End Property
+
+        Public Property PanelVisibility As SplitPanelVisibility
+            Get
+                Return fVisibility
+            End Get
+            Set(value As SplitPanelVisibility)
+                fVisibility = value
+                fSplit.Panel1Collapsed = (value = SplitPanelVisibility.Panel2)
+                fSplit.Panel2Collapsed = (value = SplitPanelVisibility.Panel1)
+            End Set
+        End Property
+
+        Public Property Collapsed As Boolean
+            Get
+                Return fSplit.Panel1Collapsed OrElse fSplit.Panel2Collapsed
+            End Get
+            Set(value As Boolean)
+                If fFixedPanel = SplitFixedPanel.Panel2 Then fSplit.Panel2Collapsed = value Else fSplit.Panel1Collapsed = value
+            End Set
+        End Property
+
+        Public Property IsSplitterFixed As Boolean
+            Get
+                Return fSplit.IsSplitterFixed
+            End Get
+            Set(value As Boolean)
+                fSplit.IsSplitterFixed = value
+            End Set
+        End Property
+
+        Public Property CollapsePanel As SplitCollapsePanel
+        Public Property ShowCaption As Boolean
+        Public Property AppearanceCaption As New AppearanceObject
+
+        Private fApplying As Boolean
+
+        Private Sub ApplyPosition()
+            If fApplying Then Return
+            fApplying = True
+            Try
+                Dim total = If(fSplit.Orientation = Orientation.Vertical, fSplit.Width, fSplit.Height)
+                Dim d = If(fFixedPanel = SplitFixedPanel.Panel2, total - fSplitterPosition - fSplit.SplitterWidth, fSplitterPosition)
+                d = Math.Max(fSplit.Panel1MinSize, Math.Min(d, total - fSplit.Panel2MinSize - fSplit.SplitterWidth))
+                If d > 0 AndAlso d <> fSplit.SplitterDistance Then fSplit.SplitterDistance = d
+            Catch ex As InvalidOperationException
+            Catch ex As ArgumentException
+            Finally
+                fApplying = False
+            End Try
+        End Sub
+
+        Protected Overrides Sub OnSizeChanged(e As EventArgs)
+            MyBase.OnSizeChanged(e)
+            ApplyPosition()
+        End Sub
+
+        Private Sub Split_Moved(sender As Object, e As SplitterEventArgs)
+            If fApplying Then Return
+            Dim total = If(fSplit.Orientation = Orientation.Vertical, fSplit.Width, fSplit.Height)
+            fSplitterPosition = If(fFixedPanel = SplitFixedPanel.Panel2, total - fSplit.SplitterDistance - fSplit.SplitterWidth, fSplit.SplitterDistance)
+            RaiseEvent SplitterPositionChanged(Me, EventArgs.Empty)
+            RaiseEvent SplitterMoved(Me, EventArgs.Empty)
+        End Sub
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            ApplyPosition()
+        End Sub
+    End Class
+
+    Public Enum SplitCollapsePanel
+        None = 0
+        Panel1 = 1
+        Panel2 = 2
+    End Enum
+
+    ''' <summary>A form with DevExpress' look-and-feel settings (a plain WinForms form here).</summary>
+    Public Class XtraForm
+        Inherits Form
+
+        Public Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
+        Public Property Appearance As New AppearanceObject
+        Public Property AllowFormSkin As Boolean = True
+        Public Property AllowMdiBar As Boolean
+        Public Property IconOptions As Object
+    End Class
+
+    ''' <summary>A user control with DevExpress' look-and-feel settings.</summary>
+    Public Class XtraUserControl
+        Inherits UserControl
+
+        Public Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
+        Public Property Appearance As New AppearanceObject
+    End Class
+
+    ''' <summary>Message boxes, shown by the WinForms MessageBox.</summary>
+    Public NotInheritable Class XtraMessageBox
+
+        Private Sub New()
+        End Sub
+
+        Public Shared Property AllowHtmlText As Boolean
+
+        Private Shared Function Plain(text As String) As String
+            If AllowHtmlText Then Return ToolTipController.StripHtml(text)
+            Return text
+        End Function
+
+        Public Shared Function Show(text As String) As DialogResult
+            Return MessageBox.Show(Plain(text))
+        End Function
+
+        Public Shared Function Show(text As String, caption As String) As DialogResult
+            Return MessageBox.Show(Plain(text), caption)
+        End Function
+
+        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons) As DialogResult
+            Return MessageBox.Show(Plain(text), caption, buttons)
+        End Function
+
+        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
+            Return MessageBox.Show(Plain(text), caption, buttons, icon)
+        End Function
+
+        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon, defaultButton As MessageBoxDefaultButton) As DialogResult
+            Return MessageBox.Show(Plain(text), caption, buttons, icon, defaultButton)
+        End Function
+
+        Public Shared Function Show(owner As IWin32Window, text As String) As DialogResult
+            Return MessageBox.Show(owner, Plain(text))
+        End Function
+
+        Public Shared Function Show(owner As IWin32Window, text As String, caption As String) As DialogResult
+            Return MessageBox.Show(owner, Plain(text), caption)
+        End Function
+
+        Public Shared Function Show(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons) As DialogResult
+            Return MessageBox.Show(owner, Plain(text), caption, buttons)
+        End Function
+
+        Public Shared Function Show(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
+            Return MessageBox.Show(owner, Plain(text), caption, buttons, icon)
+        End Function
+
+        Public Shared Function Show(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon, defaultButton As MessageBoxDefaultButton) As DialogResult
+            Return MessageBox.Show(owner, Plain(text), caption, buttons, icon, defaultButton)
+        End Function
+    End Class
+
+End Namespace
+
+Namespace DevExpress.XtraEditors.DXErrorProvider
+
+    Public Enum ErrorType
+        None = 0
+        [Default] = 1
+        Information = 2
+        Warning = 3
+        Critical = 4
+        User1 = 5
+    End Enum
+
+    ''' <summary>Shows error texts next to controls, over a WinForms ErrorProvider.</summary>
+    Public Class DXErrorProvider
+        Inherits Component
+
+        Private ReadOnly fProvider As New ErrorProvider
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(container As IContainer)
+            If container IsNot Nothing Then container.Add(Me)
+        End Sub
+
+        Public Property ContainerControl As ContainerControl
+            Get
+                Return fProvider.ContainerControl
+            End Get
+            Set(value As ContainerControl)
+                fProvider.ContainerControl = value
+            End Set
+        End Property
+
+        Public Sub SetError(control As Control, errorText As String)
+            fProvider.SetError(control, errorText)
+        End Sub
+
+        Public Sub SetError(control As Control, errorText As String, errorType As ErrorType)
+            fProvider.SetError(control, errorText)
+        End Sub
+
+        Public Function GetError(control As Control) As String
+            Return fProvider.GetError(control)
+        End Function
+
+        Public ReadOnly Property HasErrors As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+
+        Public Sub ClearErrors()
+            fProvider.Clear()
+        End Sub
+
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing Then fProvider.Dispose()
+            MyBase.Dispose(disposing)
+        End Sub
+    End Class
+
+End Namespace
