@@ -1151,3 +1151,202 @@ Namespace DevExpress.Utils.Win
     End Interface
 
 End Namespace
+
+Namespace DevExpress.Utils.Menu
+
+    ''' <summary>An item of a popup menu: caption, image, enabled state, Click.</summary>
+    Public Class DXMenuItem
+        Public Event Click As EventHandler
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(caption As String)
+            Me.Caption = caption
+        End Sub
+
+        Public Sub New(caption As String, click As EventHandler)
+            Me.Caption = caption
+            If click IsNot Nothing Then AddHandler Me.Click, click
+        End Sub
+
+        Public Sub New(caption As String, click As EventHandler, image As Image)
+            Me.New(caption, click)
+            Me.Image = image
+        End Sub
+
+        Public Property Caption As String = ""
+        Public Property Image As Image
+        Public Property Enabled As Boolean = True
+        Public Property Visible As Boolean = True
+        Public Property BeginGroup As Boolean
+        Public Property Tag As Object
+        Public Property Shortcut As Shortcut
+        Public Property SuperTip As SuperToolTip
+
+        ''' <summary>Acts as a click on the item.</summary>
+        Public Overridable Sub GenerateClickEvent()
+            OnClick()
+        End Sub
+
+        Protected Overridable Sub OnClick()
+            RaiseEvent Click(Me, EventArgs.Empty)
+        End Sub
+
+        ''' <summary>The item as a WinForms menu item (sub menus with their items).</summary>
+        Public Overridable Function CreateToolStripItem() As ToolStripItem
+            Dim mi As New ToolStripMenuItem(Caption, Image) With {.Enabled = Enabled, .Visible = Visible, .Tag = Me}
+            AddHandler mi.Click, Sub() OnClick()
+            Return mi
+        End Function
+    End Class
+
+    Public Class DXMenuCheckItem
+        Inherits DXMenuItem
+
+        Public Event CheckedChanged As EventHandler
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(caption As String)
+            MyBase.New(caption)
+        End Sub
+
+        Public Sub New(caption As String, check As Boolean)
+            MyBase.New(caption)
+            fChecked = check
+        End Sub
+
+        Private fChecked As Boolean
+        Public Property Checked As Boolean
+            Get
+                Return fChecked
+            End Get
+            Set(value As Boolean)
+                If fChecked = value Then Return
+                fChecked = value
+                RaiseEvent CheckedChanged(Me, EventArgs.Empty)
+            End Set
+        End Property
+
+        Protected Overrides Sub OnClick()
+            Checked = Not Checked
+            MyBase.OnClick()
+        End Sub
+
+        Public Overrides Function CreateToolStripItem() As ToolStripItem
+            Dim mi = DirectCast(MyBase.CreateToolStripItem(), ToolStripMenuItem)
+            mi.Checked = fChecked
+            Return mi
+        End Function
+    End Class
+
+    Public Class DXMenuItemCollection
+        Inherits System.Collections.ObjectModel.Collection(Of DXMenuItem)
+
+        Public Sub AddRange(items As DXMenuItem())
+            For Each it In items
+                Add(it)
+            Next
+        End Sub
+
+        Default Public Overloads ReadOnly Property Item(caption As String) As DXMenuItem
+            Get
+                For Each it In Me
+                    If it.Caption = caption Then Return it
+                Next
+                Return Nothing
+            End Get
+        End Property
+    End Class
+
+    ''' <summary>A menu item with sub items.</summary>
+    Public Class DXSubMenuItem
+        Inherits DXMenuItem
+
+        Private ReadOnly fItems As New DXMenuItemCollection
+
+        Public Event BeforePopup As EventHandler
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(caption As String)
+            MyBase.New(caption)
+        End Sub
+
+        Public ReadOnly Property Items As DXMenuItemCollection
+            Get
+                Return fItems
+            End Get
+        End Property
+
+        Public Overrides Function CreateToolStripItem() As ToolStripItem
+            Dim mi As New ToolStripMenuItem(Caption, Image) With {.Enabled = Enabled, .Visible = Visible, .Tag = Me}
+            AddItems(mi.DropDownItems)
+            Return mi
+        End Function
+
+        Friend Sub AddItems(target As ToolStripItemCollection)
+            RaiseEvent BeforePopup(Me, EventArgs.Empty)
+            For Each it In fItems
+                If Not it.Visible Then Continue For
+                If it.BeginGroup AndAlso target.Count > 0 Then target.Add(New ToolStripSeparator)
+                target.Add(it.CreateToolStripItem())
+            Next
+        End Sub
+
+        ''' <summary>The items as a WinForms context menu.</summary>
+        Public Function CreateContextMenuStrip() As ContextMenuStrip
+            Dim cms As New ContextMenuStrip
+            AddItems(cms.Items)
+            Return cms
+        End Function
+    End Class
+
+    ''' <summary>A popup menu shown at a point of a control.</summary>
+    Public Class DXPopupMenu
+        Inherits DXSubMenuItem
+
+        Public Event CloseUp As EventHandler
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(closeUp As EventHandler)
+            If closeUp IsNot Nothing Then AddHandler Me.CloseUp, closeUp
+        End Sub
+
+        Public Property MenuViewType As Integer
+
+        ''' <summary>Shows the items as a context menu at the point (control coordinates).</summary>
+        Public Sub ShowPopup(control As Control, pos As Point)
+            If fItemsEmpty() Then Return
+            Dim cms = CreateContextMenuStrip()
+            AddHandler cms.Closed, Sub()
+                                       RaiseEvent CloseUp(Me, EventArgs.Empty)
+                                   End Sub
+            cms.Show(control, pos)
+        End Sub
+
+        Private Function fItemsEmpty() As Boolean
+            Return Not Items.Any(Function(i) i.Visible)
+        End Function
+    End Class
+
+    Public Interface IDXMenuManager
+        Sub ShowPopupMenu(menu As DXPopupMenu, control As Control, pos As Point)
+    End Interface
+
+    Public Class MenuManagerHelper
+        Public Shared Sub ShowMenu(menu As DXPopupMenu, lookAndFeel As Object, manager As IDXMenuManager, control As Control, pos As Point)
+            If manager IsNot Nothing Then
+                manager.ShowPopupMenu(menu, control, pos)
+            Else
+                menu.ShowPopup(control, pos)
+            End If
+        End Sub
+    End Class
+
+End Namespace
