@@ -299,7 +299,7 @@ Namespace DevExpress.XtraEditors
         ''' <summary>An editor that uses the given settings (a new item of its kind when Nothing).</summary>
         Public Sub New(item As RepositoryItem)
             fProperties = If(item, CreateRepositoryItem())
-            fProperties.SetOwnerEdit(Me)
+            If item Is Nothing Then fProperties.SetOwnerEdit(Me)
             AddHandler fProperties.PropertiesChanged, AddressOf Properties_Changed
             fAppearanceBinder = New ControlAppearanceBinder(Me, fProperties.Appearance)
             Size = New Size(100, 20)
