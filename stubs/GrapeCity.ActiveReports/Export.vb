@@ -1,4 +1,4 @@
-' Stand-in for the GrapeCity ActiveReports section exports: PDF (each page drawn as an image into a minimal PDF file written here), Excel (SpreadsheetML with the page texts in rows and columns), RTF (the page texts line by line) and multi-page TIFF, with only the members the programs call.
+' Stand-in for the GrapeCity ActiveReports section exports: PDF (each page drawn as an image into a minimal PDF file written here), Excel (SpreadsheetML with the page texts in rows and columns) and RTF (the page texts line by line), with only the members the programs call.
 Imports System.Drawing
 Imports System.Drawing.Imaging
 Imports System.IO
@@ -250,50 +250,3 @@ Namespace GrapeCity.ActiveReports.Export.Word.Section
 
 End Namespace
 
-Namespace GrapeCity.ActiveReports.Export.Image.Tiff.Section
-
-    Public Enum CompressionScheme
-        None = 0
-        Lzw = 1
-        Rle = 2
-        Ccitt3 = 3
-        Ccitt4 = 4
-    End Enum
-
-    ''' <summary>Writes the pages as one multi-page TIFF image.</summary>
-    Public Class TiffExport
-        Public Property CompressionScheme As CompressionScheme = CompressionScheme.Lzw
-        Public Property Dpi As Integer = 150
-
-        Public Sub Export(document As SectionDocument, filePath As String)
-            If document.Pages.Count = 0 Then Return
-            Dim codec = ImageCodecInfo.GetImageEncoders().First(Function(c) c.FormatID = ImageFormat.Tiff.Guid)
-            Dim compression = EncoderValue.CompressionLZW
-            Select Case CompressionScheme
-                Case CompressionScheme.None : compression = EncoderValue.CompressionNone
-                Case CompressionScheme.Rle : compression = EncoderValue.CompressionRle
-                Case CompressionScheme.Ccitt3 : compression = EncoderValue.CompressionCCITT3
-                Case CompressionScheme.Ccitt4 : compression = EncoderValue.CompressionCCITT4
-            End Select
-            Dim bitmaps = document.Pages.Select(Function(p) p.ToBitmap(Dpi)).ToList()
-            Try
-                Using ep As New EncoderParameters(2)
-                    ep.Param(0) = New EncoderParameter(Imaging.Encoder.Compression, CLng(compression))
-                    ep.Param(1) = New EncoderParameter(Imaging.Encoder.SaveFlag, CLng(EncoderValue.MultiFrame))
-                    bitmaps(0).Save(filePath, codec, ep)
-                    ep.Param(1) = New EncoderParameter(Imaging.Encoder.SaveFlag, CLng(EncoderValue.FrameDimensionPage))
-                    For i = 1 To bitmaps.Count - 1
-                        bitmaps(0).SaveAdd(bitmaps(i), ep)
-                    Next
-                    ep.Param(1) = New EncoderParameter(Imaging.Encoder.SaveFlag, CLng(EncoderValue.Flush))
-                    bitmaps(0).SaveAdd(ep)
-                End Using
-            Finally
-                For Each b In bitmaps
-                    b.Dispose()
-                Next
-            End Try
-        End Sub
-    End Class
-
-End Namespace

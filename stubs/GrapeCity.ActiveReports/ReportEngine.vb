@@ -504,7 +504,10 @@ Namespace GrapeCity.ActiveReports
             End Get
         End Property
 
-        Private Sub StartPage()
+        Private _headerDeferred As Boolean
+
+        ''' <summary>Opens a page and prints the page header; on the first page the report header may go first.</summary>
+        Private Sub StartPage(Optional deferPageHeader As Boolean = False)
             Dim size = PageSize
             _page = New Page(size.Width, size.Height)
             Document.Pages.Add(_page)
@@ -512,6 +515,11 @@ Namespace GrapeCity.ActiveReports
             _pageBody = False
             _pendingBreak = False
             ResetPage()
+            _headerDeferred = deferPageHeader
+            If Not deferPageHeader Then PrintPageHeader()
+        End Sub
+
+        Private Sub PrintPageHeader()
             If _pageHeader IsNot Nothing Then
                 Dim b = PrintSection(_pageHeader)
                 If b IsNot Nothing Then
@@ -573,7 +581,7 @@ Namespace GrapeCity.ActiveReports
                 Return
             End If
 
-            If _page Is Nothing Then StartPage()
+            If _page Is Nothing Then StartPage(TypeOf b.Section Is ReportHeader)
             If (_pendingBreak OrElse b.BreakBefore) AndAlso _pageBody Then BreakPage()
             _pendingBreak = False
             If columns > 1 Then
@@ -602,6 +610,10 @@ Namespace GrapeCity.ActiveReports
                 End If
             End If
             _pageBody = True
+            If _headerDeferred Then
+                _headerDeferred = False
+                PrintPageHeader()
+            End If
             If b.BreakAfter Then _pendingBreak = True
         End Sub
 

@@ -251,6 +251,9 @@ Namespace GrapeCity.ActiveReports.Drawing
         Public Shared ReadOnly Property White As System.Drawing.Color = System.Drawing.Color.White
         Public Shared ReadOnly Property LightCoral As System.Drawing.Color = System.Drawing.Color.LightCoral
         Public Shared ReadOnly Property ForestGreen As System.Drawing.Color = System.Drawing.Color.ForestGreen
+        Public Shared ReadOnly Property LimeGreen As System.Drawing.Color = System.Drawing.Color.LimeGreen
+        Public Shared ReadOnly Property Orange As System.Drawing.Color = System.Drawing.Color.Orange
+        Public Shared ReadOnly Property Red As System.Drawing.Color = System.Drawing.Color.Red
     End Class
 End Namespace
 
