@@ -186,6 +186,13 @@ Namespace GrapeCity.ActiveReports.Document
         Public ReadOnly Property Pages As New PagesCollection
         Public ReadOnly Property Printer As New Printer
 
+        ''' <summary>Raised when a run has replaced the pages.</summary>
+        Friend Event PagesChanged As EventHandler
+
+        Friend Sub OnPagesChanged()
+            RaiseEvent PagesChanged(Me, EventArgs.Empty)
+        End Sub
+
         ''' <summary>Prints every page on Printer.PrinterName (the default printer when empty).</summary>
         Public Sub Print()
             If Pages.Count = 0 Then Return

@@ -1,4 +1,4 @@
-' Stand-in for GrapeCity ActiveReports (section reports): the run cycle. Run() raises ReportStart, DataInitialize, FetchData per record (FetchEventArgs.EOF), NoData, each section's Format/BeforePrint/AfterPrint and ReportEnd; it fills bound controls from the current record, computes summaries and stacks the printed sections on pages (a new page when one is full).
+' Stand-in for GrapeCity ActiveReports (section reports): the run cycle. Run() raises ReportStart, DataInitialize, FetchData per record (a bound report stops when its records end; an unbound one when FetchEventArgs.EOF stays True), NoData, each section's Format/BeforePrint/AfterPrint and ReportEnd; it fills bound controls from the current record, computes summaries and stacks the printed sections on pages (a new page when one is full).
 Imports System.ComponentModel
 Imports System.Data
 Imports System.Drawing
@@ -105,11 +105,8 @@ Namespace GrapeCity.ActiveReports
             _paginate = True
             _page = Nothing
             Process()
-            If _cancelled Then
-                Document.Pages.Clear()
-                Return
-            End If
-            FillPageTemplates()
+            If _cancelled Then Document.Pages.Clear() Else FillPageTemplates()
+            Document.OnPagesChanged()
         End Sub
 
         ''' <summary>Makes the report ready to run again.</summary>
@@ -181,7 +178,8 @@ Namespace GrapeCity.ActiveReports
                     For Each f As Field In Fields
                         f.ResetValue()
                     Next
-                    e.EOF = _rowIndex >= _rows.Count
+                    If _rowIndex >= _rows.Count Then Exit Do
+                    e.EOF = False
                 Else
                     e.EOF = True
                 End If

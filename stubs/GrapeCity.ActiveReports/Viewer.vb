@@ -109,13 +109,20 @@ Namespace GrapeCity.ActiveReports.Viewer.Win
                 Return _document
             End Get
             Set(value As SectionDocument)
+                If _document IsNot Nothing Then RemoveHandler _document.PagesChanged, AddressOf DocumentPagesChanged
                 _document = value
+                If _document IsNot Nothing Then AddHandler _document.PagesChanged, AddressOf DocumentPagesChanged
                 CurrentPage = 1
                 RefreshPages()
             End Set
         End Property
 
         Private _currentPage As Integer = 1
+
+        Private Sub DocumentPagesChanged(sender As Object, e As EventArgs)
+            CurrentPage = 1
+            RefreshPages()
+        End Sub
 
         ''' <summary>The page scrolled to (1-based).</summary>
         Public Property CurrentPage As Integer
@@ -134,7 +141,7 @@ Namespace GrapeCity.ActiveReports.Viewer.Win
             Get
                 If ReportViewer.Zoom > 0 Then Return ReportViewer.Zoom
                 Dim w = If(Document.Pages.Count = 0, 8.27!, Document.Pages.Max(Function(p) p.Width))
-                Return Math.Max(0.1!, (_scroll.ClientSize.Width - 30) / (w * 96.0!))
+                Return Math.Max(0.1!, (_scroll.ClientSize.Width - 44) / (w * 96.0!))
             End Get
         End Property
 
