@@ -2,6 +2,7 @@ Imports System.Data.Linq.SqlClient
 
 Imports Minio
 Imports Minio.Exceptions
+Imports Minio.DataModel.Args
 
 Public Class Dokumenty
 

@@ -3,6 +3,7 @@ Imports System.Reflection
 Imports Minio
 Imports Minio.Exceptions
 Imports Minio.DataModel
+Imports Minio.DataModel.Args
 
 ''' <summary>
 ''' Moves documents of the entities listed in Entity between database tables and an S3 bucket, going

@@ -3,6 +3,7 @@ Imports System.Reactive.Linq
 Imports Minio
 Imports Minio.Exceptions
 Imports Minio.DataModel
+Imports Minio.DataModel.Args
 
 Public Class DokumentyZaloha
     Dim S3 As S3
@@ -83,7 +84,7 @@ Public Class DokumentyZaloha
                     .WithSSL() _
                     .Build()
 
-            Dim stromovaStruktura As IList(Of Item)
+            Dim stromovaStruktura As IList(Of Minio.DataModel.Item)
             ' The trailing slash limits the listing to keys under the SABLONY folder itself. The
             ' non-recursive listing returns one entry per computer folder.
             Dim prefix As String = "SABLONY" & "/"
@@ -92,8 +93,9 @@ Public Class DokumentyZaloha
             ' blocking on it, so the continuation cannot wait on the blocked UI thread.
             If Not Task.Run(Async Function()
                                 Try
-                                    stromovaStruktura =
-                                        Await minioClient.ListObjectsAsync(Me.S3.BUCKET, prefix).ToList()
+                                    stromovaStruktura = New List(Of Minio.DataModel.Item)
+                                    Dim polozky = minioClient.ListObjectsEnumAsync(New ListObjectsArgs().WithBucket(Me.S3.BUCKET).WithPrefix(prefix)).GetAsyncEnumerator()
+                                    While Await polozky.MoveNextAsync() : stromovaStruktura.Add(polozky.Current) : End While
                                     Return True
 
                                 Catch ex As Exception
@@ -144,14 +146,15 @@ Public Class DokumentyZaloha
                     .WithSSL() _
                     .Build()
 
-            Dim stromovaStruktura As IList(Of Item)
+            Dim stromovaStruktura As IList(Of Minio.DataModel.Item)
             ' The trailing slash keeps "PC1" from also matching "PC10/...".
             Dim prefix As String = "SABLONY" & "/" & nazevPC & "/"
 
             If Not Task.Run(Async Function()
                                 Try
-                                    stromovaStruktura =
-                                        Await minioClient.ListObjectsAsync(Me.S3.BUCKET, prefix).ToList()
+                                    stromovaStruktura = New List(Of Minio.DataModel.Item)
+                                    Dim polozky = minioClient.ListObjectsEnumAsync(New ListObjectsArgs().WithBucket(Me.S3.BUCKET).WithPrefix(prefix)).GetAsyncEnumerator()
+                                    While Await polozky.MoveNextAsync() : stromovaStruktura.Add(polozky.Current) : End While
                                     Return True
 
                                 Catch ex As Exception
@@ -170,7 +173,7 @@ Public Class DokumentyZaloha
             Dim fstream As FileStream = Nothing
             Dim fileName As String
 
-            For Each item As Item In stromovaStruktura
+            For Each item As Minio.DataModel.Item In stromovaStruktura
                 Try
                     fileName = Path.GetFileName(item.Key)
 

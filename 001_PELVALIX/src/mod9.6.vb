@@ -291,15 +291,27 @@ Partial Public Module mod9
         strmZipOuputStream.Finish()
         strmZipOuputStream.Close()
     End Function
+    <System.Runtime.CompilerServices.Extension>
     Function Prvniho(ByVal DAtum As Date) As Date
         ' The time of day is dropped, so any moment in a month maps to midnight on day 1.
         Return DateSerial(Year(DAtum), Month(DAtum), 1)
     End Function
 
+    <System.Runtime.CompilerServices.Extension>
     Function Posledniho(ByVal DAtum As Date) As Date
         ' The result is midnight of the last day, so a time later that day compares greater than
         ' it.
         Return DateSerial(Year(DAtum), Month(DAtum), DateTime.DaysInMonth(Year(DAtum), Month(DAtum)))
+    End Function
+
+    ' Am.Datum asks valueDate for the date part alone (frmBeginKlient2.24.vb); an empty value gives Nothing.
+    Public Enum Am
+        Datum
+    End Enum
+
+    <System.Runtime.CompilerServices.Extension>
+    Function valueDate(ByVal DAtum As Date?, ByVal jak As Am) As Date
+        Return DAtum.GetValueOrDefault().Date
     End Function
 
     Function PosledniSekunda(mesic As Integer, rok As Integer) As Date
