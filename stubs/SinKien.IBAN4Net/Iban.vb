@@ -37,7 +37,8 @@ Namespace SinKien.IBAN4Net
 
     ' Collects the parts of an account and builds its IBAN. The account prefix and number are
     ' the two parts of the national account number (Czech and Slovak accounts: 6 + 10 digits,
-    ' left-padded with zeros). Build throws on a missing country or a part that does not fit.
+    ' left-padded with zeros); the bank code is taken as it is. Build throws on a missing country
+    ' or a part that does not fit.
     Public Class IbanBuilder
         Private country As CountryCode
         Private bank As String = ""
@@ -71,7 +72,7 @@ Namespace SinKien.IBAN4Net
             Dim ucet As String = If(prefix.Length > 0, prefix.PadLeft(6, "0"c) & number.PadLeft(10, "0"c), number)
             Dim text As String = New IbanNet.Builders.IbanBuilder() _
                 .WithCountry(country.Country) _
-                .WithBankIdentifier(bank) _
+                .WithBankIdentifier(bank, False) _
                 .WithBankAccountNumber(ucet) _
                 .Build()
             ' The builder only sets the check digits: the parser checks the whole IBAN against the
