@@ -214,7 +214,7 @@ Module modOO
                             CellValue = CStr(TextObchod)
                         End If
                     End If
-                    objDispatch.executeDispatch(objDocFrame, ".uno:InsertText", "", 0, Array(MakePropertyValue("Text", CellValue)))
+                    objDispatch.executeDispatch(objDocFrame, ".uno:InsertText", "", 0, New Object() {MakePropertyValue("Text", CellValue)})
                 End If ' MoveToBookmark End If
 
                 ' Bookmark names are unique per document, so a value needed in a second place uses
@@ -234,7 +234,7 @@ Module modOO
                             CellValue = CStr(TextObchod)
                         End If
                     End If
-                    objDispatch.executeDispatch(objDocFrame, ".uno:InsertText", "", 0, Array(MakePropertyValue("Text", CellValue)))
+                    objDispatch.executeDispatch(objDocFrame, ".uno:InsertText", "", 0, New Object() {MakePropertyValue("Text", CellValue)})
 
                 End If ' MoveToBookmark End If
             Next ' Whis properties
@@ -243,22 +243,22 @@ Module modOO
             ' from DZAHAJENI to DUKONCENI.
             If MoveToBookmark(objDocument, objController, "urcita_neurcita") AndAlso R.GetType().GetProperty("DUKONCENI") IsNot Nothing Then
                 If IsNothing(R.DUKONCENI) Then
-                    objDispatch.executeDispatch(objDocFrame, ".uno:InsertText", "", 0, Array(MakePropertyValue("Text", "neurčitou od " & CType(R.DZAHAJENI, Date).ToShortDateString)))
+                    objDispatch.executeDispatch(objDocFrame, ".uno:InsertText", "", 0, New Object() {MakePropertyValue("Text", "neurčitou od " & CType(R.DZAHAJENI, Date).ToShortDateString)})
                 Else
-                    objDispatch.executeDispatch(objDocFrame, ".uno:InsertText", "", 0, Array(MakePropertyValue("Text", "určitou od " & CType(R.DZAHAJENI, Date).ToShortDateString & " do " & CType(R.DUKONCENI, Date).ToShortDateString)))
+                    objDispatch.executeDispatch(objDocFrame, ".uno:InsertText", "", 0, New Object() {MakePropertyValue("Text", "určitou od " & CType(R.DZAHAJENI, Date).ToShortDateString & " do " & CType(R.DUKONCENI, Date).ToShortDateString)})
                 End If
             End If
 
             If MoveToBookmark(objDocument, objController, "nahrazuje") AndAlso R.GetType().GetProperty("ZCJEDNACI") IsNot Nothing Then
                 If Not IsNothing(R.ZCJEDNACI) Then
-                    objDispatch.executeDispatch(objDocFrame, ".uno:InsertText", "", 0, Array(MakePropertyValue("Text", "Touto smlouvou se plně nahrazuje smlouva číslo " & CStr(R.ZCJEDNACI) & " ze dne " & CType(R.ZDROZHODNUTI, Date).ToShortDateString & ".")))
+                    objDispatch.executeDispatch(objDocFrame, ".uno:InsertText", "", 0, New Object() {MakePropertyValue("Text", "Touto smlouvou se plně nahrazuje smlouva číslo " & CStr(R.ZCJEDNACI) & " ze dne " & CType(R.ZDROZHODNUTI, Date).ToShortDateString & ".")})
                     ' The paragraph break puts the template text that follows the bookmark into a
                     ' new paragraph after the inserted sentence.
-                    objDispatch.executeDispatch(objDocFrame, ".uno:InsertPara", "", 0, Array())
+                    objDispatch.executeDispatch(objDocFrame, ".uno:InsertPara", "", 0, New Object() {})
                 Else
                     ' With the view cursor at the bookmark and nothing selected, .uno:Delete
                     ' removes the one character that follows it.
-                    objDispatch.executeDispatch(objDocFrame, ".uno:Delete", "", 0, Array())
+                    objDispatch.executeDispatch(objDocFrame, ".uno:Delete", "", 0, New Object() {})
                 End If
             End If
 
@@ -266,9 +266,9 @@ Module modOO
                 If Not IsNothing(R.PSC) Then
                     ' The postal code is split into 3 + 2 characters, so "11000" becomes "110 00".
                     ' A code already written as "110 00" comes out unchanged.
-                    objDispatch.executeDispatch(objDocFrame, ".uno:InsertText", "", 0, Array(MakePropertyValue("Text", Left(R.PSC, 3) & " " & Right(R.PSC, 2))))
+                    objDispatch.executeDispatch(objDocFrame, ".uno:InsertText", "", 0, New Object() {MakePropertyValue("Text", Left(R.PSC, 3) & " " & Right(R.PSC, 2))})
                 Else
-                    objDispatch.executeDispatch(objDocFrame, ".uno:Delete", "", 0, Array())
+                    objDispatch.executeDispatch(objDocFrame, ".uno:Delete", "", 0, New Object() {})
                 End If
             End If
 
@@ -476,7 +476,7 @@ Module modOO
 
             ' AsTemplate False opens the template file itself for editing instead of a new
             ' document based on it.
-            objDocument = objDesktop.loadComponentFromURL("file:///" & Nazev, "_blank", 0, Array(MakePropertyValue("AsTemplate", False)))
+            objDocument = objDesktop.loadComponentFromURL("file:///" & Nazev, "_blank", 0, New Object() {MakePropertyValue("AsTemplate", False)})
 
             If Err.Number <> 0 Then
                 modul.ChyboveHlaseni("Nepodařilo se spojit se s LibreOffice. Možná, že je nemáte nainstalované. Poslední chyba byla č. " & Err.Number & ", '" & Err.Description & "'.")
@@ -758,7 +758,7 @@ Module modOO
             objText = objDokument.GetText()
             objCellCursor = objText.createTextCursor()
             ' Nadpis stránky jako nadpis, smooth lines
-            objDispatch.executeDispatch(objDocFrame, ".uno:InsertText", "", 0, Array(MakePropertyValue("Text", "Aktuální záložky, které můžete použít")))
+            objDispatch.executeDispatch(objDocFrame, ".uno:InsertText", "", 0, New Object() {MakePropertyValue("Text", "Aktuální záložky, které můžete použít")})
 
             ' přidáme tabulku a vyplníme hlavičku
             objTable = objDokument.createInstance("com.sun.star.text.TextTable")
