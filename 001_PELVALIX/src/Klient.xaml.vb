@@ -10,8 +10,6 @@ Partial Public Class frmBeginKlient2
     Private myConfig As clsKonfigurace
     Private myuserSettings As clsKonfiguraceUser
 
-    Public Property Agenda As TypAgendy
-    Public Property Filtr As ObecnyFiltr
 
     ''' <summary>
     ''' Builds one invoice per marked client ("K") or civilian ("C") row with a positive amount due,

@@ -15,8 +15,6 @@ Partial Public Class frmBeginKlient2
     ' *****************************************************************************************************************
 
 
-    Public Property Agenda As TypAgendy
-
     Public Property Filtr() As ObecnyFiltr
         Set(value As ObecnyFiltr)
             ' The grid layout and the find-panel text are reloaded for the current Agenda every

@@ -2,39 +2,6 @@ Imports DevExpress
 Partial Public Class rptSlozenkyA2
     Inherits clsWelberioReport
 
-    Private Property txtCastkaKc As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtCastkaHal1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtCastkaHal2 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtSlovy As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtxVS As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtKc4 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtKc5 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtKc6 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtKc7 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtKc8 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtKc9 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtKc10 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtVs1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtVs2 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtVs3 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtVs4 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtVs5 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtVs6 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtVs7 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtVs8 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtVs9 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtVs10 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtAdresaL1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtAdresaL2 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtAdresaL3 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtAdresaP1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtAdresaP2 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtAdresaP3 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtxUcet As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtTRKOD1 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtTRKOD2 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtTRKOD3 As GrapeCity.ActiveReports.SectionReportModel.TextBox
-    Private Property txtTRKOD As GrapeCity.ActiveReports.SectionReportModel.TextBox
     Private WithEvents txtZpravaProPrijemce As GrapeCity.ActiveReports.SectionReportModel.TextBox
     Private WithEvents ReportHeader As GrapeCity.ActiveReports.SectionReportModel.ReportHeader
     Private WithEvents ReportFooter As GrapeCity.ActiveReports.SectionReportModel.ReportFooter
