@@ -229,7 +229,7 @@ Partial Public Class DOKUMENTYUDALOST
 #End Region
 #Region " Foreign Keys "
     Private _MSG_UDALOST As EntityRef(Of MSG_UDALOST) = New EntityRef(Of MSG_UDALOST)()
-    <Association(Name:="FK_DOKUMENTYUDALOST_UDALOST", Storage:="_MSG_UDALOST", ThisKey:="UDALOST", OtherKey:="ID", IsForeignKey:=True)> _
+    <Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="FK_DOKUMENTYUDALOST_UDALOST", Storage:="_MSG_UDALOST", ThisKey:="UDALOST", OtherKey:="ID", IsForeignKey:=True)> _
     Public Property MSG_UDALOST() As MSG_UDALOST
         Get
             Return Me._MSG_UDALOST.Entity
@@ -530,7 +530,7 @@ Partial Public Class DOKUMENTYKLIENT
 
 #Region " Foreign Keys "
     Private _KLIENTKLIENT As EntityRef(Of KLIENT) = New EntityRef(Of KLIENT)()
-    <Association(Name:="FK_DOKUMENTYKLIENT_KLIENT", Storage:="_KLIENTKLIENT", ThisKey:="KLIENT", OtherKey:="ID", IsForeignKey:=True)> _
+    <Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="FK_DOKUMENTYKLIENT_KLIENT", Storage:="_KLIENTKLIENT", ThisKey:="KLIENT", OtherKey:="ID", IsForeignKey:=True)> _
     Public Property KLIENTKLIENT() As KLIENT
         Get
             Return Me._KLIENTKLIENT.Entity

@@ -203,7 +203,7 @@ Public Class Auto
         End Set
     End Property
 
-    <Association(Name:="FK_AUTO_PALIVO", Storage:="_PALIVOPalivo", ThisKey:="PALIVO", OtherKey:="ID", IsForeignKey:=True)>
+    <Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="FK_AUTO_PALIVO", Storage:="_PALIVOPalivo", ThisKey:="PALIVO", OtherKey:="ID", IsForeignKey:=True)>
     Public Property PALIVOPalivo() As Palivo
         Get
             Return Me._PALIVOPalivo.Entity
@@ -236,7 +236,7 @@ Public Class Auto
     ''' <summary>
     ''' NO ACTION means refuellings are not deleted together with the vehicle.
     ''' </summary>
-    <Association(Name:="FK_TANKOVANI_AUTO", Storage:="_TANKOVANIs", ThisKey:="ID", OtherKey:="AUTO", DeleteRule:="NO ACTION")>
+    <Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="FK_TANKOVANI_AUTO", Storage:="_TANKOVANIs", ThisKey:="ID", OtherKey:="AUTO", DeleteRule:="NO ACTION")>
     Public Property TANKOVANIs() As EntitySet(Of TANKOVANI)
         Get
             Return Me._TANKOVANIs

@@ -5,7 +5,7 @@ Imports System.ComponentModel.DataAnnotations.Schema
 
 
 <MetadataType(GetType(Metadata.DETI))>
-<Table(Name:="dbo.DETI")>
+<Global.System.Data.Linq.Mapping.TableAttribute(Name:="dbo.DETI")>
 Partial Public Class DETI
     Inherits BaseBusiness
     Implements System.ComponentModel.INotifyPropertyChanging, System.ComponentModel.INotifyPropertyChanged
@@ -228,7 +228,7 @@ Partial Public Class DETI
 End Class
 
 <MetadataType(GetType(Metadata.DIETA))>
-<Table(Name:="dbo.DIETA")>
+<Global.System.Data.Linq.Mapping.TableAttribute(Name:="dbo.DIETA")>
 Partial Public Class DIETA
     Inherits BaseBusiness
     Implements System.ComponentModel.INotifyPropertyChanging, System.ComponentModel.INotifyPropertyChanged
@@ -344,7 +344,7 @@ Partial Public Class DIETA
 End Class
 
 <MetadataType(GetType(Metadata.DOKUMENTYKNIHADP))>
-<Table(Name:="dbo.DOKUMENTYKNIHADPS")>
+<Global.System.Data.Linq.Mapping.TableAttribute(Name:="dbo.DOKUMENTYKNIHADPS")>
 Partial Public Class DOKUMENTYKNIHADP
 Inherits BaseBusiness
 Implements System.ComponentModel.INotifyPropertyChanging, System.ComponentModel.INotifyPropertyChanged

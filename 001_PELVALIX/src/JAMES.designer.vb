@@ -77,7 +77,7 @@ Partial Public Class DRUHpokladny
 		End Set
 	End Property
 	
-	<Association(Name:="FK_POKLADNA_DRUHPOKLADNY", Storage:="_POKLADNAs", ThisKey:="ID", OtherKey:="DRUHPOKLADNY", DeleteRule:="NO ACTION")>  _
+	<Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="FK_POKLADNA_DRUHPOKLADNY", Storage:="_POKLADNAs", ThisKey:="ID", OtherKey:="DRUHPOKLADNY", DeleteRule:="NO ACTION")>  _
 	Public Property POKLADNAs() As EntitySet(Of POKLADNA)
 		Get
 			Return Me._POKLADNAs
@@ -185,7 +185,7 @@ Partial Public Class DUCHOD
 		End Set
 	End Property
 	
-	<Association(Name:="FK_FINPOMERY_DUCHOD", Storage:="_FINPOMERies", ThisKey:="ID", OtherKey:="TYPDUCHODU", DeleteRule:="NO ACTION")>  _
+	<Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="FK_FINPOMERY_DUCHOD", Storage:="_FINPOMERies", ThisKey:="ID", OtherKey:="TYPDUCHODU", DeleteRule:="NO ACTION")>  _
 	Public Property FINPOMERies() As EntitySet(Of FINPOMERY)
 		Get
 			Return Me._FINPOMERies
@@ -310,7 +310,7 @@ Partial Public Class FUNKCE
 		End Set
 	End Property
 	
-	<Association(Name:="FK_KARIERA_FUNKCE", Storage:="_KARIERAs", ThisKey:="ID", OtherKey:="FUNKCE", DeleteRule:="NO ACTION")>  _
+	<Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="FK_KARIERA_FUNKCE", Storage:="_KARIERAs", ThisKey:="ID", OtherKey:="FUNKCE", DeleteRule:="NO ACTION")>  _
 	Public Property KARIERAs() As EntitySet(Of KARIERA)
 		Get
 			Return Me._KARIERAs

@@ -67,7 +67,7 @@ Partial Public Class KLIC
         End Set
     End Property
 
-    <Association(Name:="FK_KLIENT_KLIC", Storage:="_KLIENTs", ThisKey:="ID", OtherKey:="KLIC", DeleteRule:="NO ACTION")>
+    <Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="FK_KLIENT_KLIC", Storage:="_KLIENTs", ThisKey:="ID", OtherKey:="KLIC", DeleteRule:="NO ACTION")>
     Public Property KLIENTs() As EntitySet(Of KLIENT)
         Get
             Return Me._KLIENTs

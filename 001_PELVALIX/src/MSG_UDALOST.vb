@@ -1,6 +1,6 @@
 <Global.System.ComponentModel.DataAnnotations.MetadataType(GetType(Metadata.MSG_UDALOST))>
 <Global.System.Data.Linq.Mapping.TableAttribute(Name:="dbo.MSG_UDALOST")>
-Partial Class MSG_UDALOST
+Partial Public Class MSG_UDALOST
     Inherits BaseBusiness
     Implements System.ComponentModel.INotifyPropertyChanging, System.ComponentModel.INotifyPropertyChanged
 

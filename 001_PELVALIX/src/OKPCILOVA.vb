@@ -127,7 +127,7 @@ Partial Public Class OKPCILOVA
         End Set
     End Property
 
-    <Association(Name:="FK_KLIENT_OKPCILOVA", Storage:="_KLIENTs", ThisKey:="ID", OtherKey:="OKPCILOVA", DeleteRule:="NO ACTION")>
+    <Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="FK_KLIENT_OKPCILOVA", Storage:="_KLIENTs", ThisKey:="ID", OtherKey:="OKPCILOVA", DeleteRule:="NO ACTION")>
     Public Property KLIENTs() As EntitySet(Of KLIENT)
         Get
             Return Me._KLIENTs

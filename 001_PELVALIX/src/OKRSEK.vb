@@ -258,7 +258,7 @@ Partial Public Class OKRSEK
     ''' With NO ACTION, a district still referenced by careers, clients, workplaces, complaints or
     ''' test clients cannot be deleted until those rows point elsewhere.
     ''' </summary>
-    <Association(Name:="FK_KARIERA_OKRSEK", Storage:="_KARIERAs", ThisKey:="ID", OtherKey:="OKRSEK", DeleteRule:="NO ACTION")>
+    <Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="FK_KARIERA_OKRSEK", Storage:="_KARIERAs", ThisKey:="ID", OtherKey:="OKRSEK", DeleteRule:="NO ACTION")>
     Public Property KARIERAs() As EntitySet(Of KARIERA)
         Get
             Return Me._KARIERAs
@@ -270,7 +270,7 @@ Partial Public Class OKRSEK
         End Set
     End Property
 
-    <Association(Name:="FK_KLIENT_OKRSEK", Storage:="_KLIENTs", ThisKey:="ID", OtherKey:="OKRSEK", DeleteRule:="NO ACTION")>
+    <Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="FK_KLIENT_OKRSEK", Storage:="_KLIENTs", ThisKey:="ID", OtherKey:="OKRSEK", DeleteRule:="NO ACTION")>
     Public Property KLIENTs() As EntitySet(Of KLIENT)
         Get
             Return Me._KLIENTs
@@ -280,7 +280,7 @@ Partial Public Class OKRSEK
         End Set
     End Property
 
-    <Association(Name:="FK_OKRSEK_PRACOVNIK", Storage:="_PRACOVNIKPRACOVNIK", ThisKey:="PRACOVNIK", OtherKey:="ID", IsForeignKey:=True)>
+    <Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="FK_OKRSEK_PRACOVNIK", Storage:="_PRACOVNIKPRACOVNIK", ThisKey:="PRACOVNIK", OtherKey:="ID", IsForeignKey:=True)>
     Public Property PRACOVNIKPRACOVNIK() As PRACOVNIK
         Get
             Return Me._PRACOVNIKPRACOVNIK.Entity
@@ -317,7 +317,7 @@ Partial Public Class OKRSEK
         End Set
     End Property
 
-    <Association(Name:="FK_PRACOVISTE_OKRSEK", Storage:="_PRACOVISTEs", ThisKey:="ID", OtherKey:="OKRSEK", DeleteRule:="NO ACTION")>
+    <Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="FK_PRACOVISTE_OKRSEK", Storage:="_PRACOVISTEs", ThisKey:="ID", OtherKey:="OKRSEK", DeleteRule:="NO ACTION")>
     Public Property PRACOVISTEs() As EntitySet(Of PRACOVISTE)
         Get
             Return Me._PRACOVISTEs
@@ -327,7 +327,7 @@ Partial Public Class OKRSEK
         End Set
     End Property
 
-    <Association(Name:="FK_STIZNOST_OKRSEK", Storage:="_STIZNOSTs", ThisKey:="ID", OtherKey:="OKRSEK", DeleteRule:="NO ACTION")>
+    <Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="FK_STIZNOST_OKRSEK", Storage:="_STIZNOSTs", ThisKey:="ID", OtherKey:="OKRSEK", DeleteRule:="NO ACTION")>
     Public Property STIZNOSTs() As EntitySet(Of STIZNOST)
         Get
             Return Me._STIZNOSTs
@@ -337,7 +337,7 @@ Partial Public Class OKRSEK
         End Set
     End Property
 
-    <Association(Name:="FK_TEST_KLIENT_OKRSEK", Storage:="_TEST_KLIENTs", ThisKey:="ID", OtherKey:="OKRSEK", DeleteRule:="NO ACTION")>
+    <Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="FK_TEST_KLIENT_OKRSEK", Storage:="_TEST_KLIENTs", ThisKey:="ID", OtherKey:="OKRSEK", DeleteRule:="NO ACTION")>
     Public Property TEST_KLIENTs() As EntitySet(Of TEST_KLIENT)
         Get
             Return Me._TEST_KLIENTs

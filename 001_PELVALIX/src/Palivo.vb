@@ -93,7 +93,7 @@ Partial Public Class Palivo
     ''' With NO ACTION, a fuel type still used by any car cannot be deleted until those cars use
     ''' another.
     ''' </summary>
-    <Association(Name:="FK_AUTO_PALIVO", Storage:="_Autos", ThisKey:="ID", OtherKey:="PALIVO", DeleteRule:="NO ACTION")>
+    <Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="FK_AUTO_PALIVO", Storage:="_Autos", ThisKey:="ID", OtherKey:="PALIVO", DeleteRule:="NO ACTION")>
     Public Property Autos() As EntitySet(Of Auto)
         Get
             Return Me._Autos

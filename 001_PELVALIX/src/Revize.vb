@@ -382,7 +382,7 @@ Partial Public Class Revize
         End Set
     End Property
 
-    <Association(Name:="FK_REVIZE_KLIENT", Storage:="_KLIENTKLIENT", ThisKey:="KLIENT", OtherKey:="ID", IsForeignKey:=True)>
+    <Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="FK_REVIZE_KLIENT", Storage:="_KLIENTKLIENT", ThisKey:="KLIENT", OtherKey:="ID", IsForeignKey:=True)>
     Public Property KLIENTKLIENT() As KLIENT
         Get
             Return Me._KLIENTKLIENT.Entity
@@ -415,7 +415,7 @@ Partial Public Class Revize
         End Set
     End Property
 
-    <Association(Name:="FK_revize_PRACOVNIK", Storage:="_PRACOVNIK", ThisKey:="Klicovy", OtherKey:="ID", IsForeignKey:=True)>
+    <Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="FK_revize_PRACOVNIK", Storage:="_PRACOVNIK", ThisKey:="Klicovy", OtherKey:="ID", IsForeignKey:=True)>
     Public Property PRACOVNIK() As PRACOVNIK
         Get
             Return Me._PRACOVNIK.Entity
@@ -442,7 +442,7 @@ Partial Public Class Revize
         End Set
     End Property
 
-    <Association(Name:="FK_UKONYR_REVIZE", Storage:="_UKONYRs", ThisKey:="ID", OtherKey:="REVIZE", DeleteRule:="NO ACTION")>
+    <Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="FK_UKONYR_REVIZE", Storage:="_UKONYRs", ThisKey:="ID", OtherKey:="REVIZE", DeleteRule:="NO ACTION")>
     Public Property UKONYRs() As EntitySet(Of UKONYR)
         Get
             Return Me._UKONYRs

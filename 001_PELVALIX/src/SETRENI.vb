@@ -521,7 +521,7 @@ Partial Public Class SETRENI
         End Set
     End Property
 
-    <Association(Name:="FK_SETRENI_PRACOVNIK", Storage:="_PRACOVNIKPRACOVNIK", ThisKey:="PRACOVNIK", OtherKey:="ID", IsForeignKey:=True)>
+    <Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="FK_SETRENI_PRACOVNIK", Storage:="_PRACOVNIKPRACOVNIK", ThisKey:="PRACOVNIK", OtherKey:="ID", IsForeignKey:=True)>
     Public Property PRACOVNIKPRACOVNIK() As PRACOVNIK
         Get
             Return _PRACOVNIKPRACOVNIK.Entity
@@ -554,7 +554,7 @@ Partial Public Class SETRENI
         End Set
     End Property
 
-    <Association(Name:="FK_SETRENI_PRACOVNIK2", Storage:="_PRACOVNIK2PRACOVNIK", ThisKey:="PRACOVNIK2", OtherKey:="ID", IsForeignKey:=True)>
+    <Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="FK_SETRENI_PRACOVNIK2", Storage:="_PRACOVNIK2PRACOVNIK", ThisKey:="PRACOVNIK2", OtherKey:="ID", IsForeignKey:=True)>
     Public Property PRACOVNIK2PRACOVNIK() As PRACOVNIK
         Get
             Return _PRACOVNIK2PRACOVNIK.Entity

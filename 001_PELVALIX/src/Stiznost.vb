@@ -294,7 +294,7 @@ Partial Public Class STIZNOST
         End Set
     End Property
 
-    <Association(Name:="FK_STIZNOST_OKRSEK", Storage:="_OKRSEKOKRSEK", ThisKey:="OKRSEK", OtherKey:="ID", IsForeignKey:=true)>
+    <Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="FK_STIZNOST_OKRSEK", Storage:="_OKRSEKOKRSEK", ThisKey:="OKRSEK", OtherKey:="ID", IsForeignKey:=true)>
     Public Property OKRSEKOKRSEK() As OKRSEK
         Get
             Return Me._OKRSEKOKRSEK.Entity
@@ -334,7 +334,7 @@ Partial Public Class STIZNOST
     ''' worker's STIZNOSTs collection. The handler association below uses
     ''' STIZNOST_VYRIZUJE_PRACOVNIKs, and the two collections must not be mixed.
     ''' </summary>
-    <Association(Name:="FK_STIZNOST_STIZNOSTPRIJAL_PRACOVNIK", Storage:="_PRACOVNIK", ThisKey:="STIZNOSTPRIJAL", OtherKey:="ID", IsForeignKey:=true)>
+    <Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="FK_STIZNOST_STIZNOSTPRIJAL_PRACOVNIK", Storage:="_PRACOVNIK", ThisKey:="STIZNOSTPRIJAL", OtherKey:="ID", IsForeignKey:=true)>
     Public Property PRACOVNIK() As PRACOVNIK
         Get
             Return Me._PRACOVNIK.Entity
@@ -360,7 +360,7 @@ Partial Public Class STIZNOST
         End Set
     End Property
 
-    <Association(Name:="FK_STIZNOST_VYRIZUJE_PRACOVNIK", Storage:="_VYRIZUJEPRACOVNIK", ThisKey:="VYRIZUJE", OtherKey:="ID", IsForeignKey:=true)>
+    <Global.System.Data.Linq.Mapping.AssociationAttribute(Name:="FK_STIZNOST_VYRIZUJE_PRACOVNIK", Storage:="_VYRIZUJEPRACOVNIK", ThisKey:="VYRIZUJE", OtherKey:="ID", IsForeignKey:=true)>
     Public Property VYRIZUJEPRACOVNIK() As PRACOVNIK
         Get
             Return Me._VYRIZUJEPRACOVNIK.Entity

@@ -321,7 +321,7 @@ Public Class ZENTETRO
                 ' Added only after both the insert and its log entry succeeded. For example,
                 ' granting {1, 2} where the insert for 2 fails returns {1}.
                 out.Add(kraj)
-            Catch ex As SqlClient.SqlException
+            Catch ex As Global.System.Data.SqlClient.SqlException
 
             End Try
         Next

@@ -61,7 +61,7 @@ Public Class clsLocalInfo
 			' Packs major and minor into one number, e.g. 4.12 gives 4012. A minor of 1000 or more
 			' would overlap the next major. -1 means the version could not be read.
 			verze = My.Application.Info.Version.Major * 1000 + My.Application.Info.Version.Minor
-		Catch ex As Security.SecurityException
+		Catch ex As Global.System.Security.SecurityException
 			verze = -1
 		End Try
 		' Right keeps the last 260 characters, so a long path loses its start.
@@ -73,7 +73,7 @@ Public Class clsLocalInfo
         Dim FullName, vers As String
         Try
             FullName = My.Computer.Info.OSFullName
-        Catch ex As Security.SecurityException
+        Catch ex As Global.System.Security.SecurityException
             FullName = "(OS nelze určit)"
         End Try
 

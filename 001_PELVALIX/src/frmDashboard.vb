@@ -478,9 +478,9 @@ Public Class frmDashboard
             Dim sb As New Text.StringBuilder
             ' The size query goes through myConnection, not through db. If it fails, only the SQL
             ' label is cleared and the rest of the panel still loads.
-            Dim r As SqlClient.SqlDataReader = Nothing
+            Dim r As Global.System.Data.SqlClient.SqlDataReader = Nothing
             Try
-                Dim command As New SqlClient.SqlCommand("sp_spaceused")
+                Dim command As New Global.System.Data.SqlClient.SqlCommand("sp_spaceused")
                 command.CommandType = CommandType.StoredProcedure
                 command.Connection = myConnection
                 r = command.ExecuteReader()

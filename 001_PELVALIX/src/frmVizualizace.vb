@@ -59,8 +59,8 @@ Public Class frmVizualizace
         ' Size and Location are applied after MdiParent is set.
         MdiParent = frmStart
 
-        Size = New Drawing.Size(myKonfigurace.VizualizaceCteckyWidth, myKonfigurace.VizualizaceCteckyHeight)
-        Location = New Drawing.Point(myKonfigurace.VizualizaceCteckyLeft, myKonfigurace.VizualizaceCteckyTop)
+        Size = New Global.System.Drawing.Size(myKonfigurace.VizualizaceCteckyWidth, myKonfigurace.VizualizaceCteckyHeight)
+        Location = New Global.System.Drawing.Point(myKonfigurace.VizualizaceCteckyLeft, myKonfigurace.VizualizaceCteckyTop)
     End Sub
 
     Private Sub frmVizualizace_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
