@@ -28,7 +28,7 @@ Partial Public Module modul
             Else
                 ' A district without a colour still gets an entry under its name, so a lookup by
                 ' name always finds an image.
-                L.Images.Add(val.NAZEV, Resources.void16x16)
+                L.Images.Add(val.NAZEV, My.Resources.void16x16)
             End If
         Next
 
@@ -64,13 +64,13 @@ Partial Public Module modul
             If val.BARVA IsNot Nothing Then
                 L.Images.Add(val.NAZEV, VytvorBarevnyKolecko(Color.FromArgb(val.BARVA.Value Or &HFF000000)))
             Else
-                L.Images.Add(val.NAZEV, Resources.void16x16)
+                L.Images.Add(val.NAZEV, My.Resources.void16x16)
             End If
         Next
         If aVsechny = True Then
             ' The blank-keyed image is added after all named ones, so its index equals the number
             ' of tasks.
-            L.Images.Add("", Resources.void16x16)
+            L.Images.Add("", My.Resources.void16x16)
         End If
 
         Return L
@@ -86,7 +86,7 @@ Partial Public Module modul
             If val.BARVA IsNot Nothing Then
                 ImageList.Images.Add(val.NAZEV, VytvorBarevnyKolecko(Color.FromArgb(val.BARVA.Value Or &HFF000000)))
             Else
-                ImageList.Images.Add(val.NAZEV, Resources.void16x16)
+                ImageList.Images.Add(val.NAZEV, My.Resources.void16x16)
             End If
         Next
         Return ImageList
@@ -114,11 +114,11 @@ Partial Public Module modul
                 ' Routes use a car-shaped icon instead of the circle used for districts and tasks.
                 L.Images.Add(val.NAZEV, VytvorBarevnyAuto(Color.FromArgb(val.BARVA.Value Or &HFF000000)))
             Else
-                L.Images.Add(val.NAZEV, Resources.void16x16)
+                L.Images.Add(val.NAZEV, My.Resources.void16x16)
             End If
         Next
         If aVsechny = True Then
-            L.Images.Add("", Resources.void16x16)
+            L.Images.Add("", My.Resources.void16x16)
         End If
 
         Return L
@@ -143,21 +143,21 @@ Partial Public Module modul
         output.ImageSize = New Size(16, 16)
         output.ColorDepth = ColorDepth.Depth16Bit
         If PridatVolbuZadna Then
-            output.Images.Add("", Resources.void16x16)
+            output.Images.Add("", My.Resources.void16x16)
         End If
         If PridatObrazekVsechny Then
-            output.Images.Add("", Resources.void16x16)
+            output.Images.Add("", My.Resources.void16x16)
         End If
-        output.Images.Add("111 - Všeobecná", Resources.zp111)
-        output.Images.Add("201 - Vojenská", Resources.zp201)
-        output.Images.Add("205 - Česká průmyslová", Resources.zp205)
-        output.Images.Add("207 - Bank a pojišťoven", Resources.zp207)
-        output.Images.Add("209 - ŠKODA", Resources.zp209)
-        output.Images.Add("211 - Ministerstva vnitra", Resources.zp211)
-        output.Images.Add("213 - Revírní", Resources.zp213)
-        output.Images.Add("217 - METAL-ALLIANCE", Resources.zp217)
+        output.Images.Add("111 - Všeobecná", My.Resources.zp111)
+        output.Images.Add("201 - Vojenská", My.Resources.zp201)
+        output.Images.Add("205 - Česká průmyslová", My.Resources.zp205)
+        output.Images.Add("207 - Bank a pojišťoven", My.Resources.zp207)
+        output.Images.Add("209 - ŠKODA", My.Resources.zp209)
+        output.Images.Add("211 - Ministerstva vnitra", My.Resources.zp211)
+        output.Images.Add("213 - Revírní", My.Resources.zp213)
+        output.Images.Add("217 - METAL-ALLIANCE", My.Resources.zp217)
         ' Insurer 222 has no picture of its own, so it shows the empty 16x16 image.
-        output.Images.Add("222 - Česká národní", Resources.void16x16)
+        output.Images.Add("222 - Česká národní", My.Resources.void16x16)
         Return output
     End Function
 

@@ -532,12 +532,12 @@ Partial Public Module modul
 		ret.ImageSize = New Size(16, 16)
 		ret.ColorDepth = ColorDepth.Depth16Bit
 		' Image keys "0" to "5" match the priority dictionary keys as strings.
-		If vse = True Then ret.Images.Add("0", Resources.void16x16)
-		ret.Images.Add("1", Resources.exclamation1s)
-		ret.Images.Add("2", Resources.exclamation2s)
-		ret.Images.Add("3", Resources.exclamation3s)
-		ret.Images.Add("4", Resources.exclamation4s)
-		ret.Images.Add("5", Resources.exclamation5s)
+		If vse = True Then ret.Images.Add("0", My.Resources.void16x16)
+		ret.Images.Add("1", My.Resources.exclamation1s)
+		ret.Images.Add("2", My.Resources.exclamation2s)
+		ret.Images.Add("3", My.Resources.exclamation3s)
+		ret.Images.Add("4", My.Resources.exclamation4s)
+		ret.Images.Add("5", My.Resources.exclamation5s)
 		Return ret
 	End Function
 
