@@ -112,7 +112,7 @@ Public Class AdresyHromadnaValidace
                     Int32.TryParse(radek.PSC, psc)
                     ' The 1/-1 result from ExistsAdresa is only provisional. Any hit from
                     ' FindUlice below overrides it with 1.
-                    If validace.ExistsAdresa(radek.MESTO, radek.ULICE, psc) = AddressExist.Exist Then
+                    If validace.ExistsAdresa(radek.MESTO, radek.ULICE, psc) = ValidaceAdresyEnum.VALID Then
                         radek.ADRESA_CHECK = 1
                     Else
                         radek.ADRESA_CHECK = -1

@@ -201,6 +201,13 @@ Public Enum TypAgendy
     ''' Add new members after this one; appending leaves every existing numeric value unchanged.
     ''' </summary>
     Pece2023
+
+    ''' <summary>
+    ''' Obecné názvy agend v NahrajAgendu; mají hodnotu agendy, kterou otevírají.
+    ''' </summary>
+    AGENDA_KONTAKTY = Kontakty
+    AGENDA_KLIENTI = Klienti
+    AGENDA_SPOJE = Platba_Spojeny
 End Enum
 
 Public Enum ReportSeznamStravnikuTyp
@@ -284,4 +291,96 @@ Public Enum ItemChoiceType As Integer
     prescas_pracovni_den
 End Enum
 
+End Namespace
+
+''' <summary>
+''' Druh sociální služby poskytovatele (ZENTETRO.OKPSLUZBA). Hodnoty jsou kódy číselníku OKPSLUZBY,
+''' stejné jako v DruhSocialniSluzbyEnum (4 pečovatelská služba je výchozí hodnota v frmKSS).
+''' </summary>
+Public Enum OKPSSlozkaEnum
+    OA = 3
+    Pecovatelska = 4
+    ODL = 8
+    CDS = 9
+    DS = 10
+End Enum
+
+''' <summary>
+''' Sloupec pokladny (POKLADNA.SLOUPEC), ke kterému se úhrada vztahuje: 1 strava, 2 péče (pohledávka),
+''' stejně jako v frmABO.
+''' </summary>
+Public Enum ePlatbaVztazeno
+    DavkaNaPecovatelskouSluzbu_Vyuctovani = 1
+    DavkaNaPecovatelskouSluzbu_Rozhodnuti = 2
+End Enum
+
+''' <summary>
+''' Číslo agendy v DOKLAD.AGENDA; 0 znamená agendu bez dokladů.
+''' </summary>
+Public Enum FiltrPageEnum
+    PlatbaKlasicky = 1
+    PlatbaSpojeny = 2
+    PlatbaSpojenyDopredu = 3
+    PlatbaSpojenyDopreduVratka = 4
+    Obedy = 5
+End Enum
+
+''' <summary>
+''' Typ rozhodnutí (ROZHODNUTI.TYP), stejná čísla jako v frmSmlouva a v grafu smluv podle typu.
+''' </summary>
+Public Enum TYPSML
+    ZAHAJIT = 0
+    NADALE = 1
+    OMEZIT = 2
+    ROZSIRIT = 3
+    UKONCIT = 4
+End Enum
+
+''' <summary>
+''' Stav vzdělávací aktivity (VZDELAVANI.STAV), klíče CreateVzdelavaciAktivityStavDictionary:
+''' 1 plánovaná, 3 zrušená.
+''' </summary>
+Public Enum VzdelavaciAktivityStavy As Short
+    Predvolena = 1
+    Rusena = 3
+End Enum
+
+''' <summary>
+''' Forma vzdělávací aktivity (VZDELAVANI.FORMA), ID z pohledu VwVzdelavaciAktivityFormy.
+''' </summary>
+Public Enum VzdelavaciAktivityFormy
+    Skolici = 1
+End Enum
+
+''' <summary>
+''' Typ nastavení uživatele (clsKonfiguraceUser.Typ). Uzivatel je výchozí a zobrazuje vše.
+''' </summary>
+Public Enum NastaveniTyp
+    Uzivatel = 0
+    Klient = 1
+End Enum
+
+''' <summary>
+''' Typ obědů v nastavení uživatele. Zadny skryje rámeček obědů na kartě klienta; žádný typ
+''' nastavení tuto hodnotu nemá, takže rámeček se zobrazuje.
+''' </summary>
+Public Enum TypObedu
+    Zadny = -1
+End Enum
+
+''' <summary>
+''' Hodnoty sloupce ENTITA v MSG_INVOLVE (text, ne číslo).
+''' </summary>
+Public NotInheritable Class DD_ENTITY
+    Public Const KLIENT As String = "KLIENT"
+End Class
+
+Namespace Enumerations
+    ''' <summary>
+    ''' Typ strávníka pro SpPS9BeginObedNEW (@TypStravnika): 0 všichni, 1 klienti, 2 pracovníci,
+    ''' 3 cizí strávníci, jako ve filtru obědů.
+    ''' </summary>
+    Public Enum ZamestnanecKlient
+        Klient = 1
+    End Enum
 End Namespace

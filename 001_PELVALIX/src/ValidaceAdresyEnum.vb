@@ -16,4 +16,9 @@ Public Enum ValidaceAdresyEnum
     ''' Neexistuje GPS lokace
     ''' </summary>
     NO_GPS
+
+    ''' <summary>
+    ''' Adresa existuje (totéž co VALID)
+    ''' </summary>
+    ADRESA_OK = VALID
 End Enum

@@ -33,7 +33,7 @@ Public Class frmAdresyKanonizace
                 Else
 
                     Select Case adresy.ExistsAdresa(klient.MESTO, klient.ULICE, psc_i)
-                        Case ADRESA_VALIDACE_RESULTS.ALL_OK
+                        Case ValidaceAdresyEnum.VALID
                             klient.ADRESA_VALID = True
                         Case Else
                             Dim msg As String = String.Format("{0} {1} {2} - není validní", klient.ULICE, klient.PSC, klient.MESTO)

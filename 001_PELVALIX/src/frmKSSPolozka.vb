@@ -35,7 +35,7 @@ Public Class frmKSSPolozka
         ' is stored as null rather than 0.
         dict.Add(0, "(bez přiřazeného úkonu)")
         Dim listUkon As IOrderedQueryable(Of UKON) = (From pom In myContext.UKONs Order By pom.NAZEV Ascending)
-        For Each polozka In listUkon.Select(Of aj(Of Integer, String))(Function(zaznam) New aj(Of Integer, String)(zaznam.ID, zaznam.NAZEV)).ToArray
+        For Each polozka In listUkon.Select(Function(zaznam) New With {zaznam.ID, zaznam.NAZEV}).ToArray
             dict.Add(polozka.ID, polozka.NAZEV)
         Next
         PripojCombo(cmbUkon, dict, "key", "value", bsData, "UKON")

@@ -156,7 +156,7 @@ Friend Class frmKontrola
     Private Sub lnkVyberTextu_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lnkVyberTextu.MouseClick
         ' The menu shows NAZEV, and each item's Tag holds the full TEXT that VybranyText copies
         ' into the record.
-        Dim aSeznam = (From t In myContext.KONTROLATEXTs Order By t.NAZEV Select New bh(Of String, String)(t.NAZEV, t.TEXT)).ToList
+        Dim aSeznam = (From t In myContext.KONTROLATEXTs Order By t.NAZEV Select New With {t.NAZEV, t.TEXT}).ToList
 
         If aSeznam.Count = 0 Then
             InformacniHlaseni("Číselník 'Texty záznamů' neobsahuje žádné položky. Přidejte texty pomocí nabídky: Nastavení / Číselníky / Texty záznamů.")

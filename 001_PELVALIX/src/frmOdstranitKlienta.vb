@@ -3,6 +3,9 @@ Public Class frmOdstranitKlienta
     Public Enum OdstranitKlientaEnum
         ODSTRANIT_KLIENTA_UKONCENIM
         ODSTRANIT_KLIENTA_SMAZANIM
+        ' Ukončení smlouvy k zadanému dni je volba ODSTRANIT_KLIENTA_UKONCENIM.
+        UKONCIT_SMLOUVU = ODSTRANIT_KLIENTA_UKONCENIM
+        UKONCIT_SMLOUVU_DO_DNE = ODSTRANIT_KLIENTA_UKONCENIM
     End Enum
 
     ''' <summary>

@@ -144,12 +144,16 @@ Partial Public Module mod9
         OBEDY
         Ukony
         UKONY_A_OBEDY
+        Objednavky
+        Bankovnictvi
+        Pokladna
     End Enum
 
     Public Enum UzivatelPrava
         VOID
         READ_ONLY
         READ_WRITE
+        NON_VISIBLE
     End Enum
     Public Enum ZaokrouhleniEnum
         NEZAOKROUHLOVAT

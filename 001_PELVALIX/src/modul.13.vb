@@ -71,6 +71,9 @@ Partial Public Module modul
         Ctecky = 20
         ZamkyKlient = 21
         ZamkyIPP = 22
+        ' Odstranění uzávěrky kontrol a IPP řídí stejná práva jako zamykání (KONTROLA_ZAMEK, IPP_ZAMEK).
+        odstraneni_uzaverky_kontrol = ZamkyKontroly
+        odstraneni_uzaverky_IPP = ZamkyIPP
     End Enum
 
     Public Enum PredpisyAUhradyRozsahEnum As Integer

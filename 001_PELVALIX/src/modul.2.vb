@@ -1,7 +1,7 @@
 Partial Module modul
 
     Public Function JePravo(Pravo As PravaEnum, Optional Uzivatel As String = "") As Boolean
-        Dim var As New nd
+        Dim var = New With {.chl = ""}
         Dim db As DDataContext = GetContext(False)
         var.chl = Uzivatel
         If var.chl = "" Then var.chl = UserName()
