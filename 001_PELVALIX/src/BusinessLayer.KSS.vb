@@ -51,6 +51,19 @@ Partial Public Class KSSPOTREBA
         End Try
     End Function
 
+    ''' <summary>
+    ''' Název vlastnosti z výrazu, např. Function(p) p.NAZEV vrátí "NAZEV"; pro validační chyby
+    ''' vázané na pole.
+    ''' </summary>
+    Public Function GetPropertyName(Of TVlastnost)(vyraz As System.Linq.Expressions.Expression(Of Func(Of KSSPOTREBA, TVlastnost))) As String
+        Dim telo As System.Linq.Expressions.Expression = vyraz.Body
+        ' A value-type property (e.g. Boolean CUSTOMIZED) may come wrapped in a conversion.
+        If TypeOf telo Is System.Linq.Expressions.UnaryExpression Then
+            telo = DirectCast(telo, System.Linq.Expressions.UnaryExpression).Operand
+        End If
+        Return DirectCast(telo, System.Linq.Expressions.MemberExpression).Member.Name
+    End Function
+
     Private Sub OnValidate(action As System.Data.Linq.ChangeAction)
         If action <> ChangeAction.None And action <> ChangeAction.Delete Then
             If Me.validuj Then

@@ -31,6 +31,12 @@ Partial Public Class OSOBNICILE
     End Function
 
     ''' <summary>
+    ''' NAZEV velkými písmeny bez diakritiky pro řazení; není sloupcem tabulky, plní ji
+    ''' NatahniCiselniky.
+    ''' </summary>
+    Public Property NAZEV_SORT As String
+
+    ''' <summary>
     ''' Runs during SubmitChanges for inserts and updates only, and only while validuj is set.
     ''' Deletes skip validation.
     ''' </summary>

@@ -287,6 +287,15 @@ Public Class SpPS9BeginPece2014AddOnZamekResult1
             End If
         End Set
     End Property
+
+    ''' <summary>
+    ''' ID řádku agendy péče, ke kterému zámek patří, tj. klient (není sloupcem výsledku).
+    ''' </summary>
+    Public ReadOnly Property ID As Integer?
+        Get
+            Return Me._KLIENT
+        End Get
+    End Property
 End Class
 
 ''' <summary>

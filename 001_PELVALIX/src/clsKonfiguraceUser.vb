@@ -299,6 +299,10 @@ Public Class clsKonfiguraceUser
     Public Property csusess As String
     Public Property csvs As String
     Public Property csss As String
+    ''' <summary>
+    ''' Vzor pole TYP na fakturách (stejné zástupné znaky jako csvs a csss).
+    ''' </summary>
+    Public Property csys As String
 
     Public Property NadpisStvrzenkyUkony As String = "Stvrzenka"
     Public Property NadpisStvrzenkyObedy As String = "Stvrzenka"

@@ -274,9 +274,9 @@ Partial Public Class frmBeginKlient2
                     Dim licencePol As clsInfoPanelPolozka
                     Dim licenceH As Object
                     '-Nactu polozku
-                    If polozkyLicence.Where(Function(pol) pol.GetPolozka Is p AndAlso pol.GetID = vybraneID).Any Then
+                    If polozkyLicence.Where(Function(pol) pol.GetInfoPanel Is p AndAlso pol.GetID = vybraneID).Any Then
                         'pouziji - tu z cache
-                        licencePol = polozkyLicence.Where(Function(pol) pol.GetPolozka Is p AndAlso pol.GetID = vybraneID).First
+                        licencePol = polozkyLicence.Where(Function(pol) pol.GetInfoPanel Is p AndAlso pol.GetID = vybraneID).First
                     Else
                         'ziskat novou
                         Try
@@ -291,7 +291,7 @@ Partial Public Class frmBeginKlient2
                         polozkyLicence.Add(licencePol)
                     End If
 
-                    licenceH = polozkyLicence.Where(Function(pol) pol.GetPolozka Is p AndAlso pol.GetID = vybraneID).First.GetHodnota
+                    licenceH = polozkyLicence.Where(Function(pol) pol.GetInfoPanel Is p AndAlso pol.GetID = vybraneID).First.GetHodnota
 
                     BeginInvoke(DelegateNastavHodnotuInfoPanel, itemGrid, licenceH)
 

@@ -521,6 +521,42 @@ Partial Friend Class frmKlient
         If IsInitializing Then Exit Sub
         NactiGrafy()
     End Sub
+
+    ''' <summary>
+    ''' Naplní graf podle zvoleného druhu grafu za zvolený počet posledních měsíců. Graf je vázán
+    ''' přes SeriesTemplate: argument je měsíc nebo název úkonu, hodnota CELKEM; hodnota péče dle
+    ''' druhu má zvlášť řadu pro základní a pro fakultativní úkony.
+    ''' </summary>
+    Private Sub NactiGrafy()
+        If cmbGraf.SelectedValue Is Nothing OrElse cmbGrafMesice.SelectedValue Is Nothing Then Exit Sub
+        Dim graf As modGrafy.GRAFY_KLIENT = DirectCast(cmbGraf.SelectedValue, KeyValuePair2).Key
+        Dim mesice As Integer = DirectCast(cmbGrafMesice.SelectedValue, KeyValuePair2).Key
+
+        Dim data As IList = Nothing
+        Dim argument As String = "MESIC"
+        Dim rady As String = ""
+        Select Case graf
+            Case modGrafy.GRAFY_KLIENT.HODNOTA_PECE
+                data = myContext.SpGrafPeceKlient(tatoEntita.ID, mesice).ToList
+            Case modGrafy.GRAFY_KLIENT.PECE_ZAKL_FAK
+                data = myContext.SpGrafPeceZaklFakKlient(tatoEntita.ID, mesice).ToList
+                rady = "FAKULTATIVNI"
+            Case modGrafy.GRAFY_KLIENT.ODEBRANE_UKONY
+                data = myContext.SpGrafOdebraneUkonyKlient(tatoEntita.ID, mesice).ToList
+                argument = "UKON"
+            Case modGrafy.GRAFY_KLIENT.ZAKLADNI_FAKULTATIVNI
+                data = myContext.SpGrafUkonyZaklFakKlient(tatoEntita.ID, mesice).ToList
+                argument = "NAZEV"
+            Case modGrafy.GRAFY_KLIENT.OBEDY
+                data = myContext.SpGrafObedyKlient(tatoEntita.ID, mesice).ToList
+        End Select
+
+        chrMain.DataSource = Nothing
+        chrMain.SeriesDataMember = rady
+        chrMain.SeriesTemplate.ArgumentDataMember = argument
+        chrMain.SeriesTemplate.ValueDataMembersSerializable = "CELKEM"
+        chrMain.DataSource = data
+    End Sub
 #End Region
 
 

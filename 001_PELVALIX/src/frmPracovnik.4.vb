@@ -112,6 +112,30 @@ Partial Friend Class frmPracovnik
         NactiGrafy()
     End Sub
 
+    ''' <summary>
+    ''' Naplní graf pracovníka (hodnota péče nebo vydané obědy po měsících) za zvolený počet
+    ''' posledních měsíců, jako graf na kartě klienta.
+    ''' </summary>
+    Private Sub NactiGrafy()
+        If cmbGraf.SelectedValue Is Nothing OrElse cmbGrafMesice.SelectedValue Is Nothing Then Return
+        Dim zGraf As GRAFY_PRACOVNIK = CType(cmbGraf.SelectedValue, KeyValuePair2).Key
+        Dim pocetMesicu As Integer = CType(cmbGrafMesice.SelectedValue, KeyValuePair2).Key
+
+        Dim data As IList = Nothing
+        Select Case zGraf
+            Case GRAFY_PRACOVNIK.HODNOTA_PECE
+                data = myContext.SpGrafPecePracovnikKarta(tatoEntita.ID, pocetMesicu).ToList
+            Case GRAFY_PRACOVNIK.OBEDY
+                data = myContext.SpGrafObedyPracovnik(tatoEntita.ID, pocetMesicu).ToList
+        End Select
+
+        chrMain.DataSource = Nothing
+        chrMain.SeriesDataMember = ""
+        chrMain.SeriesTemplate.ArgumentDataMember = "MESIC"
+        chrMain.SeriesTemplate.ValueDataMembersSerializable = "CELKEM"
+        chrMain.DataSource = data
+    End Sub
+
     Private Function GetGrafExportText() As String
         Dim zGraf As GRAFY_PRACOVNIK = CType(cmbGraf.SelectedValue, KeyValuePair2).Key
         Dim pocetMesicu As Integer = CType(cmbGrafMesice.SelectedValue, KeyValuePair2).Key

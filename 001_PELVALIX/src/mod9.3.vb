@@ -37,7 +37,7 @@ Partial Public Module mod9
         ' This loop runs the goals query and fills NAZEV_SORT with an upper-cased form of each
         ' NAZEV, for case-insensitive sorting.
         For Each cil As OSOBNICILE In VsechnyOsobniCile
-            cil.NAZEV_SORT = UCase(ZmenZnakyNaBezne(cil.NAZEV))
+            cil.NAZEV_SORT = UCase(BezDK(cil.NAZEV))
         Next
         VsechnyDiety = (From dieta In myContext.DIETAs Order By dieta.NAZEV).Select(Function(dieta) dieta)
         VsechnyPohyblivosti = (From pohyb In myContext.POHYBLIVOSTs Order By pohyb.NAZEV).Select(Function(pohyb) pohyb)

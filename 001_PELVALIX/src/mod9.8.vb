@@ -449,6 +449,24 @@ Partial Public Module mod9
         End If
     End Sub
 
+    Public Sub ZobrazKartuCivilisty(ByVal myCivilista As CIVILISTA)
+        If myCivilista IsNot Nothing Then
+            ' Same as the worker card: an open card for the same diner is reused, Nothing does
+            ' nothing.
+            For Each f In frmStart.MdiChildren
+                If TypeOf f Is frmCivilista Then
+                    If DirectCast(f, frmCivilista).ID.Equals(myCivilista.ID) Then
+                        f.Activate()
+                        Exit Sub
+                    End If
+                End If
+            Next
+            Dim ff As New frmCivilista
+            ff.ID = myCivilista.ID
+            ff.Show()
+        End If
+    End Sub
+
     Public Sub ZobrazNovehoKlienta()
         ' Only one new-client window is open at a time.
         For Each f In frmStart.MdiChildren
