@@ -353,7 +353,7 @@ Public Enum VzdelavaciAktivityFormy
 End Enum
 
 ''' <summary>
-''' Typ nastavení uživatele (clsKonfiguraceUser.Typ). Uzivatel je výchozí a zobrazuje vše.
+''' Typ nastavení uživatele (clsKonfiguraceUser.typ). Uzivatel (0) je výchozí a zobrazuje vše.
 ''' </summary>
 Public Enum NastaveniTyp
     Uzivatel = 0
@@ -361,8 +361,8 @@ Public Enum NastaveniTyp
 End Enum
 
 ''' <summary>
-''' Typ obědů v nastavení uživatele. Zadny skryje rámeček obědů na kartě klienta; žádný typ
-''' nastavení tuto hodnotu nemá, takže rámeček se zobrazuje.
+''' Typ obědů v nastavení uživatele (clsKonfiguraceUser.typ). Zadny skryje rámeček obědů na kartě
+''' klienta; typ nastavení (NastaveniTyp) tuto hodnotu nikdy nemá, takže rámeček se zobrazuje.
 ''' </summary>
 Public Enum TypObedu
     Zadny = -1

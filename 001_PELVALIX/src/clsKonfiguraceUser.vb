@@ -51,11 +51,6 @@ Public Class clsKonfiguraceUser
 
     Public Property DlazdiceTrzby As Integer = 1
 
-    ''' <summary>
-    ''' Typ nastavení; Uzivatel zobrazuje na kartách klienta a pracovníka všechny záložky a obědy.
-    ''' </summary>
-    Public Property Typ As NastaveniTyp = NastaveniTyp.Uzivatel
-
     Public Property DispecerQrInterval As Integer = 30
     Public Property DispecerQrZvuk As Boolean = True
     Public Property DispecerQrWidth As Integer = 245
