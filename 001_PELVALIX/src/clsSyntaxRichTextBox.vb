@@ -45,7 +45,8 @@ Public Class clsSyntaxRichTextBox
             Obarvi("--[^\n]*", RegexOptions.None, Color.Green)
         Finally
             Me.Select(zacatek, delka)
-            Me.SelectionColor = Me.ForeColor
+            ' Text typed at the caret starts in the plain colour, not in the colour of the word before.
+            If delka = 0 Then Me.SelectionColor = Me.ForeColor
             barvim = False
         End Try
     End Sub
