@@ -158,4 +158,12 @@ Public Class frmDokumentKontrola
         Next
     End Sub
 
+    ''' <summary>
+    ''' A new document belongs to the check it was opened from (Kontrola, set before Show); 0 means
+    ''' none was given. A stored document keeps its link.
+    ''' </summary>
+    Private Sub frmDokument_Shown(sender As Object, e As EventArgs)
+        If tatoEntita.ID = 0 AndAlso Kontrola > 0 Then tatoEntita.KONTROLA = Kontrola
+    End Sub
+
 End Class

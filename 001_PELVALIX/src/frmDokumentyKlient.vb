@@ -137,4 +137,12 @@ Public Class frmDokumentyKlient
 
     End Sub
 
+    ''' <summary>
+    ''' A new document belongs to the client it was opened from (Klient, set before Show); 0 means
+    ''' none was given. A stored document keeps its link.
+    ''' </summary>
+    Private Sub frmDokument_Shown(sender As Object, e As EventArgs)
+        If tatoEntita.ID = 0 AndAlso Klient > 0 Then tatoEntita.KLIENT = Klient
+    End Sub
+
 End Class

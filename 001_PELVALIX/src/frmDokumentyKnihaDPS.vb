@@ -133,4 +133,12 @@ Public Class frmDokumentyKnihaDPS
         Next
     End Sub
 
+    ''' <summary>
+    ''' A new document belongs to the DPS book entry it was opened from (KnihaDPS, set before Show); 0 means
+    ''' none was given. A stored document keeps its link.
+    ''' </summary>
+    Private Sub frmDokument_Shown(sender As Object, e As EventArgs)
+        If tatoEntita.ID = 0 AndAlso KnihaDPS > 0 Then tatoEntita.KNIHADPS = KnihaDPS
+    End Sub
+
 End Class

@@ -120,4 +120,12 @@ Partial Public Class frmDokumentyPracovnik
             child.Enabled = enable
         Next
     End Sub
+    ''' <summary>
+    ''' A new document belongs to the worker it was opened from (Pracovnik, set before Show); 0 means
+    ''' none was given. A stored document keeps its link.
+    ''' </summary>
+    Private Sub frmDokument_Shown(sender As Object, e As EventArgs)
+        If tatoEntita.ID = 0 AndAlso Pracovnik > 0 Then tatoEntita.PRACOVNIK = Pracovnik
+    End Sub
+
 End Class

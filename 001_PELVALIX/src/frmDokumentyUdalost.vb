@@ -116,4 +116,12 @@ Partial Public Class frmDokumentyUdalost
     End Sub
 
 
+    ''' <summary>
+    ''' A new document belongs to the event it was opened from (Udalost, set before Show); 0 means
+    ''' none was given. A stored document keeps its link.
+    ''' </summary>
+    Private Sub frmDokument_Shown(sender As Object, e As EventArgs)
+        If tatoEntita.ID = 0 AndAlso Udalost > 0 Then tatoEntita.UDALOST = Udalost
+    End Sub
+
 End Class

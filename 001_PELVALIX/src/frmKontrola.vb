@@ -35,6 +35,14 @@ Friend Class frmKontrola
         End Get
     End Property
 
+    ''' <summary>
+    ''' A new check opened from a client card belongs to that client (Klient, set before Show); 0
+    ''' means none was given.
+    ''' </summary>
+    Private Sub frmKontrola_Shown(sender As Object, e As EventArgs)
+        If tatoEntita.ID = 0 AndAlso Klient > 0 Then tatoEntita.KLIENT = Klient
+    End Sub
+
     Private Sub frmKontrolaEdit_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Load
         myUserSettings = clsKonfiguraceUser.GetSingleton()
         PripojSearchLookUpEdit(cmbKlienti2, KlientiCache.GetList(), bsData, "KLIENT", True, False, False, False)

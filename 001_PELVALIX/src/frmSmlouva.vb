@@ -378,6 +378,49 @@ Friend Class frmSmlouva
         popupMenu.Show(sender, New Point(0, sender.Height))
     End Sub
 
+    ''' <summary>
+    ''' Adds several services at once. The menu item's Tag is the category ID, Nothing offers every
+    ''' current service. Services already on the contract are not offered. Each chosen service gets
+    ''' the catalogue price, subsidy and minutes as in frmUkony, and the lunch price for lunch
+    ''' services whose catalogue price is filled in.
+    ''' </summary>
+    Private Sub popupMenuKategoriUkonu_Click(sender As Object, e As EventArgs)
+        ' Saving first gives a new contract its ID.
+        If Not SaveData(False) Then Exit Sub
+
+        Dim kategorie As Object = CType(sender, ToolStripMenuItem).Tag
+        Dim naSmlouve As List(Of Integer) = (From u As UKONY In TatoEntitaProp.UKONies Select u.UKON).ToList
+        Dim nabidka As IQueryable(Of UKON) = From u In myContext.UKONs Where u.Aktualni
+        If kategorie IsNot Nothing Then
+            Dim kategorieID As Integer = CInt(kategorie)
+            nabidka = From u In nabidka Where u.UKONDOKATEGORIEs.Any(Function(k) k.KATEGORIE = kategorieID)
+        End If
+        Dim seznam As Dictionary(Of Integer, String) = (From u In nabidka.ToList Where Not naSmlouve.Contains(u.ID) Order By u.NAZEV).ToDictionary(Function(u) u.ID, Function(u) u.NAZEV)
+
+        If seznam.Count = 0 Then
+            InformacniHlaseni("Žádné další úkony k přidání.")
+            Exit Sub
+        End If
+
+        Dim vyber As New frmVyberZVicePolozek
+        vyber.Seznam = seznam
+        If vyber.ShowDialog() <> DialogResult.OK Then Exit Sub
+
+        For Each ukonID As Integer In vyber.Vybrane.Keys
+            Dim ukon As UKON = FindByID(Of UKON)(ukonID, myContext)
+            Dim novy As New UKONY
+            novy.UKONUKON = ukon
+            novy.CENA = ukon.BEZNACENA
+            novy.DOTACE = ukon.DOTACE
+            novy.CAS = ukon.CAS
+            If ukon.OBEDOVY AndAlso ukon.CENAOBEDA IsNot Nothing Then novy.CENAOBEDA = ukon.CENAOBEDA
+            novy.ROZHODNUTIROZHODNUTI = TatoEntitaProp
+        Next
+
+        SaveData(False)
+        NataZeniUkonu()
+    End Sub
+
     Public Sub Udalost()
         If chkUdalost.Checked Then
             Dim zamer As Date

@@ -71,4 +71,12 @@ Partial Public Class frmStiznost
     Private Sub frmHelpRequested(sender As Object, hlpevent As System.Windows.Forms.HelpEventArgs) Handles MyBase.HelpRequested
         napoveda("Evidence_stinosti")
     End Sub
+
+    ''' <summary>
+    ''' Accessibility clients get the same help topic as F1.
+    ''' </summary>
+    Private Sub frmStiznost_QueryAccessibilityHelp(sender As Object, e As QueryAccessibilityHelpEventArgs)
+        e.HelpKeyword = "Evidence_stinosti.html"
+        e.HelpString = "Evidence stížností"
+    End Sub
 End Class

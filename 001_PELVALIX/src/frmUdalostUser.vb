@@ -278,6 +278,21 @@ Public Class frmUdalostUser
 
     End Sub
 
+    ''' <summary>
+    ''' Rows grouped by Skupina (ENTITA) get the same plural labels as its cells, e.g. "Skupina:
+    ''' Klienti" instead of "Skupina: KLIENT".
+    ''' </summary>
+    Private Sub grdInvolveView_CustomDrawGroupRow(sender As Object, e As DevExpress.XtraGrid.Views.Base.RowObjectCustomDrawEventArgs)
+        Dim info As DevExpress.XtraGrid.Views.Grid.ViewInfo.GridGroupRowInfo = TryCast(e.Info, DevExpress.XtraGrid.Views.Grid.ViewInfo.GridGroupRowInfo)
+        If info Is Nothing OrElse Not colENTITA.Equals(info.Column) Then Return
+        Select Case CStr(info.EditValue)
+            Case "KLIENT"
+                info.GroupText = colENTITA.Caption & ": Klienti"
+            Case "PRACOVNIK"
+                info.GroupText = colENTITA.Caption & ": Pracovníci"
+        End Select
+    End Sub
+
     Private Sub btnInvolvePridatKlienta_Click(sender As Object, e As EventArgs) Handles btnInvolvePridatKlienta.Click
         Dim sf As frmSearchKlient2Filtr = New frmSearchKlient2Filtr
         sf.ShowDialog("Zvolte klienta, kterého se bude týkat událost")
