@@ -35,6 +35,14 @@ Friend Class frmKontrola
         End Get
     End Property
 
+    ''' <summary>
+    ''' A new check opened from a client card belongs to that client (Klient, set before Show); 0
+    ''' means none was given.
+    ''' </summary>
+    Private Sub frmKontrola_Shown(sender As Object, e As EventArgs)
+        If tatoEntita.ID = 0 AndAlso Klient > 0 Then tatoEntita.KLIENT = Klient
+    End Sub
+
     Private Sub frmKontrolaEdit_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Load
         myUserSettings = clsKonfiguraceUser.GetSingleton()
         PripojSearchLookUpEdit(cmbKlienti2, KlientiCache.GetList(), bsData, "KLIENT", True, False, False, False)
@@ -156,7 +164,7 @@ Friend Class frmKontrola
     Private Sub lnkVyberTextu_MouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lnkVyberTextu.MouseClick
         ' The menu shows NAZEV, and each item's Tag holds the full TEXT that VybranyText copies
         ' into the record.
-        Dim aSeznam = (From t In myContext.KONTROLATEXTs Order By t.NAZEV Select New bh(Of String, String)(t.NAZEV, t.TEXT)).ToList
+        Dim aSeznam = (From t In myContext.KONTROLATEXTs Order By t.NAZEV Select New With {t.NAZEV, t.TEXT}).ToList
 
         If aSeznam.Count = 0 Then
             InformacniHlaseni("Číselník 'Texty záznamů' neobsahuje žádné položky. Přidejte texty pomocí nabídky: Nastavení / Číselníky / Texty záznamů.")
