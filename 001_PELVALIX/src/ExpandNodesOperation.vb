@@ -6,9 +6,8 @@ Class ExpandNodesOperation
         Me.agenda = agenda
     End Sub
     Public Overrides Sub Execute(ByVal node As DevExpress.XtraTreeList.Nodes.TreeListNode)
-        ' Is compares references, so only this exact TypAgendy instance matches; a non-TypAgendy
-        ' value throws InvalidCastException.
-        If node.Level = 0 AndAlso node.GetValue("INFOPANEL") IsNot Nothing AndAlso DirectCast(node.GetValue("INFOPANEL"), TypAgendy) Is agenda Then
+        ' A non-TypAgendy value throws InvalidCastException.
+        If node.Level = 0 AndAlso node.GetValue("INFOPANEL") IsNot Nothing AndAlso DirectCast(node.GetValue("INFOPANEL"), TypAgendy) = agenda Then
             node.ExpandAll()
         End If
     End Sub

@@ -480,7 +480,7 @@ Partial Friend Class frmKlient
                 smlouva = FindSmlouva(id, myContext)
                 ' Counts only care entries with POCET > 0 on this contract's services. Those
                 ' entries are named in the warning as deleted together with the contract.
-                Dim xxx As Integer = myContext.PECEs.Where(Function(p) p.UKONYUKONY.ROZHODNUTI.ID = smlouva.ID And p.POCET > 0).Select(Function(p) p).Count
+                Dim xxx As Integer = myContext.PECEs.Where(Function(p) p.UKONYUKONY.ROZHODNUTI = smlouva.ID And p.POCET > 0).Select(Function(p) p).Count
                 If xxx > 0 Then
                     Message = DotazovaciHlaseni($"'{smlouva.DZAHAJENI}' - opravdu odstranit tuto smlouvu ze seznamu? Již na ní byly provedeny úkony ({xxx}). Ty budou rovněž smazány.")
                     If Message = MsgBoxResult.Yes Then

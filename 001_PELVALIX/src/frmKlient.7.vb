@@ -69,7 +69,7 @@ Partial Friend Class frmKlient
         grdIPPView.BestFitColumns()
 
         grdIPPView.FormatConditions.Clear()
-        VytvorFormatCondition(grdIPPView, "[ZAMEK] == True", , FontStyle.Regular, Color.Silver)
+        VytvorFormatCondition(grdIPPView, "[ZAMEK] == True", "", FontStyle.Regular, Color.Silver)
 
         LoadLayout(grdIPPView, TypAgendy.Klienti_IPP)
 

@@ -25,7 +25,7 @@ Partial Public Class frmKnihaDPSFiltr
         Call PripojComboText(Me.cmbDPS, VsechnaDPS,"NAZEV", Me.bsFiltr, "DPS")
 
         ' Swapping in the instance refreshes every bound control.
-        Me.bsFiltr.DataSource = Filtr()
+        Me.bsFiltr.DataSource = Filtr
     End Sub
 
 End Class

@@ -88,7 +88,7 @@ Module modDevExpress
     ''' are Color.Empty and are skipped. The column and expression checks only report in the IDE,
     ''' and the condition is added even when they fail.
     ''' </summary>
-    Public Sub VytvorFormatCondition(grdView As GridView, vyraz As String, sloupec As String, style As FontStyle, Optional backColor1 As Color = Nothing, Optional backColor2 As Color = Nothing, Optional foreColor As Color = Nothing, Optional highPriority As Boolean = False)
+    Public Sub VytvorFormatCondition(grdView As GridView, vyraz As String, sloupec As String, style As FontStyle, Optional backColor1 As Color = Nothing, Optional backColor2 As Color = Nothing, Optional foreColor As Color = Nothing, Optional highPriority As Boolean = False, Optional GridActiveCell As Boolean = False)
         Dim fc As New StyleFormatCondition
         With fc
             ' Charset 238 is the GDI East European set, which carries the Czech diacritics.
@@ -111,7 +111,8 @@ Module modDevExpress
             End If
             .Condition = FormatConditionEnum.Expression
             .Expression = vyraz
-            .Appearance.Options.HighPriority = highPriority
+            ' GridActiveCell keeps the style on the focused (active) cell too.
+            .Appearance.Options.HighPriority = highPriority Or GridActiveCell
         End With
         If modStart.IsIDE And Not fc.IsValid Then
             ChyboveHlaseni($"XtraGrid.StyleFormatCondition. Výraz není validní. Výraz='{vyraz}'")

@@ -20,15 +20,15 @@ Partial Public Module modul
         Dim L As New ImageList
         L.ImageSize = New Size(16, 16)
         L.ColorDepth = ColorDepth.Depth16Bit
-        For Each val In q
-            If val.BARVA IsNot Nothing Then
+        For Each polozka In q
+            If polozka.BARVA IsNot Nothing Then
                 ' Stored colours may lack an alpha byte, so OR-ing in &HFF000000 makes every icon
                 ' fully opaque. For example, 0x00FF0000 becomes 0xFFFF0000, which is solid red.
-                L.Images.Add(val.NAZEV, VytvorBarevnyKolecko(Color.FromArgb(val.BARVA.Value Or &HFF000000)))
+                L.Images.Add(polozka.NAZEV, VytvorBarevnyKolecko(Color.FromArgb(polozka.BARVA.Value Or &HFF000000)))
             Else
                 ' A district without a colour still gets an entry under its name, so a lookup by
                 ' name always finds an image.
-                L.Images.Add(val.NAZEV, My.Resources.void16x16)
+                L.Images.Add(polozka.NAZEV, My.Resources.void16x16)
             End If
         Next
 
@@ -60,11 +60,11 @@ Partial Public Module modul
         Dim L As New ImageList
         L.ImageSize = New Size(16, 16)
         L.ColorDepth = ColorDepth.Depth16Bit
-        For Each val In q
-            If val.BARVA IsNot Nothing Then
-                L.Images.Add(val.NAZEV, VytvorBarevnyKolecko(Color.FromArgb(val.BARVA.Value Or &HFF000000)))
+        For Each polozka In q
+            If polozka.BARVA IsNot Nothing Then
+                L.Images.Add(polozka.NAZEV, VytvorBarevnyKolecko(Color.FromArgb(polozka.BARVA.Value Or &HFF000000)))
             Else
-                L.Images.Add(val.NAZEV, My.Resources.void16x16)
+                L.Images.Add(polozka.NAZEV, My.Resources.void16x16)
             End If
         Next
         If aVsechny = True Then
@@ -82,11 +82,11 @@ Partial Public Module modul
         Dim ImageList As New ImageList
         ImageList.ImageSize = New Size(16, 16)
         ImageList.ColorDepth = ColorDepth.Depth16Bit
-        For Each val In q
-            If val.BARVA IsNot Nothing Then
-                ImageList.Images.Add(val.NAZEV, VytvorBarevnyKolecko(Color.FromArgb(val.BARVA.Value Or &HFF000000)))
+        For Each polozka In q
+            If polozka.BARVA IsNot Nothing Then
+                ImageList.Images.Add(polozka.NAZEV, VytvorBarevnyKolecko(Color.FromArgb(polozka.BARVA.Value Or &HFF000000)))
             Else
-                ImageList.Images.Add(val.NAZEV, My.Resources.void16x16)
+                ImageList.Images.Add(polozka.NAZEV, My.Resources.void16x16)
             End If
         Next
         Return ImageList
@@ -109,12 +109,12 @@ Partial Public Module modul
         Dim L As New ImageList
         L.ImageSize = New Size(16, 16)
         L.ColorDepth = ColorDepth.Depth16Bit
-        For Each val In q
-            If val.BARVA IsNot Nothing Then
+        For Each polozka In q
+            If polozka.BARVA IsNot Nothing Then
                 ' Routes use a car-shaped icon instead of the circle used for districts and tasks.
-                L.Images.Add(val.NAZEV, VytvorBarevnyAuto(Color.FromArgb(val.BARVA.Value Or &HFF000000)))
+                L.Images.Add(polozka.NAZEV, VytvorBarevnyAuto(Color.FromArgb(polozka.BARVA.Value Or &HFF000000)))
             Else
-                L.Images.Add(val.NAZEV, My.Resources.void16x16)
+                L.Images.Add(polozka.NAZEV, My.Resources.void16x16)
             End If
         Next
         If aVsechny = True Then
