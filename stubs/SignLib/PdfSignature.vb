@@ -194,7 +194,108 @@ Namespace SignLib.Pdf
                 signer.SignedAttributes.Add(New Pkcs9SigningTime(Date.Now))
             End If
             cms.ComputeSignature(signer, True)
-            Return cms.Encode()
+            If TimeStamping.ServerUrl Is Nothing Then Return cms.Encode()
+            Return AddTimestamp(cms.Encode())
+        End Function
+
+        ' Asks the timestamp server (RFC 3161) to stamp the signature value and adds the token to
+        ' the signer as its signature-time-stamp attribute.
+        Private Function AddTimestamp(ByVal cms As Byte()) As Byte()
+            Dim contentInfo = Children(cms)(0).Value
+            Dim outer = Children(contentInfo)
+            Dim signedData = Children(Children(outer(1).Value)(0).Value)
+            Dim last As Integer = signedData.Count - 1
+            Dim signerInfos = Children(signedData(last).Value)
+            Dim signerInfo = Children(signerInfos(0).Value)
+            Dim signature As Byte() = signerInfo.First(Function(c) c.Key = &H4).Value
+
+            Dim token As Byte() = RequestTimestamp(signature)
+            Dim oid As Byte() = {&H2A, &H86, &H48, &H86, &HF7, &HD, &H1, &H9, &H10, &H2, &HE}
+            signerInfo.Add(New KeyValuePair(Of Byte, Byte())(&HA1, Tlv(&H30, Tlv(&H6, oid).Concat(Tlv(&H31, token)).ToArray())))
+            signerInfos(0) = New KeyValuePair(Of Byte, Byte())(&H30, Join(signerInfo))
+            signedData(last) = New KeyValuePair(Of Byte, Byte())(&H31, Join(signerInfos))
+            outer(1) = New KeyValuePair(Of Byte, Byte())(&HA0, Tlv(&H30, Join(signedData)))
+            Return Tlv(&H30, Join(outer))
+        End Function
+
+        Private Function RequestTimestamp(ByVal signature As Byte()) As Byte()
+            Dim hash As Byte()
+            Using sha As SHA256 = SHA256.Create()
+                hash = sha.ComputeHash(signature)
+            End Using
+            Dim nonce(7) As Byte
+            Using random = RandomNumberGenerator.Create()
+                random.GetBytes(nonce)
+            End Using
+            nonce(0) = CByte(nonce(0) And &H7F)
+            Dim sha256Oid As Byte() = {&H60, &H86, &H48, &H1, &H65, &H3, &H4, &H2, &H1}
+            Dim imprint As Byte() = Tlv(&H30, Tlv(&H30, Tlv(&H6, sha256Oid).Concat({CByte(&H5), CByte(0)}).ToArray()).Concat(Tlv(&H4, hash)).ToArray())
+            Dim request As Byte() = Tlv(&H30, New Byte() {&H2, &H1, &H1}.Concat(imprint).Concat(Tlv(&H2, nonce)).Concat({CByte(&H1), CByte(&H1), CByte(&HFF)}).ToArray())
+
+            Dim web = CType(Net.WebRequest.Create(TimeStamping.ServerUrl), Net.HttpWebRequest)
+            web.Method = "POST"
+            web.ContentType = "application/timestamp-query"
+            web.ContentLength = request.Length
+            Using body = web.GetRequestStream()
+                body.Write(request, 0, request.Length)
+            End Using
+            Dim response As Byte()
+            Using answer = web.GetResponse(), input = answer.GetResponseStream(), copy As New MemoryStream()
+                input.CopyTo(copy)
+                response = copy.ToArray()
+            End Using
+
+            ' TimeStampResp: the status (0 granted, 1 granted with changes) and the token.
+            Dim parts = Children(Children(response)(0).Value)
+            Dim status As Byte() = Children(parts(0).Value)(0).Value
+            If status.Length <> 1 OrElse status(0) > 1 OrElse parts.Count < 2 Then Throw New CryptographicException("Server časových razítek razítko odmítl.")
+            Return Tlv(parts(1).Key, parts(1).Value)
+        End Function
+
+        ' The DER elements (tag, content) that follow each other in data.
+        Private Shared Function Children(ByVal data As Byte()) As List(Of KeyValuePair(Of Byte, Byte()))
+            Dim list As New List(Of KeyValuePair(Of Byte, Byte()))
+            Dim i As Integer = 0
+            While i < data.Length
+                Dim tag As Byte = data(i)
+                Dim length As Integer = data(i + 1)
+                i += 2
+                If length > &H7F Then
+                    Dim count As Integer = length And &H7F
+                    length = 0
+                    For k As Integer = 1 To count
+                        length = (length << 8) Or data(i)
+                        i += 1
+                    Next
+                End If
+                Dim value(length - 1) As Byte
+                Array.Copy(data, i, value, 0, length)
+                list.Add(New KeyValuePair(Of Byte, Byte())(tag, value))
+                i += length
+            End While
+            Return list
+        End Function
+
+        Private Shared Function Tlv(ByVal tag As Byte, ByVal content As Byte()) As Byte()
+            Dim result As New List(Of Byte) From {tag}
+            If content.Length < &H80 Then
+                result.Add(CByte(content.Length))
+            Else
+                Dim length As New List(Of Byte)
+                Dim n As Integer = content.Length
+                While n > 0
+                    length.Insert(0, CByte(n And &HFF))
+                    n >>= 8
+                End While
+                result.Add(CByte(&H80 Or length.Count))
+                result.AddRange(length)
+            End If
+            result.AddRange(content)
+            Return result.ToArray()
+        End Function
+
+        Private Shared Function Join(ByVal elements As List(Of KeyValuePair(Of Byte, Byte()))) As Byte()
+            Return elements.SelectMany(Function(e) Tlv(e.Key, e.Value)).ToArray()
         End Function
 
         Private Function DigestOid() As String
