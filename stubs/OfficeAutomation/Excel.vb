@@ -39,22 +39,17 @@ Namespace OfficeAutomation.Excel
                 Return _visible
             End Get
             Set(value As Boolean)
-                If value AndAlso Not _visible Then
-                    Dim handler As EventHandler = Nothing
-                    handler = Sub(sender, e)
-                                  RemoveHandler System.Windows.Forms.Application.Idle, handler
-                                  For Each book In _workbooks.Items
-                                      If Not book.Shown Then
-                                          book.Shown = True
-                                          Display.SaveAndOpen(book.Name, ".xlsx", AddressOf book.SaveXlsx)
-                                      End If
-                                  Next
-                              End Sub
-                    AddHandler System.Windows.Forms.Application.Idle, handler
-                End If
+                If value AndAlso Not _visible Then Global.OfficeAutomation.Display.WhenIdle(AddressOf ShowWorkbooks)
                 _visible = value
             End Set
         End Property
+
+        Private Sub ShowWorkbooks()
+            For Each book In _workbooks.Items.Where(Function(b) Not b.Shown)
+                book.Shown = True
+                Global.OfficeAutomation.Display.SaveAndOpen(book.Name, ".xlsx", AddressOf book.SaveXlsx)
+            Next
+        End Sub
 
         Public Property UserControl As Boolean
 

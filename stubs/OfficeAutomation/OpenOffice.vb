@@ -55,7 +55,7 @@ Namespace OfficeAutomation.OpenOffice
                 Next
                 If asTemplate IsNot Nothing AndAlso Not CBool(asTemplate) Then
                     If Not System.IO.File.Exists(file) Then Throw New FileNotFoundException("Soubor nebyl nalezen.", file)
-                    Global.OfficeAutomation.Display.ShowWhenIdle(Path.GetFileNameWithoutExtension(file), "", Sub(unused) Process.Start(New ProcessStartInfo(file) With {.UseShellExecute = True}))
+                    Global.OfficeAutomation.Display.WhenIdle(Sub() Global.OfficeAutomation.Display.Open(file))
                     Return New OpenedFile(file)
                 End If
                 document = New TextDocument(file)
@@ -63,7 +63,7 @@ Namespace OfficeAutomation.OpenOffice
                 Throw New ArgumentException(String.Format("Adresu '{0}' nelze otevřít.", URL))
             End If
             Dim shown = CType(document, IShownDocument)
-            Global.OfficeAutomation.Display.ShowWhenIdle("dokument", "", Sub(unused) shown.ShowIfOpen())
+            Global.OfficeAutomation.Display.WhenIdle(AddressOf shown.ShowIfOpen)
             Return document
         End Function
 

@@ -43,25 +43,14 @@ Namespace OfficeAutomation.Word
                 Return _visible
             End Get
             Set(value As Boolean)
-                If value AndAlso Not _visible Then
-                    Dim handler As EventHandler = Nothing
-                    handler = Sub(sender, e)
-                                  RemoveHandler System.Windows.Forms.Application.Idle, handler
-                                  ShowDocuments()
-                              End Sub
-                    AddHandler System.Windows.Forms.Application.Idle, handler
-                End If
+                If value AndAlso Not _visible Then Global.OfficeAutomation.Display.WhenIdle(AddressOf ShowDocuments)
                 _visible = value
             End Set
         End Property
 
         Private Sub ShowDocuments()
             For Each file In _documents.Opened
-                Try
-                    Process.Start(New ProcessStartInfo(file) With {.UseShellExecute = True})
-                Catch ex As Exception
-                    System.Windows.Forms.MessageBox.Show(String.Format("Dokument {0} nelze otevřít: {1}", file, ex.Message))
-                End Try
+                Global.OfficeAutomation.Display.Open(file)
             Next
             _documents.Opened.Clear()
             For Each item In _documents.Items.Where(Function(d) Not d.Shown).ToList()

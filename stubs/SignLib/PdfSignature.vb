@@ -1,7 +1,9 @@
 ' Stand-in for SignLib.Pdf: PdfSignature signs a PDF with an X509 certificate. The signature is a
-' detached CMS (System.Security.Cryptography.Pkcs SignedCms) over the PDF's byte range, written
-' with an invisible signature field and its signature dictionary as an incremental update
-' appended to the document. The licence string is accepted as given.
+' detached CMS (System.Security.Cryptography.Pkcs SignedCms) over the PDF's byte range, stamped by
+' the RFC 3161 server in TimeStamping.ServerUrl when one is set, and written with an invisible
+' signature field and its signature dictionary as an incremental update appended to the
+' document. The visible-signature settings (text, position, pages) are held but not drawn. The
+' licence string is accepted as given.
 Imports System.IO
 Imports System.IO.Compression
 Imports System.Security.Cryptography
