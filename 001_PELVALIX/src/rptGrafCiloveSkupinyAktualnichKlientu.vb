@@ -1,0 +1,19 @@
+''' <summary>
+''' Pie of clients active in the period by target group (spGrafCiloveSkupinyAktualnichKlientu: SKUPINA,
+''' CELKEM), with the rows listed under it.
+''' </summary>
+Public Class rptGrafCiloveSkupinyAktualnichKlientu
+
+    Public Sub New(ByVal nadpis As String)
+        MyBase.New()
+        InitializeComponent()
+        ' Set after InitializeComponent, which would otherwise replace the caller's heading.
+        Me.lblNadpis.Text = nadpis
+    End Sub
+
+    Private Sub rptGrafCiloveSkupinyAktualnichKlientu_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
+        ' The chart reads the same rows as the detail band, so the caller must assign DataSource
+        ' before the report runs.
+        Me.graf.DataSource = Me.DataSource
+    End Sub
+End Class

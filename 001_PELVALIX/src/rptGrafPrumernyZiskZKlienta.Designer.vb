@@ -1,0 +1,209 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Public Class rptGrafPrumernyZiskZKlienta
+    Inherits clsWelberioBimonthlyReport
+
+    Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
+        MyBase.Dispose(disposing)
+    End Sub
+
+    Private WithEvents ReportFooter As GrapeCity.ActiveReports.SectionReportModel.ReportFooter
+    Private WithEvents PageFooter As GrapeCity.ActiveReports.SectionReportModel.PageFooter
+    Private WithEvents Detail As GrapeCity.ActiveReports.SectionReportModel.Detail
+    Private WithEvents PageHeader As GrapeCity.ActiveReports.SectionReportModel.PageHeader
+    Private WithEvents ReportHeader As GrapeCity.ActiveReports.SectionReportModel.ReportHeader
+    Private WithEvents lblNadpis As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents graf As GrapeCity.ActiveReports.SectionReportModel.ChartControl
+    Private WithEvents lbl1 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtMesic As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents lbl2 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtPocet As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents lbl3 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtSoucet As GrapeCity.ActiveReports.SectionReportModel.TextBox
+    Private WithEvents lbl4 As GrapeCity.ActiveReports.SectionReportModel.Label
+    Private WithEvents txtPrumer As GrapeCity.ActiveReports.SectionReportModel.TextBox
+
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.lblNadpis = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.graf = New GrapeCity.ActiveReports.SectionReportModel.ChartControl()
+        Dim ChartArea1 As GrapeCity.ActiveReports.Chart.ChartArea = New GrapeCity.ActiveReports.Chart.ChartArea()
+        Dim Series1 As GrapeCity.ActiveReports.Chart.Series = New GrapeCity.ActiveReports.Chart.Series()
+        Me.lbl1 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtMesic = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.lbl2 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtPocet = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.lbl3 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtSoucet = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.lbl4 = New GrapeCity.ActiveReports.SectionReportModel.Label()
+        Me.txtPrumer = New GrapeCity.ActiveReports.SectionReportModel.TextBox()
+        Me.ReportHeader = New GrapeCity.ActiveReports.SectionReportModel.ReportHeader()
+        Me.PageHeader = New GrapeCity.ActiveReports.SectionReportModel.PageHeader()
+        Me.Detail = New GrapeCity.ActiveReports.SectionReportModel.Detail()
+        Me.PageFooter = New GrapeCity.ActiveReports.SectionReportModel.PageFooter()
+        Me.ReportFooter = New GrapeCity.ActiveReports.SectionReportModel.ReportFooter()
+        '
+        'ReportHeader
+        '
+        Me.ReportHeader.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.lblNadpis, Me.graf})
+        Me.ReportHeader.Height = 4.5!
+        Me.ReportHeader.Name = "ReportHeader"
+        '
+        'PageHeader
+        '
+        Me.PageHeader.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.lbl1, Me.lbl2, Me.lbl3, Me.lbl4})
+        Me.PageHeader.Height = 0.2!
+        Me.PageHeader.Name = "PageHeader"
+        '
+        'Detail
+        '
+        Me.Detail.Controls.AddRange(New GrapeCity.ActiveReports.SectionReportModel.ARControl() {Me.txtMesic, Me.txtPocet, Me.txtSoucet, Me.txtPrumer})
+        Me.Detail.Height = 0.2!
+        Me.Detail.Name = "Detail"
+        '
+        'PageFooter
+        '
+        Me.PageFooter.Height = 0!
+        Me.PageFooter.Name = "PageFooter"
+        '
+        'ReportFooter
+        '
+        Me.ReportFooter.Height = 0!
+        Me.ReportFooter.Name = "ReportFooter"
+        '
+        'lblNadpis
+        '
+        Me.lblNadpis.ClassName = "Heading1"
+        Me.lblNadpis.Height = 0.3090551!
+        Me.lblNadpis.Left = 0!
+        Me.lblNadpis.Name = "lblNadpis"
+        Me.lblNadpis.Text = "Průměrný zisk z klienta"
+        Me.lblNadpis.Top = 0!
+        Me.lblNadpis.Width = 7.086615!
+        '
+        'graf
+        '
+        ChartArea1.Name = "defaultArea"
+        Me.graf.ChartAreas.AddRange(New GrapeCity.ActiveReports.Chart.ChartArea() {ChartArea1})
+        Me.graf.Height = 4.0!
+        Me.graf.Left = 0!
+        Me.graf.Name = "graf"
+        Series1.ChartArea = ChartArea1
+        Series1.Name = "Series1"
+        Series1.Type = GrapeCity.ActiveReports.Chart.ChartType.Bar2D
+        Series1.ValueMembersY = "prumer"
+        Series1.ValueMemberX = "mesic"
+        Me.graf.Series.AddRange(New GrapeCity.ActiveReports.Chart.Series() {Series1})
+        Me.graf.Top = 0.4!
+        Me.graf.Width = 7.086615!
+        '
+        'lbl1
+        '
+        Me.lbl1.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.lbl1.Height = 0.2!
+        Me.lbl1.Left = 0.0000!
+        Me.lbl1.Name = "lbl1"
+        Me.lbl1.Style = "font-weight: bold; text-align: left"
+        Me.lbl1.Text = "Měsíc"
+        Me.lbl1.Top = 0!
+        Me.lbl1.Width = 1.5!
+        '
+        'txtMesic
+        '
+        Me.txtMesic.DataField = "mesic"
+        Me.txtMesic.Height = 0.2!
+        Me.txtMesic.Left = 0.0000!
+        Me.txtMesic.Name = "txtMesic"
+        Me.txtMesic.Style = "text-align: left"
+        Me.txtMesic.Text = Nothing
+        Me.txtMesic.Top = 0!
+        Me.txtMesic.Width = 1.5!
+        '
+        'lbl2
+        '
+        Me.lbl2.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.lbl2.Height = 0.2!
+        Me.lbl2.Left = 1.5000!
+        Me.lbl2.Name = "lbl2"
+        Me.lbl2.Style = "font-weight: bold; text-align: right"
+        Me.lbl2.Text = "Klientů"
+        Me.lbl2.Top = 0!
+        Me.lbl2.Width = 1.5!
+        '
+        'txtPocet
+        '
+        Me.txtPocet.DataField = "pocet"
+        Me.txtPocet.Height = 0.2!
+        Me.txtPocet.Left = 1.5000!
+        Me.txtPocet.Name = "txtPocet"
+        Me.txtPocet.OutputFormat = "#,##0"
+        Me.txtPocet.Style = "text-align: right"
+        Me.txtPocet.Text = Nothing
+        Me.txtPocet.Top = 0!
+        Me.txtPocet.Width = 1.5!
+        '
+        'lbl3
+        '
+        Me.lbl3.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.lbl3.Height = 0.2!
+        Me.lbl3.Left = 3.0000!
+        Me.lbl3.Name = "lbl3"
+        Me.lbl3.Style = "font-weight: bold; text-align: right"
+        Me.lbl3.Text = "Celkem"
+        Me.lbl3.Top = 0!
+        Me.lbl3.Width = 2.0!
+        '
+        'txtSoucet
+        '
+        Me.txtSoucet.DataField = "soucet"
+        Me.txtSoucet.Height = 0.2!
+        Me.txtSoucet.Left = 3.0000!
+        Me.txtSoucet.Name = "txtSoucet"
+        Me.txtSoucet.OutputFormat = "#,##0.00 Kč"
+        Me.txtSoucet.Style = "text-align: right"
+        Me.txtSoucet.Text = Nothing
+        Me.txtSoucet.Top = 0!
+        Me.txtSoucet.Width = 2.0!
+        '
+        'lbl4
+        '
+        Me.lbl4.Border.BottomStyle = GrapeCity.ActiveReports.BorderLineStyle.Solid
+        Me.lbl4.Height = 0.2!
+        Me.lbl4.Left = 5.0000!
+        Me.lbl4.Name = "lbl4"
+        Me.lbl4.Style = "font-weight: bold; text-align: right"
+        Me.lbl4.Text = "Průměr na klienta"
+        Me.lbl4.Top = 0!
+        Me.lbl4.Width = 2.0!
+        '
+        'txtPrumer
+        '
+        Me.txtPrumer.DataField = "prumer"
+        Me.txtPrumer.Height = 0.2!
+        Me.txtPrumer.Left = 5.0000!
+        Me.txtPrumer.Name = "txtPrumer"
+        Me.txtPrumer.OutputFormat = "#,##0.00 Kč"
+        Me.txtPrumer.Style = "text-align: right"
+        Me.txtPrumer.Text = Nothing
+        Me.txtPrumer.Top = 0!
+        Me.txtPrumer.Width = 2.0!
+        '
+        'rptGrafPrumernyZiskZKlienta
+        '
+        Me.MasterReport = False
+        Me.PageSettings.Margins.Bottom = 0.5905512!
+        Me.PageSettings.Margins.Left = 0.5905512!
+        Me.PageSettings.Margins.Right = 0.5905512!
+        Me.PageSettings.Margins.Top = 0.5905512!
+        Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4
+        Me.PrintWidth = 7.086615!
+        Me.Sections.Add(Me.ReportHeader)
+        Me.Sections.Add(Me.PageHeader)
+        Me.Sections.Add(Me.Detail)
+        Me.Sections.Add(Me.PageFooter)
+        Me.Sections.Add(Me.ReportFooter)
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-family: Arial; font-style: normal; text-decoration: none; font-weight: normal; font-size: 10pt; color: Black", "Normal"))
+        Me.StyleSheet.Add(New DDCssLib.StyleSheetRule("font-size: 16pt; font-weight: bold", "Heading1", "Normal"))
+
+    End Sub
+
+End Class
