@@ -30,7 +30,7 @@ Public Class frmSetreni2
     End Property
 
     Private Sub frmSetreni2_Load(sender As Object, e As EventArgs) Handles Me.Load
-        PripojCombo(cmbPracovnik, VsechnyAktualniPecovatelky, "key", "value", bsData, "PRACOVNIK")
+        PripojCombo(cmbPracovnik, VsechnyPecovatelky, "key", "value", bsData, "PRACOVNIK")
         bsData.DataSource = tatoEntita
         NastavMaxLength(Me)
     End Sub
