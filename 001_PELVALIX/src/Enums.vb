@@ -201,13 +201,6 @@ Public Enum TypAgendy
     ''' Add new members after this one; appending leaves every existing numeric value unchanged.
     ''' </summary>
     Pece2023
-
-    ''' <summary>
-    ''' Obecné názvy agend v NahrajAgendu; mají hodnotu agendy, kterou otevírají.
-    ''' </summary>
-    AGENDA_KONTAKTY = Kontakty
-    AGENDA_KLIENTI = Klienti
-    AGENDA_SPOJE = Platba_Spojeny
 End Enum
 
 Public Enum ReportSeznamStravnikuTyp

@@ -279,11 +279,11 @@ Partial Public Module modul
             VytvorAktivujOknoFrmTabulka(Agenda, pravo)
         Else
             Select Case Agenda
-                Case TypAgendy.AGENDA_KONTAKTY
+                Case TypAgendy.Kontakty
                     VytvorAktivujOknoFrmTabulka(Agenda, pravo, param)
-                Case TypAgendy.AGENDA_KLIENTI
+                Case TypAgendy.Klienti
                     VytvorAktivujOknoFrmTabulka(Agenda, pravo, param)
-                Case TypAgendy.AGENDA_SPOJE
+                Case TypAgendy.Platba_Spojeny
                     VytvorAktivujOknoFrmTabulka(Agenda, pravo, param)
                 Case Else
                     VytvorAktivujOknoFrmTabulka(Agenda, pravo, param)
