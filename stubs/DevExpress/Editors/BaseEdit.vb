@@ -835,11 +835,24 @@ Namespace DevExpress.XtraEditors
                 b.Dispose()
             Next
             fButtonControls.Clear()
+            fButtonPanel.Controls.Clear()
+            fLeftPanel.Controls.Clear()
             Dim rightWidth = 0, leftWidth = 0
             Dim h = Math.Max(16, Height)
             For i = Properties.Buttons.Count - 1 To 0 Step -1
                 Dim eb = Properties.Buttons(i)
                 If Not eb.Visible Then Continue For
+                If eb.Kind = ButtonPredefines.SpinUp AndAlso eb.Image Is Nothing Then
+                    Dim spin = CreateSpinButtons(eb)
+                    If eb.IsLeft Then
+                        fLeftPanel.Controls.Add(spin)
+                        leftWidth += spin.Width
+                    Else
+                        fButtonPanel.Controls.Add(spin)
+                        rightWidth += spin.Width
+                    End If
+                    Continue For
+                End If
                 Dim b As New Button With {.Dock = DockStyle.Left, .FlatStyle = FlatStyle.Flat, .TabStop = False, .Tag = eb, .Enabled = eb.Enabled AndAlso Enabled}
                 b.FlatAppearance.BorderSize = 0
                 If eb.Image IsNot Nothing Then
@@ -867,6 +880,24 @@ Namespace DevExpress.XtraEditors
             fButtonPanel.Width = rightWidth
             fLeftPanel.Width = leftWidth
         End Sub
+
+        ''' <summary>An up/down pair for a spin button (the down half acts as a SpinDown button).</summary>
+        Private Function CreateSpinButtons(eb As EditorButton) As Control
+            Dim host As New Panel With {.Dock = DockStyle.Left, .Width = 16}
+            Dim up As New Button With {.Dock = DockStyle.Top, .FlatStyle = FlatStyle.Flat, .TabStop = False, .Tag = eb, .Text = "▴", .Font = New Font(Control.DefaultFont.FontFamily, 6), .Enabled = eb.Enabled AndAlso Enabled}
+            Dim down As New Button With {.Dock = DockStyle.Fill, .FlatStyle = FlatStyle.Flat, .TabStop = False, .Tag = New EditorButton(ButtonPredefines.SpinDown), .Text = "▾", .Font = up.Font, .Enabled = up.Enabled}
+            up.FlatAppearance.BorderSize = 0
+            down.FlatAppearance.BorderSize = 0
+            up.Height = Math.Max(8, Height \ 2)
+            AddHandler up.Click, AddressOf EditorButton_Click
+            AddHandler down.Click, AddressOf EditorButton_Click
+            host.Controls.Add(down)
+            host.Controls.Add(up)
+            fButtonControls.Add(up)
+            fButtonControls.Add(down)
+            AddHandler host.Resize, Sub() up.Height = Math.Max(8, host.Height \ 2)
+            Return host
+        End Function
 
         Private Sub EditorButton_Click(sender As Object, e As EventArgs)
             Dim eb = DirectCast(DirectCast(sender, Button).Tag, EditorButton)

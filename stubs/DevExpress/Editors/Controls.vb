@@ -287,7 +287,17 @@ Namespace DevExpress.XtraEditors.Controls
             OnChanged()
         End Sub
 
+        Private fDefault As EditorButton
+
+        ''' <summary>Adds the button an editor kind has by default; a later AddRange (as designers write it) replaces it.</summary>
+        Public Sub AddDefault(button As EditorButton)
+            Add(button)
+            fDefault = button
+        End Sub
+
         Public Sub AddRange(buttons As EditorButton())
+            If Count = 1 AndAlso Items(0) Is fDefault Then Clear()
+            fDefault = Nothing
             For Each b In buttons
                 Add(b)
             Next

@@ -404,8 +404,15 @@ Namespace DevExpress.XtraEditors.Repository
         Public Event ButtonPressed As ButtonPressedEventHandler
 
         Public Sub New()
+            Dim b = CreateDefaultButton()
+            If b IsNot Nothing Then fButtons.AddDefault(b)
             AddHandler fButtons.Changed, AddressOf OnPropertiesChanged
         End Sub
+
+        ''' <summary>The button this editor kind has until the designer's buttons replace it.</summary>
+        Protected Overridable Function CreateDefaultButton() As EditorButton
+            Return New EditorButton(ButtonPredefines.Ellipsis)
+        End Function
 
         Public ReadOnly Property Buttons As EditorButtonCollection
             Get
@@ -443,6 +450,10 @@ Namespace DevExpress.XtraEditors.Repository
         Public Event QueryCloseUp As CancelEventHandler
         Public Event CloseUp As CloseUpEventHandler
         Public Event Closed As EventHandler
+
+        Protected Overrides Function CreateDefaultButton() As EditorButton
+            Return New EditorButton(ButtonPredefines.Combo)
+        End Function
 
         Public Property AppearanceDropDown As New AppearanceObject
         Public Property PopupFormMinSize As Size
@@ -484,7 +495,6 @@ Namespace DevExpress.XtraEditors.Repository
 
         Public Sub New()
             AddHandler fItems.Changed, AddressOf OnPropertiesChanged
-            Buttons.Add(New EditorButton(ButtonPredefines.Combo))
         End Sub
 
         Public ReadOnly Property Items As ComboBoxItemCollection
@@ -561,10 +571,6 @@ Namespace DevExpress.XtraEditors.Repository
 
         Private ReadOnly fTime As New RepositoryItemTimeEdit
 
-        Public Sub New()
-            Buttons.Add(New EditorButton(ButtonPredefines.Combo))
-        End Sub
-
         Public ReadOnly Property VistaTimeProperties As RepositoryItemTimeEdit
             Get
                 Return fTime
@@ -608,9 +614,9 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemTimeEdit
         Inherits RepositoryItemButtonEdit
 
-        Public Sub New()
-            Buttons.Add(New EditorButton(ButtonPredefines.SpinUp))
-        End Sub
+        Protected Overrides Function CreateDefaultButton() As EditorButton
+            Return New EditorButton(ButtonPredefines.SpinUp)
+        End Function
 
         Public Property TimeEditStyle As Integer
         Public Property ShowMeridian As Boolean
@@ -633,9 +639,9 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemSpinEdit
         Inherits RepositoryItemButtonEdit
 
-        Public Sub New()
-            Buttons.Add(New EditorButton(ButtonPredefines.SpinUp))
-        End Sub
+        Protected Overrides Function CreateDefaultButton() As EditorButton
+            Return New EditorButton(ButtonPredefines.SpinUp)
+        End Function
 
         Public Property MinValue As Decimal
         Public Property MaxValue As Decimal
@@ -690,6 +696,10 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItemButtonEdit
 
         Public Event OpenLink As OpenLinkEventHandler
+
+        Protected Overrides Function CreateDefaultButton() As EditorButton
+            Return Nothing
+        End Function
 
         Public Property Caption As String = ""
         Public Property LinkColor As Color = Color.Blue
@@ -789,10 +799,6 @@ Namespace DevExpress.XtraEditors.Repository
         Private fValueMember As String = ""
 
         Public Event ProcessNewValue As ProcessNewValueEventHandler
-
-        Public Sub New()
-            Buttons.Add(New EditorButton(ButtonPredefines.Combo))
-        End Sub
 
         Public Property DataSource As Object
             Get
