@@ -956,7 +956,13 @@ Namespace DevExpress.XtraEditors.Repository
         End Function
     End Class
 
-    ''' <summary>Settings of lookups whose popup is a grid view (the view itself is declared with the grid).</summary>
+    ''' <summary>Settings of lookups whose popup is a grid view.</summary>
+    ''' <remarks>
+    ''' The grid part (stubs/DevExpress/Views) adds, in a Partial of this class or of
+    ''' RepositoryItemSearchLookUpEdit: View As DevExpress.XtraGrid.Views.Grid.GridView and
+    ''' PopulateViewColumns(); and it implements the partial methods of
+    ''' DevExpress.XtraGrid.Editors.SearchEditLookUpPopup (ListEditors.vb) to show that view in the popup.
+    ''' </remarks>
     Partial Public Class RepositoryItemGridLookUpEditBase
         Inherits RepositoryItemLookUpEditBase
 
