@@ -640,7 +640,7 @@ Namespace DevExpress.XtraEditors
             If Properties.PasswordChar <> Nothing Then fBox.PasswordChar = Properties.PasswordChar
             If Properties.Appearance.Options.UseTextOptions Then fBox.TextAlign = Properties.Appearance.TextOptions.ToHorizontalAlignment()
             Dim t As String = If(fEditing, GetEditText(), GetDisplayText())
-            If fBox.Text <> t Then fBox.Text = t
+            If fBox.Text <> t AndAlso Not fTyping Then fBox.Text = t
             If Not fEditing AndAlso RepositoryItem.IsNullValue(EditValue) AndAlso Properties.NullValuePrompt <> "" AndAlso t = "" Then
                 fBox.ForeColor = SystemColors.GrayText
                 fBox.Text = Properties.NullValuePrompt
@@ -674,14 +674,28 @@ Namespace DevExpress.XtraEditors
             Return text
         End Function
 
+        ''' <summary>True when each typed character sets the value (plain text); else the text is taken on Enter or leaving.</summary>
+        Protected Overridable ReadOnly Property CommitWhileTyping As Boolean
+            Get
+                Return Not Properties.IsNumericMask()
+            End Get
+        End Property
+
+        Private fTyping As Boolean
+
         Private Sub Box_TextChanged(sender As Object, e As EventArgs)
             If IsUpdatingDisplay Then Return
             If Not fEditing Then Return
-            If Properties.IsNumericMask() Then
+            If Not CommitWhileTyping Then
                 OnTextChanged(EventArgs.Empty)
                 Return
             End If
-            CommitTextCore()
+            fTyping = True
+            Try
+                CommitTextCore()
+            Finally
+                fTyping = False
+            End Try
         End Sub
 
         Private Sub CommitTextCore()
@@ -690,17 +704,8 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Protected Overrides Sub CommitText()
-            If fEditing AndAlso Not TextReadOnly Then
-                fUpdatingFromText = True
-                Try
-                    CommitTextCore()
-                Finally
-                    fUpdatingFromText = False
-                End Try
-            End If
+            If fEditing AndAlso Not TextReadOnly Then CommitTextCore()
         End Sub
-
-        Private fUpdatingFromText As Boolean
 
         Private Sub Box_Enter(sender As Object, e As EventArgs)
             fEditing = True
@@ -720,7 +725,7 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Private Sub Box_KeyDown(sender As Object, e As KeyEventArgs)
-            If e.KeyCode = Keys.Enter AndAlso Properties.ValidateOnEnterKey Then CommitText()
+            If e.KeyCode = Keys.Enter AndAlso Not CommitWhileTyping Then CommitText()
             If e.KeyCode = Keys.Delete AndAlso e.Control AndAlso Properties.AllowNullInput <> DefaultBoolean.False AndAlso Not TextReadOnly Then
                 SetEditValue(Nothing)
                 e.Handled = True

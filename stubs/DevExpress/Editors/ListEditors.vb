@@ -398,6 +398,12 @@ Namespace DevExpress.XtraEditors
             Return MyBase.GetDisplayText()
         End Function
 
+        Protected Overrides Function GetEditText() As String
+            Dim i = SelectedIndex
+            If i >= 0 Then Return Convert.ToString(GetListItems()(i))
+            Return MyBase.GetEditText()
+        End Function
+
         Protected Overrides Function ParseEditText(text As String) As Object
             Dim items = GetListItems()
             For Each it In items
@@ -582,6 +588,17 @@ Namespace DevExpress.XtraEditors
         Public Overrides Function GetDisplayText() As String
             Return Properties.GetDisplayText(EditValue)
         End Function
+
+        Protected Overrides Function GetEditText() As String
+            If RepositoryItem.IsNullValue(EditValue) Then Return ""
+            Return Properties.GetDisplayTextByKeyValue(EditValue)
+        End Function
+
+        Protected Overrides ReadOnly Property CommitWhileTyping As Boolean
+            Get
+                Return False
+            End Get
+        End Property
 
         ''' <summary>The DataSource row of the value, or Nothing.</summary>
         Public Function GetSelectedDataRow() As Object

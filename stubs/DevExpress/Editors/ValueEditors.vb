@@ -22,6 +22,12 @@ Namespace DevExpress.XtraEditors
             MyBase.New(item)
         End Sub
 
+        Protected Overrides ReadOnly Property CommitWhileTyping As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+
         Protected Overrides Function CreateRepositoryItem() As RepositoryItem
             Return New RepositoryItemDateEdit
         End Function
@@ -90,12 +96,6 @@ Namespace DevExpress.XtraEditors
             Return EditValue
         End Function
 
-        Protected Overrides ReadOnly Property TextReadOnly As Boolean
-            Get
-                Return MyBase.TextReadOnly
-            End Get
-        End Property
-
         Protected Overrides Function CreatePopupContent() As Control
             fCalendar = New MonthCalendar With {.MaxSelectionCount = 1, .ShowToday = Properties.ShowToday, .ShowWeekNumbers = Properties.ShowWeekNumbers}
             If Properties.MinValue <> DateTime.MinValue Then fCalendar.MinDate = Properties.MinValue
@@ -138,6 +138,12 @@ Namespace DevExpress.XtraEditors
             MyBase.New(item)
             AddHandler MaskBox.KeyDown, AddressOf Box_StepKeyDown
         End Sub
+
+        Protected Overrides ReadOnly Property CommitWhileTyping As Boolean
+            Get
+                Return False
+            End Get
+        End Property
 
         Protected Overrides Function CreateRepositoryItem() As RepositoryItem
             Return New RepositoryItemTimeEdit
@@ -213,6 +219,12 @@ Namespace DevExpress.XtraEditors
             If MyBase.EditValue Is Nothing Then SetEditValue(0D)
             IsModified = False
         End Sub
+
+        Protected Overrides ReadOnly Property CommitWhileTyping As Boolean
+            Get
+                Return False
+            End Get
+        End Property
 
         Protected Overrides Function CreateRepositoryItem() As RepositoryItem
             Return New RepositoryItemSpinEdit
@@ -300,6 +312,12 @@ Namespace DevExpress.XtraEditors
         Public Sub New(item As RepositoryItem)
             MyBase.New(item)
         End Sub
+
+        Protected Overrides ReadOnly Property CommitWhileTyping As Boolean
+            Get
+                Return False
+            End Get
+        End Property
 
         Protected Overrides Function CreateRepositoryItem() As RepositoryItem
             Return New RepositoryItemCalcEdit
@@ -575,9 +593,6 @@ Namespace DevExpress.XtraEditors
             fBox.Invalidate()
         End Sub
 
-        Protected Overrides Sub OnPaint(e As PaintEventArgs)
-            MyBase.OnPaint(e)
-        End Sub
     End Class
 
     ''' <summary>A picture editor over a PictureBox: the value is an Image (or the bytes of one).</summary>
