@@ -1,4 +1,4 @@
-' Stand-in for the DevExpress XtraEditors base controls (BaseControl, BaseEdit, TextEdit, MemoEdit, ButtonEdit, PopupBaseEdit): plain replacements built on WinForms controls, with only the members the programs call.
+' Stand-in for the DevExpress XtraEditors base controls (BaseControl, BaseEdit, TextEdit, ButtonEdit, PopupBaseEdit): plain replacements built on WinForms controls, with only the members the programs call.
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Windows.Forms
@@ -738,49 +738,6 @@ Namespace DevExpress.XtraEditors
                 If Not (Char.IsDigit(e.KeyChar) OrElse e.KeyChar = "-"c OrElse nfi.NumberDecimalSeparator.Contains(e.KeyChar) OrElse e.KeyChar = "."c OrElse e.KeyChar = ","c) Then e.Handled = True
             End If
         End Sub
-    End Class
-
-    ''' <summary>A multi-line text editor.</summary>
-    Public Class MemoEdit
-        Inherits TextEdit
-
-        Public Sub New()
-            Me.New(Nothing)
-        End Sub
-
-        Public Sub New(item As RepositoryItem)
-            MyBase.New(item)
-            MaskBox.Multiline = True
-            MaskBox.ScrollBars = Properties.ScrollBars
-            MaskBox.WordWrap = Properties.WordWrap
-            MaskBox.AcceptsReturn = True
-            Size = New Size(100, 96)
-        End Sub
-
-        Protected Overrides Function CreateRepositoryItem() As RepositoryItem
-            Return New RepositoryItemMemoEdit
-        End Function
-
-        Public Shadows ReadOnly Property Properties As RepositoryItemMemoEdit
-            Get
-                Return DirectCast(MyBase.Properties, RepositoryItemMemoEdit)
-            End Get
-        End Property
-
-        Protected Overrides Sub UpdateDisplayCore()
-            If MaskBox IsNot Nothing Then
-                MaskBox.ScrollBars = Properties.ScrollBars
-                MaskBox.WordWrap = Properties.WordWrap
-                MaskBox.AcceptsTab = Properties.AcceptsTab
-            End If
-            MyBase.UpdateDisplayCore()
-        End Sub
-
-        Public ReadOnly Property Lines As String()
-            Get
-                Return MaskBox.Lines
-            End Get
-        End Property
     End Class
 
     ''' <summary>A text editor with buttons beside the text (its Properties.Buttons); clicking one raises ButtonClick.</summary>

@@ -91,30 +91,10 @@ Namespace DevExpress.XtraEditors.Controls
         Ignore = 3
     End Enum
 
-    Public Enum PopupBorderStyles
-        [Default] = 0
-        Simple = 1
-        Flat = 2
-        Style3D = 3
-        NoBorder = 4
-    End Enum
-
     Public Enum ShowDropDown
         SingleClick = 0
         DoubleClick = 1
         Never = 2
-    End Enum
-
-    Public Enum PictureStoreMode
-        [Default] = 0
-        [Object] = 1
-        ByteArray = 2
-        Image = 3
-    End Enum
-
-    Public Enum TextEditValidateOnEnterKey
-        [False] = 0
-        [True] = 1
     End Enum
 
     ''' <summary>A button of a ButtonEdit (its kind or glyph, caption, side).</summary>
@@ -713,32 +693,6 @@ Namespace DevExpress.XtraEditors.Controls
 
     Public Delegate Sub CloseUpEventHandler(sender As Object, e As CloseUpEventArgs)
 
-    Public Class ConvertEditValueEventArgs
-        Inherits EventArgs
-
-        Public Sub New(value As Object)
-            Me.Value = value
-        End Sub
-
-        Public Property Value As Object
-        Public Property Handled As Boolean
-    End Class
-
-    Public Delegate Sub ConvertEditValueEventHandler(sender As Object, e As ConvertEditValueEventArgs)
-
-    Public Class ProcessNewValueEventArgs
-        Inherits EventArgs
-
-        Public Sub New(displayValue As Object)
-            Me.DisplayValue = displayValue
-        End Sub
-
-        Public Property DisplayValue As Object
-        Public Property Handled As Boolean
-    End Class
-
-    Public Delegate Sub ProcessNewValueEventHandler(sender As Object, e As ProcessNewValueEventArgs)
-
     Public Class OpenLinkEventArgs
         Inherits EventArgs
 
@@ -774,22 +728,6 @@ Namespace DevExpress.XtraEditors
         None = 1
         Horizontal = 2
         Vertical = 3
-    End Enum
-
-    Public Enum ImageAlignToText
-        None = 0
-        LeftTop = 1
-        LeftCenter = 2
-        LeftBottom = 3
-        RightTop = 4
-        RightCenter = 5
-        RightBottom = 6
-        TopLeft = 7
-        TopCenter = 8
-        TopRight = 9
-        BottomLeft = 10
-        BottomCenter = 11
-        BottomRight = 12
     End Enum
 
 End Namespace

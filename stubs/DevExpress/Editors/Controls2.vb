@@ -1,4 +1,4 @@
-' Stand-in for the DevExpress XtraEditors plain controls (SimpleButton, CheckButton, LabelControl, PanelControl, GroupControl, SplitContainerControl, XtraForm, XtraUserControl, XtraMessageBox, XtraScrollableControl, DXErrorProvider): plain replacements built on WinForms controls, with only the members the programs call.
+' Stand-in for the DevExpress XtraEditors plain controls (SimpleButton, CheckButton, LabelControl, SplitContainerControl, XtraScrollableControl) and the DXErrorProvider namespace: plain replacements built on WinForms controls, with only the members the programs call.
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Windows.Forms
@@ -310,7 +310,6 @@ Namespace DevExpress.XtraEditors
 
         Public Property LineVisible As Boolean
         Public Property ShowLineShadow As Boolean
-        Public Property ImageAlignToText As ImageAlignToText
 
         Public Property Image As Image
             Get
@@ -377,88 +376,6 @@ Namespace DevExpress.XtraEditors
 
         Protected Sub RaiseHyperlinkClick()
             RaiseEvent HyperlinkClick(Me, EventArgs.Empty)
-        End Sub
-    End Class
-
-    ''' <summary>A container panel with an optional border; Appearance.BackColor colours it.</summary>
-    Public Class PanelControl
-        Inherits BaseStyleControl
-
-        Public Sub New()
-            SetStyle(ControlStyles.ContainerControl Or ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer, True)
-            SetStyle(ControlStyles.Selectable, False)
-            Size = New Size(200, 100)
-        End Sub
-
-        Public Property ContentImage As Image
-        Public Property AutoScroll As Boolean
-
-        Protected Overrides Sub OnAppearanceChanged()
-            MyBase.OnAppearanceChanged()
-            If Not Appearance.BackColor.IsEmpty Then BackColor = Appearance.BackColor
-        End Sub
-
-        Public Overrides ReadOnly Property DisplayRectangle As Rectangle
-            Get
-                Dim r = MyBase.DisplayRectangle
-                If BorderStyle <> BorderStyles.NoBorder Then r.Inflate(-1, -1)
-                Return r
-            End Get
-        End Property
-
-        Protected Overrides Sub OnPaint(e As PaintEventArgs)
-            MyBase.OnPaint(e)
-            If BorderStyle <> BorderStyles.NoBorder Then
-                Dim c = If(Appearance.BorderColor.IsEmpty, SystemColors.ControlDark, Appearance.BorderColor)
-                ControlPaint.DrawBorder(e.Graphics, ClientRectangle, c, ButtonBorderStyle.Solid)
-            End If
-        End Sub
-    End Class
-
-    ''' <summary>A panel with a caption bar (Text) on top.</summary>
-    Public Class GroupControl
-        Inherits PanelControl
-
-        Public Property ShowCaption As Boolean = True
-        Public Property CaptionLocation As Locations = Locations.Top
-        Public Property AppearanceCaption As New AppearanceObject
-        Public Property CaptionImage As Image
-
-        Private ReadOnly Property CaptionHeight As Integer
-            Get
-                If Not ShowCaption Then Return 0
-                Return CaptionFont.Height + 6
-            End Get
-        End Property
-
-        Private ReadOnly Property CaptionFont As Font
-            Get
-                Return If(AppearanceCaption.HasFont, AppearanceCaption.Font, Font)
-            End Get
-        End Property
-
-        Public Overrides ReadOnly Property DisplayRectangle As Rectangle
-            Get
-                Dim r = MyBase.DisplayRectangle
-                Dim h = CaptionHeight
-                Return New Rectangle(r.X, r.Y + h, r.Width, Math.Max(0, r.Height - h))
-            End Get
-        End Property
-
-        Protected Overrides Sub OnTextChanged(e As EventArgs)
-            MyBase.OnTextChanged(e)
-            Invalidate()
-        End Sub
-
-        Protected Overrides Sub OnPaint(e As PaintEventArgs)
-            MyBase.OnPaint(e)
-            If Not ShowCaption Then Return
-            Dim r As New Rectangle(0, 0, Width, CaptionHeight)
-            Using b As New SolidBrush(SystemColors.ControlLight)
-                e.Graphics.FillRectangle(b, r)
-            End Using
-            TextRenderer.DrawText(e.Graphics, Text, CaptionFont, New Rectangle(4, 0, Width - 8, r.Height), If(AppearanceCaption.ForeColor.IsEmpty, SystemColors.ControlText, AppearanceCaption.ForeColor), TextFormatFlags.VerticalCenter Or TextFormatFlags.Left Or TextFormatFlags.EndEllipsis)
-            ControlPaint.DrawBorder(e.Graphics, ClientRectangle, SystemColors.ControlDark, ButtonBorderStyle.Solid)
         End Sub
     End Class
 
@@ -658,140 +575,17 @@ Namespace DevExpress.XtraEditors
         Panel2 = 2
     End Enum
 
-    ''' <summary>A form with DevExpress' look-and-feel settings (a plain WinForms form here).</summary>
-    Public Class XtraForm
-        Inherits Form
-
-        Public Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
-        Public Property Appearance As New AppearanceObject
-        Public Property AllowFormSkin As Boolean = True
-        Public Property AllowMdiBar As Boolean
-        Public Property IconOptions As Object
-    End Class
-
-    ''' <summary>A user control with DevExpress' look-and-feel settings.</summary>
-    Public Class XtraUserControl
-        Inherits UserControl
-
-        Public Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
-        Public Property Appearance As New AppearanceObject
-    End Class
-
-    ''' <summary>Message boxes, shown by the WinForms MessageBox.</summary>
-    Public NotInheritable Class XtraMessageBox
-
-        Private Sub New()
-        End Sub
-
-        Public Shared Property AllowHtmlText As Boolean
-
-        Private Shared Function Plain(text As String) As String
-            If AllowHtmlText Then Return ToolTipController.StripHtml(text)
-            Return text
-        End Function
-
-        Public Shared Function Show(text As String) As DialogResult
-            Return MessageBox.Show(Plain(text))
-        End Function
-
-        Public Shared Function Show(text As String, caption As String) As DialogResult
-            Return MessageBox.Show(Plain(text), caption)
-        End Function
-
-        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons) As DialogResult
-            Return MessageBox.Show(Plain(text), caption, buttons)
-        End Function
-
-        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
-            Return MessageBox.Show(Plain(text), caption, buttons, icon)
-        End Function
-
-        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon, defaultButton As MessageBoxDefaultButton) As DialogResult
-            Return MessageBox.Show(Plain(text), caption, buttons, icon, defaultButton)
-        End Function
-
-        Public Shared Function Show(owner As IWin32Window, text As String) As DialogResult
-            Return MessageBox.Show(owner, Plain(text))
-        End Function
-
-        Public Shared Function Show(owner As IWin32Window, text As String, caption As String) As DialogResult
-            Return MessageBox.Show(owner, Plain(text), caption)
-        End Function
-
-        Public Shared Function Show(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons) As DialogResult
-            Return MessageBox.Show(owner, Plain(text), caption, buttons)
-        End Function
-
-        Public Shared Function Show(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
-            Return MessageBox.Show(owner, Plain(text), caption, buttons, icon)
-        End Function
-
-        Public Shared Function Show(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon, defaultButton As MessageBoxDefaultButton) As DialogResult
-            Return MessageBox.Show(owner, Plain(text), caption, buttons, icon, defaultButton)
-        End Function
-    End Class
-
 End Namespace
 
 Namespace DevExpress.XtraEditors.DXErrorProvider
 
+    ''' <summary>Kinds of error marks (the programs only import this namespace).</summary>
     Public Enum ErrorType
         None = 0
         [Default] = 1
         Information = 2
         Warning = 3
         Critical = 4
-        User1 = 5
     End Enum
-
-    ''' <summary>Shows error texts next to controls, over a WinForms ErrorProvider.</summary>
-    Public Class DXErrorProvider
-        Inherits Component
-
-        Private ReadOnly fProvider As New ErrorProvider
-
-        Public Sub New()
-        End Sub
-
-        Public Sub New(container As IContainer)
-            If container IsNot Nothing Then container.Add(Me)
-        End Sub
-
-        Public Property ContainerControl As ContainerControl
-            Get
-                Return fProvider.ContainerControl
-            End Get
-            Set(value As ContainerControl)
-                fProvider.ContainerControl = value
-            End Set
-        End Property
-
-        Public Sub SetError(control As Control, errorText As String)
-            fProvider.SetError(control, errorText)
-        End Sub
-
-        Public Sub SetError(control As Control, errorText As String, errorType As ErrorType)
-            fProvider.SetError(control, errorText)
-        End Sub
-
-        Public Function GetError(control As Control) As String
-            Return fProvider.GetError(control)
-        End Function
-
-        Public ReadOnly Property HasErrors As Boolean
-            Get
-                Return False
-            End Get
-        End Property
-
-        Public Sub ClearErrors()
-            fProvider.Clear()
-        End Sub
-
-        Protected Overrides Sub Dispose(disposing As Boolean)
-            If disposing Then fProvider.Dispose()
-            MyBase.Dispose(disposing)
-        End Sub
-    End Class
 
 End Namespace

@@ -29,12 +29,6 @@ Namespace DevExpress.Data
         [Object] = 6
     End Enum
 
-    Public Enum CollectionChangeActionEx
-        Add = 1
-        Remove = 2
-        Refresh = 3
-    End Enum
-
     ''' <summary>Which rows were (un)selected: the row handle, or a refresh of the whole selection.</summary>
     Public Class SelectionChangedEventArgs
         Inherits EventArgs
@@ -53,10 +47,6 @@ Namespace DevExpress.Data
     End Class
 
     Public Delegate Sub SelectionChangedEventHandler(sender As Object, e As SelectionChangedEventArgs)
-
-    Public Enum UnboundSource
-        Auto = 0
-    End Enum
 
 End Namespace
 
@@ -140,44 +130,12 @@ Namespace DevExpress.LookAndFeel
         End Property
     End Class
 
-    Public Class DefaultLookAndFeel
-        Inherits Component
-
-        Public Sub New()
-        End Sub
-
-        Public Sub New(container As IContainer)
-            If container IsNot Nothing Then container.Add(Me)
-        End Sub
-
-        Public ReadOnly Property LookAndFeel As UserLookAndFeel
-            Get
-                Return UserLookAndFeel.Default
-            End Get
-        End Property
-    End Class
-
 End Namespace
 
 Namespace DevExpress.Skins
 
+    ''' <summary>The skin manager (the programs only import this namespace).</summary>
     Public Class SkinManager
-        Private Shared ReadOnly fDefault As New SkinManager
-
-        Public Shared ReadOnly Property [Default] As SkinManager
-            Get
-                Return fDefault
-            End Get
-        End Property
-
-        Public Shared Sub EnableFormSkins()
-        End Sub
-
-        Public Shared Sub EnableMdiFormSkins()
-        End Sub
-
-        Public Sub RegisterAssembly(asm As Reflection.Assembly)
-        End Sub
     End Class
 
 End Namespace

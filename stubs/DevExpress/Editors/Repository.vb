@@ -270,16 +270,6 @@ Namespace DevExpress.XtraEditors.Repository
         End Property
     End Class
 
-    Public Class PersistentRepository
-        Inherits Component
-        Public Sub New()
-        End Sub
-        Public Sub New(container As IContainer)
-            If container IsNot Nothing Then container.Add(Me)
-        End Sub
-        Public ReadOnly Property Items As New RepositoryItemCollection
-    End Class
-
     Public Class RepositoryItemTextEdit
         Inherits RepositoryItem
 
@@ -380,20 +370,6 @@ Namespace DevExpress.XtraEditors.Repository
         End Sub
     End Class
 
-    Public Class RepositoryItemMemoEdit
-        Inherits RepositoryItemTextEdit
-
-        Public Property ScrollBars As ScrollBars = ScrollBars.Vertical
-        Public Property WordWrap As Boolean = True
-        Public Property AcceptsReturn As Boolean = True
-        Public Property AcceptsTab As Boolean
-        Public Property LinesCount As Integer
-
-        Public Overrides Function CreateEditor() As BaseEdit
-            Return New MemoEdit(Me)
-        End Function
-    End Class
-
     Public Class RepositoryItemButtonEdit
         Inherits RepositoryItemTextEdit
 
@@ -462,7 +438,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property PopupSizeable As Boolean = True
         Public Property ShowDropDown As ShowDropDown = ShowDropDown.SingleClick
         Public Property CloseUpKey As KeyShortcut
-        Public Property PopupBorderStyle As PopupBorderStyles
 
         Friend Sub RaisePopup(sender As Object, e As EventArgs)
             RaiseEvent Popup(sender, e)
@@ -662,36 +637,6 @@ Namespace DevExpress.XtraEditors.Repository
         End Function
     End Class
 
-    Public Class RepositoryItemCalcEdit
-        Inherits RepositoryItemPopupBase
-
-        Public Property Precision As Integer = 6
-
-        Public Overrides Function CreateEditor() As BaseEdit
-            Return New CalcEdit(Me)
-        End Function
-    End Class
-
-    Public Class RepositoryItemColorEdit
-        Inherits RepositoryItemPopupBase
-
-        Public Property StoreColorAsInteger As Boolean
-        Public Property ShowSystemColors As Boolean = True
-        Public Property ShowWebColors As Boolean = True
-
-        Public Overrides Function CreateEditor() As BaseEdit
-            Return New ColorEdit(Me)
-        End Function
-    End Class
-
-    Public Class RepositoryItemFontEdit
-        Inherits RepositoryItemComboBox
-
-        Public Overrides Function CreateEditor() As BaseEdit
-            Return New FontEdit(Me)
-        End Function
-    End Class
-
     Public Class RepositoryItemHyperLinkEdit
         Inherits RepositoryItemButtonEdit
 
@@ -797,8 +742,6 @@ Namespace DevExpress.XtraEditors.Repository
         Private fDataSource As Object
         Private fDisplayMember As String = ""
         Private fValueMember As String = ""
-
-        Public Event ProcessNewValue As ProcessNewValueEventHandler
 
         Public Property DataSource As Object
             Get
@@ -909,9 +852,6 @@ Namespace DevExpress.XtraEditors.Repository
             Return RaiseCustomDisplayText(If(OwnerEdit, CObj(Me)), editValue, text)
         End Function
 
-        Friend Sub RaiseProcessNewValue(sender As Object, e As ProcessNewValueEventArgs)
-            RaiseEvent ProcessNewValue(sender, e)
-        End Sub
     End Class
 
     Public Class RepositoryItemLookUpEdit
@@ -1005,7 +945,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property ShowZoomSubMenu As DefaultBoolean = DefaultBoolean.Default
         Public Property InitialImage As Image
         Public Property ErrorImage As Image
-        Public Property PictureStoreMode As PictureStoreMode
         Public Property PictureAlignment As ContentAlignment = ContentAlignment.MiddleCenter
         Public Property ZoomPercent As Double = 100
         Public Property ShowCameraMenuItem As Integer
@@ -1089,24 +1028,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Overrides Function CreateEditor() As BaseEdit
             Return New ProgressBarControl(Me)
         End Function
-    End Class
-
-    Public Class RepositoryItemMarqueeProgressBar
-        Inherits RepositoryItemBaseProgressBar
-
-        Public Property MarqueeAnimationSpeed As Integer = 100
-        Public Property Stopped As Boolean
-
-        Public Overrides Function CreateEditor() As BaseEdit
-            Return New MarqueeProgressBarControl(Me)
-        End Function
-    End Class
-
-    Public Class RepositoryItemCheckedComboBoxEdit
-        Inherits RepositoryItemPopupBase
-
-        Public ReadOnly Property Items As New CheckedListBoxItemCollection
-        Public Property SeparatorChar As Char = ","c
     End Class
 
 End Namespace

@@ -716,10 +716,6 @@ Namespace DevExpress.Utils
         End Sub
     End Class
 
-    Public Class SharedImageCollection
-        Inherits ImageCollection
-    End Class
-
     ' ---- tool tips ----
 
     Public MustInherit Class BaseToolTipItem
@@ -1075,20 +1071,6 @@ Namespace DevExpress.Utils
         End Sub
     End Class
 
-    Public Class DefaultToolTipController
-        Inherits Component
-        Public Sub New()
-        End Sub
-        Public Sub New(container As IContainer)
-            If container IsNot Nothing Then container.Add(Me)
-        End Sub
-        Public ReadOnly Property DefaultController As ToolTipController
-            Get
-                Return ToolTipController.DefaultController
-            End Get
-        End Property
-    End Class
-
 End Namespace
 
 Namespace DevExpress.Utils.Drawing
@@ -1201,47 +1183,6 @@ Namespace DevExpress.Utils.Menu
         End Function
     End Class
 
-    Public Class DXMenuCheckItem
-        Inherits DXMenuItem
-
-        Public Event CheckedChanged As EventHandler
-
-        Public Sub New()
-        End Sub
-
-        Public Sub New(caption As String)
-            MyBase.New(caption)
-        End Sub
-
-        Public Sub New(caption As String, check As Boolean)
-            MyBase.New(caption)
-            fChecked = check
-        End Sub
-
-        Private fChecked As Boolean
-        Public Property Checked As Boolean
-            Get
-                Return fChecked
-            End Get
-            Set(value As Boolean)
-                If fChecked = value Then Return
-                fChecked = value
-                RaiseEvent CheckedChanged(Me, EventArgs.Empty)
-            End Set
-        End Property
-
-        Protected Overrides Sub OnClick()
-            Checked = Not Checked
-            MyBase.OnClick()
-        End Sub
-
-        Public Overrides Function CreateToolStripItem() As ToolStripItem
-            Dim mi = DirectCast(MyBase.CreateToolStripItem(), ToolStripMenuItem)
-            mi.Checked = fChecked
-            Return mi
-        End Function
-    End Class
-
     Public Class DXMenuItemCollection
         Inherits System.Collections.ObjectModel.Collection(Of DXMenuItem)
 
@@ -1338,15 +1279,5 @@ Namespace DevExpress.Utils.Menu
     Public Interface IDXMenuManager
         Sub ShowPopupMenu(menu As DXPopupMenu, control As Control, pos As Point)
     End Interface
-
-    Public Class MenuManagerHelper
-        Public Shared Sub ShowMenu(menu As DXPopupMenu, lookAndFeel As Object, manager As IDXMenuManager, control As Control, pos As Point)
-            If manager IsNot Nothing Then
-                manager.ShowPopupMenu(menu, control, pos)
-            Else
-                menu.ShowPopup(control, pos)
-            End If
-        End Sub
-    End Class
 
 End Namespace

@@ -1,4 +1,4 @@
-' Stand-in for the DevExpress XtraEditors value editors (DateEdit, TimeEdit, SpinEdit, CalcEdit, ColorEdit, FontEdit, HyperLinkEdit, CheckEdit, PictureEdit, RadioGroup, TrackBarControl, ProgressBarControl, MarqueeProgressBarControl): plain replacements built on WinForms controls, with only the members the programs call.
+' Stand-in for the DevExpress XtraEditors value editors (DateEdit, TimeEdit, SpinEdit, HyperLinkEdit, CheckEdit, PictureEdit, RadioGroup, TrackBarControl, ProgressBarControl): plain replacements built on WinForms controls, with only the members the programs call.
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Windows.Forms
@@ -299,125 +299,6 @@ Namespace DevExpress.XtraEditors
             If button.Kind = ButtonPredefines.SpinDown OrElse button.Kind = ButtonPredefines.Down OrElse button.Kind = ButtonPredefines.Minus Then StepBy(-1) : Return
             MyBase.OnEditorButtonClick(button)
         End Sub
-    End Class
-
-    ''' <summary>A number editor with a drop-down calculator (here: a text box whose expression is evaluated).</summary>
-    Public Class CalcEdit
-        Inherits PopupBaseEdit
-
-        Public Sub New()
-            Me.New(Nothing)
-        End Sub
-
-        Public Sub New(item As RepositoryItem)
-            MyBase.New(item)
-        End Sub
-
-        Protected Overrides ReadOnly Property CommitWhileTyping As Boolean
-            Get
-                Return False
-            End Get
-        End Property
-
-        Protected Overrides Function CreateRepositoryItem() As RepositoryItem
-            Return New RepositoryItemCalcEdit
-        End Function
-
-        Public Shadows ReadOnly Property Properties As RepositoryItemCalcEdit
-            Get
-                Return DirectCast(MyBase.Properties, RepositoryItemCalcEdit)
-            End Get
-        End Property
-
-        Public Property Value As Decimal
-            Get
-                If RepositoryItem.IsNullValue(EditValue) Then Return 0D
-                Return Convert.ToDecimal(EditValue)
-            End Get
-            Set(value As Decimal)
-                EditValue = value
-            End Set
-        End Property
-
-        Protected Overrides Function ParseEditText(text As String) As Object
-            If text.Trim = "" Then Return Nothing
-            Dim d As Decimal
-            If Decimal.TryParse(text, d) Then Return d
-            Try
-                Dim dt As New DataTable
-                Return Convert.ToDecimal(dt.Compute(text.Replace(",", "."), ""))
-            Catch ex As Exception
-                Return EditValue
-            End Try
-        End Function
-    End Class
-
-    ''' <summary>A colour editor: the value is a Color (or its ARGB number when StoreColorAsInteger); the drop-down is the colour dialog.</summary>
-    Public Class ColorEdit
-        Inherits PopupBaseEdit
-
-        Public Sub New()
-            Me.New(Nothing)
-        End Sub
-
-        Public Sub New(item As RepositoryItem)
-            MyBase.New(item)
-        End Sub
-
-        Protected Overrides Function CreateRepositoryItem() As RepositoryItem
-            Return New RepositoryItemColorEdit
-        End Function
-
-        Public Shadows ReadOnly Property Properties As RepositoryItemColorEdit
-            Get
-                Return DirectCast(MyBase.Properties, RepositoryItemColorEdit)
-            End Get
-        End Property
-
-        Public Property Color As Color
-            Get
-                If TypeOf EditValue Is Color Then Return DirectCast(EditValue, Color)
-                If TypeOf EditValue Is Integer Then Return Color.FromArgb(CInt(EditValue))
-                Return Color.Empty
-            End Get
-            Set(value As Color)
-                EditValue = If(Properties.StoreColorAsInteger, CObj(value.ToArgb), CObj(value))
-            End Set
-        End Property
-
-        Public Overrides Sub ShowPopup()
-            If Properties.ReadOnly Then Return
-            Using d As New ColorDialog With {.Color = Me.Color, .FullOpen = True}
-                If d.ShowDialog(FindForm()) = DialogResult.OK Then Me.Color = d.Color
-            End Using
-        End Sub
-
-        Protected Overrides Sub UpdateDisplayCore()
-            MyBase.UpdateDisplayCore()
-            If MaskBox IsNot Nothing AndAlso Not Me.Color.IsEmpty Then MaskBox.BackColor = Me.Color
-        End Sub
-    End Class
-
-    ''' <summary>A font-name editor: the value is a font family name picked from the installed fonts.</summary>
-    Public Class FontEdit
-        Inherits ComboBoxEdit
-
-        Public Sub New()
-            Me.New(Nothing)
-        End Sub
-
-        Public Sub New(item As RepositoryItem)
-            MyBase.New(item)
-            If Properties.Items.Count = 0 Then
-                For Each ff In FontFamily.Families
-                    Properties.Items.Add(ff.Name)
-                Next
-            End If
-        End Sub
-
-        Protected Overrides Function CreateRepositoryItem() As RepositoryItem
-            Return New RepositoryItemFontEdit
-        End Function
     End Class
 
     ''' <summary>A text editor showing its value as a link; Ctrl+click or the button opens it (OpenLink, then the shell).</summary>
@@ -974,56 +855,6 @@ Namespace DevExpress.XtraEditors
             Dim fraction = If(range <= 0, 0.0, (Position - Properties.Minimum) / CDbl(range))
             Dim text = If(Properties.PercentView, CInt(fraction * 100).ToString & "%", Position.ToString)
             PaintBar(e.Graphics, fraction, text)
-        End Sub
-    End Class
-
-    ''' <summary>A progress bar that only shows activity (a moving block).</summary>
-    Public Class MarqueeProgressBarControl
-        Inherits BaseProgressBarControl
-
-        Private ReadOnly fTimer As New Timer
-        Private fOffset As Integer
-
-        Public Sub New()
-            Me.New(Nothing)
-        End Sub
-
-        Public Sub New(item As RepositoryItem)
-            MyBase.New(item)
-            fTimer.Interval = 100
-            AddHandler fTimer.Tick, Sub()
-                                        fOffset = (fOffset + 8) Mod Math.Max(1, Width + 60)
-                                        Invalidate()
-                                    End Sub
-        End Sub
-
-        Protected Overrides Function CreateRepositoryItem() As RepositoryItem
-            Return New RepositoryItemMarqueeProgressBar
-        End Function
-
-        Public Shadows ReadOnly Property Properties As RepositoryItemMarqueeProgressBar
-            Get
-                Return DirectCast(MyBase.Properties, RepositoryItemMarqueeProgressBar)
-            End Get
-        End Property
-
-        Protected Overrides Sub OnVisibleChanged(e As EventArgs)
-            MyBase.OnVisibleChanged(e)
-            fTimer.Interval = Math.Max(10, Properties.MarqueeAnimationSpeed)
-            fTimer.Enabled = Visible AndAlso Not Properties.Stopped
-        End Sub
-
-        Protected Overrides Sub OnPaint(e As PaintEventArgs)
-            PaintBar(e.Graphics, 0, Convert.ToString(EditValue))
-            Dim r As New Rectangle(fOffset - 60, 1, 60, Height - 2)
-            Using b As New SolidBrush(If(Properties.StartColor.IsEmpty, SystemColors.Highlight, Properties.StartColor))
-                e.Graphics.FillRectangle(b, Rectangle.Intersect(r, New Rectangle(1, 1, Width - 2, Height - 2)))
-            End Using
-        End Sub
-
-        Protected Overrides Sub Dispose(disposing As Boolean)
-            If disposing Then fTimer.Dispose()
-            MyBase.Dispose(disposing)
         End Sub
     End Class
 

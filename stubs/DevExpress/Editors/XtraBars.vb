@@ -1,4 +1,4 @@
-' Stand-in for DevExpress XtraBars (bar items, BarManager, PopupMenu, RibbonControl and its pages and groups): a plain replacement built on WinForms tool strips, with only the members the programs call.
+' Stand-in for DevExpress XtraBars (bar items, RibbonControl and its pages and groups, AlertControl): a plain replacement built on WinForms tool strips, with only the members the programs call.
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Windows.Forms
@@ -19,13 +19,6 @@ Namespace DevExpress.XtraBars
         Check = 1
         DropDown = 2
         CheckDropDown = 3
-    End Enum
-
-    Public Enum BarItemPaintStyle
-        Standard = 0
-        Caption = 1
-        CaptionInMenu = 2
-        CaptionGlyph = 3
     End Enum
 
     Public Class ItemClickEventArgs
@@ -114,9 +107,7 @@ Namespace DevExpress.XtraBars
         Public Property Description As String = ""
         Public Property ItemShortcut As Object
         Public Property RibbonStyle As Integer
-        Public Property PaintStyle As BarItemPaintStyle
         Public Property CategoryGuid As Guid
-        Public Property Manager As BarManager
 
         Public ReadOnly Property Links As IList(Of BarItemLink)
             Get
@@ -139,7 +130,6 @@ Namespace DevExpress.XtraBars
             If Not fEnabled Then Return
             Dim e As New ItemClickEventArgs(Me, link)
             RaiseEvent ItemClick(Me, e)
-            If Manager IsNot Nothing Then Manager.RaiseItemClick(e)
             If link IsNot Nothing AndAlso link.Ribbon IsNot Nothing Then link.Ribbon.RaiseItemClick(e)
         End Sub
 
@@ -165,19 +155,6 @@ Namespace DevExpress.XtraBars
 
     Public Class BarButtonItem
         Inherits BarItem
-
-        Public Sub New()
-        End Sub
-
-        Public Sub New(manager As BarManager, caption As String)
-            Me.Manager = manager
-            Me.Caption = caption
-        End Sub
-
-        Public Sub New(manager As BarManager, caption As String, imageIndex As Integer)
-            Me.New(manager, caption)
-            Me.ImageIndex = imageIndex
-        End Sub
 
         Public Property ButtonStyle As BarButtonStyle
         Public Property ActAsDropDown As Boolean
@@ -248,60 +225,6 @@ Namespace DevExpress.XtraBars
             Dim b = DirectCast(MyBase.CreateToolStripItem(link), ToolStripButton)
             b.Checked = fChecked
             Return b
-        End Function
-    End Class
-
-    Public Class BarStaticItem
-        Inherits BarItem
-
-        Public Property TextAlignment As StringAlignment
-        Public Property AutoSize As Integer
-
-        Public Overrides Function CreateToolStripItem(link As BarItemLink) As ToolStripItem
-            Return New ToolStripLabel(Caption, Glyph) With {.Visible = IsVisible, .Tag = link}
-        End Function
-    End Class
-
-    Public Class BarHeaderItem
-        Inherits BarStaticItem
-    End Class
-
-    ''' <summary>An item with sub items (a drop-down).</summary>
-    Public Class BarSubItem
-        Inherits BarItem
-
-        Private ReadOnly fItemLinks As BarItemLinkCollection
-
-        Public Sub New()
-            fItemLinks = New BarItemLinkCollection(Nothing)
-        End Sub
-
-        Public ReadOnly Property ItemLinks As BarItemLinkCollection
-            Get
-                Return fItemLinks
-            End Get
-        End Property
-
-        Public Function AddItem(item As BarItem) As BarItemLink
-            Return fItemLinks.Add(item)
-        End Function
-
-        Public Sub AddItems(items As BarItem())
-            For Each it In items
-                fItemLinks.Add(it)
-            Next
-        End Sub
-
-        Public Overrides Function CreateToolStripItem(link As BarItemLink) As ToolStripItem
-            Dim dd As New ToolStripDropDownButton(Caption, Glyph) With {.Enabled = Enabled, .Visible = IsVisible, .Tag = link}
-            fItemLinks.AddMenuItems(dd.DropDownItems)
-            Return dd
-        End Function
-
-        Public Overrides Function CreateMenuItem(link As BarItemLink) As ToolStripItem
-            Dim mi As New ToolStripMenuItem(Caption, Glyph) With {.Enabled = Enabled, .Visible = IsVisible, .Tag = link}
-            fItemLinks.AddMenuItems(mi.DropDownItems)
-            Return mi
         End Function
     End Class
 
@@ -510,216 +433,6 @@ Namespace DevExpress.XtraBars
             Next
             Return Nothing
         End Function
-    End Class
-
-    Public Enum BarDockStyle
-        None = 0
-        Left = 1
-        Top = 2
-        Right = 3
-        Bottom = 4
-        Standalone = 5
-    End Enum
-
-    ''' <summary>A tool bar of a BarManager (a ToolStrip docked in the manager's form).</summary>
-    Public Class Bar
-        Private ReadOnly fItemLinks As New BarItemLinkCollection(Me)
-        Private fStrip As ToolStrip
-
-        Public Sub New()
-            AddHandler fItemLinks.Changed, Sub() Rebuild()
-        End Sub
-
-        Public Sub New(manager As BarManager, name As String)
-            Me.New()
-            Me.Manager = manager
-            BarName = name
-        End Sub
-
-        Public Property Manager As BarManager
-        Public Property BarName As String = ""
-        Public Property Text As String = ""
-        Public Property DockStyle As BarDockStyle = BarDockStyle.Top
-        Public Property DockCol As Integer
-        Public Property DockRow As Integer
-        Public Property OptionsBar As New OptionsBar
-        Public Property Visible As Boolean = True
-
-        Public ReadOnly Property ItemLinks As BarItemLinkCollection
-            Get
-                Return fItemLinks
-            End Get
-        End Property
-
-        Public Sub AddItem(item As BarItem)
-            fItemLinks.Add(item)
-        End Sub
-
-        Public Sub LinksPersistInfo()
-        End Sub
-
-        ''' <summary>Shows the bar as a ToolStrip in the manager's form.</summary>
-        Friend Sub Rebuild()
-            If Manager Is Nothing OrElse Manager.Form Is Nothing Then Return
-            If fStrip Is Nothing Then
-                fStrip = New ToolStrip With {.GripStyle = ToolStripGripStyle.Hidden}
-                Select Case DockStyle
-                    Case BarDockStyle.Bottom : fStrip.Dock = System.Windows.Forms.DockStyle.Bottom
-                    Case BarDockStyle.Left : fStrip.Dock = System.Windows.Forms.DockStyle.Left
-                    Case BarDockStyle.Right : fStrip.Dock = System.Windows.Forms.DockStyle.Right
-                    Case Else : fStrip.Dock = System.Windows.Forms.DockStyle.Top
-                End Select
-                Manager.Form.Controls.Add(fStrip)
-            End If
-            fStrip.Items.Clear()
-            fItemLinks.AddToolStripItems(fStrip.Items)
-            fStrip.Visible = Visible
-        End Sub
-    End Class
-
-    Public Class OptionsBar
-        Public Property DrawDragBorder As Boolean = True
-        Public Property UseWholeRow As Boolean
-        Public Property MultiLine As Boolean
-        Public Property AllowQuickCustomization As Boolean = True
-        Public Property DrawBorder As Boolean = True
-    End Class
-
-    Public Class Bars
-        Inherits System.Collections.ObjectModel.Collection(Of Bar)
-
-        Public Sub AddRange(bars As Bar())
-            For Each b In bars
-                Add(b)
-            Next
-        End Sub
-    End Class
-
-    ''' <summary>Holds the items and bars of a form; raises ItemClick for any of its items.</summary>
-    Public Class BarManager
-        Inherits Component
-        Implements ISupportInitialize, DevExpress.Utils.Menu.IDXMenuManager
-
-        Public Event ItemClick As ItemClickEventHandler
-
-        Public Sub New()
-        End Sub
-
-        Public Sub New(container As IContainer)
-            If container IsNot Nothing Then container.Add(Me)
-        End Sub
-
-        Public ReadOnly Property Items As New BarItems
-        Public ReadOnly Property Bars As New Bars
-        Public ReadOnly Property RepositoryItems As New RepositoryItemCollection
-        Public Property Form As Control
-        Public Property Images As Object
-        Public Property LargeImages As Object
-        Public Property MaxItemId As Integer
-        Public Property MainMenu As Bar
-        Public Property StatusBar As Bar
-        Public Property AllowCustomization As Boolean = True
-        Public Property AllowQuickCustomization As Boolean = True
-        Public Property DockControls As New List(Of Control)
-
-        Friend Sub RaiseItemClick(e As ItemClickEventArgs)
-            RaiseEvent ItemClick(Me, e)
-        End Sub
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-            For Each it In Items
-                If it.Manager Is Nothing Then it.Manager = Me
-            Next
-            For Each b In Bars
-                If b.Manager Is Nothing Then b.Manager = Me
-                b.Rebuild()
-            Next
-        End Sub
-
-        Public Sub ShowPopupMenu(menu As DevExpress.Utils.Menu.DXPopupMenu, control As Control, pos As Point) Implements DevExpress.Utils.Menu.IDXMenuManager.ShowPopupMenu
-            menu.ShowPopup(control, pos)
-        End Sub
-    End Class
-
-    ''' <summary>A popup menu of bar items, shown as a WinForms context menu.</summary>
-    Public Class PopupMenu
-        Inherits Component
-
-        Private ReadOnly fItemLinks As New BarItemLinkCollection(Me)
-        Private fMenu As ContextMenuStrip
-
-        Public Event BeforePopup As CancelEventHandler
-        Public Event Popup As EventHandler
-        Public Event CloseUp As EventHandler
-
-        Public Sub New()
-        End Sub
-
-        Public Sub New(container As IContainer)
-            If container IsNot Nothing Then container.Add(Me)
-        End Sub
-
-        Public Sub New(manager As BarManager)
-            Me.Manager = manager
-        End Sub
-
-        Public Property Manager As BarManager
-        Public Property Ribbon As DevExpress.XtraBars.Ribbon.RibbonControl
-        Public Property MenuCaption As String
-        Public Property ShowCaption As Boolean
-
-        Public ReadOnly Property ItemLinks As BarItemLinkCollection
-            Get
-                Return fItemLinks
-            End Get
-        End Property
-
-        Public Function AddItem(item As BarItem) As BarItemLink
-            Return fItemLinks.Add(item)
-        End Function
-
-        Public Sub AddItems(items As BarItem())
-            fItemLinks.AddRange(items)
-        End Sub
-
-        Public Sub ClearLinks()
-            fItemLinks.Clear()
-        End Sub
-
-        ''' <summary>Shows the menu at a screen point.</summary>
-        Public Sub ShowPopup(screenPoint As Point)
-            Dim ce As New CancelEventArgs
-            RaiseEvent BeforePopup(Me, ce)
-            If ce.Cancel Then Return
-            If fMenu IsNot Nothing Then fMenu.Dispose()
-            fMenu = New ContextMenuStrip
-            fItemLinks.AddMenuItems(fMenu.Items)
-            AddHandler fMenu.Closed, Sub() RaiseEvent CloseUp(Me, EventArgs.Empty)
-            fMenu.Show(screenPoint)
-            RaiseEvent Popup(Me, EventArgs.Empty)
-        End Sub
-
-        Public Sub ShowPopup(manager As BarManager, screenPoint As Point)
-            ShowPopup(screenPoint)
-        End Sub
-
-        Public Sub HidePopup()
-            If fMenu IsNot Nothing Then fMenu.Close()
-        End Sub
-
-        Public ReadOnly Property Opened As Boolean
-            Get
-                Return fMenu IsNot Nothing AndAlso fMenu.Visible
-            End Get
-        End Property
-
-        Protected Overrides Sub Dispose(disposing As Boolean)
-            If disposing AndAlso fMenu IsNot Nothing Then fMenu.Dispose()
-            MyBase.Dispose(disposing)
-        End Sub
     End Class
 
 End Namespace
@@ -1062,14 +775,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Public Sub ForceInitialize()
             Rebuild()
         End Sub
-    End Class
-
-    ''' <summary>A form with a ribbon (a plain form here).</summary>
-    Public Class RibbonForm
-        Inherits DevExpress.XtraEditors.XtraForm
-
-        Public Property Ribbon As RibbonControl
-        Public Property StatusBar As Object
     End Class
 
 End Namespace
