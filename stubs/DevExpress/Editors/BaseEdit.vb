@@ -290,7 +290,6 @@ Namespace DevExpress.XtraEditors
         Public Event EditValueChanging As ChangingEventHandler
         Public Event CustomDisplayText As CustomDisplayTextEventHandler
         Public Event Modified As EventHandler
-        Public Event InvalidValue As EventHandler
 
         Public Sub New()
             Me.New(Nothing)
@@ -419,24 +418,6 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Public Property ErrorText As String = ""
-        Public Property ErrorIcon As Image
-        Public Property InplaceType As Integer
-        Public Property CausesValidation2 As Boolean
-
-        ''' <summary>The value as it was typed (no typed text in the base editor).</summary>
-        Public Overridable ReadOnly Property EditorContainsFocus As Boolean
-            Get
-                Return ContainsFocus
-            End Get
-        End Property
-
-        ''' <summary>Takes the typed text as value, then runs validation. True when valid.</summary>
-        Public Overridable Function DoValidate() As Boolean
-            CommitText()
-            Dim e As New CancelEventArgs
-            OnValidating(e)
-            Return Not e.Cancel
-        End Function
 
         ''' <summary>Takes the text the user typed as the value.</summary>
         Protected Overridable Sub CommitText()
@@ -470,10 +451,6 @@ Namespace DevExpress.XtraEditors
         Public Overridable Sub SelectAll()
         End Sub
 
-        Public Sub SendKey(e As KeyEventArgs)
-            OnKeyDown(e)
-        End Sub
-
         Public Sub ForceInitialize()
         End Sub
 
@@ -491,8 +468,6 @@ Namespace DevExpress.XtraEditors
                 fProperties.ReadOnly = value
             End Set
         End Property
-
-        Public Property EnterMoveNextControl As Boolean
 
         Protected Overrides Sub OnFontChanged(e As EventArgs)
             MyBase.OnFontChanged(e)

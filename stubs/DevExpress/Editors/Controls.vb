@@ -196,7 +196,6 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property ToolTip As String
         Public Property Tag As Object
         Public Property SuperTip As SuperToolTip
-        Public Property IsDefaultButton As Boolean
 
         ''' <summary>Index in the owning collection.</summary>
         Public Property Index As Integer = -1
@@ -593,9 +592,6 @@ Namespace DevExpress.XtraEditors.Controls
             End Get
         End Property
 
-        Public Function VisibleCount() As Integer
-            Return Me.Where(Function(c) c.Visible).Count()
-        End Function
     End Class
 
     ' ---- event arguments ----

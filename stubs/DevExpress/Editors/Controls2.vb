@@ -129,9 +129,7 @@ Namespace DevExpress.XtraEditors
 
         Public Property ImageAlignment As HorzAlignment
         Public Property ButtonStyle As BorderStyles
-        Public Property ShowFocusRectangle As DefaultBoolean = DefaultBoolean.Default
         Public Property AllowHtmlDraw As DefaultBoolean = DefaultBoolean.Default
-        Public Property AutoWidthInLayoutControl As Boolean
 
         Public Property AllowFocus As Boolean
             Get
@@ -309,7 +307,6 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Public Property LineVisible As Boolean
-        Public Property ShowLineShadow As Boolean
 
         Public Property Image As Image
             Get
@@ -398,8 +395,6 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Public Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
-        Public Property AlwaysScrollActiveControlIntoView As Boolean = True
-        Public Property FireScrollEventOnMouseWheel As Boolean
     End Class
 
     ''' <summary>A panel of a SplitContainerControl (its Text is the caption the panel would show).</summary>
@@ -421,12 +416,6 @@ Namespace DevExpress.XtraEditors
         Panel2 = 2
     End Enum
 
-    Public Enum SplitPanelVisibility
-        Both = 0
-        Panel1 = 1
-        Panel2 = 2
-    End Enum
-
     ''' <summary>Two panels with a movable splitter, over a WinForms SplitContainer. Horizontal = panels side by side.</summary>
     Public Class SplitContainerControl
         Inherits BaseControl
@@ -438,7 +427,6 @@ Namespace DevExpress.XtraEditors
         Private fHorizontal As Boolean = True
         Private fSplitterPosition As Integer = 100
         Private fFixedPanel As SplitFixedPanel = SplitFixedPanel.Panel1
-        Private fVisibility As SplitPanelVisibility = SplitPanelVisibility.Both
 
         Public Event SplitterPositionChanged As EventHandler
         Public Event SplitterMoved As EventHandler
@@ -498,26 +486,6 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Public Property PanelVisibility As SplitPanelVisibility
-            Get
-                Return fVisibility
-            End Get
-            Set(value As SplitPanelVisibility)
-                fVisibility = value
-                fSplit.Panel1Collapsed = (value = SplitPanelVisibility.Panel2)
-                fSplit.Panel2Collapsed = (value = SplitPanelVisibility.Panel1)
-            End Set
-        End Property
-
-        Public Property Collapsed As Boolean
-            Get
-                Return fSplit.Panel1Collapsed OrElse fSplit.Panel2Collapsed
-            End Get
-            Set(value As Boolean)
-                If fFixedPanel = SplitFixedPanel.Panel2 Then fSplit.Panel2Collapsed = value Else fSplit.Panel1Collapsed = value
-            End Set
-        End Property
-
         Public Property IsSplitterFixed As Boolean
             Get
                 Return fSplit.IsSplitterFixed
@@ -527,7 +495,6 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Public Property CollapsePanel As SplitCollapsePanel
         Public Property ShowCaption As Boolean
         Public Property AppearanceCaption As New AppearanceObject
 
@@ -568,12 +535,6 @@ Namespace DevExpress.XtraEditors
             ApplyPosition()
         End Sub
     End Class
-
-    Public Enum SplitCollapsePanel
-        None = 0
-        Panel1 = 1
-        Panel2 = 2
-    End Enum
 
 End Namespace
 

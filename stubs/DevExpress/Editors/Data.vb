@@ -100,20 +100,8 @@ Namespace DevExpress.LookAndFeel
         End Property
 
         Public Property UseDefaultLookAndFeel As Boolean = True
-        Public Property UseWindowsXPTheme As Boolean
         Public Property Style As LookAndFeelStyle = LookAndFeelStyle.Skin
         Public Property SkinName As String = "DevExpress Style"
-
-        Public Sub SetSkinStyle(skinName As String)
-            Me.SkinName = skinName
-            Style = LookAndFeelStyle.Skin
-            UseDefaultLookAndFeel = False
-        End Sub
-
-        Public Sub SetFlatStyle()
-            Style = LookAndFeelStyle.Flat
-            UseDefaultLookAndFeel = False
-        End Sub
 
         Public Sub Assign(source As UserLookAndFeel)
             If source Is Nothing Then Return
@@ -122,12 +110,6 @@ Namespace DevExpress.LookAndFeel
             SkinName = source.SkinName
         End Sub
 
-        Public ReadOnly Property ActiveSkinName As String
-            Get
-                If UseDefaultLookAndFeel AndAlso Me IsNot fDefault Then Return fDefault.SkinName
-                Return SkinName
-            End Get
-        End Property
     End Class
 
 End Namespace

@@ -127,11 +127,8 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Public Property HotTrackItems As Boolean
         Public Property HighlightedItemStyle As Integer
         Public Property SortOrder As SortOrder
-        Public Property HorizontalScrollbar As Boolean
-        Public Property MultiColumn As Boolean
 
         Public Property ItemHeight As Integer
             Get
@@ -260,16 +257,8 @@ Namespace DevExpress.XtraEditors
             fList.EndUpdate()
         End Sub
 
-        Public Sub Refresh2()
-            RefreshItems()
-        End Sub
-
         Public Sub SetSelected(index As Integer, value As Boolean)
             fList.SetSelected(index, value)
-        End Sub
-
-        Public Sub UnSelectAll()
-            fList.ClearSelected()
         End Sub
 
         Protected Overrides Sub OnAppearanceChanged()
@@ -430,12 +419,6 @@ Namespace DevExpress.XtraEditors
             Next
         End Sub
 
-        Public Sub UnCheckAll()
-            For i = 0 To ItemCount - 1
-                SetItemChecked(i, False)
-            Next
-        End Sub
-
         ''' <summary>The checked items (CheckedListBoxItems, or the rows when bound).</summary>
         Public ReadOnly Property CheckedItems As IList
             Get
@@ -454,12 +437,6 @@ Namespace DevExpress.XtraEditors
                     If GetItemChecked(i) Then result.Add(i)
                 Next
                 Return result
-            End Get
-        End Property
-
-        Public ReadOnly Property CheckedItemsCount As Integer
-            Get
-                Return CheckedIndices.Count
             End Get
         End Property
 

@@ -600,11 +600,6 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
-        ''' <summary>The DataSource row of the value, or Nothing.</summary>
-        Public Function GetSelectedDataRow() As Object
-            Return Properties.GetRowByKeyValue(EditValue)
-        End Function
-
         Protected Overrides Function ParseEditText(text As String) As Object
             If text = "" Then Return Nothing
             Dim v = Properties.GetKeyValueByDisplayText(text)

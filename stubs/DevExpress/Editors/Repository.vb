@@ -30,11 +30,6 @@ Namespace DevExpress.XtraEditors.Mask
         Public Property EditMask As String = ""
         Public Property MaskType As MaskType = MaskType.None
         Public Property UseMaskAsDisplayFormat As Boolean
-        Public Property IgnoreMaskBlank As Boolean = True
-        Public Property SaveLiteral As Boolean = True
-        Public Property ShowPlaceHolders As Boolean = True
-        Public Property PlaceHolder As Char = "_"c
-        Public Property BeepOnError As Boolean
         Public Property AutoComplete As AutoCompleteType
         Public Property Culture As Globalization.CultureInfo
 
@@ -92,11 +87,7 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property AllowFocused As Boolean = True
         Public Property AllowHtmlDraw As DefaultBoolean = DefaultBoolean.Default
         Public Property Tag As Object
-        Public Property ExportMode As Integer
         Public Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
-        Public Property AppearanceDisabled As New AppearanceObject
-        Public Property AppearanceFocused As New AppearanceObject
-        Public Property AppearanceReadOnly As New AppearanceObject
 
         Private fBorderStyle As BorderStyles = BorderStyles.Default
         Public Property BorderStyle As BorderStyles
@@ -156,13 +147,6 @@ Namespace DevExpress.XtraEditors.Repository
         Friend Sub SetOwnerEdit(edit As BaseEdit)
             fOwnerEdit = edit
         End Sub
-
-        ''' <summary>The name of the editor kind these settings are for.</summary>
-        Public Overridable ReadOnly Property EditorTypeName As String
-            Get
-                Return "BaseEdit"
-            End Get
-        End Property
 
         ''' <summary>True when the value counts as empty (Nothing, DBNull).</summary>
         Public Shared Function IsNullValue(value As Object) As Boolean
@@ -308,8 +292,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property PasswordChar As Char = Nothing
         Public Property UseSystemPasswordChar As Boolean
         Public Property HideSelection As Boolean = True
-        Public Property ValidateOnEnterKey As Boolean
-        Public Property EditValueChangedDelay As Integer
         Public Property AutoSize As Boolean
 
         ''' <summary>The format used while the text is edited: the mask when it is a .NET format, else EditFormat.</summary>
@@ -405,8 +387,6 @@ Namespace DevExpress.XtraEditors.Repository
             End Set
         End Property
 
-        Public Property ButtonsStyle As BorderStyles = BorderStyles.Default
-
         Friend Sub RaiseButtonClick(sender As Object, e As ButtonPressedEventArgs)
             RaiseEvent ButtonPressed(sender, e)
             RaiseEvent ButtonClick(sender, e)
@@ -433,11 +413,7 @@ Namespace DevExpress.XtraEditors.Repository
 
         Public Property AppearanceDropDown As New AppearanceObject
         Public Property PopupFormMinSize As Size
-        Public Property PopupFormSize As Size
-        Public Property ShowPopupShadow As Boolean = True
-        Public Property PopupSizeable As Boolean = True
         Public Property ShowDropDown As ShowDropDown = ShowDropDown.SingleClick
-        Public Property CloseUpKey As KeyShortcut
 
         Friend Sub RaisePopup(sender As Object, e As EventArgs)
             RaiseEvent Popup(sender, e)
@@ -488,9 +464,7 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property DropDownRows As Integer = 7
         Public Property Sorted As Boolean
         Public Property ImmediatePopup As Boolean
-        Public Property CycleOnDblClick As Boolean = True
         Public Property UseCtrlScroll As Boolean
-        Public Property DropDownItemHeight As Integer
         Public Property HighlightedItemStyle As Integer
 
         Friend Sub RaiseSelectedIndexChanged(sender As Object, e As EventArgs)
@@ -554,15 +528,11 @@ Namespace DevExpress.XtraEditors.Repository
 
         Public Property VistaDisplayMode As DefaultBoolean = DefaultBoolean.Default
         Public Property VistaEditTime As DefaultBoolean = DefaultBoolean.Default
-        Public Property VistaCalendarViewStyle As Integer
-        Public Property CalendarTimeEditing As DefaultBoolean = DefaultBoolean.Default
-        Public Property ShowClear As Boolean = True
         Public Property ShowToday As Boolean = True
         Public Property ShowWeekNumbers As Boolean
         Public Property FirstDayOfWeek As DayOfWeek = DayOfWeek.Monday
         Public Property MinValue As DateTime = DateTime.MinValue
         Public Property MaxValue As DateTime = DateTime.MinValue
-        Public Property NullDate As Object
 
         ''' <summary>The date format used for display: DisplayFormat, else the mask, else the short date.</summary>
         Public Function GetDateFormat() As String
@@ -593,9 +563,6 @@ Namespace DevExpress.XtraEditors.Repository
             Return New EditorButton(ButtonPredefines.SpinUp)
         End Function
 
-        Public Property TimeEditStyle As Integer
-        Public Property ShowMeridian As Boolean
-
         Protected Overrides Function FormatValue(format As FormatInfo, value As Object) As String
             If TypeOf value Is DateTime Then
                 Dim d = DirectCast(value, DateTime)
@@ -622,7 +589,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property MaxValue As Decimal
         Public Property Increment As Decimal = 1D
         Public Property IsFloatValue As Boolean = True
-        Public Property SpinStyle As Integer
 
         ''' <summary>The value kept between MinValue and MaxValue (no limits when both are 0).</summary>
         Public Function CheckRange(value As Decimal) As Decimal
@@ -647,7 +613,6 @@ Namespace DevExpress.XtraEditors.Repository
         End Function
 
         Public Property Caption As String = ""
-        Public Property LinkColor As Color = Color.Blue
         Public Property SingleClick As Boolean
 
         Friend Sub RaiseOpenLink(sender As Object, e As OpenLinkEventArgs)
@@ -694,8 +659,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property AllowGrayed As Boolean
         Public Property AutoWidth As Boolean
         Public Property GlyphAlignment As HorzAlignment = HorzAlignment.Default
-        Public Property FullFocusRect As Boolean
-        Public Property NullStyle As Integer
 
         Public Sub New()
             fCaption = "Check"
@@ -775,7 +738,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property ShowHeader As Boolean = True
         Public Property ImmediatePopup As Boolean
         Public Property AutoComplete As Boolean = True
-        Public Property PopupWidth As Integer
 
         Protected Overridable Sub OnDataSourceChanged()
             OnPropertiesChanged()
@@ -868,10 +830,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property DropDownRows As Integer = 7
         Public Property AutoSearchColumnIndex As Integer
         Public Property SearchMode As SearchMode = SearchMode.AutoFilter
-        Public Property CaseSensitiveSearch As Boolean
-        Public Property HeaderClickMode As Integer
-        Public Property SortColumnIndex As Integer
-        Public Property KeyMember As String = ""
 
         ''' <summary>The value of the row shown now (the owning editor's value).</summary>
         Public ReadOnly Property KeyValue As Object
@@ -907,8 +865,6 @@ Namespace DevExpress.XtraEditors.Repository
         Inherits RepositoryItemLookUpEditBase
 
         Public Property ShowClearButton As Boolean = True
-        Public Property ShowAddNewButton As Boolean
-        Public Property AllowNullInput2 As DefaultBoolean
     End Class
 
     Partial Public Class RepositoryItemGridLookUpEdit
@@ -946,8 +902,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property InitialImage As Image
         Public Property ErrorImage As Image
         Public Property PictureAlignment As ContentAlignment = ContentAlignment.MiddleCenter
-        Public Property ZoomPercent As Double = 100
-        Public Property ShowCameraMenuItem As Integer
 
         Public Overrides Function CreateEditor() As BaseEdit
             Return New PictureEdit(Me)
@@ -972,7 +926,6 @@ Namespace DevExpress.XtraEditors.Repository
         End Property
 
         Public Property Columns As Integer
-        Public Property EnableFocusRect As Boolean
         Public Property GlyphAlignment As HorzAlignment
 
         Public Overrides Function GetDisplayText(editValue As Object) As String
@@ -1000,7 +953,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property TickFrequency As Integer = 1
         Public Property TickStyle As TickStyle = TickStyle.BottomRight
         Public Property Orientation As Orientation = Orientation.Horizontal
-        Public Property ShowValueToolTip As Boolean
 
         Public Overrides Function CreateEditor() As BaseEdit
             Return New TrackBarControl(Me)
@@ -1014,7 +966,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property StartColor As Color
         Public Property EndColor As Color
         Public Property ProgressViewStyle As ProgressViewStyle
-        Public Property ProgressKind As Integer
     End Class
 
     Public Class RepositoryItemProgressBar

@@ -317,15 +317,6 @@ Namespace DevExpress.Utils
             End Set
         End Property
 
-        Public Property GradientMode As Drawing2D.LinearGradientMode
-            Get
-                Return fGradientMode
-            End Get
-            Set(value As Drawing2D.LinearGradientMode)
-                fGradientMode = value : OnChanged()
-            End Set
-        End Property
-
         Public ReadOnly Property Options As AppearanceOptions
             Get
                 Return fOptions
@@ -364,17 +355,9 @@ Namespace DevExpress.Utils
             OnChanged()
         End Sub
 
-        Public Function GetFont() As Font
-            Return Font
-        End Function
-
         Public Function GetForeColor() As Color
             If fForeColor.IsEmpty Then Return SystemColors.ControlText
             Return fForeColor
-        End Function
-
-        Public Function GetBackColor() As Color
-            Return fBackColor
         End Function
 
         ''' <summary>Fills the rectangle with the back colour (a gradient to BackColor2 when that is set).</summary>
@@ -530,11 +513,6 @@ Namespace DevExpress.Utils
 
         Public Property Handled As Boolean
 
-        Public Shared Function GetMouseArgs(e As MouseEventArgs) As DXMouseEventArgs
-            Dim dx = TryCast(e, DXMouseEventArgs)
-            If dx IsNot Nothing Then Return dx
-            Return New DXMouseEventArgs(e.Button, e.Clicks, e.X, e.Y, e.Delta)
-        End Function
     End Class
 
     ''' <summary>Streamed images of an ImageCollection (as a resource file holds them).</summary>
@@ -604,9 +582,6 @@ Namespace DevExpress.Utils
             End Get
         End Property
 
-        Public Function IndexOfKey(key As String) As Integer
-            Return fKeys.IndexOf(key)
-        End Function
     End Class
 
     ''' <summary>A list of images that editors, grids and tree lists index into.</summary>
@@ -727,7 +702,6 @@ Namespace DevExpress.Utils
 
     Public Class ToolTipItem
         Inherits BaseToolTipItem
-        Public Property LeftIndent As Integer
     End Class
 
     Public Class ToolTipTitleItem
@@ -744,11 +718,6 @@ Namespace DevExpress.Utils
             Dim t As New ToolTipItem With {.Text = text}
             MyBase.Add(t)
             Return t
-        End Function
-        Public Function AddSeparator() As ToolTipSeparatorItem
-            Dim s As New ToolTipSeparatorItem
-            MyBase.Add(s)
-            Return s
         End Function
     End Class
 
@@ -773,7 +742,6 @@ Namespace DevExpress.Utils
 
         Public Property AllowHtmlText As DefaultBoolean = DefaultBoolean.Default
         Public Property MaxWidth As Integer
-        Public Property FixedTooltipWidth As Boolean
 
         Public Sub Setup(args As SuperToolTipSetupArgs)
             fItems.Clear()
@@ -837,7 +805,6 @@ Namespace DevExpress.Utils
         Public Property ToolTipLocation As ToolTipLocation
         Public Property IconType As ToolTipIconType
         Public Property Interval As Integer
-        Public Property ImmediateToolTip As Boolean
     End Class
 
     Public Class ToolTipControllerGetActiveObjectInfoEventArgs
@@ -885,22 +852,14 @@ Namespace DevExpress.Utils
         End Sub
 
         Private Shared ReadOnly fDefault As New ToolTipController
-        Public Shared ReadOnly Property DefaultController As ToolTipController
-            Get
-                Return fDefault
-            End Get
-        End Property
 
         Public Property AllowHtmlText As Boolean
         Public Property CloseOnClick As DefaultBoolean = DefaultBoolean.Default
         Public Property ToolTipType As ToolTipType = ToolTipType.Default
         Public Property ToolTipLocation As ToolTipLocation
         Public Property Rounded As Boolean
-        Public Property ShowBeak As Boolean
-        Public Property ShowShadow As Boolean = True
         Public Property IconType As ToolTipIconType
         Public Property Appearance As New AppearanceObject
-        Public Property AppearanceTitle As New AppearanceObject
 
         Public Property AutoPopDelay As Integer
             Get
@@ -961,12 +920,6 @@ Namespace DevExpress.Utils
             UpdateStaticTip(control)
         End Sub
 
-        Public Function GetToolTip(control As Control) As String
-            Dim t As String = Nothing
-            fTexts.TryGetValue(control, t)
-            Return t
-        End Function
-
         Public Sub SetTitle(control As Control, title As String)
             fTitles(control) = title
             UpdateStaticTip(control)
@@ -975,9 +928,6 @@ Namespace DevExpress.Utils
         Public Sub SetSuperTip(control As Control, superTip As SuperToolTip)
             fSuperTips(control) = superTip
             UpdateStaticTip(control)
-        End Sub
-
-        Public Sub SetToolTipIconType(control As Control, type As ToolTipIconType)
         End Sub
 
         Private Sub UpdateStaticTip(control As Control)
@@ -1013,11 +963,6 @@ Namespace DevExpress.Utils
 
         Public Sub ShowHint(text As String, location As Point)
             ShowHint(New ToolTipControlInfo(Nothing, text) With {.ToolTipPosition = location})
-        End Sub
-
-        Public Sub HideHint()
-            If fActiveControl IsNot Nothing Then fTip.Hide(fActiveControl)
-            fActiveObject = Nothing
         End Sub
 
         Private Sub Client_MouseMove(sender As Object, e As MouseEventArgs)
@@ -1107,21 +1052,9 @@ Namespace DevExpress.Utils.Drawing
             Graphics.DrawImage(image, rect)
         End Sub
 
-        Public Function GetSolidBrush(color As Color) As SolidBrush
-            Return New SolidBrush(color)
-        End Function
-
         Public Sub Dispose() Implements IDisposable.Dispose
         End Sub
     End Class
-
-    Public Enum ObjectState
-        Normal = 0
-        Hot = 1
-        Pressed = 2
-        Disabled = 4
-        Selected = 8
-    End Enum
 
 End Namespace
 
@@ -1165,11 +1098,6 @@ Namespace DevExpress.Utils.Menu
         Public Property Tag As Object
         Public Property Shortcut As Shortcut
         Public Property SuperTip As SuperToolTip
-
-        ''' <summary>Acts as a click on the item.</summary>
-        Public Overridable Sub GenerateClickEvent()
-            OnClick()
-        End Sub
 
         Protected Overridable Sub OnClick()
             RaiseEvent Click(Me, EventArgs.Empty)
@@ -1258,8 +1186,6 @@ Namespace DevExpress.Utils.Menu
         Public Sub New(closeUp As EventHandler)
             If closeUp IsNot Nothing Then AddHandler Me.CloseUp, closeUp
         End Sub
-
-        Public Property MenuViewType As Integer
 
         ''' <summary>Shows the items as a context menu at the point (control coordinates).</summary>
         Public Sub ShowPopup(control As Control, pos As Point)

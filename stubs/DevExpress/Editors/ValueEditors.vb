@@ -836,10 +836,6 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Public Sub PerformStep()
-            Position += Properties.Step
-        End Sub
-
         Public Sub Increment(value As Integer)
             Position += value
         End Sub

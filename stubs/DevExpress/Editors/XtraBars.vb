@@ -46,7 +46,6 @@ Namespace DevExpress.XtraBars
         Friend ReadOnly fLinks As New List(Of BarItemLink)
 
         Public Event ItemClick As ItemClickEventHandler
-        Public Event ItemDoubleClick As ItemClickEventHandler
         Public Event Changed As EventHandler
 
         Public Sub New()
@@ -105,9 +104,7 @@ Namespace DevExpress.XtraBars
         Public Property Tag As Object
         Public Property SuperTip As SuperToolTip
         Public Property Description As String = ""
-        Public Property ItemShortcut As Object
         Public Property RibbonStyle As Integer
-        Public Property CategoryGuid As Guid
 
         Public ReadOnly Property Links As IList(Of BarItemLink)
             Get
@@ -157,8 +154,6 @@ Namespace DevExpress.XtraBars
         Inherits BarItem
 
         Public Property ButtonStyle As BarButtonStyle
-        Public Property ActAsDropDown As Boolean
-        Public Property DropDownControl As Object
         Public Property AllowAllUp As Boolean
 
         ''' <summary>Buttons with the same GroupIndex (above 0) and Check style act as radio buttons.</summary>
@@ -190,7 +185,6 @@ Namespace DevExpress.XtraBars
 
         Public Property GroupIndex As Integer
         Public Property AllowAllUp As Boolean
-        Public Property CheckBoxVisibility As Integer
 
         Public Property Checked As Boolean
             Get
@@ -254,9 +248,6 @@ Namespace DevExpress.XtraBars
 
         Public Property Width As Integer = 100
         Public Property EditWidth As Integer
-        Public Property EditHeight As Integer
-        Public Property CaptionAlignment As HorzAlignment
-        Public Property AutoFillWidth As Boolean
 
         ''' <summary>The value; setting it sets the shown editors and raises EditValueChanged.</summary>
         Public Property EditValue As Object
@@ -399,14 +390,6 @@ Namespace DevExpress.XtraBars
             Next
         End Sub
 
-        ''' <summary>Adds the links as menu items.</summary>
-        Public Sub AddMenuItems(target As ToolStripItemCollection)
-            For Each l In Me
-                If Not l.Visible Then Continue For
-                If l.BeginGroup AndAlso target.Count > 0 Then target.Add(New ToolStripSeparator)
-                target.Add(l.Item.CreateMenuItem(l))
-            Next
-        End Sub
     End Class
 
     Public Class BarItems
@@ -427,12 +410,6 @@ Namespace DevExpress.XtraBars
             End Get
         End Property
 
-        Public Function FindById(id As Integer) As BarItem
-            For Each it In Me
-                If it.Id = id Then Return it
-            Next
-            Return Nothing
-        End Function
     End Class
 
 End Namespace
@@ -451,13 +428,6 @@ Namespace DevExpress.XtraBars.Ribbon
         Office2007 = 1
         Office2010 = 2
         Office2013 = 3
-    End Enum
-
-    Public Enum RibbonQuickAccessToolbarLocation
-        [Default] = 0
-        Above = 1
-        Below = 2
-        Hidden = 3
     End Enum
 
     ''' <summary>A group of item links on a ribbon page.</summary>
@@ -498,8 +468,6 @@ Namespace DevExpress.XtraBars.Ribbon
         End Property
 
         Public Property Name As String = ""
-        Public Property ShowCaptionButton As Boolean = True
-        Public Property AllowTextClipping As Boolean = True
         Public Property Visible As Boolean = True
         Public Property Glyph As Image
     End Class
@@ -681,15 +649,10 @@ Namespace DevExpress.XtraBars.Ribbon
 
         Public Property MaxItemId As Integer
         Public Property ShowToolbarCustomizeItem As Boolean = True
-        Public Property ShowApplicationButton As DefaultBoolean = DefaultBoolean.Default
-        Public Property ShowExpandCollapseButton As DefaultBoolean = DefaultBoolean.Default
         Public Property RibbonStyle As RibbonControlStyle
-        Public Property ToolbarLocation As RibbonQuickAccessToolbarLocation
-        Public Property ApplicationButtonText As String
         Public Property Images As Object
         Public Property LargeImages As Object
         Public Property Minimized As Boolean
-        Public Property AllowMinimizeRibbon As Boolean = True
         Public Property StatusBar As Object
 
         Public Property ShowPageHeadersMode As ShowPageHeadersMode
@@ -1028,12 +991,6 @@ Namespace DevExpress.XtraBars.Alerter
         Public Property AllowHtmlText As Boolean
         Public Property AppearanceCaption As New AppearanceObject
         Public Property AppearanceText As New AppearanceObject
-
-        Public ReadOnly Property AlertFormList As IList(Of AlertForm)
-            Get
-                Return fForms
-            End Get
-        End Property
 
         Public Sub Show(owner As Form, info As AlertInfo)
             If FormMaxCount > 0 AndAlso fForms.Count >= FormMaxCount Then fForms(0).Close()

@@ -84,14 +84,6 @@ Namespace DevExpress.XtraLayout
         AutoSizeAndWordWrap = 3
     End Enum
 
-    Public Enum TextAlignModeGroup
-        UseParentOptions = 0
-        AlignLocal = 1
-        AlignWithChildren = 2
-        CustomSize = 3
-        AutoSize = 4
-    End Enum
-
     ''' <summary>Base of the items of a layout: text, size limits, the group it is in.</summary>
     Public MustInherit Class BaseLayoutItem
         Inherits Component
@@ -104,7 +96,6 @@ Namespace DevExpress.XtraLayout
         Public Property Location As Point
         Public Property Size As Size
         Public Property Padding As New DevExpress.XtraLayout.Utils.Padding(5)
-        Public Property Spacing As New DevExpress.XtraLayout.Utils.Padding(0)
         Public Property AppearanceItemCaption As New AppearanceObject
         Public Property Tag As Object
         Public Property Visibility As DevExpress.XtraLayout.Utils.LayoutVisibility
@@ -164,8 +155,6 @@ Namespace DevExpress.XtraLayout
         Public Property SizeConstraintsType As SizeConstraintsType
         Public Property MinSize As Size
         Public Property MaxSize As Size
-        Public Property ControlAlignment As ContentAlignment
-        Public Property FillControlToClientArea As Boolean = True
 
         Public Property TextVisible As Boolean
             Get
@@ -261,10 +250,6 @@ Namespace DevExpress.XtraLayout
         End Sub
     End Class
 
-    Public Class EmptySpaceItem
-        Inherits BaseLayoutItem
-    End Class
-
     ''' <summary>The items of a group.</summary>
     Public Class LayoutGroupItemCollection
         Inherits System.Collections.ObjectModel.Collection(Of BaseLayoutItem)
@@ -348,7 +333,6 @@ Namespace DevExpress.XtraLayout
         Public Property AppearanceTabPage As New DevExpress.XtraTab.PageAppearance
         Public Property GroupBordersVisible As Boolean = True
         Public Property TextVisible As Boolean = True
-        Public Property EnableIndentsWithoutBorders As DefaultBoolean
         Public Property TextLocation As Locations
 
         Friend Sub RequestLayoutFromItems()
@@ -408,15 +392,8 @@ Namespace DevExpress.XtraLayout
         End Sub
     End Class
 
-    Public Class TabbedControlGroup
-        Inherits BaseLayoutItem
-    End Class
-
     Public Class OptionsCustomizationForm
         Public Property DesignTimeCustomizationFormPositionAndSize As Rectangle
-        Public Property ShowPropertyGrid As Boolean
-        Public Property ShowLoadButton As Boolean = True
-        Public Property ShowSaveButton As Boolean = True
     End Class
 
     ''' <summary>A control that lays its Root group's items out (captions and controls stacked) under the group text.</summary>
@@ -451,7 +428,6 @@ Namespace DevExpress.XtraLayout
 
         Public ReadOnly Property OptionsCustomizationForm As New OptionsCustomizationForm
         Public Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
-        Public Property AllowCustomizationMenu As Boolean = True
 
         Public ReadOnly Property Items As List(Of BaseLayoutItem)
             Get

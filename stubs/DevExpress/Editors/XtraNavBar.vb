@@ -22,7 +22,6 @@ Namespace DevExpress.XtraNavBar
         Public Property Name As String = ""
         Public Property SmallImage As Image
         Public Property LargeImage As Image
-        Public Property SmallImageIndex As Integer = -1
         Public Property LargeImageIndex As Integer = -1
         Public Property Enabled As Boolean = True
         Public Property Visible As Boolean = True
@@ -111,11 +110,6 @@ Namespace DevExpress.XtraNavBar
         Public Property SmallImage As Image
         Public Property LargeImage As Image
         Public Property Visible As Boolean = True
-        Public Property GroupStyle As Integer
-    End Class
-
-    Public Class NavLinkEventArgsBase
-        Inherits EventArgs
     End Class
 
     Public Class NavBarLinkEventArgs
@@ -170,9 +164,6 @@ Namespace DevExpress.XtraNavBar
 
     Public Class OptionsNavPane
         Public Property ExpandedWidth As Integer
-        Public Property ShowOverflowPanel As Boolean = True
-        Public Property ShowExpandButton As Boolean = True
-        Public Property NavPaneState As Integer
     End Class
 
     ''' <summary>A navigation bar: each group is a caption followed by its links; clicking a link raises LinkClicked.</summary>

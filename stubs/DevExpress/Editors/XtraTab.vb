@@ -15,31 +15,11 @@ Namespace DevExpress.XtraTab
         Public ReadOnly Property PageClient As New AppearanceObject
     End Class
 
-    Public Enum TabHeaderLocation
-        Top = 0
-        Bottom = 1
-        Left = 2
-        Right = 3
-    End Enum
-
-    Public Enum TabOrientation
-        [Default] = 0
-        Horizontal = 1
-        Vertical = 2
-    End Enum
-
     Public Enum ClosePageButtonShowMode
         [Default] = 0
         InActiveTabPageHeader = 1
         InAllTabPageHeaders = 2
         InTabControlHeader = 3
-    End Enum
-
-    Public Enum TabButtonShowMode
-        [Default] = 0
-        Always = 1
-        WhenNeeded = 2
-        Never = 3
     End Enum
 
     ''' <summary>A page of an XtraTabControl; PageVisible hides its header, PageEnabled disables it.</summary>
@@ -105,11 +85,7 @@ Namespace DevExpress.XtraTab
         End Property
 
         Public Property Image As Image
-        Public Property Tooltip As String
-        Public Property TooltipTitle As String
         Public Property ShowCloseButton As DefaultBoolean
-        Public Property TabPageWidth As Integer
-        Public Property AutoScroll2 As Boolean
     End Class
 
     ''' <summary>All pages of a tab control in their order (hidden ones included).</summary>
@@ -234,7 +210,6 @@ Namespace DevExpress.XtraTab
         Public Event SelectedPageChanging As TabPageChangingEventHandler
         Public Shadows Event Deselecting As TabPageCancelEventHandler
         Public Shadows Event Selecting As TabPageCancelEventHandler
-        Public Event CloseButtonClick As EventHandler
 
         Public Sub New()
             fPages = New XtraTabPageCollection(Me)
@@ -246,17 +221,9 @@ Namespace DevExpress.XtraTab
             End Get
         End Property
 
-        Public Property AppearancePage As New PageAppearance
         Public Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
-        Public Property HeaderLocation As TabHeaderLocation
-        Public Property HeaderOrientation As TabOrientation
         Public Property ClosePageButtonShowMode As ClosePageButtonShowMode
-        Public Property HeaderButtonsShowMode As TabButtonShowMode
-        Public Property ShowTabHeader As DefaultBoolean = DefaultBoolean.Default
-        Public Property ShowHeaderFocus As DefaultBoolean = DefaultBoolean.Default
-        Public Property PageImagePosition As Integer
         Public Property BorderStyle As DevExpress.XtraEditors.Controls.BorderStyles
-        Public Property BorderStylePage As DevExpress.XtraEditors.Controls.BorderStyles
         Public Property Images As Object
 
         ''' <summary>The shown page; a page set before it is added is selected once it is.</summary>
@@ -388,10 +355,6 @@ Namespace DevExpress.XtraTab
             End If
             Return hi
         End Function
-
-        Public Sub MakePageVisible(page As XtraTabPage)
-            page.PageVisible = True
-        End Sub
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
             BeginUpdate()

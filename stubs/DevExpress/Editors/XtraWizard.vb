@@ -516,7 +516,6 @@ Namespace DevExpress.XtraWizard
         Public Property UseAcceptButton As Boolean = True
         Public Property UseCancelButton As Boolean = True
         Public Property WizardStyle As WizardStyle
-        Public Property ShowHeaderImage As Boolean
         Public Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
 
         Public Property SelectedPage As BaseWizardPage
@@ -527,15 +526,6 @@ Namespace DevExpress.XtraWizard
                 If value Is Nothing OrElse value Is fSelected Then Return
                 Dim dir = If(fPages.IndexOf(value) >= fPages.IndexOf(fSelected), Direction.Forward, Direction.Backward)
                 ChangePage(value, dir)
-            End Set
-        End Property
-
-        Public Property SelectedPageIndex As Integer
-            Get
-                Return fPages.IndexOf(fSelected)
-            End Get
-            Set(value As Integer)
-                If value >= 0 AndAlso value < fPages.Count Then SelectedPage = fPages(value)
             End Set
         End Property
 
