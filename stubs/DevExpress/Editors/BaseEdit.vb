@@ -340,6 +340,12 @@ Namespace DevExpress.XtraEditors
                 UpdateDisplay()
                 Return True
             End If
+            If fProperties.IsLoading Then
+                fEditValue = value
+                UpdateDisplay()
+                OnEditValueLoaded()
+                Return True
+            End If
             Dim e As New ChangingEventArgs(fEditValue, value)
             RaiseEvent EditValueChanging(Me, e)
             fProperties.RaiseEditValueChanging(Me, e)
@@ -359,6 +365,10 @@ Namespace DevExpress.XtraEditors
             If b Is Nothing OrElse TypeOf b Is DBNull Then Return False
             Return a.GetType Is b.GetType AndAlso a.Equals(b)
         End Function
+
+        ''' <summary>The value was set while the designer code ran (no events): keep derived state in step.</summary>
+        Protected Overridable Sub OnEditValueLoaded()
+        End Sub
 
         Protected Overridable Sub OnEditValueChanged()
             RaiseEvent EditValueChanged(Me, EventArgs.Empty)

@@ -377,6 +377,10 @@ Namespace DevExpress.XtraEditors
 
         Private fLastIndex As Integer = -1
 
+        Protected Overrides Sub OnEditValueLoaded()
+            fLastIndex = SelectedIndex
+        End Sub
+
         Protected Overrides Sub OnEditValueChanged()
             MyBase.OnEditValueChanged()
             Dim i = SelectedIndex

@@ -220,10 +220,22 @@ Namespace DevExpress.XtraEditors.Repository
             fEditFormat.Assign(item.EditFormat)
         End Sub
 
+        Private fLoading As Integer
+
+        ''' <summary>True between BeginInit and EndInit (the designer code runs): editors then set values without raising events.</summary>
+        Public ReadOnly Property IsLoading As Boolean
+            Get
+                Return fLoading > 0
+            End Get
+        End Property
+
         Public Overridable Sub BeginInit() Implements ISupportInitialize.BeginInit
+            fLoading += 1
         End Sub
 
         Public Overridable Sub EndInit() Implements ISupportInitialize.EndInit
+            If fLoading > 0 Then fLoading -= 1
+            If fLoading = 0 Then OnPropertiesChanged()
         End Sub
 
         Public Sub BeginUpdate()

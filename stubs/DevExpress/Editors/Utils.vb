@@ -516,26 +516,8 @@ Namespace DevExpress.Utils
     End Class
 
     ''' <summary>Streamed images of an ImageCollection (as a resource file holds them).</summary>
-    <Serializable>
     Public Class ImageCollectionStreamer
-        Implements Runtime.Serialization.ISerializable
-
-        Private ReadOnly fImages As New List(Of Image)
-
-        Public Sub New()
-        End Sub
-
-        Protected Sub New(info As Runtime.Serialization.SerializationInfo, context As Runtime.Serialization.StreamingContext)
-        End Sub
-
-        Public ReadOnly Property Images As List(Of Image)
-            Get
-                Return fImages
-            End Get
-        End Property
-
-        Public Sub GetObjectData(info As Runtime.Serialization.SerializationInfo, context As Runtime.Serialization.StreamingContext) Implements Runtime.Serialization.ISerializable.GetObjectData
-        End Sub
+        Public ReadOnly Property Images As New List(Of Image)
     End Class
 
     ''' <summary>The images of an ImageCollection, with a key per image.</summary>

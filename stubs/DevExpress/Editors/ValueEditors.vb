@@ -445,6 +445,10 @@ Namespace DevExpress.XtraEditors
             Return Properties.CheckStyle = CheckStyles.Radio OrElse Properties.RadioGroupIndex >= 0
         End Function
 
+        Protected Overrides Sub OnEditValueLoaded()
+            fLastState = CheckState
+        End Sub
+
         Protected Overrides Sub OnEditValueChanged()
             MyBase.OnEditValueChanged()
             Dim s = CheckState

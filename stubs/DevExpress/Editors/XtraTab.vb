@@ -331,13 +331,17 @@ Namespace DevExpress.XtraTab
             CheckSelectionChanged()
         End Sub
 
+        ''' <summary>Raises SelectedPageChanged when the shown page changed (not for the first page shown, nor while the designer code runs).</summary>
         Private Sub CheckSelectionChanged()
             Dim now = TryCast(SelectedTab, XtraTabPage)
             If now Is fLastSelected Then Return
             Dim prev = fLastSelected
             fLastSelected = now
+            If prev Is Nothing OrElse fInitializing Then Return
             RaiseEvent SelectedPageChanged(Me, New TabPageChangedEventArgs(prev, now))
         End Sub
+
+        Private fInitializing As Boolean
 
         ''' <summary>What is at the point (control coordinates): a page header or the page.</summary>
         Public Function CalcHitInfo(point As Point) As DevExpress.XtraTab.ViewInfo.XtraTabHitInfo
@@ -357,11 +361,13 @@ Namespace DevExpress.XtraTab
         End Function
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+            fInitializing = True
             BeginUpdate()
         End Sub
 
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             EndUpdate()
+            fInitializing = False
         End Sub
     End Class
 

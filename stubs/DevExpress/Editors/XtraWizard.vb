@@ -586,7 +586,7 @@ Namespace DevExpress.XtraWizard
             ArrangeAll()
             page.RaiseInit()
             UpdateButtons()
-            RaiseEvent SelectedPageChanged(Me, New WizardPageChangedEventArgs(prev, page, dir))
+            If prev IsNot Nothing Then RaiseEvent SelectedPageChanged(Me, New WizardPageChangedEventArgs(prev, page, dir))
             Invalidate()
         End Sub
 
@@ -600,7 +600,8 @@ Namespace DevExpress.XtraWizard
             fNext.Enabled = If(last, page.AllowFinish, page.AllowNext)
             fCancel.Enabled = page.AllowCancel
             LayoutButtons()
-            RaiseEvent CustomizeCommandButtons(Me, New CustomizeCommandButtonsEventArgs(page, fPrev, fNext, fCancel, fNext, fHelp))
+            fButtonsCustomized = False
+            Invalidate()
             Dim f = FindForm()
             If f IsNot Nothing Then
                 If UseAcceptButton Then f.AcceptButton = fNext.Button
@@ -660,7 +661,17 @@ Namespace DevExpress.XtraWizard
             ArrangeAll()
         End Sub
 
+        Private fButtonsCustomized As Boolean = True
+
+        ''' <summary>Handlers may move or hide the buttons for the shown page; asked before the buttons are painted.</summary>
+        Private Sub RaiseCustomizeCommandButtons()
+            If fButtonsCustomized OrElse fSelected Is Nothing Then Return
+            fButtonsCustomized = True
+            RaiseEvent CustomizeCommandButtons(Me, New CustomizeCommandButtonsEventArgs(fSelected, fPrev, fNext, fCancel, fNext, fHelp))
+        End Sub
+
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
+            RaiseCustomizeCommandButtons()
             MyBase.OnPaint(e)
             e.Graphics.DrawLine(SystemPens.ControlDark, 0, Height - ButtonBarHeight - 1, Width, Height - ButtonBarHeight - 1)
             Dim page = TryCast(fSelected, WizardPage)
