@@ -1,4 +1,4 @@
-' Stand-in for the DevExpress XtraEditors base controls (BaseControl, BaseEdit, TextEdit, MemoEdit, ButtonEdit, PopupBaseEdit): plain replacements built on WinForms controls, with only the members the programs call.
+' Stand-in for the DevExpress XtraEditors base controls (BaseControl, BaseEdit, TextEdit, ButtonEdit, PopupBaseEdit): plain replacements built on WinForms controls, with only the members the programs call.
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Windows.Forms
@@ -290,7 +290,6 @@ Namespace DevExpress.XtraEditors
         Public Event EditValueChanging As ChangingEventHandler
         Public Event CustomDisplayText As CustomDisplayTextEventHandler
         Public Event Modified As EventHandler
-        Public Event InvalidValue As EventHandler
 
         Public Sub New()
             Me.New(Nothing)
@@ -341,6 +340,12 @@ Namespace DevExpress.XtraEditors
                 UpdateDisplay()
                 Return True
             End If
+            If fProperties.IsLoading Then
+                fEditValue = value
+                UpdateDisplay()
+                OnEditValueLoaded()
+                Return True
+            End If
             Dim e As New ChangingEventArgs(fEditValue, value)
             RaiseEvent EditValueChanging(Me, e)
             fProperties.RaiseEditValueChanging(Me, e)
@@ -360,6 +365,10 @@ Namespace DevExpress.XtraEditors
             If b Is Nothing OrElse TypeOf b Is DBNull Then Return False
             Return a.GetType Is b.GetType AndAlso a.Equals(b)
         End Function
+
+        ''' <summary>The value was set while the designer code ran (no events): keep derived state in step.</summary>
+        Protected Overridable Sub OnEditValueLoaded()
+        End Sub
 
         Protected Overridable Sub OnEditValueChanged()
             RaiseEvent EditValueChanged(Me, EventArgs.Empty)
@@ -419,24 +428,6 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Public Property ErrorText As String = ""
-        Public Property ErrorIcon As Image
-        Public Property InplaceType As Integer
-        Public Property CausesValidation2 As Boolean
-
-        ''' <summary>The value as it was typed (no typed text in the base editor).</summary>
-        Public Overridable ReadOnly Property EditorContainsFocus As Boolean
-            Get
-                Return ContainsFocus
-            End Get
-        End Property
-
-        ''' <summary>Takes the typed text as value, then runs validation. True when valid.</summary>
-        Public Overridable Function DoValidate() As Boolean
-            CommitText()
-            Dim e As New CancelEventArgs
-            OnValidating(e)
-            Return Not e.Cancel
-        End Function
 
         ''' <summary>Takes the text the user typed as the value.</summary>
         Protected Overridable Sub CommitText()
@@ -470,10 +461,6 @@ Namespace DevExpress.XtraEditors
         Public Overridable Sub SelectAll()
         End Sub
 
-        Public Sub SendKey(e As KeyEventArgs)
-            OnKeyDown(e)
-        End Sub
-
         Public Sub ForceInitialize()
         End Sub
 
@@ -491,8 +478,6 @@ Namespace DevExpress.XtraEditors
                 fProperties.ReadOnly = value
             End Set
         End Property
-
-        Public Property EnterMoveNextControl As Boolean
 
         Protected Overrides Sub OnFontChanged(e As EventArgs)
             MyBase.OnFontChanged(e)
@@ -640,7 +625,7 @@ Namespace DevExpress.XtraEditors
             If Properties.PasswordChar <> Nothing Then fBox.PasswordChar = Properties.PasswordChar
             If Properties.Appearance.Options.UseTextOptions Then fBox.TextAlign = Properties.Appearance.TextOptions.ToHorizontalAlignment()
             Dim t As String = If(fEditing, GetEditText(), GetDisplayText())
-            If fBox.Text <> t Then fBox.Text = t
+            If fBox.Text <> t AndAlso Not fTyping Then fBox.Text = t
             If Not fEditing AndAlso RepositoryItem.IsNullValue(EditValue) AndAlso Properties.NullValuePrompt <> "" AndAlso t = "" Then
                 fBox.ForeColor = SystemColors.GrayText
                 fBox.Text = Properties.NullValuePrompt
@@ -674,14 +659,28 @@ Namespace DevExpress.XtraEditors
             Return text
         End Function
 
+        ''' <summary>True when each typed character sets the value (plain text); else the text is taken on Enter or leaving.</summary>
+        Protected Overridable ReadOnly Property CommitWhileTyping As Boolean
+            Get
+                Return Not Properties.IsNumericMask()
+            End Get
+        End Property
+
+        Private fTyping As Boolean
+
         Private Sub Box_TextChanged(sender As Object, e As EventArgs)
             If IsUpdatingDisplay Then Return
             If Not fEditing Then Return
-            If Properties.IsNumericMask() Then
+            If Not CommitWhileTyping Then
                 OnTextChanged(EventArgs.Empty)
                 Return
             End If
-            CommitTextCore()
+            fTyping = True
+            Try
+                CommitTextCore()
+            Finally
+                fTyping = False
+            End Try
         End Sub
 
         Private Sub CommitTextCore()
@@ -690,17 +689,8 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Protected Overrides Sub CommitText()
-            If fEditing AndAlso Not TextReadOnly Then
-                fUpdatingFromText = True
-                Try
-                    CommitTextCore()
-                Finally
-                    fUpdatingFromText = False
-                End Try
-            End If
+            If fEditing AndAlso Not TextReadOnly Then CommitTextCore()
         End Sub
-
-        Private fUpdatingFromText As Boolean
 
         Private Sub Box_Enter(sender As Object, e As EventArgs)
             fEditing = True
@@ -720,7 +710,7 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Private Sub Box_KeyDown(sender As Object, e As KeyEventArgs)
-            If e.KeyCode = Keys.Enter AndAlso Properties.ValidateOnEnterKey Then CommitText()
+            If e.KeyCode = Keys.Enter AndAlso Not CommitWhileTyping Then CommitText()
             If e.KeyCode = Keys.Delete AndAlso e.Control AndAlso Properties.AllowNullInput <> DefaultBoolean.False AndAlso Not TextReadOnly Then
                 SetEditValue(Nothing)
                 e.Handled = True
@@ -733,49 +723,6 @@ Namespace DevExpress.XtraEditors
                 If Not (Char.IsDigit(e.KeyChar) OrElse e.KeyChar = "-"c OrElse nfi.NumberDecimalSeparator.Contains(e.KeyChar) OrElse e.KeyChar = "."c OrElse e.KeyChar = ","c) Then e.Handled = True
             End If
         End Sub
-    End Class
-
-    ''' <summary>A multi-line text editor.</summary>
-    Public Class MemoEdit
-        Inherits TextEdit
-
-        Public Sub New()
-            Me.New(Nothing)
-        End Sub
-
-        Public Sub New(item As RepositoryItem)
-            MyBase.New(item)
-            MaskBox.Multiline = True
-            MaskBox.ScrollBars = Properties.ScrollBars
-            MaskBox.WordWrap = Properties.WordWrap
-            MaskBox.AcceptsReturn = True
-            Size = New Size(100, 96)
-        End Sub
-
-        Protected Overrides Function CreateRepositoryItem() As RepositoryItem
-            Return New RepositoryItemMemoEdit
-        End Function
-
-        Public Shadows ReadOnly Property Properties As RepositoryItemMemoEdit
-            Get
-                Return DirectCast(MyBase.Properties, RepositoryItemMemoEdit)
-            End Get
-        End Property
-
-        Protected Overrides Sub UpdateDisplayCore()
-            If MaskBox IsNot Nothing Then
-                MaskBox.ScrollBars = Properties.ScrollBars
-                MaskBox.WordWrap = Properties.WordWrap
-                MaskBox.AcceptsTab = Properties.AcceptsTab
-            End If
-            MyBase.UpdateDisplayCore()
-        End Sub
-
-        Public ReadOnly Property Lines As String()
-            Get
-                Return MaskBox.Lines
-            End Get
-        End Property
     End Class
 
     ''' <summary>A text editor with buttons beside the text (its Properties.Buttons); clicking one raises ButtonClick.</summary>
@@ -835,11 +782,24 @@ Namespace DevExpress.XtraEditors
                 b.Dispose()
             Next
             fButtonControls.Clear()
+            fButtonPanel.Controls.Clear()
+            fLeftPanel.Controls.Clear()
             Dim rightWidth = 0, leftWidth = 0
             Dim h = Math.Max(16, Height)
             For i = Properties.Buttons.Count - 1 To 0 Step -1
                 Dim eb = Properties.Buttons(i)
                 If Not eb.Visible Then Continue For
+                If eb.Kind = ButtonPredefines.SpinUp AndAlso eb.Image Is Nothing Then
+                    Dim spin = CreateSpinButtons(eb)
+                    If eb.IsLeft Then
+                        fLeftPanel.Controls.Add(spin)
+                        leftWidth += spin.Width
+                    Else
+                        fButtonPanel.Controls.Add(spin)
+                        rightWidth += spin.Width
+                    End If
+                    Continue For
+                End If
                 Dim b As New Button With {.Dock = DockStyle.Left, .FlatStyle = FlatStyle.Flat, .TabStop = False, .Tag = eb, .Enabled = eb.Enabled AndAlso Enabled}
                 b.FlatAppearance.BorderSize = 0
                 If eb.Image IsNot Nothing Then
@@ -867,6 +827,24 @@ Namespace DevExpress.XtraEditors
             fButtonPanel.Width = rightWidth
             fLeftPanel.Width = leftWidth
         End Sub
+
+        ''' <summary>An up/down pair for a spin button (the down half acts as a SpinDown button).</summary>
+        Private Function CreateSpinButtons(eb As EditorButton) As Control
+            Dim host As New Panel With {.Dock = DockStyle.Left, .Width = 16}
+            Dim up As New Button With {.Dock = DockStyle.Top, .FlatStyle = FlatStyle.Flat, .TabStop = False, .Tag = eb, .Text = "▴", .Font = New Font(Control.DefaultFont.FontFamily, 6), .Enabled = eb.Enabled AndAlso Enabled}
+            Dim down As New Button With {.Dock = DockStyle.Fill, .FlatStyle = FlatStyle.Flat, .TabStop = False, .Tag = New EditorButton(ButtonPredefines.SpinDown), .Text = "▾", .Font = up.Font, .Enabled = up.Enabled}
+            up.FlatAppearance.BorderSize = 0
+            down.FlatAppearance.BorderSize = 0
+            up.Height = Math.Max(8, Height \ 2)
+            AddHandler up.Click, AddressOf EditorButton_Click
+            AddHandler down.Click, AddressOf EditorButton_Click
+            host.Controls.Add(down)
+            host.Controls.Add(up)
+            fButtonControls.Add(up)
+            fButtonControls.Add(down)
+            AddHandler host.Resize, Sub() up.Height = Math.Max(8, host.Height \ 2)
+            Return host
+        End Function
 
         Private Sub EditorButton_Click(sender As Object, e As EventArgs)
             Dim eb = DirectCast(DirectCast(sender, Button).Tag, EditorButton)

@@ -1,4 +1,4 @@
-' Stand-in for the DevExpress XtraEditors list boxes (ListBoxControl, CheckedListBoxControl, ImageListBoxControl) and their view info: plain replacements built on a WinForms ListBox, with only the members the programs call.
+' Stand-in for the DevExpress XtraEditors list boxes (CheckedListBoxControl, ImageListBoxControl) and their view info: plain replacements built on a WinForms ListBox, with only the members the programs call.
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Windows.Forms
@@ -127,11 +127,8 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Public Property HotTrackItems As Boolean
         Public Property HighlightedItemStyle As Integer
         Public Property SortOrder As SortOrder
-        Public Property HorizontalScrollbar As Boolean
-        Public Property MultiColumn As Boolean
 
         Public Property ItemHeight As Integer
             Get
@@ -260,16 +257,8 @@ Namespace DevExpress.XtraEditors
             fList.EndUpdate()
         End Sub
 
-        Public Sub Refresh2()
-            RefreshItems()
-        End Sub
-
         Public Sub SetSelected(index As Integer, value As Boolean)
             fList.SetSelected(index, value)
-        End Sub
-
-        Public Sub UnSelectAll()
-            fList.ClearSelected()
         End Sub
 
         Protected Overrides Sub OnAppearanceChanged()
@@ -334,27 +323,6 @@ Namespace DevExpress.XtraEditors
         ''' <summary>The object a DrawItem handler gets as Item.</summary>
         Protected Overridable Function GetDrawItem(index As Integer) As Object
             Return GetItem(index)
-        End Function
-    End Class
-
-    ''' <summary>A list box of any objects (Items) or DataSource rows.</summary>
-    Public Class ListBoxControl
-        Inherits BaseListBoxControl
-
-        Private ReadOnly fItems As New ComboBoxItemCollection
-
-        Public Sub New()
-            AddHandler fItems.Changed, Sub() RefreshItems()
-        End Sub
-
-        Public ReadOnly Property Items As ComboBoxItemCollection
-            Get
-                Return fItems
-            End Get
-        End Property
-
-        Protected Overrides Function GetOwnItems() As IList
-            Return fItems
         End Function
     End Class
 
@@ -451,12 +419,6 @@ Namespace DevExpress.XtraEditors
             Next
         End Sub
 
-        Public Sub UnCheckAll()
-            For i = 0 To ItemCount - 1
-                SetItemChecked(i, False)
-            Next
-        End Sub
-
         ''' <summary>The checked items (CheckedListBoxItems, or the rows when bound).</summary>
         Public ReadOnly Property CheckedItems As IList
             Get
@@ -475,12 +437,6 @@ Namespace DevExpress.XtraEditors
                     If GetItemChecked(i) Then result.Add(i)
                 Next
                 Return result
-            End Get
-        End Property
-
-        Public ReadOnly Property CheckedItemsCount As Integer
-            Get
-                Return CheckedIndices.Count
             End Get
         End Property
 

@@ -30,11 +30,6 @@ Namespace DevExpress.XtraEditors.Mask
         Public Property EditMask As String = ""
         Public Property MaskType As MaskType = MaskType.None
         Public Property UseMaskAsDisplayFormat As Boolean
-        Public Property IgnoreMaskBlank As Boolean = True
-        Public Property SaveLiteral As Boolean = True
-        Public Property ShowPlaceHolders As Boolean = True
-        Public Property PlaceHolder As Char = "_"c
-        Public Property BeepOnError As Boolean
         Public Property AutoComplete As AutoCompleteType
         Public Property Culture As Globalization.CultureInfo
 
@@ -92,11 +87,7 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property AllowFocused As Boolean = True
         Public Property AllowHtmlDraw As DefaultBoolean = DefaultBoolean.Default
         Public Property Tag As Object
-        Public Property ExportMode As Integer
         Public Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
-        Public Property AppearanceDisabled As New AppearanceObject
-        Public Property AppearanceFocused As New AppearanceObject
-        Public Property AppearanceReadOnly As New AppearanceObject
 
         Private fBorderStyle As BorderStyles = BorderStyles.Default
         Public Property BorderStyle As BorderStyles
@@ -156,13 +147,6 @@ Namespace DevExpress.XtraEditors.Repository
         Friend Sub SetOwnerEdit(edit As BaseEdit)
             fOwnerEdit = edit
         End Sub
-
-        ''' <summary>The name of the editor kind these settings are for.</summary>
-        Public Overridable ReadOnly Property EditorTypeName As String
-            Get
-                Return "BaseEdit"
-            End Get
-        End Property
 
         ''' <summary>True when the value counts as empty (Nothing, DBNull).</summary>
         Public Shared Function IsNullValue(value As Object) As Boolean
@@ -236,10 +220,22 @@ Namespace DevExpress.XtraEditors.Repository
             fEditFormat.Assign(item.EditFormat)
         End Sub
 
+        Private fLoading As Integer
+
+        ''' <summary>True between BeginInit and EndInit (the designer code runs): editors then set values without raising events.</summary>
+        Public ReadOnly Property IsLoading As Boolean
+            Get
+                Return fLoading > 0
+            End Get
+        End Property
+
         Public Overridable Sub BeginInit() Implements ISupportInitialize.BeginInit
+            fLoading += 1
         End Sub
 
         Public Overridable Sub EndInit() Implements ISupportInitialize.EndInit
+            If fLoading > 0 Then fLoading -= 1
+            If fLoading = 0 Then OnPropertiesChanged()
         End Sub
 
         Public Sub BeginUpdate()
@@ -268,16 +264,6 @@ Namespace DevExpress.XtraEditors.Repository
                 Return Nothing
             End Get
         End Property
-    End Class
-
-    Public Class PersistentRepository
-        Inherits Component
-        Public Sub New()
-        End Sub
-        Public Sub New(container As IContainer)
-            If container IsNot Nothing Then container.Add(Me)
-        End Sub
-        Public ReadOnly Property Items As New RepositoryItemCollection
     End Class
 
     Public Class RepositoryItemTextEdit
@@ -318,8 +304,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property PasswordChar As Char = Nothing
         Public Property UseSystemPasswordChar As Boolean
         Public Property HideSelection As Boolean = True
-        Public Property ValidateOnEnterKey As Boolean
-        Public Property EditValueChangedDelay As Integer
         Public Property AutoSize As Boolean
 
         ''' <summary>The format used while the text is edited: the mask when it is a .NET format, else EditFormat.</summary>
@@ -380,20 +364,6 @@ Namespace DevExpress.XtraEditors.Repository
         End Sub
     End Class
 
-    Public Class RepositoryItemMemoEdit
-        Inherits RepositoryItemTextEdit
-
-        Public Property ScrollBars As ScrollBars = ScrollBars.Vertical
-        Public Property WordWrap As Boolean = True
-        Public Property AcceptsReturn As Boolean = True
-        Public Property AcceptsTab As Boolean
-        Public Property LinesCount As Integer
-
-        Public Overrides Function CreateEditor() As BaseEdit
-            Return New MemoEdit(Me)
-        End Function
-    End Class
-
     Public Class RepositoryItemButtonEdit
         Inherits RepositoryItemTextEdit
 
@@ -404,8 +374,15 @@ Namespace DevExpress.XtraEditors.Repository
         Public Event ButtonPressed As ButtonPressedEventHandler
 
         Public Sub New()
+            Dim b = CreateDefaultButton()
+            If b IsNot Nothing Then fButtons.AddDefault(b)
             AddHandler fButtons.Changed, AddressOf OnPropertiesChanged
         End Sub
+
+        ''' <summary>The button this editor kind has until the designer's buttons replace it.</summary>
+        Protected Overridable Function CreateDefaultButton() As EditorButton
+            Return New EditorButton(ButtonPredefines.Ellipsis)
+        End Function
 
         Public ReadOnly Property Buttons As EditorButtonCollection
             Get
@@ -421,8 +398,6 @@ Namespace DevExpress.XtraEditors.Repository
                 fTextEditStyle = value : OnPropertiesChanged()
             End Set
         End Property
-
-        Public Property ButtonsStyle As BorderStyles = BorderStyles.Default
 
         Friend Sub RaiseButtonClick(sender As Object, e As ButtonPressedEventArgs)
             RaiseEvent ButtonPressed(sender, e)
@@ -444,14 +419,13 @@ Namespace DevExpress.XtraEditors.Repository
         Public Event CloseUp As CloseUpEventHandler
         Public Event Closed As EventHandler
 
+        Protected Overrides Function CreateDefaultButton() As EditorButton
+            Return New EditorButton(ButtonPredefines.Combo)
+        End Function
+
         Public Property AppearanceDropDown As New AppearanceObject
         Public Property PopupFormMinSize As Size
-        Public Property PopupFormSize As Size
-        Public Property ShowPopupShadow As Boolean = True
-        Public Property PopupSizeable As Boolean = True
         Public Property ShowDropDown As ShowDropDown = ShowDropDown.SingleClick
-        Public Property CloseUpKey As KeyShortcut
-        Public Property PopupBorderStyle As PopupBorderStyles
 
         Friend Sub RaisePopup(sender As Object, e As EventArgs)
             RaiseEvent Popup(sender, e)
@@ -484,7 +458,6 @@ Namespace DevExpress.XtraEditors.Repository
 
         Public Sub New()
             AddHandler fItems.Changed, AddressOf OnPropertiesChanged
-            Buttons.Add(New EditorButton(ButtonPredefines.Combo))
         End Sub
 
         Public ReadOnly Property Items As ComboBoxItemCollection
@@ -503,9 +476,7 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property DropDownRows As Integer = 7
         Public Property Sorted As Boolean
         Public Property ImmediatePopup As Boolean
-        Public Property CycleOnDblClick As Boolean = True
         Public Property UseCtrlScroll As Boolean
-        Public Property DropDownItemHeight As Integer
         Public Property HighlightedItemStyle As Integer
 
         Friend Sub RaiseSelectedIndexChanged(sender As Object, e As EventArgs)
@@ -561,10 +532,6 @@ Namespace DevExpress.XtraEditors.Repository
 
         Private ReadOnly fTime As New RepositoryItemTimeEdit
 
-        Public Sub New()
-            Buttons.Add(New EditorButton(ButtonPredefines.Combo))
-        End Sub
-
         Public ReadOnly Property VistaTimeProperties As RepositoryItemTimeEdit
             Get
                 Return fTime
@@ -573,15 +540,11 @@ Namespace DevExpress.XtraEditors.Repository
 
         Public Property VistaDisplayMode As DefaultBoolean = DefaultBoolean.Default
         Public Property VistaEditTime As DefaultBoolean = DefaultBoolean.Default
-        Public Property VistaCalendarViewStyle As Integer
-        Public Property CalendarTimeEditing As DefaultBoolean = DefaultBoolean.Default
-        Public Property ShowClear As Boolean = True
         Public Property ShowToday As Boolean = True
         Public Property ShowWeekNumbers As Boolean
         Public Property FirstDayOfWeek As DayOfWeek = DayOfWeek.Monday
         Public Property MinValue As DateTime = DateTime.MinValue
         Public Property MaxValue As DateTime = DateTime.MinValue
-        Public Property NullDate As Object
 
         ''' <summary>The date format used for display: DisplayFormat, else the mask, else the short date.</summary>
         Public Function GetDateFormat() As String
@@ -608,12 +571,9 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemTimeEdit
         Inherits RepositoryItemButtonEdit
 
-        Public Sub New()
-            Buttons.Add(New EditorButton(ButtonPredefines.SpinUp))
-        End Sub
-
-        Public Property TimeEditStyle As Integer
-        Public Property ShowMeridian As Boolean
+        Protected Overrides Function CreateDefaultButton() As EditorButton
+            Return New EditorButton(ButtonPredefines.SpinUp)
+        End Function
 
         Protected Overrides Function FormatValue(format As FormatInfo, value As Object) As String
             If TypeOf value Is DateTime Then
@@ -633,15 +593,14 @@ Namespace DevExpress.XtraEditors.Repository
     Public Class RepositoryItemSpinEdit
         Inherits RepositoryItemButtonEdit
 
-        Public Sub New()
-            Buttons.Add(New EditorButton(ButtonPredefines.SpinUp))
-        End Sub
+        Protected Overrides Function CreateDefaultButton() As EditorButton
+            Return New EditorButton(ButtonPredefines.SpinUp)
+        End Function
 
         Public Property MinValue As Decimal
         Public Property MaxValue As Decimal
         Public Property Increment As Decimal = 1D
         Public Property IsFloatValue As Boolean = True
-        Public Property SpinStyle As Integer
 
         ''' <summary>The value kept between MinValue and MaxValue (no limits when both are 0).</summary>
         Public Function CheckRange(value As Decimal) As Decimal
@@ -656,43 +615,16 @@ Namespace DevExpress.XtraEditors.Repository
         End Function
     End Class
 
-    Public Class RepositoryItemCalcEdit
-        Inherits RepositoryItemPopupBase
-
-        Public Property Precision As Integer = 6
-
-        Public Overrides Function CreateEditor() As BaseEdit
-            Return New CalcEdit(Me)
-        End Function
-    End Class
-
-    Public Class RepositoryItemColorEdit
-        Inherits RepositoryItemPopupBase
-
-        Public Property StoreColorAsInteger As Boolean
-        Public Property ShowSystemColors As Boolean = True
-        Public Property ShowWebColors As Boolean = True
-
-        Public Overrides Function CreateEditor() As BaseEdit
-            Return New ColorEdit(Me)
-        End Function
-    End Class
-
-    Public Class RepositoryItemFontEdit
-        Inherits RepositoryItemComboBox
-
-        Public Overrides Function CreateEditor() As BaseEdit
-            Return New FontEdit(Me)
-        End Function
-    End Class
-
     Public Class RepositoryItemHyperLinkEdit
         Inherits RepositoryItemButtonEdit
 
         Public Event OpenLink As OpenLinkEventHandler
 
+        Protected Overrides Function CreateDefaultButton() As EditorButton
+            Return Nothing
+        End Function
+
         Public Property Caption As String = ""
-        Public Property LinkColor As Color = Color.Blue
         Public Property SingleClick As Boolean
 
         Friend Sub RaiseOpenLink(sender As Object, e As OpenLinkEventArgs)
@@ -739,8 +671,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property AllowGrayed As Boolean
         Public Property AutoWidth As Boolean
         Public Property GlyphAlignment As HorzAlignment = HorzAlignment.Default
-        Public Property FullFocusRect As Boolean
-        Public Property NullStyle As Integer
 
         Public Sub New()
             fCaption = "Check"
@@ -788,12 +718,6 @@ Namespace DevExpress.XtraEditors.Repository
         Private fDisplayMember As String = ""
         Private fValueMember As String = ""
 
-        Public Event ProcessNewValue As ProcessNewValueEventHandler
-
-        Public Sub New()
-            Buttons.Add(New EditorButton(ButtonPredefines.Combo))
-        End Sub
-
         Public Property DataSource As Object
             Get
                 Return fDataSource
@@ -826,7 +750,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property ShowHeader As Boolean = True
         Public Property ImmediatePopup As Boolean
         Public Property AutoComplete As Boolean = True
-        Public Property PopupWidth As Integer
 
         Protected Overridable Sub OnDataSourceChanged()
             OnPropertiesChanged()
@@ -903,9 +826,6 @@ Namespace DevExpress.XtraEditors.Repository
             Return RaiseCustomDisplayText(If(OwnerEdit, CObj(Me)), editValue, text)
         End Function
 
-        Friend Sub RaiseProcessNewValue(sender As Object, e As ProcessNewValueEventArgs)
-            RaiseEvent ProcessNewValue(sender, e)
-        End Sub
     End Class
 
     Public Class RepositoryItemLookUpEdit
@@ -922,10 +842,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property DropDownRows As Integer = 7
         Public Property AutoSearchColumnIndex As Integer
         Public Property SearchMode As SearchMode = SearchMode.AutoFilter
-        Public Property CaseSensitiveSearch As Boolean
-        Public Property HeaderClickMode As Integer
-        Public Property SortColumnIndex As Integer
-        Public Property KeyMember As String = ""
 
         ''' <summary>The value of the row shown now (the owning editor's value).</summary>
         Public ReadOnly Property KeyValue As Object
@@ -950,13 +866,17 @@ Namespace DevExpress.XtraEditors.Repository
         End Function
     End Class
 
-    ''' <summary>Settings of lookups whose popup is a grid view (the view itself is declared with the grid).</summary>
+    ''' <summary>Settings of lookups whose popup is a grid view.</summary>
+    ''' <remarks>
+    ''' The grid part (stubs/DevExpress/Views) adds, in a Partial of this class or of
+    ''' RepositoryItemSearchLookUpEdit: View As DevExpress.XtraGrid.Views.Grid.GridView and
+    ''' PopulateViewColumns(); and it implements the partial methods of
+    ''' DevExpress.XtraGrid.Editors.SearchEditLookUpPopup (ListEditors.vb) to show that view in the popup.
+    ''' </remarks>
     Partial Public Class RepositoryItemGridLookUpEditBase
         Inherits RepositoryItemLookUpEditBase
 
         Public Property ShowClearButton As Boolean = True
-        Public Property ShowAddNewButton As Boolean
-        Public Property AllowNullInput2 As DefaultBoolean
     End Class
 
     Partial Public Class RepositoryItemGridLookUpEdit
@@ -993,10 +913,7 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property ShowZoomSubMenu As DefaultBoolean = DefaultBoolean.Default
         Public Property InitialImage As Image
         Public Property ErrorImage As Image
-        Public Property PictureStoreMode As PictureStoreMode
         Public Property PictureAlignment As ContentAlignment = ContentAlignment.MiddleCenter
-        Public Property ZoomPercent As Double = 100
-        Public Property ShowCameraMenuItem As Integer
 
         Public Overrides Function CreateEditor() As BaseEdit
             Return New PictureEdit(Me)
@@ -1021,7 +938,6 @@ Namespace DevExpress.XtraEditors.Repository
         End Property
 
         Public Property Columns As Integer
-        Public Property EnableFocusRect As Boolean
         Public Property GlyphAlignment As HorzAlignment
 
         Public Overrides Function GetDisplayText(editValue As Object) As String
@@ -1049,7 +965,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property TickFrequency As Integer = 1
         Public Property TickStyle As TickStyle = TickStyle.BottomRight
         Public Property Orientation As Orientation = Orientation.Horizontal
-        Public Property ShowValueToolTip As Boolean
 
         Public Overrides Function CreateEditor() As BaseEdit
             Return New TrackBarControl(Me)
@@ -1063,7 +978,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Property StartColor As Color
         Public Property EndColor As Color
         Public Property ProgressViewStyle As ProgressViewStyle
-        Public Property ProgressKind As Integer
     End Class
 
     Public Class RepositoryItemProgressBar
@@ -1077,24 +991,6 @@ Namespace DevExpress.XtraEditors.Repository
         Public Overrides Function CreateEditor() As BaseEdit
             Return New ProgressBarControl(Me)
         End Function
-    End Class
-
-    Public Class RepositoryItemMarqueeProgressBar
-        Inherits RepositoryItemBaseProgressBar
-
-        Public Property MarqueeAnimationSpeed As Integer = 100
-        Public Property Stopped As Boolean
-
-        Public Overrides Function CreateEditor() As BaseEdit
-            Return New MarqueeProgressBarControl(Me)
-        End Function
-    End Class
-
-    Public Class RepositoryItemCheckedComboBoxEdit
-        Inherits RepositoryItemPopupBase
-
-        Public ReadOnly Property Items As New CheckedListBoxItemCollection
-        Public Property SeparatorChar As Char = ","c
     End Class
 
 End Namespace
