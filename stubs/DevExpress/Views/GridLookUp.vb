@@ -19,6 +19,11 @@ Namespace DevExpress.XtraEditors.Repository
             End Set
         End Property
 
+        ''' <summary>Makes the view's columns from the fields of DataSource.</summary>
+        Public Sub PopulateViewColumns()
+            View.PopulateColumns(DataSource)
+        End Sub
+
         Public Property PopupView As GridView
             Get
                 Return View

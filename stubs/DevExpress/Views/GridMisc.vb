@@ -579,15 +579,13 @@ Namespace DevExpress.XtraGrid.Menu
 
     ''' <summary>The context menu of a grid view; items added by PopupMenuShowing handlers are shown.</summary>
     Public Class GridViewMenu
+        Inherits Utils.Menu.DXPopupMenu
         Public Sub New(view As Views.Grid.GridView)
             Me.View = view
         End Sub
         Public ReadOnly Property View As Views.Grid.GridView
-        Public ReadOnly Property Items As New List(Of ToolStripItem)
         Friend Sub Show(control As Control, pt As Point)
-            Dim cms As New ContextMenuStrip()
-            cms.Items.AddRange(Items.ToArray())
-            cms.Show(control, pt)
+            ShowPopup(control, pt)
         End Sub
     End Class
 

@@ -309,8 +309,18 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Sub
 
         Public Sub PopulateColumns(dataSource As Object)
-            If GridControl IsNot Nothing Then GridControl.DataSource = dataSource
-            PopulateColumns()
+            If GridControl IsNot Nothing Then
+                GridControl.DataSource = dataSource
+                PopulateColumns()
+                Return
+            End If
+            Dim saved = _props
+            Try
+                _props = If(dataSource Is Nothing, Nothing, ListBindingHelper.GetListItemProperties(dataSource))
+                PopulateColumns()
+            Finally
+                _props = If(saved, _props)
+            End Try
         End Sub
 
         Private Function SourceItem(listIndex As Integer) As Object
