@@ -1266,17 +1266,13 @@ Namespace DevExpress.XtraGrid.Views.Grid
         End Sub
 
         Public Sub ShowPrintPreview()
-            Using doc = New GridPrintDocument(Me)
-                Using dlg As New PrintPreviewDialog() With {.Document = doc, .Width = 900, .Height = 700}
-                    dlg.ShowDialog()
-                End Using
-            End Using
+            Dim link As New XtraPrinting.PrintableComponentLink() With {.Component = GridControl}
+            link.ShowPreview()
         End Sub
 
         Public Sub Print()
-            Using doc = New GridPrintDocument(Me)
-                doc.Print()
-            End Using
+            Dim link As New XtraPrinting.PrintableComponentLink() With {.Component = GridControl}
+            link.Print()
         End Sub
 
         ''' <summary>The shown (or selected) rows as a table of texts, for printing and exports.</summary>
@@ -1288,64 +1284,6 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Next
             Return Tuple.Create(cols, rowsText)
         End Function
-    End Class
-
-    ''' <summary>Prints a view's shown rows as a plain table, page after page.</summary>
-    Friend Class GridPrintDocument
-        Inherits Global.System.Drawing.Printing.PrintDocument
-
-        Private ReadOnly _cols As List(Of GridColumn)
-        Private ReadOnly _rows As List(Of String())
-        Private _next As Integer
-
-        Public Sub New(view As GridView)
-            Dim t = view.PrintTable()
-            _cols = t.Item1
-            _rows = t.Item2
-        End Sub
-
-        Public Property Landscape As Boolean
-            Get
-                Return DefaultPageSettings.Landscape
-            End Get
-            Set(value As Boolean)
-                DefaultPageSettings.Landscape = value
-            End Set
-        End Property
-
-        Protected Overrides Sub OnBeginPrint(e As Global.System.Drawing.Printing.PrintEventArgs)
-            MyBase.OnBeginPrint(e)
-            _next = 0
-        End Sub
-
-        Protected Overrides Sub OnPrintPage(e As Global.System.Drawing.Printing.PrintPageEventArgs)
-            MyBase.OnPrintPage(e)
-            Dim g = e.Graphics
-            Dim area = e.MarginBounds
-            Using f As New Font("Arial", 8), fb As New Font("Arial", 8, FontStyle.Bold)
-                Dim lineH = CInt(f.GetHeight(g)) + 4
-                Dim total = Math.Max(1, _cols.Sum(Function(c) c.Width))
-                Dim widths = _cols.Select(Function(c) CSng(area.Width * c.Width / total)).ToArray()
-                Dim y As Single = area.Top
-                Dim x As Single = area.Left
-                For i = 0 To _cols.Count - 1
-                    g.DrawString(_cols(i).GetCaption(), fb, Brushes.Black, New RectangleF(x, y, widths(i), lineH))
-                    x += widths(i)
-                Next
-                y += lineH
-                g.DrawLine(Pens.Black, area.Left, y - 2, area.Right, y - 2)
-                While _next < _rows.Count AndAlso y + lineH <= area.Bottom
-                    x = area.Left
-                    For i = 0 To _cols.Count - 1
-                        g.DrawString(_rows(_next)(i), f, Brushes.Black, New RectangleF(x, y, widths(i), lineH))
-                        x += widths(i)
-                    Next
-                    y += lineH
-                    _next += 1
-                End While
-            End Using
-            e.HasMorePages = _next < _rows.Count
-        End Sub
     End Class
 
 End Namespace
