@@ -368,11 +368,28 @@ Namespace GrapeCity.ActiveReports
             If section.BackColor.A > 0 AndAlso section.BackColor <> Color.Transparent Then
                 band.Items.Add(New PageItem With {.Kind = PageItemKind.Box, .Name = section.Name, .Width = PrintWidth, .Height = section.Height, .BackColor = section.BackColor})
             End If
-            For Each c As ARControl In section.Controls
+            ' Controls print top to bottom; one that grows or shrinks moves the controls that start below it.
+            Dim moves As New List(Of Tuple(Of Single, Single, Single, Single))
+            Dim lowest = 0!
+            For Each c In section.Controls.Cast(Of ARControl)().OrderBy(Function(x) x.Top)
                 If Not c.Visible Then Continue For
-                Dim bottom = Render(c, band)
-                If section.CanGrow AndAlso bottom > band.Height Then band.Height = bottom
+                Dim shift = 0!
+                For Each m In moves
+                    If m.Item1 <= c.Top + 0.001! AndAlso m.Item3 < c.Left + c.Width - 0.001! AndAlso c.Left < m.Item4 - 0.001! Then shift += m.Item2
+                Next
+                Dim part As New Band
+                Dim bottom = Render(c, part)
+                For Each it In part.Items
+                    band.Items.Add(it.Moved(0, shift))
+                Next
+                Dim designedBottom = c.Top + c.Height
+                If TypeOf c IsNot Line AndAlso TypeOf c IsNot CrossSectionLine AndAlso TypeOf c IsNot CrossSectionBox AndAlso Math.Abs(bottom - designedBottom) > 0.001! Then
+                    moves.Add(Tuple.Create(designedBottom, bottom - designedBottom, c.Left, c.Left + c.Width))
+                End If
+                lowest = Math.Max(lowest, bottom + shift)
             Next
+            If section.CanShrink AndAlso lowest < band.Height Then band.Height = lowest
+            If section.CanGrow AndAlso lowest > band.Height Then band.Height = lowest
             If band.Items.Count > 0 AndAlso band.Items(0).Kind = PageItemKind.Box AndAlso band.Items(0).Name = section.Name Then band.Items(0).Height = band.Height
             Dim np As SectionReportModel.NewPage = SectionReportModel.NewPage.None
             If TypeOf section Is Detail Then np = DirectCast(section, Detail).NewPage
@@ -424,12 +441,13 @@ Namespace GrapeCity.ActiveReports
                 ElseIf TypeOf c Is TextBox AndAlso DirectCast(c, TextBox).SummaryType = SummaryType.PageCount Then
                     item.Template = If(DirectCast(c, TextBox).SummaryRunning = SummaryRunning.None, "{PageCount}", "{PageNumber}")
                 End If
+                Dim grow = 0!
                 If TypeOf c Is TextBox AndAlso DirectCast(c, TextBox).CanGrow AndAlso Not String.IsNullOrEmpty(item.Text) AndAlso item.Wrap Then
                     Dim h = MeasureHeight(item.Text, item.Font, item.Width)
-                    If h > item.Height Then item.Height = h
+                    If h > item.Height Then grow = h - item.Height : item.Height = h
                 End If
                 band.Items.Add(item)
-                Return item.Y + item.Height
+                Return c.Top + c.Height + grow
             ElseIf TypeOf c Is Line Then
                 Dim l = DirectCast(c, Line)
                 If l.LineStyle = SectionReportModel.LineStyle.Transparent Then Return 0
@@ -454,13 +472,14 @@ Namespace GrapeCity.ActiveReports
                 band.Items.Add(New PageItem With {.Kind = PageItemKind.Image, .Name = b.Name, .X = b.Left, .Y = b.Top, .Width = b.Width, .Height = b.Height, .Image = BarcodeImage.Draw(b), .Stretch = b.Style <> BarCodeStyle.QRCode})
             ElseIf TypeOf c Is SubReport Then
                 Dim sr = DirectCast(c, SubReport)
-                If sr.Report Is Nothing Then Return 0
+                If sr.Report Is Nothing Then Return sr.Top + sr.Height
                 Dim sub1 = sr.Report.RunAsSubreport()
                 For Each it In sub1.Items
                     band.Items.Add(it.Moved(sr.Left, sr.Top))
                 Next
                 Dim h = sr.Height
                 If sr.CanGrow AndAlso sub1.Height > h Then h = sub1.Height
+                If sr.CanShrink AndAlso sub1.Height < h Then h = sub1.Height
                 Return sr.Top + h
             ElseIf TypeOf c Is ChartControl Then
                 Dim ch = DirectCast(c, ChartControl)
