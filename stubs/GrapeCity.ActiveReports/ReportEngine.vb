@@ -206,7 +206,7 @@ Namespace GrapeCity.ActiveReports
                     If _rows IsNot Nothing Then _rowIndex += 1
                 End If
                 For i = level To headers.Count - 1
-                    ResetGroup(headers(i), i = headers.Count - 1)
+                    ResetGroup(headers(i), groupFooter(i), i = headers.Count - 1)
                     _activeRepeat.RemoveAll(Function(h) headers.IndexOf(h) >= i)
                     PrintAndPlace(headers(i))
                     If headers(i).RepeatStyle <> RepeatStyle.None Then _activeRepeat.Add(headers(i))
@@ -325,12 +325,12 @@ Namespace GrapeCity.ActiveReports
             Next
         End Sub
 
-        ''' <summary>A group starts: summaries over that group (or over the innermost group when none is named) begin again.</summary>
-        Private Sub ResetGroup(header As GroupHeader, innermost As Boolean)
+        ''' <summary>A group starts: summaries over that group (named by SummaryGroup; when none is named, those in its footer, and those in the detail for the innermost group) begin again.</summary>
+        Private Sub ResetGroup(header As GroupHeader, footer As GroupFooter, innermost As Boolean)
             For Each tb In _accumulators.Keys.ToList()
                 If tb.SummaryType <> SummaryType.SubTotal AndAlso tb.SummaryType <> SummaryType.GroupTotal Then Continue For
                 If tb.SummaryRunning = SummaryRunning.All Then Continue For
-                If String.Equals(tb.SummaryGroup, header.Name, StringComparison.OrdinalIgnoreCase) OrElse (String.IsNullOrEmpty(tb.SummaryGroup) AndAlso innermost) Then
+                If String.Equals(tb.SummaryGroup, header.Name, StringComparison.OrdinalIgnoreCase) OrElse (String.IsNullOrEmpty(tb.SummaryGroup) AndAlso ((footer IsNot Nothing AndAlso tb.Parent Is footer) OrElse (innermost AndAlso TypeOf tb.Parent Is Detail))) Then
                     _accumulators(tb) = New Accumulator
                 End If
             Next

@@ -153,8 +153,8 @@ Namespace GrapeCity.ActiveReports
     Public Class PageSettings
         Public ReadOnly Property Margins As New Margins
         Public Property PaperKind As Printing.PaperKind = Printing.PaperKind.A4
-        Public Property PaperWidth As Single = 8.5!
-        Public Property PaperHeight As Single = 11
+        Public Property PaperWidth As Single = 8.27!
+        Public Property PaperHeight As Single = 11.69!
         Public Property PaperName As String = ""
         Public Property Orientation As PageOrientation = PageOrientation.Default
         Public Property DefaultPaperSize As Boolean = True
