@@ -577,10 +577,37 @@ Namespace GrapeCity.ActiveReports
         End Sub
 
         Private Sub FlushColumns()
-            If _col > 0 Then
+            If _downTop >= 0 Then
+                _y = Math.Max(_y, _downBottom)
+                _downTop = -1
+                _col = 0
+            ElseIf _col > 0 Then
                 _y = _rowTop + _rowHeight
                 _col = 0
             End If
+        End Sub
+
+        ' Down-across columns on a page: where the columns start, and the lowest point any column reached.
+        Private _downTop As Single = -1
+        Private _downBottom As Single
+
+        ''' <summary>Places a down-across multi-column detail: down the page, then on in the next column, then on the next page.</summary>
+        Private Sub PlaceDown(b As Band, columns As Integer, detail As Detail)
+            If _downTop < 0 Then _downTop = _y : _downBottom = _y : _col = 0
+            If _y + b.Height > BodyBottom AndAlso _y > _downTop Then
+                _col += 1
+                _y = _downTop
+                If _col >= columns Then
+                    _downTop = -1
+                    _col = 0
+                    BreakPage()
+                    _downTop = _y : _downBottom = _y
+                End If
+            End If
+            Dim width = (PrintWidth - detail.ColumnSpacing * (columns - 1)) / columns
+            PutBand(b, PageSettings.Margins.Left + _col * (width + detail.ColumnSpacing), _y)
+            _y += b.Height
+            _downBottom = Math.Max(_downBottom, _y)
         End Sub
 
         ''' <summary>Stacks a band below the previous one; on pages, starts a new page when it does not fit.</summary>
@@ -601,7 +628,9 @@ Namespace GrapeCity.ActiveReports
             If _page Is Nothing Then StartPage(TypeOf b.Section Is ReportHeader)
             If (_pendingBreak OrElse b.BreakBefore) AndAlso _pageBody Then BreakPage()
             _pendingBreak = False
-            If columns > 1 Then
+            If columns > 1 AndAlso detail.ColumnDirection = ColumnDirection.DownAcross Then
+                PlaceDown(b, columns, detail)
+            ElseIf columns > 1 Then
                 If _col = 0 AndAlso _y + b.Height > BodyBottom AndAlso _pageBody Then BreakPage()
                 Dim x = PlaceColumn(b, columns, detail)
                 PutBand(b, PageSettings.Margins.Left + x, _rowTop)
