@@ -91,6 +91,7 @@ Namespace GrapeCity.ActiveReports
         Private _rowHeight As Single
         Private _pageHeader As PageHeader
         Private _pageFooter As PageFooter
+        Private _detail As Detail
         Private _activeRepeat As New List(Of GroupHeader)
         Private _accumulators As New Dictionary(Of TextBox, Accumulator)
 
@@ -153,6 +154,7 @@ Namespace GrapeCity.ActiveReports
             _pageHeader = all.OfType(Of PageHeader)().FirstOrDefault()
             _pageFooter = all.OfType(Of PageFooter)().FirstOrDefault()
             Dim detail = all.OfType(Of Detail)().FirstOrDefault()
+            _detail = detail
             Dim headers = all.OfType(Of GroupHeader)().ToList()
             Dim footers = all.OfType(Of GroupFooter)().ToList()
             Dim groupFooter = Function(level As Integer) As GroupFooter
@@ -627,6 +629,9 @@ Namespace GrapeCity.ActiveReports
 
             If _page Is Nothing Then StartPage(TypeOf b.Section Is ReportHeader)
             If (_pendingBreak OrElse b.BreakBefore) AndAlso _pageBody Then BreakPage()
+            ' A group header kept with its first record does not stay alone at the foot of a page.
+            Dim header = TryCast(b.Section, GroupHeader)
+            If header IsNot Nothing AndAlso header.GroupKeepTogether <> GroupKeepTogether.None AndAlso _detail IsNot Nothing AndAlso _pageBody AndAlso _y + b.Height + _detail.Height > BodyBottom Then BreakPage()
             _pendingBreak = False
             If columns > 1 AndAlso detail.ColumnDirection = ColumnDirection.DownAcross Then
                 PlaceDown(b, columns, detail)
