@@ -6,11 +6,6 @@ Namespace GrapeCity.ActiveReports.Data
 
     Public Enum FieldTypeEnum
         None = 0
-        [String] = 1
-        [Integer] = 2
-        [Float] = 3
-        [Boolean] = 4
-        [Date] = 5
     End Enum
 
     ''' <summary>A report field: a column of the current record, a calculated Formula, or a value put in by code.</summary>

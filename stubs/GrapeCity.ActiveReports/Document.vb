@@ -182,7 +182,6 @@ Namespace GrapeCity.ActiveReports.Document
 
     ''' <summary>The pages of a run report, printable on the chosen printer.</summary>
     Public Class SectionDocument
-        Public Property Name As String = ""
         Public ReadOnly Property Pages As New PagesCollection
         Public ReadOnly Property Printer As New Printer
 

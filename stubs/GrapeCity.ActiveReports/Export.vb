@@ -33,12 +33,10 @@ Namespace GrapeCity.ActiveReports.Export.Pdf.Section
 
     Public Enum PdfVersion
         Pdf13 = 0
-        Pdf14 = 1
         Version15 = 2
     End Enum
 
     Public Enum ImageQuality
-        Lowest = 0
         Low = 1
         Medium = 2
         Highest = 3
@@ -58,7 +56,7 @@ Namespace GrapeCity.ActiveReports.Export.Pdf.Section
             End Using
         End Sub
 
-        Public Sub Export(document As SectionDocument, stream As Stream)
+        Private Sub Export(document As SectionDocument, stream As Stream)
             Dim dpi = CSng(Math.Max(72, Math.Min(ImageResolution, 200)))
             Dim quality = Select_Quality()
             Dim offsets As New List(Of Long)
@@ -97,7 +95,6 @@ Namespace GrapeCity.ActiveReports.Export.Pdf.Section
 
         Private Function Select_Quality() As Long
             Select Case ImageQuality
-                Case ImageQuality.Lowest : Return 40
                 Case ImageQuality.Low : Return 60
                 Case ImageQuality.Highest : Return 95
                 Case Else : Return 80
@@ -165,9 +162,7 @@ End Namespace
 Namespace GrapeCity.ActiveReports.Export.Excel.Section
 
     Public Enum FileFormat
-        Xls95 = 0
         Xls97Plus = 1
-        Xlsx = 2
     End Enum
 
     ''' <summary>Writes the page texts as an Excel 2003 XML workbook: one row per text line, one cell per text.</summary>

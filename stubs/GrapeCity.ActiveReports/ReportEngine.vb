@@ -397,8 +397,8 @@ Namespace GrapeCity.ActiveReports
             If TypeOf section Is Detail Then np = DirectCast(section, Detail).NewPage
             If TypeOf section Is GroupHeader Then np = DirectCast(section, GroupHeader).NewPage
             If TypeOf section Is GroupFooter Then np = DirectCast(section, GroupFooter).NewPage
-            band.BreakBefore = (np = NewPage.Before OrElse np = NewPage.BeforeAfter)
-            band.BreakAfter = (np = NewPage.After OrElse np = NewPage.BeforeAfter) OrElse section.Controls.OfType(Of PageBreak)().Any(Function(p) p.Visible)
+            band.BreakBefore = (np = NewPage.Before)
+            band.BreakAfter = (np = NewPage.After) OrElse section.Controls.OfType(Of PageBreak)().Any(Function(p) p.Visible)
             Return band
         End Function
 
@@ -468,7 +468,7 @@ Namespace GrapeCity.ActiveReports
                 Return 0
             ElseIf TypeOf c Is Picture Then
                 Dim p = DirectCast(c, Picture)
-                band.Items.Add(New PageItem With {.Kind = PageItemKind.Image, .Name = p.Name, .X = p.Left, .Y = p.Top, .Width = p.Width, .Height = p.Height, .Image = p.Image, .Stretch = p.SizeMode = SizeModes.Stretch})
+                band.Items.Add(New PageItem With {.Kind = PageItemKind.Image, .Name = p.Name, .X = p.Left, .Y = p.Top, .Width = p.Width, .Height = p.Height, .Image = p.Image})
             ElseIf TypeOf c Is Barcode Then
                 Dim b = DirectCast(c, Barcode)
                 band.Items.Add(New PageItem With {.Kind = PageItemKind.Image, .Name = b.Name, .X = b.Left, .Y = b.Top, .Width = b.Width, .Height = b.Height, .Image = BarcodeImage.Draw(b), .Stretch = b.Style <> BarCodeStyle.QRCode})

@@ -11,11 +11,6 @@ Namespace GrapeCity.ActiveReports
     Public Enum BorderLineStyle
         None = 0
         Solid = 1
-        Dash = 2
-        Dot = 3
-        DashDot = 4
-        DashDotDot = 5
-        [Double] = 6
         ThickSolid = 7
         ExtraThickSolid = 12
         Medium = 13
@@ -170,14 +165,8 @@ Namespace GrapeCity.ActiveReports
             _rules.Add(rule)
         End Sub
 
-        Public ReadOnly Property Count As Integer
-            Get
-                Return _rules.Count
-            End Get
-        End Property
-
         ''' <summary>The rule of that name, or Nothing.</summary>
-        Default Public ReadOnly Property Item(name As String) As DDCssLib.StyleSheetRule
+        Default Friend ReadOnly Property Item(name As String) As DDCssLib.StyleSheetRule
             Get
                 Return _rules.FirstOrDefault(Function(r) String.Equals(r.Name, name, StringComparison.OrdinalIgnoreCase))
             End Get
@@ -199,12 +188,6 @@ Namespace GrapeCity.ActiveReports
             List.Add(field)
         End Sub
 
-        Public Function Add(name As String) As Field
-            Dim f As New Field With {.Name = name}
-            Add(f)
-            Return f
-        End Function
-
         Default Public ReadOnly Property Item(index As Integer) As Field
             Get
                 Return DirectCast(List(index), Field)
@@ -221,10 +204,6 @@ Namespace GrapeCity.ActiveReports
                 Return Nothing
             End Get
         End Property
-
-        Public Function Contains(name As String) As Boolean
-            Return Item(name) IsNot Nothing
-        End Function
 
         Friend Sub RemoveBound()
             For i = List.Count - 1 To 0 Step -1

@@ -32,14 +32,11 @@ Namespace GrapeCity.ActiveReports.SectionReportModel
         None = 0
         Before = 1
         After = 2
-        BeforeAfter = 3
     End Enum
 
     Public Enum NewColumn
         None = 0
-        Before = 1
         After = 2
-        BeforeAfter = 3
     End Enum
 
     Public Enum GroupKeepTogether
@@ -51,9 +48,6 @@ Namespace GrapeCity.ActiveReports.SectionReportModel
     Public Enum RepeatStyle
         None = 0
         OnPage = 1
-        OnColumn = 2
-        OnPageIncludeNoDetail = 3
-        All = 4
     End Enum
 
     Public Enum ColumnDirection
@@ -63,25 +57,17 @@ Namespace GrapeCity.ActiveReports.SectionReportModel
 
     Public Enum SizeModes
         Clip = 0
-        Stretch = 1
         Zoom = 2
     End Enum
 
     Public Enum PictureAlignment
         TopLeft = 0
-        TopRight = 1
         Center = 2
-        BottomLeft = 3
-        BottomRight = 4
     End Enum
 
     Public Enum LineStyle
         Transparent = 0
         Solid = 1
-        Dash = 2
-        Dot = 3
-        DashDot = 4
-        DashDotDot = 5
     End Enum
 
     Public Enum BarCodeStyle
@@ -495,7 +481,6 @@ Namespace GrapeCity.ActiveReports.Drawing
         Left = 0
         Center = 1
         Right = 2
-        Justify = 3
     End Enum
 
     Public Enum VerticalTextAlignment
@@ -507,6 +492,5 @@ Namespace GrapeCity.ActiveReports.Drawing
     Public Enum WrapMode
         NoWrap = 0
         WordWrap = 1
-        CharWrap = 2
     End Enum
 End Namespace

@@ -67,7 +67,7 @@ Namespace GrapeCity.ActiveReports
             Select Case style
                 Case BorderLineStyle.None : Return 0
                 Case BorderLineStyle.Thin : Return 0.5!
-                Case BorderLineStyle.Medium, BorderLineStyle.ThickSolid, BorderLineStyle.Double : Return 2
+                Case BorderLineStyle.Medium, BorderLineStyle.ThickSolid : Return 2
                 Case BorderLineStyle.ExtraThickSolid : Return 3
                 Case Else : Return 1
             End Select
@@ -100,7 +100,6 @@ Namespace GrapeCity.ActiveReports
                 Select Case CssValue(css, "text-align").ToLowerInvariant()
                     Case "center" : align = Global.GrapeCity.ActiveReports.Drawing.TextAlignment.Center
                     Case "right" : align = Global.GrapeCity.ActiveReports.Drawing.TextAlignment.Right
-                    Case "justify" : align = Global.GrapeCity.ActiveReports.Drawing.TextAlignment.Justify
                     Case Else : align = Global.GrapeCity.ActiveReports.Drawing.TextAlignment.Left
                 End Select
             End If

@@ -1,4 +1,4 @@
-' Stand-in for the GrapeCity ActiveReports TIFF export: writes the pages of a section document as one multi-page TIFF file (RGB, PackBits-compressed unless CompressionScheme is None), written here because Mono's GDI+ cannot add frames to a TIFF.
+' Stand-in for the GrapeCity ActiveReports TIFF export: writes the pages of a section document as one multi-page TIFF file (RGB, PackBits-compressed), written here because Mono's GDI+ cannot add frames to a TIFF.
 Imports System.Drawing
 Imports System.Drawing.Imaging
 Imports System.IO
@@ -7,16 +7,12 @@ Imports GrapeCity.ActiveReports.Document
 Namespace GrapeCity.ActiveReports.Export.Image.Tiff.Section
 
     Public Enum CompressionScheme
-        None = 0
         Lzw = 1
-        Rle = 2
-        Ccitt3 = 3
-        Ccitt4 = 4
     End Enum
 
     Public Class TiffExport
         Public Property CompressionScheme As CompressionScheme = CompressionScheme.Lzw
-        Public Property Dpi As Integer = 150
+        Private Const Dpi As Integer = 150
 
         Public Sub Export(document As SectionDocument, filePath As String)
             Using fs As New FileStream(filePath, FileMode.Create, FileAccess.Write), w As New BinaryWriter(fs)
@@ -30,8 +26,7 @@ Namespace GrapeCity.ActiveReports.Export.Image.Tiff.Section
                         width = bmp.Width : height = bmp.Height
                         data = Pixels(bmp)
                     End Using
-                    Dim packed = CompressionScheme <> CompressionScheme.None
-                    If packed Then data = PackBits(data, width * 3)
+                    data = PackBits(data, width * 3)
                     Dim dataPos = fs.Position
                     w.Write(data)
                     If fs.Position Mod 2 = 1 Then w.Write(CByte(0))
@@ -42,7 +37,7 @@ Namespace GrapeCity.ActiveReports.Export.Image.Tiff.Section
                     Dim ifdPos = fs.Position
                     fs.Position = nextIfdPos : w.Write(CInt(ifdPos)) : fs.Position = ifdPos
                     Dim entries As New List(Of Integer()) From {
-                        New Integer() {256, 4, 1, width}, New Integer() {257, 4, 1, height}, New Integer() {258, 3, 3, CInt(bitsPos)}, New Integer() {259, 3, 1, If(packed, 32773, 1)},
+                        New Integer() {256, 4, 1, width}, New Integer() {257, 4, 1, height}, New Integer() {258, 3, 3, CInt(bitsPos)}, New Integer() {259, 3, 1, 32773},
                         New Integer() {262, 3, 1, 2}, New Integer() {273, 4, 1, CInt(dataPos)}, New Integer() {277, 3, 1, 3}, New Integer() {278, 4, 1, height}, New Integer() {279, 4, 1, data.Length},
                         New Integer() {282, 5, 1, CInt(resPos)}, New Integer() {283, 5, 1, CInt(resPos)}, New Integer() {296, 3, 1, 2}}
                     w.Write(CShort(entries.Count))

@@ -7,7 +7,6 @@ Namespace GrapeCity.Viewer.Common.Model
     Public Enum ViewType
         Page = 0
         Continuous = 1
-        Galley = 2
     End Enum
 End Namespace
 
@@ -15,7 +14,6 @@ Namespace GrapeCity.ActiveReports.Viewer.Win
 
     Public Enum DisplayUnits
         Metric = 0
-        Imperial = 1
         Point = 2
     End Enum
 
@@ -63,7 +61,6 @@ Namespace GrapeCity.ActiveReports.Viewer.Win
         Public ReadOnly Property ThumbnailsPanel As New SidebarPanel
         Public ReadOnly Property TocPanel As New SidebarPanel
         Public Property Width As Integer = 200
-        Public Property Visible As Boolean
     End Class
 
     ''' <summary>Shows the pages of Document.</summary>
