@@ -18,6 +18,7 @@ Public Class MiscCipherTests
 
 End Class
 
+<Collection("My.Settings")>
 Public Class Form1StatusTests
 
     <Fact>

@@ -1,0 +1,317 @@
+' Stand-in for autoupdate's update server (www.updates.example): a small HTTP proxy on 127.0.0.1 that answers the
+' updater's requests from the files in its data folder. autoupdate reaches it through its own proxy setting (frmProxy):
+' https requests arrive as CONNECT and are answered over TLS with the stand-in's own certificate for updates.example,
+' made by openssl on first start (data\updates.example.pem), which the machine has to trust (see README).
+'   version.php?software=X   -> data\version-X.txt
+'   podpora.php?user=U       -> support end date of U from data\podpora.txt (yyyy-MM-dd, or +N/-N days from today)
+'   POST login/              -> checks user/pass against data\users.txt; failure page says "Přihlášení selhalo"
+'   index.php?...file=N      -> data\fileN.exe, for a logged-in session only
+' Started with /silent the program is the installer the server hands out: it exits with 0.
+Imports System.IO
+Imports System.Net
+Imports System.Net.Security
+Imports System.Net.Sockets
+Imports System.Security.Authentication
+Imports System.Security.Cryptography.X509Certificates
+Imports System.Text
+Imports System.Threading
+
+Public Module Program
+
+    Public Function Main(ByVal args() As String) As Integer
+        If args.Length > 0 AndAlso args(0).Equals("/silent", StringComparison.OrdinalIgnoreCase) Then
+            Console.WriteLine("Update server stand-in installer: installed.")
+            Return 0
+        End If
+        Dim port As Integer = If(args.Length > 0, CInt(args(0)), 8080)
+        Dim dataDir As String = If(args.Length > 1, args(1), Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "data"))
+        Dim server As New UpdateServer(dataDir, port)
+        server.Start()
+        Console.WriteLine("Update server stand-in: proxy http://127.0.0.1:" & server.Port & ", data " & dataDir)
+        Console.WriteLine("Its certificate: " & server.CertificatePemPath)
+        Thread.Sleep(Timeout.Infinite)
+        Return 0
+    End Function
+
+End Module
+
+Public Class UpdateServer
+
+    Public Const ServerHost As String = "updates.example"
+    Private Const PfxPassword As String = "updates.example"
+    Private Const SessionCookie As String = "standin_session"
+
+    Private ReadOnly dataDir As String
+    Private ReadOnly listener As TcpListener
+    Private ReadOnly sessions As New HashSet(Of String)
+    Private _certificate As X509Certificate2
+
+    Public Sub New(ByVal dataDir As String, ByVal port As Integer)
+        Me.dataDir = dataDir
+        listener = New TcpListener(IPAddress.Loopback, port)
+    End Sub
+
+    Public ReadOnly Property Port As Integer
+        Get
+            Return CType(listener.LocalEndpoint, IPEndPoint).Port
+        End Get
+    End Property
+
+    Public ReadOnly Property Certificate As X509Certificate2
+        Get
+            Return _certificate
+        End Get
+    End Property
+
+    Public ReadOnly Property CertificatePemPath As String
+        Get
+            Return Path.Combine(dataDir, ServerHost & ".pem")
+        End Get
+    End Property
+
+    Public Sub Start()
+        _certificate = LoadOrCreateCertificate()
+        listener.Start()
+        Dim t As New Thread(AddressOf AcceptLoop)
+        t.IsBackground = True
+        t.Start()
+    End Sub
+
+    Public Sub [Stop]()
+        listener.Stop()
+    End Sub
+
+    Private Sub AcceptLoop()
+        Do
+            Dim client As TcpClient
+            Try
+                client = listener.AcceptTcpClient()
+            Catch ex As Exception
+                Return
+            End Try
+            ThreadPool.QueueUserWorkItem(Sub() Serve(client))
+        Loop
+    End Sub
+
+    Private Function LoadOrCreateCertificate() As X509Certificate2
+        Dim pfx As String = Path.Combine(dataDir, ServerHost & ".pfx")
+        If Not File.Exists(pfx) Then
+            Dim key As String = Path.Combine(dataDir, ServerHost & ".key")
+            RunOpenSsl("req -x509 -newkey rsa:2048 -nodes -days 3650 -subj /CN=www." & ServerHost &
+                       " -addext subjectAltName=DNS:" & ServerHost & ",DNS:www." & ServerHost &
+                       " -keyout """ & key & """ -out """ & CertificatePemPath & """")
+            ' Mono's TLS (BoringSSL) reads only the older PKCS#12 encryption
+            RunOpenSsl("pkcs12 -export -certpbe PBE-SHA1-3DES -keypbe PBE-SHA1-3DES -macalg sha1 -passout pass:" & PfxPassword &
+                       " -inkey """ & key & """ -in """ & CertificatePemPath & """ -out """ & pfx & """")
+        End If
+        Return New X509Certificate2(pfx, PfxPassword)
+    End Function
+
+    Private Shared Sub RunOpenSsl(ByVal arguments As String)
+        Dim psi As New ProcessStartInfo("openssl", arguments)
+        psi.UseShellExecute = False
+        psi.RedirectStandardError = True
+        Using p As Process = Process.Start(psi)
+            Dim err As String = p.StandardError.ReadToEnd()
+            p.WaitForExit()
+            If p.ExitCode <> 0 Then Throw New InvalidOperationException("openssl " & arguments & ": " & err)
+        End Using
+    End Sub
+
+    Private Class Request
+        Public Method As String
+        Public Target As String
+        Public Headers As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+        Public Body As Byte() = New Byte() {}
+    End Class
+
+    Private Sub Serve(ByVal client As TcpClient)
+        Try
+            Using client
+                Dim stream As Stream = client.GetStream()
+                Dim req As Request = ReadRequest(stream)
+                If req Is Nothing Then Return
+                If req.Method = "CONNECT" Then
+                    If Not IsServerHost(req.Target.Split(":"c)(0)) Then
+                        WriteResponse(stream, "502 Bad Gateway", "text/plain", Encoding.UTF8.GetBytes("Only " & ServerHost & " is served here"), Nothing)
+                        Return
+                    End If
+                    WriteAscii(stream, "HTTP/1.1 200 Connection established" & vbCrLf & vbCrLf)
+                    Dim ssl As New SslStream(stream)
+                    ssl.AuthenticateAsServer(_certificate, False, SslProtocols.Tls12, False)
+                    stream = ssl
+                    req = ReadRequest(stream)
+                    If req Is Nothing Then Return
+                End If
+                Answer(stream, req)
+                stream.Flush()
+            End Using
+        Catch ex As Exception
+            Console.Error.WriteLine("Update server stand-in: " & ex.Message)
+        End Try
+    End Sub
+
+    Private Shared Function IsServerHost(ByVal host As String) As Boolean
+        host = host.ToLowerInvariant()
+        Return host = ServerHost OrElse host = "www." & ServerHost
+    End Function
+
+    Private Shared Function ReadRequest(ByVal stream As Stream) As Request
+        Dim head As New StringBuilder
+        Do
+            Dim b As Integer = stream.ReadByte()
+            If b < 0 Then Return Nothing
+            head.Append(ChrW(b))
+            If head.Length >= 4 AndAlso head.ToString(head.Length - 4, 4) = vbCrLf & vbCrLf Then Exit Do
+        Loop
+        Dim lines() As String = head.ToString().Split(New String() {vbCrLf}, StringSplitOptions.RemoveEmptyEntries)
+        Dim first() As String = lines(0).Split(" "c)
+        Dim req As New Request With {.Method = first(0).ToUpperInvariant(), .Target = first(1)}
+        For i As Integer = 1 To lines.Length - 1
+            Dim colon As Integer = lines(i).IndexOf(":"c)
+            If colon > 0 Then req.Headers(lines(i).Substring(0, colon).Trim()) = lines(i).Substring(colon + 1).Trim()
+        Next
+        If req.Headers.ContainsKey("Content-Length") Then
+            Dim length As Integer = CInt(req.Headers("Content-Length"))
+            req.Body = New Byte(length - 1) {}
+            Dim read As Integer = 0
+            While read < length
+                Dim n As Integer = stream.Read(req.Body, read, length - read)
+                If n <= 0 Then Exit While
+                read += n
+            End While
+        End If
+        Return req
+    End Function
+
+    Private Sub Answer(ByVal stream As Stream, ByVal req As Request)
+        Dim pathAndQuery As String = req.Target
+        If req.Target.StartsWith("http://", StringComparison.OrdinalIgnoreCase) OrElse req.Target.StartsWith("https://", StringComparison.OrdinalIgnoreCase) Then
+            Dim uri As New Uri(req.Target)
+            If Not IsServerHost(uri.Host) Then
+                WriteResponse(stream, "502 Bad Gateway", "text/plain", Encoding.UTF8.GetBytes("Only " & ServerHost & " is served here"), Nothing)
+                Return
+            End If
+            pathAndQuery = uri.PathAndQuery
+        End If
+        Dim q As Integer = pathAndQuery.IndexOf("?"c)
+        Dim pagePath As String = If(q < 0, pathAndQuery, pathAndQuery.Substring(0, q)).ToLowerInvariant()
+        Dim query As Dictionary(Of String, String) = ParseForm(If(q < 0, "", pathAndQuery.Substring(q + 1)))
+
+        Select Case pagePath
+            Case "/version.php"
+                Dim software As String = Value(query, "software")
+                Dim file As String = Path.Combine(dataDir, "version-" & software & ".txt")
+                If software <> "" AndAlso software.All(Function(c) Char.IsLetterOrDigit(c)) AndAlso IO.File.Exists(file) Then
+                    WriteText(stream, "200 OK", IO.File.ReadAllText(file).Trim())
+                Else
+                    WriteText(stream, "404 Not Found", "Neznámý software")
+                End If
+            Case "/podpora.php"
+                Dim endDate As String = SupportEnd(Value(query, "user"))
+                WriteText(stream, "200 OK", If(endDate, "Neznámý uživatel"))
+            Case "/login", "/login/"
+                Dim form As Dictionary(Of String, String) = ParseForm(Encoding.UTF8.GetString(req.Body))
+                If req.Method = "POST" AndAlso PasswordOf(Value(form, "user")) IsNot Nothing AndAlso PasswordOf(Value(form, "user")) = Value(form, "pass") Then
+                    Dim session As String = Guid.NewGuid().ToString("N")
+                    SyncLock sessions
+                        sessions.Add(session)
+                    End SyncLock
+                    WriteResponse(stream, "200 OK", "text/html; charset=utf-8",
+                                  Encoding.UTF8.GetBytes("<html><body>Přihlášen: " & WebUtility.HtmlEncode(Value(form, "user")) &
+                                                         " <a href=""index.php?id=36&amp;no_cache=1&amp;file=77&amp;uid=73"">PELVALIX</a></body></html>"),
+                                  SessionCookie & "=" & session & "; path=/")
+                Else
+                    WriteResponse(stream, "200 OK", "text/html; charset=utf-8", Encoding.UTF8.GetBytes(LoginFailedPage), Nothing)
+                End If
+            Case "/index.php"
+                Dim file As String = Path.Combine(dataDir, "file" & Value(query, "file") & ".exe")
+                If Not LoggedIn(req) Then
+                    WriteResponse(stream, "403 Forbidden", "text/html; charset=utf-8", Encoding.UTF8.GetBytes(LoginFailedPage), Nothing)
+                ElseIf Value(query, "file").All(Function(c) Char.IsDigit(c)) AndAlso IO.File.Exists(file) Then
+                    WriteResponse(stream, "200 OK", "application/octet-stream", IO.File.ReadAllBytes(file), Nothing)
+                Else
+                    WriteText(stream, "404 Not Found", "Soubor neexistuje")
+                End If
+            Case Else
+                WriteText(stream, "404 Not Found", "Stránka neexistuje")
+        End Select
+    End Sub
+
+    Private Const LoginFailedPage As String = "<html><body><p>Přihlášení selhalo</p></body></html>"
+
+    Private Function LoggedIn(ByVal req As Request) As Boolean
+        If Not req.Headers.ContainsKey("Cookie") Then Return False
+        For Each part As String In req.Headers("Cookie").Split(";"c)
+            Dim kv() As String = part.Trim().Split(New Char() {"="c}, 2)
+            If kv.Length = 2 AndAlso kv(0) = SessionCookie Then
+                SyncLock sessions
+                    If sessions.Contains(kv(1)) Then Return True
+                End SyncLock
+            End If
+        Next
+        Return False
+    End Function
+
+    ' the value of the "user;value" line for user in a data file, Nothing if there is none
+    Private Function LookUp(ByVal fileName As String, ByVal user As String) As String
+        Dim file As String = Path.Combine(dataDir, fileName)
+        If user = "" OrElse Not IO.File.Exists(file) Then Return Nothing
+        For Each line As String In IO.File.ReadAllLines(file)
+            If line.StartsWith("#") Then Continue For
+            Dim kv() As String = line.Split(New Char() {";"c}, 2)
+            If kv.Length = 2 AndAlso kv(0).Trim().Equals(user, StringComparison.OrdinalIgnoreCase) Then Return kv(1).Trim()
+        Next
+        Return Nothing
+    End Function
+
+    Private Function PasswordOf(ByVal user As String) As String
+        Return LookUp("users.txt", user)
+    End Function
+
+    Private Function SupportEnd(ByVal user As String) As String
+        Dim value As String = LookUp("podpora.txt", user)
+        If value Is Nothing Then Return Nothing
+        If value.StartsWith("+") OrElse value.StartsWith("-") Then
+            Return Date.Today.AddDays(CInt(value)).ToString("yyyy-MM-dd")
+        End If
+        Return value
+    End Function
+
+    Private Shared Function ParseForm(ByVal text As String) As Dictionary(Of String, String)
+        Dim result As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+        For Each pair As String In text.Split("&"c)
+            Dim kv() As String = pair.Split(New Char() {"="c}, 2)
+            If kv(0) <> "" Then result(Uri.UnescapeDataString(kv(0))) = If(kv.Length = 2, Uri.UnescapeDataString(kv(1).Replace("+", " ")), "")
+        Next
+        Return result
+    End Function
+
+    Private Shared Function Value(ByVal values As Dictionary(Of String, String), ByVal name As String) As String
+        Return If(values.ContainsKey(name), values(name), "")
+    End Function
+
+    Private Shared Sub WriteText(ByVal stream As Stream, ByVal status As String, ByVal text As String)
+        WriteResponse(stream, status, "text/plain; charset=utf-8", Encoding.UTF8.GetBytes(text), Nothing)
+    End Sub
+
+    Private Shared Sub WriteResponse(ByVal stream As Stream, ByVal status As String, ByVal contentType As String, ByVal body As Byte(), ByVal setCookie As String)
+        Dim head As String = "HTTP/1.1 " & status & vbCrLf &
+                             "Content-Type: " & contentType & vbCrLf &
+                             "Content-Length: " & body.Length & vbCrLf &
+                             If(setCookie Is Nothing, "", "Set-Cookie: " & setCookie & vbCrLf) &
+                             "Cache-Control: no-cache" & vbCrLf &
+                             "Connection: close" & vbCrLf & vbCrLf
+        WriteAscii(stream, head)
+        ' in pieces, so that a download reports its progress
+        For offset As Integer = 0 To body.Length - 1 Step 4096
+            stream.Write(body, offset, Math.Min(4096, body.Length - offset))
+        Next
+    End Sub
+
+    Private Shared Sub WriteAscii(ByVal stream As Stream, ByVal text As String)
+        Dim bytes() As Byte = Encoding.ASCII.GetBytes(text)
+        stream.Write(bytes, 0, bytes.Length)
+    End Sub
+
+End Class
