@@ -1,0 +1,2 @@
+-- Kontrola integrity vybrané databáze
+DBCC CHECKDB WITH NO_INFOMSGS

@@ -1,0 +1,2 @@
+-- Aktualizace statistik vybrané databáze
+EXEC sp_updatestats

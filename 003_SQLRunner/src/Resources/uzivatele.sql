@@ -1,0 +1,4 @@
+-- Uživatelé programu (přihlašovací účty a jejich práva)
+SELECT *
+FROM dbo.OBEDY
+ORDER BY NAZEV
