@@ -134,6 +134,28 @@ Public Class UpdateServerTests
         autoupdate.My.MySettings.Default.successfulLogin = False
     End Sub
 
+    <Fact>
+    Public Sub AWrongPasswordShowsTheProgramsFailureMessageAndAsksForTheLoginAgain()
+        Dim target As String = Path.Combine(fixture.DataDir, "ps4-wrong.exe")
+        Dim dialogs As New List(Of String)
+        Using f As New autoupdate.Form1
+            ' answers the program's message box the way a user would
+            Using t As New Timer With {.Interval = 200}
+                AddHandler t.Tick, Sub()
+                                       For Each dialog As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                           If dialog IsNot f Then dialogs.Add(dialog.Text) : dialog.Close()
+                                       Next
+                                   End Sub
+                t.Start()
+                Assert.False(f.LoginAndDownloadFile("novak", "spatne", "https://www.updates.example/index.php?id=36&no_cache=1&file=77&uid=73", target))
+            End Using
+            Assert.Equal({"Aktualizace programu PS"}, dialogs)
+            Assert.Equal("Přihlásit", f.cmdDo.Text)
+            Assert.False(autoupdate.My.MySettings.Default.successfulLogin)
+            Assert.False(File.Exists(target))
+        End Using
+    End Sub
+
 End Class
 
 <Collection("My.Settings")>
