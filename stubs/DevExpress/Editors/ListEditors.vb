@@ -604,11 +604,18 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
+        ''' <summary>The value of the row whose text is the typed text, else of the first row whose text starts with it.</summary>
         Protected Overrides Function ParseEditText(text As String) As Object
             If text = "" Then Return Nothing
             Dim v = Properties.GetKeyValueByDisplayText(text)
-            If v Is Nothing Then Return EditValue
-            Return v
+            If v IsNot Nothing Then Return v
+            Dim rows = Properties.GetRows()
+            If rows IsNot Nothing Then
+                For Each r In rows
+                    If Properties.GetRowDisplayText(r).StartsWith(text, StringComparison.CurrentCultureIgnoreCase) Then Return Properties.GetRowValue(r)
+                Next
+            End If
+            Return EditValue
         End Function
 
         Public Overrides Sub Reset()
