@@ -624,6 +624,8 @@ Namespace DevExpress.XtraEditors
             If Properties.UseSystemPasswordChar Then fBox.UseSystemPasswordChar = True
             If Properties.PasswordChar <> Nothing Then fBox.PasswordChar = Properties.PasswordChar
             If Properties.Appearance.Options.UseTextOptions Then fBox.TextAlign = Properties.Appearance.TextOptions.ToHorizontalAlignment()
+            Dim back = Properties.Appearance.BackColor
+            fBox.BackColor = If(Properties.Appearance.Options.UseBackColor AndAlso Not back.IsEmpty AndAlso back.A = 255, back, SystemColors.Window)
             Dim t As String = If(fEditing, GetEditText(), GetDisplayText())
             If fBox.Text <> t AndAlso Not fTyping Then fBox.Text = t
             If Not fEditing AndAlso RepositoryItem.IsNullValue(EditValue) AndAlso Properties.NullValuePrompt <> "" AndAlso t = "" Then
