@@ -125,6 +125,8 @@ Namespace DevExpress.XtraEditors
         ''' <summary>Puts the working control inside (docked to fill) and forwards its events as this control's.</summary>
         Protected Sub SetInnerControl(c As Control)
             fInner = c
+            MyBase.TabStop = False
+            c.TabStop = fTabStop
             c.Dock = DockStyle.Fill
             Controls.Add(c)
             HookChild(c)
@@ -195,6 +197,19 @@ Namespace DevExpress.XtraEditors
         Private Sub Inner_KeyPress(sender As Object, e As KeyPressEventArgs)
             OnKeyPress(e)
         End Sub
+
+        Private fTabStop As Boolean = True
+
+        ''' <summary>Whether Tab stops at the control (at its inner control, so there is one stop).</summary>
+        Public Shadows Property TabStop As Boolean
+            Get
+                Return fTabStop
+            End Get
+            Set(value As Boolean)
+                fTabStop = value
+                If fInner IsNot Nothing Then fInner.TabStop = value Else MyBase.TabStop = value
+            End Set
+        End Property
 
         Protected Overrides Sub OnGotFocus(e As EventArgs)
             MyBase.OnGotFocus(e)
