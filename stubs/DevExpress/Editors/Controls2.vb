@@ -436,6 +436,7 @@ Namespace DevExpress.XtraEditors
             fSplit.Panel1.Controls.Add(fPanel1)
             fSplit.Panel2.Controls.Add(fPanel2)
             SetInnerControl(fSplit)
+            fSplit.TabStop = False
             AddHandler fSplit.SplitterMoved, AddressOf Split_Moved
             Size = New Size(300, 200)
         End Sub
