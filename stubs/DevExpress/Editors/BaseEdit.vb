@@ -806,7 +806,7 @@ Namespace DevExpress.XtraEditors
             For i = Properties.Buttons.Count - 1 To 0 Step -1
                 Dim eb = Properties.Buttons(i)
                 If Not eb.Visible Then Continue For
-                If eb.Kind = ButtonPredefines.SpinUp AndAlso eb.Image Is Nothing Then
+                If IsSpinButton(eb, i) Then
                     Dim spin = CreateSpinButtons(eb)
                     If eb.IsLeft Then
                         fLeftPanel.Controls.Add(spin)
@@ -845,10 +845,15 @@ Namespace DevExpress.XtraEditors
             fLeftPanel.Width = leftWidth
         End Sub
 
-        ''' <summary>An up/down pair for a spin button (the down half acts as a SpinDown button).</summary>
+        ''' <summary>True when the button is shown as an up/down pair (a SpinUp button; spin editors' first button).</summary>
+        Protected Overridable Function IsSpinButton(button As EditorButton, index As Integer) As Boolean
+            Return button.Kind = ButtonPredefines.SpinUp AndAlso button.Image Is Nothing
+        End Function
+
+        ''' <summary>An up/down pair for a spin button (the halves act as SpinUp and SpinDown buttons).</summary>
         Private Function CreateSpinButtons(eb As EditorButton) As Control
             Dim host As New Panel With {.Dock = DockStyle.Left, .Width = 16}
-            Dim up As New Button With {.Dock = DockStyle.Top, .FlatStyle = FlatStyle.Flat, .TabStop = False, .Tag = eb, .Text = "▴", .Font = New Font(Control.DefaultFont.FontFamily, 6), .Enabled = eb.Enabled AndAlso Enabled}
+            Dim up As New Button With {.Dock = DockStyle.Top, .FlatStyle = FlatStyle.Flat, .TabStop = False, .Tag = New EditorButton(ButtonPredefines.SpinUp), .Text = "▴", .Font = New Font(Control.DefaultFont.FontFamily, 6), .Enabled = eb.Enabled AndAlso Enabled}
             Dim down As New Button With {.Dock = DockStyle.Fill, .FlatStyle = FlatStyle.Flat, .TabStop = False, .Tag = New EditorButton(ButtonPredefines.SpinDown), .Text = "▾", .Font = up.Font, .Enabled = up.Enabled}
             up.FlatAppearance.BorderSize = 0
             down.FlatAppearance.BorderSize = 0

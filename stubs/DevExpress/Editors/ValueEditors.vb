@@ -145,6 +145,10 @@ Namespace DevExpress.XtraEditors
             End Get
         End Property
 
+        Protected Overrides Function IsSpinButton(button As EditorButton, index As Integer) As Boolean
+            Return index = 0 AndAlso button.Image Is Nothing AndAlso (button.Kind = ButtonPredefines.SpinUp OrElse button.Kind = ButtonPredefines.Ellipsis)
+        End Function
+
         Protected Overrides Function CreateRepositoryItem() As RepositoryItem
             Return New RepositoryItemTimeEdit
         End Function
@@ -225,6 +229,10 @@ Namespace DevExpress.XtraEditors
                 Return False
             End Get
         End Property
+
+        Protected Overrides Function IsSpinButton(button As EditorButton, index As Integer) As Boolean
+            Return index = 0 AndAlso button.Image Is Nothing AndAlso (button.Kind = ButtonPredefines.SpinUp OrElse button.Kind = ButtonPredefines.Ellipsis)
+        End Function
 
         Protected Overrides Function CreateRepositoryItem() As RepositoryItem
             Return New RepositoryItemSpinEdit
