@@ -1,4 +1,4 @@
-' Stand-in for the DevExpress XtraEditors list boxes (CheckedListBoxControl, ImageListBoxControl) and their view info: plain replacements built on a WinForms ListBox, with only the members the programs call.
+' Stand-in for the DevExpress XtraEditors list boxes (ListBoxControl, CheckedListBoxControl, ImageListBoxControl) and their view info: plain replacements built on a WinForms ListBox, with only the members the programs call.
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Windows.Forms
@@ -323,6 +323,27 @@ Namespace DevExpress.XtraEditors
         ''' <summary>The object a DrawItem handler gets as Item.</summary>
         Protected Overridable Function GetDrawItem(index As Integer) As Object
             Return GetItem(index)
+        End Function
+    End Class
+
+    ''' <summary>A list box of any objects (Items) or DataSource rows.</summary>
+    Public Class ListBoxControl
+        Inherits BaseListBoxControl
+
+        Private ReadOnly fItems As New ComboBoxItemCollection
+
+        Public Sub New()
+            AddHandler fItems.Changed, Sub() RefreshItems()
+        End Sub
+
+        Public ReadOnly Property Items As ComboBoxItemCollection
+            Get
+                Return fItems
+            End Get
+        End Property
+
+        Protected Overrides Function GetOwnItems() As IList
+            Return fItems
         End Function
     End Class
 
