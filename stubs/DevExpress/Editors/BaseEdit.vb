@@ -125,6 +125,8 @@ Namespace DevExpress.XtraEditors
         ''' <summary>Puts the working control inside (docked to fill) and forwards its events as this control's.</summary>
         Protected Sub SetInnerControl(c As Control)
             fInner = c
+            MyBase.TabStop = False
+            c.TabStop = fTabStop
             c.Dock = DockStyle.Fill
             Controls.Add(c)
             HookChild(c)
@@ -195,6 +197,19 @@ Namespace DevExpress.XtraEditors
         Private Sub Inner_KeyPress(sender As Object, e As KeyPressEventArgs)
             OnKeyPress(e)
         End Sub
+
+        Private fTabStop As Boolean = True
+
+        ''' <summary>Whether Tab stops at the control (at its inner control, so there is one stop).</summary>
+        Public Shadows Property TabStop As Boolean
+            Get
+                Return fTabStop
+            End Get
+            Set(value As Boolean)
+                fTabStop = value
+                If fInner IsNot Nothing Then fInner.TabStop = value Else MyBase.TabStop = value
+            End Set
+        End Property
 
         Protected Overrides Sub OnGotFocus(e As EventArgs)
             MyBase.OnGotFocus(e)
@@ -624,6 +639,8 @@ Namespace DevExpress.XtraEditors
             If Properties.UseSystemPasswordChar Then fBox.UseSystemPasswordChar = True
             If Properties.PasswordChar <> Nothing Then fBox.PasswordChar = Properties.PasswordChar
             If Properties.Appearance.Options.UseTextOptions Then fBox.TextAlign = Properties.Appearance.TextOptions.ToHorizontalAlignment()
+            Dim back = Properties.Appearance.BackColor
+            fBox.BackColor = If(Properties.Appearance.Options.UseBackColor AndAlso Not back.IsEmpty AndAlso back.A = 255, back, SystemColors.Window)
             Dim t As String = If(fEditing, GetEditText(), GetDisplayText())
             If fBox.Text <> t AndAlso Not fTyping Then fBox.Text = t
             If Not fEditing AndAlso RepositoryItem.IsNullValue(EditValue) AndAlso Properties.NullValuePrompt <> "" AndAlso t = "" Then
@@ -789,7 +806,7 @@ Namespace DevExpress.XtraEditors
             For i = Properties.Buttons.Count - 1 To 0 Step -1
                 Dim eb = Properties.Buttons(i)
                 If Not eb.Visible Then Continue For
-                If eb.Kind = ButtonPredefines.SpinUp AndAlso eb.Image Is Nothing Then
+                If IsSpinButton(eb, i) Then
                     Dim spin = CreateSpinButtons(eb)
                     If eb.IsLeft Then
                         fLeftPanel.Controls.Add(spin)
@@ -828,10 +845,15 @@ Namespace DevExpress.XtraEditors
             fLeftPanel.Width = leftWidth
         End Sub
 
-        ''' <summary>An up/down pair for a spin button (the down half acts as a SpinDown button).</summary>
+        ''' <summary>True when the button is shown as an up/down pair (a SpinUp button; spin editors' first button).</summary>
+        Protected Overridable Function IsSpinButton(button As EditorButton, index As Integer) As Boolean
+            Return button.Kind = ButtonPredefines.SpinUp AndAlso button.Image Is Nothing
+        End Function
+
+        ''' <summary>An up/down pair for a spin button (the halves act as SpinUp and SpinDown buttons).</summary>
         Private Function CreateSpinButtons(eb As EditorButton) As Control
             Dim host As New Panel With {.Dock = DockStyle.Left, .Width = 16}
-            Dim up As New Button With {.Dock = DockStyle.Top, .FlatStyle = FlatStyle.Flat, .TabStop = False, .Tag = eb, .Text = "▴", .Font = New Font(Control.DefaultFont.FontFamily, 6), .Enabled = eb.Enabled AndAlso Enabled}
+            Dim up As New Button With {.Dock = DockStyle.Top, .FlatStyle = FlatStyle.Flat, .TabStop = False, .Tag = New EditorButton(ButtonPredefines.SpinUp), .Text = "▴", .Font = New Font(Control.DefaultFont.FontFamily, 6), .Enabled = eb.Enabled AndAlso Enabled}
             Dim down As New Button With {.Dock = DockStyle.Fill, .FlatStyle = FlatStyle.Flat, .TabStop = False, .Tag = New EditorButton(ButtonPredefines.SpinDown), .Text = "▾", .Font = up.Font, .Enabled = up.Enabled}
             up.FlatAppearance.BorderSize = 0
             down.FlatAppearance.BorderSize = 0
