@@ -138,7 +138,7 @@ Partial Friend Class frmPracovnik
         NatahniUdalosti()
     End Sub
 
-    Private Sub grdUdalostiView_PopupMenuShowing(sender As Object, e As PopupMenuShowingEventArgs) Handles grdUdalostiView.PopupMenuShowing
+    Private Sub grdUdalostiView_PopupMenuShowing(sender As Object, e As DevExpress.XtraGrid.Views.Grid.PopupMenuShowingEventArgs) Handles grdUdalostiView.PopupMenuShowing
         If e.MenuType = GridMenuType.Row Then
             ' The context menu appears only for clicks on a data row, not on headers or empty
             ' space.

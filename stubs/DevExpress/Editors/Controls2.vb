@@ -263,10 +263,11 @@ Namespace DevExpress.XtraEditors
         Private fAutoSizeMode As LabelAutoSizeMode = LabelAutoSizeMode.Default
         Private fAllowHtml As Boolean
 
-        Public Event HyperlinkClick As EventHandler
+        Public Event HyperlinkClick As HyperlinkClickEventHandler
 
         Public Sub New()
-            fLabel = New Label With {.BackColor = Color.Transparent, .AutoEllipsis = False, .UseMnemonic = True}
+            fLabel = New LinkLabel With {.BackColor = Color.Transparent, .AutoEllipsis = False, .UseMnemonic = True}
+            AddHandler CType(fLabel, LinkLabel).LinkClicked, Sub(s, e) RaiseEvent HyperlinkClick(Me, New HyperlinkClickEventArgs With {.Link = CStr(e.Link.LinkData), .Text = fLabel.Text.Substring(e.Link.Start, e.Link.Length)})
             SetInnerControl(fLabel)
             BackColor = Color.Transparent
             SetStyle(ControlStyles.Selectable, False)
@@ -280,7 +281,7 @@ Namespace DevExpress.XtraEditors
             End Get
             Set(value As String)
                 fText = If(value, "")
-                fLabel.Text = If(fAllowHtml, ToolTipController.StripHtml(fText), fText)
+                ShowText()
                 OnTextChanged(EventArgs.Empty)
                 FitSize()
             End Set
@@ -371,8 +372,34 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Protected Sub RaiseHyperlinkClick()
-            RaiseEvent HyperlinkClick(Me, EventArgs.Empty)
+        ''' <summary>Shows the text; with html allowed, each &lt;link=value&gt;text&lt;/link&gt; becomes a clickable link carrying its value.</summary>
+        Private Sub ShowText()
+            Dim ll = CType(fLabel, LinkLabel)
+            ll.Links.Clear()
+            If Not fAllowHtml Then
+                ll.Text = fText
+                ll.LinkArea = New LinkArea(0, 0)
+                Return
+            End If
+            Dim linkTag As New Global.System.Text.RegularExpressions.Regex("<link=([^>]*)>(.*?)</link>", Global.System.Text.RegularExpressions.RegexOptions.IgnoreCase Or Global.System.Text.RegularExpressions.RegexOptions.Singleline)
+            Dim shown As New Global.System.Text.StringBuilder
+            Dim links As New List(Of LinkLabel.Link)
+            Dim rest = fText
+            Dim m = linkTag.Match(rest)
+            While m.Success
+                shown.Append(ToolTipController.StripHtml(rest.Substring(0, m.Index)))
+                Dim caption = ToolTipController.StripHtml(m.Groups(2).Value)
+                links.Add(New LinkLabel.Link(shown.Length, caption.Length, m.Groups(1).Value))
+                shown.Append(caption)
+                rest = rest.Substring(m.Index + m.Length)
+                m = linkTag.Match(rest)
+            End While
+            shown.Append(ToolTipController.StripHtml(rest))
+            ll.Text = shown.ToString
+            If links.Count = 0 Then ll.LinkArea = New LinkArea(0, 0)
+            For Each l In links
+                ll.Links.Add(l)
+            Next
         End Sub
     End Class
 
@@ -535,6 +562,13 @@ Namespace DevExpress.XtraEditors
         Public Sub EndInit() Implements ISupportInitialize.EndInit
             ApplyPosition()
         End Sub
+    End Class
+
+    ''' <summary>A form of the XtraEditors family; LookAndFeel follows a parent's look when one is set.</summary>
+    Public Class XtraForm
+        Inherits Form
+
+        Public ReadOnly Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
     End Class
 
 End Namespace

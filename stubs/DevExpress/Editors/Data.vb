@@ -102,6 +102,7 @@ Namespace DevExpress.LookAndFeel
         Public Property UseDefaultLookAndFeel As Boolean = True
         Public Property Style As LookAndFeelStyle = LookAndFeelStyle.Skin
         Public Property SkinName As String = "DevExpress Style"
+        Public Property ParentLookAndFeel As UserLookAndFeel
 
         Public Sub Assign(source As UserLookAndFeel)
             If source Is Nothing Then Return

@@ -348,26 +348,6 @@ Namespace DevExpress.XtraEditors
     End Class
 
     ''' <summary>A list box whose items have check boxes (CheckOnClick checks on the first click).</summary>
-    Public Class ListBoxControl
-        Inherits BaseListBoxControl
-
-        Private ReadOnly fItems As New ComboBoxItemCollection
-
-        Public Sub New()
-            AddHandler fItems.Changed, Sub() RefreshItems()
-        End Sub
-
-        Public ReadOnly Property Items As ComboBoxItemCollection
-            Get
-                Return fItems
-            End Get
-        End Property
-
-        Protected Overrides Function GetOwnItems() As IList
-            Return fItems
-        End Function
-    End Class
-
     Public Class CheckedListBoxControl
         Inherits BaseListBoxControl
 

@@ -811,6 +811,15 @@ Namespace DevExpress.Utils
     ''' Shows tips for the controls it serves: a control's own tip (SetToolTip/SetTitle/SetSuperTip), or
     ''' what a GetActiveObjectInfo handler returns for the point under the mouse; shown through a WinForms ToolTip.
     ''' </summary>
+    Public Delegate Sub HyperlinkClickEventHandler(sender As Object, e As HyperlinkClickEventArgs)
+
+    ''' <summary>A click on a &lt;link=value&gt; of an html text: Link is the value, Text the shown caption.</summary>
+    Public Class HyperlinkClickEventArgs
+        Inherits EventArgs
+        Public Property Link As String
+        Public Property Text As String
+    End Class
+
     Public Class ToolTipController
         Inherits Component
 
