@@ -62,8 +62,8 @@ Implements INotifyPropertyChanging, INotifyPropertyChanged
 	''' </summary>
 	Public Function VytvorKopie(klienti As Integer(), DB As DDataContext) As Integer
 		Dim noveKarty As New List(Of Integer)
-		For Each klient In klienti
-			Dim nova = VytvorKopii(klient, DB)
+		For Each idKlienta In klienti
+			Dim nova = VytvorKopii(idKlienta, DB)
 			If nova > -1 Then noveKarty.Add(nova)
 		Next
 		InformacniHlaseni("Počet nově vytvořených karet KSS: {0}", noveKarty.Count)

@@ -130,7 +130,7 @@ Public Class frmSchranka
 
     Private Sub NactiPostu()
 
-        grdTabulka.BeginInitDXGrid()
+        BeginInitDXGrid(grdTabulka)
 
         bsData.DataSource = myContext.SpMsgUdalosti(RealUser, Filtr.Status, Filtr.Involve, Filtr.Skupina1, Filtr.Skupina2)
 
@@ -142,7 +142,7 @@ Public Class frmSchranka
         grdTabulkaView.BestFitColumns()
 
         ' Applied after best fit, so a stored layout wins over the computed widths.
-        grdTabulkaView.LoadLayout(TypAgendy.MsgUdalosti)
+        LoadLayout(grdTabulkaView, TypAgendy.MsgUdalosti)
 
         grdTabulka.ForceInitialize()
         grdTabulkaView.SelectRow(rowHandle)

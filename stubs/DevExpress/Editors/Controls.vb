@@ -537,11 +537,6 @@ Namespace DevExpress.XtraEditors.Controls
             MyBase.Add(New CheckedListBoxItem(value, isChecked))
             Return Count - 1
         End Function
-
-        Public Overloads Function Add(value As Object, description As String) As Integer
-            MyBase.Add(New CheckedListBoxItem(value, description))
-            Return Count - 1
-        End Function
     End Class
 
     ''' <summary>A column of a LookUpEdit popup.</summary>

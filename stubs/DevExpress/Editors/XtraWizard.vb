@@ -143,6 +143,11 @@ Namespace DevExpress.XtraWizard
             End Get
         End Property
 
+        ''' <summary>The button stands for its control where a control is wanted (e.g. to show a menu under it).</summary>
+        Public Shared Widening Operator CType(b As WizardButton) As Control
+            Return b.fButton
+        End Operator
+
         Public Sub SetText(text As String)
             fButton.Text = text
             fButton.Width = Math.Max(80, TextRenderer.MeasureText(text, fButton.Font).Width + 20)

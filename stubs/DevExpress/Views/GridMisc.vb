@@ -164,6 +164,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Property RowHandle As Integer
         Public Property Handled As Boolean
         Public Property Appearance As New AppearanceObject
+        ''' <summary>What is drawn: for a group row its GridGroupRowInfo.</summary>
+        Public Property Info As Object
     End Class
     Public Delegate Sub RowObjectCustomDrawEventHandler(sender As Object, e As RowObjectCustomDrawEventArgs)
 
@@ -224,6 +226,13 @@ Namespace DevExpress.XtraGrid.Views.Base.Handler
 End Namespace
 
 Namespace DevExpress.XtraGrid.Views.Grid.ViewInfo
+
+    ''' <summary>A group row as it is drawn: the grouped column, its value and the shown text.</summary>
+    Public Class GridGroupRowInfo
+        Public Property Column As GridColumn
+        Public Property EditValue As Object
+        Public Property GroupText As String
+    End Class
 
     Public Enum GridHitTest
         None
