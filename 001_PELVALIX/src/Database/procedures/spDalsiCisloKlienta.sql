@@ -1,0 +1,6 @@
+-- params: @Okrsek, @cislo
+SELECT @cislo = ISNULL(MAX(OSCIS), 0) + 1 FROM KLIENT WHERE OKRSEK = @Okrsek
+IF @cislo < (SELECT OSCISOD FROM OKRSEK WHERE ID = @Okrsek)
+BEGIN
+  SELECT @cislo = OSCISOD FROM OKRSEK WHERE ID = @Okrsek
+END

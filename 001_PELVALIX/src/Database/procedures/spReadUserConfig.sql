@@ -1,0 +1,2 @@
+-- params: @username
+SELECT DATA FROM OBEDY WHERE NAZEV = @username

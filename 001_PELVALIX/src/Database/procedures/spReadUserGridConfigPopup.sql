@@ -1,0 +1,2 @@
+-- params: @Login, @Agenda
+SELECT DATA, FILTR FROM UZIVATEL_POPUP WHERE LOGIN = @Login AND AGENDA = @Agenda

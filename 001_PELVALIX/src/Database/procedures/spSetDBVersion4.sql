@@ -1,0 +1,2 @@
+-- params: @Version
+INSERT INTO VersionTracking4 (Verze, Datum) VALUES (@Version, GETDATE())

@@ -1,0 +1,2 @@
+-- params: @username, @data
+UPDATE OBEDY SET DATA = @data WHERE NAZEV = @username

@@ -1,0 +1,9 @@
+-- params: @username, @Agenda, @Data, @Filtr
+IF EXISTS (SELECT ID FROM UZIVATEL_GRIDY WHERE USERNAME = @username AND AGENDA = @Agenda)
+BEGIN
+  UPDATE UZIVATEL_GRIDY SET DATA = @Data, FILTR = ISNULL(@Filtr, '') WHERE USERNAME = @username AND AGENDA = @Agenda
+END
+ELSE
+BEGIN
+  INSERT INTO UZIVATEL_GRIDY (USERNAME, AGENDA, DATA, FILTR) VALUES (@username, @Agenda, @Data, ISNULL(@Filtr, ''))
+END
