@@ -1,0 +1,80 @@
+-- params: @Status, @Okrsek, @Klicovy, @Pecovatelka, @Trasavs, @DPS, @Ulice, @PSC, @Mesto, @Lekar, @Klic, @Ukon, @PouzeUkon, @Donator, @SKUPINA1, @SKUPINA2
+-- The client register (TypAgendy.Klienti). @Status: 0 with a valid contract, 1 without, 2 all.
+-- Text filters are names as the filter form shows them; an empty one does not filter. @Okrsek is a prefix.
+SELECT K.ID AS ID,
+  ISNULL(K.PRIJMENI, '') + ' ' + ISNULL(K.JMENO, '') AS [Příjmení],
+  CASE WHEN K.MUZ = 1 THEN 'Muž' ELSE 'Žena' END AS [Pohlaví],
+  O.NAZEV AS [Okrsek],
+  O.BARVA AS OKRSEK_BARVA,
+  CASE WHEN PK.ID IS NULL THEN NULL ELSE ISNULL(PK.PRIJMENI, '') + ' ' + ISNULL(PK.JMENO, '') END AS [Klíčový pracovník],
+  CASE WHEN PP.ID IS NULL THEN NULL ELSE ISNULL(PP.PRIJMENI, '') + ' ' + ISNULL(PP.JMENO, '') END AS [Pečovatelka],
+  K.ULICE AS [Ulice],
+  K.MESTO AS [Město],
+  K.NAROZENDNE AS [Datum narození],
+  DATEDIFF(year, K.NAROZENDNE, GETDATE()) AS [Věk],
+  K.OSCIS AS [Osobní číslo],
+  K.SKUPINA1 AS S1,
+  K.SKUPINA2 AS S2,
+  K.TELEFON AS [Telefon],
+  K.EMAIL AS [Email],
+  CAST(0 AS bit) AS [Přerušit],
+  K.NADMORSKA AS [Nadmořská výška],
+  C.NAZEV AS [Cílová skupina],
+  K.SPISOVAZN AS [Spisová značka],
+  (SELECT TOP 1 KO.PRIJMENI FROM KONTAKT KO WHERE KO.KLIENT = K.ID AND KO.JEVYCHOZI = 1 ORDER BY KO.ID) AS [Kontakt],
+  (SELECT TOP 1 KO.TELEFON FROM KONTAKT KO WHERE KO.KLIENT = K.ID AND KO.JEVYCHOZI = 1 ORDER BY KO.ID) AS [Kont. telefon],
+  (SELECT TOP 1 KO.MOBIL FROM KONTAKT KO WHERE KO.KLIENT = K.ID AND KO.JEVYCHOZI = 1 ORDER BY KO.ID) AS [Kont. mobil],
+  (SELECT COUNT(*) FROM DOKUMENTYKLIENT DK WHERE DK.KLIENT = K.ID) AS [Dokumenty],
+  TV.NAZEV AS [Rozvoz vš. dny],
+  TV.BARVA AS TRASAVS_BARVA,
+  TN.NAZEV AS [Rozvoz víkend],
+  TN.BARVA AS TRASANE_BARVA,
+  K.CISLOUCTU AS [Účet],
+  D.NAZEV AS [Obecní úřad],
+  K.ANONYM AS ANONYM,
+  K.PSEUDO AS PSEUDO,
+  CAST(NULL AS nvarchar(25)) AS [Způsob úhrady],
+  (SELECT TOP 1 Z.STUPEN FROM ZAVISLOST Z WHERE Z.KLIENT = K.ID ORDER BY Z.DATUM DESC) AS PnP,
+  ISNULL((SELECT TOP 1 CAST(Z.STUPEN AS varchar(2)) FROM ZAVISLOST Z WHERE Z.KLIENT = K.ID ORDER BY Z.DATUM DESC), '') AS STUPEN2,
+  KL.NAZEV AS [Klíč],
+  CASE K.ZTP WHEN 1 THEN 'ZTP' WHEN 2 THEN 'ZTP/P' ELSE '' END AS ZTP,
+  PO.NAZEV AS [Pohyblivost],
+  K.RODNE AS [RČ],
+  K.LEKAR AS [Lékař],
+  K.TELLEKARE AS [Telefon lékaře],
+  K.CENAOBEDAVS AS [Cena oběda vš. dny],
+  K.CENAOBEDANE AS [Cena oběda víkendy],
+  K.PLANOVAT AS [Plánovat],
+  PK.BARVA AS KLICOVY_BARVA,
+  PP.BARVA AS PECOVATELKA_BARVA
+FROM KLIENT K
+  LEFT JOIN OKRSEK O ON O.ID = K.OKRSEK
+  LEFT JOIN PRACOVNIK PK ON PK.ID = K.klicovy
+  LEFT JOIN PRACOVNIK PP ON PP.ID = K.PECOVATELKA
+  LEFT JOIN TRASY TV ON TV.ID = K.TRASAVS
+  LEFT JOIN TRASY TN ON TN.ID = K.TRASANE
+  LEFT JOIN OKPCILOVA C ON C.ID = K.OKPCILOVA
+  LEFT JOIN DONATOR D ON D.ID = K.DONATOR
+  LEFT JOIN KLIC KL ON KL.ID = K.KLIC
+  LEFT JOIN POHYBLIVOST PO ON PO.ID = K.POHYBLIVOST
+  LEFT JOIN PRACOVISTE DP ON DP.ID = K.DPS
+WHERE (ISNULL(@Status, 2) = 2
+    OR (@Status = 0 AND EXISTS (SELECT A.ID FROM vwIntervalAktivni A WHERE A.KLIENT = K.ID))
+    OR (@Status = 1 AND NOT EXISTS (SELECT A.ID FROM vwIntervalAktivni A WHERE A.KLIENT = K.ID)))
+  AND (ISNULL(@Okrsek, '') = '' OR O.NAZEV LIKE @Okrsek + '%')
+  AND (ISNULL(@Klicovy, '') = '' OR ISNULL(PK.PRIJMENI, '') + ' ' + ISNULL(PK.JMENO, '') = @Klicovy)
+  AND (ISNULL(@Pecovatelka, '') = '' OR ISNULL(PP.PRIJMENI, '') + ' ' + ISNULL(PP.JMENO, '') = @Pecovatelka)
+  AND (ISNULL(@Trasavs, '') = '' OR TV.NAZEV = @Trasavs)
+  AND (ISNULL(@DPS, '') = '' OR DP.NAZEV = @DPS)
+  AND (ISNULL(@Ulice, '') = '' OR K.ULICE = @Ulice)
+  AND (ISNULL(@PSC, '') = '' OR K.PSC = @PSC)
+  AND (ISNULL(@Mesto, '') = '' OR K.MESTO = @Mesto)
+  AND (ISNULL(@Lekar, '') = '' OR K.LEKAR = @Lekar)
+  AND (ISNULL(@Klic, '') = '' OR KL.NAZEV = @Klic)
+  AND (ISNULL(@Ukon, '') = '' OR EXISTS (SELECT Y.ID FROM UKONY Y INNER JOIN UKON U ON U.ID = Y.UKON WHERE Y.ROZHODNUTI = K.ROZHODNUTI AND U.NAZEV = @Ukon))
+  AND (ISNULL(@PouzeUkon, '') = '' OR (EXISTS (SELECT Y.ID FROM UKONY Y INNER JOIN UKON U ON U.ID = Y.UKON WHERE Y.ROZHODNUTI = K.ROZHODNUTI AND U.NAZEV = @PouzeUkon)
+    AND NOT EXISTS (SELECT Y.ID FROM UKONY Y INNER JOIN UKON U ON U.ID = Y.UKON WHERE Y.ROZHODNUTI = K.ROZHODNUTI AND U.NAZEV <> @PouzeUkon)))
+  AND (ISNULL(@Donator, '') = '' OR D.NAZEV = @Donator)
+  AND (ISNULL(@SKUPINA1, '') = '' OR K.SKUPINA1 = @SKUPINA1)
+  AND (ISNULL(@SKUPINA2, '') = '' OR K.SKUPINA2 = @SKUPINA2)
+ORDER BY K.PRIJMENI, K.JMENO
