@@ -1,0 +1,3 @@
+-- params:
+-- Same value as the second result set of dbo.spSeznamPracovnikuComboCheckSum.
+RETURN (SELECT CAST(COUNT(*) + ISNULL(SUM(ID), 0) + ISNULL(SUM(AKTUALNI), 0) + ISNULL(SUM(ISNULL(BARVA, 0) % 1000), 0) + ISNULL(SUM(LEN(ISNULL(PRIJMENI, '') + ISNULL(JMENO, ''))), 0) AS int) FROM PRACOVNIK)
