@@ -38,6 +38,12 @@ GO
 -- District (a new client needs one: its client numbers run from OSCISOD to OSCISDO).
 INSERT INTO OKRSEK (CISLO, NAZEV, POZNAMKA, PRACOVNIK, ZASTUPCE, OSCISOD, OSCISDO, BARVA) VALUES (1, 'Okrsek 1', NULL, NULL, NULL, 1, 9999, NULL)
 GO
+-- The contract template (frmNovyKlient2 gives a new client the first one; CISLO counts the contracts).
+INSERT INTO RSABLONA (CISLO, CJEDNACI, EMAIL, FAX, FILENAME, HLAVICKA1, HLAVICKA2, HLAVICKA3, HLAVICKA4, NAZEV, ODVOLANI, PathToLogo, PODPIS1,
+  SPISOVAZN, TEL, TISKNOUTDATUMPREVZETI, UPOZORNENI, V, VYRIZUJE, VYRIZUJE2, podpis2)
+VALUES (1, NULL, NULL, NULL, NULL, 'Pečovatelská služba', 'Náměstí 1', '110 00 Praha', NULL, 'Smlouva o poskytnutí pečovatelské služby', NULL, NULL, NULL,
+  NULL, NULL, 0, NULL, 'Praze', NULL, NULL, NULL)
+GO
 -- Lookups read by NatahniCiselniky and the client and worker forms.
 INSERT INTO TYPKONTAKTU (ID, NAZEV) VALUES (1, 'Rodina')
 INSERT INTO TYPKONTAKTU (ID, NAZEV) VALUES (2, 'Soused')
