@@ -1,3 +1,4 @@
 -- params: @date
+-- returns: int
 -- Seconds between the client's local time @date and the server's clock.
-RETURN ABS(DATEDIFF(second, @date, GETDATE()))
+ABS(DATEDIFF(second, @date, GETDATE()))

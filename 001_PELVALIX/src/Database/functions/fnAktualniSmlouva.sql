@@ -1,3 +1,4 @@
 -- params: @klient
+-- returns: int
 -- The client's contract valid now (the latest one), or NULL.
-RETURN (SELECT TOP 1 A.ID FROM vwIntervalAktivni A WHERE A.KLIENT = @klient ORDER BY A.DZAHAJENI DESC)
+(SELECT TOP 1 A.ID FROM vwIntervalAktivni A WHERE A.KLIENT = @klient ORDER BY A.DZAHAJENI DESC)

@@ -1,3 +1,4 @@
 -- params:
+-- returns: int
 -- Same value as the second result set of dbo.spSeznamKlientuExtraComboCheckSum.
-RETURN (SELECT CAST(COUNT(*) + ISNULL(SUM(ID), 0) + ISNULL(SUM(PLANOVAT), 0) + ISNULL(SUM(LEN(ISNULL(PRIJMENI, '') + ISNULL(JMENO, ''))), 0) AS int) FROM KLIENT)
+(SELECT COUNT(*) + ISNULL(SUM(ID), 0) + ISNULL(SUM(PLANOVAT), 0) + ISNULL(SUM(LEN(ISNULL(PRIJMENI, '') + ISNULL(JMENO, ''))), 0) FROM KLIENT)
