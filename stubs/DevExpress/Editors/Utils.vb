@@ -516,8 +516,16 @@ Namespace DevExpress.Utils
     End Class
 
     ''' <summary>Streamed images of an ImageCollection (as a resource file holds them).</summary>
+    <Serializable>
     Public Class ImageCollectionStreamer
-        Public ReadOnly Property Images As New List(Of Image)
+        <NonSerialized> Private fImages As List(Of Image)
+
+        Public ReadOnly Property Images As List(Of Image)
+            Get
+                If fImages Is Nothing Then fImages = New List(Of Image)
+                Return fImages
+            End Get
+        End Property
     End Class
 
     ''' <summary>The images of an ImageCollection, with a key per image.</summary>
