@@ -1,0 +1,395 @@
+' Stand-in for Microsoft SQL Server: the TCP listener, the databases (one SQLite file each) and the TDS session of each connection.
+Imports System.IO
+Imports System.Net
+Imports System.Net.Sockets
+Imports System.Text
+Imports System.Threading
+Imports Mono.Data.Sqlite
+
+Namespace SqlServer
+
+    Public Class Server
+        Public ReadOnly Settings As Settings
+        Private listener As TcpListener
+        Private ReadOnly sessions As New List(Of Session)
+
+        Public Sub New(settings As Settings)
+            Me.Settings = settings
+        End Sub
+
+        ''' <summary>The port it listens on (the settings' port, or the one given when that was 0).</summary>
+        Public ReadOnly Property Port As Integer
+            Get
+                Return CType(listener.LocalEndpoint, IPEndPoint).Port
+            End Get
+        End Property
+
+        Public Sub Start()
+            TsqlFunctions.Register()
+            Directory.CreateDirectory(Settings.DataFolder)
+            Using c = OpenDatabase("master") : End Using
+            listener = New TcpListener(IPAddress.Parse(Settings.Address), Settings.Port)
+            listener.Start()
+            Dim t As New Thread(AddressOf AcceptLoop) With {.IsBackground = True, .Name = "SqlServer accept"}
+            t.Start()
+        End Sub
+
+        Public Sub [Stop]()
+            Try
+                listener.Stop()
+            Catch
+            End Try
+            SyncLock sessions
+                For Each s In sessions.ToList()
+                    s.Close()
+                Next
+            End SyncLock
+        End Sub
+
+        Private Sub AcceptLoop()
+            Do
+                Dim client As TcpClient
+                Try
+                    client = listener.AcceptTcpClient()
+                Catch
+                    Return
+                End Try
+                client.NoDelay = True
+                Dim s As New Session(Me, client)
+                SyncLock sessions
+                    sessions.Add(s)
+                End SyncLock
+                Dim t As New Thread(Sub()
+                                        Try
+                                            s.Run()
+                                        Finally
+                                            SyncLock sessions
+                                                sessions.Remove(s)
+                                            End SyncLock
+                                        End Try
+                                    End Sub) With {.IsBackground = True, .Name = "SqlServer session"}
+                t.Start()
+            Loop
+        End Sub
+
+        Public Function DatabasePath(name As String) As String
+            Return Path.Combine(Settings.DataFolder, name.ToLowerInvariant() & ".sqlite")
+        End Function
+
+        Public Function ProcedureFile(database As String, name As String) As String
+            Return Path.Combine(Settings.DataFolder, database.ToLowerInvariant(), "procedures", name & ".sql")
+        End Function
+
+        Public Function DatabaseExists(name As String) As Boolean
+            Return Not String.IsNullOrEmpty(name) AndAlso name.IndexOfAny(Path.GetInvalidFileNameChars()) < 0 AndAlso File.Exists(DatabasePath(name))
+        End Function
+
+        Public Function DatabaseNames() As List(Of String)
+            Dim names = Directory.GetFiles(Settings.DataFolder, "*.sqlite").Select(Function(f) Path.GetFileNameWithoutExtension(f)).ToList()
+            names.Sort(StringComparer.OrdinalIgnoreCase)
+            names.Remove("master")
+            names.Insert(0, "master")
+            Return names
+        End Function
+
+        ''' <summary>Opens (creating it when missing) the SQLite file of a database, in WAL mode with a busy timeout.</summary>
+        Public Function OpenDatabase(name As String) As SqliteConnection
+            Dim c As New SqliteConnection("Data Source=" & DatabasePath(name) & ";Version=3;")
+            c.Open()
+            Using cmd = c.CreateCommand()
+                cmd.CommandText = "PRAGMA journal_mode=WAL; PRAGMA busy_timeout=30000;"
+                cmd.ExecuteNonQuery()
+            End Using
+            Return c
+        End Function
+
+        Public Shared Function DatabaseGuid(name As String) As Guid
+            Using md5 = Global.System.Security.Cryptography.MD5.Create()
+                Return New Guid(md5.ComputeHash(Encoding.UTF8.GetBytes("SqlServer stand-in:" & name.ToLowerInvariant())))
+            End Using
+        End Function
+    End Class
+
+    ''' <summary>An error reported to the client as an ERROR token.</summary>
+    Public Class SqlError
+        Inherits Exception
+        Public ReadOnly Number As Integer
+        Public ReadOnly [Class] As Byte
+
+        Public Sub New(number As Integer, message As String, Optional cls As Byte = 16)
+            MyBase.New(message)
+            Me.Number = number : Me.Class = cls
+        End Sub
+    End Class
+
+    Public Class Variable
+        Public Type As SqlType
+        Public Value As Object
+    End Class
+
+    ''' <summary>One client connection: login, then batches, RPCs and transaction requests, each over its own SQLite connection.</summary>
+    Partial Public Class Session
+        Implements IRewriteContext
+
+        Private ReadOnly server As Server
+        Private ReadOnly client As TcpClient
+        Private tds As TdsStream
+        Private login As SqlLogin
+        Private loginDatabase As String
+        Private hostName As String = "", appName As String = ""
+        Public Database As String
+        Private conn As SqliteConnection
+        Private vars As New Dictionary(Of String, Variable)(StringComparer.OrdinalIgnoreCase)
+        Private inTransaction As Boolean
+        Private transactionId As Long
+        Private ReadOnly ServerName As String = Environment.MachineName
+
+        Public Sub New(server As Server, client As TcpClient)
+            Me.server = server : Me.client = client
+        End Sub
+
+        Public Sub Close()
+            Try
+                client.Close()
+            Catch
+            End Try
+        End Sub
+
+        Public Sub Run()
+            Try
+                tds = New TdsStream(client.GetStream())
+                Do
+                    Dim type As Byte
+                    Dim msg = tds.ReadMessage(type)
+                    If msg Is Nothing Then Exit Do
+                    If type <> PktPrelogin AndAlso type <> PktLogin7 AndAlso login Is Nothing Then Exit Do
+                    If (tds.LastStatus And &H8) <> 0 Then ResetConnection()
+                    Dim w As New TokenWriter()
+                    Select Case type
+                        Case PktPrelogin : tds.WriteMessage(PktReply, PreloginReply()) : Continue Do
+                        Case PktLogin7
+                            Dim ok = HandleLogin(msg, w)
+                            tds.WriteMessage(PktReply, w.Buf.ToArray())
+                            If Not ok Then Exit Do
+                            tds.PacketSize = 8000
+                            Continue Do
+                        Case PktBatch
+                            Dim r As New PayloadReader(msg)
+                            r.SkipAllHeaders()
+                            vars = New Dictionary(Of String, Variable)(StringComparer.OrdinalIgnoreCase)
+                            ExecuteBatch(r.Unicode((msg.Length - r.Pos) \ 2), w, False)
+                        Case PktRpc : HandleRpc(msg, w)
+                        Case PktTm : HandleTransaction(msg, w)
+                        Case PktAttention : w.Done(TokDone, DoneAttn, 0, 0)
+                        Case Else : Exit Do
+                    End Select
+                    If Not w.HasDone Then w.Done(TokDone, 0, 0, 0)
+                    w.EndLastDone()
+                    tds.WriteMessage(PktReply, w.Buf.ToArray())
+                Loop
+            Catch ex As IOException
+            Catch ex As ObjectDisposedException
+            Catch ex As Exception
+                Console.Error.WriteLine("SqlServer session: " & ex.ToString())
+            Finally
+                If conn IsNot Nothing Then
+                    Try
+                        If inTransaction Then RunSql("ROLLBACK")
+                    Catch
+                    End Try
+                    conn.Dispose()
+                End If
+                Close()
+            End Try
+        End Sub
+
+        Private Function PreloginReply() As Byte()
+            Dim opts As New List(Of Tuple(Of Byte, Byte())) From {
+                Tuple.Create(CByte(0), New Byte() {15, 0, CByte(2000 >> 8), CByte(2000 And &HFF), 0, 0}),
+                Tuple.Create(CByte(1), New Byte() {2}),
+                Tuple.Create(CByte(2), New Byte() {0}),
+                Tuple.Create(CByte(3), New Byte() {}),
+                Tuple.Create(CByte(4), New Byte() {0})}
+            Dim ms As New MemoryStream()
+            Dim offset = opts.Count * 5 + 1
+            For Each o In opts
+                ms.WriteByte(o.Item1)
+                ms.WriteByte(CByte(offset >> 8)) : ms.WriteByte(CByte(offset And &HFF))
+                ms.WriteByte(CByte(o.Item2.Length >> 8)) : ms.WriteByte(CByte(o.Item2.Length And &HFF))
+                offset += o.Item2.Length
+            Next
+            ms.WriteByte(&HFF)
+            For Each o In opts
+                ms.Write(o.Item2, 0, o.Item2.Length)
+            Next
+            Return ms.ToArray()
+        End Function
+
+        Private Function HandleLogin(msg As Byte(), w As TokenWriter) As Boolean
+            Dim field = Function(k As Integer) As String
+                            Dim off = BitConverter.ToUInt16(msg, 36 + 4 * k), len = BitConverter.ToUInt16(msg, 38 + 4 * k)
+                            Return Encoding.Unicode.GetString(msg, off, len * 2)
+                        End Function
+            hostName = field(0)
+            Dim user = field(1)
+            Dim pwOff = BitConverter.ToUInt16(msg, 44), pwLen = BitConverter.ToUInt16(msg, 46)
+            Dim pw(pwLen * 2 - 1) As Byte
+            For i = 0 To pw.Length - 1
+                Dim b = msg(pwOff + i) Xor &HA5
+                pw(i) = CByte(((b << 4) And &HF0) Or (b >> 4))
+            Next
+            Dim password = Encoding.Unicode.GetString(pw)
+            appName = field(3)
+            Dim db = field(8)
+            If db = "" Then db = "master"
+            Dim lg = server.Settings.FindLogin(user)
+            If lg Is Nothing OrElse lg.Password <> password Then
+                w.Message(TokError, 18456, 1, 14, "Login failed for user '" & user & "'.", ServerName)
+                w.Done(TokDone, DoneError, 0, 0)
+                Return False
+            End If
+            If Not server.DatabaseExists(db) Then
+                w.Message(TokError, 4060, 1, 11, "Cannot open database """ & db & """ requested by the login. The login failed.", ServerName)
+                w.Message(TokError, 18456, 1, 14, "Login failed for user '" & user & "'.", ServerName)
+                w.Done(TokDone, DoneError, 0, 0)
+                Return False
+            End If
+            login = lg
+            loginDatabase = db
+            OpenDatabase(db)
+            w.EnvChange(1, Database, "master")
+            w.Message(TokInfo, 5701, 2, 0, "Changed database context to '" & Database & "'.", ServerName)
+            w.EnvChangeBytes(7, Collation, Nothing)
+            w.EnvChange(2, "us_english", "")
+            w.Message(TokInfo, 5703, 1, 0, "Changed language setting to us_english.", ServerName)
+            w.LoginAck(0)
+            w.EnvChange(4, "8000", "4096")
+            w.Done(TokDone, 0, 0, 0)
+            Return True
+        End Function
+
+        Private Sub OpenDatabase(name As String)
+            Dim c = server.OpenDatabase(name)
+            If conn IsNot Nothing Then conn.Dispose()
+            conn = c
+            Database = IO.Path.GetFileNameWithoutExtension(server.DatabasePath(name))
+            Dim actual = server.DatabaseNames().FirstOrDefault(Function(n) String.Equals(n, name, StringComparison.OrdinalIgnoreCase))
+            If actual IsNot Nothing Then Database = actual
+            columnCache.Clear()
+            tableNames = Nothing
+        End Sub
+
+        Private Sub ResetConnection()
+            If inTransaction Then
+                Try
+                    RunSql("ROLLBACK")
+                Catch
+                End Try
+                inTransaction = False
+            End If
+            If loginDatabase IsNot Nothing AndAlso Not String.Equals(Database, loginDatabase, StringComparison.OrdinalIgnoreCase) AndAlso server.DatabaseExists(loginDatabase) Then OpenDatabase(loginDatabase)
+        End Sub
+
+        Private Sub HandleTransaction(msg As Byte(), w As TokenWriter)
+            Dim r As New PayloadReader(msg)
+            r.SkipAllHeaders()
+            Dim kind = r.U16()
+            Try
+                Select Case kind
+                    Case 5
+                        BeginTransaction()
+                        w.EnvChangeBytes(8, BitConverter.GetBytes(transactionId), Nothing)
+                    Case 7, 8
+                        Dim old = BitConverter.GetBytes(transactionId)
+                        If inTransaction Then RunSql(If(kind = 7, "COMMIT", "ROLLBACK"))
+                        inTransaction = False
+                        w.EnvChangeBytes(CByte(If(kind = 7, 9, 10)), Nothing, old)
+                        r.BVarChar()
+                        If Not r.AtEnd AndAlso (r.B() And 1) <> 0 Then
+                            BeginTransaction()
+                            w.EnvChangeBytes(8, BitConverter.GetBytes(transactionId), Nothing)
+                        End If
+                End Select
+                w.Done(TokDone, 0, 0, 0)
+            Catch ex As Exception
+                WriteError(w, ex)
+                w.Done(TokDone, DoneError, 0, 0)
+            End Try
+        End Sub
+
+        Private Sub BeginTransaction()
+            If inTransaction Then Return
+            RunSql("BEGIN IMMEDIATE")
+            inTransaction = True
+            transactionId += 1
+        End Sub
+
+        Private Sub HandleRpc(msg As Byte(), w As TokenWriter)
+            Dim r As New PayloadReader(msg)
+            r.SkipAllHeaders()
+            Dim nameLen = r.U16()
+            Dim name As String
+            If nameLen = &HFFFF Then
+                Dim id = r.U16()
+                name = If(id = 10, "sp_executesql", If(id = 11, "sp_prepare", If(id = 13, "sp_execute", "sp_proc" & id)))
+            Else
+                name = r.Unicode(nameLen)
+            End If
+            r.U16()
+            vars = New Dictionary(Of String, Variable)(StringComparer.OrdinalIgnoreCase)
+            Dim ps As New List(Of RpcParam)
+            Dim returnStatus = 0
+            Try
+                While Not r.AtEnd
+                    ps.Add(r.Param())
+                End While
+                If name.Equals("sp_executesql", StringComparison.OrdinalIgnoreCase) Then
+                    For Each p In ps.Skip(2)
+                        vars(p.Name) = New Variable With {.Type = p.Type, .Value = p.Value}
+                    Next
+                    ExecuteBatch(CStr(ps(0).Value), w, True)
+                Else
+                    Dim args = ps.Select(Function(p) New ProcArg With {.Name = p.Name, .Value = p.Value, .Type = p.Type, .OutputVar = If(p.IsOutput, p.Name, Nothing)}).ToList()
+                    For Each p In ps
+                        If p.Name <> "" Then vars(p.Name) = New Variable With {.Type = p.Type, .Value = p.Value}
+                    Next
+                    returnStatus = CallProcedure(name, args, w)
+                    For Each a In args.Where(Function(x) x.OutputVar IsNot Nothing)
+                        vars(a.OutputVar).Value = a.Value
+                    Next
+                End If
+            Catch ex As Exception
+                WriteError(w, ex)
+                w.Done(TokDoneProc, DoneError, 0, 0)
+                Return
+            End Try
+            w.ReturnStatus(returnStatus)
+            For i = 0 To ps.Count - 1
+                If ps(i).IsOutput Then
+                    Dim v As Variable = Nothing
+                    vars.TryGetValue(ps(i).Name, v)
+                    w.ReturnValue(i, ps(i).Name, ps(i).Type, If(v Is Nothing, Nothing, v.Value))
+                End If
+            Next
+            w.Done(TokDoneProc, 0, 0, 0)
+        End Sub
+
+        Private Sub WriteError(w As TokenWriter, ex As Exception)
+            Dim se = TryCast(ex, SqlError)
+            If se Is Nothing Then se = Translate(ex)
+            w.Message(TokError, se.Number, 1, se.Class, se.Message, ServerName)
+        End Sub
+
+        Private Shared Function Translate(ex As Exception) As SqlError
+            Dim m = ex.Message
+            Dim sq = TryCast(ex, SqliteException)
+            If m.Contains("no such table") Then Return New SqlError(208, "Invalid object name '" & m.Substring(m.IndexOf("no such table") + 15).Trim().TrimEnd("."c) & "'. (" & m & ")")
+            If m.Contains("no such column") Then Return New SqlError(207, "Invalid column name '" & m.Substring(m.IndexOf("no such column") + 16).Trim() & "'. (" & m & ")")
+            If m.Contains("UNIQUE constraint failed") Then Return New SqlError(2627, "Violation of PRIMARY KEY or UNIQUE KEY constraint. Cannot insert duplicate key. (" & m & ")", 14)
+            If m.Contains("NOT NULL constraint failed") Then Return New SqlError(515, "Cannot insert the value NULL into a column that does not allow nulls. (" & m & ")")
+            If m.Contains("syntax error") Then Return New SqlError(102, "Incorrect syntax. (" & m & ")", 15)
+            Return New SqlError(50000, If(sq IsNot Nothing, "SQLite: ", "") & m)
+        End Function
+    End Class
+
+End Namespace

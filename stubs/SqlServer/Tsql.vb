@@ -1,0 +1,658 @@
+' Stand-in for Microsoft SQL Server: a small T-SQL tokenizer, statement splitter and rewriter to SQLite's dialect.
+Imports System.Globalization
+Imports System.Text
+
+Namespace SqlServer
+
+    Public Enum TokKind
+        Word
+        Quoted
+        Str
+        Num
+        Var
+        Op
+        LPar
+        RPar
+        Comma
+        Dot
+        Semi
+        Raw
+    End Enum
+
+    Public Class Tok
+        Public Kind As TokKind
+        Public Text As String
+        ''' <summary>Identifier name without brackets, or the value of a string literal.</summary>
+        Public Name As String
+
+        Public Sub New(kind As TokKind, text As String, Optional name As String = Nothing)
+            Me.Kind = kind : Me.Text = text : Me.Name = If(name, text)
+        End Sub
+
+        Public ReadOnly Property IsIdent As Boolean
+            Get
+                Return Kind = TokKind.Word OrElse Kind = TokKind.Quoted
+            End Get
+        End Property
+
+        Public Function IsWord(ParamArray words As String()) As Boolean
+            If Kind <> TokKind.Word Then Return False
+            For Each w In words
+                If String.Equals(Text, w, StringComparison.OrdinalIgnoreCase) Then Return True
+            Next
+            Return False
+        End Function
+
+        Public Shared Function Literal(s As String) As Tok
+            Return New Tok(TokKind.Str, "'" & s.Replace("'", "''") & "'", s)
+        End Function
+
+        Public Shared Function FromValue(v As Object) As Tok
+            If v Is Nothing OrElse TypeOf v Is DBNull Then Return New Tok(TokKind.Word, "NULL")
+            If TypeOf v Is Boolean Then Return New Tok(TokKind.Num, If(CBool(v), "1", "0"))
+            If TypeOf v Is String OrElse TypeOf v Is DateTime OrElse TypeOf v Is Guid Then Return Literal(SqlType.ToText(v))
+            Return New Tok(TokKind.Num, SqlType.ToText(v))
+        End Function
+
+        Public Overrides Function ToString() As String
+            Return Text
+        End Function
+    End Class
+
+    ''' <summary>A token, or a parenthesised group of nodes.</summary>
+    Public Class Node
+        Public T As Tok
+        Public Kids As List(Of Node)
+
+        Public Sub New(t As Tok)
+            Me.T = t
+        End Sub
+        Public Sub New(kids As List(Of Node))
+            Me.Kids = kids
+        End Sub
+        Public ReadOnly Property IsGroup As Boolean
+            Get
+                Return Kids IsNot Nothing
+            End Get
+        End Property
+        Public Function IsWord(ParamArray words As String()) As Boolean
+            Return T IsNot Nothing AndAlso T.IsWord(words)
+        End Function
+        Public Function IsKind(k As TokKind) As Boolean
+            Return T IsNot Nothing AndAlso T.Kind = k
+        End Function
+    End Class
+
+    Public Module Tsql
+
+        Public Function Tokenize(sql As String) As List(Of Tok)
+            Dim r As New List(Of Tok)
+            Dim i = 0
+            Dim n = sql.Length
+            While i < n
+                Dim c = sql(i)
+                If Char.IsWhiteSpace(c) OrElse c = "}"c Then
+                    i += 1
+                ElseIf c = "-"c AndAlso i + 1 < n AndAlso sql(i + 1) = "-"c Then
+                    While i < n AndAlso sql(i) <> vbLf : i += 1 : End While
+                ElseIf c = "/"c AndAlso i + 1 < n AndAlso sql(i + 1) = "*"c Then
+                    Dim e = sql.IndexOf("*/", i + 2)
+                    i = If(e < 0, n, e + 2)
+                ElseIf c = "'"c OrElse ((c = "N"c OrElse c = "n"c) AndAlso i + 1 < n AndAlso sql(i + 1) = "'"c) Then
+                    If c <> "'"c Then i += 1
+                    Dim sb As New StringBuilder()
+                    i += 1
+                    While i < n
+                        If sql(i) = "'"c Then
+                            If i + 1 < n AndAlso sql(i + 1) = "'"c Then sb.Append("'"c) : i += 2 : Continue While
+                            i += 1 : Exit While
+                        End If
+                        sb.Append(sql(i)) : i += 1
+                    End While
+                    r.Add(Tok.Literal(sb.ToString()))
+                ElseIf c = "["c Then
+                    Dim sb As New StringBuilder()
+                    i += 1
+                    While i < n
+                        If sql(i) = "]"c Then
+                            If i + 1 < n AndAlso sql(i + 1) = "]"c Then sb.Append("]"c) : i += 2 : Continue While
+                            i += 1 : Exit While
+                        End If
+                        sb.Append(sql(i)) : i += 1
+                    End While
+                    r.Add(New Tok(TokKind.Quoted, "[" & sb.ToString() & "]", sb.ToString()))
+                ElseIf c = """"c Then
+                    Dim e = sql.IndexOf(""""c, i + 1)
+                    If e < 0 Then e = n
+                    Dim name = sql.Substring(i + 1, e - i - 1)
+                    r.Add(New Tok(TokKind.Quoted, "[" & name & "]", name))
+                    i = e + 1
+                ElseIf c = "{"c Then
+                    ' ODBC escapes: {d '…'}, {ts '…'}, {t '…'}, {fn …}
+                    i += 1
+                    While i < n AndAlso Char.IsWhiteSpace(sql(i)) : i += 1 : End While
+                    Dim j = i
+                    While j < n AndAlso Char.IsLetter(sql(j)) : j += 1 : End While
+                    Dim kind = sql.Substring(i, j - i).ToLowerInvariant()
+                    i = j
+                    If kind = "d" OrElse kind = "ts" OrElse kind = "t" Then
+                        Dim q1 = sql.IndexOf("'"c, i), q2 = sql.IndexOf("'"c, q1 + 1)
+                        Dim text = sql.Substring(q1 + 1, q2 - q1 - 1)
+                        Dim d = SqlType.ParseDate(text)
+                        r.Add(Tok.Literal(If(d Is Nothing, text, SqlType.ToText(d))))
+                        i = q2 + 1
+                    End If
+                ElseIf Char.IsDigit(c) OrElse (c = "."c AndAlso i + 1 < n AndAlso Char.IsDigit(sql(i + 1))) Then
+                    Dim j = i
+                    If c = "0"c AndAlso i + 1 < n AndAlso (sql(i + 1) = "x"c OrElse sql(i + 1) = "X"c) Then
+                        j = i + 2
+                        While j < n AndAlso Uri.IsHexDigit(sql(j)) : j += 1 : End While
+                        r.Add(New Tok(TokKind.Raw, "X'" & sql.Substring(i + 2, j - i - 2) & "'"))
+                    Else
+                        While j < n AndAlso (Char.IsDigit(sql(j)) OrElse sql(j) = "."c) : j += 1 : End While
+                        If j < n AndAlso (sql(j) = "e"c OrElse sql(j) = "E"c) AndAlso j + 1 < n AndAlso (Char.IsDigit(sql(j + 1)) OrElse sql(j + 1) = "-"c OrElse sql(j + 1) = "+"c) Then
+                            j += 2
+                            While j < n AndAlso Char.IsDigit(sql(j)) : j += 1 : End While
+                        End If
+                        r.Add(New Tok(TokKind.Num, sql.Substring(i, j - i)))
+                    End If
+                    i = j
+                ElseIf Char.IsLetter(c) OrElse c = "_"c OrElse c = "@"c OrElse c = "#"c Then
+                    Dim j = i + 1
+                    While j < n AndAlso (Char.IsLetterOrDigit(sql(j)) OrElse sql(j) = "_"c OrElse sql(j) = "@"c OrElse sql(j) = "#"c OrElse sql(j) = "$"c) : j += 1 : End While
+                    Dim w = sql.Substring(i, j - i)
+                    r.Add(New Tok(If(c = "@"c, TokKind.Var, TokKind.Word), w))
+                    i = j
+                ElseIf c = "("c Then
+                    r.Add(New Tok(TokKind.LPar, "(")) : i += 1
+                ElseIf c = ")"c Then
+                    r.Add(New Tok(TokKind.RPar, ")")) : i += 1
+                ElseIf c = ","c Then
+                    r.Add(New Tok(TokKind.Comma, ",")) : i += 1
+                ElseIf c = "."c Then
+                    r.Add(New Tok(TokKind.Dot, ".")) : i += 1
+                ElseIf c = ";"c Then
+                    r.Add(New Tok(TokKind.Semi, ";")) : i += 1
+                Else
+                    Dim two = If(i + 1 < n, sql.Substring(i, 2), "")
+                    If two = "<=" OrElse two = ">=" OrElse two = "<>" OrElse two = "!=" OrElse two = "||" OrElse two = "!<" OrElse two = "!>" Then
+                        r.Add(New Tok(TokKind.Op, two)) : i += 2
+                    Else
+                        r.Add(New Tok(TokKind.Op, c.ToString())) : i += 1
+                    End If
+                End If
+            End While
+            Return r
+        End Function
+
+        Private ReadOnly Starters As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
+            "SELECT", "INSERT", "UPDATE", "DELETE", "CREATE", "DROP", "ALTER", "EXEC", "EXECUTE", "USE", "SET", "DECLARE", "BEGIN",
+            "COMMIT", "ROLLBACK", "PRINT", "IF", "TRUNCATE", "DBCC", "BACKUP", "RESTORE", "GRANT", "REVOKE", "DENY", "RETURN", "WAITFOR", "MERGE"}
+
+        ''' <summary>Splits a batch into statements; ELSE and the END of a block become statements of their own.</summary>
+        Public Function SplitStatements(toks As List(Of Tok)) As List(Of List(Of Tok))
+            Dim result As New List(Of List(Of Tok))
+            Dim cur As New List(Of Tok)
+            Dim depth = 0, caseDepth = 0
+            Dim flush = Sub()
+                            If cur.Count > 0 Then result.Add(cur)
+                            cur = New List(Of Tok)
+                            caseDepth = 0
+                        End Sub
+            For i = 0 To toks.Count - 1
+                Dim t = toks(i)
+                If t.Kind = TokKind.LPar Then depth += 1
+                If t.Kind = TokKind.RPar Then depth -= 1
+                If t.Kind = TokKind.Semi AndAlso depth = 0 Then flush() : Continue For
+                If t.IsWord("CASE") Then caseDepth += 1
+                If cur.Count > 0 AndAlso cur(0).IsWord("CREATE") AndAlso cur.Count > 1 AndAlso cur(1).IsWord("PROC", "PROCEDURE", "FUNCTION", "TRIGGER", "VIEW") Then
+                    cur.Add(t) : Continue For
+                End If
+                If t.IsWord("END") Then
+                    If caseDepth > 0 Then
+                        caseDepth -= 1 : cur.Add(t) : Continue For
+                    End If
+                    flush() : cur.Add(t) : flush() : Continue For
+                End If
+                If t.IsWord("ELSE") AndAlso caseDepth = 0 AndAlso depth = 0 Then
+                    flush() : cur.Add(t) : flush() : Continue For
+                End If
+                If depth = 0 AndAlso cur.Count > 0 AndAlso t.Kind = TokKind.Word AndAlso Starters.Contains(t.Text) AndAlso StartsNew(cur, t, If(i > 0, toks(i - 1), Nothing)) Then flush()
+                cur.Add(t)
+                If cur.Count = 1 AndAlso t.IsWord("BEGIN") AndAlso Not (i + 1 < toks.Count AndAlso toks(i + 1).IsWord("TRAN", "TRANSACTION", "DISTRIBUTED", "TRY", "CATCH")) Then flush()
+            Next
+            flush()
+            Return result
+        End Function
+
+        Private Function StartsNew(cur As List(Of Tok), t As Tok, prev As Tok) As Boolean
+            Dim first = cur(0)
+            If prev IsNot Nothing AndAlso (prev.IsWord("ON", "UNION", "ALL", "EXCEPT", "INTERSECT", "FOR") OrElse prev.Kind = TokKind.LPar) Then Return False
+            If first.IsWord("IF") Then
+                ' the condition ends where a statement begins, except for a SELECT inside it
+                Return Not t.IsWord("SELECT")
+            End If
+            If t.IsWord("SELECT") Then
+                If first.IsWord("INSERT") AndAlso Not cur.Any(Function(x) x.IsWord("VALUES", "SELECT")) Then Return False
+                If first.IsWord("WITH") AndAlso Not cur.Any(Function(x) x.IsWord("SELECT")) Then Return False
+                If first.IsWord("DECLARE") AndAlso prev IsNot Nothing AndAlso prev.IsWord("CURSOR") Then Return False
+            End If
+            If t.IsWord("SET") AndAlso first.IsWord("UPDATE") Then Return False
+            If t.IsWord("EXEC", "EXECUTE", "SELECT") AndAlso first.IsWord("INSERT") AndAlso Not cur.Any(Function(x) x.IsWord("VALUES")) AndAlso Not cur.Any(Function(x) x.IsWord("SELECT")) Then Return False
+            If first.IsWord("GRANT", "REVOKE", "DENY") AndAlso t.IsWord("SELECT", "INSERT", "UPDATE", "DELETE", "EXECUTE", "EXEC", "ALTER", "CREATE") Then Return False
+            If first.IsWord("ALTER", "CREATE") AndAlso t.IsWord("SET") Then Return False
+            Return True
+        End Function
+
+        Public Function BuildTree(toks As List(Of Tok)) As List(Of Node)
+            Dim i = 0
+            Return BuildTree(toks, i)
+        End Function
+
+        Private Function BuildTree(toks As List(Of Tok), ByRef i As Integer) As List(Of Node)
+            Dim r As New List(Of Node)
+            While i < toks.Count
+                Dim t = toks(i)
+                i += 1
+                If t.Kind = TokKind.LPar Then
+                    r.Add(New Node(BuildTree(toks, i)))
+                ElseIf t.Kind = TokKind.RPar Then
+                    Return r
+                Else
+                    r.Add(New Node(t))
+                End If
+            End While
+            Return r
+        End Function
+
+        Public Function Emit(nodes As IEnumerable(Of Node)) As String
+            Dim sb As New StringBuilder()
+            Dim prevNoSpace = True
+            For Each n In nodes
+                If n.IsGroup Then
+                    sb.Append("(").Append(Emit(n.Kids)).Append(")")
+                    prevNoSpace = False
+                Else
+                    Dim tight = n.T.Kind = TokKind.Dot OrElse n.T.Kind = TokKind.Comma
+                    If Not prevNoSpace AndAlso Not tight Then sb.Append(" ")
+                    sb.Append(n.T.Text)
+                    prevNoSpace = n.T.Kind = TokKind.Dot
+                End If
+            Next
+            Return sb.ToString()
+        End Function
+
+        Public Function SplitArgs(nodes As List(Of Node)) As List(Of List(Of Node))
+            Dim r As New List(Of List(Of Node))
+            Dim cur As New List(Of Node)
+            For Each n In nodes
+                If n.IsKind(TokKind.Comma) Then
+                    r.Add(cur) : cur = New List(Of Node)
+                Else
+                    cur.Add(n)
+                End If
+            Next
+            If cur.Count > 0 OrElse r.Count > 0 Then r.Add(cur)
+            Return r
+        End Function
+
+        Public Function JoinArgs(args As IEnumerable(Of List(Of Node))) As List(Of Node)
+            Dim r As New List(Of Node)
+            For Each a In args
+                If r.Count > 0 Then r.Add(New Node(New Tok(TokKind.Comma, ",")))
+                r.AddRange(a)
+            Next
+            Return r
+        End Function
+
+        Public Function Call_(name As String, ParamArray args As List(Of Node)()) As List(Of Node)
+            Return New List(Of Node) From {New Node(New Tok(TokKind.Word, name)), New Node(JoinArgs(args))}
+        End Function
+
+        Public Function One(t As Tok) As List(Of Node)
+            Return New List(Of Node) From {New Node(t)}
+        End Function
+
+        Public Function Raw(text As String) As Node
+            Return New Node(New Tok(TokKind.Raw, text))
+        End Function
+
+        Public Function Parse(sql As String) As List(Of Node)
+            Return BuildTree(Tokenize(sql))
+        End Function
+    End Module
+
+    ''' <summary>What the rewriter asks of the session: variables, column types and system values.</summary>
+    Public Interface IRewriteContext
+        Function VariableType(name As String) As SqlType
+        Function ColumnType(column As String) As SqlType
+        Function SystemFunction(name As String, args As List(Of Object)) As Node
+    End Interface
+
+    ''' <summary>Rewrites one T-SQL statement (as a node tree) into SQLite's dialect.</summary>
+    Public Class Rewriter
+        Private ReadOnly ctx As IRewriteContext
+        Public ReadOnly Variables As New List(Of String)
+
+        Public Sub New(ctx As IRewriteContext)
+            Me.ctx = ctx
+        End Sub
+
+        Private Shared ReadOnly Renames As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase) From {
+            {"ISNULL", "IFNULL"}, {"SUBSTRING", "SUBSTR"}, {"LEFT", "TSQL_LEFT"}, {"RIGHT", "TSQL_RIGHT"}, {"DATALENGTH", "LENGTH"},
+            {"COUNT_BIG", "COUNT"}, {"NEWID", "TSQL_NEWID"}, {"NCHAR", "CHAR"}, {"CEILING", "TSQL_CEILING"}, {"FLOOR", "TSQL_FLOOR"},
+            {"POWER", "TSQL_POWER"}, {"SQUARE", "TSQL_SQUARE"}, {"SQRT", "TSQL_SQRT"}, {"ROUND", "TSQL_ROUND"}}
+
+        Private Shared ReadOnly DatePartFunctions As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {"DATEADD", "DATEDIFF", "DATEPART", "DATENAME"}
+        Private Shared ReadOnly SystemFunctions As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
+            "SERVERPROPERTY", "IS_SRVROLEMEMBER", "IS_MEMBER", "SUSER_SNAME", "SUSER_NAME", "USER_NAME", "DB_NAME", "DB_ID", "HOST_NAME", "APP_NAME", "OBJECT_ID", "DATABASEPROPERTYEX"}
+
+        Public Function Rewrite(nodes As List(Of Node)) As List(Of Node)
+            Dim out As New List(Of Node)
+            Dim limit As List(Of Node) = Nothing
+            Dim i = 0
+            While i < nodes.Count
+                Dim n = nodes(i)
+                If n.IsGroup Then
+                    out.Add(New Node(Rewrite(n.Kids))) : i += 1 : Continue While
+                End If
+                Dim t = n.T
+                Dim nextNode = If(i + 1 < nodes.Count, nodes(i + 1), Nothing)
+                ' identifier chains: drop database and dbo parts; sys.X and INFORMATION_SCHEMA.X become one name
+                If t.IsIdent AndAlso nextNode IsNot Nothing AndAlso nextNode.IsKind(TokKind.Dot) Then
+                    Dim parts As New List(Of Tok) From {t}
+                    Dim j = i + 1
+                    While j + 1 < nodes.Count AndAlso nodes(j).IsKind(TokKind.Dot) AndAlso (nodes(j + 1).T IsNot Nothing AndAlso (nodes(j + 1).T.IsIdent OrElse nodes(j + 1).IsKind(TokKind.Dot) OrElse nodes(j + 1).T.Text = "*"))
+                        If nodes(j + 1).IsKind(TokKind.Dot) Then j += 1 : Continue While ' db..table
+                        parts.Add(nodes(j + 1).T) : j += 2
+                    End While
+                    Dim dbo = parts.FindLastIndex(Function(p) String.Equals(p.Name, "dbo", StringComparison.OrdinalIgnoreCase))
+                    If dbo >= 0 AndAlso dbo < parts.Count - 1 Then parts = parts.Skip(dbo + 1).ToList()
+                    If parts.Count = 2 AndAlso (String.Equals(parts(0).Name, "sys", StringComparison.OrdinalIgnoreCase) OrElse String.Equals(parts(0).Name, "INFORMATION_SCHEMA", StringComparison.OrdinalIgnoreCase)) Then
+                        Dim nm = parts(0).Name.ToLowerInvariant() & "_" & parts(1).Name.ToLowerInvariant()
+                        parts = New List(Of Tok) From {New Tok(TokKind.Quoted, "[" & nm & "]", nm)}
+                    ElseIf parts.Count > 2 Then
+                        parts = parts.Skip(parts.Count - 2).ToList()
+                    End If
+                    If parts.Count = 1 AndAlso j < nodes.Count AndAlso nodes(j).IsGroup Then
+                        ' a user function dbo.fnX(...)
+                        out.AddRange(RewriteCall(parts(0), nodes(j).Kids)) : i = j + 1 : Continue While
+                    End If
+                    For k = 0 To parts.Count - 1
+                        If k > 0 Then out.Add(New Node(New Tok(TokKind.Dot, ".")))
+                        out.Add(New Node(parts(k)))
+                    Next
+                    i = j : Continue While
+                End If
+                If t.Kind = TokKind.Word AndAlso nextNode IsNot Nothing AndAlso nextNode.IsGroup AndAlso Not IsKeywordBeforeGroup(t) Then
+                    out.AddRange(RewriteCall(t, nextNode.Kids)) : i += 2 : Continue While
+                End If
+                If t.IsWord("TOP") AndAlso out.Count > 0 AndAlso out.Last().IsWord("SELECT", "DISTINCT", "ALL") AndAlso nextNode IsNot Nothing Then
+                    limit = If(nextNode.IsGroup, Rewrite(nextNode.Kids), New List(Of Node) From {nextNode})
+                    i += 2
+                    If i < nodes.Count AndAlso nodes(i).IsWord("PERCENT") Then i += 1
+                    If i + 1 < nodes.Count AndAlso nodes(i).IsWord("WITH") AndAlso nodes(i + 1).IsWord("TIES") Then i += 2
+                    Continue While
+                End If
+                If t.IsWord("COLLATE") Then i += 2 : Continue While
+                If t.IsWord("CURRENT_TIMESTAMP") Then out.AddRange(Now_(True)) : i += 1 : Continue While
+                If t.Kind = TokKind.Var Then
+                    If t.Text.StartsWith("@@") Then
+                        out.AddRange(GlobalVariable(t.Text.Substring(2)))
+                    Else
+                        If Not Variables.Contains(t.Text, StringComparer.OrdinalIgnoreCase) Then Variables.Add(t.Text)
+                        out.Add(n)
+                    End If
+                    i += 1 : Continue While
+                End If
+                out.Add(n) : i += 1
+            End While
+            If limit IsNot Nothing Then
+                out.Add(New Node(New Tok(TokKind.Word, "LIMIT")))
+                out.Add(New Node(limit))
+            End If
+            Return Concatenation(out)
+        End Function
+
+        Private Shared Function IsKeywordBeforeGroup(t As Tok) As Boolean
+            Return t.IsWord("IN", "EXISTS", "AS", "VALUES", "AND", "OR", "NOT", "ON", "FROM", "JOIN", "SELECT", "WHERE", "THEN", "ELSE", "WHEN", "OVER", "INTO", "TABLE", "BY",
+                            "KEY", "UNION", "ALL", "IS", "LIKE", "BETWEEN", "CASE", "END", "SET", "RETURN", "TOP", "APPLY", "WITH", "REFERENCES", "DEFAULT", "CHECK", "UNIQUE", "INCLUDE", "IF", "PRINT", "OUTPUT", "EXEC", "EXECUTE", "USING", "DISTINCT")
+        End Function
+
+        Private Function Now_(local As Boolean) As List(Of Node)
+            If local Then Return Call_("strftime", One(Tok.Literal("%Y-%m-%d %H:%M:%f")), One(Tok.Literal("now")), One(Tok.Literal("localtime")))
+            Return Call_("strftime", One(Tok.Literal("%Y-%m-%d %H:%M:%f")), One(Tok.Literal("now")))
+        End Function
+
+        Private Function GlobalVariable(name As String) As List(Of Node)
+            Select Case name.ToUpperInvariant()
+                Case "IDENTITY" : Return Call_("last_insert_rowid")
+                Case "ROWCOUNT" : Return Call_("changes")
+                Case "TRANCOUNT", "ERROR", "NESTLEVEL" : Return One(New Tok(TokKind.Num, "0"))
+                Case "SPID" : Return One(New Tok(TokKind.Num, "51"))
+                Case "VERSION" : Return One(Tok.Literal("Microsoft SQL Server 2019 (RTM) - 15.0.2000.5 (stand-in over SQLite)"))
+                Case "SERVERNAME" : Return New List(Of Node) From {ctx.SystemFunction("SERVERPROPERTY", New List(Of Object) From {"ServerName"})}
+                Case "LANGUAGE" : Return One(Tok.Literal("us_english"))
+                Case "DATEFIRST" : Return One(New Tok(TokKind.Num, "7"))
+            End Select
+            Return One(New Tok(TokKind.Word, "NULL"))
+        End Function
+
+        Private Function RewriteCall(name As Tok, argNodes As List(Of Node)) As List(Of Node)
+            Dim fn = name.Name.ToUpperInvariant()
+            If fn = "CAST" OrElse fn = "TRY_CAST" Then
+                Dim asAt = argNodes.FindLastIndex(Function(x) x.IsWord("AS"))
+                Dim typeText = Emit(argNodes.Skip(asAt + 1))
+                Return Call_("TSQL_CONVERT", One(Tok.Literal(typeText)), Rewrite(argNodes.Take(asAt).ToList()))
+            End If
+            Dim args = SplitArgs(argNodes)
+            If fn = "CONVERT" OrElse fn = "TRY_CONVERT" Then
+                Dim conv As New List(Of List(Of Node)) From {One(Tok.Literal(Emit(args(0))))}
+                conv.AddRange(args.Skip(1).Select(Function(a) Rewrite(a)))
+                Return Call_("TSQL_CONVERT", conv.ToArray())
+            End If
+            If DatePartFunctions.Contains(fn) AndAlso args.Count > 0 AndAlso args(0).Count = 1 AndAlso args(0)(0).T IsNot Nothing AndAlso args(0)(0).T.IsIdent Then
+                args(0) = One(Tok.Literal(args(0)(0).T.Name))
+            End If
+            If SystemFunctions.Contains(fn) Then
+                Dim values = args.Select(Function(a) If(a.Count = 1 AndAlso a(0).T IsNot Nothing AndAlso a(0).T.Kind = TokKind.Str, CObj(a(0).T.Name), If(a.Count = 1 AndAlso a(0).T IsNot Nothing AndAlso a(0).T.Kind = TokKind.Num, CObj(a(0).T.Text), Nothing))).ToList()
+                Return New List(Of Node) From {ctx.SystemFunction(fn, values)}
+            End If
+            Dim rargs = args.Select(Function(a) Rewrite(a)).ToArray()
+            Select Case fn
+                Case "GETDATE", "SYSDATETIME" : Return Now_(True)
+                Case "GETUTCDATE", "SYSUTCDATETIME" : Return Now_(False)
+                Case "LEN" : Return Call_("LENGTH", Call_("RTRIM", rargs(0)))
+                Case "SCOPE_IDENTITY" : Return Call_("last_insert_rowid")
+                Case "IDENT_CURRENT"
+                    Dim tn = Tsql.Emit(rargs(0)).Trim("'"c)
+                    If tn.Contains(".") Then tn = tn.Substring(tn.LastIndexOf("."c) + 1)
+                    Return New List(Of Node) From {Raw("(SELECT seq FROM sqlite_sequence WHERE name = '" & tn.Trim("["c, "]"c).Replace("'", "''") & "' COLLATE NOCASE)")}
+            End Select
+            Dim newName As String = Nothing
+            If Not Renames.TryGetValue(fn, newName) Then newName = name.Text
+            Return Call_(newName, rargs)
+        End Function
+
+        Private Shared ReadOnly TextFunctions As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
+            "LTRIM", "RTRIM", "TRIM", "UPPER", "LOWER", "SUBSTR", "TSQL_LEFT", "TSQL_RIGHT", "REPLACE", "STR", "SPACE", "REPLICATE", "CHAR", "DATENAME", "TSQL_NEWID", "CONCAT", "REVERSE", "QUOTENAME", "STUFF"}
+
+        ''' <summary>Turns T-SQL's string + into SQLite's || where an operand is text.</summary>
+        Private Function Concatenation(nodes As List(Of Node)) As List(Of Node)
+            If Not nodes.Any(Function(x) x.IsKind(TokKind.Op) AndAlso x.T.Text = "+") Then Return nodes
+            ' split into runs separated by chain breakers; within a run, operands separated by +
+            Dim i = 0
+            While i < nodes.Count
+                Dim start = i
+                Dim plusAt As New List(Of Integer)
+                Dim anyText = False
+                Dim opStart = i
+                Dim caseDepth = 0
+                While i < nodes.Count
+                    Dim n = nodes(i)
+                    If n.IsWord("CASE") Then caseDepth += 1
+                    If n.IsWord("END") AndAlso caseDepth > 0 Then caseDepth -= 1 : i += 1 : Continue While
+                    If caseDepth = 0 AndAlso IsBreaker(n) Then Exit While
+                    If caseDepth = 0 AndAlso n.IsKind(TokKind.Op) AndAlso n.T.Text = "+" Then
+                        If IsTextOperand(nodes.GetRange(opStart, i - opStart)) Then anyText = True
+                        plusAt.Add(i) : opStart = i + 1
+                    End If
+                    i += 1
+                End While
+                If plusAt.Count > 0 Then
+                    If IsTextOperand(nodes.GetRange(opStart, i - opStart)) Then anyText = True
+                    If anyText Then
+                        For Each p In plusAt
+                            nodes(p) = New Node(New Tok(TokKind.Op, "||"))
+                        Next
+                    End If
+                End If
+                i += 1
+            End While
+            Return nodes
+        End Function
+
+        Private Shared Function IsBreaker(n As Node) As Boolean
+            If n.T Is Nothing Then Return False
+            Select Case n.T.Kind
+                Case TokKind.Comma, TokKind.Semi : Return True
+                Case TokKind.Op : Return n.T.Text <> "+" AndAlso n.T.Text <> "-" AndAlso n.T.Text <> "*" AndAlso n.T.Text <> "/" AndAlso n.T.Text <> "%" AndAlso n.T.Text <> "||"
+                Case TokKind.Word
+                    Return n.IsWord("SELECT", "FROM", "WHERE", "AND", "OR", "NOT", "WHEN", "THEN", "ELSE", "END", "AS", "ON", "LIKE", "IN", "BETWEEN", "IS", "SET", "VALUES",
+                                    "ORDER", "GROUP", "BY", "HAVING", "UNION", "JOIN", "INNER", "LEFT", "OUTER", "CROSS", "ESCAPE", "LIMIT", "ASC", "DESC", "EXISTS", "INTO", "CASE", "DISTINCT", "RETURN", "PRINT")
+            End Select
+            Return False
+        End Function
+
+        Private Function IsTextOperand(op As List(Of Node)) As Boolean
+            Dim t = TypeOf_(op, False)
+            Return t IsNot Nothing AndAlso t.IsText
+        End Function
+
+        ''' <summary>The SQL type of an expression of the rewritten tree, when it can be told without running it.</summary>
+        Public Function TypeOf_(op As List(Of Node), Optional columnsAreStrong As Boolean = True) As SqlType
+            If op.Count = 0 Then Return Nothing
+            If op.Count = 1 Then
+                Dim n = op(0)
+                If n.IsGroup Then
+                    If n.Kids.Count > 0 AndAlso n.Kids(0).IsWord("SELECT") Then
+                        Dim items = SelectItems(n.Kids)
+                        Return If(items IsNot Nothing AndAlso items.Count > 0, TypeOf_(StripAlias(items(0))), Nothing)
+                    End If
+                    Return TypeOf_(n.Kids)
+                End If
+                Select Case n.T.Kind
+                    Case TokKind.Str : Return New SqlType(TypeKind.NVarChar, Math.Max(1, Math.Min(4000, n.T.Name.Length)))
+                    Case TokKind.Num
+                        If n.T.Text.Contains(".") Then
+                            Dim sc = n.T.Text.Length - n.T.Text.IndexOf("."c) - 1
+                            Return New SqlType(TypeKind.Decimal, 17, CByte(Math.Min(38, Math.Max(sc + 1, n.T.Text.Length - 1))), CByte(sc))
+                        End If
+                        Dim l As Long
+                        Return New SqlType(TypeKind.Int, If(Long.TryParse(n.T.Text, l) AndAlso (l > Integer.MaxValue OrElse l < Integer.MinValue), 8, 4))
+                    Case TokKind.Var : Return ctx.VariableType(n.T.Text)
+                    Case TokKind.Word, TokKind.Quoted
+                        If n.IsWord("NULL") Then Return Nothing
+                        Return ctx.ColumnType(n.T.Name)
+                End Select
+                Return Nothing
+            End If
+            ' column reference a.b
+            If op.Count = 3 AndAlso op(1).IsKind(TokKind.Dot) AndAlso op(2).T IsNot Nothing AndAlso op(2).T.IsIdent Then Return ctx.ColumnType(op(2).T.Name)
+            ' function call
+            If op.Count = 2 AndAlso op(0).T IsNot Nothing AndAlso op(0).T.Kind = TokKind.Word AndAlso op(1).IsGroup Then
+                Dim fn = op(0).T.Text.ToUpperInvariant()
+                Dim args = SplitArgs(op(1).Kids)
+                Select Case fn
+                    Case "TSQL_CONVERT" : Return SqlType.FromDeclared(args(0)(0).T.Name)
+                    Case "COUNT", "LENGTH", "CHARINDEX", "DATEDIFF", "DATEPART", "YEAR", "MONTH", "DAY", "INSTR", "ISNUMERIC", "ROW_NUMBER", "RANK", "DENSE_RANK", "UNICODE", "ASCII"
+                        Return New SqlType(TypeKind.Int, If(fn = "ROW_NUMBER", 8, 4))
+                    Case "STRFTIME", "DATEADD" : Return New SqlType(TypeKind.DateTime, 8)
+                    Case "LAST_INSERT_ROWID" : Return New SqlType(TypeKind.Decimal, 17, 38, 0)
+                    Case "IFNULL", "COALESCE", "SUM", "MIN", "MAX", "ABS", "TSQL_ROUND", "TSQL_FLOOR", "TSQL_CEILING", "NULLIF"
+                        For Each a In args
+                            Dim at = TypeOf_(a)
+                            If at IsNot Nothing Then Return at
+                        Next
+                        Return Nothing
+                    Case "AVG"
+                        Return TypeOf_(args(0))
+                    Case "TSQL_POWER", "TSQL_SQRT", "TSQL_SQUARE", "RANDOM" : Return New SqlType(TypeKind.Float, 8)
+                End Select
+                If TextFunctions.Contains(fn) Then Return New SqlType(TypeKind.NVarChar, 4000)
+                Return Nothing
+            End If
+            If op(0).IsWord("CASE") Then
+                For k = 0 To op.Count - 2
+                    If op(k).IsWord("THEN", "ELSE") Then
+                        Dim e = k + 1
+                        While e < op.Count AndAlso Not op(e).IsWord("WHEN", "ELSE", "END") : e += 1 : End While
+                        Dim rt = TypeOf_(op.GetRange(k + 1, e - k - 1))
+                        If rt IsNot Nothing Then Return rt
+                    End If
+                Next
+                Return Nothing
+            End If
+            ' arithmetic or concatenation: combine the operands' types
+            Dim result As SqlType = Nothing
+            Dim operand As New List(Of Node)
+            Dim known = True
+            For k = 0 To op.Count
+                If k = op.Count OrElse (op(k).IsKind(TokKind.Op) AndAlso "+-*/%||".Contains(op(k).T.Text)) Then
+                    If operand.Count > 0 Then
+                        Dim ot = TypeOf_(operand)
+                        If ot Is Nothing Then
+                            known = False
+                        ElseIf ot.IsText OrElse (k < op.Count AndAlso op(k).T.Text = "||") Then
+                            Return New SqlType(TypeKind.NVarChar, 4000)
+                        ElseIf result Is Nothing Then
+                            result = ot
+                        Else
+                            result = Higher(result, ot)
+                        End If
+                    End If
+                    operand = New List(Of Node)
+                    If k < op.Count AndAlso op(k).T.Text = "||" Then Return New SqlType(TypeKind.NVarChar, 4000)
+                Else
+                    operand.Add(op(k))
+                End If
+            Next
+            Return If(known, result, Nothing)
+        End Function
+
+        Private Shared Function Higher(a As SqlType, b As SqlType) As SqlType
+            Dim rank = Function(t As SqlType) Array.IndexOf({TypeKind.Bit, TypeKind.Int, TypeKind.Money, TypeKind.Decimal, TypeKind.Float, TypeKind.DateTime}, t.Kind)
+            If rank(b) > rank(a) Then Return b
+            If rank(b) = rank(a) Then Return a.Widen(b)
+            Return a
+        End Function
+
+        ''' <summary>The items of a SELECT list at the top of a statement or subquery (Nothing when * is among them).</summary>
+        Public Shared Function SelectItems(nodes As List(Of Node)) As List(Of List(Of Node))
+            Dim i = 0
+            If nodes.Count = 0 OrElse Not nodes(0).IsWord("SELECT") Then Return Nothing
+            i = 1
+            If i < nodes.Count AndAlso nodes(i).IsWord("DISTINCT", "ALL") Then i += 1
+            Dim e = i
+            While e < nodes.Count AndAlso Not nodes(e).IsWord("FROM", "INTO", "WHERE", "GROUP", "ORDER", "HAVING", "UNION", "LIMIT", "EXCEPT", "INTERSECT")
+                e += 1
+            End While
+            Dim items = SplitArgs(nodes.GetRange(i, e - i))
+            If items.Any(Function(it) it.Count > 0 AndAlso it.Last().T IsNot Nothing AndAlso it.Last().T.Text = "*") Then Return Nothing
+            Return items
+        End Function
+
+        Public Shared Function StripAlias(item As List(Of Node)) As List(Of Node)
+            If item.Count >= 3 AndAlso item(item.Count - 2).IsWord("AS") Then Return item.Take(item.Count - 2).ToList()
+            If item.Count >= 2 AndAlso item.Last().T IsNot Nothing AndAlso item.Last().T.IsIdent AndAlso Not item(item.Count - 2).IsKind(TokKind.Dot) AndAlso
+               Not (item(item.Count - 2).T IsNot Nothing AndAlso item(item.Count - 2).T.Kind = TokKind.Op) AndAlso Not item.Last().IsWord("END") Then Return item.Take(item.Count - 1).ToList()
+            If item.Count >= 3 AndAlso item(1).IsKind(TokKind.Op) AndAlso item(1).T.Text = "=" AndAlso item(0).T IsNot Nothing AndAlso item(0).T.IsIdent Then Return item.Skip(2).ToList()
+            Return item
+        End Function
+
+        Public Shared Function HasAlias(item As List(Of Node)) As Boolean
+            Return StripAlias(item).Count <> item.Count
+        End Function
+    End Class
+
+End Namespace
