@@ -31,7 +31,8 @@ Namespace SqlServer
                     RunStatements(statements, w, inProc)
                 Catch ex As Exception
                     If inTransaction AndAlso conn IsNot Nothing AndAlso Not InSqliteTransaction() Then inTransaction = False
-                    WriteError(w, ex)
+                    If Trace AndAlso Not TypeOf ex Is HandledError Then Console.Error.WriteLine("  error: " & ex.Message)
+                    If Not TypeOf ex Is HandledError Then WriteError(w, ex)
                     w.Done(doneToken, DoneError Or DoneMore, 0, 0)
                     If inProc Then Throw New HandledError()
                     Return
@@ -104,7 +105,10 @@ Namespace SqlServer
             Return statements.Count
         End Function
 
+        Private Shared ReadOnly Trace As Boolean = Environment.GetEnvironmentVariable("SQLSERVER_TRACE") = "1"
+
         Private Sub RunStatement(toks As List(Of Tok), w As TokenWriter, inProc As Boolean, firstInBatch As Boolean)
+            If Trace Then Console.Error.WriteLine("[" & Database & "] " & String.Join(" ", toks.Select(Function(t) t.Text)))
             Dim doneToken = If(inProc, TokDoneInProc, TokDone)
             Dim nodes = BuildTree(toks)
             statementTables = FindTables(toks)

@@ -97,8 +97,13 @@ Namespace SqlServer
             Dim c As New SqliteConnection("Data Source=" & DatabasePath(name) & ";Version=3;")
             c.Open()
             Using cmd = c.CreateCommand()
-                cmd.CommandText = "PRAGMA journal_mode=WAL; PRAGMA busy_timeout=30000;"
+                cmd.CommandText = "PRAGMA busy_timeout=30000"
                 cmd.ExecuteNonQuery()
+                cmd.CommandText = "PRAGMA journal_mode"
+                If Not String.Equals(CStr(cmd.ExecuteScalar()), "wal", StringComparison.OrdinalIgnoreCase) Then
+                    cmd.CommandText = "PRAGMA journal_mode=WAL"
+                    cmd.ExecuteNonQuery()
+                End If
             End Using
             Return c
         End Function
@@ -269,6 +274,7 @@ Namespace SqlServer
         End Function
 
         Private Sub OpenDatabase(name As String)
+            If conn IsNot Nothing AndAlso String.Equals(name, Database, StringComparison.OrdinalIgnoreCase) Then Return
             Dim c = server.OpenDatabase(name)
             If conn IsNot Nothing Then conn.Dispose()
             conn = c
@@ -375,6 +381,7 @@ Namespace SqlServer
         End Sub
 
         Private Sub WriteError(w As TokenWriter, ex As Exception)
+            If TypeOf ex Is HandledError Then Return
             Dim se = TryCast(ex, SqlError)
             If se Is Nothing Then se = Translate(ex)
             w.Message(TokError, se.Number, 1, se.Class, se.Message, ServerName)

@@ -227,7 +227,8 @@ Namespace SqlServer
 
         Private Function StartsNew(cur As List(Of Tok), t As Tok, prev As Tok) As Boolean
             Dim first = cur(0)
-            If prev IsNot Nothing AndAlso (prev.IsWord("ON", "UNION", "ALL", "EXCEPT", "INTERSECT", "FOR") OrElse prev.Kind = TokKind.LPar) Then Return False
+            If prev IsNot Nothing AndAlso (prev.IsWord("UNION", "ALL", "EXCEPT", "INTERSECT", "FOR") OrElse prev.Kind = TokKind.LPar) Then Return False
+            If prev IsNot Nothing AndAlso prev.IsWord("ON") AndAlso t.IsWord("DELETE", "UPDATE") Then Return False
             If first.IsWord("IF") Then
                 ' the condition ends where a statement begins, except for a SELECT inside it
                 Return Not t.IsWord("SELECT")

@@ -1,0 +1,238 @@
+Imports System.Data.Linq
+Imports System.Data.Linq.Mapping
+Imports System.Data.SqlClient
+Imports System.IO
+Imports Xunit
+
+''' <summary>Starts the SQL Server stand-in on a free loopback port with its own data folder and settings file.</summary>
+Public Class ServerFixture
+    Implements IDisposable
+
+    Public ReadOnly Server As SqlServer.Server
+    Public ReadOnly Folder As String
+    Public Const Password As String = "Heslo-123"
+
+    Public Sub New()
+        Folder = Path.Combine(Path.GetTempPath(), "sqlserver-tests-" & Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Folder)
+        Dim ini = Path.Combine(Folder, "sqlserver.ini")
+        File.WriteAllLines(ini, {"Address=127.0.0.1", "Port=0", "DataFolder=data", "User=sa;" & Password & ";sysadmin", "User=Pecovatelska sluzba;ps"})
+        Server = New SqlServer.Server(SqlServer.Settings.Load(ini))
+        Server.Start()
+    End Sub
+
+    Public Function ConnectionString(database As String, Optional user As String = "sa", Optional pwd As String = Password) As String
+        Return "Data Source=127.0.0.1," & Server.Port & ";Initial Catalog=" & database & ";User ID=" & user & ";Password=" & pwd & ";Pooling=false;Connect Timeout=10"
+    End Function
+
+    ''' <summary>A new database of its own for one test.</summary>
+    Public Function NewDatabase() As String
+        Dim name = "t" & Guid.NewGuid().ToString("N").Substring(0, 8)
+        Using c As New SqlConnection(ConnectionString("master"))
+            c.Open()
+            Using cmd As New SqlCommand("CREATE DATABASE [" & name & "]", c)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+        Return name
+    End Function
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Server.Stop()
+        Try
+            Directory.Delete(Folder, True)
+        Catch
+        End Try
+    End Sub
+End Class
+
+<Table(Name:="dbo.OSOBA")>
+Public Class Osoba
+    <Column(DbType:="Int NOT NULL IDENTITY", IsPrimaryKey:=True, IsDbGenerated:=True)>
+    Public ID As Integer
+    <Column(DbType:="NVarChar(50)")>
+    Public JMENO As String
+    <Column(DbType:="Money NOT NULL")>
+    Public CASTKA As Decimal
+    <Column(DbType:="Bit NOT NULL")>
+    Public AKTIVNI As Boolean
+    <Column(DbType:="DateTime")>
+    Public DATUM As Date?
+End Class
+
+<Database(Name:="linq")>
+<Provider(GetType(System.Data.Linq.SqlClient.Sql2005Provider))>
+Public Class TestDataContext
+    Inherits DataContext
+    Public Sub New(cs As String)
+        MyBase.New(cs, New AttributeMappingSource())
+    End Sub
+    Public ReadOnly Property OSOBAs As Table(Of Osoba)
+        Get
+            Return GetTable(Of Osoba)()
+        End Get
+    End Property
+End Class
+
+Public Class SqlServerTests
+    Implements IClassFixture(Of ServerFixture)
+
+    Private ReadOnly fx As ServerFixture
+
+    Public Sub New(fx As ServerFixture)
+        Me.fx = fx
+    End Sub
+
+    Private Function Open(db As String) As SqlConnection
+        Dim c As New SqlConnection(fx.ConnectionString(db))
+        c.Open()
+        Return c
+    End Function
+
+    Private Shared Function Exec(c As SqlConnection, sql As String, ParamArray args As Object()) As Integer
+        Using cmd As New SqlCommand(sql, c)
+            For i = 0 To args.Length - 1
+                cmd.Parameters.AddWithValue("@p" & i, args(i))
+            Next
+            Return cmd.ExecuteNonQuery()
+        End Using
+    End Function
+
+    Private Shared Function Scalar(c As SqlConnection, sql As String) As Object
+        Using cmd As New SqlCommand(sql, c)
+            Return cmd.ExecuteScalar()
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub Login_checks_user_and_password()
+        Using c = Open("master")
+            Assert.Equal("15.00.2000", c.ServerVersion)
+            Assert.Equal("sa", Scalar(c, "SELECT SUSER_SNAME()"))
+            Assert.Equal(1, Scalar(c, "SELECT IS_SRVROLEMEMBER('sysadmin')"))
+        End Using
+        Dim ex = Assert.Throws(Of SqlException)(Sub() Open2(fx.ConnectionString("master", "sa", "wrong")))
+        Assert.Equal(18456, ex.Number)
+        ex = Assert.Throws(Of SqlException)(Sub() Open2(fx.ConnectionString("nosuchdb")))
+        Assert.Equal(4060, ex.Number)
+    End Sub
+
+    Private Shared Sub Open2(cs As String)
+        Using c As New SqlConnection(cs)
+            c.Open()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Typed_round_trip_through_parameters()
+        Using c = Open(fx.NewDatabase())
+            Exec(c, "CREATE TABLE [dbo].[KLIENT]([ID] [int] IDENTITY(1,1) NOT NULL, [JMENO] [nvarchar](50) NULL, [NAROZEN] [datetime] NULL, [CASTKA] [money] NOT NULL DEFAULT ((0)), [AKTIVNI] [bit] NOT NULL, CONSTRAINT [PK_KLIENT] PRIMARY KEY CLUSTERED ([ID] ASC)) ON [PRIMARY]")
+            Assert.Equal(1, Exec(c, "INSERT INTO KLIENT (JMENO, NAROZEN, CASTKA, AKTIVNI) VALUES (@p0, @p1, @p2, @p3)", "Čermák", New Date(1950, 3, 14, 10, 30, 0), 1234.5678D, True))
+            Using cmd As New SqlCommand("SELECT ID, JMENO, NAROZEN, CASTKA, AKTIVNI, SCOPE_IDENTITY() FROM KLIENT WHERE JMENO = @p0", c)
+                cmd.Parameters.AddWithValue("@p0", "čermák")
+                Using rd = cmd.ExecuteReader()
+                    Assert.True(rd.Read())
+                    Assert.Equal(GetType(Integer), rd.GetFieldType(0))
+                    Assert.Equal(1, rd.GetInt32(0))
+                    Assert.Equal("Čermák", rd.GetString(1))
+                    Assert.Equal(New Date(1950, 3, 14, 10, 30, 0), rd.GetDateTime(2))
+                    Assert.Equal("money", rd.GetDataTypeName(3))
+                    Assert.Equal(1234.5678D, rd.GetDecimal(3))
+                    Assert.True(rd.GetBoolean(4))
+                    Assert.False(rd.Read())
+                End Using
+            End Using
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Update_and_delete_report_their_row_counts()
+        Using c = Open(fx.NewDatabase())
+            Exec(c, "CREATE TABLE UKON (ID int IDENTITY NOT NULL PRIMARY KEY, NAZEV nvarchar(40), CENA money)")
+            Exec(c, "INSERT INTO UKON (NAZEV, CENA) VALUES (N'Nákup', 50) INSERT INTO UKON (NAZEV, CENA) VALUES (N'Úklid', 80) INSERT INTO UKON (NAZEV, CENA) VALUES (N'Oběd', 70)")
+            Assert.Equal(2, Exec(c, "UPDATE UKON SET CENA = CENA + 10 WHERE CENA < @p0", 75))
+            Assert.Equal(0, Exec(c, "UPDATE UKON SET CENA = 1 WHERE NAZEV = @p0", "nic"))
+            Assert.Equal(1, Exec(c, "DELETE FROM UKON WHERE NAZEV = N'Úklid'"))
+            Assert.Equal(140D, CDec(Scalar(c, "SELECT SUM(CENA) FROM UKON")))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Rolled_back_transaction_leaves_no_rows()
+        Using c = Open(fx.NewDatabase())
+            Exec(c, "CREATE TABLE LOG (ID int IDENTITY NOT NULL, TEXT nvarchar(100))")
+            Using tx = c.BeginTransaction()
+                Using cmd As New SqlCommand("INSERT INTO LOG (TEXT) VALUES (@p0)", c, tx)
+                    cmd.Parameters.AddWithValue("@p0", "pryč")
+                    cmd.ExecuteNonQuery()
+                End Using
+                Using cmd As New SqlCommand("SELECT COUNT(*) FROM LOG", c, tx)
+                    Assert.Equal(1, cmd.ExecuteScalar())
+                End Using
+                tx.Rollback()
+            End Using
+            Assert.Equal(0, Scalar(c, "SELECT COUNT(*) FROM LOG"))
+            Using tx = c.BeginTransaction()
+                Using cmd As New SqlCommand("INSERT INTO LOG (TEXT) VALUES ('zůstane')", c, tx)
+                    cmd.ExecuteNonQuery()
+                End Using
+                tx.Commit()
+            End Using
+            Assert.Equal(1, Scalar(c, "SELECT COUNT(*) FROM LOG"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TSql_is_rewritten_for_SQLite()
+        Using c = Open(fx.NewDatabase())
+            Exec(c, "CREATE TABLE DATUMY (ID int IDENTITY NOT NULL, DATUM datetime, POZN varchar(20))")
+            Exec(c, "INSERT INTO DATUMY (DATUM, POZN) VALUES ({d '2024-01-31'}, NULL) INSERT INTO DATUMY (DATUM, POZN) VALUES ({ts '2024-02-15 08:00:00'}, 'únor') INSERT INTO DATUMY (DATUM, POZN) VALUES ({d '2023-12-24'}, 'Vánoce')")
+            Using cmd As New SqlCommand("SELECT TOP 2 ISNULL(POZN, N'-') + ' ' + CONVERT(varchar(10), DATUM, 104) AS T, DATEADD(month, 1, DATUM) AS D, YEAR(DATUM) FROM DATUMY WHERE DATUM >= {d '2024-01-01'} ORDER BY DATUM", c)
+                Using rd = cmd.ExecuteReader()
+                    Assert.True(rd.Read())
+                    Assert.Equal("- 31.01.2024", rd.GetString(0))
+                    Assert.Equal(New Date(2024, 2, 29), rd.GetDateTime(1))
+                    Assert.Equal(2024, rd.GetInt32(2))
+                    Assert.True(rd.Read())
+                    Assert.Equal("únor 15.02.2024", rd.GetString(0))
+                    Assert.False(rd.Read())
+                End Using
+            End Using
+            Assert.Equal(3, Scalar(c, "SELECT LEN('abc  ')"))
+            Assert.Equal(1, Scalar(c, "SELECT COUNT(*) FROM DATUMY WHERE DATEDIFF(dd, DATUM, {d '2024-02-16'}) = 1"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Linq_to_Sql_insert_read_update_delete()
+        Dim db = "linq" & Guid.NewGuid().ToString("N").Substring(0, 6)
+        Using ctx As New TestDataContext(fx.ConnectionString(db))
+            Assert.False(ctx.DatabaseExists())
+            ctx.CreateDatabase()
+            Assert.True(ctx.DatabaseExists())
+            Dim o As New Osoba With {.JMENO = "Hruška", .CASTKA = 99.5D, .AKTIVNI = True, .DATUM = New Date(2024, 5, 1)}
+            ctx.OSOBAs.InsertOnSubmit(o)
+            ctx.OSOBAs.InsertOnSubmit(New Osoba With {.JMENO = "Cibulka", .CASTKA = 1D})
+            ctx.SubmitChanges()
+            Assert.True(o.ID > 0)
+        End Using
+        Using ctx As New TestDataContext(fx.ConnectionString(db))
+            Dim o = ctx.OSOBAs.Single(Function(x) x.JMENO.StartsWith("Hru"))
+            Assert.Equal(99.5D, o.CASTKA)
+            Assert.Equal(New Date(2024, 5, 1), o.DATUM.Value)
+            o.CASTKA = 120D
+            o.AKTIVNI = False
+            ctx.SubmitChanges()
+            Assert.Equal(2, ctx.OSOBAs.Count())
+            Assert.Equal(New String() {"Cibulka", "Hruška"}, ctx.OSOBAs.OrderBy(Function(x) x.JMENO).Skip(0).Take(2).Select(Function(x) x.JMENO).ToArray())
+        End Using
+        Using ctx As New TestDataContext(fx.ConnectionString(db))
+            Dim o = ctx.OSOBAs.Single(Function(x) x.JMENO = "Hruška")
+            Assert.Equal(120D, o.CASTKA)
+            Assert.False(o.AKTIVNI)
+            ctx.OSOBAs.DeleteOnSubmit(o)
+            ctx.SubmitChanges()
+            Assert.Equal(1, ctx.OSOBAs.Count())
+        End Using
+    End Sub
+End Class
