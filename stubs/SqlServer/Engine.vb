@@ -316,16 +316,21 @@ Namespace SqlServer
             Next
             Dim q = Function(s As String) "[" & s.Replace("]", "]]") & "]"
             Dim sql As String
-            Dim wherePart = If(whereClause.Count > 0, " AND (" & Emit(whereClause) & ")", "")
             If isDelete Then
                 sql = "DELETE FROM " & q(table) & " WHERE rowid IN (SELECT " & q(target) & ".rowid FROM " & Emit(fromClause) & If(whereClause.Count > 0, " WHERE " & Emit(whereClause), "") & ")"
             Else
+                ' each SET value becomes a column of a subquery over the FROM clause, joined back to the target by rowid
                 Dim setAt = out.FindIndex(Function(x) x.IsWord("SET"))
                 Dim sets = SplitArgs(out.GetRange(setAt + 1, fromAt - setAt - 1))
-                For Each s In sets
-                    If s.Count > 3 AndAlso s(1).IsKind(TokKind.Dot) Then s.RemoveRange(0, 2)
+                Dim assigns As New List(Of String), columns As New List(Of String)
+                For k = 0 To sets.Count - 1
+                    Dim s = sets(k)
+                    Dim eq = s.FindIndex(Function(x) x.IsKind(TokKind.Op) AndAlso x.T.Text = "=")
+                    assigns.Add(q(s(eq - 1).T.Name) & " = [__source].[c" & k & "]")
+                    columns.Add(Emit(s.Skip(eq + 1)) & " AS [c" & k & "]")
                 Next
-                sql = "UPDATE " & q(table) & " AS [__target] SET " & Emit(JoinArgs(sets)) & " FROM " & Emit(fromClause) & " WHERE [__target].rowid = " & q(target) & ".rowid" & wherePart
+                sql = "UPDATE " & q(table) & " AS [__target] SET " & String.Join(", ", assigns) & " FROM (SELECT " & q(target) & ".rowid AS [__rid], " & String.Join(", ", columns) &
+                      " FROM " & Emit(fromClause) & If(whereClause.Count > 0, " WHERE " & Emit(whereClause), "") & ") AS [__source] WHERE [__target].rowid = [__source].[__rid]"
             End If
             Return New List(Of Node) From {Raw(sql)}
         End Function
@@ -400,10 +405,12 @@ Namespace SqlServer
             Dim target = LocalPath(file.Name)
             If backup Then
                 If Not server.DatabaseExists(db) Then Throw New SqlError(911, "Database '" & db & "' does not exist. Make sure that the name is entered correctly.")
+                If IO.File.Exists(target) Then IO.File.Delete(target)
                 Using c = server.OpenDatabase(db), cmd = c.CreateCommand()
-                    cmd.CommandText = "PRAGMA wal_checkpoint(FULL)" : cmd.ExecuteNonQuery()
+                    cmd.CommandText = "VACUUM INTO @file"
+                    cmd.Parameters.AddWithValue("@file", target)
+                    cmd.ExecuteNonQuery()
                 End Using
-                IO.File.Copy(server.DatabasePath(db), target, True)
             Else
                 If Not IO.File.Exists(target) Then Throw New SqlError(3201, "Cannot open backup device '" & file.Name & "'. Operating system error 2(The system cannot find the file specified.).")
                 If String.Equals(db, Database, StringComparison.OrdinalIgnoreCase) Then conn.Dispose() : conn = Nothing

@@ -94,16 +94,11 @@ Namespace SqlServer
 
         ''' <summary>Opens (creating it when missing) the SQLite file of a database, in WAL mode with a busy timeout.</summary>
         Public Function OpenDatabase(name As String) As SqliteConnection
-            Dim c As New SqliteConnection("Data Source=" & DatabasePath(name) & ";Version=3;")
+            Dim c As New SqliteConnection("Data Source=" & DatabasePath(name) & ";Version=3;Journal Mode=WAL;Synchronous=Normal;Default Timeout=30")
             c.Open()
             Using cmd = c.CreateCommand()
                 cmd.CommandText = "PRAGMA busy_timeout=30000"
                 cmd.ExecuteNonQuery()
-                cmd.CommandText = "PRAGMA journal_mode"
-                If Not String.Equals(CStr(cmd.ExecuteScalar()), "wal", StringComparison.OrdinalIgnoreCase) Then
-                    cmd.CommandText = "PRAGMA journal_mode=WAL"
-                    cmd.ExecuteNonQuery()
-                End If
             End Using
             Return c
         End Function

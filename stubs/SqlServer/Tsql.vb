@@ -203,11 +203,11 @@ Namespace SqlServer
                 Dim t = toks(i)
                 If t.Kind = TokKind.LPar Then depth += 1
                 If t.Kind = TokKind.RPar Then depth -= 1
-                If t.Kind = TokKind.Semi AndAlso depth = 0 Then flush() : Continue For
-                If t.IsWord("CASE") Then caseDepth += 1
-                If cur.Count > 0 AndAlso cur(0).IsWord("CREATE") AndAlso cur.Count > 1 AndAlso cur(1).IsWord("PROC", "PROCEDURE", "FUNCTION", "TRIGGER", "VIEW") Then
+                If cur.Count > 1 AndAlso cur(0).IsWord("CREATE", "ALTER") AndAlso cur(1).IsWord("PROC", "PROCEDURE", "FUNCTION", "TRIGGER", "VIEW") Then
                     cur.Add(t) : Continue For
                 End If
+                If t.Kind = TokKind.Semi AndAlso depth = 0 Then flush() : Continue For
+                If t.IsWord("CASE") Then caseDepth += 1
                 If t.IsWord("END") Then
                     If caseDepth > 0 Then
                         caseDepth -= 1 : cur.Add(t) : Continue For
