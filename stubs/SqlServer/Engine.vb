@@ -114,9 +114,10 @@ Namespace SqlServer
             statementTables = FindTables(toks)
             lastStatementNames = SystemNames(toks)
             Dim kw = If(toks(0).Kind = TokKind.Word, toks(0).Text.ToUpperInvariant(), "")
+            If kw = "WITH" AndAlso MainVerb(toks) IsNot Nothing Then kw = MainVerb(toks).Text.ToUpperInvariant()
             Select Case kw
                 Case "SELECT", "WITH"
-                    If toks.Count > 1 AndAlso toks(1).Kind = TokKind.Var AndAlso toks.Count > 2 AndAlso toks(2).Text = "=" Then
+                    If toks(0).IsWord("SELECT") AndAlso toks.Count > 1 AndAlso toks(1).Kind = TokKind.Var AndAlso toks.Count > 2 AndAlso toks(2).Text = "=" Then
                         AssignFromSelect(nodes) : Return
                     End If
                     RunQuery(nodes, w, doneToken)

@@ -361,3 +361,70 @@ Namespace SqlServer
     End Class
 
 End Namespace
+
+Namespace SqlServer
+
+    <SqliteFunction(Name:="UPPER", Arguments:=1, FuncType:=FunctionType.Scalar)>
+    Public Class UpperFunction
+        Inherits SqliteFunction
+        Public Overrides Function Invoke(args() As Object) As Object
+            If IsNull(args(0)) Then Return DBNull.Value
+            Return SqlType.ToText(args(0)).ToUpperInvariant()
+        End Function
+    End Class
+
+    <SqliteFunction(Name:="LOWER", Arguments:=1, FuncType:=FunctionType.Scalar)>
+    Public Class LowerFunction
+        Inherits SqliteFunction
+        Public Overrides Function Invoke(args() As Object) As Object
+            If IsNull(args(0)) Then Return DBNull.Value
+            Return SqlType.ToText(args(0)).ToLowerInvariant()
+        End Function
+    End Class
+
+    ''' <summary>T-SQL LIKE under a case-insensitive collation: % _ [set] [^set], optional ESCAPE, any letters (SQLite's own folds ASCII only).</summary>
+    <SqliteFunction(Name:="LIKE", Arguments:=-1, FuncType:=FunctionType.Scalar)>
+    Public Class LikeFunction
+        Inherits SqliteFunction
+        Private Shared ReadOnly Cache As New Concurrent.ConcurrentDictionary(Of String, Text.RegularExpressions.Regex)
+
+        Public Overrides Function Invoke(args() As Object) As Object
+            ' like(pattern, text[, escape])
+            If IsNull(args(0)) OrElse IsNull(args(1)) Then Return DBNull.Value
+            Dim pattern = SqlType.ToText(args(0))
+            Dim esc = If(args.Length > 2 AndAlso Not IsNull(args(2)), SqlType.ToText(args(2)), "")
+            Dim re = Cache.GetOrAdd(esc & ChrW(0) & pattern, Function(k) New Text.RegularExpressions.Regex(ToRegex(pattern, esc), Text.RegularExpressions.RegexOptions.IgnoreCase Or Text.RegularExpressions.RegexOptions.Singleline Or Text.RegularExpressions.RegexOptions.CultureInvariant))
+            Return If(re.IsMatch(SqlType.ToText(args(1))), 1L, 0L)
+        End Function
+
+        Private Shared Function ToRegex(pattern As String, esc As String) As String
+            Dim sb As New Text.StringBuilder("^")
+            Dim i = 0
+            While i < pattern.Length
+                Dim c = pattern(i)
+                If esc <> "" AndAlso c = esc(0) AndAlso i + 1 < pattern.Length Then
+                    sb.Append(Text.RegularExpressions.Regex.Escape(pattern(i + 1).ToString())) : i += 2 : Continue While
+                End If
+                Select Case c
+                    Case "%"c : sb.Append(".*")
+                    Case "_"c : sb.Append(".")
+                    Case "["c
+                        Dim e = pattern.IndexOf("]"c, i + 1)
+                        If e < 0 Then
+                            sb.Append("\[")
+                        Else
+                            Dim inner = pattern.Substring(i + 1, e - i - 1)
+                            Dim neg = inner.StartsWith("^")
+                            If neg Then inner = inner.Substring(1)
+                            sb.Append("[").Append(If(neg, "^", "")).Append(inner.Replace("\", "\\").Replace("[", "\[")).Append("]")
+                            i = e
+                        End If
+                    Case Else : sb.Append(Text.RegularExpressions.Regex.Escape(c.ToString()))
+                End Select
+                i += 1
+            End While
+            Return sb.Append("$").ToString()
+        End Function
+    End Class
+
+End Namespace

@@ -227,6 +227,11 @@ Namespace SqlServer
 
         Private Function StartsNew(cur As List(Of Tok), t As Tok, prev As Tok) As Boolean
             Dim first = cur(0)
+            If first.IsWord("WITH") Then
+                ' WITH cte AS (…) verb …: the statement is the verb's
+                first = MainVerb(cur)
+                If first Is Nothing Then Return Not t.IsWord("SELECT", "INSERT", "UPDATE", "DELETE")
+            End If
             If prev IsNot Nothing AndAlso (prev.IsWord("UNION", "ALL", "EXCEPT", "INTERSECT", "FOR") OrElse prev.Kind = TokKind.LPar) Then Return False
             If prev IsNot Nothing AndAlso prev.IsWord("ON") AndAlso t.IsWord("DELETE", "UPDATE") Then Return False
             If first.IsWord("IF") Then
@@ -234,15 +239,36 @@ Namespace SqlServer
                 Return Not t.IsWord("SELECT")
             End If
             If t.IsWord("SELECT") Then
-                If first.IsWord("INSERT") AndAlso Not cur.Any(Function(x) x.IsWord("VALUES", "SELECT")) Then Return False
-                If first.IsWord("WITH") AndAlso Not cur.Any(Function(x) x.IsWord("SELECT")) Then Return False
+                If first.IsWord("INSERT") AndAlso Not TopLevel(cur).Any(Function(x) x.IsWord("VALUES", "SELECT")) Then Return False
                 If first.IsWord("DECLARE") AndAlso prev IsNot Nothing AndAlso prev.IsWord("CURSOR") Then Return False
             End If
             If t.IsWord("SET") AndAlso first.IsWord("UPDATE") Then Return False
-            If t.IsWord("EXEC", "EXECUTE", "SELECT") AndAlso first.IsWord("INSERT") AndAlso Not cur.Any(Function(x) x.IsWord("VALUES")) AndAlso Not cur.Any(Function(x) x.IsWord("SELECT")) Then Return False
+            If t.IsWord("EXEC", "EXECUTE", "SELECT") AndAlso first.IsWord("INSERT") AndAlso Not TopLevel(cur).Any(Function(x) x.IsWord("VALUES", "SELECT")) Then Return False
             If first.IsWord("GRANT", "REVOKE", "DENY") AndAlso t.IsWord("SELECT", "INSERT", "UPDATE", "DELETE", "EXECUTE", "EXEC", "ALTER", "CREATE") Then Return False
             If first.IsWord("ALTER", "CREATE") AndAlso t.IsWord("SET") Then Return False
             Return True
+        End Function
+
+        ''' <summary>The first SELECT/INSERT/UPDATE/DELETE outside parentheses (the verb of a WITH statement).</summary>
+        Private Function TopLevel(toks As List(Of Tok)) As List(Of Tok)
+            Dim r As New List(Of Tok)
+            Dim depth = 0
+            For Each t In toks
+                If t.Kind = TokKind.LPar Then depth += 1
+                If depth = 0 Then r.Add(t)
+                If t.Kind = TokKind.RPar Then depth -= 1
+            Next
+            Return r
+        End Function
+
+        Public Function MainVerb(toks As List(Of Tok)) As Tok
+            Dim depth = 0
+            For Each t In toks
+                If t.Kind = TokKind.LPar Then depth += 1
+                If t.Kind = TokKind.RPar Then depth -= 1
+                If depth = 0 AndAlso t.IsWord("SELECT", "INSERT", "UPDATE", "DELETE") Then Return t
+            Next
+            Return Nothing
         End Function
 
         Public Function BuildTree(toks As List(Of Tok)) As List(Of Node)
