@@ -1,3 +1,4 @@
+Imports System.Data
 Imports System.Data.Linq
 Imports System.Data.Linq.Mapping
 Imports System.Data.SqlClient
@@ -72,6 +73,18 @@ Public Class TestDataContext
             Return GetTable(Of Osoba)()
         End Get
     End Property
+
+    <[Function](Name:="dbo.spDalsiCislo")>
+    Public Function SpDalsiCislo(<Parameter(Name:="Okrsek", DbType:="Int")> okrsek As Integer?, <Parameter(DbType:="Int")> ByRef cislo As Integer?) As <Parameter(DbType:="Int")> Integer
+        Dim result = ExecuteMethodCall(Me, CType(Reflection.MethodInfo.GetCurrentMethod(), Reflection.MethodInfo), okrsek, cislo)
+        cislo = CType(result.GetParameterValue(1), Integer?)
+        Return CInt(result.ReturnValue)
+    End Function
+
+    <[Function](Name:="dbo.spSeznamOsob")>
+    Public Function SpSeznamOsob(<Parameter(Name:="Jmeno", DbType:="NVarChar(50)")> jmeno As String) As ISingleResult(Of Osoba)
+        Return CType(ExecuteMethodCall(Me, CType(Reflection.MethodInfo.GetCurrentMethod(), Reflection.MethodInfo), jmeno).ReturnValue, ISingleResult(Of Osoba))
+    End Function
 End Class
 
 Public Class SqlServerTests
@@ -233,6 +246,61 @@ Public Class SqlServerTests
             ctx.OSOBAs.DeleteOnSubmit(o)
             ctx.SubmitChanges()
             Assert.Equal(1, ctx.OSOBAs.Count())
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Procedures_run_their_body_files_and_unknown_ones_answer_empty()
+        Dim db = fx.NewDatabase()
+        Using c = Open(db)
+            Exec(c, "CREATE TABLE [dbo].[OSOBA]([ID] Int NOT NULL IDENTITY, [JMENO] NVarChar(50), [CASTKA] Money NOT NULL, [AKTIVNI] Bit NOT NULL, [DATUM] DateTime, CONSTRAINT [PK_dbo.OSOBA] PRIMARY KEY ([ID]))")
+            Exec(c, "INSERT INTO OSOBA (JMENO, CASTKA, AKTIVNI) VALUES ('Cibulka', 5, 1) INSERT INTO OSOBA (JMENO, CASTKA, AKTIVNI) VALUES ('Čermák', 7, 0)")
+        End Using
+        Using ctx As New TestDataContext(fx.ConnectionString(db))
+            Dim cislo As Integer? = 4
+            Assert.Equal(0, ctx.SpDalsiCislo(10, cislo))
+            Assert.Equal(4, cislo)
+            ctx.ExecuteCommand("CREATE PROCEDURE [dbo].[spDalsiCislo] @Okrsek int, @Cislo int OUTPUT AS" & vbCrLf & "BEGIN" & vbCrLf & "  SELECT @Cislo = MAX(ID) + @Okrsek FROM OSOBA" & vbCrLf & "  RETURN 3" & vbCrLf & "END")
+            Assert.Equal(3, ctx.SpDalsiCislo(10, cislo))
+            Assert.Equal(12, cislo)
+        End Using
+        File.WriteAllText(fx.Server.ProcedureFile(db, "spSeznamOsob"), "-- params: @Jmeno" & vbLf & "SELECT * FROM OSOBA WHERE JMENO LIKE @Jmeno + '%'")
+        Using ctx As New TestDataContext(fx.ConnectionString(db))
+            Assert.Equal("Čermák", ctx.SpSeznamOsob("ČER").Single().JMENO)
+        End Using
+        Using c = Open(db)
+            Assert.Equal(-1, Exec(c, "spNeznama 1, {d '2024-01-01'}, N'x'"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub System_queries_are_answered_from_the_stand_in_state()
+        Dim db = fx.NewDatabase()
+        Using c = Open(db)
+            Assert.Equal("15.0.2000.5", Scalar(c, "select serverproperty('productversion')"))
+            Assert.Equal(db, Scalar(c, "select db_name()"))
+            Using cmd As New SqlCommand("SELECT name FROM master.dbo.sysdatabases", c), rd = cmd.ExecuteReader()
+                Dim names As New List(Of String)
+                While rd.Read() : names.Add(rd.GetString(0)) : End While
+                Assert.Contains("master", names)
+                Assert.Contains(db, names)
+            End Using
+            Assert.IsType(Of Guid)(Scalar(c, "select service_broker_guid from sys.databases where name = db_name()"))
+            Using cmd As New SqlCommand("sp_spaceused", c) With {.CommandType = CommandType.StoredProcedure}
+                Dim ds As New DataSet()
+                Call New SqlDataAdapter(cmd).Fill(ds)
+                Assert.Equal(2, ds.Tables.Count)
+                Assert.Equal(db, ds.Tables(0).Rows(0)("database_name"))
+            End Using
+            Exec(c, "BACKUP DATABASE [" & db & "] TO DISK='C:\Program Files\BACKUPS\" & db & ".dbb'")
+            Assert.True(File.Exists(Path.Combine(fx.Server.Settings.DataFolder, db & ".dbb")))
+            Exec(c, "EXEC sp_password NULL, 'nove', [Pecovatelska sluzba]")
+        End Using
+        Assert.Contains("User=Pecovatelska sluzba;nove", File.ReadAllText(fx.Server.Settings.FilePath))
+        Using c As New SqlConnection(fx.ConnectionString(db, "Pecovatelska sluzba", "nove"))
+            c.Open()
+            Assert.Equal(0, Scalar(c, "SELECT CAST(IS_SRVROLEMEMBER('sysadmin') AS BIT)") * 1)
+            Assert.Equal("Pecovatelska sluzba", Scalar(c, "SELECT SUSER_SNAME()"))
         End Using
     End Sub
 End Class
