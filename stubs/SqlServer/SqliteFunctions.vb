@@ -58,7 +58,8 @@ Namespace SqlServer
         Inherits SqliteFunction
         Private Shared ReadOnly Info As CompareInfo = CultureInfo.GetCultureInfo("cs-CZ").CompareInfo
         Public Overrides Function Compare(param1 As String, param2 As String) As Integer
-            Return Info.Compare(param1, param2, CompareOptions.IgnoreCase)
+            ' SQL Server ignores trailing spaces when comparing strings
+            Return Info.Compare(If(param1, "").TrimEnd(" "c), If(param2, "").TrimEnd(" "c), CompareOptions.IgnoreCase)
         End Function
     End Class
 
