@@ -18,6 +18,7 @@ Namespace SqlServer
 
         Private ReadOnly columnCache As New Dictionary(Of String, Dictionary(Of String, String))(StringComparer.OrdinalIgnoreCase)
         Private tableNames As HashSet(Of String)
+        Private ReadOnly identityTypes As New List(Of Tuple(Of String, String))
         Private statementTables As New List(Of String)
         Private returnValue As Integer?
 
@@ -220,7 +221,10 @@ Namespace SqlServer
                     Dim nm = rd.GetName(k)
                     If items IsNot Nothing AndAlso items.Count = n AndAlso Not aliased(k) Then nm = ""
                     names.Add(nm)
-                    Dim decl = SqlType.FromDeclared(rd.GetDataTypeName(k))
+                    Dim declText = rd.GetDataTypeName(k)
+                    Dim decl = SqlType.FromDeclared(declText)
+                    ' Mono.Data.Sqlite reports an IDENTITY column (Integer/INTEGER, see CreateTableSql) as INTEGER; the table's own declaration tells int from bigint
+                    If String.Equals(declText, "integer", StringComparison.OrdinalIgnoreCase) AndAlso hints(k) IsNot Nothing AndAlso hints(k).Kind = TypeKind.Int Then decl = hints(k)
                     types.Add(If(strong(k) AndAlso hints(k) IsNot Nothing, hints(k), If(decl, hints(k))))
                 Next
                 While rd.Read()
@@ -276,12 +280,52 @@ Namespace SqlServer
             EnsureSystemTables()
             Dim rw As New Rewriter(Me)
             Dim out = rw.Rewrite(nodes)
+            RoundExactNumbers(out)
             out = JoinedUpdateOrDelete(out)
             Using cmd = NewCommand(Emit(out), rw.Variables)
                 Dim n = cmd.ExecuteNonQuery()
                 Return Math.Max(0, n)
             End Using
         End Function
+
+        ''' <summary>Values written to money/decimal columns by UPDATE … SET or INSERT … VALUES are rounded to the column's scale, as SQL Server stores them
+        ''' (SQLite computes in doubles; LINQ's optimistic concurrency compares the stored value with the one it read).</summary>
+        Private Sub RoundExactNumbers(out As List(Of Node))
+            Dim wrap = Function(expr As List(Of Node), column As String) As List(Of Node)
+                           Dim t = ColumnType(column)
+                           If t Is Nothing OrElse (t.Kind <> TypeKind.Money AndAlso t.Kind <> TypeKind.Decimal) OrElse expr.Count = 0 Then Return expr
+                           Return Call_("ROUND", expr, One(New Tok(TokKind.Num, If(t.Kind = TypeKind.Money, 4, CInt(t.Scale)).ToString())))
+                       End Function
+            If out(0).IsWord("UPDATE") Then
+                Dim setAt = out.FindIndex(Function(x) x.IsWord("SET"))
+                If setAt < 0 Then Return
+                Dim endAt = out.FindIndex(setAt, Function(x) x.IsWord("FROM", "WHERE", "OUTPUT"))
+                If endAt < 0 Then endAt = out.Count
+                Dim items = SplitArgs(out.GetRange(setAt + 1, endAt - setAt - 1))
+                For Each item In items
+                    Dim eq = item.FindIndex(Function(x) x.IsKind(TokKind.Op) AndAlso x.T.Text = "=")
+                    If eq < 1 OrElse item(eq - 1).T Is Nothing OrElse Not item(eq - 1).T.IsIdent Then Continue For
+                    Dim value = wrap(item.Skip(eq + 1).ToList(), item(eq - 1).T.Name)
+                    item.RemoveRange(eq + 1, item.Count - eq - 1)
+                    item.AddRange(value)
+                Next
+                out.RemoveRange(setAt + 1, endAt - setAt - 1)
+                out.InsertRange(setAt + 1, JoinArgs(items))
+            ElseIf out(0).IsWord("INSERT") Then
+                Dim valuesAt = out.FindIndex(Function(x) x.IsWord("VALUES"))
+                Dim colsAt = out.FindIndex(Function(x) x.IsGroup)
+                If valuesAt < 0 OrElse colsAt < 0 OrElse colsAt > valuesAt Then Return
+                Dim cols = SplitArgs(out(colsAt).Kids).Select(Function(c) If(c.Count > 0 AndAlso c.Last().T IsNot Nothing, c.Last().T.Name, "")).ToList()
+                For k = valuesAt + 1 To out.Count - 1
+                    If Not out(k).IsGroup Then Continue For
+                    Dim vals = SplitArgs(out(k).Kids)
+                    For v = 0 To Math.Min(vals.Count, cols.Count) - 1
+                        vals(v) = wrap(vals(v), cols(v))
+                    Next
+                    out(k) = New Node(JoinArgs(vals))
+                Next
+            End If
+        End Sub
 
         ''' <summary>UPDATE … SET … FROM … JOIN and DELETE x FROM … JOIN, in SQLite's forms (UPDATE … FROM, DELETE … WHERE rowid IN).</summary>
         Private Function JoinedUpdateOrDelete(out As List(Of Node)) As List(Of Node)
@@ -449,7 +493,19 @@ Namespace SqlServer
                     If name.IndexOfAny(Path.GetInvalidFileNameChars()) >= 0 Then Throw New SqlError(102, "Incorrect database name '" & name & "'.", 15)
                     Using c = server.OpenDatabase(name) : End Using
                 Case "TABLE"
-                    RunSql(CreateTableSql(nodes.Skip(k + 1).ToList()))
+                    identityTypes.Clear()
+                    Dim sql = CreateTableSql(nodes.Skip(k + 1).ToList())
+                    RunSql(sql)
+                    For Each it In identityTypes
+                        RunSql("CREATE TABLE IF NOT EXISTS __standin_types (tbl TEXT COLLATE NOCASE, col TEXT COLLATE NOCASE, type TEXT, PRIMARY KEY (tbl, col))")
+                        Using cmd = conn.CreateCommand()
+                            cmd.CommandText = "INSERT OR REPLACE INTO __standin_types VALUES (@t, @c, @y)"
+                            cmd.Parameters.AddWithValue("@t", nodes.Skip(k + 1).TakeWhile(Function(x) Not x.IsGroup).Last(Function(x) x.T IsNot Nothing AndAlso x.T.IsIdent).T.Name)
+                            cmd.Parameters.AddWithValue("@c", it.Item1)
+                            cmd.Parameters.AddWithValue("@y", it.Item2)
+                            cmd.ExecuteNonQuery()
+                        End Using
+                    Next
                     columnCache.Clear() : tableNames = Nothing
                 Case "VIEW"
                     Dim asAt = nodes.FindIndex(Function(x) x.IsWord("AS"))
@@ -504,7 +560,11 @@ Namespace SqlServer
                 End If
                 Dim typeText = Emit(typeNodes)
                 If typeText = "" Then Continue For ' computed column
+                If String.Equals(typeText, "integer", StringComparison.OrdinalIgnoreCase) Then typeText = "int"
                 If String.Equals(colName, identity, StringComparison.OrdinalIgnoreCase) Then
+                    ' SQLite makes only a column typed INTEGER the rowid; another declared size (bigint…) is kept in the side table __standin_types
+                    Dim idType = SqlType.FromDeclared(typeText)
+                    If idType IsNot Nothing AndAlso idType.Size <> 4 Then identityTypes.Add(Tuple.Create(colName, typeText))
                     cols.Add("[" & colName & "] INTEGER PRIMARY KEY AUTOINCREMENT")
                     Continue For
                 End If
@@ -782,6 +842,17 @@ Namespace SqlServer
                     End While
                 End Using
             End Using
+            If Tables().Contains("__standin_types") Then
+                Using cmd = conn.CreateCommand()
+                    cmd.CommandText = "SELECT col, type FROM __standin_types WHERE tbl = @t"
+                    cmd.Parameters.AddWithValue("@t", table)
+                    Using rd = cmd.ExecuteReader()
+                        While rd.Read()
+                            r(rd.GetString(0)) = rd.GetString(1)
+                        End While
+                    End Using
+                End Using
+            End If
             columnCache(table) = r
             Return r
         End Function
@@ -918,7 +989,7 @@ Namespace SqlServer
         Private Function SchemaObjects() As List(Of Tuple(Of String, String))
             Dim r As New List(Of Tuple(Of String, String))
             Using cmd = conn.CreateCommand()
-                cmd.CommandText = "SELECT name, type FROM sqlite_master WHERE type IN ('table','view') AND name NOT LIKE 'sqlite_%' ORDER BY name"
+                cmd.CommandText = "SELECT name, type FROM sqlite_master WHERE type IN ('table','view') AND name NOT LIKE 'sqlite_%' AND name <> '__standin_types' ORDER BY name"
                 Using rd = cmd.ExecuteReader()
                     While rd.Read()
                         r.Add(Tuple.Create(rd.GetString(0), rd.GetString(1)))
