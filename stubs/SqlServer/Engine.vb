@@ -201,7 +201,7 @@ Namespace SqlServer
         Private Sub RunQuery(nodes As List(Of Node), w As TokenWriter, doneToken As Byte)
             EnsureSystemTables()
             Dim rw As New Rewriter(Me)
-            Dim out = rw.Rewrite(nodes)
+            Dim out = rw.Rewrite(Rewriter.AliasAssignments(nodes))
             Dim items = Rewriter.SelectItems(out)
             Dim names As New List(Of String), types As New List(Of SqlType), rows As New List(Of Object())
             Using cmd = NewCommand(Emit(out), rw.Variables), rd = cmd.ExecuteReader()

@@ -669,6 +669,31 @@ Namespace SqlServer
             Return items
         End Function
 
+        ''' <summary>T-SQL's "SELECT alias = expr" items as "expr AS [alias]" (SQLite would read a comparison).</summary>
+        Public Shared Function AliasAssignments(nodes As List(Of Node)) As List(Of Node)
+            Dim items = SelectItems(nodes)
+            If items Is Nothing Then Return nodes
+            If Not items.Any(Function(it) it.Count > 2 AndAlso it(0).T IsNot Nothing AndAlso (it(0).T.IsIdent OrElse it(0).T.Kind = TokKind.Str) AndAlso it(1).IsKind(TokKind.Op) AndAlso it(1).T.Text = "=") Then Return nodes
+            Dim start = If(nodes.Count > 1 AndAlso nodes(1).IsWord("DISTINCT", "ALL"), 2, 1)
+            Dim listEnd = start
+            While listEnd < nodes.Count AndAlso Not nodes(listEnd).IsWord("FROM", "INTO", "WHERE", "GROUP", "ORDER", "HAVING", "UNION", "LIMIT", "EXCEPT", "INTERSECT")
+                listEnd += 1
+            End While
+            Dim rebuilt = items.Select(Function(it)
+                                           If it.Count > 2 AndAlso it(0).T IsNot Nothing AndAlso (it(0).T.IsIdent OrElse it(0).T.Kind = TokKind.Str) AndAlso it(1).IsKind(TokKind.Op) AndAlso it(1).T.Text = "=" Then
+                                               Dim r = it.Skip(2).ToList()
+                                               r.Add(New Node(New Tok(TokKind.Word, "AS")))
+                                               r.Add(New Node(New Tok(TokKind.Quoted, "[" & it(0).T.Name.Replace("]", "]]") & "]", it(0).T.Name)))
+                                               Return r
+                                           End If
+                                           Return it
+                                       End Function).ToList()
+            Dim result = nodes.Take(start).ToList()
+            result.AddRange(JoinArgs(rebuilt))
+            result.AddRange(nodes.Skip(listEnd))
+            Return result
+        End Function
+
         Public Shared Function StripAlias(item As List(Of Node)) As List(Of Node)
             If item.Count >= 3 AndAlso item(item.Count - 2).IsWord("AS") Then Return item.Take(item.Count - 2).ToList()
             If item.Count >= 2 AndAlso item.Last().T IsNot Nothing AndAlso item.Last().T.IsIdent AndAlso Not item(item.Count - 2).IsKind(TokKind.Dot) AndAlso
