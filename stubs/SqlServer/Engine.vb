@@ -521,6 +521,8 @@ Namespace SqlServer
                     RunSql("CREATE " & If(toks(1).IsWord("UNIQUE"), "UNIQUE ", "") & Emit(rw.Rewrite(body)))
                 Case "PROC", "PROCEDURE"
                     SaveProcedure(toks, k)
+                Case "FUNCTION"
+                    SaveFunction(toks, k)
                 Case Else
                     ' logins, users, schemas, roles, functions, triggers, statistics: accepted, nothing to keep
             End Select
@@ -784,6 +786,44 @@ Namespace SqlServer
             Directory.CreateDirectory(Path.GetDirectoryName(f))
             IO.File.WriteAllText(f, "-- params: " & String.Join(", ", params) & vbLf & body & vbLf)
         End Sub
+
+        ''' <summary>CREATE FUNCTION … RETURNS type AS BEGIN … RETURN expr END, or RETURNS TABLE AS RETURN (SELECT …): kept as a body file of the database's functions folder.</summary>
+        Private Sub SaveFunction(toks As List(Of Tok), k As Integer)
+            Dim j = k + 1
+            Dim name = toks(j).Name
+            While j + 2 < toks.Count AndAlso toks(j + 1).Kind = TokKind.Dot
+                j += 2 : name = toks(j).Name
+            End While
+            Dim returnsAt = toks.FindIndex(j, Function(t) t.IsWord("RETURNS"))
+            Dim params = toks.Skip(j + 1).Take(returnsAt - j - 1).Where(Function(t) t.Kind = TokKind.Var).Select(Function(t) t.Text)
+            Dim asAt = toks.FindIndex(returnsAt, Function(t) t.IsWord("AS"))
+            Dim returnType = String.Join("", toks.Skip(returnsAt + 1).Take(asAt - returnsAt - 1).Select(Function(t) t.Text))
+            Dim retAt = toks.FindLastIndex(Function(t) t.IsWord("RETURN"))
+            Dim body = toks.Skip(retAt + 1).ToList()
+            If body.Count > 0 AndAlso body.Last().IsWord("END") AndAlso Not returnType.Equals("TABLE", StringComparison.OrdinalIgnoreCase) Then body.RemoveAt(body.Count - 1)
+            Dim f = server.FunctionFile(Database, name)
+            Directory.CreateDirectory(Path.GetDirectoryName(f))
+            IO.File.WriteAllText(f, "-- params: " & String.Join(", ", params) & vbLf & If(returnType.Equals("TABLE", StringComparison.OrdinalIgnoreCase), "", "-- returns: " & returnType & vbLf) & String.Join(" ", body.Select(Function(t) t.Text)) & vbLf)
+        End Sub
+
+        Public Function UserFunction(name As String) As UserFunctionBody Implements IRewriteContext.UserFunction
+            Dim f = server.FunctionFile(Database, name)
+            If Not IO.File.Exists(f) Then Return Nothing
+            Dim uf As New UserFunctionBody
+            Dim body As New List(Of String)
+            For Each line In IO.File.ReadAllLines(f)
+                Dim t = line.Trim()
+                If t.StartsWith("-- params:", StringComparison.OrdinalIgnoreCase) Then
+                    uf.Params = t.Substring(10).Split(","c).Select(Function(p) p.Trim()).Where(Function(p) p <> "").ToList()
+                ElseIf t.StartsWith("-- returns:", StringComparison.OrdinalIgnoreCase) Then
+                    uf.ReturnType = t.Substring(11).Trim()
+                Else
+                    body.Add(line)
+                End If
+            Next
+            uf.Body = String.Join(vbLf, body)
+            Return uf
+        End Function
 
         Private Sub ChangePassword(old As String, newPassword As String, loginName As String)
             Dim target = server.Settings.FindLogin(loginName)

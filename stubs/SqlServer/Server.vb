@@ -80,6 +80,10 @@ Namespace SqlServer
             Return Path.Combine(Settings.DataFolder, database.ToLowerInvariant(), "procedures", name & ".sql")
         End Function
 
+        Public Function FunctionFile(database As String, name As String) As String
+            Return Path.Combine(Settings.DataFolder, database.ToLowerInvariant(), "functions", name & ".sql")
+        End Function
+
         Public Function DatabaseExists(name As String) As Boolean
             Return Not String.IsNullOrEmpty(name) AndAlso name.IndexOfAny(Path.GetInvalidFileNameChars()) < 0 AndAlso File.Exists(DatabasePath(name))
         End Function

@@ -354,7 +354,16 @@ Namespace SqlServer
         Function VariableType(name As String) As SqlType
         Function ColumnType(column As String) As SqlType
         Function SystemFunction(name As String, args As List(Of Object)) As Node
+        ''' <summary>A user function with a body file: its parameter names, result type (may be Nothing) and body; Nothing when it has none.</summary>
+        Function UserFunction(name As String) As UserFunctionBody
     End Interface
+
+    Public Class UserFunctionBody
+        Public Params As New List(Of String)
+        ''' <summary>The declared result type of a scalar function (as written, e.g. datetime), or Nothing.</summary>
+        Public ReturnType As String
+        Public Body As String
+    End Class
 
     ''' <summary>Rewrites one T-SQL statement (as a node tree) into SQLite's dialect.</summary>
     Public Class Rewriter
@@ -486,6 +495,23 @@ Namespace SqlServer
                 Return New List(Of Node) From {ctx.SystemFunction(fn, values)}
             End If
             Dim rargs = args.Select(Function(a) Rewrite(a)).ToArray()
+            Dim uf = If(depth < 8, ctx.UserFunction(name.Name), Nothing)
+            If uf IsNot Nothing Then
+                ' a user function: its body (an expression, or a SELECT for a table-valued one) in parentheses, parameters replaced by the arguments
+                Dim values As New Dictionary(Of String, List(Of Node))(StringComparer.OrdinalIgnoreCase)
+                For k = 0 To uf.Params.Count - 1
+                    values(uf.Params(k)) = If(k < rargs.Length, rargs(k), One(New Tok(TokKind.Word, "NULL")))
+                Next
+                Dim body = Substitute(Parse(uf.Body), values)
+                depth += 1
+                Try
+                    Dim expanded = New List(Of Node) From {New Node(Rewrite(body))}
+                    If uf.ReturnType Is Nothing Then Return expanded
+                    Return Call_("TSQL_CONVERT", One(Tok.Literal(uf.ReturnType)), expanded)
+                Finally
+                    depth -= 1
+                End Try
+            End If
             Select Case fn
                 Case "GETDATE", "SYSDATETIME" : Return Now_(True)
                 Case "GETUTCDATE", "SYSUTCDATETIME" : Return Now_(False)
@@ -499,6 +525,23 @@ Namespace SqlServer
             Dim newName As String = Nothing
             If Not Renames.TryGetValue(fn, newName) Then newName = name.Text
             Return Call_(newName, rargs)
+        End Function
+
+        Private depth As Integer
+
+        Private Shared Function Substitute(nodes As List(Of Node), values As Dictionary(Of String, List(Of Node))) As List(Of Node)
+            Dim r As New List(Of Node)
+            For Each n In nodes
+                Dim v As List(Of Node) = Nothing
+                If n.IsGroup Then
+                    r.Add(New Node(Substitute(n.Kids, values)))
+                ElseIf n.IsKind(TokKind.Var) AndAlso values.TryGetValue(n.T.Text, v) Then
+                    r.Add(New Node(v))
+                Else
+                    r.Add(n)
+                End If
+            Next
+            Return r
         End Function
 
         Private Shared ReadOnly TextFunctions As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {

@@ -250,7 +250,7 @@ Public Class SqlServerTests
     End Sub
 
     <Fact>
-    Public Sub Procedures_run_their_body_files_and_unknown_ones_answer_empty()
+    Public Sub Procedures_and_functions_run_their_body_files_and_unknown_procedures_answer_empty()
         Dim db = fx.NewDatabase()
         Using c = Open(db)
             Exec(c, "CREATE TABLE [dbo].[OSOBA]([ID] Int NOT NULL IDENTITY, [JMENO] NVarChar(50), [CASTKA] Money NOT NULL, [AKTIVNI] Bit NOT NULL, [DATUM] DateTime, CONSTRAINT [PK_dbo.OSOBA] PRIMARY KEY ([ID]))")
@@ -270,6 +270,8 @@ Public Class SqlServerTests
         End Using
         Using c = Open(db)
             Assert.Equal(-1, Exec(c, "spNeznama 1, {d '2024-01-01'}, N'x'"))
+            Exec(c, "CREATE FUNCTION [dbo].[Dvojnasobek](@x money) RETURNS money AS BEGIN RETURN @x * 2 END")
+            Assert.Equal(14D, CDec(Scalar(c, "SELECT [dbo].[Dvojnasobek](CASTKA) FROM OSOBA WHERE JMENO = N'Čermák'")))
         End Using
     End Sub
 
