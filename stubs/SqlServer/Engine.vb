@@ -31,7 +31,6 @@ Namespace SqlServer
                     returnValue = Nothing
                     RunStatements(statements, w, inProc)
                 Catch ex As Exception
-                    If inTransaction AndAlso conn IsNot Nothing AndAlso Not InSqliteTransaction() Then inTransaction = False
                     If Trace AndAlso Not TypeOf ex Is HandledError Then Console.Error.WriteLine("  error: " & ex.Message)
                     If Not TypeOf ex Is HandledError Then WriteError(w, ex)
                     w.Done(doneToken, DoneError Or DoneMore, 0, 0)
@@ -45,16 +44,6 @@ Namespace SqlServer
         Private Class HandledError
             Inherits Exception
         End Class
-
-        Private Function InSqliteTransaction() As Boolean
-            Try
-                RunSql("SAVEPOINT probe")
-                RunSql("RELEASE probe")
-                Return True
-            Catch
-                Return False
-            End Try
-        End Function
 
         Private Sub RunStatements(statements As List(Of List(Of Tok)), w As TokenWriter, inProc As Boolean)
             Dim i = 0
@@ -850,7 +839,19 @@ Namespace SqlServer
 
         ' ---- types, tables and system answers ----
 
+        Private schemaVersion As Long = -1
+
         Private Function Tables() As HashSet(Of String)
+            ' another session may have changed the schema: the cached names and column types hold only while schema_version stays
+            Using cmd = conn.CreateCommand()
+                cmd.CommandText = "PRAGMA schema_version"
+                Dim v = Convert.ToInt64(cmd.ExecuteScalar())
+                If v <> schemaVersion Then
+                    schemaVersion = v
+                    tableNames = Nothing
+                    columnCache.Clear()
+                End If
+            End Using
             If tableNames Is Nothing Then
                 tableNames = New HashSet(Of String)(StringComparer.OrdinalIgnoreCase)
                 Using cmd = conn.CreateCommand()
