@@ -213,7 +213,10 @@ Namespace SqlServer
                     Dim declText = rd.GetDataTypeName(k)
                     Dim decl = SqlType.FromDeclared(declText)
                     ' Mono.Data.Sqlite reports an IDENTITY column (Integer/INTEGER, see CreateTableSql) as INTEGER; the table's own declaration tells int from bigint
-                    If String.Equals(declText, "integer", StringComparison.OrdinalIgnoreCase) AndAlso hints(k) IsNot Nothing AndAlso hints(k).Kind = TypeKind.Int Then decl = hints(k)
+                    If String.Equals(declText, "integer", StringComparison.OrdinalIgnoreCase) Then
+                        Dim own = If(hints(k), ColumnType(rd.GetName(k)))
+                        If own IsNot Nothing AndAlso own.Kind = TypeKind.Int Then decl = own
+                    End If
                     types.Add(If(strong(k) AndAlso hints(k) IsNot Nothing, hints(k), If(decl, hints(k))))
                 Next
                 While rd.Read()
@@ -547,7 +550,11 @@ Namespace SqlServer
                 If j < d.Count AndAlso d(j).T IsNot Nothing AndAlso d(j).T.IsIdent AndAlso Not d(j).IsWord("NOT", "NULL", "IDENTITY", "DEFAULT", "CONSTRAINT", "PRIMARY", "AS") Then
                     If j + 2 < d.Count AndAlso d(j + 1).IsKind(TokKind.Dot) Then j += 2 ' [dbo].[type]
                     typeNodes.Add(New Node(New Tok(TokKind.Word, d(j).T.Name))) : j += 1
-                    If j < d.Count AndAlso d(j).IsGroup Then typeNodes.Add(d(j)) : j += 1
+                    If j < d.Count AndAlso d(j).IsGroup Then
+                        ' SQLite takes only numbers as type arguments: (MAX) is kept as (-1), which SqlType reads as max
+                        typeNodes.Add(New Node(d(j).Kids.Select(Function(x) If(x.IsWord("MAX"), New Node(New Tok(TokKind.Num, "-1")), x)).ToList()))
+                        j += 1
+                    End If
                 End If
                 Dim typeText = Emit(typeNodes)
                 If typeText = "" Then Continue For ' computed column
