@@ -969,7 +969,7 @@ Namespace SqlServer
 
         ''' <summary>master.dbo.sysdatabases, sys.databases and INFORMATION_SCHEMA views as temporary tables filled from the stand-in's state.</summary>
         Private Sub EnsureSystemTables()
-            For Each t In statementTablesRaw()
+            For Each t In If(lastStatementNames, New List(Of String))
                 Select Case t.ToLowerInvariant()
                     Case "sysdatabases"
                         FillTemp("sysdatabases", "name nvarchar(128), dbid smallint, crdate datetime, filename nvarchar(260), cmptlevel tinyint",
@@ -1013,10 +1013,6 @@ Namespace SqlServer
                 End Select
             Next
         End Sub
-
-        Private Function statementTablesRaw() As IEnumerable(Of String)
-            Return If(lastStatementNames, New List(Of String))
-        End Function
 
         Private lastStatementNames As List(Of String)
 

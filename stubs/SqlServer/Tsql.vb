@@ -745,9 +745,6 @@ Namespace SqlServer
             Return item
         End Function
 
-        Public Shared Function HasAlias(item As List(Of Node)) As Boolean
-            Return StripAlias(item).Count <> item.Count
-        End Function
     End Class
 
 End Namespace
