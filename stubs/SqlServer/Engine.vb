@@ -51,9 +51,7 @@ Namespace SqlServer
                 Dim s = statements(i)
                 Dim first = s(0)
                 If first.IsWord("IF") Then
-                    Dim cond = EvaluateScalar(BuildTree(s.Skip(1).ToList()), True)
-                    Dim truth = cond IsNot Nothing AndAlso Not TypeOf cond Is DBNull AndAlso Convert.ToInt64(cond) <> 0
-                    If truth Then
+                    If IsTrue(EvaluateScalar(BuildTree(s.Skip(1).ToList()), True)) Then
                         i += 1
                     Else
                         i = NextIndex(statements, i + 1)
@@ -61,6 +59,18 @@ Namespace SqlServer
                     End If
                     Continue While
                 End If
+                If first.IsWord("WHILE") Then
+                    Dim bodyEnd = NextIndex(statements, i + 1)
+                    Dim body = statements.GetRange(i + 1, bodyEnd - i - 1)
+                    While IsTrue(EvaluateScalar(BuildTree(s.Skip(1).ToList()), True))
+                        RunStatements(body, w, inProc)
+                        If returnValue.HasValue Then Return
+                        If loopExit = "BREAK" Then loopExit = Nothing : Exit While
+                        loopExit = Nothing
+                    End While
+                    i = bodyEnd : Continue While
+                End If
+                If first.IsWord("BREAK", "CONTINUE") Then loopExit = first.Text.ToUpperInvariant() : Return
                 If first.IsWord("ELSE") Then i = NextIndex(statements, i + 1) : Continue While
                 If (first.IsWord("BEGIN") AndAlso s.Count = 1) OrElse first.IsWord("END") Then i += 1 : Continue While
                 If first.IsWord("RETURN") Then
@@ -69,14 +79,22 @@ Namespace SqlServer
                     Return
                 End If
                 RunStatement(s, w, inProc, i = 0)
-                If returnValue.HasValue Then Return
+                If returnValue.HasValue OrElse loopExit IsNot Nothing Then Return
                 i += 1
             End While
         End Sub
 
+        ''' <summary>BREAK or CONTINUE met inside a WHILE body.</summary>
+        Private loopExit As String
+
+        Private Shared Function IsTrue(v As Object) As Boolean
+            Return v IsNot Nothing AndAlso Not TypeOf v Is DBNull AndAlso Convert.ToInt64(v) <> 0
+        End Function
+
         Private Shared Function NextIndex(statements As List(Of List(Of Tok)), j As Integer) As Integer
             If j >= statements.Count Then Return j
             If Not (statements(j)(0).IsWord("BEGIN") AndAlso statements(j).Count = 1) Then
+                If statements(j)(0).IsWord("WHILE") Then Return NextIndex(statements, j + 1)
                 If statements(j)(0).IsWord("IF") Then
                     Dim k = NextIndex(statements, j + 1)
                     If k < statements.Count AndAlso statements(k)(0).IsWord("ELSE") Then k = NextIndex(statements, k + 1)

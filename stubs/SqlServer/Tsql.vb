@@ -187,7 +187,7 @@ Namespace SqlServer
 
         Private ReadOnly Starters As New HashSet(Of String)(StringComparer.OrdinalIgnoreCase) From {
             "SELECT", "INSERT", "UPDATE", "DELETE", "CREATE", "DROP", "ALTER", "EXEC", "EXECUTE", "USE", "SET", "DECLARE", "BEGIN",
-            "COMMIT", "ROLLBACK", "PRINT", "IF", "TRUNCATE", "DBCC", "BACKUP", "RESTORE", "GRANT", "REVOKE", "DENY", "RETURN", "WAITFOR", "MERGE"}
+            "COMMIT", "ROLLBACK", "PRINT", "IF", "WHILE", "BREAK", "CONTINUE", "TRUNCATE", "DBCC", "BACKUP", "RESTORE", "GRANT", "REVOKE", "DENY", "RETURN", "WAITFOR", "MERGE"}
 
         ''' <summary>Splits a batch into statements; ELSE and the END of a block become statements of their own.</summary>
         Public Function SplitStatements(toks As List(Of Tok)) As List(Of List(Of Tok))
@@ -234,7 +234,7 @@ Namespace SqlServer
             End If
             If prev IsNot Nothing AndAlso (prev.IsWord("UNION", "ALL", "EXCEPT", "INTERSECT", "FOR") OrElse prev.Kind = TokKind.LPar) Then Return False
             If prev IsNot Nothing AndAlso prev.IsWord("ON") AndAlso t.IsWord("DELETE", "UPDATE") Then Return False
-            If first.IsWord("IF") Then
+            If first.IsWord("IF", "WHILE") Then
                 ' the condition ends where a statement begins, except for a SELECT inside it
                 Return Not t.IsWord("SELECT")
             End If
