@@ -609,7 +609,7 @@ Namespace SqlServer
                 End While
                 cols.Add(sb.ToString())
             Next
-            Return "CREATE TABLE " & name & " (" & String.Join(", ", cols) & ")"
+            Return "CREATE " & If(name.StartsWith("[#"), "TEMP ", "") & "TABLE " & name & " (" & String.Join(", ", cols) & ")"
         End Function
 
         Private Sub RunDrop(toks As List(Of Tok), nodes As List(Of Node))

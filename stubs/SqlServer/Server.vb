@@ -285,6 +285,19 @@ Namespace SqlServer
         End Sub
 
         Private Sub ResetConnection()
+            ' a pooled connection is handed to a new user: its #temporary tables go
+            Dim temps As New List(Of String)
+            Using cmd = conn.CreateCommand()
+                cmd.CommandText = "SELECT name FROM sqlite_temp_master WHERE type = 'table' AND name LIKE '#%'"
+                Using rd = cmd.ExecuteReader()
+                    While rd.Read()
+                        temps.Add(rd.GetString(0))
+                    End While
+                End Using
+            End Using
+            For Each t In temps
+                RunSql("DROP TABLE temp.[" & t.Replace("]", "]]") & "]")
+            Next
             If inTransaction Then
                 Try
                     RunSql("ROLLBACK")

@@ -161,7 +161,11 @@ Namespace SqlServer
                     Dim j = i + 1
                     While j < n AndAlso (Char.IsLetterOrDigit(sql(j)) OrElse sql(j) = "_"c OrElse sql(j) = "@"c OrElse sql(j) = "#"c OrElse sql(j) = "$"c) : j += 1 : End While
                     Dim w = sql.Substring(i, j - i)
-                    r.Add(New Tok(If(c = "@"c, TokKind.Var, TokKind.Word), w))
+                    If c = "#"c Then
+                        r.Add(New Tok(TokKind.Quoted, "[" & w & "]", w)) ' a temporary table (SQLite's temp schema)
+                    Else
+                        r.Add(New Tok(If(c = "@"c, TokKind.Var, TokKind.Word), w))
+                    End If
                     i = j
                 ElseIf c = "("c Then
                     r.Add(New Tok(TokKind.LPar, "(")) : i += 1
