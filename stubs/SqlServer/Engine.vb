@@ -141,7 +141,13 @@ Namespace SqlServer
                 Case "SET"
                     If toks.Count > 2 AndAlso toks(1).Kind = TokKind.Var Then
                         Dim v = GetVariable(toks(1).Text)
-                        v.Value = EvaluateScalar(BuildTree(toks.Skip(3).ToList()), False)
+                        Dim expr = toks.Skip(3).ToList()
+                        If toks(2).Kind = TokKind.Op AndAlso toks(2).Text <> "=" AndAlso toks.Count > 3 AndAlso toks(3).Text = "=" Then
+                            ' SET @x += expr and the like
+                            expr = New List(Of Tok) From {toks(1), toks(2), New Tok(TokKind.LPar, "(")}.Concat(toks.Skip(4)).Concat({New Tok(TokKind.RPar, ")")}).ToList()
+                        End If
+                        Dim value = EvaluateScalar(BuildTree(expr), False)
+                        v.Value = If(v.Type Is Nothing, value, v.Type.Convert(value))
                     End If
                     w.Done(doneToken, DoneMore, 0, 0)
                 Case "DECLARE"
