@@ -434,6 +434,15 @@ Namespace SqlServer
                     If i + 1 < nodes.Count AndAlso nodes(i).IsWord("WITH") AndAlso nodes(i + 1).IsWord("TIES") Then i += 2
                     Continue While
                 End If
+                If t.IsWord("OUTER", "CROSS") AndAlso i + 2 < nodes.Count AndAlso nodes(i + 1).IsWord("APPLY") AndAlso nodes(i + 2).IsGroup Then
+                    Dim aliasAt = If(i + 3 < nodes.Count AndAlso nodes(i + 3).IsWord("AS"), i + 4, i + 3)
+                    If aliasAt < nodes.Count AndAlso nodes(aliasAt).T IsNot Nothing AndAlso nodes(aliasAt).T.IsIdent Then
+                        Dim joined = ApplyAsJoin(t.IsWord("OUTER"), Rewrite(nodes(i + 2).Kids), nodes(aliasAt).T.Text)
+                        If joined IsNot Nothing Then
+                            out.Add(joined) : i = aliasAt + 1 : Continue While
+                        End If
+                    End If
+                End If
                 If t.IsWord("COLLATE") Then i += 2 : Continue While
                 If t.IsWord("CURRENT_TIMESTAMP") Then out.AddRange(Now_(True)) : i += 1 : Continue While
                 If t.Kind = TokKind.Var Then
@@ -457,6 +466,28 @@ Namespace SqlServer
         Private Shared Function IsKeywordBeforeGroup(t As Tok) As Boolean
             Return t.IsWord("IN", "EXISTS", "AS", "VALUES", "AND", "OR", "NOT", "ON", "FROM", "JOIN", "SELECT", "WHERE", "THEN", "ELSE", "WHEN", "OVER", "INTO", "TABLE", "BY",
                             "KEY", "UNION", "ALL", "IS", "LIKE", "BETWEEN", "CASE", "END", "SET", "RETURN", "TOP", "APPLY", "WITH", "REFERENCES", "DEFAULT", "CHECK", "UNIQUE", "INCLUDE", "IF", "PRINT", "OUTPUT", "EXEC", "EXECUTE", "USING", "DISTINCT")
+        End Function
+
+        ''' <summary>OUTER/CROSS APPLY (SELECT [TOP n] cols FROM table [alias] [WHERE …] [ORDER BY …]) as a LEFT/INNER JOIN of the table on the rowids
+        ''' the correlated query picks (SQLite has no APPLY); Nothing for other shapes (joins, grouping, aggregates).</summary>
+        Private Shared Function ApplyAsJoin(outer As Boolean, inner As List(Of Node), applyAlias As String) As Node
+            If inner.Count = 0 OrElse Not inner(0).IsWord("SELECT") Then Return Nothing
+            Dim fromAt = inner.FindIndex(Function(x) x.IsWord("FROM"))
+            If fromAt < 0 Then Return Nothing
+            Dim restAt = inner.FindIndex(fromAt, Function(x) x.IsWord("WHERE", "ORDER", "LIMIT", "GROUP", "HAVING", "JOIN", "UNION") OrElse x.IsKind(TokKind.Comma))
+            If restAt < 0 Then restAt = inner.Count
+            If restAt < inner.Count AndAlso Not inner(restAt).IsWord("WHERE", "ORDER", "LIMIT") Then Return Nothing
+            If inner.Skip(restAt).Any(Function(x) x.IsWord("GROUP", "HAVING", "JOIN", "UNION")) Then Return Nothing
+            Dim selectList = inner.GetRange(1, fromAt - 1)
+            If selectList.Count > 0 AndAlso selectList(0).IsWord("DISTINCT") Then Return Nothing
+            For k = 0 To selectList.Count - 2
+                If selectList(k).IsWord("COUNT", "SUM", "MIN", "MAX", "AVG") AndAlso selectList(k + 1).IsGroup Then Return Nothing
+            Next
+            Dim tableRef = inner.GetRange(fromAt + 1, restAt - fromAt - 1)
+            If tableRef.Count = 0 OrElse tableRef.Any(Function(x) x.IsGroup) Then Return Nothing
+            Dim innerAlias = Emit({tableRef.Last()})
+            Return Raw(If(outer, "LEFT", "INNER") & " JOIN (SELECT " & Emit(selectList) & ", " & innerAlias & ".rowid AS [__rid] FROM " & Emit(tableRef) & ") AS " & applyAlias &
+                       " ON " & applyAlias & ".[__rid] IN (SELECT " & innerAlias & ".rowid FROM " & Emit(tableRef) & " " & Emit(inner.Skip(restAt)) & ")")
         End Function
 
         Private Function Now_(local As Boolean) As List(Of Node)
