@@ -171,7 +171,7 @@ Namespace SqlServer
                     w.Done(doneToken, DoneMore, 0, 0)
                 Case "DROP" : RunDrop(toks, nodes)
                     w.Done(doneToken, DoneMore, 0, 0)
-                Case "ALTER" : RunAlter(toks, nodes)
+                Case "ALTER" : RunAlter(toks, nodes, w)
                     w.Done(doneToken, DoneMore, 0, 0)
                 Case "EXEC", "EXECUTE" : RunExec(nodes.Skip(1).ToList(), w, inProc)
                 Case "DBCC"
@@ -642,14 +642,15 @@ Namespace SqlServer
                     If onAt > 0 Then rest = rest.Take(onAt).ToList()
                     If rest.Count = 3 AndAlso rest(1).IsKind(TokKind.Dot) Then rest = rest.Skip(2).ToList()
                     RunSql("DROP INDEX " & Emit(rest))
-                Case "PROC", "PROCEDURE"
+                Case "PROC", "PROCEDURE", "FUNCTION"
                     Dim name = nodes.Last().T.Name
-                    Dim f = server.ProcedureFile(Database, name)
+                    Dim f = If(what = "FUNCTION", server.FunctionFile(Database, name), server.ProcedureFile(Database, name))
                     If File.Exists(f) Then File.Delete(f)
             End Select
         End Sub
 
-        Private Sub RunAlter(toks As List(Of Tok), nodes As List(Of Node))
+        Private Sub RunAlter(toks As List(Of Tok), nodes As List(Of Node), w As TokenWriter)
+            If toks(1).IsWord("PROC", "PROCEDURE", "FUNCTION") Then RunCreate(toks, nodes, w) : Return
             If Not toks(1).IsWord("TABLE") Then Return
             Dim addAt = nodes.FindIndex(Function(x) x.IsWord("ADD"))
             If addAt < 0 OrElse (addAt + 1 < nodes.Count AndAlso nodes(addAt + 1).IsWord("CONSTRAINT", "PRIMARY", "FOREIGN", "UNIQUE", "CHECK", "DEFAULT")) Then Return
