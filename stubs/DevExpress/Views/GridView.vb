@@ -532,8 +532,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                     Dim c = CType(dc.Tag, GridColumn)
                     If c.Fixed = FixedStyle.Right Then dc.DisplayIndex = g.Columns.Count - 1
                 Next
-                g.RowCount = 0
-                g.RowCount = Rows.Count
+                SetGridRowCount()
                 If focusCol IsNot Nothing Then _focusedColumn = focusCol
                 MoveGridFocus(FocusedRowHandle)
                 UpdateFooter()
@@ -547,8 +546,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If Not Shown Then Return
             _syncing = True
             Try
-                _attachedGrid.RowCount = 0
-                _attachedGrid.RowCount = Rows.Count
+                SetGridRowCount()
                 For Each dc As DataGridViewColumn In _attachedGrid.Columns
                     Dim c = CType(dc.Tag, GridColumn)
                     dc.HeaderCell.SortGlyphDirection = If(c.SortOrder = ColumnSortOrder.Ascending, SortOrder.Ascending, If(c.SortOrder = ColumnSortOrder.Descending, SortOrder.Descending, SortOrder.None))
@@ -558,6 +556,17 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End Try
             UpdateFooter()
             _attachedGrid.Invalidate()
+        End Sub
+
+        ''' <summary>Gives the DataGridView one row per shown row (it needs columns for that).</summary>
+        Private Sub SetGridRowCount()
+            Dim g = _attachedGrid
+            If g.Columns.Count = 0 Then
+                If g.RowCount > 0 Then g.Rows.Clear()
+                Return
+            End If
+            g.Rows.Clear()
+            If Rows.Count > 0 Then g.RowCount = Rows.Count
         End Sub
 
         Friend Overrides Sub RefreshRowsDisplay()

@@ -226,10 +226,10 @@ Namespace DevExpress.XtraGrid.Views.Base
             _list = Nothing
             _props = Nothing
             If _listSource IsNot Nothing Then
-                Dim raw = ListBindingHelper.GetList(_listSource, dataMember)
+                Dim raw = ResolveList(_listSource, dataMember)
                 If TypeOf raw Is IList Then
                     _list = CType(raw, IList)
-                    _props = ListBindingHelper.GetListItemProperties(_listSource, dataMember, Nothing)
+                    _props = ItemProperties(_list)
                 ElseIf TypeOf raw Is IEnumerable Then
                     Dim items As New ArrayList()
                     For Each o In CType(raw, IEnumerable)
@@ -261,6 +261,39 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Get
         End Property
 
+        ''' <summary>The list under a data source: a DataTable's view, a DataSet's table (DataMember), or the source itself.</summary>
+        Friend Shared Function ResolveList(source As Object, dataMember As String) As Object
+            Dim ds = TryCast(source, DataSet)
+            If ds IsNot Nothing Then
+                If Not String.IsNullOrEmpty(dataMember) AndAlso ds.Tables.Contains(dataMember) Then Return ds.Tables(dataMember).DefaultView
+                Return If(ds.Tables.Count > 0, ds.Tables(0).DefaultView, Nothing)
+            End If
+            Dim ls = TryCast(source, IListSource)
+            If ls IsNot Nothing Then Return ls.GetList()
+            Return source
+        End Function
+
+        ''' <summary>The fields of a list's items (typed lists, the indexer's type, the generic element type, or the first item).</summary>
+        Friend Shared Function ItemProperties(list As Object) As PropertyDescriptorCollection
+            If list Is Nothing Then Return New PropertyDescriptorCollection(Nothing)
+            Dim tl = TryCast(list, ITypedList)
+            If tl IsNot Nothing Then
+                Try
+                    Return tl.GetItemProperties(Nothing)
+                Catch ex As Exception
+                End Try
+            End If
+            Dim et = ElementType(list.GetType())
+            If et Is Nothing Then
+                Dim indexer = list.GetType().GetProperty("Item", New Type() {GetType(Integer)})
+                If indexer IsNot Nothing AndAlso indexer.PropertyType IsNot GetType(Object) Then et = indexer.PropertyType
+            End If
+            If et IsNot Nothing Then Return TypeDescriptor.GetProperties(et)
+            Dim l = TryCast(list, IList)
+            If l IsNot Nothing AndAlso l.Count > 0 AndAlso l(0) IsNot Nothing Then Return TypeDescriptor.GetProperties(l(0))
+            Return New PropertyDescriptorCollection(Nothing)
+        End Function
+
         Private Shared Function ElementType(t As Type) As Type
             For Each i In t.GetInterfaces().Concat({t})
                 If i.IsGenericType AndAlso i.GetGenericTypeDefinition() Is GetType(IEnumerable(Of )) Then
@@ -277,7 +310,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 Case ListChangedType.ItemChanged
                     RefreshRowsDisplay()
                 Case ListChangedType.PropertyDescriptorAdded, ListChangedType.PropertyDescriptorChanged, ListChangedType.PropertyDescriptorDeleted
-                    _props = ListBindingHelper.GetListItemProperties(_listSource, If(GridControl IsNot Nothing, GridControl.DataMember, ""), Nothing)
+                    _props = ItemProperties(_list)
                     RebuildRows(False)
                 Case Else
                     RebuildRows(False)
@@ -292,6 +325,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         ''' <summary>Creates one visible column per field of the bound rows, replacing the columns there were.</summary>
         Public Overridable Sub PopulateColumns()
             _columnsLock += 1
+            BeginSort()
             Try
                 Columns.Clear()
                 If _props IsNot Nothing Then
@@ -304,6 +338,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 End If
             Finally
                 _columnsLock -= 1
+                EndSort()
             End Try
             OnColumnsChanged()
         End Sub
@@ -316,7 +351,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             End If
             Dim saved = _props
             Try
-                _props = If(dataSource Is Nothing, Nothing, ListBindingHelper.GetListItemProperties(dataSource))
+                _props = If(dataSource Is Nothing, Nothing, ItemProperties(ResolveList(dataSource, "")))
                 PopulateColumns()
             Finally
                 _props = If(saved, _props)
@@ -1044,6 +1079,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             MyBase.EndInit()
             NormalizeVisibleIndexes(Nothing)
             If GridControl IsNot Nothing AndAlso GridControl.MainView Is Me AndAlso Not GridControl.Initializing Then
+                Attach()
                 OnGridDataSourceChanged()
                 OnColumnsLayoutChanged()
             End If

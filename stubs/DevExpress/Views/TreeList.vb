@@ -781,7 +781,7 @@ Namespace DevExpress.XtraTreeList
                 If TypeOf _dataSource Is IVirtualTreeListData Then
                     AddVirtualChildren(CType(_dataSource, IVirtualTreeListData), Nothing, 0)
                 ElseIf _dataSource IsNot Nothing Then
-                    Dim list = TryCast(ListBindingHelper.GetList(_dataSource), IEnumerable)
+                    Dim list = TryCast(XtraGrid.Views.Base.ColumnView.ResolveList(_dataSource, ""), IEnumerable)
                     If list IsNot Nothing Then LoadList(list)
                 End If
                 For Each n In Nodes
@@ -812,7 +812,7 @@ Namespace DevExpress.XtraTreeList
         Private Sub LoadList(list As IEnumerable)
             Dim items = list.Cast(Of Object)().ToList()
             If items.Count = 0 Then Return
-            _props = ListBindingHelper.GetListItemProperties(_dataSource)
+            _props = XtraGrid.Views.Base.ColumnView.ItemProperties(list)
             Dim keyPd = _props.Find(KeyFieldName, True)
             Dim parentPd = _props.Find(ParentFieldName, True)
             If keyPd Is Nothing OrElse parentPd Is Nothing Then
