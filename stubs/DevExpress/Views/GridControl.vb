@@ -65,7 +65,20 @@ Namespace DevExpress.XtraGrid
             EmbeddedNavigator = New GridEmbeddedNavigator()
             LookAndFeel = New Global.DevExpress.LookAndFeel.UserLookAndFeel()
             Size = New Size(400, 200)
+            AddHandler Grid.Click, Sub(sender, e) OnClick(e)
+            AddHandler Grid.DoubleClick, Sub(sender, e) OnDoubleClick(e)
+            AddHandler Grid.MouseDown, Sub(sender, e) OnMouseDown(Shifted(e))
+            AddHandler Grid.MouseUp, Sub(sender, e) OnMouseUp(Shifted(e))
+            AddHandler Grid.MouseMove, Sub(sender, e) OnMouseMove(Shifted(e))
+            AddHandler Grid.MouseLeave, Sub(sender, e) OnMouseLeave(e)
+            AddHandler Grid.KeyDown, Sub(sender, e) OnKeyDown(e)
+            AddHandler Grid.KeyUp, Sub(sender, e) OnKeyUp(e)
+            AddHandler Grid.KeyPress, Sub(sender, e) OnKeyPress(e)
         End Sub
+
+        Private Function Shifted(e As MouseEventArgs) As MouseEventArgs
+            Return New MouseEventArgs(e.Button, e.Clicks, e.X + Grid.Left, e.Y + Grid.Top, e.Delta)
+        End Function
 
         Public ReadOnly Property ViewCollection As ViewRepositoryCollection
             Get
@@ -84,7 +97,19 @@ Namespace DevExpress.XtraGrid
         Public ReadOnly Property LookAndFeel As Global.DevExpress.LookAndFeel.UserLookAndFeel
         Public Property UseEmbeddedNavigator As Boolean
         Public Property ShowOnlyPredefinedDetails As Boolean
+        Private _toolTipController As Utils.ToolTipController
+
+        ''' <summary>Tool tips for the grid: the controller hears the grid's mouse moves.</summary>
         Public Property ToolTipController As Utils.ToolTipController
+            Get
+                Return _toolTipController
+            End Get
+            Set(value As Utils.ToolTipController)
+                If _toolTipController IsNot Nothing Then _toolTipController.RemoveClientControl(Me)
+                _toolTipController = value
+                If value IsNot Nothing Then value.AddClientControl(Me)
+            End Set
+        End Property
 
         ''' <summary>The shown view; one is made (CreateDefaultView) when none is given.</summary>
         Public Property MainView As BaseView

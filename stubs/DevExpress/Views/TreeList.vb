@@ -713,7 +713,18 @@ Namespace DevExpress.XtraTreeList
         Public ReadOnly Property OptionsSelection As New TreeListOptionsSelection
         Public ReadOnly Property Appearance As New TreeListAppearanceCollection
         Public ReadOnly Property FormatConditions As New StyleFormatConditions.StyleFormatConditionCollection
+        Private _toolTipController As ToolTipController
+
         Public Property ToolTipController As ToolTipController
+            Get
+                Return _toolTipController
+            End Get
+            Set(value As ToolTipController)
+                If _toolTipController IsNot Nothing Then _toolTipController.RemoveClientControl(Me)
+                _toolTipController = value
+                If value IsNot Nothing Then value.AddClientControl(Me)
+            End Set
+        End Property
         Public Property StateImageList As Object
         Public Property SelectImageList As Object
         Public Property KeyFieldName As String = "ID"
