@@ -605,3 +605,49 @@ Namespace DevExpress.XtraEditors.Controls
     Public Delegate Sub BaseContainerValidateEditorEventHandler(sender As Object, e As BaseContainerValidateEditorEventArgs)
 
 End Namespace
+
+Namespace DevExpress.XtraGrid.Views.BandedGrid
+
+    ''' <summary>A band: a captioned group of columns over a banded view.</summary>
+    Public Class GridBand
+        Inherits Component
+        Public Property Caption As String = ""
+        Public Property Name As String = ""
+        Public Property Visible As Boolean = True
+        Public Property VisibleIndex As Integer
+        Public Property Width As Integer = 75
+        Public ReadOnly Property Columns As New List(Of BandedGridColumn)
+        Public ReadOnly Property Children As New GridBandCollection
+    End Class
+
+    Public Class GridBandCollection
+        Inherits System.Collections.ObjectModel.Collection(Of GridBand)
+        Public Sub AddRange(bands As GridBand())
+            For Each b In bands
+                Add(b)
+            Next
+        End Sub
+    End Class
+
+    Public Class BandedGridColumn
+        Inherits GridColumn
+        Public Property OwnerBand As GridBand
+    End Class
+
+    ''' <summary>A grid view whose columns are grouped under bands (the rows show as in a GridView).</summary>
+    Public Class BandedGridView
+        Inherits Grid.GridView
+        Public Sub New()
+        End Sub
+        Public Sub New(grid As GridControl)
+            MyBase.New(grid)
+        End Sub
+        Protected Overrides ReadOnly Property ViewName As String
+            Get
+                Return "BandedGridView"
+            End Get
+        End Property
+        Public ReadOnly Property Bands As New GridBandCollection
+    End Class
+
+End Namespace
