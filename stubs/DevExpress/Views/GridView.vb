@@ -487,52 +487,43 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 g.DefaultCellStyle.Font = Appearance.Row.Font
                 g.ColumnHeadersDefaultCellStyle.Font = Appearance.HeaderPanel.Font
                 g.ColumnHeadersDefaultCellStyle.WrapMode = If(Appearance.HeaderPanel.TextOptions.WordWrap = WordWrap.Wrap, DataGridViewTriState.True, DataGridViewTriState.False)
-                g.Columns.Clear()
                 g.AutoSizeColumnsMode = If(OptionsView.ColumnAutoWidth, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
-                For Each c In VisibleColumnsInternal()
-                    Dim dc As DataGridViewColumn
-                    Dim t = If(Nullable.GetUnderlyingType(c.ColumnType), c.ColumnType)
-                    If TypeOf c.ColumnEdit Is XtraEditors.Repository.RepositoryItemCheckEdit OrElse (c.ColumnEdit Is Nothing AndAlso t Is GetType(Boolean)) Then
-                        dc = New DataGridViewCheckBoxColumn() With {.ThreeState = c.ColumnType IsNot GetType(Boolean)}
-                    Else
-                        dc = New DataGridViewTextBoxColumn()
-                    End If
-                    dc.Name = If(String.IsNullOrEmpty(c.Name), c.FieldName, c.Name)
-                    dc.HeaderText = If(c.OptionsColumn.ShowCaption, c.GetCaption(), "")
-                    dc.ToolTipText = c.ToolTip
-                    dc.Tag = c
-                    dc.SortMode = DataGridViewColumnSortMode.Programmatic
-                    dc.MinimumWidth = Math.Max(2, c.MinWidth)
-                    dc.Width = If(c.MaxWidth > 0, Math.Min(c.Width, c.MaxWidth), c.Width)
-                    dc.FillWeight = Math.Max(1, c.Width)
-                    dc.Resizable = If(c.OptionsColumn.AllowSize AndAlso Not c.OptionsColumn.FixedWidth, DataGridViewTriState.True, DataGridViewTriState.False)
-                    If c.OptionsColumn.FixedWidth Then dc.AutoSizeMode = DataGridViewAutoSizeColumnMode.None
-                    Dim pd = FindProperty(c.FieldName)
-                    dc.ReadOnly = Not editable OrElse Not c.OptionsColumn.AllowEdit OrElse c.OptionsColumn.ReadOnly OrElse pd Is Nothing OrElse pd.IsReadOnly
-                    If t IsNot GetType(Object) AndAlso TypeOf dc Is DataGridViewTextBoxColumn Then dc.ValueType = t
-                    dc.Frozen = c.Fixed = FixedStyle.Left
-                    Dim al = c.AppearanceCell.TextOptions.HAlignment
-                    If al = HorzAlignment.Far Then
-                        dc.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
-                    ElseIf al = HorzAlignment.Center Then
-                        dc.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-                    ElseIf al = HorzAlignment.Near Then
-                        dc.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
-                    End If
-                    Dim hal = c.AppearanceHeader.TextOptions.HAlignment
-                    If hal = HorzAlignment.Far Then dc.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleRight
-                    If hal = HorzAlignment.Center Then dc.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
-                    If c.AppearanceHeader.Options.UseFont Then dc.HeaderCell.Style.Font = c.AppearanceHeader.Font
-                    If c.AppearanceHeader.TextOptions.WordWrap = WordWrap.Wrap Then dc.HeaderCell.Style.WrapMode = DataGridViewTriState.True
-                    If c.SortOrder = ColumnSortOrder.Ascending Then dc.HeaderCell.SortGlyphDirection = SortOrder.Ascending
-                    If c.SortOrder = ColumnSortOrder.Descending Then dc.HeaderCell.SortGlyphDirection = SortOrder.Descending
-                    g.Columns.Add(dc)
-                Next
-                For Each dc As DataGridViewColumn In g.Columns
-                    Dim c = CType(dc.Tag, GridColumn)
-                    If c.Fixed = FixedStyle.Right Then dc.DisplayIndex = g.Columns.Count - 1
-                Next
-                SetGridRowCount()
+                Dim wanted = VisibleColumnsInternal()
+                Dim same = wanted.Count = g.Columns.Count
+                If same Then
+                    For i = 0 To wanted.Count - 1
+                        Dim dc = g.Columns(i)
+                        If dc.Tag IsNot wanted(i) OrElse (TypeOf dc Is DataGridViewCheckBoxColumn) <> ShowsCheckBox(wanted(i)) Then same = False : Exit For
+                    Next
+                End If
+                If same Then
+                    For i = 0 To wanted.Count - 1
+                        ApplyColumn(g.Columns(i), wanted(i), editable)
+                    Next
+                Else
+                    ' Rows go first: a DataGridView adds a cell to every row for each column added.
+                    g.Rows.Clear()
+                    g.Columns.Clear()
+                    For Each c In wanted
+                        Dim dc As DataGridViewColumn
+                        If ShowsCheckBox(c) Then
+                            dc = New DataGridViewCheckBoxColumn() With {.ThreeState = c.ColumnType IsNot GetType(Boolean)}
+                        Else
+                            dc = New DataGridViewTextBoxColumn()
+                            Dim t = If(Nullable.GetUnderlyingType(c.ColumnType), c.ColumnType)
+                            If t IsNot GetType(Object) Then dc.ValueType = t
+                        End If
+                        dc.Tag = c
+                        dc.SortMode = DataGridViewColumnSortMode.Programmatic
+                        ApplyColumn(dc, c, editable)
+                        g.Columns.Add(dc)
+                    Next
+                    For Each dc As DataGridViewColumn In g.Columns
+                        Dim c = CType(dc.Tag, GridColumn)
+                        If c.Fixed = FixedStyle.Right Then dc.DisplayIndex = g.Columns.Count - 1
+                    Next
+                End If
+                If g.RowCount <> Rows.Count Then SetGridRowCount()
                 If focusCol IsNot Nothing Then _focusedColumn = focusCol
                 MoveGridFocus(FocusedRowHandle)
                 UpdateFooter()
@@ -540,6 +531,39 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 _syncing = False
             End Try
             g.Invalidate()
+        End Sub
+
+        Private Shared Function ShowsCheckBox(c As GridColumn) As Boolean
+            Dim t = If(Nullable.GetUnderlyingType(c.ColumnType), c.ColumnType)
+            Return TypeOf c.ColumnEdit Is XtraEditors.Repository.RepositoryItemCheckEdit OrElse (c.ColumnEdit Is Nothing AndAlso t Is GetType(Boolean))
+        End Function
+
+        ''' <summary>Copies a GridColumn's caption, width, edit and alignment settings to its DataGridView column.</summary>
+        Private Sub ApplyColumn(dc As DataGridViewColumn, c As GridColumn, editable As Boolean)
+            dc.Name = If(String.IsNullOrEmpty(c.Name), c.FieldName, c.Name)
+            dc.HeaderText = If(c.OptionsColumn.ShowCaption, c.GetCaption(), "")
+            dc.ToolTipText = c.ToolTip
+            dc.MinimumWidth = Math.Max(2, c.MinWidth)
+            Dim w = If(c.MaxWidth > 0, Math.Min(c.Width, c.MaxWidth), c.Width)
+            If dc.Width <> w Then dc.Width = w
+            dc.FillWeight = Math.Max(1, c.Width)
+            dc.Resizable = If(c.OptionsColumn.AllowSize AndAlso Not c.OptionsColumn.FixedWidth, DataGridViewTriState.True, DataGridViewTriState.False)
+            If c.OptionsColumn.FixedWidth Then dc.AutoSizeMode = DataGridViewAutoSizeColumnMode.None
+            Dim pd = FindProperty(c.FieldName)
+            dc.ReadOnly = Not editable OrElse Not c.OptionsColumn.AllowEdit OrElse c.OptionsColumn.ReadOnly OrElse pd Is Nothing OrElse pd.IsReadOnly
+            dc.Frozen = c.Fixed = FixedStyle.Left
+            Select Case c.AppearanceCell.TextOptions.HAlignment
+                Case HorzAlignment.Far : dc.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+                Case HorzAlignment.Center : dc.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+                Case HorzAlignment.Near : dc.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
+            End Select
+            Select Case c.AppearanceHeader.TextOptions.HAlignment
+                Case HorzAlignment.Far : dc.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleRight
+                Case HorzAlignment.Center : dc.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
+            End Select
+            If c.AppearanceHeader.Options.UseFont Then dc.HeaderCell.Style.Font = c.AppearanceHeader.Font
+            If c.AppearanceHeader.TextOptions.WordWrap = WordWrap.Wrap Then dc.HeaderCell.Style.WrapMode = DataGridViewTriState.True
+            dc.HeaderCell.SortGlyphDirection = If(c.SortOrder = ColumnSortOrder.Ascending, SortOrder.Ascending, If(c.SortOrder = ColumnSortOrder.Descending, SortOrder.Descending, SortOrder.None))
         End Sub
 
         Friend Overrides Sub OnRowsRebuilt()
@@ -621,6 +645,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 MoveGridFocus(FocusedRowHandle)
                 If prev IsNot value Then RaiseFocusedColumnChanged(prev, value)
             End Set
+        End Property
+
+        Friend Overrides ReadOnly Property MultiSelectOn As Boolean
+            Get
+                Return OptionsSelection.MultiSelect
+            End Get
         End Property
 
         Friend Overrides Function SelectedHandles() As List(Of Integer)

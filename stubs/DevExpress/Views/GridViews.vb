@@ -698,6 +698,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Friend Sub RebuildRows(reset As Boolean)
             If _sortLock > 0 OrElse Initializing Then Return
             Dim focusedItem = If(reset, Nothing, GetRow(_focused))
+            Dim selectedItems = If(reset, New List(Of Object), SelectedHandles().Select(Function(h) GetRow(h)).Where(Function(o) o IsNot Nothing).ToList())
             Dim newRows As New List(Of Integer)
             If _list IsNot Nothing Then
                 For i = 0 To _list.Count - 1
@@ -729,7 +730,19 @@ Namespace DevExpress.XtraGrid.Views.Base
             If newFocus = InvalidRowHandle AndAlso Rows.Count > 0 Then newFocus = If(_focused >= 0 AndAlso _focused < Rows.Count AndAlso Not reset, _focused, 0)
             OnRowsRebuilt()
             SetFocusedRowCore(newFocus, True)
+            If selectedItems.Count > 0 AndAlso MultiSelectOn Then
+                Dim keep As New HashSet(Of Object)(selectedItems)
+                For h = 0 To Rows.Count - 1
+                    SetRowSelected(h, keep.Contains(_list(Rows(h))))
+                Next
+            End If
         End Sub
+
+        Friend Overridable ReadOnly Property MultiSelectOn As Boolean
+            Get
+                Return False
+            End Get
+        End Property
 
         Private Function SortKey(item As Object, listIndex As Integer, c As GridColumn) As Object
             If c.SortMode = ColumnSortMode.DisplayText Then Return DisplayTextOf(item, listIndex, c)
