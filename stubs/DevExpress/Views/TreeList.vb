@@ -725,7 +725,17 @@ Namespace DevExpress.XtraTreeList
                 If value IsNot Nothing Then value.AddClientControl(Me)
             End Set
         End Property
+        Private _stateImageList As Object
+
         Public Property StateImageList As Object
+            Get
+                Return _stateImageList
+            End Get
+            Set(value As Object)
+                _stateImageList = value
+                RefreshView()
+            End Set
+        End Property
         Public Property SelectImageList As Object
         Public Property KeyFieldName As String = "ID"
         Public Property ParentFieldName As String = "ParentID"
