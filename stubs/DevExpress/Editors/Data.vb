@@ -29,12 +29,6 @@ Namespace DevExpress.Data
         [Object] = 6
     End Enum
 
-    Public Enum CollectionChangeActionEx
-        Add = 1
-        Remove = 2
-        Refresh = 3
-    End Enum
-
     ''' <summary>Which rows were (un)selected: the row handle, or a refresh of the whole selection.</summary>
     Public Class SelectionChangedEventArgs
         Inherits EventArgs
@@ -53,10 +47,6 @@ Namespace DevExpress.Data
     End Class
 
     Public Delegate Sub SelectionChangedEventHandler(sender As Object, e As SelectionChangedEventArgs)
-
-    Public Enum UnboundSource
-        Auto = 0
-    End Enum
 
 End Namespace
 
@@ -110,20 +100,8 @@ Namespace DevExpress.LookAndFeel
         End Property
 
         Public Property UseDefaultLookAndFeel As Boolean = True
-        Public Property UseWindowsXPTheme As Boolean
         Public Property Style As LookAndFeelStyle = LookAndFeelStyle.Skin
         Public Property SkinName As String = "DevExpress Style"
-
-        Public Sub SetSkinStyle(skinName As String)
-            Me.SkinName = skinName
-            Style = LookAndFeelStyle.Skin
-            UseDefaultLookAndFeel = False
-        End Sub
-
-        Public Sub SetFlatStyle()
-            Style = LookAndFeelStyle.Flat
-            UseDefaultLookAndFeel = False
-        End Sub
 
         Public Sub Assign(source As UserLookAndFeel)
             If source Is Nothing Then Return
@@ -132,52 +110,14 @@ Namespace DevExpress.LookAndFeel
             SkinName = source.SkinName
         End Sub
 
-        Public ReadOnly Property ActiveSkinName As String
-            Get
-                If UseDefaultLookAndFeel AndAlso Me IsNot fDefault Then Return fDefault.SkinName
-                Return SkinName
-            End Get
-        End Property
-    End Class
-
-    Public Class DefaultLookAndFeel
-        Inherits Component
-
-        Public Sub New()
-        End Sub
-
-        Public Sub New(container As IContainer)
-            If container IsNot Nothing Then container.Add(Me)
-        End Sub
-
-        Public ReadOnly Property LookAndFeel As UserLookAndFeel
-            Get
-                Return UserLookAndFeel.Default
-            End Get
-        End Property
     End Class
 
 End Namespace
 
 Namespace DevExpress.Skins
 
+    ''' <summary>The skin manager (the programs only import this namespace).</summary>
     Public Class SkinManager
-        Private Shared ReadOnly fDefault As New SkinManager
-
-        Public Shared ReadOnly Property [Default] As SkinManager
-            Get
-                Return fDefault
-            End Get
-        End Property
-
-        Public Shared Sub EnableFormSkins()
-        End Sub
-
-        Public Shared Sub EnableMdiFormSkins()
-        End Sub
-
-        Public Sub RegisterAssembly(asm As Reflection.Assembly)
-        End Sub
     End Class
 
 End Namespace

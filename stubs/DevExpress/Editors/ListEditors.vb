@@ -377,6 +377,10 @@ Namespace DevExpress.XtraEditors
 
         Private fLastIndex As Integer = -1
 
+        Protected Overrides Sub OnEditValueLoaded()
+            fLastIndex = SelectedIndex
+        End Sub
+
         Protected Overrides Sub OnEditValueChanged()
             MyBase.OnEditValueChanged()
             Dim i = SelectedIndex
@@ -396,6 +400,12 @@ Namespace DevExpress.XtraEditors
             Dim i = SelectedIndex
             If i >= 0 Then Return Properties.RaiseCustomDisplayText(Me, EditValue, Convert.ToString(GetListItems()(i)))
             Return MyBase.GetDisplayText()
+        End Function
+
+        Protected Overrides Function GetEditText() As String
+            Dim i = SelectedIndex
+            If i >= 0 Then Return Convert.ToString(GetListItems()(i))
+            Return MyBase.GetEditText()
         End Function
 
         Protected Overrides Function ParseEditText(text As String) As Object
@@ -583,16 +593,29 @@ Namespace DevExpress.XtraEditors
             Return Properties.GetDisplayText(EditValue)
         End Function
 
-        ''' <summary>The DataSource row of the value, or Nothing.</summary>
-        Public Function GetSelectedDataRow() As Object
-            Return Properties.GetRowByKeyValue(EditValue)
+        Protected Overrides Function GetEditText() As String
+            If RepositoryItem.IsNullValue(EditValue) Then Return ""
+            Return Properties.GetDisplayTextByKeyValue(EditValue)
         End Function
 
+        Protected Overrides ReadOnly Property CommitWhileTyping As Boolean
+            Get
+                Return False
+            End Get
+        End Property
+
+        ''' <summary>The value of the row whose text is the typed text, else of the first row whose text starts with it.</summary>
         Protected Overrides Function ParseEditText(text As String) As Object
             If text = "" Then Return Nothing
             Dim v = Properties.GetKeyValueByDisplayText(text)
-            If v Is Nothing Then Return EditValue
-            Return v
+            If v IsNot Nothing Then Return v
+            Dim rows = Properties.GetRows()
+            If rows IsNot Nothing Then
+                For Each r In rows
+                    If Properties.GetRowDisplayText(r).StartsWith(text, StringComparison.CurrentCultureIgnoreCase) Then Return Properties.GetRowValue(r)
+                Next
+            End If
+            Return EditValue
         End Function
 
         Public Overrides Sub Reset()

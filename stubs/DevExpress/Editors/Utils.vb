@@ -317,15 +317,6 @@ Namespace DevExpress.Utils
             End Set
         End Property
 
-        Public Property GradientMode As Drawing2D.LinearGradientMode
-            Get
-                Return fGradientMode
-            End Get
-            Set(value As Drawing2D.LinearGradientMode)
-                fGradientMode = value : OnChanged()
-            End Set
-        End Property
-
         Public ReadOnly Property Options As AppearanceOptions
             Get
                 Return fOptions
@@ -364,17 +355,9 @@ Namespace DevExpress.Utils
             OnChanged()
         End Sub
 
-        Public Function GetFont() As Font
-            Return Font
-        End Function
-
         Public Function GetForeColor() As Color
             If fForeColor.IsEmpty Then Return SystemColors.ControlText
             Return fForeColor
-        End Function
-
-        Public Function GetBackColor() As Color
-            Return fBackColor
         End Function
 
         ''' <summary>Fills the rectangle with the back colour (a gradient to BackColor2 when that is set).</summary>
@@ -530,34 +513,11 @@ Namespace DevExpress.Utils
 
         Public Property Handled As Boolean
 
-        Public Shared Function GetMouseArgs(e As MouseEventArgs) As DXMouseEventArgs
-            Dim dx = TryCast(e, DXMouseEventArgs)
-            If dx IsNot Nothing Then Return dx
-            Return New DXMouseEventArgs(e.Button, e.Clicks, e.X, e.Y, e.Delta)
-        End Function
     End Class
 
     ''' <summary>Streamed images of an ImageCollection (as a resource file holds them).</summary>
-    <Serializable>
     Public Class ImageCollectionStreamer
-        Implements Runtime.Serialization.ISerializable
-
-        Private ReadOnly fImages As New List(Of Image)
-
-        Public Sub New()
-        End Sub
-
-        Protected Sub New(info As Runtime.Serialization.SerializationInfo, context As Runtime.Serialization.StreamingContext)
-        End Sub
-
-        Public ReadOnly Property Images As List(Of Image)
-            Get
-                Return fImages
-            End Get
-        End Property
-
-        Public Sub GetObjectData(info As Runtime.Serialization.SerializationInfo, context As Runtime.Serialization.StreamingContext) Implements Runtime.Serialization.ISerializable.GetObjectData
-        End Sub
+        Public ReadOnly Property Images As New List(Of Image)
     End Class
 
     ''' <summary>The images of an ImageCollection, with a key per image.</summary>
@@ -604,9 +564,6 @@ Namespace DevExpress.Utils
             End Get
         End Property
 
-        Public Function IndexOfKey(key As String) As Integer
-            Return fKeys.IndexOf(key)
-        End Function
     End Class
 
     ''' <summary>A list of images that editors, grids and tree lists index into.</summary>
@@ -716,10 +673,6 @@ Namespace DevExpress.Utils
         End Sub
     End Class
 
-    Public Class SharedImageCollection
-        Inherits ImageCollection
-    End Class
-
     ' ---- tool tips ----
 
     Public MustInherit Class BaseToolTipItem
@@ -731,7 +684,6 @@ Namespace DevExpress.Utils
 
     Public Class ToolTipItem
         Inherits BaseToolTipItem
-        Public Property LeftIndent As Integer
     End Class
 
     Public Class ToolTipTitleItem
@@ -748,11 +700,6 @@ Namespace DevExpress.Utils
             Dim t As New ToolTipItem With {.Text = text}
             MyBase.Add(t)
             Return t
-        End Function
-        Public Function AddSeparator() As ToolTipSeparatorItem
-            Dim s As New ToolTipSeparatorItem
-            MyBase.Add(s)
-            Return s
         End Function
     End Class
 
@@ -777,7 +724,6 @@ Namespace DevExpress.Utils
 
         Public Property AllowHtmlText As DefaultBoolean = DefaultBoolean.Default
         Public Property MaxWidth As Integer
-        Public Property FixedTooltipWidth As Boolean
 
         Public Sub Setup(args As SuperToolTipSetupArgs)
             fItems.Clear()
@@ -841,7 +787,6 @@ Namespace DevExpress.Utils
         Public Property ToolTipLocation As ToolTipLocation
         Public Property IconType As ToolTipIconType
         Public Property Interval As Integer
-        Public Property ImmediateToolTip As Boolean
     End Class
 
     Public Class ToolTipControllerGetActiveObjectInfoEventArgs
@@ -889,22 +834,14 @@ Namespace DevExpress.Utils
         End Sub
 
         Private Shared ReadOnly fDefault As New ToolTipController
-        Public Shared ReadOnly Property DefaultController As ToolTipController
-            Get
-                Return fDefault
-            End Get
-        End Property
 
         Public Property AllowHtmlText As Boolean
         Public Property CloseOnClick As DefaultBoolean = DefaultBoolean.Default
         Public Property ToolTipType As ToolTipType = ToolTipType.Default
         Public Property ToolTipLocation As ToolTipLocation
         Public Property Rounded As Boolean
-        Public Property ShowBeak As Boolean
-        Public Property ShowShadow As Boolean = True
         Public Property IconType As ToolTipIconType
         Public Property Appearance As New AppearanceObject
-        Public Property AppearanceTitle As New AppearanceObject
 
         Public Property AutoPopDelay As Integer
             Get
@@ -965,12 +902,6 @@ Namespace DevExpress.Utils
             UpdateStaticTip(control)
         End Sub
 
-        Public Function GetToolTip(control As Control) As String
-            Dim t As String = Nothing
-            fTexts.TryGetValue(control, t)
-            Return t
-        End Function
-
         Public Sub SetTitle(control As Control, title As String)
             fTitles(control) = title
             UpdateStaticTip(control)
@@ -979,9 +910,6 @@ Namespace DevExpress.Utils
         Public Sub SetSuperTip(control As Control, superTip As SuperToolTip)
             fSuperTips(control) = superTip
             UpdateStaticTip(control)
-        End Sub
-
-        Public Sub SetToolTipIconType(control As Control, type As ToolTipIconType)
         End Sub
 
         Private Sub UpdateStaticTip(control As Control)
@@ -1017,11 +945,6 @@ Namespace DevExpress.Utils
 
         Public Sub ShowHint(text As String, location As Point)
             ShowHint(New ToolTipControlInfo(Nothing, text) With {.ToolTipPosition = location})
-        End Sub
-
-        Public Sub HideHint()
-            If fActiveControl IsNot Nothing Then fTip.Hide(fActiveControl)
-            fActiveObject = Nothing
         End Sub
 
         Private Sub Client_MouseMove(sender As Object, e As MouseEventArgs)
@@ -1075,20 +998,6 @@ Namespace DevExpress.Utils
         End Sub
     End Class
 
-    Public Class DefaultToolTipController
-        Inherits Component
-        Public Sub New()
-        End Sub
-        Public Sub New(container As IContainer)
-            If container IsNot Nothing Then container.Add(Me)
-        End Sub
-        Public ReadOnly Property DefaultController As ToolTipController
-            Get
-                Return ToolTipController.DefaultController
-            End Get
-        End Property
-    End Class
-
 End Namespace
 
 Namespace DevExpress.Utils.Drawing
@@ -1125,21 +1034,9 @@ Namespace DevExpress.Utils.Drawing
             Graphics.DrawImage(image, rect)
         End Sub
 
-        Public Function GetSolidBrush(color As Color) As SolidBrush
-            Return New SolidBrush(color)
-        End Function
-
         Public Sub Dispose() Implements IDisposable.Dispose
         End Sub
     End Class
-
-    Public Enum ObjectState
-        Normal = 0
-        Hot = 1
-        Pressed = 2
-        Disabled = 4
-        Selected = 8
-    End Enum
 
 End Namespace
 
@@ -1184,11 +1081,6 @@ Namespace DevExpress.Utils.Menu
         Public Property Shortcut As Shortcut
         Public Property SuperTip As SuperToolTip
 
-        ''' <summary>Acts as a click on the item.</summary>
-        Public Overridable Sub GenerateClickEvent()
-            OnClick()
-        End Sub
-
         Protected Overridable Sub OnClick()
             RaiseEvent Click(Me, EventArgs.Empty)
         End Sub
@@ -1197,47 +1089,6 @@ Namespace DevExpress.Utils.Menu
         Public Overridable Function CreateToolStripItem() As ToolStripItem
             Dim mi As New ToolStripMenuItem(Caption, Image) With {.Enabled = Enabled, .Visible = Visible, .Tag = Me}
             AddHandler mi.Click, Sub() OnClick()
-            Return mi
-        End Function
-    End Class
-
-    Public Class DXMenuCheckItem
-        Inherits DXMenuItem
-
-        Public Event CheckedChanged As EventHandler
-
-        Public Sub New()
-        End Sub
-
-        Public Sub New(caption As String)
-            MyBase.New(caption)
-        End Sub
-
-        Public Sub New(caption As String, check As Boolean)
-            MyBase.New(caption)
-            fChecked = check
-        End Sub
-
-        Private fChecked As Boolean
-        Public Property Checked As Boolean
-            Get
-                Return fChecked
-            End Get
-            Set(value As Boolean)
-                If fChecked = value Then Return
-                fChecked = value
-                RaiseEvent CheckedChanged(Me, EventArgs.Empty)
-            End Set
-        End Property
-
-        Protected Overrides Sub OnClick()
-            Checked = Not Checked
-            MyBase.OnClick()
-        End Sub
-
-        Public Overrides Function CreateToolStripItem() As ToolStripItem
-            Dim mi = DirectCast(MyBase.CreateToolStripItem(), ToolStripMenuItem)
-            mi.Checked = fChecked
             Return mi
         End Function
     End Class
@@ -1318,8 +1169,6 @@ Namespace DevExpress.Utils.Menu
             If closeUp IsNot Nothing Then AddHandler Me.CloseUp, closeUp
         End Sub
 
-        Public Property MenuViewType As Integer
-
         ''' <summary>Shows the items as a context menu at the point (control coordinates).</summary>
         Public Sub ShowPopup(control As Control, pos As Point)
             If fItemsEmpty() Then Return
@@ -1338,15 +1187,5 @@ Namespace DevExpress.Utils.Menu
     Public Interface IDXMenuManager
         Sub ShowPopupMenu(menu As DXPopupMenu, control As Control, pos As Point)
     End Interface
-
-    Public Class MenuManagerHelper
-        Public Shared Sub ShowMenu(menu As DXPopupMenu, lookAndFeel As Object, manager As IDXMenuManager, control As Control, pos As Point)
-            If manager IsNot Nothing Then
-                manager.ShowPopupMenu(menu, control, pos)
-            Else
-                menu.ShowPopup(control, pos)
-            End If
-        End Sub
-    End Class
 
 End Namespace
