@@ -305,12 +305,16 @@ Namespace DevExpress.XtraGrid.Views.Base
         End Function
 
         Private Sub OnListChanged(sender As Object, e As ListChangedEventArgs)
-            If GridControl IsNot Nothing AndAlso GridControl.InvokeRequired Then Return
+            If GridControl IsNot Nothing AndAlso GridControl.InvokeRequired Then
+                GridControl.BeginInvoke(New Action(Sub() OnListChanged(sender, e)))
+                Return
+            End If
             Select Case e.ListChangedType
                 Case ListChangedType.ItemChanged
                     RefreshRowsDisplay()
-                Case ListChangedType.PropertyDescriptorAdded, ListChangedType.PropertyDescriptorChanged, ListChangedType.PropertyDescriptorDeleted
+                Case ListChangedType.PropertyDescriptorAdded, ListChangedType.PropertyDescriptorChanged, ListChangedType.PropertyDescriptorDeleted, ListChangedType.Reset
                     _props = ItemProperties(_list)
+                    If Columns.Count = 0 AndAlso AutoPopulateColumns AndAlso _props.Count > 0 Then PopulateColumns()
                     RebuildRows(False)
                 Case Else
                     RebuildRows(False)
