@@ -52,6 +52,10 @@ Namespace DevExpress.XtraGrid.Editors
             RowsHost.Controls.Add(_grid)
             AddHandler view.DoubleClick, AddressOf View_Pick
             AddHandler view.KeyDown, AddressOf View_KeyDown
+            AddHandler Disposed, Sub()
+                                     RemoveHandler view.DoubleClick, AddressOf View_Pick
+                                     RemoveHandler view.KeyDown, AddressOf View_KeyDown
+                                 End Sub
             Dim value = fOwner.EditValue
             If value IsNot Nothing Then
                 For h = 0 To view.RowCount - 1
