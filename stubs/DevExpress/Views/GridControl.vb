@@ -61,7 +61,7 @@ Namespace DevExpress.XtraGrid
             Controls.Add(Grid)
             Controls.Add(FooterLabel)
             Controls.Add(FindPanelControl)
-            RepositoryItems = New List(Of XtraEditors.Repository.RepositoryItem)
+            RepositoryItems = New XtraEditors.Repository.RepositoryItemCollection()
             EmbeddedNavigator = New GridEmbeddedNavigator()
             LookAndFeel = New Global.DevExpress.LookAndFeel.UserLookAndFeel()
             Size = New Size(400, 200)
@@ -92,7 +92,7 @@ Namespace DevExpress.XtraGrid
             End Get
         End Property
 
-        Public ReadOnly Property RepositoryItems As List(Of XtraEditors.Repository.RepositoryItem)
+        Public ReadOnly Property RepositoryItems As XtraEditors.Repository.RepositoryItemCollection
         Public ReadOnly Property EmbeddedNavigator As GridEmbeddedNavigator
         Public ReadOnly Property LookAndFeel As Global.DevExpress.LookAndFeel.UserLookAndFeel
         Public Property UseEmbeddedNavigator As Boolean
