@@ -270,6 +270,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
             OptionsLayout = New OptionsLayoutBase()
             Appearance = New GridViewAppearances()
             AppearancePrint = New GridViewAppearances()
+            For Each a In {Appearance.Row, Appearance.HeaderPanel, Appearance.Empty, Appearance.HorzLine}
+                AddHandler a.Changed, Sub() OnColumnsChanged()
+            Next
         End Sub
 
         Public Sub New(grid As GridControl)
@@ -757,7 +760,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End If
             Dim style = e.CellStyle
             Dim app As New AppearanceObject()
-            app.Font = If(style.Font, _attachedGrid.Font)
+            app.Font = If(Appearance.Row.Options.UseFont, Appearance.Row.Font, If(style.Font, _attachedGrid.Font))
             If OptionsView.EnableAppearanceOddRow AndAlso h Mod 2 = 1 AndAlso Not Appearance.OddRow.BackColor.IsEmpty Then app.BackColor = Appearance.OddRow.BackColor
             If OptionsView.EnableAppearanceEvenRow AndAlso h Mod 2 = 0 AndAlso Not Appearance.EvenRow.BackColor.IsEmpty Then app.BackColor = Appearance.EvenRow.BackColor
             If c.AppearanceCell.Options.UseBackColor OrElse Not c.AppearanceCell.BackColor.IsEmpty Then
