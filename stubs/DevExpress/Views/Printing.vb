@@ -166,25 +166,103 @@ Namespace DevExpress.XtraPrinting
         End Sub
     End Class
 
-    ''' <summary>A PrintDocument of text lines (used by the scheduler's own printing).</summary>
-    Public Class TextLinesPrintDocument
-        Inherits Global.System.Drawing.Printing.PrintDocument
-        Private ReadOnly _source As LinesPageSource
-        Private _page As Integer
+    ''' <summary>Renders a page source to A4 page pictures (150 dpi).</summary>
+    Friend Module PageRenderer
 
-        Friend Sub New(lines As List(Of String))
-            _source = New LinesPageSource(lines)
+        Public Function Render(source As PageSource, landscape As Boolean) As List(Of Bitmap)
+            Const dpi As Integer = 150
+            Dim pw = If(landscape, 1754, 1240), ph = If(landscape, 1240, 1754)
+            Dim margin = dpi * 2 \ 3
+            Dim pages As New List(Of Bitmap)
+            Dim more = True
+            While more AndAlso pages.Count < 500
+                Dim bmp As New Bitmap(pw, ph)
+                bmp.SetResolution(dpi, dpi)
+                Using g = Graphics.FromImage(bmp)
+                    g.Clear(Color.White)
+                    g.PageUnit = GraphicsUnit.Pixel
+                    g.ScaleTransform(dpi / 100.0F, dpi / 100.0F)
+                    Dim area = New Rectangle(margin * 100 \ dpi, margin * 100 \ dpi, (pw - 2 * margin) * 100 \ dpi, (ph - 2 * margin) * 100 \ dpi)
+                    more = source.DrawPage(g, area, pages.Count)
+                End Using
+                pages.Add(bmp)
+            End While
+            Return pages
+        End Function
+
+        ''' <summary>Prints the pages; without a printer the user is told so.</summary>
+        Public Sub Print(source As PageSource, landscape As Boolean)
+            Try
+                Using doc As New PageSourceDocument(source, landscape)
+                    doc.Print()
+                End Using
+            Catch ex As Global.System.Drawing.Printing.InvalidPrinterException
+                MessageBox.Show(ex.Message, "Tisk", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            End Try
         End Sub
 
-        Protected Overrides Sub OnBeginPrint(e As Global.System.Drawing.Printing.PrintEventArgs)
-            MyBase.OnBeginPrint(e)
-            _page = 0
+        ''' <summary>Shows the pages in a preview window (page pictures, so no printer is needed).</summary>
+        Public Sub ShowPreview(source As PageSource, landscape As Boolean)
+            Dim pages = Render(source, landscape)
+            Using f As New PagePreviewForm(pages, source, landscape)
+                f.ShowDialog()
+            End Using
+            For Each p In pages
+                p.Dispose()
+            Next
+        End Sub
+    End Module
+
+    ''' <summary>A window that shows page pictures one at a time, with print and PDF export.</summary>
+    Friend Class PagePreviewForm
+        Inherits Form
+
+        Private ReadOnly _pages As List(Of Bitmap)
+        Private ReadOnly _picture As PictureBox
+        Private ReadOnly _label As ToolStripLabel
+        Private _index As Integer
+
+        Public Sub New(pages As List(Of Bitmap), source As PageSource, landscape As Boolean)
+            _pages = pages
+            Text = "Náhled"
+            Size = New Size(900, 750)
+            StartPosition = FormStartPosition.CenterParent
+            Dim panel As New Panel() With {.Dock = DockStyle.Fill, .AutoScroll = True, .BackColor = Color.Gray}
+            _picture = New PictureBox() With {.SizeMode = PictureBoxSizeMode.Zoom, .Location = New Point(10, 10)}
+            panel.Controls.Add(_picture)
+            Dim bar As New ToolStrip()
+            Dim prev As New ToolStripButton("<")
+            Dim nxt As New ToolStripButton(">")
+            _label = New ToolStripLabel()
+            Dim print As New ToolStripButton("Tisk")
+            Dim pdf As New ToolStripButton("PDF…")
+            AddHandler prev.Click, Sub() ShowPage(_index - 1)
+            AddHandler nxt.Click, Sub() ShowPage(_index + 1)
+            AddHandler print.Click, Sub() PageRenderer.Print(source, landscape)
+            AddHandler pdf.Click, Sub()
+                                      Using d As New SaveFileDialog() With {.Filter = "PDF|*.pdf", .FileName = "export.pdf"}
+                                          If d.ShowDialog(Me) = DialogResult.OK Then PdfWriter.Write(source, landscape, d.FileName)
+                                      End Using
+                                  End Sub
+            bar.Items.AddRange(New ToolStripItem() {prev, _label, nxt, New ToolStripSeparator(), print, pdf})
+            Controls.Add(panel)
+            Controls.Add(bar)
+            AddHandler panel.Resize, Sub() FitPicture(panel)
+            FitPicture(panel)
+            ShowPage(0)
         End Sub
 
-        Protected Overrides Sub OnPrintPage(e As Global.System.Drawing.Printing.PrintPageEventArgs)
-            MyBase.OnPrintPage(e)
-            e.HasMorePages = _source.DrawPage(e.Graphics, e.MarginBounds, _page)
-            _page += 1
+        Private Sub FitPicture(panel As Panel)
+            If _pages.Count = 0 Then Return
+            Dim w = Math.Max(100, panel.ClientSize.Width - 40)
+            _picture.Size = New Size(w, CInt(w * _pages(0).Height / _pages(0).Width))
+        End Sub
+
+        Private Sub ShowPage(index As Integer)
+            If _pages.Count = 0 Then Return
+            _index = Math.Max(0, Math.Min(index, _pages.Count - 1))
+            _picture.Image = _pages(_index)
+            _label.Text = String.Format("{0} / {1}", _index + 1, _pages.Count)
         End Sub
     End Class
 
@@ -192,29 +270,15 @@ Namespace DevExpress.XtraPrinting
     Friend Module PdfWriter
 
         Public Sub Write(source As PageSource, landscape As Boolean, path As String)
-            Const dpi As Integer = 150
             Dim pw = If(landscape, 1754, 1240), ph = If(landscape, 1240, 1754)
-            Dim margin = dpi * 2 \ 3
             Dim pages As New List(Of Byte())
-            Dim more = True
-            Dim index = 0
-            While more AndAlso index < 500
-                Using bmp As New Bitmap(pw, ph)
-                    bmp.SetResolution(dpi, dpi)
-                    Using g = Graphics.FromImage(bmp)
-                        g.Clear(Color.White)
-                        g.PageUnit = GraphicsUnit.Pixel
-                        g.ScaleTransform(dpi / 100.0F, dpi / 100.0F)
-                        Dim area = New Rectangle(margin * 100 \ dpi, margin * 100 \ dpi, (pw - 2 * margin) * 100 \ dpi, (ph - 2 * margin) * 100 \ dpi)
-                        more = source.DrawPage(g, area, index)
-                    End Using
-                    Using ms As New MemoryStream()
-                        bmp.Save(ms, ImageFormat.Jpeg)
-                        pages.Add(ms.ToArray())
-                    End Using
+            For Each bmp In PageRenderer.Render(source, landscape)
+                Using ms As New MemoryStream()
+                    bmp.Save(ms, ImageFormat.Jpeg)
+                    pages.Add(ms.ToArray())
                 End Using
-                index += 1
-            End While
+                bmp.Dispose()
+            Next
             WriteImages(pages, pw, ph, landscape, path)
         End Sub
 
@@ -294,17 +358,11 @@ Namespace DevExpress.XtraPrinting
         End Sub
 
         Public Sub ShowPreview()
-            Using doc As New PageSourceDocument(If(Source, New LinesPageSource(New List(Of String))), Landscape)
-                Using dlg As New PrintPreviewDialog() With {.Document = doc, .Width = 900, .Height = 700}
-                    dlg.ShowDialog()
-                End Using
-            End Using
+            PageRenderer.ShowPreview(If(Source, New LinesPageSource(New List(Of String))), Landscape)
         End Sub
 
         Public Sub Print()
-            Using doc As New PageSourceDocument(If(Source, New LinesPageSource(New List(Of String))), Landscape)
-                doc.Print()
-            End Using
+            PageRenderer.Print(If(Source, New LinesPageSource(New List(Of String))), Landscape)
         End Sub
     End Class
 
@@ -383,17 +441,11 @@ Namespace DevExpress.XtraPrinting
         End Sub
 
         Public Sub ShowPreview()
-            Using doc As New PageSourceDocument(PageSource.For(Component), PageSettings.Landscape)
-                Using dlg As New PrintPreviewDialog() With {.Document = doc, .Width = 900, .Height = 700}
-                    dlg.ShowDialog()
-                End Using
-            End Using
+            PageRenderer.ShowPreview(PageSource.For(Component), PageSettings.Landscape)
         End Sub
 
         Public Sub Print()
-            Using doc As New PageSourceDocument(PageSource.For(Component), PageSettings.Landscape)
-                doc.Print()
-            End Using
+            PageRenderer.Print(PageSource.For(Component), PageSettings.Landscape)
         End Sub
     End Class
 

@@ -958,17 +958,13 @@ Namespace DevExpress.XtraScheduler
         End Property
 
         Public Sub ShowPrintPreview()
-            Using doc = CreatePrintDocument()
-                Using dlg As New PrintPreviewDialog() With {.Document = doc, .Width = 900, .Height = 700}
-                    dlg.ShowDialog()
-                End Using
-            End Using
+            Dim link As New XtraPrinting.PrintableComponentLink() With {.Component = Me, .Landscape = True}
+            link.ShowPreview()
         End Sub
 
         Public Sub Print()
-            Using doc = CreatePrintDocument()
-                doc.Print()
-            End Using
+            Dim link As New XtraPrinting.PrintableComponentLink() With {.Component = Me, .Landscape = True}
+            link.Print()
         End Sub
 
         ''' <summary>The shown appointments as lines of text (for printing and exports).</summary>
@@ -980,9 +976,6 @@ Namespace DevExpress.XtraScheduler
             Return lines
         End Function
 
-        Friend Function CreatePrintDocument() As Global.System.Drawing.Printing.PrintDocument
-            Return New XtraPrinting.TextLinesPrintDocument(PrintLines())
-        End Function
     End Class
 
     ''' <summary>A month calendar that moves its scheduler to the picked date.</summary>
