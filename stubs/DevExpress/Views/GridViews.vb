@@ -220,6 +220,7 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Friend Overrides Sub OnGridDataSourceChanged()
             If _bindingList IsNot Nothing Then RemoveHandler _bindingList.ListChanged, AddressOf OnListChanged
+            If TypeOf _listSource Is BindingSource Then RemoveHandler CType(_listSource, BindingSource).PositionChanged, AddressOf OnPositionChanged
             _bindingList = Nothing
             _listSource = If(GridControl IsNot Nothing, GridControl.DataSource, Nothing)
             Dim dataMember = If(GridControl IsNot Nothing, GridControl.DataMember, "")
@@ -248,6 +249,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 End If
                 _bindingList = TryCast(_list, IBindingList)
                 If _bindingList IsNot Nothing Then AddHandler _bindingList.ListChanged, AddressOf OnListChanged
+                If TypeOf _listSource Is BindingSource Then AddHandler CType(_listSource, BindingSource).PositionChanged, AddressOf OnPositionChanged
             End If
             If _props Is Nothing Then _props = New PropertyDescriptorCollection(Nothing)
             If Columns.Count = 0 AndAlso _list IsNot Nothing AndAlso AutoPopulateColumns Then PopulateColumns()
@@ -303,6 +305,13 @@ Namespace DevExpress.XtraGrid.Views.Base
             Next
             Return Nothing
         End Function
+
+        Private Sub OnPositionChanged(sender As Object, e As EventArgs)
+            Dim bs = TryCast(sender, BindingSource)
+            If bs Is Nothing OrElse bs.Position < 0 Then Return
+            Dim h = Rows.IndexOf(bs.Position)
+            If h >= 0 AndAlso h <> _focused Then SetFocusedRowCore(h, True)
+        End Sub
 
         Private Sub OnListChanged(sender As Object, e As ListChangedEventArgs)
             If GridControl IsNot Nothing AndAlso GridControl.InvokeRequired Then
