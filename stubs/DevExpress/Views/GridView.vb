@@ -526,7 +526,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                         If c.Fixed = FixedStyle.Right Then dc.DisplayIndex = g.Columns.Count - 1
                     Next
                 End If
-                If g.RowCount <> Rows.Count Then SetGridRowCount()
+                If g.RowCount <> GridRowCount Then SetGridRowCount()
                 If focusCol IsNot Nothing Then _focusedColumn = focusCol
                 MoveGridFocus(FocusedRowHandle)
                 UpdateFooter()
@@ -593,8 +593,28 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 Return
             End If
             g.Rows.Clear()
-            If Rows.Count > 0 Then g.RowCount = Rows.Count
+            If GridRowCount > 0 Then g.RowCount = GridRowCount
         End Sub
+
+        ''' <summary>Whether an empty row for new items is shown below the rows.</summary>
+        Private ReadOnly Property ShowsNewItemRow As Boolean
+            Get
+                Return OptionsView.NewItemRowPosition <> NewItemRowPosition.None AndAlso OptionsBehavior.AllowAddRows <> DefaultBoolean.False AndAlso
+                    OptionsBehavior.Editable AndAlso Not OptionsBehavior.ReadOnly AndAlso CanAddNew
+            End Get
+        End Property
+
+        Private ReadOnly Property GridRowCount As Integer
+            Get
+                Return Rows.Count + If(ShowsNewItemRow, 1, 0)
+            End Get
+        End Property
+
+        ''' <summary>The row handle of a DataGridView row (the new-item row has NewItemRowHandle).</summary>
+        Private Function RowHandleOf(gridRow As Integer) As Integer
+            If gridRow = Rows.Count AndAlso ShowsNewItemRow Then Return NewItemRowHandle
+            Return gridRow
+        End Function
 
         Friend Overrides Sub RefreshRowsDisplay()
             If Shown Then
@@ -701,7 +721,18 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Private Sub Grid_CellValuePushed(sender As Object, e As DataGridViewCellValueEventArgs)
             Dim c = ColumnAt(e.ColumnIndex)
-            If c Is Nothing OrElse Not IsValidRowHandle(e.RowIndex) Then Return
+            If c Is Nothing Then Return
+            If RowHandleOf(e.RowIndex) = NewItemRowHandle Then
+                ' A value typed into the new-item row makes a new item; the row then shows it and a new empty row follows.
+                If AddNewListItem() <> e.RowIndex Then Return
+                _syncing = True
+                Try
+                    _attachedGrid.RowCount = GridRowCount
+                Finally
+                    _syncing = False
+                End Try
+            End If
+            If Not IsValidRowHandle(e.RowIndex) Then Return
             Dim errorText As String = Nothing
             Dim value = RaiseValidatingEditor(e.Value, errorText)
             If errorText IsNot Nothing Then
@@ -873,7 +904,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If _syncing OrElse _attachedGrid.CurrentCell Is Nothing Then Return
             Dim prevCol = _focusedColumn
             _focusedColumn = ColumnAt(_attachedGrid.CurrentCell.ColumnIndex)
-            If _attachedGrid.CurrentCell.RowIndex <> FocusedRowHandle Then SetFocusedRowCore(_attachedGrid.CurrentCell.RowIndex, False)
+            Dim h = RowHandleOf(_attachedGrid.CurrentCell.RowIndex)
+            If h <> FocusedRowHandle Then SetFocusedRowCore(h, False)
             If prevCol IsNot _focusedColumn Then RaiseFocusedColumnChanged(prevCol, _focusedColumn)
             _attachedGrid.Invalidate()
         End Sub
@@ -942,7 +974,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If c Is Nothing Then Return
             Dim r = _attachedGrid.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False)
             Dim p = ToGridPoint(r.X + e.X, r.Y + e.Y)
-            RaiseEvent RowCellClick(Me, New RowCellClickEventArgs(e.Button, e.Clicks, p.X, p.Y, e.RowIndex, c, GetRowCellValue(e.RowIndex, c)))
+            RaiseEvent RowCellClick(Me, New RowCellClickEventArgs(e.Button, e.Clicks, p.X, p.Y, RowHandleOf(e.RowIndex), c, GetRowCellValue(e.RowIndex, c)))
         End Sub
 
         Private Sub Grid_MouseDown(sender As Object, e As MouseEventArgs)
@@ -1026,7 +1058,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim ht = _attachedGrid.HitTest(p.X, p.Y)
             Select Case ht.Type
                 Case DataGridViewHitTestType.Cell
-                    info.RowHandle = ht.RowIndex
+                    info.RowHandle = RowHandleOf(ht.RowIndex)
                     info.Column = ColumnAt(ht.ColumnIndex)
                     info.HitTest = GridHitTest.RowCell
                 Case DataGridViewHitTestType.ColumnHeader

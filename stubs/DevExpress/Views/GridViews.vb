@@ -306,6 +306,32 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return Nothing
         End Function
 
+        Private _addingRow As Boolean
+
+        ''' <summary>True when the list can make new items (an IBindingList that allows new).</summary>
+        Friend ReadOnly Property CanAddNew As Boolean
+            Get
+                Dim bl = TryCast(_list, IBindingList)
+                Return bl IsNot Nothing AndAlso bl.AllowNew AndAlso Not bl.IsReadOnly
+            End Get
+        End Property
+
+        ''' <summary>Adds a new item to the list (as the new-item row does) and returns its row handle, shown last.</summary>
+        Friend Function AddNewListItem() As Integer
+            If Not CanAddNew Then Return InvalidRowHandle
+            Dim item As Object
+            _addingRow = True
+            Try
+                item = CType(_list, IBindingList).AddNew()
+            Finally
+                _addingRow = False
+            End Try
+            Dim index = _list.IndexOf(item)
+            If index < 0 Then Return InvalidRowHandle
+            Rows.Add(index)
+            Return Rows.Count - 1
+        End Function
+
         Private Sub OnPositionChanged(sender As Object, e As EventArgs)
             Dim bs = TryCast(sender, BindingSource)
             If bs Is Nothing OrElse bs.Position < 0 Then Return
@@ -318,6 +344,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 GridControl.BeginInvoke(New Action(Sub() OnListChanged(sender, e)))
                 Return
             End If
+            If _addingRow Then Return
             Select Case e.ListChangedType
                 Case ListChangedType.ItemChanged
                     RefreshRowsDisplay()
@@ -538,7 +565,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim pd = FindProperty(fieldName)
             If item Is Nothing OrElse pd Is Nothing OrElse pd.IsReadOnly Then Return
             pd.SetValue(item, ConvertTo(value, pd.PropertyType))
-            If TypeOf item Is IEditableObject AndAlso Not TypeOf item Is DataRowView Then CType(item, IEditableObject).EndEdit()
+            If TypeOf item Is IEditableObject Then CType(item, IEditableObject).EndEdit()
             RefreshRowsDisplay()
             RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(rowHandle, column, pd.GetValue(item)))
         End Sub
