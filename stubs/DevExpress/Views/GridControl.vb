@@ -286,6 +286,16 @@ Namespace DevExpress.XtraGrid
             End Get
         End Property
 
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing Then
+                For Each v In _views.OfType(Of ColumnView)().Where(Function(x) x.GridControl Is Me)
+                    v.Detach()
+                    v.ReleaseData()
+                Next
+            End If
+            MyBase.Dispose(disposing)
+        End Sub
+
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
             MyBase.OnHandleCreated(e)
             If Not Initializing Then

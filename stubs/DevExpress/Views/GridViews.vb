@@ -332,6 +332,13 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return Rows.Count - 1
         End Function
 
+        ''' <summary>Stops listening to the bound list (the grid is going away).</summary>
+        Friend Sub ReleaseData()
+            If _bindingList IsNot Nothing Then RemoveHandler _bindingList.ListChanged, AddressOf OnListChanged
+            If TypeOf _listSource Is BindingSource Then RemoveHandler CType(_listSource, BindingSource).PositionChanged, AddressOf OnPositionChanged
+            _bindingList = Nothing
+        End Sub
+
         Private Sub OnPositionChanged(sender As Object, e As EventArgs)
             Dim bs = TryCast(sender, BindingSource)
             If bs Is Nothing OrElse bs.Position < 0 Then Return
