@@ -270,6 +270,9 @@ Namespace DevExpress.XtraGrid.Views.Grid
             OptionsLayout = New OptionsLayoutBase()
             Appearance = New GridViewAppearances()
             AppearancePrint = New GridViewAppearances()
+            For Each a In {Appearance.Row, Appearance.HeaderPanel, Appearance.Empty, Appearance.HorzLine}
+                AddHandler a.Changed, Sub() OnColumnsChanged()
+            Next
         End Sub
 
         Public Sub New(grid As GridControl)
@@ -487,53 +490,43 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 g.DefaultCellStyle.Font = Appearance.Row.Font
                 g.ColumnHeadersDefaultCellStyle.Font = Appearance.HeaderPanel.Font
                 g.ColumnHeadersDefaultCellStyle.WrapMode = If(Appearance.HeaderPanel.TextOptions.WordWrap = WordWrap.Wrap, DataGridViewTriState.True, DataGridViewTriState.False)
-                g.Columns.Clear()
                 g.AutoSizeColumnsMode = If(OptionsView.ColumnAutoWidth, DataGridViewAutoSizeColumnsMode.Fill, DataGridViewAutoSizeColumnsMode.None)
-                For Each c In VisibleColumnsInternal()
-                    Dim dc As DataGridViewColumn
-                    Dim t = If(Nullable.GetUnderlyingType(c.ColumnType), c.ColumnType)
-                    If TypeOf c.ColumnEdit Is XtraEditors.Repository.RepositoryItemCheckEdit OrElse (c.ColumnEdit Is Nothing AndAlso t Is GetType(Boolean)) Then
-                        dc = New DataGridViewCheckBoxColumn() With {.ThreeState = c.ColumnType IsNot GetType(Boolean)}
-                    Else
-                        dc = New DataGridViewTextBoxColumn()
-                    End If
-                    dc.Name = If(String.IsNullOrEmpty(c.Name), c.FieldName, c.Name)
-                    dc.HeaderText = If(c.OptionsColumn.ShowCaption, c.GetCaption(), "")
-                    dc.ToolTipText = c.ToolTip
-                    dc.Tag = c
-                    dc.SortMode = DataGridViewColumnSortMode.Programmatic
-                    dc.MinimumWidth = Math.Max(2, c.MinWidth)
-                    dc.Width = If(c.MaxWidth > 0, Math.Min(c.Width, c.MaxWidth), c.Width)
-                    dc.FillWeight = Math.Max(1, c.Width)
-                    dc.Resizable = If(c.OptionsColumn.AllowSize AndAlso Not c.OptionsColumn.FixedWidth, DataGridViewTriState.True, DataGridViewTriState.False)
-                    If c.OptionsColumn.FixedWidth Then dc.AutoSizeMode = DataGridViewAutoSizeColumnMode.None
-                    Dim pd = FindProperty(c.FieldName)
-                    dc.ReadOnly = Not editable OrElse Not c.OptionsColumn.AllowEdit OrElse c.OptionsColumn.ReadOnly OrElse pd Is Nothing OrElse pd.IsReadOnly
-                    If t IsNot GetType(Object) AndAlso TypeOf dc Is DataGridViewTextBoxColumn Then dc.ValueType = t
-                    dc.Frozen = c.Fixed = FixedStyle.Left
-                    Dim al = c.AppearanceCell.TextOptions.HAlignment
-                    If al = HorzAlignment.Far Then
-                        dc.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
-                    ElseIf al = HorzAlignment.Center Then
-                        dc.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
-                    ElseIf al = HorzAlignment.Near Then
-                        dc.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
-                    End If
-                    Dim hal = c.AppearanceHeader.TextOptions.HAlignment
-                    If hal = HorzAlignment.Far Then dc.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleRight
-                    If hal = HorzAlignment.Center Then dc.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
-                    If c.AppearanceHeader.Options.UseFont Then dc.HeaderCell.Style.Font = c.AppearanceHeader.Font
-                    If c.AppearanceHeader.TextOptions.WordWrap = WordWrap.Wrap Then dc.HeaderCell.Style.WrapMode = DataGridViewTriState.True
-                    If c.SortOrder = ColumnSortOrder.Ascending Then dc.HeaderCell.SortGlyphDirection = SortOrder.Ascending
-                    If c.SortOrder = ColumnSortOrder.Descending Then dc.HeaderCell.SortGlyphDirection = SortOrder.Descending
-                    g.Columns.Add(dc)
-                Next
-                For Each dc As DataGridViewColumn In g.Columns
-                    Dim c = CType(dc.Tag, GridColumn)
-                    If c.Fixed = FixedStyle.Right Then dc.DisplayIndex = g.Columns.Count - 1
-                Next
-                g.RowCount = 0
-                g.RowCount = Rows.Count
+                Dim wanted = VisibleColumnsInternal()
+                Dim same = wanted.Count = g.Columns.Count
+                If same Then
+                    For i = 0 To wanted.Count - 1
+                        Dim dc = g.Columns(i)
+                        If dc.Tag IsNot wanted(i) OrElse (TypeOf dc Is DataGridViewCheckBoxColumn) <> ShowsCheckBox(wanted(i)) Then same = False : Exit For
+                    Next
+                End If
+                If same Then
+                    For i = 0 To wanted.Count - 1
+                        ApplyColumn(g.Columns(i), wanted(i), editable)
+                    Next
+                Else
+                    ' Rows go first: a DataGridView adds a cell to every row for each column added.
+                    g.Rows.Clear()
+                    g.Columns.Clear()
+                    For Each c In wanted
+                        Dim dc As DataGridViewColumn
+                        If ShowsCheckBox(c) Then
+                            dc = New DataGridViewCheckBoxColumn() With {.ThreeState = c.ColumnType IsNot GetType(Boolean)}
+                        Else
+                            dc = New DataGridViewTextBoxColumn()
+                            Dim t = If(Nullable.GetUnderlyingType(c.ColumnType), c.ColumnType)
+                            If t IsNot GetType(Object) Then dc.ValueType = t
+                        End If
+                        dc.Tag = c
+                        dc.SortMode = DataGridViewColumnSortMode.Programmatic
+                        ApplyColumn(dc, c, editable)
+                        g.Columns.Add(dc)
+                    Next
+                    For Each dc As DataGridViewColumn In g.Columns
+                        Dim c = CType(dc.Tag, GridColumn)
+                        If c.Fixed = FixedStyle.Right Then dc.DisplayIndex = g.Columns.Count - 1
+                    Next
+                End If
+                If g.RowCount <> GridRowCount Then SetGridRowCount()
                 If focusCol IsNot Nothing Then _focusedColumn = focusCol
                 MoveGridFocus(FocusedRowHandle)
                 UpdateFooter()
@@ -543,12 +536,44 @@ Namespace DevExpress.XtraGrid.Views.Grid
             g.Invalidate()
         End Sub
 
+        Private Shared Function ShowsCheckBox(c As GridColumn) As Boolean
+            Dim t = If(Nullable.GetUnderlyingType(c.ColumnType), c.ColumnType)
+            Return TypeOf c.ColumnEdit Is XtraEditors.Repository.RepositoryItemCheckEdit OrElse (c.ColumnEdit Is Nothing AndAlso t Is GetType(Boolean))
+        End Function
+
+        ''' <summary>Copies a GridColumn's caption, width, edit and alignment settings to its DataGridView column.</summary>
+        Private Sub ApplyColumn(dc As DataGridViewColumn, c As GridColumn, editable As Boolean)
+            dc.Name = If(String.IsNullOrEmpty(c.Name), c.FieldName, c.Name)
+            dc.HeaderText = If(c.OptionsColumn.ShowCaption, c.GetCaption(), "")
+            dc.ToolTipText = c.ToolTip
+            dc.MinimumWidth = Math.Max(2, c.MinWidth)
+            Dim w = If(c.MaxWidth > 0, Math.Min(c.Width, c.MaxWidth), c.Width)
+            If dc.Width <> w Then dc.Width = w
+            dc.FillWeight = Math.Max(1, c.Width)
+            dc.Resizable = If(c.OptionsColumn.AllowSize AndAlso Not c.OptionsColumn.FixedWidth, DataGridViewTriState.True, DataGridViewTriState.False)
+            If c.OptionsColumn.FixedWidth Then dc.AutoSizeMode = DataGridViewAutoSizeColumnMode.None
+            Dim pd = FindProperty(c.FieldName)
+            dc.ReadOnly = Not editable OrElse Not c.OptionsColumn.AllowEdit OrElse c.OptionsColumn.ReadOnly OrElse pd Is Nothing OrElse pd.IsReadOnly
+            dc.Frozen = c.Fixed = FixedStyle.Left
+            Select Case c.AppearanceCell.TextOptions.HAlignment
+                Case HorzAlignment.Far : dc.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleRight
+                Case HorzAlignment.Center : dc.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleCenter
+                Case HorzAlignment.Near : dc.DefaultCellStyle.Alignment = DataGridViewContentAlignment.MiddleLeft
+            End Select
+            Select Case c.AppearanceHeader.TextOptions.HAlignment
+                Case HorzAlignment.Far : dc.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleRight
+                Case HorzAlignment.Center : dc.HeaderCell.Style.Alignment = DataGridViewContentAlignment.MiddleCenter
+            End Select
+            If c.AppearanceHeader.Options.UseFont Then dc.HeaderCell.Style.Font = c.AppearanceHeader.Font
+            If c.AppearanceHeader.TextOptions.WordWrap = WordWrap.Wrap Then dc.HeaderCell.Style.WrapMode = DataGridViewTriState.True
+            dc.HeaderCell.SortGlyphDirection = If(c.SortOrder = ColumnSortOrder.Ascending, SortOrder.Ascending, If(c.SortOrder = ColumnSortOrder.Descending, SortOrder.Descending, SortOrder.None))
+        End Sub
+
         Friend Overrides Sub OnRowsRebuilt()
             If Not Shown Then Return
             _syncing = True
             Try
-                _attachedGrid.RowCount = 0
-                _attachedGrid.RowCount = Rows.Count
+                SetGridRowCount()
                 For Each dc As DataGridViewColumn In _attachedGrid.Columns
                     Dim c = CType(dc.Tag, GridColumn)
                     dc.HeaderCell.SortGlyphDirection = If(c.SortOrder = ColumnSortOrder.Ascending, SortOrder.Ascending, If(c.SortOrder = ColumnSortOrder.Descending, SortOrder.Descending, SortOrder.None))
@@ -559,6 +584,37 @@ Namespace DevExpress.XtraGrid.Views.Grid
             UpdateFooter()
             _attachedGrid.Invalidate()
         End Sub
+
+        ''' <summary>Gives the DataGridView one row per shown row (it needs columns for that).</summary>
+        Private Sub SetGridRowCount()
+            Dim g = _attachedGrid
+            If g.Columns.Count = 0 Then
+                If g.RowCount > 0 Then g.Rows.Clear()
+                Return
+            End If
+            g.Rows.Clear()
+            If GridRowCount > 0 Then g.RowCount = GridRowCount
+        End Sub
+
+        ''' <summary>Whether an empty row for new items is shown below the rows.</summary>
+        Private ReadOnly Property ShowsNewItemRow As Boolean
+            Get
+                Return OptionsView.NewItemRowPosition <> NewItemRowPosition.None AndAlso OptionsBehavior.AllowAddRows <> DefaultBoolean.False AndAlso
+                    OptionsBehavior.Editable AndAlso Not OptionsBehavior.ReadOnly AndAlso CanAddNew
+            End Get
+        End Property
+
+        Private ReadOnly Property GridRowCount As Integer
+            Get
+                Return Rows.Count + If(ShowsNewItemRow, 1, 0)
+            End Get
+        End Property
+
+        ''' <summary>The row handle of a DataGridView row (the new-item row has NewItemRowHandle).</summary>
+        Private Function RowHandleOf(gridRow As Integer) As Integer
+            If gridRow = Rows.Count AndAlso ShowsNewItemRow Then Return NewItemRowHandle
+            Return gridRow
+        End Function
 
         Friend Overrides Sub RefreshRowsDisplay()
             If Shown Then
@@ -614,6 +670,12 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End Set
         End Property
 
+        Friend Overrides ReadOnly Property MultiSelectOn As Boolean
+            Get
+                Return OptionsSelection.MultiSelect
+            End Get
+        End Property
+
         Friend Overrides Function SelectedHandles() As List(Of Integer)
             Dim result As New List(Of Integer)
             If Not Shown Then
@@ -659,7 +721,18 @@ Namespace DevExpress.XtraGrid.Views.Grid
 
         Private Sub Grid_CellValuePushed(sender As Object, e As DataGridViewCellValueEventArgs)
             Dim c = ColumnAt(e.ColumnIndex)
-            If c Is Nothing OrElse Not IsValidRowHandle(e.RowIndex) Then Return
+            If c Is Nothing Then Return
+            If RowHandleOf(e.RowIndex) = NewItemRowHandle Then
+                ' A value typed into the new-item row makes a new item; the row then shows it and a new empty row follows.
+                If AddNewListItem() <> e.RowIndex Then Return
+                _syncing = True
+                Try
+                    _attachedGrid.RowCount = GridRowCount
+                Finally
+                    _syncing = False
+                End Try
+            End If
+            If Not IsValidRowHandle(e.RowIndex) Then Return
             Dim errorText As String = Nothing
             Dim value = RaiseValidatingEditor(e.Value, errorText)
             If errorText IsNot Nothing Then
@@ -718,7 +791,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             End If
             Dim style = e.CellStyle
             Dim app As New AppearanceObject()
-            app.Font = If(style.Font, _attachedGrid.Font)
+            app.Font = If(Appearance.Row.Options.UseFont, Appearance.Row.Font, If(style.Font, _attachedGrid.Font))
             If OptionsView.EnableAppearanceOddRow AndAlso h Mod 2 = 1 AndAlso Not Appearance.OddRow.BackColor.IsEmpty Then app.BackColor = Appearance.OddRow.BackColor
             If OptionsView.EnableAppearanceEvenRow AndAlso h Mod 2 = 0 AndAlso Not Appearance.EvenRow.BackColor.IsEmpty Then app.BackColor = Appearance.EvenRow.BackColor
             If c.AppearanceCell.Options.UseBackColor OrElse Not c.AppearanceCell.BackColor.IsEmpty Then
@@ -831,7 +904,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If _syncing OrElse _attachedGrid.CurrentCell Is Nothing Then Return
             Dim prevCol = _focusedColumn
             _focusedColumn = ColumnAt(_attachedGrid.CurrentCell.ColumnIndex)
-            If _attachedGrid.CurrentCell.RowIndex <> FocusedRowHandle Then SetFocusedRowCore(_attachedGrid.CurrentCell.RowIndex, False)
+            Dim h = RowHandleOf(_attachedGrid.CurrentCell.RowIndex)
+            If h <> FocusedRowHandle Then SetFocusedRowCore(h, False)
             If prevCol IsNot _focusedColumn Then RaiseFocusedColumnChanged(prevCol, _focusedColumn)
             _attachedGrid.Invalidate()
         End Sub
@@ -900,7 +974,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If c Is Nothing Then Return
             Dim r = _attachedGrid.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False)
             Dim p = ToGridPoint(r.X + e.X, r.Y + e.Y)
-            RaiseEvent RowCellClick(Me, New RowCellClickEventArgs(e.Button, e.Clicks, p.X, p.Y, e.RowIndex, c, GetRowCellValue(e.RowIndex, c)))
+            RaiseEvent RowCellClick(Me, New RowCellClickEventArgs(e.Button, e.Clicks, p.X, p.Y, RowHandleOf(e.RowIndex), c, GetRowCellValue(e.RowIndex, c)))
         End Sub
 
         Private Sub Grid_MouseDown(sender As Object, e As MouseEventArgs)
@@ -984,7 +1058,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
             Dim ht = _attachedGrid.HitTest(p.X, p.Y)
             Select Case ht.Type
                 Case DataGridViewHitTestType.Cell
-                    info.RowHandle = ht.RowIndex
+                    info.RowHandle = RowHandleOf(ht.RowIndex)
                     info.Column = ColumnAt(ht.ColumnIndex)
                     info.HitTest = GridHitTest.RowCell
                 Case DataGridViewHitTestType.ColumnHeader

@@ -220,16 +220,17 @@ Namespace DevExpress.XtraGrid.Views.Base
 
         Friend Overrides Sub OnGridDataSourceChanged()
             If _bindingList IsNot Nothing Then RemoveHandler _bindingList.ListChanged, AddressOf OnListChanged
+            If TypeOf _listSource Is BindingSource Then RemoveHandler CType(_listSource, BindingSource).PositionChanged, AddressOf OnPositionChanged
             _bindingList = Nothing
             _listSource = If(GridControl IsNot Nothing, GridControl.DataSource, Nothing)
             Dim dataMember = If(GridControl IsNot Nothing, GridControl.DataMember, "")
             _list = Nothing
             _props = Nothing
             If _listSource IsNot Nothing Then
-                Dim raw = ListBindingHelper.GetList(_listSource, dataMember)
+                Dim raw = ResolveList(_listSource, dataMember)
                 If TypeOf raw Is IList Then
                     _list = CType(raw, IList)
-                    _props = ListBindingHelper.GetListItemProperties(_listSource, dataMember, Nothing)
+                    _props = ItemProperties(_list)
                 ElseIf TypeOf raw Is IEnumerable Then
                     Dim items As New ArrayList()
                     For Each o In CType(raw, IEnumerable)
@@ -248,6 +249,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 End If
                 _bindingList = TryCast(_list, IBindingList)
                 If _bindingList IsNot Nothing Then AddHandler _bindingList.ListChanged, AddressOf OnListChanged
+                If TypeOf _listSource Is BindingSource Then AddHandler CType(_listSource, BindingSource).PositionChanged, AddressOf OnPositionChanged
             End If
             If _props Is Nothing Then _props = New PropertyDescriptorCollection(Nothing)
             If Columns.Count = 0 AndAlso _list IsNot Nothing AndAlso AutoPopulateColumns Then PopulateColumns()
@@ -261,6 +263,39 @@ Namespace DevExpress.XtraGrid.Views.Base
             End Get
         End Property
 
+        ''' <summary>The list under a data source: a DataTable's view, a DataSet's table (DataMember), or the source itself.</summary>
+        Friend Shared Function ResolveList(source As Object, dataMember As String) As Object
+            Dim ds = TryCast(source, DataSet)
+            If ds IsNot Nothing Then
+                If Not String.IsNullOrEmpty(dataMember) AndAlso ds.Tables.Contains(dataMember) Then Return ds.Tables(dataMember).DefaultView
+                Return If(ds.Tables.Count > 0, ds.Tables(0).DefaultView, Nothing)
+            End If
+            Dim ls = TryCast(source, IListSource)
+            If ls IsNot Nothing Then Return ls.GetList()
+            Return source
+        End Function
+
+        ''' <summary>The fields of a list's items (typed lists, the indexer's type, the generic element type, or the first item).</summary>
+        Friend Shared Function ItemProperties(list As Object) As PropertyDescriptorCollection
+            If list Is Nothing Then Return New PropertyDescriptorCollection(Nothing)
+            Dim tl = TryCast(list, ITypedList)
+            If tl IsNot Nothing Then
+                Try
+                    Return tl.GetItemProperties(Nothing)
+                Catch ex As Exception
+                End Try
+            End If
+            Dim et = ElementType(list.GetType())
+            If et Is Nothing Then
+                Dim indexer = list.GetType().GetProperty("Item", New Type() {GetType(Integer)})
+                If indexer IsNot Nothing AndAlso indexer.PropertyType IsNot GetType(Object) Then et = indexer.PropertyType
+            End If
+            If et IsNot Nothing Then Return TypeDescriptor.GetProperties(et)
+            Dim l = TryCast(list, IList)
+            If l IsNot Nothing AndAlso l.Count > 0 AndAlso l(0) IsNot Nothing Then Return TypeDescriptor.GetProperties(l(0))
+            Return New PropertyDescriptorCollection(Nothing)
+        End Function
+
         Private Shared Function ElementType(t As Type) As Type
             For Each i In t.GetInterfaces().Concat({t})
                 If i.IsGenericType AndAlso i.GetGenericTypeDefinition() Is GetType(IEnumerable(Of )) Then
@@ -271,13 +306,58 @@ Namespace DevExpress.XtraGrid.Views.Base
             Return Nothing
         End Function
 
+        Private _addingRow As Boolean
+
+        ''' <summary>True when the list can make new items (an IBindingList that allows new).</summary>
+        Friend ReadOnly Property CanAddNew As Boolean
+            Get
+                Dim bl = TryCast(_list, IBindingList)
+                Return bl IsNot Nothing AndAlso bl.AllowNew AndAlso Not bl.IsReadOnly
+            End Get
+        End Property
+
+        ''' <summary>Adds a new item to the list (as the new-item row does) and returns its row handle, shown last.</summary>
+        Friend Function AddNewListItem() As Integer
+            If Not CanAddNew Then Return InvalidRowHandle
+            Dim item As Object
+            _addingRow = True
+            Try
+                item = CType(_list, IBindingList).AddNew()
+            Finally
+                _addingRow = False
+            End Try
+            Dim index = _list.IndexOf(item)
+            If index < 0 Then Return InvalidRowHandle
+            Rows.Add(index)
+            Return Rows.Count - 1
+        End Function
+
+        ''' <summary>Stops listening to the bound list (the grid is going away).</summary>
+        Friend Sub ReleaseData()
+            If _bindingList IsNot Nothing Then RemoveHandler _bindingList.ListChanged, AddressOf OnListChanged
+            If TypeOf _listSource Is BindingSource Then RemoveHandler CType(_listSource, BindingSource).PositionChanged, AddressOf OnPositionChanged
+            _bindingList = Nothing
+        End Sub
+
+        Private Sub OnPositionChanged(sender As Object, e As EventArgs)
+            Dim bs = TryCast(sender, BindingSource)
+            If bs Is Nothing OrElse bs.Position < 0 Then Return
+            Dim h = Rows.IndexOf(bs.Position)
+            If h >= 0 AndAlso h <> _focused Then SetFocusedRowCore(h, True)
+        End Sub
+
         Private Sub OnListChanged(sender As Object, e As ListChangedEventArgs)
-            If GridControl IsNot Nothing AndAlso GridControl.InvokeRequired Then Return
+            If GridControl IsNot Nothing AndAlso GridControl.InvokeRequired Then
+                GridControl.BeginInvoke(New Action(Sub() OnListChanged(sender, e)))
+                Return
+            End If
+            If _addingRow Then Return
             Select Case e.ListChangedType
                 Case ListChangedType.ItemChanged
                     RefreshRowsDisplay()
-                Case ListChangedType.PropertyDescriptorAdded, ListChangedType.PropertyDescriptorChanged, ListChangedType.PropertyDescriptorDeleted
-                    _props = ListBindingHelper.GetListItemProperties(_listSource, If(GridControl IsNot Nothing, GridControl.DataMember, ""), Nothing)
+                Case ListChangedType.PropertyDescriptorAdded, ListChangedType.PropertyDescriptorChanged, ListChangedType.PropertyDescriptorDeleted, ListChangedType.Reset
+                    _props = ItemProperties(_list)
+                    If Columns.Count = 0 AndAlso AutoPopulateColumns AndAlso _props.Count > 0 Then PopulateColumns()
                     RebuildRows(False)
                 Case Else
                     RebuildRows(False)
@@ -292,6 +372,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         ''' <summary>Creates one visible column per field of the bound rows, replacing the columns there were.</summary>
         Public Overridable Sub PopulateColumns()
             _columnsLock += 1
+            BeginSort()
             Try
                 Columns.Clear()
                 If _props IsNot Nothing Then
@@ -304,6 +385,7 @@ Namespace DevExpress.XtraGrid.Views.Base
                 End If
             Finally
                 _columnsLock -= 1
+                EndSort()
             End Try
             OnColumnsChanged()
         End Sub
@@ -316,7 +398,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             End If
             Dim saved = _props
             Try
-                _props = If(dataSource Is Nothing, Nothing, ListBindingHelper.GetListItemProperties(dataSource))
+                _props = If(dataSource Is Nothing, Nothing, ItemProperties(ResolveList(dataSource, "")))
                 PopulateColumns()
             Finally
                 _props = If(saved, _props)
@@ -490,7 +572,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim pd = FindProperty(fieldName)
             If item Is Nothing OrElse pd Is Nothing OrElse pd.IsReadOnly Then Return
             pd.SetValue(item, ConvertTo(value, pd.PropertyType))
-            If TypeOf item Is IEditableObject AndAlso Not TypeOf item Is DataRowView Then CType(item, IEditableObject).EndEdit()
+            If TypeOf item Is IEditableObject Then CType(item, IEditableObject).EndEdit()
             RefreshRowsDisplay()
             RaiseEvent CellValueChanged(Me, New CellValueChangedEventArgs(rowHandle, column, pd.GetValue(item)))
         End Sub
@@ -663,6 +745,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         Friend Sub RebuildRows(reset As Boolean)
             If _sortLock > 0 OrElse Initializing Then Return
             Dim focusedItem = If(reset, Nothing, GetRow(_focused))
+            Dim selectedItems = If(reset, New List(Of Object), SelectedHandles().Select(Function(h) GetRow(h)).Where(Function(o) o IsNot Nothing).ToList())
             Dim newRows As New List(Of Integer)
             If _list IsNot Nothing Then
                 For i = 0 To _list.Count - 1
@@ -694,7 +777,19 @@ Namespace DevExpress.XtraGrid.Views.Base
             If newFocus = InvalidRowHandle AndAlso Rows.Count > 0 Then newFocus = If(_focused >= 0 AndAlso _focused < Rows.Count AndAlso Not reset, _focused, 0)
             OnRowsRebuilt()
             SetFocusedRowCore(newFocus, True)
+            If selectedItems.Count > 0 AndAlso MultiSelectOn Then
+                Dim keep As New HashSet(Of Object)(selectedItems)
+                For h = 0 To Rows.Count - 1
+                    SetRowSelected(h, keep.Contains(_list(Rows(h))))
+                Next
+            End If
         End Sub
+
+        Friend Overridable ReadOnly Property MultiSelectOn As Boolean
+            Get
+                Return False
+            End Get
+        End Property
 
         Private Function SortKey(item As Object, listIndex As Integer, c As GridColumn) As Object
             If c.SortMode = ColumnSortMode.DisplayText Then Return DisplayTextOf(item, listIndex, c)
@@ -1044,6 +1139,7 @@ Namespace DevExpress.XtraGrid.Views.Base
             MyBase.EndInit()
             NormalizeVisibleIndexes(Nothing)
             If GridControl IsNot Nothing AndAlso GridControl.MainView Is Me AndAlso Not GridControl.Initializing Then
+                Attach()
                 OnGridDataSourceChanged()
                 OnColumnsLayoutChanged()
             End If

@@ -713,8 +713,29 @@ Namespace DevExpress.XtraTreeList
         Public ReadOnly Property OptionsSelection As New TreeListOptionsSelection
         Public ReadOnly Property Appearance As New TreeListAppearanceCollection
         Public ReadOnly Property FormatConditions As New StyleFormatConditions.StyleFormatConditionCollection
+        Private _toolTipController As ToolTipController
+
         Public Property ToolTipController As ToolTipController
+            Get
+                Return _toolTipController
+            End Get
+            Set(value As ToolTipController)
+                If _toolTipController IsNot Nothing Then _toolTipController.RemoveClientControl(Me)
+                _toolTipController = value
+                If value IsNot Nothing Then value.AddClientControl(Me)
+            End Set
+        End Property
+        Private _stateImageList As Object
+
         Public Property StateImageList As Object
+            Get
+                Return _stateImageList
+            End Get
+            Set(value As Object)
+                _stateImageList = value
+                RefreshView()
+            End Set
+        End Property
         Public Property SelectImageList As Object
         Public Property KeyFieldName As String = "ID"
         Public Property ParentFieldName As String = "ParentID"
@@ -781,7 +802,7 @@ Namespace DevExpress.XtraTreeList
                 If TypeOf _dataSource Is IVirtualTreeListData Then
                     AddVirtualChildren(CType(_dataSource, IVirtualTreeListData), Nothing, 0)
                 ElseIf _dataSource IsNot Nothing Then
-                    Dim list = TryCast(ListBindingHelper.GetList(_dataSource), IEnumerable)
+                    Dim list = TryCast(XtraGrid.Views.Base.ColumnView.ResolveList(_dataSource, ""), IEnumerable)
                     If list IsNot Nothing Then LoadList(list)
                 End If
                 For Each n In Nodes
@@ -812,7 +833,7 @@ Namespace DevExpress.XtraTreeList
         Private Sub LoadList(list As IEnumerable)
             Dim items = list.Cast(Of Object)().ToList()
             If items.Count = 0 Then Return
-            _props = ListBindingHelper.GetListItemProperties(_dataSource)
+            _props = XtraGrid.Views.Base.ColumnView.ItemProperties(list)
             Dim keyPd = _props.Find(KeyFieldName, True)
             Dim parentPd = _props.Find(ParentFieldName, True)
             If keyPd Is Nothing OrElse parentPd Is Nothing Then
