@@ -36,7 +36,20 @@ Public Class frmBasicEdit
     ''' 2) vlozit kod do frmStart: Refresh() dat na akt. formu (nactene datove kolekce atd. )
     ''' </summary>
     Protected Overridable Function SaveData(Optional ByVal AndClose As Boolean = True) As Boolean
-        Return False
+        ' A form without its own save stores the record it edits, its field tatoEntita that the ID
+        ' setter fills; a new one (ID 0) is queued for insert first.
+        Dim pole As FieldInfo = Me.GetType.GetField("tatoEntita", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.IgnoreCase)
+        If pole Is Nothing OrElse myContext Is Nothing Then Return False
+        prepareToSave()
+        Dim entita As Object = pole.GetValue(Me)
+        If entita Is Nothing Then Return False
+        If Me.ID = 0 AndAlso Not myContext.GetChangeSet.Inserts.Contains(entita) Then myContext.GetTable(entita.GetType).InsertOnSubmit(entita)
+        If Not SaveToDB(myContext, True, True) Then
+            ClosedByButton = False
+            Return False
+        End If
+        If AndClose Then Me.Close()
+        Return True
     End Function
     Protected Overridable Function SaveDataAndPDF(Optional ByVal AndClose As Boolean = True) As Boolean
         Return False
