@@ -91,10 +91,6 @@ Public Class frmDashboard
 
             ComputerInfo = My.Computer.Info
 
-            ' GetPathRoot turns, for example, "C:\Windows\System32" into "C:\". The HDD bar
-            ' therefore shows the system drive.
-            HDDInfo = My.Computer.FileSystem.GetDriveInfo(IO.Path.GetPathRoot(Environment.SystemDirectory))
-
             topLeftDlazdice = dlazKlienti
             bottomRightDlazdice = dlazPodpora2
 
@@ -104,6 +100,10 @@ Public Class frmDashboard
             ' tile's icon.
             dlazCloud.picIkonka.Size = New Size(96, 64)
             dlazCloud.picIkonka.Left = 15
+
+            ' GetPathRoot turns, for example, "C:\Windows\System32" into "C:\". The HDD bar
+            ' therefore shows the system drive.
+            HDDInfo = My.Computer.FileSystem.GetDriveInfo(IO.Path.GetPathRoot(Environment.SystemDirectory))
 
         Catch ex As Exception
             ' Outside the IDE, errors are ignored and the dashboard opens with whatever was set.

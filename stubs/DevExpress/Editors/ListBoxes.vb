@@ -43,6 +43,7 @@ Namespace DevExpress.XtraEditors
     ''' </summary>
     Public MustInherit Class BaseListBoxControl
         Inherits BaseStyleControl
+        Implements ISupportInitialize
 
         Private ReadOnly fList As ListBox
         Private fDataSource As Object
@@ -53,6 +54,12 @@ Namespace DevExpress.XtraEditors
         Public Event SelectedIndexChanged As EventHandler
         Public Event SelectedValueChanged As EventHandler
         Public Event DrawItem As ListBoxDrawItemEventHandler
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
 
         Public Sub New()
             fList = New ListBox With {.DrawMode = DrawMode.OwnerDrawFixed, .IntegralHeight = False, .BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle}
