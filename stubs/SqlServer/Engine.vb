@@ -19,6 +19,8 @@ Namespace SqlServer
         Private ReadOnly columnCache As New Dictionary(Of String, Dictionary(Of String, String))(StringComparer.OrdinalIgnoreCase)
         Private tableNames As HashSet(Of String)
         Private ReadOnly identityTypes As New List(Of Tuple(Of String, String))
+        ''' <summary>The computed columns of the CREATE TABLE being run: name and rewritten expression.</summary>
+        Private ReadOnly computedColumns As New List(Of Tuple(Of String, String))
         Private statementTables As New List(Of String)
         Private returnValue As Integer?
 
@@ -450,7 +452,7 @@ Namespace SqlServer
         ' ---- databases ----
 
         Private Sub UseDatabase(name As String, w As TokenWriter)
-            If Not server.DatabaseExists(name) Then Throw New SqlError(911, "Database '" & name & "' does not exist. Make sure that the name is entered correctly.")
+            If Not server.EnsureDatabase(name) Then Throw New SqlError(911, "Database '" & name & "' does not exist. Make sure that the name is entered correctly.")
             If inTransaction Then RunSql("ROLLBACK") : inTransaction = False
             Dim old = Database
             OpenDatabase(name)
@@ -510,8 +512,17 @@ Namespace SqlServer
                     Using c = server.OpenDatabase(name) : End Using
                 Case "TABLE"
                     identityTypes.Clear()
+                    computedColumns.Clear()
                     Dim sql = CreateTableSql(nodes.Skip(k + 1).ToList())
                     RunSql(sql)
+                    If computedColumns.Count > 0 Then
+                        ' SQLite's generated columns take no user functions (they are not marked deterministic): computed columns are stored by triggers
+                        Dim table = sql.Substring(13, sql.IndexOf(" (") - 13).Trim().Trim("["c, "]"c).Replace("]]", "]")
+                        Dim sets = String.Join(", ", computedColumns.Select(Function(c) "[" & c.Item1 & "] = (" & c.Item2 & ")"))
+                        For Each ev In {"INSERT", "UPDATE"}
+                            RunSql("CREATE TRIGGER [__computed_" & table & "_" & ev.ToLowerInvariant() & "] AFTER " & ev & " ON [" & table & "] BEGIN UPDATE [" & table & "] SET " & sets & " WHERE rowid = NEW.rowid; END")
+                        Next
+                    End If
                     For Each it In identityTypes
                         RunSql("CREATE TABLE IF NOT EXISTS __standin_types (tbl TEXT COLLATE NOCASE, col TEXT COLLATE NOCASE, type TEXT, PRIMARY KEY (tbl, col))")
                         Using cmd = conn.CreateCommand()
@@ -581,7 +592,23 @@ Namespace SqlServer
                     End If
                 End If
                 Dim typeText = Emit(typeNodes)
-                If typeText = "" Then Continue For ' computed column
+                If typeText = "" Then
+                    ' a computed column [X] AS expr: a column of the expression's type, kept up to date by triggers (see RunCreate)
+                    Dim asAt = d.FindIndex(Function(x) x.IsWord("AS"))
+                    If asAt < 0 OrElse name.StartsWith("[#") Then Continue For
+                    Dim crw As New Rewriter(Me)
+                    Dim savedTables = statementTables
+                    columnCache(name.Trim("["c, "]"c)) = defs.Where(Function(x) x.Count > 1 AndAlso x(0).T IsNot Nothing AndAlso x(0).T.IsIdent AndAlso x(1).T IsNot Nothing AndAlso x(1).T.IsIdent AndAlso Not x(1).IsWord("AS")).
+                        GroupBy(Function(x) x(0).T.Name, StringComparer.OrdinalIgnoreCase).ToDictionary(Function(x) x.Key, Function(x) Emit(x.First().Skip(1).Take(If(x.First().Count > 2 AndAlso x.First()(2).IsGroup, 2, 1))), StringComparer.OrdinalIgnoreCase)
+                    statementTables = New List(Of String) From {name.Trim("["c, "]"c)}
+                    Dim expr = crw.Rewrite(d.Skip(asAt + 1).Where(Function(x) Not x.IsWord("PERSISTED")).ToList())
+                    Dim ct = If(crw.TypeOf_(expr), New SqlType(TypeKind.NVarChar, 4000))
+                    statementTables = savedTables
+                    columnCache.Clear()
+                    computedColumns.Add(Tuple.Create(colName, Emit(expr)))
+                    cols.Add("[" & colName & "] " & MappingShapes.TypeName(ct) & If(ct.IsText, " COLLATE CZ", ""))
+                    Continue For
+                End If
                 If String.Equals(typeText, "integer", StringComparison.OrdinalIgnoreCase) Then typeText = "int"
                 If String.Equals(colName, identity, StringComparison.OrdinalIgnoreCase) Then
                     ' SQLite makes only a column typed INTEGER the rowid; another declared size (bigint…) is kept in the side table __standin_types
@@ -762,8 +789,18 @@ Namespace SqlServer
                      "sp_addsrvrolemember", "sp_dropsrvrolemember", "sp_updatestats", "sp_adduser", "sp_dropuser", "sp_defaultdb", "sp_changedbowner", "sp_configure", "sp_recompile"
                     Return 0
             End Select
-            Dim file = server.ProcedureFile(Database, name)
-            If Not IO.File.Exists(file) Then Return 0
+            Dim file = server.FindBodyFile(Database, "procedures", name)
+            If file Is Nothing Then
+                ' no body: the result sets the mapping declares, without rows
+                Dim mapped = server.Shapes.Find(name)
+                If mapped IsNot Nothing Then
+                    For Each rs In mapped.ResultSets.Where(Function(x) x.Count > 0)
+                        w.ColMetadata(rs.Select(Function(c) c.Item1).ToList(), rs.Select(Function(c) c.Item2).ToList())
+                        w.Done(TokDoneInProc, DoneMore Or DoneCount, CmdSelect, 0)
+                    Next
+                End If
+                Return 0
+            End If
             Dim lines = IO.File.ReadAllLines(file)
             Dim paramNames As New List(Of String)
             If lines.Length > 0 AndAlso lines(0).TrimStart().StartsWith("-- params:", StringComparison.OrdinalIgnoreCase) Then
@@ -828,8 +865,8 @@ Namespace SqlServer
         End Sub
 
         Public Function UserFunction(name As String) As UserFunctionBody Implements IRewriteContext.UserFunction
-            Dim f = server.FunctionFile(Database, name)
-            If Not IO.File.Exists(f) Then Return Nothing
+            Dim f = server.FindBodyFile(Database, "functions", name)
+            If f Is Nothing Then Return Nothing
             Dim uf As New UserFunctionBody
             Dim body As New List(Of String)
             For Each line In IO.File.ReadAllLines(f)
@@ -843,6 +880,20 @@ Namespace SqlServer
                 End If
             Next
             uf.Body = String.Join(vbLf, body)
+            Return uf
+        End Function
+
+        ''' <summary>A function the mapping declares composable but that has no body: NULL of its declared type, or (table-valued) no rows of its columns.</summary>
+        Public Function MappedFunction(name As String) As UserFunctionBody Implements IRewriteContext.MappedFunction
+            Dim mapped = server.Shapes.Find(name)
+            If mapped Is Nothing OrElse Not mapped.IsComposable Then Return Nothing
+            Dim uf As New UserFunctionBody With {.Params = mapped.Parameters}
+            If mapped.ResultSets.Count > 0 AndAlso mapped.ResultSets(0).Count > 0 Then
+                uf.Body = "SELECT " & String.Join(", ", mapped.ResultSets(0).Select(Function(c) "CAST(NULL AS " & MappingShapes.TypeName(c.Item2) & ") AS [" & c.Item1 & "]")) & " WHERE 1 = 0"
+            Else
+                uf.Body = "NULL"
+                uf.ReturnType = If(mapped.ReturnType, "nvarchar(4000)")
+            End If
             Return uf
         End Function
 

@@ -84,6 +84,58 @@ Namespace SqlServer
             Return Path.Combine(Settings.DataFolder, database.ToLowerInvariant(), "functions", name & ".sql")
         End Function
 
+        ''' <summary>The body file of a procedure (kind "procedures") or function ("functions"): the database's own one (written by CREATE), else its
+        ''' template folder's; names match without regard to case. Nothing when it has none.</summary>
+        Public Function FindBodyFile(database As String, kind As String, name As String) As String
+            Dim folders As New List(Of String) From {Path.Combine(Settings.DataFolder, database.ToLowerInvariant(), kind)}
+            Dim template As String = Nothing
+            If Settings.Templates.TryGetValue(database, template) Then folders.Add(Path.Combine(template, kind))
+            For Each folder In folders
+                If File.Exists(Path.Combine(folder, name & ".sql")) Then Return Path.Combine(folder, name & ".sql")
+                If Not Directory.Exists(folder) Then Continue For
+                Dim f = Directory.GetFiles(folder, "*.sql").FirstOrDefault(Function(x) String.Equals(Path.GetFileNameWithoutExtension(x), name, StringComparison.OrdinalIgnoreCase))
+                If f IsNot Nothing Then Return f
+            Next
+            Return Nothing
+        End Function
+
+        Private ReadOnly mapping As New Lazy(Of MappingShapes)(Function() MappingShapes.Load(Settings.MappingAssembly))
+
+        ''' <summary>The procedures and functions of the settings' Mapping program, read at the first use.</summary>
+        Public ReadOnly Property Shapes As MappingShapes
+            Get
+                Return mapping.Value
+            End Get
+        End Property
+
+        Private ReadOnly creating As New Object()
+
+        ''' <summary>True when the database exists, or when it was missing and the settings name a template folder for it: then it is created first
+        ''' (schema.sql, then seed.sql), under a passing name that becomes its own when it is complete.</summary>
+        Public Function EnsureDatabase(name As String) As Boolean
+            If DatabaseExists(name) Then Return True
+            Dim template As String = Nothing
+            If String.IsNullOrEmpty(name) OrElse Not Settings.Templates.TryGetValue(name, template) Then Return False
+            SyncLock creating
+                If DatabaseExists(name) Then Return True
+                Dim building = "~" & name
+                Try
+                    For Each suffix In {"", "-wal", "-shm"}
+                        If File.Exists(DatabasePath(building) & suffix) Then File.Delete(DatabasePath(building) & suffix)
+                    Next
+                    Dim s As New Session(Me, Nothing)
+                    If Not File.Exists(Path.Combine(template, "schema.sql")) Then Throw New FileNotFoundException("schema.sql not found")
+                    s.RunScripts(building, {"schema.sql", "seed.sql"}.Select(Function(f) Path.Combine(template, f)).Where(Function(f) File.Exists(f)))
+                    SqliteConnection.ClearAllPools()
+                    File.Move(DatabasePath(building), DatabasePath(name))
+                    Return True
+                Catch ex As Exception
+                    Console.Error.WriteLine("SqlServer: database " & name & " from " & template & ": " & ex.Message)
+                    Return False
+                End Try
+            End SyncLock
+        End Function
+
         Public Function DatabaseExists(name As String) As Boolean
             Return Not String.IsNullOrEmpty(name) AndAlso name.IndexOfAny(Path.GetInvalidFileNameChars()) < 0 AndAlso File.Exists(DatabasePath(name))
         End Function
@@ -252,7 +304,7 @@ Namespace SqlServer
                 w.Done(TokDone, DoneError, 0, 0)
                 Return False
             End If
-            If Not server.DatabaseExists(db) Then
+            If Not server.EnsureDatabase(db) Then
                 w.Message(TokError, 4060, 1, 11, "Cannot open database """ & db & """ requested by the login. The login failed.", ServerName)
                 w.Message(TokError, 18456, 1, 14, "Login failed for user '" & user & "'.", ServerName)
                 w.Done(TokDone, DoneError, 0, 0)
@@ -271,6 +323,33 @@ Namespace SqlServer
             w.Done(TokDone, 0, 0, 0)
             Return True
         End Function
+
+        ''' <summary>Runs script files, each split on GO, on a database that is being created (see Server.EnsureDatabase), in one transaction;
+        ''' a failing batch is reported on stderr and the next one runs.</summary>
+        Friend Sub RunScripts(name As String, files As IEnumerable(Of String))
+            login = New SqlLogin With {.Name = "sa", .Sysadmin = True}
+            OpenDatabase(name)
+            Try
+                RunSql("BEGIN")
+                inTransaction = True
+                For Each f In files
+                    For Each piece In Text.RegularExpressions.Regex.Split(File.ReadAllText(f), "^\s*GO\s*$", Text.RegularExpressions.RegexOptions.Multiline Or Text.RegularExpressions.RegexOptions.IgnoreCase)
+                        vars = New Dictionary(Of String, Variable)(StringComparer.OrdinalIgnoreCase)
+                        Try
+                            RunStatements(SplitStatements(Tokenize(piece)), New TokenWriter(), False)
+                        Catch ex As Exception
+                            Console.Error.WriteLine("SqlServer: " & IO.Path.GetFileName(f) & ": " & ex.Message & " in: " & Left(piece.Trim(), 300))
+                        End Try
+                    Next
+                Next
+                If inTransaction Then RunSql("COMMIT")
+                inTransaction = False
+                RunSql("PRAGMA journal_mode=DELETE")
+            Finally
+                conn.Dispose()
+                conn = Nothing
+            End Try
+        End Sub
 
         Private Sub OpenDatabase(name As String)
             If conn IsNot Nothing AndAlso String.Equals(name, Database, StringComparison.OrdinalIgnoreCase) Then Return

@@ -15,6 +15,10 @@ Namespace SqlServer
         Public DataFolder As String
         Public Logins As New List(Of SqlLogin)
         Public FilePath As String
+        ''' <summary>Template folders (schema.sql, seed.sql, procedures/, functions/) by database name: a missing database of such a name is created from its folder.</summary>
+        Public Templates As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
+        ''' <summary>The program whose LINQ to SQL mapping gives the result shapes of procedures and functions without a body (may be Nothing).</summary>
+        Public MappingAssembly As String
 
         Public Shared Function Load(fileName As String) As Settings
             Dim s As New Settings With {.FilePath = IO.Path.GetFullPath(fileName)}
@@ -31,6 +35,10 @@ Namespace SqlServer
                     Case "address" : s.Address = value
                     Case "port" : s.Port = CInt(value)
                     Case "datafolder" : s.DataFolder = IO.Path.Combine(dir, value)
+                    Case "database"
+                        Dim parts = value.Split(";"c)
+                        If parts.Length > 1 Then s.Templates(parts(0).Trim()) = IO.Path.GetFullPath(IO.Path.Combine(dir, parts(1).Trim()))
+                    Case "mapping" : s.MappingAssembly = IO.Path.GetFullPath(IO.Path.Combine(dir, value))
                     Case "user"
                         Dim parts = value.Split(";"c)
                         s.Logins.Add(New SqlLogin With {.Name = parts(0).Trim(), .Password = If(parts.Length > 1, parts(1), ""),

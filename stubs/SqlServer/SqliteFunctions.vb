@@ -103,7 +103,7 @@ Namespace SqlServer
                 Case TypeKind.Bit
                     Return If(CBool(t.Convert(v)), 1L, 0L)
                 Case TypeKind.Float, TypeKind.Money, TypeKind.Decimal
-                    If t.Kind = TypeKind.Float Then Return Num(v)
+                    If t.Kind = TypeKind.Float Then Return If(TypeOf v Is String AndAlso CStr(v).Length >= 10 AndAlso CStr(v)(4) = "-"c, (CDate(ToDate(v)) - BaseDate).TotalDays, Num(v))
                     Return CDbl(Math.Round(CDec(Num(v)), If(t.Kind = TypeKind.Money, 4, CInt(t.Scale))))
                 Case TypeKind.Guid
                     Return SqlType.ToText(t.Convert(v))

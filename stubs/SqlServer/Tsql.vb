@@ -360,6 +360,8 @@ Namespace SqlServer
         Function SystemFunction(name As String, args As List(Of Object)) As Node
         ''' <summary>A user function with a body file: its parameter names, result type (may be Nothing) and body; Nothing when it has none.</summary>
         Function UserFunction(name As String) As UserFunctionBody
+        ''' <summary>A schema-qualified function without a body, as its declared shape gives it (see Session.MappedFunction); Nothing when unknown.</summary>
+        Function MappedFunction(name As String) As UserFunctionBody
     End Interface
 
     Public Class UserFunctionBody
@@ -416,7 +418,7 @@ Namespace SqlServer
                     End If
                     If parts.Count = 1 AndAlso j < nodes.Count AndAlso nodes(j).IsGroup Then
                         ' a user function dbo.fnX(...)
-                        out.AddRange(RewriteCall(parts(0), nodes(j).Kids)) : i = j + 1 : Continue While
+                        out.AddRange(RewriteCall(parts(0), nodes(j).Kids, True)) : i = j + 1 : Continue While
                     End If
                     For k = 0 To parts.Count - 1
                         If k > 0 Then out.Add(New Node(New Tok(TokKind.Dot, ".")))
@@ -509,7 +511,7 @@ Namespace SqlServer
             Return One(New Tok(TokKind.Word, "NULL"))
         End Function
 
-        Private Function RewriteCall(name As Tok, argNodes As List(Of Node)) As List(Of Node)
+        Private Function RewriteCall(name As Tok, argNodes As List(Of Node), Optional qualified As Boolean = False) As List(Of Node)
             Dim fn = name.Name.ToUpperInvariant()
             If fn = "CAST" OrElse fn = "TRY_CAST" Then
                 Dim asAt = argNodes.FindLastIndex(Function(x) x.IsWord("AS"))
@@ -531,6 +533,7 @@ Namespace SqlServer
             End If
             Dim rargs = args.Select(Function(a) Rewrite(a)).ToArray()
             Dim uf = If(depth < 8, ctx.UserFunction(name.Name), Nothing)
+            If uf Is Nothing AndAlso qualified Then uf = ctx.MappedFunction(name.Name)
             If uf IsNot Nothing Then
                 ' a user function: its body (an expression, or a SELECT for a table-valued one) in parentheses, parameters replaced by the arguments
                 Dim values As New Dictionary(Of String, List(Of Node))(StringComparer.OrdinalIgnoreCase)
