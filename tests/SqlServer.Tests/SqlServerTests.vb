@@ -17,7 +17,14 @@ Public Class ServerFixture
         Folder = Path.Combine(Path.GetTempPath(), "sqlserver-tests-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Folder)
         Dim ini = Path.Combine(Folder, "sqlserver.ini")
-        File.WriteAllLines(ini, {"Address=127.0.0.1", "Port=0", "DataFolder=data", "User=sa;" & Password & ";sysadmin", "User=Pecovatelska sluzba;ps"})
+        File.WriteAllLines(ini, {"Address=127.0.0.1", "Port=0", "DataFolder=data", "Database=vzor;vzor", "User=sa;" & Password & ";sysadmin", "User=Pecovatelska sluzba;ps"})
+        ' the template of database vzor: a table with computed columns, its rows, a procedure body
+        Directory.CreateDirectory(Path.Combine(Folder, "vzor", "procedures"))
+        File.WriteAllText(Path.Combine(Folder, "vzor", "schema.sql"), "CREATE TABLE [dbo].[OSOBA]([ID] Int NOT NULL IDENTITY, [JMENO] VarChar(20), [PRIJMENI] VarChar(20), [AKTIVNI] Bit NOT NULL," & vbLf &
+            "  [PRAJM] AS ((isnull([PRIJMENI],'')+' ')+isnull([JMENO],'')), [OD] DateTime, [DENOD] AS (CONVERT([datetime],floor(CONVERT([float],[OD],0)),0)), [PLATNA] AS ([AKTIVNI])," & vbLf &
+            "  CONSTRAINT [PK_dbo.OSOBA] PRIMARY KEY ([ID]))" & vbLf & "GO" & vbLf)
+        File.WriteAllText(Path.Combine(Folder, "vzor", "seed.sql"), "INSERT INTO OSOBA (JMENO, PRIJMENI, AKTIVNI, OD) VALUES ('Marie', 'Nováková', 1, '2024-03-05 13:45')" & vbLf & "GO" & vbLf)
+        File.WriteAllText(Path.Combine(Folder, "vzor", "procedures", "spPocet.sql"), "-- params: @Aktivni" & vbLf & "SELECT COUNT(*) AS POCET FROM OSOBA WHERE AKTIVNI = @Aktivni" & vbLf)
         Server = New SqlServer.Server(SqlServer.Settings.Load(ini))
         Server.Start()
     End Sub
@@ -273,6 +280,27 @@ Public Class SqlServerTests
             Exec(c, "CREATE FUNCTION [dbo].[Dvojnasobek](@x money) RETURNS money AS BEGIN RETURN @x * 2 END")
             Assert.Equal(14D, CDec(Scalar(c, "SELECT [dbo].[Dvojnasobek](CASTKA) FROM OSOBA WHERE JMENO = N'Čermák'")))
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub A_missing_database_with_a_template_is_created_from_it_with_computed_columns_and_procedures()
+        Using c = Open("vzor")
+            Assert.Equal("Nováková Marie", Scalar(c, "SELECT PRAJM FROM OSOBA"))
+            Exec(c, "UPDATE OSOBA SET JMENO = @p0, AKTIVNI = 0", "Jana")
+            Using cmd As New SqlCommand("SELECT PRAJM, DENOD, PLATNA FROM OSOBA", c), rd = cmd.ExecuteReader()
+                Assert.True(rd.Read())
+                Assert.Equal("Nováková Jana", rd.GetString(0))
+                Assert.Equal(New DateTime(2024, 3, 5), rd.GetDateTime(1))
+                Assert.Equal("bit", rd.GetDataTypeName(2))
+                Assert.False(rd.GetBoolean(2))
+            End Using
+            Assert.Equal(1, CInt(Scalar(c, "EXEC spPocet 0")))
+            ' a body written by CREATE PROCEDURE goes to the data folder and wins over the template's
+            Exec(c, "CREATE PROCEDURE spPocet @Aktivni bit AS SELECT 42")
+            Assert.Equal(42, CInt(Scalar(c, "EXEC spPocet 0")))
+        End Using
+        Dim ex = Assert.Throws(Of SqlException)(Sub() Open("nevzor"))
+        Assert.Equal(4060, ex.Number)
     End Sub
 
     <Fact>
