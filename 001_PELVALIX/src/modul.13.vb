@@ -308,6 +308,8 @@ Partial Public Module modul
         Dim newFrm As New frmBeginKlient2
         newFrm.Agenda = agenda
         If Not param Is Nothing Then newFrm.Filtr = param
+        ' The window joins frmStart before it is shown, as its Load would make it (Mono can't move a shown window into the MDI area).
+        If Not agenda = TypAgendy.UkonyMimoEvid Then newFrm.MdiParent = frmStart
         newFrm.Show()
     End Sub
 
