@@ -167,6 +167,8 @@ Namespace DevExpress.XtraEditors
         End Sub
 
         Private Sub Inner_MouseUp(sender As Object, e As MouseEventArgs)
+            ' A click that closes the form (e.g. a wizard's Finish) has disposed the inner control by now.
+            If DirectCast(sender, Control).IsDisposed Then Return
             OnMouseUp(ToMine(sender, e))
         End Sub
 
