@@ -99,3 +99,7 @@ VALUES (135, NULL, 3, 'hod', 135, 'Nákup a pochůzky', 0, 0, 0, 'NAK', 'hod', 6
   0, '', 0, 1, NULL, NULL, NULL, 1, 0,
   1, NULL, 0, 0, 1, NULL, NULL)
 GO
+-- First names and their gender (JMENA): a new client's MUZ is taken from here by name (KLIENT.ZkusPohlavi).
+INSERT INTO JMENA (JMENO, MUZ) VALUES ('Jan', 1), ('Josef', 1), ('Jiří', 1), ('Petr', 1), ('Pavel', 1), ('Jaroslav', 1), ('Miroslav', 1), ('Martin', 1), ('Tomáš', 1), ('František', 1), ('Zdeněk', 1), ('Václav', 1), ('Karel', 1), ('Milan', 1), ('Vladimír', 1), ('Ladislav', 1), ('Stanislav', 1), ('Antonín', 1), ('Jaromír', 1), ('Oldřich', 1)
+INSERT INTO JMENA (JMENO, MUZ) VALUES ('Marie', 0), ('Jana', 0), ('Eva', 0), ('Anna', 0), ('Hana', 0), ('Věra', 0), ('Alena', 0), ('Jaroslava', 0), ('Ludmila', 0), ('Helena', 0), ('Lenka', 0), ('Zdeňka', 0), ('Jiřina', 0), ('Milada', 0), ('Vlasta', 0), ('Božena', 0), ('Libuše', 0), ('Zdenka', 0), ('Dagmar', 0), ('Olga', 0)
+GO
