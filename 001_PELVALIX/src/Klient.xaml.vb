@@ -489,5 +489,169 @@ Partial Public Class frmBeginKlient2
         End Select
     End Sub
 
+    ''' <summary>
+    ''' Saves the grid layout, offers the reports of the current agenda in frmReportDialog2 and shows
+    ''' the chosen one, built from the current Filtr and the rows marked in the grid. An agenda not
+    ''' listed here prints nothing.
+    ''' </summary>
+    Private Sub cmdTisk_Click(sender As Object, e As EventArgs) Handles cmdTisk.Click
+        UlozLayoutDB()
+        Dim frmRD2 As New frmReportDialog2
+        Dim intervaly As New Dictionary(Of Integer, String) From {{1, "Každé narozeniny"}, {5, "Každých 5 let"}, {10, "Každých 10 let"}}
+        Select Case Agenda
+            Case TypAgendy.Klienti, TypAgendy.Kontakty
+                frmRD2.AddReport("Seznam klientů", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                frmRD2.AddReport("Kontakty klientů", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                frmRD2.AddReport("Jubilea", KategorieTiskuEnum.Zakladni, PozadujeKalendar.LibovolneObdobi, intervaly)
+                If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                Dim _Filtr = DirectCast(Filtr, KlientFiltr)
+                Dim idKlientu = SeznamPoleID(grdTabulka, MetodaVyberuEnum.Oznacene, If(Agenda = TypAgendy.Kontakty, "KLIENT_ID", "ID"))
+                Select Case frmRD2.SelectedReport
+                    Case "Seznam klientů"
+                        Dim klienti = (From k In myContext.KLIENTs Where idKlientu.Contains(k.ID) Order By k.PRIJMENI, k.JMENO
+                                       Select k.PRAJM, k.NAROZENDNE, k.TELEFON, ADRESA = k.ULICE & ", " & k.MESTO, k.PATRO).ToList
+                        ZobrazReport(New rptSeznamKlientu(lblFiltr.Text) With {.ReportName = frmRD2.SelectedReport}, klienti)
+                    Case "Kontakty klientů"
+                        Dim kontakty As New List(Of SpKontaktResult)
+                        For Each klientID In idKlientu
+                            kontakty.AddRange(myContext.SpKontakt(klientID))
+                        Next
+                        ZobrazReport(New rptKontakty With {.ReportName = frmRD2.SelectedReport}, kontakty)
+                    Case "Jubilea"
+                        Dim jubilea = myContext.SpJubilea(frmRD2.DatumOd, frmRD2.DatumDo, CByte(frmRD2.ComboBoxData.Key), _Filtr.Okrsek).ToList
+                        ZobrazReport(New rptJubilea($"{frmRD2.DatumOdJakoRetezec} - {frmRD2.DatumDoJakoRetezec}, {frmRD2.ComboBoxData.Value}") With {.ReportName = frmRD2.SelectedReport}, jubilea)
+                End Select
+
+            Case TypAgendy.KnihaDPS
+                frmRD2.AddReport("Jubilea obyvatel DPS", KategorieTiskuEnum.Zakladni, PozadujeKalendar.LibovolneObdobi, intervaly)
+                If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                Dim _Filtr = DirectCast(Filtr, KnihaDPSFiltr)
+                Select Case frmRD2.SelectedReport
+                    Case "Jubilea obyvatel DPS"
+                        Dim jubilea = myContext.SpJubileaKnihaDPS(frmRD2.DatumOd, frmRD2.DatumDo, CByte(frmRD2.ComboBoxData.Key), _Filtr.DPS).ToList
+                        ZobrazReport(New rptJubileaKnihaDPS($"{frmRD2.DatumOdJakoRetezec} - {frmRD2.DatumDoJakoRetezec}, {frmRD2.ComboBoxData.Value}") With {.ReportName = frmRD2.SelectedReport}, jubilea)
+                End Select
+
+            Case TypAgendy.Pracovnici
+                frmRD2.AddReport("Seznam pracovníků", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                frmRD2.AddReport("Vzdělávání pracovníků", KategorieTiskuEnum.Zakladni, PozadujeKalendar.LibovolneObdobi)
+                frmRD2.AddReport("Obědy pracovníků", KategorieTiskuEnum.Zakladni, PozadujeKalendar.LibovolneObdobi)
+                If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                Dim _Filtr = DirectCast(Filtr, PracovnikFiltr)
+                Select Case frmRD2.SelectedReport
+                    Case "Seznam pracovníků"
+                        Dim idPracovniku = SeznamPoleID(grdTabulka, MetodaVyberuEnum.Oznacene, "ID")
+                        Dim pracovnici = myContext.SpPS9SeznamPracovniku(_Filtr.Status, _Filtr.Skupina1, _Filtr.Skupina2).Where(Function(p) idPracovniku.Contains(p.ID)).ToList
+                        ZobrazReport(New rptSeznamPracovniku(lblFiltr.Text) With {.ReportName = frmRD2.SelectedReport}, pracovnici)
+                    Case "Vzdělávání pracovníků"
+                        ZobrazReport(New rptPracovniciVzdelavani With {.ReportName = frmRD2.SelectedReport}, myContext.SpPrintVzdelavani(SeznamIDdevx(grdTabulka, MetodaVyberuEnum.Oznacene, "ID"), frmRD2.DatumOd, frmRD2.DatumDo).ToList)
+                    Case "Obědy pracovníků"
+                        ZobrazReport(New rptPracovniciObedy With {.ReportName = frmRD2.SelectedReport}, myContext.SpPrintPracovniciObedy(frmRD2.DatumOd, frmRD2.DatumDo, SeznamIDdevx(grdTabulka, MetodaVyberuEnum.Oznacene, "ID")).ToList)
+                End Select
+
+            Case TypAgendy.Stiznosti
+                frmRD2.AddReport("Seznam stížností", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                frmRD2.AddReport("Seznam označených stížností", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                frmRD2.AddReport("Označené stížnosti podrobně", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                Dim _Filtr = DirectCast(Filtr, StiznostFiltr)
+                Select Case frmRD2.SelectedReport
+                    Case "Seznam stížností"
+                        ZobrazReport(New rptStiznosti(lblFiltr.Text) With {.ReportName = frmRD2.SelectedReport}, myContext.SpPrintStiznostiSeznam(_Filtr.DatumOd, _Filtr.DatumDo, _Filtr.Okrsek).ToList)
+                    Case "Seznam označených stížností"
+                        ZobrazReport(New rptStiznostiOznacenym With {.ReportName = frmRD2.SelectedReport}, myContext.SpPrintStiznostiSeznamOznacenym(SeznamIDdevx(grdTabulka, MetodaVyberuEnum.Oznacene, "ID")).ToList)
+                    Case "Označené stížnosti podrobně"
+                        ZobrazReport(New rptStiznost With {.ReportName = frmRD2.SelectedReport}, myContext.SpPrintStiznosti(SeznamIDdevx(grdTabulka, MetodaVyberuEnum.Oznacene, "ID")).ToList)
+                End Select
+
+            Case TypAgendy.Dokumenty
+                frmRD2.AddReport("Největší dokumenty", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                Select Case frmRD2.SelectedReport
+                    Case "Největší dokumenty"
+                        ZobrazReport(New rptDokumentyNejvetsi With {.ReportName = frmRD2.SelectedReport}, myContext.SpPrintDokumentyNejvetsi().ToList)
+                End Select
+
+            Case TypAgendy.Obedy
+                frmRD2.AddReport("Faktury za stravné", KategorieTiskuEnum.Zakladni, PozadujeKalendar.JedenDen)
+                frmRD2.AddReport("Stravenky", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                Dim _Filtr = DirectCast(Filtr, ObedFiltr)
+                Select Case frmRD2.SelectedReport
+                    Case "Faktury za stravné"
+                        TiskFakturObedy(_Filtr, frmRD2.DatumOd)
+                    Case "Stravenky"
+                        ZobrazReport(New rptStravenky With {.ReportName = frmRD2.SelectedReport}, myContext.SpPrintStravenky(SeznamIDdevx(grdTabulka, MetodaVyberuEnum.Oznacene, "ENTITA_A_ID"), _Filtr.prvniho, _Filtr.posledniho).ToList)
+                End Select
+
+            Case TypAgendy.Pokladna_VsichniKlienti, TypAgendy.Pokladna_JedenKlient
+                If Agenda = TypAgendy.Pokladna_VsichniKlienti Then frmRD2.AddReport("Pokladna", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                frmRD2.AddReport("Pokladní doklady", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                Select Case frmRD2.SelectedReport
+                    Case "Pokladna"
+                        Dim _Filtr = DirectCast(Filtr, PokladnaFiltr)
+                        Dim pokladna = myContext.SpPS9Pokladna(0, _Filtr.prvniho, _Filtr.posledniho, cmbRaditPokladnu.SelectedIndex, 2, _Filtr.DruhPokladny).ToList
+                        ZobrazReport(New rptPokladna(_Filtr.DruhPokladny) With {.ReportName = frmRD2.SelectedReport}, pokladna)
+                    Case "Pokladní doklady"
+                        Dim doklad As New rptPokladniDoklad With {.ReportName = frmRD2.SelectedReport}
+                        ' PredalPrijalPakarna sets the signature labels on ReportDD.
+                        ReportDD = doklad
+                        PredalPrijalPakarna()
+                        ReportDD = Nothing
+                        ZobrazReport(doklad, myContext.SpPrintPokladniDoklady(SeznamIDdevx(grdTabulka, MetodaVyberuEnum.Oznacene, "ID")).ToList)
+                End Select
+
+            Case TypAgendy.Platba_Klasicky, TypAgendy.Platba_Spojeny, TypAgendy.Platba_Spojeny_Dopredu, TypAgendy.Platba_Spojeny_Dopredu_Vratka
+                frmRD2.AddReport("Stvrzenky", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                frmRD2.AddReport("Seznam pro vybírání", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                frmRD2.AddReport("Faktury", KategorieTiskuEnum.Zakladni, PozadujeKalendar.JedenDen)
+                frmRD2.AddReport("Vyúčtování", KategorieTiskuEnum.Zakladni, PozadujeKalendar.JedenDen)
+                frmRD2.AddReport("Faktury do PDF (každá zvlášť)", KategorieTiskuEnum.Exporty, PozadujeKalendar.JedenDen)
+                frmRD2.AddReport("Faktury e-mailem", KategorieTiskuEnum.Exporty, PozadujeKalendar.JedenDen)
+                frmRD2.AddReport("Faktury ISDOC", KategorieTiskuEnum.Exporty, PozadujeKalendar.JedenDen)
+                frmRD2.AddReport("Složenky pro poštu", KategorieTiskuEnum.Exporty, PozadujeKalendar.Zadny)
+                If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                Dim _Filtr = DirectCast(Filtr, PlatbaFiltr)
+                Dim vsechnyUkony As New KeyValuePair(Of Integer, String)(0, "")
+                Dim ids = SeznamIDdevx(grdTabulka, MetodaVyberuEnum.Oznacene, "ID")
+                Dim radky As IList = Nothing
+                Select Case frmRD2.SelectedReport
+                    Case "Faktury"
+                        TiskFaktur(_Filtr, vsechnyUkony, False, frmRD2.DatumOd)
+                    Case "Vyúčtování"
+                        TiskFaktur(_Filtr, vsechnyUkony, True, frmRD2.DatumOd)
+                    Case "Faktury do PDF (každá zvlášť)"
+                        TiskFaktur(_Filtr, vsechnyUkony, False, frmRD2.DatumOd, PDFZvlast:=True)
+                    Case "Faktury e-mailem"
+                        TiskFaktur(_Filtr, vsechnyUkony, False, frmRD2.DatumOd, EmailZvlast:=True)
+                    Case "Faktury ISDOC"
+                        ExportFakturyISDOC(_Filtr, vsechnyUkony, False, frmRD2.DatumOd)
+                    Case "Stvrzenky", "Seznam pro vybírání", "Složenky pro poštu"
+                        ' The marked rows with an amount due, sorted by payment method for the list's groups.
+                        Dim posta = frmRD2.SelectedReport = "Složenky pro poštu"
+                        Select Case Agenda
+                            Case TypAgendy.Platba_Klasicky
+                                Dim seznam = myContext.SpPS9BeginPlatba(_Filtr.prvniho, _Filtr.posledniho, myConfig.ZpusobZaokrouhlovani, _Filtr.Okrsek, _Filtr.Pecovatelka, "", "", ids, _Filtr.Donator).Where(Function(x) x.BUDEPLATIT > 0).OrderBy(Function(x) x.ZPUSOBUHRADY).ToList
+                                If posta Then ExportSlozenekPosta(seznam) Else radky = seznam
+                            Case TypAgendy.Platba_Spojeny
+                                Dim seznam = myContext.SpPS9BeginSpojenaPlatba(_Filtr.prvniho, _Filtr.posledniho, myConfig.ZpusobZaokrouhlovani, _Filtr.Okrsek, _Filtr.Pecovatelka, "", "", ids, _Filtr.Donator).Where(Function(x) x.BUDEPLATIT > 0).OrderBy(Function(x) x.ZPUSOBUHRADY).ToList
+                                If posta Then ExportSlozenekPosta(seznam) Else radky = seznam
+                            Case TypAgendy.Platba_Spojeny_Dopredu
+                                Dim seznam = myContext.SpPS9BeginSpojenaPlatbaDopredu(_Filtr.prvniho, _Filtr.posledniho, myConfig.ZpusobZaokrouhlovani, _Filtr.Okrsek, _Filtr.Pecovatelka, "", "", ids, _Filtr.Donator).Where(Function(x) x.BUDEPLATIT > 0).OrderBy(Function(x) x.ZPUSOBUHRADY).ToList
+                                If posta Then ExportSlozenekPosta(seznam) Else radky = seznam
+                            Case TypAgendy.Platba_Spojeny_Dopredu_Vratka
+                                Dim seznam = myContext.SpPS9BeginSpojenaPlatbaDopreduVratka(_Filtr.prvniho, _Filtr.posledniho, myConfig.ZpusobZaokrouhlovani, _Filtr.Okrsek, _Filtr.Pecovatelka, "", "", ids, _Filtr.Donator).Where(Function(x) x.BUDEPLATIT <> 0).OrderBy(Function(x) x.ZPUSOBUHRADY).ToList
+                                If posta Then ExportSlozenekPosta(seznam) Else radky = seznam
+                        End Select
+                        If frmRD2.SelectedReport = "Stvrzenky" Then
+                            ZobrazReport(New rptStvrzenky1(Agenda, _Filtr.prvniho, _Filtr.posledniho, 0, Today) With {.ReportName = frmRD2.SelectedReport}, radky)
+                        ElseIf frmRD2.SelectedReport = "Seznam pro vybírání" Then
+                            ZobrazReport(New rptSeznamProVybirani(Me.Text, lblFiltr.Text, False) With {.ReportName = frmRD2.SelectedReport}, radky)
+                        End If
+                End Select
+        End Select
+    End Sub
+
 
 End Class
