@@ -286,6 +286,14 @@ Partial Friend Class frmStart
         End If
     End Sub
 
+    ''' <summary>
+    ''' Loads the events, alerts and reminders again on a background thread, as at start.
+    ''' </summary>
+    Private Sub toolRefresh_Click(sender As Object, e As EventArgs) Handles toolRefresh.Click
+        Dim threadMsqAlert As New Thread(AddressOf Messaging)
+        threadMsqAlert.Start()
+    End Sub
+
     '-US22881
     Private Sub Messaging()
         Try
@@ -293,6 +301,8 @@ Partial Friend Class frmStart
 
             Dim button As DevExpress.XtraBars.Alerter.AlertButton
 
+            ' Messaging runs again from toolRefresh; the buttons are added on the first run only.
+            If altMessaging.Buttons.Count = 0 Then
             button = New DevExpress.XtraBars.Alerter.AlertButton(My.Resources.posta16x16)
             button.Hint = "Otevřít poštu"
             button.Name = "btnOpen"
@@ -302,6 +312,7 @@ Partial Friend Class frmStart
             button.Hint = "Otevřít událost"
             button.Name = "btnOpenMsq"
             altMessaging.Buttons.Add(button)
+            End If
 
             Dim jmenoUzivatele As String = UserName()
 
