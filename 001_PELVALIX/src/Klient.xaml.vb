@@ -557,7 +557,7 @@ Partial Public Class frmBeginKlient2
                 Dim _Filtr = DirectCast(Filtr, StiznostFiltr)
                 Select Case frmRD2.SelectedReport
                     Case "Seznam stížností"
-                        ZobrazReport(New rptStiznosti(lblFiltr.Text) With {.ReportName = frmRD2.SelectedReport}, myContext.SpPrintStiznostiSeznam(_Filtr.DatumOd, _Filtr.DatumDo, _Filtr.Okrsek).ToList)
+                        ZobrazReport(New rptStiznosti(If(_Filtr.Okrsek = 0, "", Udaj(_Filtr.Okrsek, "NAZEV", "OKRSEK"))) With {.ReportName = frmRD2.SelectedReport, .DatumOd = _Filtr.DatumOd.GetValueOrDefault, .DatumDo = _Filtr.DatumDo.GetValueOrDefault}, myContext.SpPrintStiznostiSeznam(_Filtr.DatumOd, _Filtr.DatumDo, _Filtr.Okrsek).ToList)
                     Case "Seznam označených stížností"
                         ZobrazReport(New rptStiznostiOznacenym With {.ReportName = frmRD2.SelectedReport}, myContext.SpPrintStiznostiSeznamOznacenym(SeznamIDdevx(grdTabulka, MetodaVyberuEnum.Oznacene, "ID")).ToList)
                     Case "Označené stížnosti podrobně"
@@ -647,7 +647,7 @@ Partial Public Class frmBeginKlient2
                         If frmRD2.SelectedReport = "Stvrzenky" Then
                             ZobrazReport(New rptStvrzenky1(Agenda, _Filtr.prvniho, _Filtr.posledniho, 0, Today) With {.ReportName = frmRD2.SelectedReport}, radky)
                         ElseIf frmRD2.SelectedReport = "Seznam pro vybírání" Then
-                            ZobrazReport(New rptSeznamProVybirani(Me.Text, lblFiltr.Text, False) With {.ReportName = frmRD2.SelectedReport}, radky)
+                            ZobrazReport(New rptSeznamProVybirani($"Seznam pro vybírání {_Filtr.prvniho:MMMM yyyy}", lblFiltr.Text, False) With {.ReportName = frmRD2.SelectedReport}, radky)
                         End If
                 End Select
         End Select
