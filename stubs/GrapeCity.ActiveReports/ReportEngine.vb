@@ -91,6 +91,7 @@ Namespace GrapeCity.ActiveReports
         Private _rowHeight As Single
         Private _pageHeader As PageHeader
         Private _pageFooter As PageFooter
+        Private _detail As Detail
         Private _activeRepeat As New List(Of GroupHeader)
         Private _accumulators As New Dictionary(Of TextBox, Accumulator)
 
@@ -153,6 +154,7 @@ Namespace GrapeCity.ActiveReports
             _pageHeader = all.OfType(Of PageHeader)().FirstOrDefault()
             _pageFooter = all.OfType(Of PageFooter)().FirstOrDefault()
             Dim detail = all.OfType(Of Detail)().FirstOrDefault()
+            _detail = detail
             Dim headers = all.OfType(Of GroupHeader)().ToList()
             Dim footers = all.OfType(Of GroupFooter)().ToList()
             Dim groupFooter = Function(level As Integer) As GroupFooter
@@ -206,7 +208,7 @@ Namespace GrapeCity.ActiveReports
                     If _rows IsNot Nothing Then _rowIndex += 1
                 End If
                 For i = level To headers.Count - 1
-                    ResetGroup(headers(i), i = headers.Count - 1)
+                    ResetGroup(headers(i), groupFooter(i), i = headers.Count - 1)
                     _activeRepeat.RemoveAll(Function(h) headers.IndexOf(h) >= i)
                     PrintAndPlace(headers(i))
                     If headers(i).RepeatStyle <> RepeatStyle.None Then _activeRepeat.Add(headers(i))
@@ -325,12 +327,12 @@ Namespace GrapeCity.ActiveReports
             Next
         End Sub
 
-        ''' <summary>A group starts: summaries over that group (or over the innermost group when none is named) begin again.</summary>
-        Private Sub ResetGroup(header As GroupHeader, innermost As Boolean)
+        ''' <summary>A group starts: summaries over that group (named by SummaryGroup; when none is named, those in its footer, and those in the detail for the innermost group) begin again.</summary>
+        Private Sub ResetGroup(header As GroupHeader, footer As GroupFooter, innermost As Boolean)
             For Each tb In _accumulators.Keys.ToList()
                 If tb.SummaryType <> SummaryType.SubTotal AndAlso tb.SummaryType <> SummaryType.GroupTotal Then Continue For
                 If tb.SummaryRunning = SummaryRunning.All Then Continue For
-                If String.Equals(tb.SummaryGroup, header.Name, StringComparison.OrdinalIgnoreCase) OrElse (String.IsNullOrEmpty(tb.SummaryGroup) AndAlso innermost) Then
+                If String.Equals(tb.SummaryGroup, header.Name, StringComparison.OrdinalIgnoreCase) OrElse (String.IsNullOrEmpty(tb.SummaryGroup) AndAlso ((footer IsNot Nothing AndAlso tb.Parent Is footer) OrElse (innermost AndAlso TypeOf tb.Parent Is Detail))) Then
                     _accumulators(tb) = New Accumulator
                 End If
             Next
@@ -368,18 +370,35 @@ Namespace GrapeCity.ActiveReports
             If section.BackColor.A > 0 AndAlso section.BackColor <> Color.Transparent Then
                 band.Items.Add(New PageItem With {.Kind = PageItemKind.Box, .Name = section.Name, .Width = PrintWidth, .Height = section.Height, .BackColor = section.BackColor})
             End If
-            For Each c As ARControl In section.Controls
+            ' Controls print top to bottom; one that grows or shrinks moves the controls that start below it.
+            Dim moves As New List(Of Tuple(Of Single, Single, Single, Single))
+            Dim lowest = 0!
+            For Each c In section.Controls.Cast(Of ARControl)().OrderBy(Function(x) x.Top)
                 If Not c.Visible Then Continue For
-                Dim bottom = Render(c, band)
-                If section.CanGrow AndAlso bottom > band.Height Then band.Height = bottom
+                Dim shift = 0!
+                For Each m In moves
+                    If m.Item1 <= c.Top + 0.001! AndAlso m.Item3 < c.Left + c.Width - 0.001! AndAlso c.Left < m.Item4 - 0.001! Then shift += m.Item2
+                Next
+                Dim part As New Band
+                Dim bottom = Render(c, part)
+                For Each it In part.Items
+                    band.Items.Add(it.Moved(0, shift))
+                Next
+                Dim designedBottom = c.Top + c.Height
+                If TypeOf c IsNot Line AndAlso TypeOf c IsNot CrossSectionLine AndAlso TypeOf c IsNot CrossSectionBox AndAlso Math.Abs(bottom - designedBottom) > 0.001! Then
+                    moves.Add(Tuple.Create(designedBottom, bottom - designedBottom, c.Left, c.Left + c.Width))
+                End If
+                lowest = Math.Max(lowest, bottom + shift)
             Next
+            If section.CanShrink AndAlso lowest < band.Height Then band.Height = lowest
+            If section.CanGrow AndAlso lowest > band.Height Then band.Height = lowest
             If band.Items.Count > 0 AndAlso band.Items(0).Kind = PageItemKind.Box AndAlso band.Items(0).Name = section.Name Then band.Items(0).Height = band.Height
             Dim np As SectionReportModel.NewPage = SectionReportModel.NewPage.None
             If TypeOf section Is Detail Then np = DirectCast(section, Detail).NewPage
             If TypeOf section Is GroupHeader Then np = DirectCast(section, GroupHeader).NewPage
             If TypeOf section Is GroupFooter Then np = DirectCast(section, GroupFooter).NewPage
-            band.BreakBefore = (np = NewPage.Before OrElse np = NewPage.BeforeAfter)
-            band.BreakAfter = (np = NewPage.After OrElse np = NewPage.BeforeAfter) OrElse section.Controls.OfType(Of PageBreak)().Any(Function(p) p.Visible)
+            band.BreakBefore = (np = NewPage.Before)
+            band.BreakAfter = (np = NewPage.After) OrElse section.Controls.OfType(Of PageBreak)().Any(Function(p) p.Visible)
             Return band
         End Function
 
@@ -424,12 +443,13 @@ Namespace GrapeCity.ActiveReports
                 ElseIf TypeOf c Is TextBox AndAlso DirectCast(c, TextBox).SummaryType = SummaryType.PageCount Then
                     item.Template = If(DirectCast(c, TextBox).SummaryRunning = SummaryRunning.None, "{PageCount}", "{PageNumber}")
                 End If
+                Dim grow = 0!
                 If TypeOf c Is TextBox AndAlso DirectCast(c, TextBox).CanGrow AndAlso Not String.IsNullOrEmpty(item.Text) AndAlso item.Wrap Then
                     Dim h = MeasureHeight(item.Text, item.Font, item.Width)
-                    If h > item.Height Then item.Height = h
+                    If h > item.Height Then grow = h - item.Height : item.Height = h
                 End If
                 band.Items.Add(item)
-                Return item.Y + item.Height
+                Return c.Top + c.Height + grow
             ElseIf TypeOf c Is Line Then
                 Dim l = DirectCast(c, Line)
                 If l.LineStyle = SectionReportModel.LineStyle.Transparent Then Return 0
@@ -448,19 +468,20 @@ Namespace GrapeCity.ActiveReports
                 Return 0
             ElseIf TypeOf c Is Picture Then
                 Dim p = DirectCast(c, Picture)
-                band.Items.Add(New PageItem With {.Kind = PageItemKind.Image, .Name = p.Name, .X = p.Left, .Y = p.Top, .Width = p.Width, .Height = p.Height, .Image = p.Image, .Stretch = p.SizeMode = SizeModes.Stretch})
+                band.Items.Add(New PageItem With {.Kind = PageItemKind.Image, .Name = p.Name, .X = p.Left, .Y = p.Top, .Width = p.Width, .Height = p.Height, .Image = p.Image})
             ElseIf TypeOf c Is Barcode Then
                 Dim b = DirectCast(c, Barcode)
                 band.Items.Add(New PageItem With {.Kind = PageItemKind.Image, .Name = b.Name, .X = b.Left, .Y = b.Top, .Width = b.Width, .Height = b.Height, .Image = BarcodeImage.Draw(b), .Stretch = b.Style <> BarCodeStyle.QRCode})
             ElseIf TypeOf c Is SubReport Then
                 Dim sr = DirectCast(c, SubReport)
-                If sr.Report Is Nothing Then Return 0
+                If sr.Report Is Nothing Then Return sr.Top + sr.Height
                 Dim sub1 = sr.Report.RunAsSubreport()
                 For Each it In sub1.Items
                     band.Items.Add(it.Moved(sr.Left, sr.Top))
                 Next
                 Dim h = sr.Height
                 If sr.CanGrow AndAlso sub1.Height > h Then h = sub1.Height
+                If sr.CanShrink AndAlso sub1.Height < h Then h = sub1.Height
                 Return sr.Top + h
             ElseIf TypeOf c Is ChartControl Then
                 Dim ch = DirectCast(c, ChartControl)
@@ -558,10 +579,37 @@ Namespace GrapeCity.ActiveReports
         End Sub
 
         Private Sub FlushColumns()
-            If _col > 0 Then
+            If _downTop >= 0 Then
+                _y = Math.Max(_y, _downBottom)
+                _downTop = -1
+                _col = 0
+            ElseIf _col > 0 Then
                 _y = _rowTop + _rowHeight
                 _col = 0
             End If
+        End Sub
+
+        ' Down-across columns on a page: where the columns start, and the lowest point any column reached.
+        Private _downTop As Single = -1
+        Private _downBottom As Single
+
+        ''' <summary>Places a down-across multi-column detail: down the page, then on in the next column, then on the next page.</summary>
+        Private Sub PlaceDown(b As Band, columns As Integer, detail As Detail)
+            If _downTop < 0 Then _downTop = _y : _downBottom = _y : _col = 0
+            If _y + b.Height > BodyBottom AndAlso _y > _downTop Then
+                _col += 1
+                _y = _downTop
+                If _col >= columns Then
+                    _downTop = -1
+                    _col = 0
+                    BreakPage()
+                    _downTop = _y : _downBottom = _y
+                End If
+            End If
+            Dim width = (PrintWidth - detail.ColumnSpacing * (columns - 1)) / columns
+            PutBand(b, PageSettings.Margins.Left + _col * (width + detail.ColumnSpacing), _y)
+            _y += b.Height
+            _downBottom = Math.Max(_downBottom, _y)
         End Sub
 
         ''' <summary>Stacks a band below the previous one; on pages, starts a new page when it does not fit.</summary>
@@ -581,8 +629,13 @@ Namespace GrapeCity.ActiveReports
 
             If _page Is Nothing Then StartPage(TypeOf b.Section Is ReportHeader)
             If (_pendingBreak OrElse b.BreakBefore) AndAlso _pageBody Then BreakPage()
+            ' A group header kept with its first record does not stay alone at the foot of a page.
+            Dim header = TryCast(b.Section, GroupHeader)
+            If header IsNot Nothing AndAlso header.GroupKeepTogether <> GroupKeepTogether.None AndAlso _detail IsNot Nothing AndAlso _pageBody AndAlso _y + b.Height + _detail.Height > BodyBottom Then BreakPage()
             _pendingBreak = False
-            If columns > 1 Then
+            If columns > 1 AndAlso detail.ColumnDirection = ColumnDirection.DownAcross Then
+                PlaceDown(b, columns, detail)
+            ElseIf columns > 1 Then
                 If _col = 0 AndAlso _y + b.Height > BodyBottom AndAlso _pageBody Then BreakPage()
                 Dim x = PlaceColumn(b, columns, detail)
                 PutBand(b, PageSettings.Margins.Left + x, _rowTop)

@@ -1,4 +1,4 @@
-' Stand-in for the DevExpress XtraEditors plain controls (SimpleButton, CheckButton, LabelControl, PanelControl, GroupControl, SplitContainerControl, XtraForm, XtraUserControl, XtraMessageBox, XtraScrollableControl, DXErrorProvider): plain replacements built on WinForms controls, with only the members the programs call.
+' Stand-in for the DevExpress XtraEditors plain controls (SimpleButton, CheckButton, LabelControl, SplitContainerControl, XtraScrollableControl) and the DXErrorProvider namespace: plain replacements built on WinForms controls, with only the members the programs call.
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Windows.Forms
@@ -129,9 +129,7 @@ Namespace DevExpress.XtraEditors
 
         Public Property ImageAlignment As HorzAlignment
         Public Property ButtonStyle As BorderStyles
-        Public Property ShowFocusRectangle As DefaultBoolean = DefaultBoolean.Default
         Public Property AllowHtmlDraw As DefaultBoolean = DefaultBoolean.Default
-        Public Property AutoWidthInLayoutControl As Boolean
 
         Public Property AllowFocus As Boolean
             Get
@@ -309,8 +307,6 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Public Property LineVisible As Boolean
-        Public Property ShowLineShadow As Boolean
-        Public Property ImageAlignToText As ImageAlignToText
 
         Public Property Image As Image
             Get
@@ -380,88 +376,6 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
-    ''' <summary>A container panel with an optional border; Appearance.BackColor colours it.</summary>
-    Public Class PanelControl
-        Inherits BaseStyleControl
-
-        Public Sub New()
-            SetStyle(ControlStyles.ContainerControl Or ControlStyles.ResizeRedraw Or ControlStyles.OptimizedDoubleBuffer, True)
-            SetStyle(ControlStyles.Selectable, False)
-            Size = New Size(200, 100)
-        End Sub
-
-        Public Property ContentImage As Image
-        Public Property AutoScroll As Boolean
-
-        Protected Overrides Sub OnAppearanceChanged()
-            MyBase.OnAppearanceChanged()
-            If Not Appearance.BackColor.IsEmpty Then BackColor = Appearance.BackColor
-        End Sub
-
-        Public Overrides ReadOnly Property DisplayRectangle As Rectangle
-            Get
-                Dim r = MyBase.DisplayRectangle
-                If BorderStyle <> BorderStyles.NoBorder Then r.Inflate(-1, -1)
-                Return r
-            End Get
-        End Property
-
-        Protected Overrides Sub OnPaint(e As PaintEventArgs)
-            MyBase.OnPaint(e)
-            If BorderStyle <> BorderStyles.NoBorder Then
-                Dim c = If(Appearance.BorderColor.IsEmpty, SystemColors.ControlDark, Appearance.BorderColor)
-                ControlPaint.DrawBorder(e.Graphics, ClientRectangle, c, ButtonBorderStyle.Solid)
-            End If
-        End Sub
-    End Class
-
-    ''' <summary>A panel with a caption bar (Text) on top.</summary>
-    Public Class GroupControl
-        Inherits PanelControl
-
-        Public Property ShowCaption As Boolean = True
-        Public Property CaptionLocation As Locations = Locations.Top
-        Public Property AppearanceCaption As New AppearanceObject
-        Public Property CaptionImage As Image
-
-        Private ReadOnly Property CaptionHeight As Integer
-            Get
-                If Not ShowCaption Then Return 0
-                Return CaptionFont.Height + 6
-            End Get
-        End Property
-
-        Private ReadOnly Property CaptionFont As Font
-            Get
-                Return If(AppearanceCaption.HasFont, AppearanceCaption.Font, Font)
-            End Get
-        End Property
-
-        Public Overrides ReadOnly Property DisplayRectangle As Rectangle
-            Get
-                Dim r = MyBase.DisplayRectangle
-                Dim h = CaptionHeight
-                Return New Rectangle(r.X, r.Y + h, r.Width, Math.Max(0, r.Height - h))
-            End Get
-        End Property
-
-        Protected Overrides Sub OnTextChanged(e As EventArgs)
-            MyBase.OnTextChanged(e)
-            Invalidate()
-        End Sub
-
-        Protected Overrides Sub OnPaint(e As PaintEventArgs)
-            MyBase.OnPaint(e)
-            If Not ShowCaption Then Return
-            Dim r As New Rectangle(0, 0, Width, CaptionHeight)
-            Using b As New SolidBrush(SystemColors.ControlLight)
-                e.Graphics.FillRectangle(b, r)
-            End Using
-            TextRenderer.DrawText(e.Graphics, Text, CaptionFont, New Rectangle(4, 0, Width - 8, r.Height), If(AppearanceCaption.ForeColor.IsEmpty, SystemColors.ControlText, AppearanceCaption.ForeColor), TextFormatFlags.VerticalCenter Or TextFormatFlags.Left Or TextFormatFlags.EndEllipsis)
-            ControlPaint.DrawBorder(e.Graphics, ClientRectangle, SystemColors.ControlDark, ButtonBorderStyle.Solid)
-        End Sub
-    End Class
-
     ''' <summary>A scrolling panel (AutoScroll on).</summary>
     Public Class XtraScrollableControl
         Inherits ScrollableControl
@@ -481,8 +395,6 @@ Namespace DevExpress.XtraEditors
         End Property
 
         Public Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
-        Public Property AlwaysScrollActiveControlIntoView As Boolean = True
-        Public Property FireScrollEventOnMouseWheel As Boolean
     End Class
 
     ''' <summary>A panel of a SplitContainerControl (its Text is the caption the panel would show).</summary>
@@ -504,12 +416,6 @@ Namespace DevExpress.XtraEditors
         Panel2 = 2
     End Enum
 
-    Public Enum SplitPanelVisibility
-        Both = 0
-        Panel1 = 1
-        Panel2 = 2
-    End Enum
-
     ''' <summary>Two panels with a movable splitter, over a WinForms SplitContainer. Horizontal = panels side by side.</summary>
     Public Class SplitContainerControl
         Inherits BaseControl
@@ -521,7 +427,6 @@ Namespace DevExpress.XtraEditors
         Private fHorizontal As Boolean = True
         Private fSplitterPosition As Integer = 100
         Private fFixedPanel As SplitFixedPanel = SplitFixedPanel.Panel1
-        Private fVisibility As SplitPanelVisibility = SplitPanelVisibility.Both
 
         Public Event SplitterPositionChanged As EventHandler
         Public Event SplitterMoved As EventHandler
@@ -581,26 +486,6 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Public Property PanelVisibility As SplitPanelVisibility
-            Get
-                Return fVisibility
-            End Get
-            Set(value As SplitPanelVisibility)
-                fVisibility = value
-                fSplit.Panel1Collapsed = (value = SplitPanelVisibility.Panel2)
-                fSplit.Panel2Collapsed = (value = SplitPanelVisibility.Panel1)
-            End Set
-        End Property
-
-        Public Property Collapsed As Boolean
-            Get
-                Return fSplit.Panel1Collapsed OrElse fSplit.Panel2Collapsed
-            End Get
-            Set(value As Boolean)
-                If fFixedPanel = SplitFixedPanel.Panel2 Then fSplit.Panel2Collapsed = value Else fSplit.Panel1Collapsed = value
-            End Set
-        End Property
-
         Public Property IsSplitterFixed As Boolean
             Get
                 Return fSplit.IsSplitterFixed
@@ -610,7 +495,6 @@ Namespace DevExpress.XtraEditors
             End Set
         End Property
 
-        Public Property CollapsePanel As SplitCollapsePanel
         Public Property ShowCaption As Boolean
         Public Property AppearanceCaption As New AppearanceObject
 
@@ -652,146 +536,17 @@ Namespace DevExpress.XtraEditors
         End Sub
     End Class
 
-    Public Enum SplitCollapsePanel
-        None = 0
-        Panel1 = 1
-        Panel2 = 2
-    End Enum
-
-    ''' <summary>A form with DevExpress' look-and-feel settings (a plain WinForms form here).</summary>
-    Public Class XtraForm
-        Inherits Form
-
-        Public Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
-        Public Property Appearance As New AppearanceObject
-        Public Property AllowFormSkin As Boolean = True
-        Public Property AllowMdiBar As Boolean
-        Public Property IconOptions As Object
-    End Class
-
-    ''' <summary>A user control with DevExpress' look-and-feel settings.</summary>
-    Public Class XtraUserControl
-        Inherits UserControl
-
-        Public Property LookAndFeel As New DevExpress.LookAndFeel.UserLookAndFeel
-        Public Property Appearance As New AppearanceObject
-    End Class
-
-    ''' <summary>Message boxes, shown by the WinForms MessageBox.</summary>
-    Public NotInheritable Class XtraMessageBox
-
-        Private Sub New()
-        End Sub
-
-        Public Shared Property AllowHtmlText As Boolean
-
-        Private Shared Function Plain(text As String) As String
-            If AllowHtmlText Then Return ToolTipController.StripHtml(text)
-            Return text
-        End Function
-
-        Public Shared Function Show(text As String) As DialogResult
-            Return MessageBox.Show(Plain(text))
-        End Function
-
-        Public Shared Function Show(text As String, caption As String) As DialogResult
-            Return MessageBox.Show(Plain(text), caption)
-        End Function
-
-        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons) As DialogResult
-            Return MessageBox.Show(Plain(text), caption, buttons)
-        End Function
-
-        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
-            Return MessageBox.Show(Plain(text), caption, buttons, icon)
-        End Function
-
-        Public Shared Function Show(text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon, defaultButton As MessageBoxDefaultButton) As DialogResult
-            Return MessageBox.Show(Plain(text), caption, buttons, icon, defaultButton)
-        End Function
-
-        Public Shared Function Show(owner As IWin32Window, text As String) As DialogResult
-            Return MessageBox.Show(owner, Plain(text))
-        End Function
-
-        Public Shared Function Show(owner As IWin32Window, text As String, caption As String) As DialogResult
-            Return MessageBox.Show(owner, Plain(text), caption)
-        End Function
-
-        Public Shared Function Show(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons) As DialogResult
-            Return MessageBox.Show(owner, Plain(text), caption, buttons)
-        End Function
-
-        Public Shared Function Show(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon) As DialogResult
-            Return MessageBox.Show(owner, Plain(text), caption, buttons, icon)
-        End Function
-
-        Public Shared Function Show(owner As IWin32Window, text As String, caption As String, buttons As MessageBoxButtons, icon As MessageBoxIcon, defaultButton As MessageBoxDefaultButton) As DialogResult
-            Return MessageBox.Show(owner, Plain(text), caption, buttons, icon, defaultButton)
-        End Function
-    End Class
-
 End Namespace
 
 Namespace DevExpress.XtraEditors.DXErrorProvider
 
+    ''' <summary>Kinds of error marks (the programs only import this namespace).</summary>
     Public Enum ErrorType
         None = 0
         [Default] = 1
         Information = 2
         Warning = 3
         Critical = 4
-        User1 = 5
     End Enum
-
-    ''' <summary>Shows error texts next to controls, over a WinForms ErrorProvider.</summary>
-    Public Class DXErrorProvider
-        Inherits Component
-
-        Private ReadOnly fProvider As New ErrorProvider
-
-        Public Sub New()
-        End Sub
-
-        Public Sub New(container As IContainer)
-            If container IsNot Nothing Then container.Add(Me)
-        End Sub
-
-        Public Property ContainerControl As ContainerControl
-            Get
-                Return fProvider.ContainerControl
-            End Get
-            Set(value As ContainerControl)
-                fProvider.ContainerControl = value
-            End Set
-        End Property
-
-        Public Sub SetError(control As Control, errorText As String)
-            fProvider.SetError(control, errorText)
-        End Sub
-
-        Public Sub SetError(control As Control, errorText As String, errorType As ErrorType)
-            fProvider.SetError(control, errorText)
-        End Sub
-
-        Public Function GetError(control As Control) As String
-            Return fProvider.GetError(control)
-        End Function
-
-        Public ReadOnly Property HasErrors As Boolean
-            Get
-                Return False
-            End Get
-        End Property
-
-        Public Sub ClearErrors()
-            fProvider.Clear()
-        End Sub
-
-        Protected Overrides Sub Dispose(disposing As Boolean)
-            If disposing Then fProvider.Dispose()
-            MyBase.Dispose(disposing)
-        End Sub
-    End Class
 
 End Namespace

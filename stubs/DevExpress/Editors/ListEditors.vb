@@ -377,6 +377,10 @@ Namespace DevExpress.XtraEditors
 
         Private fLastIndex As Integer = -1
 
+        Protected Overrides Sub OnEditValueLoaded()
+            fLastIndex = SelectedIndex
+        End Sub
+
         Protected Overrides Sub OnEditValueChanged()
             MyBase.OnEditValueChanged()
             Dim i = SelectedIndex
@@ -396,6 +400,12 @@ Namespace DevExpress.XtraEditors
             Dim i = SelectedIndex
             If i >= 0 Then Return Properties.RaiseCustomDisplayText(Me, EditValue, Convert.ToString(GetListItems()(i)))
             Return MyBase.GetDisplayText()
+        End Function
+
+        Protected Overrides Function GetEditText() As String
+            Dim i = SelectedIndex
+            If i >= 0 Then Return Convert.ToString(GetListItems()(i))
+            Return MyBase.GetEditText()
         End Function
 
         Protected Overrides Function ParseEditText(text As String) As Object
@@ -583,10 +593,16 @@ Namespace DevExpress.XtraEditors
             Return Properties.GetDisplayText(EditValue)
         End Function
 
-        ''' <summary>The DataSource row of the value, or Nothing.</summary>
-        Public Function GetSelectedDataRow() As Object
-            Return Properties.GetRowByKeyValue(EditValue)
+        Protected Overrides Function GetEditText() As String
+            If RepositoryItem.IsNullValue(EditValue) Then Return ""
+            Return Properties.GetDisplayTextByKeyValue(EditValue)
         End Function
+
+        Protected Overrides ReadOnly Property CommitWhileTyping As Boolean
+            Get
+                Return False
+            End Get
+        End Property
 
         Protected Overrides Function ParseEditText(text As String) As Object
             If text = "" Then Return Nothing
