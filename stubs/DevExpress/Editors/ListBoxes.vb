@@ -1,4 +1,4 @@
-' Stand-in for the DevExpress XtraEditors list boxes (CheckedListBoxControl, ImageListBoxControl) and their view info: plain replacements built on a WinForms ListBox, with only the members the programs call.
+' Stand-in for the DevExpress XtraEditors list boxes (ListBoxControl, CheckedListBoxControl, ImageListBoxControl) and their view info: plain replacements built on a WinForms ListBox, with only the members the programs call.
 Imports System.ComponentModel
 Imports System.Drawing
 Imports System.Windows.Forms
@@ -326,7 +326,7 @@ Namespace DevExpress.XtraEditors
         End Function
     End Class
 
-    ''' <summary>A list box whose items have check boxes (CheckOnClick checks on the first click).</summary>
+    ''' <summary>A list box of any objects (Items) or DataSource rows.</summary>
     Public Class ListBoxControl
         Inherits BaseListBoxControl
 
@@ -347,6 +347,7 @@ Namespace DevExpress.XtraEditors
         End Function
     End Class
 
+    ''' <summary>A list box whose items have check boxes (CheckOnClick checks on the first click).</summary>
     Public Class CheckedListBoxControl
         Inherits BaseListBoxControl
 

@@ -516,8 +516,16 @@ Namespace DevExpress.Utils
     End Class
 
     ''' <summary>Streamed images of an ImageCollection (as a resource file holds them).</summary>
+    <Serializable>
     Public Class ImageCollectionStreamer
-        Public ReadOnly Property Images As New List(Of Image)
+        <NonSerialized> Private fImages As List(Of Image)
+
+        Public ReadOnly Property Images As List(Of Image)
+            Get
+                If fImages Is Nothing Then fImages = New List(Of Image)
+                Return fImages
+            End Get
+        End Property
     End Class
 
     ''' <summary>The images of an ImageCollection, with a key per image.</summary>
@@ -811,6 +819,15 @@ Namespace DevExpress.Utils
     ''' Shows tips for the controls it serves: a control's own tip (SetToolTip/SetTitle/SetSuperTip), or
     ''' what a GetActiveObjectInfo handler returns for the point under the mouse; shown through a WinForms ToolTip.
     ''' </summary>
+    Public Delegate Sub HyperlinkClickEventHandler(sender As Object, e As HyperlinkClickEventArgs)
+
+    ''' <summary>A click on a &lt;link=value&gt; of an html text: Link is the value, Text the shown caption.</summary>
+    Public Class HyperlinkClickEventArgs
+        Inherits EventArgs
+        Public Property Link As String
+        Public Property Text As String
+    End Class
+
     Public Class ToolTipController
         Inherits Component
 

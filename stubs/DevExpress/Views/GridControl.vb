@@ -61,11 +61,24 @@ Namespace DevExpress.XtraGrid
             Controls.Add(Grid)
             Controls.Add(FooterLabel)
             Controls.Add(FindPanelControl)
-            RepositoryItems = New List(Of XtraEditors.Repository.RepositoryItem)
+            RepositoryItems = New XtraEditors.Repository.RepositoryItemCollection()
             EmbeddedNavigator = New GridEmbeddedNavigator()
             LookAndFeel = New Global.DevExpress.LookAndFeel.UserLookAndFeel()
             Size = New Size(400, 200)
+            AddHandler Grid.Click, Sub(sender, e) OnClick(e)
+            AddHandler Grid.DoubleClick, Sub(sender, e) OnDoubleClick(e)
+            AddHandler Grid.MouseDown, Sub(sender, e) OnMouseDown(Shifted(e))
+            AddHandler Grid.MouseUp, Sub(sender, e) OnMouseUp(Shifted(e))
+            AddHandler Grid.MouseMove, Sub(sender, e) OnMouseMove(Shifted(e))
+            AddHandler Grid.MouseLeave, Sub(sender, e) OnMouseLeave(e)
+            AddHandler Grid.KeyDown, Sub(sender, e) OnKeyDown(e)
+            AddHandler Grid.KeyUp, Sub(sender, e) OnKeyUp(e)
+            AddHandler Grid.KeyPress, Sub(sender, e) OnKeyPress(e)
         End Sub
+
+        Private Function Shifted(e As MouseEventArgs) As MouseEventArgs
+            Return New MouseEventArgs(e.Button, e.Clicks, e.X + Grid.Left, e.Y + Grid.Top, e.Delta)
+        End Function
 
         Public ReadOnly Property ViewCollection As ViewRepositoryCollection
             Get
@@ -79,12 +92,24 @@ Namespace DevExpress.XtraGrid
             End Get
         End Property
 
-        Public ReadOnly Property RepositoryItems As List(Of XtraEditors.Repository.RepositoryItem)
+        Public ReadOnly Property RepositoryItems As XtraEditors.Repository.RepositoryItemCollection
         Public ReadOnly Property EmbeddedNavigator As GridEmbeddedNavigator
         Public ReadOnly Property LookAndFeel As Global.DevExpress.LookAndFeel.UserLookAndFeel
         Public Property UseEmbeddedNavigator As Boolean
         Public Property ShowOnlyPredefinedDetails As Boolean
+        Private _toolTipController As Utils.ToolTipController
+
+        ''' <summary>Tool tips for the grid: the controller hears the grid's mouse moves.</summary>
         Public Property ToolTipController As Utils.ToolTipController
+            Get
+                Return _toolTipController
+            End Get
+            Set(value As Utils.ToolTipController)
+                If _toolTipController IsNot Nothing Then _toolTipController.RemoveClientControl(Me)
+                _toolTipController = value
+                If value IsNot Nothing Then value.AddClientControl(Me)
+            End Set
+        End Property
 
         ''' <summary>The shown view; one is made (CreateDefaultView) when none is given.</summary>
         Public Property MainView As BaseView
@@ -260,6 +285,16 @@ Namespace DevExpress.XtraGrid
                 Return True
             End Get
         End Property
+
+        Protected Overrides Sub Dispose(disposing As Boolean)
+            If disposing Then
+                For Each v In _views.OfType(Of ColumnView)().Where(Function(x) x.GridControl Is Me)
+                    v.Detach()
+                    v.ReleaseData()
+                Next
+            End If
+            MyBase.Dispose(disposing)
+        End Sub
 
         Protected Overrides Sub OnHandleCreated(e As EventArgs)
             MyBase.OnHandleCreated(e)

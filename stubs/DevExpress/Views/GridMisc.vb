@@ -164,6 +164,8 @@ Namespace DevExpress.XtraGrid.Views.Base
         Public Property RowHandle As Integer
         Public Property Handled As Boolean
         Public Property Appearance As New AppearanceObject
+        ''' <summary>What is drawn: for a group row its GridGroupRowInfo.</summary>
+        Public Property Info As Object
     End Class
     Public Delegate Sub RowObjectCustomDrawEventHandler(sender As Object, e As RowObjectCustomDrawEventArgs)
 
@@ -224,6 +226,13 @@ Namespace DevExpress.XtraGrid.Views.Base.Handler
 End Namespace
 
 Namespace DevExpress.XtraGrid.Views.Grid.ViewInfo
+
+    ''' <summary>A group row as it is drawn: the grouped column, its value and the shown text.</summary>
+    Public Class GridGroupRowInfo
+        Public Property Column As GridColumn
+        Public Property EditValue As Object
+        Public Property GroupText As String
+    End Class
 
     Public Enum GridHitTest
         None
@@ -603,5 +612,51 @@ Namespace DevExpress.XtraEditors.Controls
         Public Property ErrorText As String = ""
     End Class
     Public Delegate Sub BaseContainerValidateEditorEventHandler(sender As Object, e As BaseContainerValidateEditorEventArgs)
+
+End Namespace
+
+Namespace DevExpress.XtraGrid.Views.BandedGrid
+
+    ''' <summary>A band: a captioned group of columns over a banded view.</summary>
+    Public Class GridBand
+        Inherits Component
+        Public Property Caption As String = ""
+        Public Property Name As String = ""
+        Public Property Visible As Boolean = True
+        Public Property VisibleIndex As Integer
+        Public Property Width As Integer = 75
+        Public ReadOnly Property Columns As New List(Of BandedGridColumn)
+        Public ReadOnly Property Children As New GridBandCollection
+    End Class
+
+    Public Class GridBandCollection
+        Inherits System.Collections.ObjectModel.Collection(Of GridBand)
+        Public Sub AddRange(bands As GridBand())
+            For Each b In bands
+                Add(b)
+            Next
+        End Sub
+    End Class
+
+    Public Class BandedGridColumn
+        Inherits GridColumn
+        Public Property OwnerBand As GridBand
+    End Class
+
+    ''' <summary>A grid view whose columns are grouped under bands (the rows show as in a GridView).</summary>
+    Public Class BandedGridView
+        Inherits Grid.GridView
+        Public Sub New()
+        End Sub
+        Public Sub New(grid As GridControl)
+            MyBase.New(grid)
+        End Sub
+        Protected Overrides ReadOnly Property ViewName As String
+            Get
+                Return "BandedGridView"
+            End Get
+        End Property
+        Public ReadOnly Property Bands As New GridBandCollection
+    End Class
 
 End Namespace
