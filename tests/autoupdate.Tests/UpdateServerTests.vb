@@ -118,6 +118,31 @@ Public Class UpdateServerTests
         End Try
     End Sub
 
+    <Theory>
+    <InlineData("5.4", "Aktualizovat")>
+    <InlineData("1.0", "Zavřít, program je aktuální")>
+    Public Sub TheInstalledVersionIsComparedWithTheWebVersion(ByVal web As String, ByVal expected As String)
+        ' The program is looked for where autoupdate looks (under Program Files); autoupdate.exe (1.0) stands in for it.
+        Dim installed As String = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) &
+            "\Ukazkovy Vyrobce\Pečovatelská služba pro SQL server - James\pelvalix.exe"
+        Directory.CreateDirectory(Path.GetDirectoryName(installed))
+        File.Copy(GetType(autoupdate.Form1).Assembly.Location, installed, True)
+        File.WriteAllText(Path.Combine(fixture.DataDir, "version-ps4.txt"), web)
+        autoupdate.My.MySettings.Default.username = "daleko"
+        Try
+            Using f As New autoupdate.Form1
+                f.Show()
+                Assert.Equal("Verze programu na PC je 1.0", f.lblLocal.Text)
+                Assert.Equal("Na internetu " & web, f.lblRemote.Text)
+                Assert.Equal(expected, f.cmdDo.Text)
+            End Using
+        Finally
+            autoupdate.My.MySettings.Default.username = ""
+            File.WriteAllText(Path.Combine(fixture.DataDir, "version-ps4.txt"), "5.4")
+            Directory.Delete(Path.GetDirectoryName(Path.GetDirectoryName(installed)), True)
+        End Try
+    End Sub
+
     <Fact>
     Public Sub TheRightPasswordDownloadsTheInstaller()
         Dim target As String = Path.Combine(fixture.DataDir, "ps4.exe")
