@@ -21,6 +21,7 @@ Namespace SqlServer
         Private ReadOnly identityTypes As New List(Of Tuple(Of String, String))
         ''' <summary>The computed columns of the CREATE TABLE being run: name and rewritten expression.</summary>
         Private ReadOnly computedColumns As New List(Of Tuple(Of String, String))
+        Private computedTable As String
         Private statementTables As New List(Of String)
         Private returnValue As Integer?
 
@@ -517,10 +518,9 @@ Namespace SqlServer
                     RunSql(sql)
                     If computedColumns.Count > 0 Then
                         ' SQLite's generated columns take no user functions (they are not marked deterministic): computed columns are stored by triggers
-                        Dim table = sql.Substring(13, sql.IndexOf(" (") - 13).Trim().Trim("["c, "]"c).Replace("]]", "]")
                         Dim sets = String.Join(", ", computedColumns.Select(Function(c) "[" & c.Item1 & "] = (" & c.Item2 & ")"))
                         For Each ev In {"INSERT", "UPDATE"}
-                            RunSql("CREATE TRIGGER [__computed_" & table & "_" & ev.ToLowerInvariant() & "] AFTER " & ev & " ON [" & table & "] BEGIN UPDATE [" & table & "] SET " & sets & " WHERE rowid = NEW.rowid; END")
+                            RunSql("CREATE TRIGGER [__computed_" & computedTable.Trim("["c, "]"c) & "_" & ev.ToLowerInvariant() & "] AFTER " & ev & " ON " & computedTable & " BEGIN UPDATE " & computedTable & " SET " & sets & " WHERE rowid = NEW.rowid; END")
                         Next
                     End If
                     For Each it In identityTypes
@@ -606,6 +606,7 @@ Namespace SqlServer
                     statementTables = savedTables
                     columnCache.Clear()
                     computedColumns.Add(Tuple.Create(colName, Emit(expr)))
+                    computedTable = name
                     cols.Add("[" & colName & "] " & MappingShapes.TypeName(ct) & If(ct.IsText, " COLLATE CZ", ""))
                     Continue For
                 End If
