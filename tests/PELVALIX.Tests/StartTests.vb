@@ -12,6 +12,8 @@ Public Class StartTests
         Dim hlavni As PELVALIX.frmStart = PELVALIX.My.MyProject.Forms.frmStart
         Assert.NotNull(hlavni)
         Dim napovedaVidena As Boolean = False
+        ' The login saves the server it was given; the user's own choice is put back afterwards.
+        Dim ulozenyServer As String = PELVALIX.modStart.LoadFromRegistry("UsedServer", ".")
         Using logon As New PELVALIX.frmLogon, hlidac As New Timer With {.Interval = 200}
             AddHandler hlidac.Tick, Sub()
                                         For Each f As Form In Application.OpenForms
@@ -35,6 +37,7 @@ Public Class StartTests
             Assert.False(logon.Ok)
             Assert.True(napovedaVidena)
         End Using
+        PELVALIX.modStart.SaveToRegistry("UsedServer", ulozenyServer)
     End Sub
 
 End Class

@@ -43,6 +43,14 @@ Namespace DevExpress.XtraEditors
     ''' </summary>
     Public MustInherit Class BaseListBoxControl
         Inherits BaseStyleControl
+        Implements ISupportInitialize
+
+        ''' <summary>Designer code brackets the setup with these; the list shows its items as they come.</summary>
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
 
         Private ReadOnly fList As ListBox
         Private fDataSource As Object
