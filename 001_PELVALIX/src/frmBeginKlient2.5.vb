@@ -634,12 +634,12 @@ Partial Public Class frmBeginKlient2
                 ' LIKE {0} + '%'. Nothing becomes "", and that matches every kind.
                 ' ISNULL(SUM(...),0) makes a period with no movements give 0 instead of NULL, and
                 ' BETWEEN includes both boundary dates.
-                Dim ZaObdobi = MyContext.ExecuteQuery(Of Decimal)("SELECT ISNULL(SUM(CASTKA),0) AS CELKEM FROM POKLADNA JOIN DRUHPOKLADNY ON POKLADNA.DRUHPOKLADNY = DRUHPOKLADNY.ID WHERE DRUHPOKLADNY.NAZEV LIKE {0} + '%' AND SLOUPEC > 0 AND DATUM BETWEEN" & modul.SQLDate(_Filtr.prvniho) & " AND " & modul.SQLDate(_Filtr.posledniho), If(_Filtr.DruhPokladny, "")).FirstOrDefault
+                Dim ZaObdobi = MyContext.ExecuteQuery(Of Decimal)("SELECT ISNULL(SUM(CASTKA),0) AS CELKEM FROM POKLADNA JOIN DRUHPOKLADNY ON POKLADNA.DRUHPOKLADNY = DRUHPOKLADNY.ID WHERE DRUHPOKLADNY.NAZEV LIKE {0} + '%' AND SLOUPEC > 0 AND DATUM BETWEEN {1} AND {2}", If(_Filtr.DruhPokladny, ""), _Filtr.prvniho, _Filtr.posledniho).FirstOrDefault
                 Dim StavKon = modul.StavPokladny(_Filtr.posledniho, _Filtr.DruhPokladny)
                 ' This total selects by OBDOBI equal to the period's first day, not by payment
                 ' date. It therefore counts payments assigned to this period even if they were
                 ' paid outside it.
-                Dim StavVztah = MyContext.ExecuteQuery(Of Decimal)("SELECT ISNULL(SUM(CASTKA),0) AS CELKEM FROM POKLADNA JOIN DRUHPOKLADNY ON POKLADNA.DRUHPOKLADNY = DRUHPOKLADNY.ID WHERE DRUHPOKLADNY.NAZEV LIKE {0} + '%' AND SLOUPEC > 0 AND OBDOBI=" & modul.SQLDate(_Filtr.prvniho), If(_Filtr.DruhPokladny, "")).FirstOrDefault
+                Dim StavVztah = MyContext.ExecuteQuery(Of Decimal)("SELECT ISNULL(SUM(CASTKA),0) AS CELKEM FROM POKLADNA JOIN DRUHPOKLADNY ON POKLADNA.DRUHPOKLADNY = DRUHPOKLADNY.ID WHERE DRUHPOKLADNY.NAZEV LIKE {0} + '%' AND SLOUPEC > 0 AND OBDOBI={1}", If(_Filtr.DruhPokladny, ""), _Filtr.prvniho).FirstOrDefault
 
                 ' Four figures in current-culture currency, separated by five spaces each: opening
                 ' balance, movements in the period, closing balance, and amounts assigned to the
