@@ -1274,8 +1274,8 @@ Namespace DevExpress.XtraScheduler.UI
         Inherits XtraBars.Ribbon.RibbonPage
     End Class
 
-    ''' <summary>Links the ribbon's navigator items to a scheduler.</summary>
-    Public Class RibbonViewNavigator
+    ''' <summary>Links the ribbon's scheduler items (those LinkItem takes) to a scheduler.</summary>
+    Public MustInherit Class RibbonSchedulerLink
         Inherits Component
         Implements ISupportInitialize
 
@@ -1313,10 +1313,11 @@ Namespace DevExpress.XtraScheduler.UI
         Private Sub Link()
             If _ribbon Is Nothing Then Return
             For Each it In _ribbon.Items
-                Dim n = TryCast(it, ViewNavigatorItem)
-                If n IsNot Nothing Then n.Navigator = Me
+                LinkItem(it)
             Next
         End Sub
+
+        Friend MustOverride Sub LinkItem(it As XtraBars.BarItem)
 
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
@@ -1326,55 +1327,37 @@ Namespace DevExpress.XtraScheduler.UI
         End Sub
     End Class
 
-    ''' <summary>Links the ribbon's view selector items to a scheduler.</summary>
-    Public Class RibbonViewSelector
-        Inherits Component
-        Implements ISupportInitialize
-
-        Private _sc As SchedulerControl
-        Private _ribbon As XtraBars.Ribbon.RibbonControl
+    ''' <summary>Links the ribbon's navigator items to a scheduler.</summary>
+    Public Class RibbonViewNavigator
+        Inherits RibbonSchedulerLink
 
         Public Sub New()
         End Sub
 
         Public Sub New(container As IContainer)
-            If container IsNot Nothing Then container.Add(Me)
+            MyBase.New(container)
         End Sub
 
-        Public Property TargetRibbonPageName As String
-        Public Property RibbonControl As XtraBars.Ribbon.RibbonControl
-            Get
-                Return _ribbon
-            End Get
-            Set(value As XtraBars.Ribbon.RibbonControl)
-                _ribbon = value
-                Link()
-            End Set
-        End Property
+        Friend Overrides Sub LinkItem(it As XtraBars.BarItem)
+            Dim n = TryCast(it, ViewNavigatorItem)
+            If n IsNot Nothing Then n.Navigator = Me
+        End Sub
+    End Class
 
-        Public Property SchedulerControl As SchedulerControl
-            Get
-                Return _sc
-            End Get
-            Set(value As SchedulerControl)
-                _sc = value
-                Link()
-            End Set
-        End Property
+    ''' <summary>Links the ribbon's view selector items to a scheduler.</summary>
+    Public Class RibbonViewSelector
+        Inherits RibbonSchedulerLink
 
-        Private Sub Link()
-            If _ribbon Is Nothing Then Return
-            For Each it In _ribbon.Items
-                Dim s = TryCast(it, ViewSelectorItem)
-                If s IsNot Nothing Then s.Selector = Me
-            Next
+        Public Sub New()
         End Sub
 
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        Public Sub New(container As IContainer)
+            MyBase.New(container)
         End Sub
 
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-            Link()
+        Friend Overrides Sub LinkItem(it As XtraBars.BarItem)
+            Dim s = TryCast(it, ViewSelectorItem)
+            If s IsNot Nothing Then s.Selector = Me
         End Sub
     End Class
 
