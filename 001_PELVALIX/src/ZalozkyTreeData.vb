@@ -4,30 +4,9 @@
 ''' k dětem svého rodiče, takže pořadí vytváření je pořadí zobrazení.
 ''' </summary>
 Public Class ZalozkyTreeData
-    Implements DevExpress.XtraTreeList.TreeList.IVirtualTreeListData
-
-    Protected parentCore As ZalozkyTreeData
-    Protected childrenCore As ArrayList = New ArrayList()
-    Protected cellsCore As Object()
+    Inherits VirtualTreeData
 
     Public Sub New(ByVal parent As ZalozkyTreeData, ByVal cells As Object())
-        Me.parentCore = parent
-        Me.cellsCore = cells
-        If Me.parentCore IsNot Nothing Then Me.parentCore.childrenCore.Add(Me)
-    End Sub
-
-    Sub VirtualTreeGetChildNodes(ByVal info As DevExpress.XtraTreeList.VirtualTreeGetChildNodesInfo) _
-    Implements DevExpress.XtraTreeList.TreeList.IVirtualTreeListData.VirtualTreeGetChildNodes
-        info.Children = childrenCore
-    End Sub
-
-    Sub VirtualTreeGetCellValue(ByVal info As DevExpress.XtraTreeList.VirtualTreeGetCellValueInfo) _
-    Implements DevExpress.XtraTreeList.TreeList.IVirtualTreeListData.VirtualTreeGetCellValue
-        info.CellData = cellsCore(info.Column.AbsoluteIndex)
-    End Sub
-
-    Sub VirtualTreeSetCellValue(ByVal info As DevExpress.XtraTreeList.VirtualTreeSetCellValueInfo) _
-    Implements DevExpress.XtraTreeList.TreeList.IVirtualTreeListData.VirtualTreeSetCellValue
-        cellsCore(info.Column.AbsoluteIndex) = info.NewCellData
+        MyBase.New(parent, cells)
     End Sub
 End Class
