@@ -126,13 +126,9 @@ Namespace DevExpress.XtraEditors
         End Function
     End Class
 
-    ''' <summary>A time editor: the value is a DateTime whose time part is edited (Up/Down step the minutes).</summary>
-    Public Class TimeEdit
+    ''' <summary>Base of the editors whose value Up/Down and the spin button step (TimeEdit, SpinEdit); the text is committed on Enter or leaving.</summary>
+    Public MustInherit Class StepButtonEdit
         Inherits ButtonEdit
-
-        Public Sub New()
-            Me.New(Nothing)
-        End Sub
 
         Public Sub New(item As RepositoryItem)
             MyBase.New(item)
@@ -148,6 +144,27 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Function IsSpinButton(button As EditorButton, index As Integer) As Boolean
             Return index = 0 AndAlso button.Image Is Nothing AndAlso (button.Kind = ButtonPredefines.SpinUp OrElse button.Kind = ButtonPredefines.Ellipsis)
         End Function
+
+        ''' <summary>Steps the value once up (1) or down (-1).</summary>
+        Protected MustOverride Sub StepBy(sign As Integer)
+
+        Private Sub Box_StepKeyDown(sender As Object, e As KeyEventArgs)
+            If e.KeyCode = Keys.Up Then StepBy(1) : e.Handled = True
+            If e.KeyCode = Keys.Down Then StepBy(-1) : e.Handled = True
+        End Sub
+    End Class
+
+    ''' <summary>A time editor: the value is a DateTime whose time part is edited (Up/Down step the minutes).</summary>
+    Public Class TimeEdit
+        Inherits StepButtonEdit
+
+        Public Sub New()
+            Me.New(Nothing)
+        End Sub
+
+        Public Sub New(item As RepositoryItem)
+            MyBase.New(item)
+        End Sub
 
         Protected Overrides Function CreateRepositoryItem() As RepositoryItem
             Return New RepositoryItemTimeEdit
@@ -191,14 +208,9 @@ Namespace DevExpress.XtraEditors
             Return EditValue
         End Function
 
-        Private Sub StepBy(minutes As Integer)
+        Protected Overrides Sub StepBy(minutes As Integer)
             If Properties.ReadOnly Then Return
             EditValue = Time.AddMinutes(minutes)
-        End Sub
-
-        Private Sub Box_StepKeyDown(sender As Object, e As KeyEventArgs)
-            If e.KeyCode = Keys.Up Then StepBy(1) : e.Handled = True
-            If e.KeyCode = Keys.Down Then StepBy(-1) : e.Handled = True
         End Sub
 
         Protected Overrides Sub OnEditorButtonClick(button As EditorButton)
@@ -210,7 +222,7 @@ Namespace DevExpress.XtraEditors
 
     ''' <summary>A number editor: the value is a Decimal kept within MinValue..MaxValue; Up/Down and the spin button step by Increment.</summary>
     Public Class SpinEdit
-        Inherits ButtonEdit
+        Inherits StepButtonEdit
 
         Public Sub New()
             Me.New(Nothing)
@@ -218,21 +230,10 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New(item As RepositoryItem)
             MyBase.New(item)
-            AddHandler MaskBox.KeyDown, AddressOf Box_StepKeyDown
             AddHandler MaskBox.MouseWheel, AddressOf Box_Wheel
             If MyBase.EditValue Is Nothing Then SetEditValue(0D)
             IsModified = False
         End Sub
-
-        Protected Overrides ReadOnly Property CommitWhileTyping As Boolean
-            Get
-                Return False
-            End Get
-        End Property
-
-        Protected Overrides Function IsSpinButton(button As EditorButton, index As Integer) As Boolean
-            Return index = 0 AndAlso button.Image Is Nothing AndAlso (button.Kind = ButtonPredefines.SpinUp OrElse button.Kind = ButtonPredefines.Ellipsis)
-        End Function
 
         Protected Overrides Function CreateRepositoryItem() As RepositoryItem
             Return New RepositoryItemSpinEdit
@@ -288,14 +289,9 @@ Namespace DevExpress.XtraEditors
             Return EditValue
         End Function
 
-        Private Sub StepBy(sign As Integer)
+        Protected Overrides Sub StepBy(sign As Integer)
             If Properties.ReadOnly Then Return
             Value = Value + sign * Properties.Increment
-        End Sub
-
-        Private Sub Box_StepKeyDown(sender As Object, e As KeyEventArgs)
-            If e.KeyCode = Keys.Up Then StepBy(1) : e.Handled = True
-            If e.KeyCode = Keys.Down Then StepBy(-1) : e.Handled = True
         End Sub
 
         Private Sub Box_Wheel(sender As Object, e As MouseEventArgs)
