@@ -254,13 +254,7 @@ Namespace DevExpress.XtraEditors
                     Dim d As Decimal
                     If Decimal.TryParse(CStr(value), d) Then value = d Else value = Nothing
                 End If
-                If value IsNot Nothing AndAlso Not TypeOf value Is DBNull AndAlso Not TypeOf value Is Decimal Then
-                    Try
-                        value = Convert.ToDecimal(value)
-                    Catch ex As Exception
-                    End Try
-                End If
-                MyBase.EditValue = value
+                MyBase.EditValue = ConvertedValue(value, Function(v) Convert.ToDecimal(v))
             End Set
         End Property
 
@@ -712,13 +706,7 @@ Namespace DevExpress.XtraEditors
                 Return MyBase.EditValue
             End Get
             Set(value As Object)
-                If value IsNot Nothing AndAlso Not TypeOf value Is DBNull AndAlso Not TypeOf value Is Integer Then
-                    Try
-                        value = Convert.ToInt32(value)
-                    Catch ex As Exception
-                    End Try
-                End If
-                MyBase.EditValue = value
+                MyBase.EditValue = ConvertedValue(value, Function(v) Convert.ToInt32(v))
             End Set
         End Property
 
@@ -834,13 +822,7 @@ Namespace DevExpress.XtraEditors
                 Return MyBase.EditValue
             End Get
             Set(value As Object)
-                If value IsNot Nothing AndAlso Not TypeOf value Is DBNull AndAlso Not TypeOf value Is Integer Then
-                    Try
-                        value = Convert.ToInt32(value)
-                    Catch ex As Exception
-                    End Try
-                End If
-                MyBase.EditValue = value
+                MyBase.EditValue = ConvertedValue(value, Function(v) Convert.ToInt32(v))
             End Set
         End Property
 
@@ -861,5 +843,19 @@ Namespace DevExpress.XtraEditors
             PaintBar(e.Graphics, fraction, text)
         End Sub
     End Class
+
+    ''' <summary>Shared by the value editors' EditValue setters.</summary>
+    Friend Module EditValueConversion
+        ''' <summary>The value converted to T; Nothing, DBNull, a T already and a value that does not convert are given back as they are.</summary>
+        Friend Function ConvertedValue(Of T)(value As Object, convert As Func(Of Object, T)) As Object
+            If value IsNot Nothing AndAlso Not TypeOf value Is DBNull AndAlso Not TypeOf value Is T Then
+                Try
+                    value = convert(value)
+                Catch ex As Exception
+                End Try
+            End If
+            Return value
+        End Function
+    End Module
 
 End Namespace
