@@ -102,17 +102,13 @@ Namespace GrapeCity.ActiveReports.Document.Section
             Dim r As New RectangleF(it.X * dpi, it.Y * dpi, it.Width * dpi, it.Height * dpi)
             Select Case it.Kind
                 Case PageItemKind.Line
-                    Using p As New Pen(it.LineColor, Math.Max(1.0!, it.LineWidth * dpi / 72.0!))
+                    Using p = LinePen(it.LineColor, it.LineWidth, dpi)
                         g.DrawLine(p, it.X * dpi, it.Y * dpi, it.X2 * dpi, it.Y2 * dpi)
                     End Using
                 Case PageItemKind.Box
-                    If it.BackColor.A > 0 Then
-                        Using b As New SolidBrush(it.BackColor)
-                            g.FillRectangle(b, r)
-                        End Using
-                    End If
+                    FillBack(g, it, r)
                     If it.LineWidth > 0 AndAlso it.LineColor.A > 0 Then
-                        Using p As New Pen(it.LineColor, Math.Max(1.0!, it.LineWidth * dpi / 72.0!))
+                        Using p = LinePen(it.LineColor, it.LineWidth, dpi)
                             g.DrawRectangle(p, r.X, r.Y, r.Width, r.Height)
                         End Using
                     End If
@@ -127,11 +123,7 @@ Namespace GrapeCity.ActiveReports.Document.Section
                         End If
                     End If
                 Case PageItemKind.Text
-                    If it.BackColor.A > 0 Then
-                        Using b As New SolidBrush(it.BackColor)
-                            g.FillRectangle(b, r)
-                        End Using
-                    End If
+                    FillBack(g, it, r)
                     If Not String.IsNullOrEmpty(it.Text) AndAlso it.Font IsNot Nothing Then
                         Using f As New Font(it.Font.FontFamily, it.Font.SizeInPoints * dpi / 72.0!, it.Font.Style, GraphicsUnit.Pixel)
                             Using b As New SolidBrush(If(it.ForeColor.IsEmpty, Color.Black, it.ForeColor))
@@ -160,9 +152,22 @@ Namespace GrapeCity.ActiveReports.Document.Section
             End Select
         End Sub
 
+        Private Shared Sub FillBack(g As Graphics, it As PageItem, r As RectangleF)
+            If it.BackColor.A > 0 Then
+                Using b As New SolidBrush(it.BackColor)
+                    g.FillRectangle(b, r)
+                End Using
+            End If
+        End Sub
+
+        ''' <summary>A pen of the width in points (1/72 inch), at least one pixel wide.</summary>
+        Private Shared Function LinePen(c As Color, width As Single, dpi As Single) As Pen
+            Return New Pen(c, Math.Max(1.0!, width * dpi / 72.0!))
+        End Function
+
         Private Shared Sub DrawBorder(g As Graphics, c As Color, width As Single, x1 As Single, y1 As Single, x2 As Single, y2 As Single, dpi As Single)
             If width <= 0 Then Return
-            Using p As New Pen(c, Math.Max(1.0!, width * dpi / 72.0!))
+            Using p = LinePen(c, width, dpi)
                 g.DrawLine(p, x1, y1, x2, y2)
             End Using
         End Sub
