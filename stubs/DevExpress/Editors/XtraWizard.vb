@@ -90,15 +90,13 @@ Namespace DevExpress.XtraWizard
 
     Public Delegate Sub WizardCommandButtonClickEventHandler(sender As Object, e As WizardCommandButtonClickEventArgs)
 
+    ''' <summary>The help button's click: the same page and Handled as a command button's.</summary>
     Public Class WizardButtonClickEventArgs
-        Inherits EventArgs
+        Inherits WizardCommandButtonClickEventArgs
 
         Public Sub New(page As BaseWizardPage)
-            Me.Page = page
+            MyBase.New(page)
         End Sub
-
-        Public ReadOnly Property Page As BaseWizardPage
-        Public Property Handled As Boolean
     End Class
 
     Public Delegate Sub WizardButtonClickEventHandler(sender As Object, e As WizardButtonClickEventArgs)
