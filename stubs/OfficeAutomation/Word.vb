@@ -185,7 +185,8 @@ Namespace OfficeAutomation.Word
         End Function
     End Class
 
-    Public Class Bookmark
+    ' Base of the objects that give only their Range (Bookmark, Cell).
+    Public MustInherit Class RangeHolder
         Private ReadOnly _range As Range
 
         Friend Sub New(ByVal range As Range)
@@ -197,6 +198,14 @@ Namespace OfficeAutomation.Word
                 Return _range
             End Get
         End Property
+    End Class
+
+    Public Class Bookmark
+        Inherits RangeHolder
+
+        Friend Sub New(ByVal range As Range)
+            MyBase.New(range)
+        End Sub
     End Class
 
     ' A stretch of the document: a bookmark, a table cell, a paragraph or the document's end.
@@ -465,17 +474,11 @@ Namespace OfficeAutomation.Word
     End Class
 
     Public Class Cell
-        Private ReadOnly _range As Range
+        Inherits RangeHolder
 
         Friend Sub New(ByVal range As Range)
-            _range = range
+            MyBase.New(range)
         End Sub
-
-        Public ReadOnly Property Range As Range
-            Get
-                Return _range
-            End Get
-        End Property
     End Class
 
     Public Class Rows
