@@ -232,7 +232,11 @@ Class clsCtecka
             myContext = GetContext(False)
         End If
 
-        FindPort()
+        Try
+            FindPort()
+        Catch ex As NotImplementedException
+            ' Mono has no WMI (ManagementObjectSearcher.Get): no port is found, as with no reader attached.
+        End Try
         csp2.Init(Port)
 
         'nacti jeji ID

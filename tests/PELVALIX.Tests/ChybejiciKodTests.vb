@@ -1,0 +1,76 @@
+Imports System.Drawing
+Imports System.Windows.Forms
+Imports Xunit
+
+''' <summary>
+''' Issue 7: the rules of the project code that was written anew (cloud check, the year/month
+''' range panels, the SQL colouring box, the tab tree of frmZalozky).
+''' </summary>
+Public Class ChybejiciKodTests
+
+    <Fact>
+    Public Sub BezPripojeniNeniCloudAniSifrovani()
+        PELVALIX.myConnection = Nothing
+        Assert.False(PELVALIX.Cloud.IsCloud())
+        Assert.False(PELVALIX.Cloud.Sifrujeme())
+    End Sub
+
+    <Fact>
+    Public Sub ViceLetDavaCeleRokyAViceMesicuCeleMesice()
+        Using roky As New PELVALIX.panReportViceLet With {.DatumOd = #6/15/2021#, .DatumDo = #3/2/2023#}
+            Assert.Equal(#1/1/2021#, roky.DatumOd)
+            Assert.Equal(#12/31/2023#, roky.DatumDo)
+            roky.DatumOd = Date.MinValue
+            Assert.Equal(New Date(Today.Year, 1, 1), roky.DatumOd)
+        End Using
+        Using mesice As New PELVALIX.panReportViceMesicu With {.DatumOd = #2/10/2024#, .DatumDo = #2/10/2024#}
+            Assert.Equal(#2/1/2024#, mesice.DatumOd)
+            Assert.Equal(#2/29/2024#, mesice.DatumDo)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SqlBoxBarviKlicovaSlovaBezOhleduNaVelikostAVyberZustava()
+        Using f As New Form, box As New PELVALIX.clsSyntaxRichTextBox With {.ForeColor = Color.Black}
+            f.Controls.Add(box)
+            f.Show()
+            box.Text = "Select jmeno FROM t where x = 'from' -- select"
+            box.Select(7, 5)
+            box.ColorRtb()
+            Assert.Equal(7, box.SelectionStart)
+            Assert.Equal(5, box.SelectionLength)
+            Dim barva = Function(od As Integer, delka As Integer)
+                            box.Select(od, delka)
+                            Return box.SelectionColor.ToArgb()
+                        End Function
+            Assert.Equal(Color.Blue.ToArgb(), barva(0, 6))
+            Assert.Equal(Color.Blue.ToArgb(), barva(13, 4))
+            Assert.Equal(Color.Blue.ToArgb(), barva(20, 5))
+            Assert.Equal(Color.Black.ToArgb(), barva(7, 5))
+            Assert.Equal(Color.Red.ToArgb(), barva(30, 6))
+            Assert.Equal(Color.Green.ToArgb(), barva(37, 9))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ZalozkyDrziPoradiAZaskrtnutiAPosunDoluHoPrehodi()
+        Dim zalozky As New List(Of PELVALIX.Zalozka) From {
+            New PELVALIX.Zalozka(0, 0, "Základní", True, Nothing),
+            New PELVALIX.Zalozka(1, 1, "Péče", False, Nothing),
+            New PELVALIX.Zalozka(2, 2, "Úhrady", True, Nothing)}
+        Using frm As New PELVALIX.frmZalozky(zalozky)
+            frm.Show()
+            Dim vysledek = frm.GetZalozky
+            Assert.Equal({"Základní", "Péče", "Úhrady"}, vysledek.Select(Function(z) z.Label))
+            Assert.Equal({True, False, True}, vysledek.Select(Function(z) z.Visible))
+
+            frm.TreeList.SetFocusedNode(frm.TreeList.Nodes(1))
+            frm.btnDolu.PerformClick()
+            vysledek = frm.GetZalozky
+            Assert.Equal({"Základní", "Úhrady", "Péče"}, vysledek.Select(Function(z) z.Label))
+            Assert.Equal({0, 1, 2}, vysledek.Select(Function(z) z.Poradi))
+            Assert.Equal("Úhrady", frm.TreeList.Nodes(1).GetValue("LABEL"))
+        End Using
+    End Sub
+
+End Class

@@ -1,0 +1,30 @@
+Imports System.Windows.Forms
+Imports Xunit
+
+' The tests share the program's modules (connection, settings) and its one UI thread.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs a job of the program and closes the modal dialogs (messages, questions) it opens on the
+''' way; gives back their captions in the order they came.
+''' </summary>
+Module Dialogy
+
+    Function Zavirej(akce As Action) As List(Of String)
+        Dim videne As New List(Of String)
+        Dim predtim = Application.OpenForms.Cast(Of Form)().ToList()
+        Using hlidac As New Timer With {.Interval = 150}
+            AddHandler hlidac.Tick, Sub()
+                                        For Each f In Application.OpenForms.Cast(Of Form)().Except(predtim).Where(Function(x) x.Modal).ToList()
+                                            videne.Add(f.Text)
+                                            f.Close()
+                                        Next
+                                    End Sub
+            hlidac.Start()
+            akce()
+            hlidac.Stop()
+        End Using
+        Return videne
+    End Function
+
+End Module
