@@ -73,4 +73,20 @@ Public Class ChybejiciKodTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub SlozenkaDoplniObdobiDoUceluAZpravuJenKdyzSeMaTisknout()
+        Dim cfg As New PELVALIX.clsKonfigurace With {.SlozenkaUcelPlatby = "Péče mm/yyyy", .SlozenkaZpravaProPrijemce = "Za mm-yy"}
+        BezServeru(Sub()
+                       Using rpt As New PELVALIX.rptAlonz
+                           Dim text = Function(nazev As String) CType(rpt.Sections("Detail").Controls(nazev), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text
+                           PELVALIX.NastavSlozenkuA_DD(rpt, cfg, Nothing, 3, 2024, True)
+                           Assert.Equal("Péče 03/2024", text("txtUcel"))
+                           Assert.Equal("Za 03-24", text("txtZpravaProPrijemce"))
+                           PELVALIX.NastavSlozenkuA_DD(rpt, cfg, Nothing, 11, 2009, False)
+                           Assert.Equal("Péče 11/2009", text("txtUcel"))
+                           Assert.Equal("", text("txtZpravaProPrijemce"))
+                       End Using
+                   End Sub)
+    End Sub
+
 End Class

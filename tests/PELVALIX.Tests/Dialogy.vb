@@ -27,4 +27,17 @@ Module Dialogy
         Return videne
     End Function
 
+    ''' <summary>
+    ''' Runs a job with a connection to a server that isn't there: the program makes its data
+    ''' context (as after login) and every query of it fails.
+    ''' </summary>
+    Sub BezServeru(akce As Action)
+        PELVALIX.myConnection = New System.Data.SqlClient.SqlConnection("Data Source=127.0.0.1,1;Initial Catalog=PS;User ID=sa;Password=x")
+        Try
+            akce()
+        Finally
+            PELVALIX.myConnection = Nothing
+        End Try
+    End Sub
+
 End Module

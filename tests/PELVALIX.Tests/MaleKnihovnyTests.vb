@@ -1,4 +1,3 @@
-Imports System.Data.SqlClient
 Imports System.IO
 Imports System.Windows.Forms
 Imports ClosedXML.Excel
@@ -27,18 +26,15 @@ Public Class MaleKnihovnyTests
 
     <Fact>
     Public Sub CteckaBezZarizeniNeniPripojenaANicNecte()
-        PELVALIX.myConnection = New SqlConnection("Data Source=127.0.0.1,1;Initial Catalog=PS;User ID=sa;Password=x")
-        Try
-            Dim ctecka As New PELVALIX.clsCtecka
-            Assert.False(ctecka.JePripojena)
-            Assert.Equal(0, ctecka.DeviceID)
-            Dim data As List(Of PELVALIX.CTECKADATA) = Nothing
-            Dim hlaseni = Zavirej(Sub() data = ctecka.ReadBarcodes())
-            Assert.Null(data)
-            Assert.Single(hlaseni)
-        Finally
-            PELVALIX.myConnection = Nothing
-        End Try
+        BezServeru(Sub()
+                       Dim ctecka As New PELVALIX.clsCtecka
+                       Assert.False(ctecka.JePripojena)
+                       Assert.Equal(0, ctecka.DeviceID)
+                       Dim data As List(Of PELVALIX.CTECKADATA) = Nothing
+                       Dim hlaseni = Zavirej(Sub() data = ctecka.ReadBarcodes())
+                       Assert.Null(data)
+                       Assert.Single(hlaseni)
+                   End Sub)
     End Sub
 
     <Fact>
