@@ -9,10 +9,11 @@ Imports Xunit
 Public Class ChybejiciKodTests
 
     <Fact>
-    Public Sub BezPripojeniNeniCloudAniSifrovani()
+    Public Sub BezPripojeniANaServerKteryNeodpovidaNeniCloud()
         PELVALIX.myConnection = Nothing
         Assert.False(PELVALIX.Cloud.IsCloud())
         Assert.False(PELVALIX.Cloud.Sifrujeme())
+        BezServeru(Sub() Assert.False(PELVALIX.Cloud.IsCloud()))
     End Sub
 
     <Fact>
@@ -26,6 +27,22 @@ Public Class ChybejiciKodTests
         Using mesice As New PELVALIX.panReportViceMesicu With {.DatumOd = #2/10/2024#, .DatumDo = #2/10/2024#}
             Assert.Equal(#2/1/2024#, mesice.DatumOd)
             Assert.Equal(#2/29/2024#, mesice.DatumDo)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ComboSObrazkyVyberePrvniPolozkuAVraciKlicSTextem()
+        Using panel As New PELVALIX.panReportComboImage, obrazky As New ImageList
+            obrazky.Images.Add(New Bitmap(16, 16))
+            obrazky.Images.Add(New Bitmap(16, 16))
+            panel.SetDataDictionary(New Dictionary(Of Integer, String) From {{3, "Trasa A"}, {8, "Trasa B"}}, obrazky)
+            Assert.Equal(New KeyValuePair(Of Integer, String)(3, "Trasa A"), panel.SelectedData)
+            panel.cmbCombo.SelectedIndex = 1
+            Assert.Equal(New KeyValuePair(Of Integer, String)(8, "Trasa B"), panel.SelectedData)
+            obrazky.Images.RemoveAt(1)
+            panel.SetDataDictionary(New Dictionary(Of Integer, String) From {{4, "Trasa C"}}, obrazky)
+            Assert.Equal(1, panel.cmbCombo.Properties.Items.Count)
+            Assert.Equal(New KeyValuePair(Of Integer, String)(4, "Trasa C"), panel.SelectedData)
         End Using
     End Sub
 
