@@ -4,7 +4,8 @@ Imports Xunit
 
 ''' <summary>
 ''' Issue 7: the rules of the project code that was written anew (cloud check, the year/month
-''' range panels, the SQL colouring box, the tab tree of frmZalozky).
+''' range panels, the picture combo panel, the SQL colouring box, the tab tree of frmZalozky, the
+''' payment slip's period).
 ''' </summary>
 Public Class ChybejiciKodTests
 

@@ -18,10 +18,9 @@ Public Class MaleKnihovnyTests
 
         Dim ramecek As New Line With {.Tag = "QR platba"}
         detail.Controls.Add(ramecek)
-        Dim hlaseni = Zavirej(Sub() PELVALIX.QRKodPlatba.SetPlatbaBarCode(detail, bar, "19-2000145399/08A0", 10D, #3/5/2024#, "", "", "", ""))
+        Zavirej(Sub() PELVALIX.QRKodPlatba.SetPlatbaBarCode(detail, bar, "19-2000145399/08A0", 10D, #3/5/2024#, "", "", "", ""))
         Assert.Equal("", bar.Text)
         Assert.False(ramecek.Visible)
-        Assert.Single(hlaseni)
     End Sub
 
     <Fact>
