@@ -3,7 +3,8 @@ Imports System.Windows.Forms
 Imports PELVALIX
 Imports Xunit
 
-' The program keeps its connection and context in module fields (mod9.myConnection, mod9.aaa): its tests run one at a time.
+' The program keeps its connection, context and settings in module fields (mod9.myConnection, mod9.aaa) and has one UI
+' thread: its tests run one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>The SQL Server stand-in on a free loopback port with a temporary data folder; its settings name 001's Database folder as

@@ -1,9 +1,6 @@
 Imports System.Windows.Forms
 Imports Xunit
 
-' The tests share the program's modules (connection, settings) and its one UI thread.
-<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
-
 ''' <summary>
 ''' Runs a job of the program and closes the modal dialogs (messages, questions) it opens on the
 ''' way; gives back their captions in the order they came.
