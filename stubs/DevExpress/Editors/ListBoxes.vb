@@ -45,6 +45,13 @@ Namespace DevExpress.XtraEditors
         Inherits BaseStyleControl
         Implements ISupportInitialize
 
+        ''' <summary>Designer code brackets the setup with these; the list shows its items as they come.</summary>
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
+
         Private ReadOnly fList As ListBox
         Private fDataSource As Object
         Private fDisplayMember As String = ""
@@ -54,12 +61,6 @@ Namespace DevExpress.XtraEditors
         Public Event SelectedIndexChanged As EventHandler
         Public Event SelectedValueChanged As EventHandler
         Public Event DrawItem As ListBoxDrawItemEventHandler
-
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
-        End Sub
 
         Public Sub New()
             fList = New ListBox With {.DrawMode = DrawMode.OwnerDrawFixed, .IntegralHeight = False, .BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle}
