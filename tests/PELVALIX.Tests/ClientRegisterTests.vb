@@ -40,8 +40,8 @@ Public Class ClientRegisterTests
             wizard.Show()
             Dalsi(wizard)          ' welcome → source of the data ("Zadat přímo" is preset)
             Dalsi(wizard)          ' → direct entry
-            wizard.txtJmenoPrimo.Text = "Anna"
-            wizard.txtPrijmeniPrimo.Text = "Dvořáková"
+            wizard.txtJmenoPrimo.Text = "Jan"
+            wizard.txtPrijmeniPrimo.Text = "Dvořák"
             wizard.deNarozen.EditValue = New Date(1938, 5, 17)
             ' the user tabs from field to field, which writes each into the wizard's data (Mono has no ContainerControl.Validate)
             For Each pole As Control In {wizard.txtJmenoPrimo, wizard.txtPrijmeniPrimo, wizard.deNarozen}
@@ -56,9 +56,10 @@ Public Class ClientRegisterTests
         Dim register = mod9.GetAnotherContext().SpPs9Klienti(filtr.Status, filtr.Okrsek, filtr.Klicovy, filtr.Pecovatelka, filtr.Trasavs, filtr.DPS, filtr.Ulice,
                                                              filtr.PSC, filtr.Mesto, filtr.Lekar, filtr.Klic, filtr.Ukon, filtr.Pouzeukon, filtr.Donator,
                                                              filtr.Skupina1, filtr.Skupina2).ToList()
-        Dim radek = Assert.Single(register, Function(r) r.PříJmení = "Dvořáková Anna")
+        Dim radek = Assert.Single(register, Function(r) r.PříJmení = "Dvořák Jan")
         Assert.Equal(New Date(1938, 5, 17), radek.DatumNarození.Value)
         Assert.Equal(1, radek.OsobníčíSlo.Value)
+        Assert.Equal("Muž", radek.Pohlaví)              ' the gender comes from the first name
     End Sub
 
 End Class
