@@ -344,7 +344,9 @@ Namespace DevExpress.XtraEditors
         ''' <summary>Grows or shrinks to the text: the width by default and in Horizontal mode, the height (wrapping at the width) in Vertical mode.</summary>
         Private Sub FitSize()
             If fLabel Is Nothing OrElse fFitting Then Return
-            If Not AutoSize AndAlso fAutoSizeMode <> LabelAutoSizeMode.Vertical AndAlso fAutoSizeMode <> LabelAutoSizeMode.Horizontal Then Return
+            ' Default sizes to the text like Horizontal (a designer sets None for a fixed size), unless the label is docked.
+            If Not AutoSize AndAlso fAutoSizeMode <> LabelAutoSizeMode.Vertical AndAlso fAutoSizeMode <> LabelAutoSizeMode.Horizontal AndAlso
+                Not (fAutoSizeMode = LabelAutoSizeMode.Default AndAlso Dock = DockStyle.None) Then Return
             fFitting = True
             Try
                 Dim t = fLabel.Text
