@@ -34,6 +34,7 @@ Namespace SqlServer
                     returnValue = Nothing
                     RunStatements(statements, w, inProc)
                 Catch ex As Exception
+                    If cancelled AndAlso Not inProc Then Return ' the reply ends with the acknowledgement of the cancel
                     If Trace AndAlso Not TypeOf ex Is HandledError Then Console.Error.WriteLine("  error: " & ex.Message)
                     If Not TypeOf ex Is HandledError Then WriteError(w, ex)
                     w.Done(doneToken, DoneError Or DoneMore, 0, 0)
@@ -51,6 +52,7 @@ Namespace SqlServer
         Private Sub RunStatements(statements As List(Of List(Of Tok)), w As TokenWriter, inProc As Boolean)
             Dim i = 0
             While i < statements.Count
+                CheckCancelled()
                 Dim s = statements(i)
                 Dim first = s(0)
                 If first.IsWord("IF") Then
@@ -66,6 +68,7 @@ Namespace SqlServer
                     Dim bodyEnd = NextIndex(statements, i + 1)
                     Dim body = statements.GetRange(i + 1, bodyEnd - i - 1)
                     While IsTrue(EvaluateScalar(BuildTree(s.Skip(1).ToList()), True))
+                        CheckCancelled()
                         RunStatements(body, w, inProc)
                         If returnValue.HasValue Then Return
                         If loopExit = "BREAK" Then loopExit = Nothing : Exit While
@@ -477,6 +480,7 @@ Namespace SqlServer
                 End Using
             Else
                 If Not IO.File.Exists(target) Then Throw New SqlError(3201, "Cannot open backup device '" & file.Name & "'. Operating system error 2(The system cannot find the file specified.).")
+                If server.InUseByOthers(db, Me) Then Throw New SqlError(3101, "Exclusive access could not be obtained because the database is in use.")
                 If String.Equals(db, Database, StringComparison.OrdinalIgnoreCase) Then conn.Dispose() : conn = Nothing
                 For Each suffix In {"-wal", "-shm"}
                     If IO.File.Exists(server.DatabasePath(db) & suffix) Then IO.File.Delete(server.DatabasePath(db) & suffix)
@@ -679,6 +683,12 @@ Namespace SqlServer
 
         Private Sub RunAlter(toks As List(Of Tok), nodes As List(Of Node), w As TokenWriter)
             If toks(1).IsWord("PROC", "PROCEDURE", "FUNCTION") Then RunCreate(toks, nodes, w) : Return
+            Dim onAt = nodes.FindIndex(Function(x) x.IsWord("ON")), rebuildAt = nodes.FindIndex(Function(x) x.IsWord("REBUILD"))
+            If toks(1).IsWord("INDEX") AndAlso onAt > 0 AndAlso rebuildAt > onAt Then
+                ' ALTER INDEX … ON t REBUILD: SQLite rebuilds the table's indexes
+                RunSql("REINDEX " & Emit(New Rewriter(Me).Rewrite(nodes.Skip(onAt + 1).Take(rebuildAt - onAt - 1).ToList())))
+                Return
+            End If
             If Not toks(1).IsWord("TABLE") Then Return
             Dim addAt = nodes.FindIndex(Function(x) x.IsWord("ADD"))
             If addAt < 0 OrElse (addAt + 1 < nodes.Count AndAlso nodes(addAt + 1).IsWord("CONSTRAINT", "PRIMARY", "FOREIGN", "UNIQUE", "CHECK", "DEFAULT")) Then Return
@@ -783,6 +793,13 @@ Namespace SqlServer
                 Case "sp_spaceused"
                     SpaceUsed(w)
                     Return 0
+                Case "sp_msforeachtable"
+                    ' the command once for each table, ? standing for its name
+                    Dim command = SqlType.ToText(arg(0, "@command1"))
+                    For Each t In SchemaObjects().Where(Function(o) o.Item2 = "table")
+                        ExecuteBatch(command.Replace("?", "[dbo].[" & t.Item1.Replace("]", "]]") & "]"), w, True)
+                    Next
+                    Return 0
                 Case "sp_password"
                     ChangePassword(SqlType.ToText(arg(0, "@old")), SqlType.ToText(arg(1, "@new")), If(SqlType.ToText(arg(2, "@loginame")), login.Name))
                     Return 0
@@ -791,6 +808,7 @@ Namespace SqlServer
                     Return 0
             End Select
             Dim file = server.FindBodyFile(Database, "procedures", name)
+            Dim started = DateTime.Now, sw = Stopwatch.StartNew()
             If file Is Nothing Then
                 ' no body: the result sets the mapping declares, without rows
                 Dim mapped = server.Shapes.Find(name)
@@ -800,6 +818,7 @@ Namespace SqlServer
                         w.Done(TokDoneInProc, DoneMore Or DoneCount, CmdSelect, 0)
                     Next
                 End If
+                server.CountProcedureCall(Database, name, started, sw.Elapsed)
                 Return 0
             End If
             Dim lines = IO.File.ReadAllLines(file)
@@ -828,6 +847,7 @@ Namespace SqlServer
             Finally
                 vars = savedVars
                 returnValue = savedReturn
+                server.CountProcedureCall(Database, Path.GetFileNameWithoutExtension(file), started, sw.Elapsed)
             End Try
         End Function
 
@@ -1033,7 +1053,7 @@ Namespace SqlServer
                     Dim o = a0
                     If o.Contains(".") Then o = o.Substring(o.LastIndexOf("."c) + 1)
                     o = o.Trim("["c, "]"c)
-                    Return Raw("(SELECT rowid FROM sqlite_master WHERE name = '" & o.Replace("'", "''") & "' COLLATE NOCASE)")
+                    Return Raw("(SELECT rowid + " & ObjectIdBase & " FROM sqlite_master WHERE name = '" & o.Replace("'", "''") & "' COLLATE NOCASE)")
                 Case "DATABASEPROPERTYEX"
                     Dim p = If(args.Count > 1 AndAlso args(1) IsNot Nothing, args(1).ToString().ToLowerInvariant(), "")
                     If p = "collation" Then Return New Node(Tok.Literal("Czech_CI_AS"))
@@ -1046,6 +1066,7 @@ Namespace SqlServer
 
         ''' <summary>master.dbo.sysdatabases, sys.databases and INFORMATION_SCHEMA views as temporary tables filled from the stand-in's state.</summary>
         Private Sub EnsureSystemTables()
+            Dim storage As New Lazy(Of List(Of Object()))(AddressOf StorageRows)
             For Each t In If(lastStatementNames, New List(Of String))
                 Select Case t.ToLowerInvariant()
                     Case "sysdatabases"
@@ -1086,10 +1107,78 @@ Namespace SqlServer
                     Case "sys_tables", "sys_objects", "sys_views"
                         FillTemp(t.ToLowerInvariant(), "name nvarchar(128), object_id int, type char(2), type_desc nvarchar(60), create_date datetime",
                                  SchemaObjects().Where(Function(o) t.ToLowerInvariant() = "sys_objects" OrElse (o.Item2 = "view") = (t.ToLowerInvariant() = "sys_views")).
-                                 Select(Function(o, i) New Object() {o.Item1, i + 1, If(o.Item2 = "view", "V", "U"), If(o.Item2 = "view", "VIEW", "USER_TABLE"), DateTime.Now}))
+                                 Select(Function(o) New Object() {o.Item1, ObjectIdBase + o.Item3, If(o.Item2 = "view", "V", "U"), If(o.Item2 = "view", "VIEW", "USER_TABLE"), DateTime.Now}))
+                    Case "sys_indexes"
+                        FillTemp("sys_indexes", "object_id int, index_id int, name nvarchar(128), type tinyint, type_desc nvarchar(60)",
+                                 storage.Value.Select(Function(x) New Object() {x(0), x(1), x(2), Math.Min(CInt(x(1)), 2), {"HEAP", "CLUSTERED", "NONCLUSTERED"}(Math.Min(CInt(x(1)), 2))}))
+                    Case "sys_partitions"
+                        FillTemp("sys_partitions", "partition_id bigint, object_id int, index_id int, partition_number int, [rows] bigint",
+                                 storage.Value.Select(Function(x) New Object() {CLng(x(0)) * 1000 + CInt(x(1)), x(0), x(1), 1, x(3)}))
+                    Case "sys_allocation_units"
+                        FillTemp("sys_allocation_units", "allocation_unit_id bigint, type tinyint, type_desc nvarchar(60), container_id bigint, total_pages bigint, used_pages bigint, data_pages bigint",
+                                 storage.Value.Select(Function(x) New Object() {CLng(x(0)) * 1000 + CInt(x(1)), 1, "IN_ROW_DATA", CLng(x(0)) * 1000 + CInt(x(1)), x(4), x(5), x(5)}))
+                    Case "sys_dm_exec_procedure_stats"
+                        Dim names = server.DatabaseNames()
+                        SyncLock server.ProcedureStats
+                            FillTemp("sys_dm_exec_procedure_stats", "database_id int, object_id int, type char(2), type_desc nvarchar(60), last_execution_time datetime, execution_count bigint, total_elapsed_time bigint",
+                                     server.ProcedureStats.Values.Where(Function(p) names.Contains(p.Database, StringComparer.OrdinalIgnoreCase)).
+                                     Select(Function(p) New Object() {names.FindIndex(Function(n) String.Equals(n, p.Database, StringComparison.OrdinalIgnoreCase)) + 1, p.ObjectId, "P", "SQL_STORED_PROCEDURE", p.LastExecution, p.ExecutionCount, p.TotalMicroseconds}).ToList())
+                        End SyncLock
+                    Case "object_names"
+                        Dim names = server.DatabaseNames()
+                        Dim rows = SchemaObjects().Select(Function(o) New Object() {ObjectIdBase + o.Item3, names.FindIndex(Function(n) String.Equals(n, Database, StringComparison.OrdinalIgnoreCase)) + 1, o.Item1}).ToList()
+                        SyncLock server.ProcedureStats
+                            rows.AddRange(server.ProcedureStats.Values.Select(Function(p) New Object() {p.ObjectId, names.FindIndex(Function(n) String.Equals(n, p.Database, StringComparison.OrdinalIgnoreCase)) + 1, p.Name}))
+                        End SyncLock
+                        FillTemp("object_names", "object_id int, database_id int, name nvarchar(128)", rows)
                 End Select
             Next
         End Sub
+
+        ''' <summary>Object ids are the rowids of sqlite_master from here on (user objects of SQL Server have ids above 255).</summary>
+        Private Const ObjectIdBase As Long = 1000
+
+        ''' <summary>The tables and their indexes as sys.indexes, sys.partitions and sys.allocation_units show them: object id, index id (a table is 1
+        ''' with a primary key, else 0 for a heap; its SQLite indexes 2, 3…), name, rows (COUNT), total and used 8 KB pages (SQLite's dbstat).</summary>
+        Private Function StorageRows() As List(Of Object())
+            Dim bytes As New Dictionary(Of String, Long())(StringComparer.OrdinalIgnoreCase)
+            Using cmd = conn.CreateCommand()
+                cmd.CommandText = "SELECT name, SUM(pgsize), SUM(pgsize - unused) FROM dbstat GROUP BY name"
+                Using rd = cmd.ExecuteReader()
+                    While rd.Read()
+                        bytes(rd.GetString(0)) = {Convert.ToInt64(rd.GetValue(1)), Convert.ToInt64(rd.GetValue(2))}
+                    End While
+                End Using
+            End Using
+            Dim pages = Function(name As String, k As Integer) As Long
+                            Dim b As Long() = Nothing
+                            Return If(bytes.TryGetValue(name, b), (b(k) + 8191) \ 8192, 0L)
+                        End Function
+            Dim r As New List(Of Object())
+            For Each o In SchemaObjects().Where(Function(x) x.Item2 = "table")
+                Dim id = ObjectIdBase + o.Item3
+                Dim count As Long, hasKey As Boolean
+                Dim indexes As New List(Of String)
+                Using cmd = conn.CreateCommand()
+                    cmd.CommandText = "SELECT COUNT(*) FROM [" & o.Item1.Replace("]", "]]") & "]"
+                    count = Convert.ToInt64(cmd.ExecuteScalar())
+                    cmd.CommandText = "SELECT COUNT(*) FROM pragma_table_info(@t) WHERE pk > 0"
+                    cmd.Parameters.AddWithValue("@t", o.Item1)
+                    hasKey = Convert.ToInt64(cmd.ExecuteScalar()) > 0
+                    cmd.CommandText = "SELECT name FROM sqlite_master WHERE type = 'index' AND tbl_name = @t ORDER BY rowid"
+                    Using rd = cmd.ExecuteReader()
+                        While rd.Read()
+                            indexes.Add(rd.GetString(0))
+                        End While
+                    End Using
+                End Using
+                r.Add(New Object() {id, If(hasKey, 1, 0), If(hasKey, "PK_" & o.Item1, Nothing), count, pages(o.Item1, 0), pages(o.Item1, 1)})
+                For k = 0 To indexes.Count - 1
+                    r.Add(New Object() {id, k + 2, indexes(k), count, pages(indexes(k), 0), pages(indexes(k), 1)})
+                Next
+            Next
+            Return r
+        End Function
 
         Private lastStatementNames As List(Of String)
 
@@ -1099,6 +1188,7 @@ Namespace SqlServer
             For i = 0 To toks.Count - 1
                 If Not toks(i).IsIdent Then Continue For
                 If String.Equals(toks(i).Name, "sysdatabases", StringComparison.OrdinalIgnoreCase) Then r.Add("sysdatabases")
+                If String.Equals(toks(i).Name, "OBJECT_NAME", StringComparison.OrdinalIgnoreCase) Then r.Add("object_names")
                 If i + 2 < toks.Count AndAlso toks(i + 1).Kind = TokKind.Dot AndAlso toks(i + 2).IsIdent AndAlso
                    (String.Equals(toks(i).Name, "sys", StringComparison.OrdinalIgnoreCase) OrElse String.Equals(toks(i).Name, "INFORMATION_SCHEMA", StringComparison.OrdinalIgnoreCase)) Then
                     r.Add(toks(i).Name.ToLowerInvariant() & "_" & toks(i + 2).Name.ToLowerInvariant())
@@ -1107,13 +1197,13 @@ Namespace SqlServer
             Return r
         End Function
 
-        Private Function SchemaObjects() As List(Of Tuple(Of String, String))
-            Dim r As New List(Of Tuple(Of String, String))
+        Private Function SchemaObjects() As List(Of Tuple(Of String, String, Long))
+            Dim r As New List(Of Tuple(Of String, String, Long))
             Using cmd = conn.CreateCommand()
-                cmd.CommandText = "SELECT name, type FROM sqlite_master WHERE type IN ('table','view') AND name NOT LIKE 'sqlite_%' AND name <> '__standin_types' ORDER BY name"
+                cmd.CommandText = "SELECT name, type, rowid FROM sqlite_master WHERE type IN ('table','view') AND name NOT LIKE 'sqlite_%' AND name <> '__standin_types' ORDER BY name"
                 Using rd = cmd.ExecuteReader()
                     While rd.Read()
-                        r.Add(Tuple.Create(rd.GetString(0), rd.GetString(1)))
+                        r.Add(Tuple.Create(rd.GetString(0), rd.GetString(1), rd.GetInt64(2)))
                     End While
                 End Using
             End Using

@@ -136,6 +136,29 @@ Namespace SqlServer
             End SyncLock
         End Function
 
+        ''' <summary>True when a session other than the given one has the database open.</summary>
+        Public Function InUseByOthers(name As String, self As Session) As Boolean
+            SyncLock sessions
+                Return sessions.Any(Function(s) s IsNot self AndAlso String.Equals(s.Database, name, StringComparison.OrdinalIgnoreCase))
+            End SyncLock
+        End Function
+
+        ''' <summary>The calls of each procedure since the start, by database and name (sys.dm_exec_procedure_stats).</summary>
+        Public ReadOnly ProcedureStats As New Dictionary(Of String, ProcedureStat)(StringComparer.OrdinalIgnoreCase)
+
+        Public Sub CountProcedureCall(database As String, name As String, started As DateTime, elapsed As TimeSpan)
+            SyncLock ProcedureStats
+                Dim st As ProcedureStat = Nothing
+                If Not ProcedureStats.TryGetValue(database & "." & name, st) Then
+                    st = New ProcedureStat With {.ObjectId = 1000000 + ProcedureStats.Count, .Database = database, .Name = name}
+                    ProcedureStats(database & "." & name) = st
+                End If
+                st.ExecutionCount += 1
+                st.TotalMicroseconds += elapsed.Ticks \ 10
+                st.LastExecution = started
+            End SyncLock
+        End Sub
+
         Public Function DatabaseExists(name As String) As Boolean
             Return Not String.IsNullOrEmpty(name) AndAlso name.IndexOfAny(Path.GetInvalidFileNameChars()) < 0 AndAlso File.Exists(DatabasePath(name))
         End Function
@@ -178,6 +201,13 @@ Namespace SqlServer
         End Sub
     End Class
 
+    Public Class ProcedureStat
+        Public ObjectId As Integer
+        Public Database As String, Name As String
+        Public ExecutionCount As Long, TotalMicroseconds As Long
+        Public LastExecution As DateTime
+    End Class
+
     Public Class Variable
         Public Type As SqlType
         Public Value As Object
@@ -214,9 +244,12 @@ Namespace SqlServer
         Public Sub Run()
             Try
                 tds = New TdsStream(client.GetStream())
+                Dim watched As Tasks.Task(Of Tuple(Of Byte, Byte())) = Nothing
+                keepAlive = New Timer(AddressOf KeepAliveTick, Nothing, 50, 50)
                 Do
-                    Dim type As Byte
-                    Dim msg = tds.ReadMessage(type)
+                    Dim m = If(watched Is Nothing, ReadNext(), watched.Result)
+                    watched = Nothing
+                    Dim type = m.Item1, msg = m.Item2
                     If msg Is Nothing Then Exit Do
                     If type <> PktPrelogin AndAlso type <> PktLogin7 AndAlso login Is Nothing Then Exit Do
                     If (tds.LastStatus And &H8) <> 0 Then ResetConnection()
@@ -230,17 +263,28 @@ Namespace SqlServer
                             tds.PacketSize = 8000
                             Continue Do
                         Case PktBatch
+                            watched = WatchForAttention(TokDone)
                             Dim r As New PayloadReader(msg)
                             r.SkipAllHeaders()
                             vars = New Dictionary(Of String, Variable)(StringComparer.OrdinalIgnoreCase)
                             ExecuteBatch(r.Unicode((msg.Length - r.Pos) \ 2), w, False)
-                        Case PktRpc : HandleRpc(msg, w)
+                        Case PktRpc
+                            watched = WatchForAttention(TokDoneInProc)
+                            HandleRpc(msg, w)
                         Case PktTm : HandleTransaction(msg, w)
                         Case PktAttention : w.Done(TokDone, DoneAttn, 0, 0)
                         Case Else : Exit Do
                     End Select
                     If Not w.HasDone Then w.Done(TokDone, 0, 0, 0)
+                    If watched IsNot Nothing AndAlso cancelled AndAlso watched.Result.Item1 = PktAttention Then
+                        ' a cancelled batch: its reply ends with the acknowledgement of the ATTENTION
+                        w.Done(TokDone, DoneAttn, 0, 0)
+                        watched = Nothing
+                    End If
                     w.EndLastDone()
+                    SyncLock tds
+                        running = False
+                    End SyncLock
                     tds.WriteMessage(PktReply, w.Buf.ToArray())
                 Loop
             Catch ex As IOException
@@ -248,6 +292,7 @@ Namespace SqlServer
             Catch ex As Exception
                 Console.Error.WriteLine("SqlServer session: " & ex.ToString())
             Finally
+                If keepAlive IsNot Nothing Then keepAlive.Dispose()
                 If conn IsNot Nothing Then
                     Try
                         If inTransaction Then RunSql("ROLLBACK")
@@ -257,6 +302,71 @@ Namespace SqlServer
                 End If
                 Close()
             End Try
+        End Sub
+
+        Private Function ReadNext() As Tuple(Of Byte, Byte())
+            Dim type As Byte
+            Try
+                Dim msg = tds.ReadMessage(type)
+                Return Tuple.Create(type, msg)
+            Catch ex As IOException
+            Catch ex As ObjectDisposedException
+            End Try
+            Return Tuple.Create(CByte(0), CType(Nothing, Byte()))
+        End Function
+
+        ''' <summary>Set when the client cancels (ATTENTION) or goes while a batch or RPC runs; the running statement then stops.</summary>
+        Private cancelled As Boolean
+
+        ''' <summary>Reads the client's next message while a batch or RPC runs: an ATTENTION (or the client going) interrupts the running
+        ''' SQLite statement and stops the batch at its next statement; the message is answered after the batch as usual.</summary>
+        Private Function WatchForAttention(doneToken As Byte) As Tasks.Task(Of Tuple(Of Byte, Byte()))
+            cancelled = False
+            runningDone = doneToken
+            running = True
+            Return Tasks.Task.Run(Function()
+                                      Dim m = ReadNext()
+                                      If m.Item2 Is Nothing OrElse m.Item1 = PktAttention Then
+                                          cancelled = True
+                                          Interrupt(conn)
+                                      End If
+                                      Return m
+                                  End Function)
+        End Function
+
+        ''' <summary>True while a batch or RPC runs (and the reply is not written yet).</summary>
+        Private running As Boolean
+        Private runningDone As Byte
+        Private keepAlive As Timer
+
+        ''' <summary>While a batch runs, a packet now and then (a DONE of nothing, as of a statement without rows) lets the client send its
+        ''' cancel: Mono's SqlClient sends the ATTENTION only between the packets it reads.</summary>
+        Private Sub KeepAliveTick(state As Object)
+            Try
+                SyncLock tds
+                    If Not running OrElse cancelled Then Return
+                    Dim t As New TokenWriter()
+                    t.Done(runningDone, DoneMore, 0, 0)
+                    tds.WritePacket(PktReply, t.Buf.ToArray())
+                End SyncLock
+            Catch
+            End Try
+        End Sub
+
+        ''' <summary>sqlite3_interrupt on the connection (Mono.Data.Sqlite keeps it in its SQLite3 object, whose Cancel calls it).</summary>
+        Private Shared Sub Interrupt(c As SqliteConnection)
+            If c Is Nothing Then Return
+            Try
+                Dim f = GetType(SqliteConnection).GetField("_sql", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                Dim sql = f.GetValue(c)
+                If sql IsNot Nothing Then sql.GetType().GetMethod("Cancel").Invoke(sql, Nothing)
+            Catch
+            End Try
+        End Sub
+
+        ''' <summary>Stops the batch when the client has cancelled it.</summary>
+        Private Sub CheckCancelled()
+            If cancelled Then Throw New SqlError(0, "Query cancelled.")
         End Sub
 
         Private Function PreloginReply() As Byte()
@@ -456,6 +566,7 @@ Namespace SqlServer
                     Next
                 End If
             Catch ex As Exception
+                If cancelled Then Return
                 WriteError(w, ex)
                 w.Done(TokDoneProc, DoneError, 0, 0)
                 Return

@@ -56,6 +56,17 @@ Namespace SqlServer
             Return ms.ToArray()
         End Function
 
+        ''' <summary>One packet of a reply that goes on (not the last one).</summary>
+        Public Sub WritePacket(type As Byte, data As Byte())
+            Dim pkt(data.Length + 7) As Byte
+            pkt(0) = type
+            pkt(2) = CByte((data.Length + 8) >> 8) : pkt(3) = CByte((data.Length + 8) And &HFF)
+            pkt(6) = 1
+            Buffer.BlockCopy(data, 0, pkt, 8, data.Length)
+            s.Write(pkt, 0, pkt.Length)
+            s.Flush()
+        End Sub
+
         Public Sub WriteMessage(type As Byte, data As Byte())
             Dim max = PacketSize - 8
             Dim pos = 0

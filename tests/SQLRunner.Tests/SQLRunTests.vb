@@ -73,4 +73,35 @@ Public Class SQLRunTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub TheReadyScriptsOnProceduresTablesAndReindexReturnTheirRows()
+        Using c As New SqlConnection(db.ConnectionString("master"))
+            c.Open()
+            For Each prikaz In {"CREATE DATABASE stat", "USE stat", "CREATE TABLE POLOZKA (ID int PRIMARY KEY, NAZEV nvarchar(50))", "CREATE INDEX IX_NAZEV ON POLOZKA (NAZEV)",
+                             "INSERT INTO POLOZKA (ID, NAZEV) VALUES (1, 'a'), (2, 'b'), (3, 'c')", "CREATE PROCEDURE spPocet AS SELECT COUNT(*) FROM POLOZKA",
+                             "EXEC spPocet", "EXEC spPocet"}
+                Using cmd As New SqlCommand(prikaz, c)
+                    cmd.ExecuteNonQuery()
+                End Using
+            Next
+            Dim skripty As New Resources.ResourceManager("SQL_Runner.Resources", GetType(SQLRun).Assembly)
+            Dim runner As New SQLRun(c)
+            Dim chyby As New List(Of String)
+            AddHandler runner.VyhozeniChyby, Sub(msg) chyby.Add(msg)
+            For Each skript In {"proc", "tabulky", "preindexuj"}
+                runner.AddQuery(skripty.GetString(skript))
+            Next
+            runner.RunCommands()
+
+            Assert.Empty(chyby)
+            Dim storky = runner.Data.Tables(0).Rows.Cast(Of DataRow)().Single()
+            Assert.Equal("spPocet", storky("procedura"))
+            Assert.Equal("2", storky("spusteni"))
+            Dim tabulka = runner.Data.Tables(1).Rows.Cast(Of DataRow)().Single()
+            Assert.Equal("POLOZKA", tabulka("tabulka"))
+            Assert.Equal("3", tabulka("radku"))
+            Assert.True(CInt(tabulka("celkem_kb")) >= 16)
+        End Using
+    End Sub
+
 End Class

@@ -333,4 +333,56 @@ Public Class SqlServerTests
             Assert.Equal("Pecovatelska sluzba", Scalar(c, "SELECT SUSER_SNAME()"))
         End Using
     End Sub
+
+    <Fact>
+    Public Sub Cancel_stops_a_running_batch_promptly_and_the_connection_goes_on()
+        Using c = Open(fx.NewDatabase())
+            For Each prikaz In {"DECLARE @i int" & vbLf & "SET @i = 0" & vbLf & "WHILE @i < 100000000 SET @i = @i + 1",
+                             "WITH r(i) AS (SELECT 1 UNION ALL SELECT i + 1 FROM r) SELECT COUNT(*) FROM r"}
+                Using cmd As New SqlCommand(prikaz, c)
+                    Dim sw = Stopwatch.StartNew()
+                    Dim cancel = Threading.Tasks.Task.Run(Sub()
+                                                              Threading.Thread.Sleep(300)
+                                                              cmd.Cancel()
+                                                          End Sub)
+                    Assert.Throws(Of SqlException)(Sub() cmd.ExecuteNonQuery())
+                    Assert.True(sw.ElapsedMilliseconds < 2000, "cancelled after " & sw.ElapsedMilliseconds & " ms")
+                    cancel.Wait()
+                End Using
+                Assert.Equal(1, Scalar(c, "SELECT 1"))
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Restore_of_a_database_another_session_uses_answers_3101_at_once()
+        Dim db = fx.NewDatabase()
+        Using c = Open("master")
+            Exec(c, "BACKUP DATABASE [" & db & "] TO DISK='C:\BACKUPS\" & db & ".bak'")
+            Dim restore = "RESTORE DATABASE [" & db & "] FROM DISK='C:\BACKUPS\" & db & ".bak' WITH REPLACE"
+            Using other = Open(db)
+                Dim sw = Stopwatch.StartNew()
+                Dim ex = Assert.Throws(Of SqlException)(Sub() Exec(c, restore))
+                Assert.Equal(3101, ex.Number)
+                Assert.True(sw.ElapsedMilliseconds < 5000)
+            End Using
+            Dim gone = Stopwatch.StartNew()
+            While fx.Server.InUseByOthers(db, Nothing) AndAlso gone.ElapsedMilliseconds < 5000
+                Threading.Thread.Sleep(20)
+            End While
+            Exec(c, restore)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Sp_MSforeachtable_runs_the_command_for_each_table()
+        Using c = Open(fx.NewDatabase())
+            Exec(c, "CREATE TABLE A (ID int)")
+            Exec(c, "CREATE TABLE B (ID int)")
+            Exec(c, "INSERT INTO B (ID) VALUES (1)")
+            Dim ds As New DataSet()
+            Call New SqlDataAdapter(New SqlCommand("EXEC sp_MSforeachtable 'SELECT COUNT(*) AS N FROM ?'", c)).Fill(ds)
+            Assert.Equal({0, 1}, ds.Tables.Cast(Of DataTable).Select(Function(t) CInt(t.Rows(0)("N"))).OrderBy(Function(n) n))
+        End Using
+    End Sub
 End Class
