@@ -359,7 +359,7 @@ Namespace SqlServer
             Try
                 Dim f = GetType(SqliteConnection).GetField("_sql", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
                 Dim sql = f.GetValue(c)
-                If sql IsNot Nothing Then sql.GetType().GetMethod("Cancel").Invoke(sql, Nothing)
+                If sql IsNot Nothing Then sql.GetType().GetMethod("Cancel", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance).Invoke(sql, Nothing)
             Catch
             End Try
         End Sub

@@ -558,7 +558,11 @@ Namespace SqlServer
                 Case "OBJECT_NAME"
                     ' from the session's list of objects (temp.object_names: tables, views, procedures run), in the given or the current database
                     Dim dbId = If(rargs.Length > 1, rargs(1), New List(Of Node) From {ctx.SystemFunction("DB_ID", New List(Of Object))})
-                    Return New List(Of Node) From {New Node(New List(Of Node) From {Raw("SELECT name FROM temp.[object_names] WHERE object_id ="), New Node(rargs(0)), Raw("AND database_id ="), New Node(dbId)})}
+                    Dim q = Parse("SELECT name FROM temp.object_names WHERE object_id =")
+                    q.Add(New Node(rargs(0)))
+                    q.AddRange(Parse("AND database_id ="))
+                    q.Add(New Node(dbId))
+                    Return New List(Of Node) From {New Node(q)}
                 Case "IDENT_CURRENT"
                     Dim tn = Tsql.Emit(rargs(0)).Trim("'"c)
                     If tn.Contains(".") Then tn = tn.Substring(tn.LastIndexOf("."c) + 1)

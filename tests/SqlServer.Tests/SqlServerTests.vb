@@ -346,7 +346,7 @@ Public Class SqlServerTests
                                                               cmd.Cancel()
                                                           End Sub)
                     Assert.Throws(Of SqlException)(Sub() cmd.ExecuteNonQuery())
-                    Assert.True(sw.ElapsedMilliseconds < 2000, "cancelled after " & sw.ElapsedMilliseconds & " ms")
+                    Assert.True(sw.ElapsedMilliseconds < 2000, prikaz & ": cancelled after " & sw.ElapsedMilliseconds & " ms")
                     cancel.Wait()
                 End Using
                 Assert.Equal(1, Scalar(c, "SELECT 1"))
