@@ -19,7 +19,7 @@ Public Class StandInServer
     Public Sub New()
         Folder = Path.Combine(Path.GetTempPath(), "pelvalix-db-" & Guid.NewGuid().ToString("N"))
         Directory.CreateDirectory(Folder)
-        Dim repo = New DirectoryInfo(AppDomain.CurrentDomain.BaseDirectory)
+        Dim repo = New DirectoryInfo(Path.GetDirectoryName(GetType(StandInServer).Assembly.Location))
         While Not Directory.Exists(Path.Combine(repo.FullName, "001_PELVALIX", "src", "Database"))
             repo = repo.Parent
         End While
