@@ -17,36 +17,37 @@ Public Class PrintTests
 
     <Fact>
     Public Sub TiskInTheClientAgendaShowsTheListOfTheMarkedClients()
-        ' The program's start: frmStart's Load logs in through frmLogon (once per process: after an earlier test it is already
-        ' loaded, so the test logs in first itself), then the clients are written through the program's data layer.
-        ' Under the test runner My.Application.Info is the runner's (2.9), so the start warns that the database is newer:
-        ' that message box is closed.
+        ' The program's start on a fresh main window (an earlier test may have made the default one, and Mono leaves it
+        ' disabled after a modal dialog shown meanwhile): frmStart's Load logs in through frmLogon, then the clients are
+        ' written through the program's data layer. Under the test runner My.Application.Info is the runner's (2.9), so the
+        ' start warns that the database is newer: that message box is closed.
         Assert.True(mod9.ZkusSePripojit(sql.Address, "psx", "psx", StandInServer.User, StandInServer.Password))
+        PELVALIX.My.MyProject.Forms.frmStart = Nothing
         Dim hlavni = PELVALIX.My.MyProject.Forms.frmStart
         Dim ulozenyServer As String = modStart.LoadFromRegistry("UsedServer", ".")
         Try
-        Using prihlaseni As New Timer With {.Interval = 200}
-            AddHandler prihlaseni.Tick, Sub()
-                                            For Each f In Application.OpenForms.OfType(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
-                                                f.Close()
-                                            Next
-                                            Dim logon = Application.OpenForms.OfType(Of frmLogon).FirstOrDefault(Function(f) f.Visible AndAlso f.txtPassword.Text = "")
-                                            If logon Is Nothing Then Exit Sub
-                                            logon.cmbServer.Text = sql.Address
-                                            logon.txtName.Text = StandInServer.User
-                                            logon.txtPassword.Text = StandInServer.Password
-                                            logon.cmdOk.PerformClick()
-                                        End Sub
-            prihlaseni.Start()
-            hlavni.Show()
-            prihlaseni.Stop()
-        End Using
-        Dim db = mod9.GetAnotherContext()
-        Dim klienti = {New KLIENT With {.PRIJMENI = "Adamová", .JMENO = "Anna"},
-                       New KLIENT With {.PRIJMENI = "Bartoš", .JMENO = "Petr"},
-                       New KLIENT With {.PRIJMENI = "Cibulka", .JMENO = "Jan"}}
-        db.KLIENTs.InsertAllOnSubmit(klienti)
-        db.SubmitChanges()
+            Using prihlaseni As New Timer With {.Interval = 200}
+                AddHandler prihlaseni.Tick, Sub()
+                                                For Each f In Application.OpenForms.OfType(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                                                    f.Close()
+                                                Next
+                                                Dim logon = Application.OpenForms.OfType(Of frmLogon).FirstOrDefault(Function(f) f.Visible AndAlso f.txtPassword.Text = "")
+                                                If logon Is Nothing Then Exit Sub
+                                                logon.cmbServer.Text = sql.Address
+                                                logon.txtName.Text = StandInServer.User
+                                                logon.txtPassword.Text = StandInServer.Password
+                                                logon.cmdOk.PerformClick()
+                                            End Sub
+                prihlaseni.Start()
+                hlavni.Show()
+                prihlaseni.Stop()
+            End Using
+            Dim db = mod9.GetAnotherContext()
+            Dim klienti = {New KLIENT With {.PRIJMENI = "Adamová", .JMENO = "Anna"},
+                           New KLIENT With {.PRIJMENI = "Bartoš", .JMENO = "Petr"},
+                           New KLIENT With {.PRIJMENI = "Cibulka", .JMENO = "Jan"}}
+            db.KLIENTs.InsertAllOnSubmit(klienti)
+            db.SubmitChanges()
 
             modul.NahrajAgendu(TypAgendy.Klienti)
             Application.DoEvents()
