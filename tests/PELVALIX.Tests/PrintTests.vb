@@ -87,9 +87,6 @@ Public Class PrintTests
         Finally
             For Each f In Application.OpenForms.OfType(Of Form).Where(Function(x) TypeOf x Is frmTisk OrElse TypeOf x Is frmBeginKlient2).ToList()
                 f.Close()
-                ' Mono raises Load again when Load sets MdiParent, so the agenda starts a second info-panel worker that its
-                ' closing doesn't stop; the worker's own stop flag ends it (else the runner's process never exits).
-                If TypeOf f Is frmBeginKlient2 Then GetType(frmBeginKlient2).GetField("stopInfoPanel", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(f, True)
             Next
             hlavni.Close()
             modStart.SaveToRegistry("UsedServer", ulozenyServer)
