@@ -9,9 +9,9 @@ Partial Friend Class frmKlient
 
     Private Function GetGrafExportText() As String
         Dim vysledek As String
-        ' Both combos must hold KeyValuePair items with these key types, or these casts throw.
-        Dim grafy_id As modGrafy.GRAFY_KLIENT = CType(cmbGraf.SelectedValue, KeyValuePair(Of modGrafy.GRAFY_KLIENT, String)).Key
-        Dim obdobi_id As Integer = CType(cmbGrafMesice.SelectedValue, KeyValuePair(Of Integer, String)).Key
+        ' Both combos hold KeyValuePair2 items (frmKlient.4.vb fills them), as in frmPracovnik.
+        Dim grafy_id As modGrafy.GRAFY_KLIENT = CType(cmbGraf.SelectedValue, KeyValuePair2).Key
+        Dim obdobi_id As Integer = CType(cmbGrafMesice.SelectedValue, KeyValuePair2).Key
 
         Select Case grafy_id
             Case modGrafy.GRAFY_KLIENT.HODNOTA_PECE
