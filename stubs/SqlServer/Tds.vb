@@ -226,7 +226,7 @@ Namespace SqlServer
                 Case TypeKind.Money
                     If isNull Then B(0) : Return
                     Dim m = CLng(Decimal.Round(CDec(v) * 10000D))
-                    B(8) : I32(CInt(m >> 32)) : I32(CInt(m And &HFFFFFFFFL))
+                    B(8) : I32(CInt(m >> 32)) : I32(CInt((m << 32) >> 32))
                 Case TypeKind.Decimal
                     If isNull Then B(0) : Return
                     Dim d = Decimal.Round(CDec(v), t.Scale)
