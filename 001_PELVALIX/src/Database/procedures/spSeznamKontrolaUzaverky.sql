@@ -1,0 +1,7 @@
+-- params:
+-- The locks of the records (KONTROLA_ZAMEK), TypAgendy.ZamkyKontroly: every lock date, newest first; JE_POSLEDNI marks the latest one.
+SELECT Z.ID AS ID,
+  Z.DATUM AS [Datum],
+  CAST(CASE WHEN NOT EXISTS (SELECT Z2.ID FROM KONTROLA_ZAMEK Z2 WHERE Z2.DATUM > Z.DATUM OR (Z2.DATUM = Z.DATUM AND Z2.ID > Z.ID)) THEN 1 ELSE 0 END AS bit) AS JE_POSLEDNI
+FROM KONTROLA_ZAMEK Z
+ORDER BY Z.DATUM DESC, Z.ID DESC
