@@ -45,6 +45,12 @@ Namespace DevExpress.XtraCharts
 
     Public Class SideBySideBarSeriesLabel
         Inherits SeriesLabelBase
+        Implements ISupportInitialize
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
     End Class
 
     Public Class SeriesPoint
