@@ -50,7 +50,7 @@ Public Class Dokumenty
         Me.S3 = modul.S3Konfigurace(DB)
 
         'pokud jsou vyplněny propertky pro přístup k S3 úložišti
-        If Not Me.S3 Is Nothing AndAlso Not String.IsNullOrWhiteSpace(S3.ENDPOINT) And Not String.IsNullOrWhiteSpace(S3.BUCKET) And Not String.IsNullOrWhiteSpace(S3.ACCESSKEY) And Not String.IsNullOrWhiteSpace(S3.SECRETKEY) Then isSetS3 = True
+        If Not Me.S3 Is Nothing AndAlso Not String.IsNullOrWhiteSpace(S3.ENDPOINT) AndAlso Not String.IsNullOrWhiteSpace(S3.BUCKET) AndAlso Not String.IsNullOrWhiteSpace(S3.ACCESSKEY) AndAlso Not String.IsNullOrWhiteSpace(S3.SECRETKEY) Then isSetS3 = True
 
         Try
             Dim thisType As Type = DB.GetType()
