@@ -1026,7 +1026,7 @@ Namespace SqlServer
                         Case "productversion" : Return New Node(Tok.Literal("15.0.2000.5"))
                         Case "productlevel" : Return New Node(Tok.Literal("RTM"))
                         Case "edition" : Return New Node(Tok.Literal("Express Edition (64-bit)"))
-                        Case "engineedition" : Return New Node(New Tok(TokKind.Num, "4"))
+                        Case "engineedition" : Return New Node(New Tok(TokKind.Num, server.Settings.EngineEdition.ToString()))
                         Case "collation" : Return New Node(Tok.Literal("Czech_CI_AS"))
                         Case "isintegratedsecurityonly", "isclustered", "issingleuser" : Return New Node(New Tok(TokKind.Num, "0"))
                     End Select

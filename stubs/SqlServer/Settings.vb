@@ -19,6 +19,8 @@ Namespace SqlServer
         Public Templates As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
         ''' <summary>The program whose LINQ to SQL mapping gives the result shapes of procedures and functions without a body (may be Nothing).</summary>
         Public MappingAssembly As String
+        ''' <summary>What SERVERPROPERTY('EngineEdition') answers: 4 Express (default), 5 Azure SQL Database, 8 Azure SQL Managed Instance.</summary>
+        Public EngineEdition As Integer = 4
 
         Public Shared Function Load(fileName As String) As Settings
             Dim s As New Settings With {.FilePath = IO.Path.GetFullPath(fileName)}
@@ -38,6 +40,7 @@ Namespace SqlServer
                     Case "database"
                         Dim parts = value.Split(";"c)
                         If parts.Length > 1 Then s.Templates(parts(0).Trim()) = IO.Path.GetFullPath(IO.Path.Combine(dir, parts(1).Trim()))
+                    Case "engineedition" : s.EngineEdition = CInt(value)
                     Case "mapping" : s.MappingAssembly = IO.Path.GetFullPath(IO.Path.Combine(dir, value))
                     Case "user"
                         Dim parts = value.Split(";"c)
