@@ -1,10 +1,12 @@
 -- params: @DatumOd, @DatumDo, @Zaokrouhleni, @Okrsek, @Pecovatelka, @SkupinaUkonu, @Trasa, @SeznamID, @Donator
 -- The payments of the clients for the care recorded (PECE) from @DatumOd through the day @DatumDo: the payment register
--- (TypAgendy.Platba_Klasicky), the dashboard's takings tile and the client card. Care is priced POCET × CENAUKONU (services,
--- FAKULTATIVNI for the optional ones) and POCET × CENAOBEDA (meals); BUDEPLATIT is the total rounded by dbo.nahoru with
--- @Zaokrouhleni. Filters (empty: any): @Okrsek a prefix of the client's district, @Pecovatelka the carer's name, @SkupinaUkonu
--- the service group, @Trasa the client's route, @SeznamID a comma-separated list of client IDs, @Donator the municipal office.
--- ZAPLACENO sums the cash book (POKLADNA) for the client in the period; POZNAMKA is the client's receipt note (DOKLAD) in it.
+-- (TypAgendy.Platba_Klasicky), the dashboard's takings tile and the client card. Care is priced POCET × CENAUKONU: NEOBEDY
+-- the services, OBEDY the meal services (UKON.OBEDOVY, the delivery), FAKULTATIVNI the optional ones; the meals' own price
+-- (CENAOBEDA, the board) is not a task and is left to the combined payments (STRAVA) and the meals register. BUDEPLATIT is
+-- the total rounded by dbo.nahoru with @Zaokrouhleni. Filters (empty: any): @Okrsek a prefix of the client's district,
+-- @Pecovatelka the carer's name, @SkupinaUkonu the service group, @Trasa the client's route, @SeznamID a comma-separated list
+-- of client IDs, @Donator the municipal office. ZAPLACENO sums the client's payments in the cash book (POKLADNA, SLOUPEC > 0,
+-- not the charges) for the period; POZNAMKA is the client's receipt note (DOKLAD) in it.
 SELECT K.DVOJICE AS DVOJICE,
   K.ID AS ID,
   K.TITUL AS TITUL,
@@ -30,16 +32,16 @@ SELECT K.DVOJICE AS DVOJICE,
   CAST(NULL AS varchar(1)) AS CJEDNACI,
   K.RODNE AS RODNE,
   O.NAZEV AS NAZEVOKRSKU,
-  (SELECT CAST(SUM(PK.CASTKA) AS money) FROM POKLADNA PK WHERE PK.STRAVNIK = K.ID AND PK.OBDOBI >= @DatumOd AND PK.OBDOBI < DATEADD(day, 1, @DatumDo)) AS ZAPLACENO,
+  (SELECT CAST(SUM(PK.CASTKA) AS money) FROM POKLADNA PK WHERE PK.STRAVNIK = K.ID AND PK.SLOUPEC > 0 AND PK.OBDOBI >= @DatumOd AND PK.OBDOBI < DATEADD(day, 1, @DatumDo)) AS ZAPLACENO,
   T.ID AS IDTRASY,
-  CASE WHEN T.ID IS NULL THEN NULL ELSE T.NAZEV + '-' + ISNULL(CAST(K.PORADIVS AS varchar(8)), '') END AS NAZEVTRASY,
+  T.NAZEV + '-' + ISNULL(CAST(K.PORADIVS AS varchar(8)), '') AS NAZEVTRASY,
   D.NAZEV AS OBEC,
   (SELECT TOP 1 DO.POZNAMKA FROM DOKLAD DO WHERE DO.KLIENT = K.ID AND DO.DATUM >= @DatumOd AND DO.DATUM < DATEADD(day, 1, @DatumDo) ORDER BY DO.DATUM DESC) AS POZNAMKA,
   O.BARVA AS OKRSEK_BARVA,
   T.BARVA AS TRASA_BARVA
 FROM (SELECT R.KLIENT AS KLIENT,
-    SUM(CASE WHEN U.FAKULTATIVNI = 0 THEN PE.POCET * ISNULL(PE.CENAUKONU, 0) ELSE 0 END) AS NEOBEDY,
-    SUM(PE.POCET * ISNULL(PE.CENAOBEDA, 0)) AS OBEDY,
+    SUM(CASE WHEN U.FAKULTATIVNI = 0 AND U.OBEDOVY = 0 THEN PE.POCET * ISNULL(PE.CENAUKONU, 0) ELSE 0 END) AS NEOBEDY,
+    SUM(CASE WHEN U.FAKULTATIVNI = 0 AND U.OBEDOVY = 1 THEN PE.POCET * ISNULL(PE.CENAUKONU, 0) ELSE 0 END) AS OBEDY,
     SUM(CASE WHEN U.FAKULTATIVNI = 1 THEN PE.POCET * ISNULL(PE.CENAUKONU, 0) ELSE 0 END) AS FAKULTATIVNI
   FROM PECE PE
     INNER JOIN UKONY Y ON Y.ID = PE.UKONY
