@@ -1,0 +1,10 @@
+-- params: @DatumOd, @DatumDo
+-- Statistics, starting state (rptStatPOCSTAV): the clients in care when the period begins, each with his starting contract
+-- (TYP 0, Zahájit službu) begun before @DatumOd and not ended (TYP 4, Ukončit) before @DatumOd.
+SELECT K.PRAJM AS PRAJM, S.DZAHAJENI AS DATUMOD, S.CJEDNACI AS CJEDNACI
+FROM ROZHODNUTI S
+  INNER JOIN KLIENT K ON K.ID = S.KLIENT
+WHERE S.TYP = 0 AND S.DZAHAJENI < @DatumOd
+  AND NOT EXISTS (SELECT 1 FROM ROZHODNUTI S2 WHERE S2.KLIENT = S.KLIENT AND S2.TYP = 0 AND S2.DZAHAJENI > S.DZAHAJENI AND S2.DZAHAJENI < @DatumOd)
+  AND NOT EXISTS (SELECT 1 FROM ROZHODNUTI E WHERE E.KLIENT = S.KLIENT AND E.TYP = 4 AND E.DZAHAJENI >= S.DZAHAJENI AND E.DZAHAJENI < @DatumOd)
+ORDER BY K.PRIJMENI, K.JMENO
