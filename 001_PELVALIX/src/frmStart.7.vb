@@ -26,10 +26,10 @@ Partial Friend Class frmStart
         ' Null units are excluded. Distinct plus Order By yields each unit text once, in sorted
         ' order.
         Dim unique As String() = (From u In Context.UKONs Where u.JEDNOTKA IsNot Nothing Order By u.JEDNOTKA Select u.JEDNOTKA Distinct).ToArray
-        ' Keys are only positions 0 to n-1. The queries use the Value text, never the key.
+        ' Keys are positions 1 to n (ComboBoxData gives key 0 as an empty value). The queries use the Value text, never the key.
         Dim unique2 = New Dictionary(Of Integer, String)()
         For i As Integer = 0 To unique.Count - 1
-            unique2.Add(i, unique(i))
+            unique2.Add(i + 1, unique(i))
         Next
 
         With f

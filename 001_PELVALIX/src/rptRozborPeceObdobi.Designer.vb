@@ -281,7 +281,7 @@ Partial Public Class rptRozborPeceObdobi
         Me.lblNadpis.Style = ""
         Me.lblNadpis.Text = "Počty obědů"
         Me.lblNadpis.Top = 0!
-        Me.lblNadpis.Width = 5.610417!
+        Me.lblNadpis.Width = 7.086805!
         '
         'Line2
         '
