@@ -17,8 +17,8 @@ Partial Module modOKPoskytovatel
             modul.ChyboveHlaseni("Je třeba nejprve nastavit identifikátor služby a druh sociální služby pomocí menu Nastavení / Ok Poskytovatel.")
             Exit Sub
         End If
-        ' An identifier of 0 is treated as not set.
-        If MyKonfigurace.IDENTIFIKATORSLUZBY = 0 Then
+        ' An empty identifier or 0 is treated as not set.
+        If If(MyKonfigurace.IDENTIFIKATORSLUZBY, 0) = 0 Then
             modul.ChyboveHlaseni("Je třeba nejprve nastavit identifikátor služby a druh sociální služby pomocí menu Nastavení / Ok Poskytovatel.")
             Exit Sub
         End If

@@ -27,12 +27,45 @@ INSERT INTO KRAJE (ZKRATKA, NAZEV, KRAJSKEMESTO) VALUES ('B', 'Jihomoravský', '
 INSERT INTO KRAJE (ZKRATKA, NAZEV, KRAJSKEMESTO) VALUES ('Z', 'Zlínský', 'Zlín')
 INSERT INTO KRAJE (ZKRATKA, NAZEV, KRAJSKEMESTO) VALUES ('J', 'Vysočina', 'Jihlava')
 GO
--- Kinds of social service (OK-Poskytovatel) and the provider with its region, so frmKraje does not open.
-INSERT INTO OKPSLUZBY (NAZEV, PARAGRAF) VALUES ('Pečovatelská služba', 40)
-INSERT INTO OKPSLUZBY (NAZEV, PARAGRAF) VALUES ('Osobní asistence', 39)
-INSERT INTO OKPSLUZBY (NAZEV, PARAGRAF) VALUES ('Odlehčovací služby', 44)
+-- Kinds of social service (OK-Poskytovatel): the program's own code list modOKPoskytovatel.DruhSocialniSluzbyEnum
+-- (ID = the code that the MPSV menus and exports select by, e.g. 4 care service, 8 respite care), with the paragraph
+-- of the social services act. The provider is a care service (4) with its region, so frmKraje does not open; its
+-- identifier and address are the user's to set (Nastavení › OK Poskytovatel).
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (1, 'Odborné sociální poradenství', 37)
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (3, 'Osobní asistence', 39)
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (4, 'Pečovatelská služba', 40)
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (5, 'Tísňová péče', 41)
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (6, 'Průvodcovské a předčitatelské služby', 42)
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (7, 'Podpora samostatného bydlení', 43)
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (8, 'Odlehčovací služby', 44)
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (9, 'Centra denních služeb', 45)
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (10, 'Denní stacionáře', 46)
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (11, 'Týdenní stacionáře', 47)
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (12, 'Domovy pro osoby se zdravotním postižením', 48)
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (13, 'Domovy pro seniory', 49)
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (14, 'Domovy se zvláštním režimem', 50)
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (15, 'Chráněné bydlení', 51)
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (16, 'Sociální služby poskytované ve zdravotnických zařízeních ústavní péče', 52)
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (17, 'Raná péče', 54)
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (18, 'Telefonická krizová pomoc', 55)
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (19, 'Tlumočnické služby', 56)
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (20, 'Azylové domy', 57)
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (21, 'Domy na půl cesty', 58)
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (22, 'Kontaktní centra', 59)
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (23, 'Krizová pomoc', 60)
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (24, 'Nízkoprahová denní centra', 61)
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (25, 'Nízkoprahová zařízení pro děti a mládež', 62)
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (26, 'Noclehárny', 63)
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (27, 'Služby následné péče', 64)
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (28, 'Sociálně aktivizační služby pro rodiny s dětmi', 65)
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (29, 'Sociálně aktivizační služby pro seniory a osoby se zdravotním postižením', 66)
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (30, 'Sociálně terapeutické dílny', 67)
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (31, 'Terapeutické komunity', 68)
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (32, 'Terénní programy', 69)
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (33, 'Sociální rehabilitace', 70)
+INSERT INTO OKPSLUZBY (ID, NAZEV, PARAGRAF) VALUES (34, 'Intervenční centra', 60)
 INSERT INTO ZENTETRO (ICO, IDENTIFIKATORSLUZBY, OKPSLUZBA, ULICE, MESTO, PSC, LAT, LNG, ADRESA_VALID)
-VALUES (NULL, NULL, 1, 'Náměstí 1', 'Praha', '11000', NULL, NULL, 0)
+VALUES (NULL, NULL, 4, 'Náměstí 1', 'Praha', '11000', NULL, NULL, 0)
 INSERT INTO PUSOBNOST (ZENTETRO, KRAJ, LICENCE) VALUES (1, 1, NULL)
 GO
 -- District (a new client needs one: its client numbers run from OSCISOD to OSCISDO).
@@ -102,4 +135,25 @@ GO
 -- First names and their gender (JMENA): a new client's MUZ is taken from here by name (KLIENT.ZkusPohlavi).
 INSERT INTO JMENA (JMENO, MUZ) VALUES ('Jan', 1), ('Josef', 1), ('Jiří', 1), ('Petr', 1), ('Pavel', 1), ('Jaroslav', 1), ('Miroslav', 1), ('Martin', 1), ('Tomáš', 1), ('František', 1), ('Zdeněk', 1), ('Václav', 1), ('Karel', 1), ('Milan', 1), ('Vladimír', 1), ('Ladislav', 1), ('Stanislav', 1), ('Antonín', 1), ('Jaromír', 1), ('Oldřich', 1)
 INSERT INTO JMENA (JMENO, MUZ) VALUES ('Marie', 0), ('Jana', 0), ('Eva', 0), ('Anna', 0), ('Hana', 0), ('Věra', 0), ('Alena', 0), ('Jaroslava', 0), ('Ludmila', 0), ('Helena', 0), ('Lenka', 0), ('Zdeňka', 0), ('Jiřina', 0), ('Milada', 0), ('Vlasta', 0), ('Božena', 0), ('Libuše', 0), ('Zdenka', 0), ('Dagmar', 0), ('Olga', 0)
+GO
+-- Kinds of lock (TYPYZAMKU, offered by the lock forms; frmKalendar2.IsLocked): 0 locks all care, 1 only meal services,
+-- 2 only the other services.
+INSERT INTO TYPYZAMKU (ID, NAZEV) VALUES (0, 'Všechny úkony')
+INSERT INTO TYPYZAMKU (ID, NAZEV) VALUES (1, 'Obědové úkony')
+INSERT INTO TYPYZAMKU (ID, NAZEV) VALUES (2, 'Ostatní úkony')
+GO
+-- The activities of the social services decree (VYHLASKOVA_KATEGORIE, offered by the service form frmUkon): the MPSV
+-- statistics count a client's care by the category of its service (see functions/fnMPSVPece.sql).
+INSERT INTO VYHLASKOVA_KATEGORIE (ID, NAZEV) VALUES (1, 'Pomoc při zvládání běžných úkonů péče o vlastní osobu')
+INSERT INTO VYHLASKOVA_KATEGORIE (ID, NAZEV) VALUES (2, 'Pomoc při osobní hygieně nebo poskytnutí podmínek pro osobní hygienu')
+INSERT INTO VYHLASKOVA_KATEGORIE (ID, NAZEV) VALUES (3, 'Poskytnutí stravy nebo pomoc při zajištění stravy')
+INSERT INTO VYHLASKOVA_KATEGORIE (ID, NAZEV) VALUES (4, 'Pomoc při zajištění chodu domácnosti')
+INSERT INTO VYHLASKOVA_KATEGORIE (ID, NAZEV) VALUES (5, 'Praní a žehlení prádla, drobné opravy')
+INSERT INTO VYHLASKOVA_KATEGORIE (ID, NAZEV) VALUES (6, 'Velký nákup')
+INSERT INTO VYHLASKOVA_KATEGORIE (ID, NAZEV) VALUES (7, 'Zprostředkování kontaktu se společenským prostředím')
+INSERT INTO VYHLASKOVA_KATEGORIE (ID, NAZEV) VALUES (8, 'Výchovné, vzdělávací a aktivizační činnosti')
+INSERT INTO VYHLASKOVA_KATEGORIE (ID, NAZEV) VALUES (9, 'Pomoc při uplatňování práv, oprávněných zájmů a při obstarávání osobních záležitostí')
+INSERT INTO VYHLASKOVA_KATEGORIE (ID, NAZEV) VALUES (10, 'Sociálně terapeutické činnosti')
+INSERT INTO VYHLASKOVA_KATEGORIE (ID, NAZEV) VALUES (11, 'Zajištění nepřetržité hlasové a elektronické komunikace')
+INSERT INTO VYHLASKOVA_KATEGORIE (ID, NAZEV) VALUES (12, 'Pomoc při zajištění okamžité pomoci při krizové situaci')
 GO

@@ -1,0 +1,32 @@
+-- params:
+-- Respite care (odlehčovací služby, OKPSLUZBA 8) in the year 2016, in the columns of the years 2013–2016 (field,
+-- ambulant, residential): days, hours and meetings per form, meals, the decree's activities per form (dbo.fnMPSVPece).
+SELECT F.ID AS ID, F.PRAJM AS prajm, F.OSCIS AS OSCIS, F.MUZ AS MUZ, F.NAROZENDNE AS narozendne, F.OKPCILOVA AS OKPCILOVA,
+  CAST(F.POCETDNU AS int) AS pocetdnu,
+  CAST(F.HODIN_T AS int) AS hodinterennich,
+  CAST(F.HODIN_A AS int) AS hodinambulantnich,
+  CAST(F.HODIN_P AS int) AS hodinpobytovych,
+  CAST(F.NAVSTEV_T AS int) AS navstevterennich,
+  CAST(F.NAVSTEV_A AS int) AS navstevambulantnich,
+  CAST(F.NAVSTEV_P AS int) AS navstevpobytovych,
+  CAST(CASE WHEN F.STRAVA_T + F.STRAVA_A + F.STRAVA_P > 0 THEN 1 ELSE 0 END AS int) AS mastravu,
+  CAST(F.K1_T AS int) AS beznapeceterennich,
+  CAST(F.K1_A AS int) AS beznapeceambulantnich,
+  CAST(F.K1_P AS int) AS beznapecepobytovych,
+  CAST(F.K2_T AS int) AS hygienaterennich,
+  CAST(F.K2_A AS int) AS hygienaambulantnich,
+  CAST(F.K2_P AS int) AS hygienapobytovych,
+  CAST(F.K7_T AS int) AS kontaktspterennich,
+  CAST(F.K7_A AS int) AS kontaktspambulantnich,
+  CAST(F.K7_P AS int) AS kontaktpobytovych,
+  CAST(F.K8_T AS int) AS vychovneterennich,
+  CAST(F.K8_A AS int) AS vychovneambulantnich,
+  CAST(F.K8_P AS int) AS vychovnepobytovych,
+  CAST(F.K9_T AS int) AS pravazajmyterennich,
+  CAST(F.K9_A AS int) AS pravazajmyambulantnich,
+  CAST(F.K9_P AS int) AS pravazajmypobytovych,
+  CAST(F.K10_T AS int) AS terapeuticketerennich,
+  CAST(F.K10_A AS int) AS terapeutickeambulantnich,
+  CAST(F.K10_P AS int) AS terapeutickepobytovych
+FROM dbo.fnMPSVPece(2016) F
+ORDER BY F.PRAJM
