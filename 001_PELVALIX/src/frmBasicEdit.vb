@@ -40,7 +40,7 @@ Public Class frmBasicEdit
         ' setter fills; a new one (ID 0) is queued for insert first.
         Dim pole As FieldInfo = Me.GetType.GetField("tatoEntita", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.IgnoreCase)
         If pole Is Nothing OrElse myContext Is Nothing Then Return False
-        prepareToSave()
+        If Not prepareToSave() Then Return False
         Dim entita As Object = pole.GetValue(Me)
         If entita Is Nothing Then Return False
         If Me.ID = 0 AndAlso Not myContext.GetChangeSet.Inserts.Contains(entita) Then myContext.GetTable(entita.GetType).InsertOnSubmit(entita)

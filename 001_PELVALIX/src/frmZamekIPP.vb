@@ -36,6 +36,14 @@ Public Class frmZamekIPP
     End Sub
 
 
+    Protected Overrides Function SaveData(Optional ByVal AndClose As Boolean = True) As Boolean
+        ' The care plans up to the lock date are closed once the new lock has its ID.
+        If Not MyBase.SaveData(False) Then Return False
+        tatoEntita.UzavriAgendu(myContext)
+        If AndClose Then Me.Close()
+        Return True
+    End Function
+
     Protected Overrides Function prepareToSave() As Boolean
         Me.Validate()
         bsData.EndEdit()

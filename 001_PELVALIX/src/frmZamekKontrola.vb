@@ -32,6 +32,14 @@ Public Class frmZamekKontrola
         bsData.DataSource = tatoEntita
         NastavMaxLength(Me)
     End Sub
+    Protected Overrides Function SaveData(Optional ByVal AndClose As Boolean = True) As Boolean
+        ' The records up to the lock date are closed once the new lock has its ID.
+        If Not MyBase.SaveData(False) Then Return False
+        tatoEntita.UzavriAgendu(myContext)
+        If AndClose Then Me.Close()
+        Return True
+    End Function
+
     Protected Overrides Function prepareToSave() As Boolean
         ' Pushes pending edits into the entity before the date is checked.
         Me.Validate()
