@@ -554,8 +554,12 @@ Namespace SqlServer
                     SaveProcedure(toks, k)
                 Case "FUNCTION"
                     SaveFunction(toks, k)
+                Case "LOGIN"
+                    ' CREATE LOGIN [x] WITH PASSWORD = N'…', …: kept in the settings file
+                    If Not login.Sysadmin AndAlso Not login.Roles.Contains("securityadmin") Then Throw New SqlError(15247, "User does not have permission to perform this action.")
+                    If server.Settings.AddLogin(toks(k + 1).Name, LoginOption(toks, "PASSWORD")) Is Nothing Then Throw New SqlError(15025, "The server principal '" & toks(k + 1).Name & "' already exists.")
                 Case Else
-                    ' logins, users, schemas, roles, functions, triggers, statistics: accepted, nothing to keep
+                    ' users, schemas, roles, functions, triggers, statistics: accepted, nothing to keep
             End Select
         End Sub
 
@@ -678,11 +682,23 @@ Namespace SqlServer
                     Dim name = nodes.Last().T.Name
                     Dim f = If(what = "FUNCTION", server.FunctionFile(Database, name), server.ProcedureFile(Database, name))
                     If File.Exists(f) Then File.Delete(f)
+                Case "LOGIN"
+                    DropLogin(toks(2).Name)
             End Select
         End Sub
 
         Private Sub RunAlter(toks As List(Of Tok), nodes As List(Of Node), w As TokenWriter)
             If toks(1).IsWord("PROC", "PROCEDURE", "FUNCTION") Then RunCreate(toks, nodes, w) : Return
+            If toks(1).IsWord("LOGIN") Then
+                ' ALTER LOGIN [x] WITH PASSWORD = '…' [OLD_PASSWORD = '…']; ENABLE, DISABLE and other options are accepted
+                Dim password = LoginOption(toks, "PASSWORD")
+                If password IsNot Nothing Then ChangePassword(LoginOption(toks, "OLD_PASSWORD"), password, toks(2).Name)
+                Return
+            End If
+            If toks.Count > 5 AndAlso toks(1).IsWord("SERVER") AndAlso toks(2).IsWord("ROLE") AndAlso toks(4).IsWord("ADD", "DROP") AndAlso toks(5).IsWord("MEMBER") Then
+                SetServerRole(toks(6).Name, toks(3).Name, toks(4).IsWord("ADD"))
+                Return
+            End If
             Dim onAt = nodes.FindIndex(Function(x) x.IsWord("ON")), rebuildAt = nodes.FindIndex(Function(x) x.IsWord("REBUILD"))
             If toks(1).IsWord("INDEX") AndAlso onAt > 0 AndAlso rebuildAt > onAt Then
                 ' ALTER INDEX … ON t REBUILD: SQLite rebuilds the table's indexes
@@ -803,8 +819,19 @@ Namespace SqlServer
                 Case "sp_password"
                     ChangePassword(SqlType.ToText(arg(0, "@old")), SqlType.ToText(arg(1, "@new")), If(SqlType.ToText(arg(2, "@loginame")), login.Name))
                     Return 0
-                Case "sp_attach_db", "sp_detach_db", "sp_addlogin", "sp_droplogin", "sp_grantdbaccess", "sp_revokedbaccess", "sp_addrolemember", "sp_droprolemember",
-                     "sp_addsrvrolemember", "sp_dropsrvrolemember", "sp_updatestats", "sp_adduser", "sp_dropuser", "sp_defaultdb", "sp_changedbowner", "sp_configure", "sp_recompile"
+                Case "sp_addlogin"
+                    Dim loginName = SqlType.ToText(arg(0, "@loginame"))
+                    If Not login.Sysadmin AndAlso Not login.Roles.Contains("securityadmin") Then Throw New SqlError(15247, "User does not have permission to perform this action.")
+                    If server.Settings.AddLogin(loginName, SqlType.ToText(arg(1, "@passwd"))) Is Nothing Then Throw New SqlError(15025, "The server principal '" & loginName & "' already exists.")
+                    Return 0
+                Case "sp_droplogin"
+                    DropLogin(SqlType.ToText(arg(0, "@loginame")))
+                    Return 0
+                Case "sp_addsrvrolemember", "sp_dropsrvrolemember"
+                    SetServerRole(SqlType.ToText(arg(0, "@loginame")), SqlType.ToText(arg(1, "@rolename")), name.ToLowerInvariant() = "sp_addsrvrolemember")
+                    Return 0
+                Case "sp_attach_db", "sp_detach_db", "sp_grantdbaccess", "sp_revokedbaccess", "sp_addrolemember", "sp_droprolemember",
+                     "sp_updatestats", "sp_adduser", "sp_dropuser", "sp_defaultdb", "sp_changedbowner", "sp_configure", "sp_recompile"
                     Return 0
             End Select
             Dim file = server.FindBodyFile(Database, "procedures", name)
@@ -920,9 +947,30 @@ Namespace SqlServer
 
         Private Sub ChangePassword(old As String, newPassword As String, loginName As String)
             Dim target = server.Settings.FindLogin(loginName)
-            If target Is Nothing OrElse (target IsNot login AndAlso Not login.Sysadmin) Then Throw New SqlError(15151, "Cannot alter the login '" & loginName & "', because it does not exist or you do not have permission.")
-            If (old IsNot Nothing OrElse Not login.Sysadmin) AndAlso old <> target.Password Then Throw New SqlError(15151, "Cannot alter the login '" & loginName & "', because the old password is incorrect.")
+            Dim admin = login.Sysadmin OrElse login.Roles.Contains("securityadmin")
+            If target Is Nothing OrElse (target IsNot login AndAlso Not admin) Then Throw New SqlError(15151, "Cannot alter the login '" & loginName & "', because it does not exist or you do not have permission.")
+            If (old IsNot Nothing OrElse Not admin) AndAlso old <> target.Password Then Throw New SqlError(15151, "Cannot alter the login '" & loginName & "', because the old password is incorrect.")
             server.Settings.SetPassword(target, If(newPassword, ""))
+        End Sub
+
+        ''' <summary>The value of an option of CREATE/ALTER LOGIN (PASSWORD = N'…'), or Nothing.</summary>
+        Private Shared Function LoginOption(toks As List(Of Tok), name As String) As String
+            Dim i = toks.FindIndex(Function(t) t.IsWord(name))
+            If i < 0 OrElse i + 2 >= toks.Count OrElse toks(i + 1).Text <> "=" Then Return Nothing
+            Return toks(i + 2).Name
+        End Function
+
+        Private Sub DropLogin(loginName As String)
+            Dim target = server.Settings.FindLogin(loginName)
+            If target Is Nothing OrElse (Not login.Sysadmin AndAlso Not login.Roles.Contains("securityadmin")) Then Throw New SqlError(15151, "Cannot drop the login '" & loginName & "', because it does not exist or you do not have permission.")
+            server.Settings.DropLogin(target)
+        End Sub
+
+        Private Sub SetServerRole(loginName As String, role As String, member As Boolean)
+            Dim target = server.Settings.FindLogin(loginName)
+            If target Is Nothing Then Throw New SqlError(15151, "Cannot alter the server role '" & role & "', because the login '" & loginName & "' does not exist or you do not have permission.")
+            If Not login.Sysadmin AndAlso (Not login.Roles.Contains("securityadmin") OrElse String.Equals(role, "sysadmin", StringComparison.OrdinalIgnoreCase)) Then Throw New SqlError(15247, "User does not have permission to perform this action.")
+            server.Settings.SetRole(target, role, member)
         End Sub
 
         Private Sub SpaceUsed(w As TokenWriter)
@@ -1033,7 +1081,8 @@ Namespace SqlServer
                     Return New Node(New Tok(TokKind.Word, "NULL"))
                 Case "IS_SRVROLEMEMBER", "IS_MEMBER"
                     Dim who = If(args.Count > 1 AndAlso args(1) IsNot Nothing, server.Settings.FindLogin(args(1).ToString()), login)
-                    Return New Node(New Tok(TokKind.Num, If(who IsNot Nothing AndAlso who.Sysadmin, "1", "0")))
+                    Dim role = If(args.Count > 0 AndAlso args(0) IsNot Nothing, args(0).ToString(), "sysadmin")
+                    Return New Node(New Tok(TokKind.Num, If(who IsNot Nothing AndAlso (who.Sysadmin OrElse who.Roles.Contains(role, StringComparer.OrdinalIgnoreCase)), "1", "0")))
                 Case "SUSER_SNAME", "SUSER_NAME" : Return New Node(Tok.Literal(login.Name))
                 Case "USER_NAME" : Return New Node(Tok.Literal(If(login.Sysadmin, "dbo", login.Name)))
                 Case "DB_NAME"

@@ -437,7 +437,7 @@ Namespace SqlServer
         ''' <summary>Runs script files, each split on GO, on a database that is being created (see Server.EnsureDatabase), in one transaction;
         ''' a failing batch is reported on stderr and the next one runs.</summary>
         Friend Sub RunScripts(name As String, files As IEnumerable(Of String))
-            login = New SqlLogin With {.Name = "sa", .Sysadmin = True}
+            login = New SqlLogin With {.Name = "sa", .Roles = New List(Of String) From {"sysadmin"}}
             OpenDatabase(name)
             Try
                 RunSql("BEGIN")

@@ -1,4 +1,4 @@
-' Stand-in for Microsoft SQL Server: the settings file of the stand-in (address, port, data folder, SQL logins).
+' Stand-in for Microsoft SQL Server: the settings file of the stand-in (address, port, data folder, SQL logins and their server roles).
 Imports System.IO
 
 Namespace SqlServer
@@ -6,7 +6,13 @@ Namespace SqlServer
     Public Class SqlLogin
         Public Name As String
         Public Password As String
-        Public Sysadmin As Boolean
+        ''' <summary>The fixed server roles the login is a member of (sysadmin, securityadmin…).</summary>
+        Public Roles As New List(Of String)
+        Public ReadOnly Property Sysadmin As Boolean
+            Get
+                Return Roles.Contains("sysadmin", StringComparer.OrdinalIgnoreCase)
+            End Get
+        End Property
     End Class
 
     Public Class Settings
@@ -44,8 +50,9 @@ Namespace SqlServer
                     Case "mapping" : s.MappingAssembly = IO.Path.GetFullPath(IO.Path.Combine(dir, value))
                     Case "user"
                         Dim parts = value.Split(";"c)
-                        s.Logins.Add(New SqlLogin With {.Name = parts(0).Trim(), .Password = If(parts.Length > 1, parts(1), ""),
-                                     .Sysadmin = parts.Length > 2 AndAlso parts(2).Trim().ToLowerInvariant() = "sysadmin"})
+                        Dim lg As New SqlLogin With {.Name = parts(0).Trim(), .Password = If(parts.Length > 1, parts(1), "")}
+                        lg.Roles.AddRange(parts.Skip(2).Select(Function(r) r.Trim().ToLowerInvariant()).Where(Function(r) r <> ""))
+                        s.Logins.Add(lg)
                 End Select
             Next
             Return s
@@ -57,22 +64,58 @@ Namespace SqlServer
             End SyncLock
         End Function
 
-        ''' <summary>Changes a login's password here and in the settings file (sp_password).</summary>
+        ''' <summary>Changes a login's password here and in the settings file (sp_password, ALTER LOGIN).</summary>
         Public Sub SetPassword(login As SqlLogin, password As String)
             SyncLock Logins
                 login.Password = password
-                If FilePath Is Nothing OrElse Not File.Exists(FilePath) Then Return
-                Dim lines = File.ReadAllLines(FilePath)
-                For i = 0 To lines.Length - 1
-                    Dim line = lines(i).Trim()
-                    If Not line.ToLowerInvariant().StartsWith("user") OrElse Not line.Contains("=") Then Continue For
-                    Dim parts = line.Substring(line.IndexOf("="c) + 1).Split(";"c)
-                    If String.Equals(parts(0).Trim(), login.Name, StringComparison.OrdinalIgnoreCase) Then
-                        lines(i) = "User=" & login.Name & ";" & password & If(login.Sysadmin, ";sysadmin", "")
-                    End If
-                Next
-                File.WriteAllLines(FilePath, lines)
+                SaveLogins()
             End SyncLock
+        End Sub
+
+        ''' <summary>A new login (CREATE LOGIN, sp_addlogin), kept in the settings file; Nothing when one of that name exists.</summary>
+        Public Function AddLogin(name As String, password As String) As SqlLogin
+            SyncLock Logins
+                If FindLogin(name) IsNot Nothing Then Return Nothing
+                Dim lg As New SqlLogin With {.Name = name, .Password = If(password, "")}
+                Logins.Add(lg)
+                SaveLogins()
+                Return lg
+            End SyncLock
+        End Function
+
+        ''' <summary>Drops a login (DROP LOGIN, sp_droplogin) here and from the settings file.</summary>
+        Public Sub DropLogin(login As SqlLogin)
+            SyncLock Logins
+                Logins.Remove(login)
+                SaveLogins()
+            End SyncLock
+        End Sub
+
+        ''' <summary>Adds the login to a server role or takes it out (sp_addsrvrolemember, ALTER SERVER ROLE…).</summary>
+        Public Sub SetRole(login As SqlLogin, role As String, member As Boolean)
+            SyncLock Logins
+                login.Roles.RemoveAll(Function(r) String.Equals(r, role, StringComparison.OrdinalIgnoreCase))
+                If member Then login.Roles.Add(role.ToLowerInvariant())
+                SaveLogins()
+            End SyncLock
+        End Sub
+
+        ''' <summary>Writes the logins back as the User= lines of the settings file, where the first one stood.</summary>
+        Private Sub SaveLogins()
+            If FilePath Is Nothing OrElse Not File.Exists(FilePath) Then Return
+            Dim lines As New List(Of String)
+            Dim at = -1
+            For Each entry In File.ReadAllLines(FilePath)
+                Dim line = entry.Trim()
+                If line.ToLowerInvariant().StartsWith("user") AndAlso line.Contains("=") AndAlso line.Substring(0, line.IndexOf("="c)).Trim().ToLowerInvariant() = "user" Then
+                    If at < 0 Then at = lines.Count
+                Else
+                    lines.Add(entry)
+                End If
+            Next
+            If at < 0 Then at = lines.Count
+            lines.InsertRange(at, Logins.Select(Function(l) "User=" & l.Name & ";" & l.Password & String.Concat(l.Roles.Select(Function(r) ";" & r))))
+            File.WriteAllLines(FilePath, lines)
         End Sub
     End Class
 
