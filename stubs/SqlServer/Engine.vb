@@ -1020,7 +1020,13 @@ Namespace SqlServer
 
         Private Function FindTables(toks As List(Of Tok)) As List(Of String)
             Dim t = Tables()
-            Return toks.Where(Function(x) x.IsIdent AndAlso t.Contains(x.Name)).Select(Function(x) x.Name).Distinct(StringComparer.OrdinalIgnoreCase).ToList()
+            ' the tables named after FROM, JOIN, INTO, UPDATE (also as [dbo].[x]) come first: they decide a column's type before a
+            ' column that only bears a table's name (PECE.CISOBEDA) brings in that table
+            Dim named = Function(i As Integer) i > 0 AndAlso (toks(i - 1).IsWord("FROM", "JOIN", "INTO", "UPDATE") OrElse
+                                                             (i > 2 AndAlso toks(i - 1).Kind = TokKind.Dot AndAlso toks(i - 3).IsWord("FROM", "JOIN", "INTO", "UPDATE")))
+            Dim found = toks.Select(Function(x, i) Tuple.Create(x, i)).Where(Function(p) p.Item1.IsIdent AndAlso t.Contains(p.Item1.Name)).ToList()
+            Return found.Where(Function(p) named(p.Item2)).Concat(found.Where(Function(p) Not named(p.Item2))).
+                Select(Function(p) p.Item1.Name).Distinct(StringComparer.OrdinalIgnoreCase).ToList()
         End Function
 
         Private Function Columns(table As String) As Dictionary(Of String, String)
