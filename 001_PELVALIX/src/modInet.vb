@@ -3,8 +3,8 @@ Imports System.Net
 Module modInet
     ''' <summary>
     ''' Returns an empty string instead of throwing on any failure, and callers treat an empty
-    ''' string as no data. With no proxy configured, Proxy is set to Nothing, which means a direct
-    ''' connection with no system proxy.
+    ''' string as no data. With no proxy configured, the system's proxy is used (on Mono the one of
+    ''' http_proxy), else the connection is direct.
     ''' </summary>
     Public Function DownloadFile(ByRef sURL As String) As String
 
@@ -18,8 +18,6 @@ Module modInet
             If config.proxy <> "" Then
                 proxy = New WebProxy(config.proxy)
                 webClient.Proxy = proxy
-            Else
-                webClient.Proxy = Nothing
             End If
 
             ret = webClient.DownloadString(New Uri(sURL))

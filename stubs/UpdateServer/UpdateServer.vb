@@ -7,6 +7,12 @@
 '   POST login/              -> checks user/pass against data\users.txt; failure page says "Přihlášení selhalo"
 '   index.php?...file=N      -> data\fileN.exe, for a logged-in session only
 ' Started with /silent the program is the installer the server hands out: it exits with 0.
+' Each host the proxy serves has its own answer (see the hosts table in New); plain http requests of other programs reach
+' it through the proxy that Mono takes from http_proxy. Besides the update server it stands in for the maps server that
+' 001's altitude lookup (modGoogleMaps) asks over plain http:
+'   maps.googleapis.com/maps/api/geocode/xml?address=A        -> the coordinates of A from data\maps.txt
+'   maps.googleapis.com/maps/api/elevation/xml?locations=L,G  -> the altitude of the place at L,G from data\maps.txt
+' data\maps.txt: one place a line, "address;latitude;longitude;altitude in metres" (# starts a comment).
 Imports System.IO
 Imports System.Net
 Imports System.Net.Security
@@ -38,6 +44,7 @@ End Module
 Public Class UpdateServer
 
     Public Const ServerHost As String = "updates.example"
+    Public Const MapsHost As String = "maps.googleapis.com"
     Private Const PfxPassword As String = "updates.example"
     Private Const SessionCookie As String = "standin_session"
 
@@ -45,10 +52,15 @@ Public Class UpdateServer
     Private ReadOnly listener As TcpListener
     Private ReadOnly sessions As New HashSet(Of String)
     Private _certificate As X509Certificate2
+    ''' <summary>The hosts served, each by its own answer to a request (path and query); another host is one more entry.</summary>
+    Private ReadOnly hosts As New Dictionary(Of String, Action(Of Stream, Request, String))(StringComparer.OrdinalIgnoreCase)
 
     Public Sub New(ByVal dataDir As String, ByVal port As Integer)
         Me.dataDir = dataDir
         listener = New TcpListener(IPAddress.Loopback, port)
+        hosts(ServerHost) = AddressOf AnswerUpdates
+        hosts("www." & ServerHost) = AddressOf AnswerUpdates
+        hosts(MapsHost) = AddressOf AnswerMaps
     End Sub
 
     Public ReadOnly Property Port As Integer
@@ -131,9 +143,12 @@ Public Class UpdateServer
                 Dim stream As Stream = client.GetStream()
                 Dim req As Request = ReadRequest(stream)
                 If req Is Nothing Then Return
+                Dim host As String = Nothing
                 If req.Method = "CONNECT" Then
-                    If Not IsServerHost(req.Target.Split(":"c)(0)) Then
-                        WriteResponse(stream, "502 Bad Gateway", "text/plain", Encoding.UTF8.GetBytes("Only " & ServerHost & " is served here"), Nothing)
+                    ' TLS only for the update server, whose certificate the stand-in has
+                    host = req.Target.Split(":"c)(0)
+                    If Not IsServerHost(host) Then
+                        WriteResponse(stream, "502 Bad Gateway", "text/plain", Encoding.UTF8.GetBytes("Only " & ServerHost & " is served here over https"), Nothing)
                         Return
                     End If
                     WriteAscii(stream, "HTTP/1.1 200 Connection established" & vbCrLf & vbCrLf)
@@ -143,7 +158,7 @@ Public Class UpdateServer
                     req = ReadRequest(stream)
                     If req Is Nothing Then Return
                 End If
-                Answer(stream, req)
+                Answer(stream, req, host)
                 stream.Flush()
             End Using
         Catch ex As Exception
@@ -184,16 +199,25 @@ Public Class UpdateServer
         Return req
     End Function
 
-    Private Sub Answer(ByVal stream As Stream, ByVal req As Request)
+    ''' <summary>Answers a request by the answer of its host: the host of an absolute target (a proxy request), of the CONNECT
+    ''' tunnel it came through, or of its Host header.</summary>
+    Private Sub Answer(ByVal stream As Stream, ByVal req As Request, ByVal host As String)
         Dim pathAndQuery As String = req.Target
         If req.Target.StartsWith("http://", StringComparison.OrdinalIgnoreCase) OrElse req.Target.StartsWith("https://", StringComparison.OrdinalIgnoreCase) Then
             Dim uri As New Uri(req.Target)
-            If Not IsServerHost(uri.Host) Then
-                WriteResponse(stream, "502 Bad Gateway", "text/plain", Encoding.UTF8.GetBytes("Only " & ServerHost & " is served here"), Nothing)
-                Return
-            End If
+            host = uri.Host
             pathAndQuery = uri.PathAndQuery
+        ElseIf host Is Nothing AndAlso req.Headers.ContainsKey("Host") Then
+            host = req.Headers("Host").Split(":"c)(0)
         End If
+        If host Is Nothing OrElse Not hosts.ContainsKey(host) Then
+            WriteResponse(stream, "502 Bad Gateway", "text/plain", Encoding.UTF8.GetBytes("Only " & String.Join(", ", hosts.Keys) & " are served here"), Nothing)
+            Return
+        End If
+        hosts(host)(stream, req, pathAndQuery)
+    End Sub
+
+    Private Sub AnswerUpdates(ByVal stream As Stream, ByVal req As Request, ByVal pathAndQuery As String)
         Dim q As Integer = pathAndQuery.IndexOf("?"c)
         Dim pagePath As String = If(q < 0, pathAndQuery, pathAndQuery.Substring(0, q)).ToLowerInvariant()
         Dim query As Dictionary(Of String, String) = ParseForm(If(q < 0, "", pathAndQuery.Substring(q + 1)))
@@ -236,6 +260,59 @@ Public Class UpdateServer
             Case Else
                 WriteText(stream, "404 Not Found", "Stránka neexistuje")
         End Select
+    End Sub
+
+    ''' <summary>The maps server's geocode and elevation answers (XML, status first) from the places of data\maps.txt.</summary>
+    Private Sub AnswerMaps(ByVal stream As Stream, ByVal req As Request, ByVal pathAndQuery As String)
+        Dim q As Integer = pathAndQuery.IndexOf("?"c)
+        Dim pagePath As String = If(q < 0, pathAndQuery, pathAndQuery.Substring(0, q)).ToLowerInvariant()
+        Dim query As Dictionary(Of String, String) = ParseForm(If(q < 0, "", pathAndQuery.Substring(q + 1)))
+        Dim inv As Globalization.CultureInfo = Globalization.CultureInfo.InvariantCulture
+        Select Case pagePath
+            Case "/maps/api/geocode/xml"
+                Dim address As String = Value(query, "address").Trim()
+                Dim place = Places().FirstOrDefault(Function(p) String.Equals(p.Item1, address, StringComparison.CurrentCultureIgnoreCase))
+                If place Is Nothing Then
+                    WriteXml(stream, "<GeocodeResponse><status>ZERO_RESULTS</status></GeocodeResponse>")
+                Else
+                    WriteXml(stream, "<GeocodeResponse><status>OK</status><result><formatted_address>" & WebUtility.HtmlEncode(place.Item1) &
+                             "</formatted_address><geometry><location><lat>" & place.Item2.ToString(inv) & "</lat><lng>" & place.Item3.ToString(inv) &
+                             "</lng></location></geometry></result></GeocodeResponse>")
+                End If
+            Case "/maps/api/elevation/xml"
+                Dim parts() As String = Value(query, "locations").Split(","c)
+                Dim lat, lng As Double
+                Dim place As Tuple(Of String, Double, Double, Double) = Nothing
+                If parts.Length = 2 AndAlso Double.TryParse(parts(0), Globalization.NumberStyles.Float, inv, lat) AndAlso Double.TryParse(parts(1), Globalization.NumberStyles.Float, inv, lng) Then
+                    place = Places().FirstOrDefault(Function(p) Math.Abs(p.Item2 - lat) < 0.00001 AndAlso Math.Abs(p.Item3 - lng) < 0.00001)
+                End If
+                If place Is Nothing Then
+                    WriteXml(stream, "<ElevationResponse><status>INVALID_REQUEST</status></ElevationResponse>")
+                Else
+                    WriteXml(stream, "<ElevationResponse><status>OK</status><result><location><lat>" & place.Item2.ToString(inv) & "</lat><lng>" & place.Item3.ToString(inv) &
+                             "</lng></location><elevation>" & place.Item4.ToString(inv) & "</elevation></result></ElevationResponse>")
+                End If
+            Case Else
+                WriteText(stream, "404 Not Found", "Stránka neexistuje")
+        End Select
+    End Sub
+
+    ''' <summary>The places of data\maps.txt: address, latitude, longitude, altitude.</summary>
+    Private Function Places() As List(Of Tuple(Of String, Double, Double, Double))
+        Dim result As New List(Of Tuple(Of String, Double, Double, Double))
+        Dim file As String = Path.Combine(dataDir, "maps.txt")
+        If Not IO.File.Exists(file) Then Return result
+        Dim inv As Globalization.CultureInfo = Globalization.CultureInfo.InvariantCulture
+        For Each line As String In IO.File.ReadAllLines(file)
+            Dim f() As String = line.Split(";"c)
+            If line.StartsWith("#") OrElse f.Length < 4 Then Continue For
+            result.Add(Tuple.Create(f(0).Trim(), Double.Parse(f(1), inv), Double.Parse(f(2), inv), Double.Parse(f(3), inv)))
+        Next
+        Return result
+    End Function
+
+    Private Shared Sub WriteXml(ByVal stream As Stream, ByVal xml As String)
+        WriteResponse(stream, "200 OK", "application/xml; charset=UTF-8", Encoding.UTF8.GetBytes("<?xml version=""1.0"" encoding=""UTF-8""?>" & xml), Nothing)
     End Sub
 
     Private Const LoginFailedPage As String = "<html><body><p>Přihlášení selhalo</p></body></html>"
