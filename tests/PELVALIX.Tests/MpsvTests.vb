@@ -1,0 +1,114 @@
+Imports System.IO
+Imports System.Windows.Forms
+Imports PELVALIX
+Imports Xunit
+
+''' <summary>
+''' The MPSV statistics (jobs J1–J9): the checks the menus run before the statistics find the mistake put in and pass once it
+''' is mended; the client and employee figures of the years (2020 and the shared 20XX years) and the export's XML hold them.
+''' Data go in through the program's data layer.
+''' </summary>
+Public Class MpsvTests
+    Implements IClassFixture(Of StandInServer)
+
+    Private ReadOnly sql As StandInServer
+
+    Public Sub New(sql As StandInServer)
+        Me.sql = sql
+    End Sub
+
+    ''' <summary>Two clients with a contract each and care in 2020 and 2023 (hygiene 60 minutes a unit, a meal delivery), two workers
+    ''' employed since 2012 and 2019.</summary>
+    Private Function Data() As DDataContext
+        Assert.True(mod9.ZkusSePripojit(sql.Address, "psx", "psx", StandInServer.User, StandInServer.Password))
+        Dim db = mod9.GetAnotherContext()
+        If db.KLIENTs.Any() Then Return db
+        Dim hygiena = db.UKONs.Single(Function(u) u.ZKRATKA = "HYG")
+        Dim dovoz = db.UKONs.Single(Function(u) u.ZKRATKA = "DOV")
+        hygiena.VYHLASKOVA_KATEGORIE = 2
+        dovoz.VYHLASKOVA_KATEGORIE = 3
+        Dim okrsek = db.OKRSEKs.First.ID
+        Dim marie As New KLIENT With {.JMENO = "Marie", .PRIJMENI = "Nováková", .MUZ = False, .OSCIS = 1, .RODNE = "405305/1234", .NAROZENDNE = #3/5/1940#, .OKRSEK = okrsek}
+        Dim jan As New KLIENT With {.JMENO = "Jan", .PRIJMENI = "Dvořák", .MUZ = True, .OSCIS = 2, .RODNE = "380701/4567", .NAROZENDNE = #7/1/1938#, .OKRSEK = okrsek}
+        db.KLIENTs.InsertAllOnSubmit({marie, jan})
+        db.SubmitChanges()
+        Dim smlouvaMarie As ROZHODNUTI = Nothing
+        For Each k In {marie, jan}
+            Dim r As New ROZHODNUTI With {.KLIENT = k.ID, .DZAHAJENI = #1/1/2019#, .PLATNE = True}
+            db.ROZHODNUTIs.InsertOnSubmit(r)
+            If k Is marie Then smlouvaMarie = r
+            Dim y As New UKONY With {.ROZHODNUTIROZHODNUTI = r, .UKONUKON = hygiena, .CENA = 135, .CETNOSTSLOVY = ""}
+            db.PECEs.InsertAllOnSubmit({New PECE With {.UKONYUKONY = y, .DATUM = #3/2/2020#, .POCET = 2, .CENAUKONU = 135},
+                                        New PECE With {.UKONYUKONY = y, .DATUM = #3/3/2020#, .POCET = 1, .CENAUKONU = 135},
+                                        New PECE With {.UKONYUKONY = y, .DATUM = #5/2/2023#, .POCET = 3, .CENAUKONU = 135}})
+        Next
+        Dim obed As New UKONY With {.ROZHODNUTIROZHODNUTI = smlouvaMarie, .UKONUKON = dovoz, .CENA = 35, .CETNOSTSLOVY = ""}
+        db.PECEs.InsertOnSubmit(New PECE With {.UKONYUKONY = obed, .DATUM = #3/3/2020#, .POCET = 1, .CENAUKONU = 35, .CENAOBEDA = 90})
+        Dim jana As New PRACOVNIK With {.JMENO = "Jana", .PRIJMENI = "Svobodová", .MUZ = False, .OSCIS = 11, .VZDELANI = 3, .VYKAZ_MPSV = True, .AKTUALNI = True, .EMAIL = ""}
+        Dim petr As New PRACOVNIK With {.JMENO = "Petr", .PRIJMENI = "Černý", .MUZ = True, .OSCIS = 12, .VZDELANI = 2, .VYKAZ_MPSV = True, .AKTUALNI = True, .EMAIL = ""}
+        db.KARIERAs.InsertAllOnSubmit({New KARIERA With {.PRACOVNIKPRACOVNIK = jana, .DATUMOD = #4/1/2012#, .FORMA_ZENTETRO = 1, .UVAZEK_ZENTETRO = 1},
+                                       New KARIERA With {.PRACOVNIKPRACOVNIK = petr, .DATUMOD = #1/1/2019#, .FORMA_ZENTETRO = 2, .ROZSAH = 20}})
+        db.SubmitChanges()
+        Return db
+    End Function
+
+    <Fact>
+    Public Sub EachCheckFindsTheMistakeAndPassesWhenMended()
+        Dim db = Data()
+        Dim jan = db.KLIENTs.Single(Function(k) k.JMENO = "Jan")
+        Dim marie = db.KLIENTs.Single(Function(k) k.JMENO = "Marie")
+        Dim petr = db.PRACOVNIKs.Single(Function(p) p.JMENO = "Petr")
+        Assert.Empty(db.SpKontrolaOSCIS2016(2020))
+        Assert.Empty(db.SpMPSV2013_KontrolaZamestnanci)
+        Assert.All(db.SpKontrolaPohlavi2016(2020), Sub(r) Assert.Equal("Pohlaví v pořádku", r.PODEZRELY))
+        ' the mistakes: a duplicate personal number, a woman marked male, a duplicate worker number, a service without its category
+        jan.OSCIS = 1 : marie.MUZ = True : petr.OSCIS = 11
+        db.SubmitChanges()
+        Assert.Equal({"Dvořák Jan", "Nováková Marie"}, db.SpKontrolaOSCIS2016(2020).Select(Function(r) r.PRAJM).ToArray())
+        Assert.Equal("Podezřelé pohlaví", db.SpKontrolaPohlavi2016(2020).Single(Function(r) r.PRAJM = "Nováková Marie").PODEZRELY)
+        Assert.Equal(2, db.SpMPSV2013_KontrolaZamestnanci.Count)
+        Assert.Empty(db.SpKontrolaOSCIS2013)
+        ' mended
+        jan.OSCIS = 2 : marie.MUZ = False : petr.OSCIS = 12
+        db.SubmitChanges()
+        Assert.Empty(db.SpKontrolaOSCIS2016(2020))
+        Assert.Empty(db.SpMPSV2013_KontrolaZamestnanci)
+        Assert.All(db.SpKontrolaPohlavi2016(2020), Sub(r) Assert.Equal("Pohlaví v pořádku", r.PODEZRELY))
+    End Sub
+
+    <Fact>
+    Public Sub TheYearsListTheClientsAndWorkersAndTheExportHoldsThem()
+        Dim db = Data()
+        Dim rok2020 = db.SpMPSV2020().ToList()
+        Dim marie = rok2020.Single(Function(r) r.OSCIS = 1)
+        Assert.Equal(2, rok2020.Count)
+        Assert.Equal(3, marie.Hodinterennich)      ' 3 hours of hygiene and 10 minutes of meal delivery
+        Assert.Equal(2, marie.Navstevterennich)    ' on two days
+        Assert.Equal(1, marie.Mastravu)
+        Assert.Equal(1, db.SpMPSV20XX(2023).Single(Function(r) r.OSCIS = 2).Navstevterennich)
+        Dim zamestnanci = db.SpMPSV20XX_Zamestnanci(2023, False).ToList()
+        Assert.Equal({"Černý Petr", "Svobodová Jana"}, zamestnanci.Select(Function(z) z.PRAJM).ToArray())
+        Assert.Equal(11D, zamestnanci.Single(Function(z) z.OSCIS = 11).POCET_LET)
+        Assert.Equal({"Svobodová Jana"}, db.SpMPSV2020_Zamestnanci(True).Select(Function(z) z.PRAJM).ToArray())
+
+        ' J8: the export of 2023 (DoIT, as the menu calls it once the provider has its identifier)
+        Dim zentetro = db.OKPs.Single()
+        zentetro.IDENTIFIKATORSLUZBY = 1234567
+        db.SubmitChanges()
+        Dim soubor = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "okposkytovatel-Pečovatelská služba-1234567-2023.xml")
+        If File.Exists(soubor) Then File.Delete(soubor)
+        Using zavri As New Timer With {.Interval = 200}
+            AddHandler zavri.Tick, Sub()
+                                       For Each f In Application.OpenForms.OfType(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                                           f.Close()
+                                       Next
+                                   End Sub
+            zavri.Start()
+            modOKPoskytovatel.DoIT(2023)
+        End Using
+        Dim xml = File.ReadAllText(soubor)
+        Assert.Contains("<RokVykazu>2023</RokVykazu>", xml)
+        Assert.Equal(2, System.Text.RegularExpressions.Regex.Matches(xml, "<IdentifikatorUzivatele>").Count)
+    End Sub
+
+End Class

@@ -1,0 +1,157 @@
+Imports System.Windows.Forms
+Imports PELVALIX
+Imports Xunit
+
+''' <summary>
+''' Users, histories, bulk changes and locks (jobs L1–L4, M1–M5, N1–N5) through the program's own code: a user made as
+''' frmUzivatel saves him logs in with his own rights; the record and print histories list what modLog wrote; the bulk
+''' changes run the commands their forms send and change the rows they name; each lock is listed, refuses a second lock of
+''' its period and closes its period only.
+''' </summary>
+Public Class UzivateleZamkyTests
+    Implements IClassFixture(Of StandInServer)
+
+    Private ReadOnly sql As StandInServer
+
+    Public Sub New(sql As StandInServer)
+        Me.sql = sql
+    End Sub
+
+    Private Function Prihlas() As DDataContext
+        Assert.True(mod9.ZkusSePripojit(sql.Address, "psx", "psx", StandInServer.User, StandInServer.Password))
+        Return mod9.GetAnotherContext()
+    End Function
+
+    ''' <summary>Closes the message boxes the program shows meanwhile.</summary>
+    Private Shared Sub BezHlaseni(akce As Action)
+        Using zavri As New Timer With {.Interval = 200}
+            AddHandler zavri.Tick, Sub()
+                                       For Each f In Application.OpenForms.OfType(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                                           f.Close()
+                                       Next
+                                   End Sub
+            zavri.Start()
+            akce()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AUserMadeHereLogsInWithHisOwnRights()
+        Dim db = Prihlas()
+        ' frmUzivatel.SaveData of a new user: his login, then his rights (no contracts)
+        Dim tester As New OBEDY With {.NAZEV = "tester", .SMLOUVY = False}
+        BezHlaseni(Sub() Assert.True(tester.CreateUserDB(db, "Tajne-1")))
+        tester.SetUserDBStatus(db)
+        db.OBEDies.InsertOnSubmit(tester)
+        db.SubmitChanges()
+
+        Assert.True(mod9.ZkusSePripojit(sql.Address, "psx", "psx", "tester", "Tajne-1"))
+        Assert.False(modul.JePravo(modul.PravaEnum.Smlouvy, "tester"))
+        Assert.True(modul.JePravo(modul.PravaEnum.Kontakty, "tester"))
+        Assert.Equal(0, mod9.GetContext(False).ExecuteQuery(Of Integer)("select is_srvrolemember('sysadmin')").First())
+    End Sub
+
+    <Fact>
+    Public Sub TheHistoriesListTheEditsAndPrints()
+        Dim db = Prihlas()
+        Dim klient As New KLIENT With {.JMENO = "Eva", .PRIJMENI = "Malá", .OKRSEK = db.OKRSEKs.First.ID}
+        db.KLIENTs.InsertOnSubmit(klient)
+        db.SubmitChanges()
+        modLog.VytvorLogManualne(db, klient, Data.Linq.ChangeAction.Update)
+        modLog.LogujReport("rptKlienti", "TISK")
+
+        Dim zaznam = db.SpSeznamLogZaznamy(Today, Today, 0).Single(Function(z) z.IDEntity = klient.ID)
+        Assert.Equal("úprava", zaznam.Akce)
+        Assert.Equal("tisk", db.SpSeznamLogPrint(Today, Today, 100).Single(Function(t) t.Sestava = "rptKlienti").Akce)
+    End Sub
+
+    <Fact>
+    Public Sub EachBulkChangeChangesTheRowsItNames()
+        Dim db = Prihlas()
+        Dim stara As New PRACOVNIK With {.JMENO = "Olga", .PRIJMENI = "Stará", .EMAIL = ""}
+        Dim nova As New PRACOVNIK With {.JMENO = "Nora", .PRIJMENI = "Nová", .EMAIL = ""}
+        db.PRACOVNIKs.InsertAllOnSubmit({stara, nova})
+        db.SubmitChanges()
+        Dim hygiena = db.UKONs.Single(Function(u) u.ZKRATKA = "HYG")
+        Dim dovoz = db.UKONs.Single(Function(u) u.ZKRATKA = "DOV")
+        Dim klient As New KLIENT With {.JMENO = "Ida", .PRIJMENI = "Horká", .OKRSEK = db.OKRSEKs.First.ID, .PECOVATELKA = stara.ID, .klicovy = stara.ID}
+        db.KLIENTs.InsertOnSubmit(klient)
+        db.SubmitChanges()
+        Dim r As New ROZHODNUTI With {.KLIENT = klient.ID, .DZAHAJENI = #1/1/2020#, .PLATNE = True}
+        db.ROZHODNUTIs.InsertOnSubmit(r)
+        Dim y As New UKONY With {.ROZHODNUTIROZHODNUTI = r, .UKONUKON = hygiena, .CENA = 135, .CETNOSTSLOVY = ""}
+        Dim o As New UKONY With {.ROZHODNUTIROZHODNUTI = r, .UKONUKON = dovoz, .CENA = 35, .CETNOSTSLOVY = ""}
+        db.PECEs.InsertAllOnSubmit({New PECE With {.UKONYUKONY = y, .DATUM = #6/3/2021#, .POCET = 1, .CENAUKONU = 135},
+                                    New PECE With {.UKONYUKONY = y, .DATUM = #7/3/2021#, .POCET = 1, .CENAUKONU = 135},
+                                    New PECE With {.UKONYUKONY = o, .DATUM = #6/4/2021#, .POCET = 1, .CENAUKONU = 35, .PECOVATELKA = stara.ID}})
+        db.SubmitChanges()
+
+        ' M1, M4 and M2 send these commands (frmHZPecovatelky, frmHZKlicoveho, frmHZCeny), M3 spOdstranPeci (HromadnaZmena)
+        modul.ExecuteActionCommand(db, "spZmenPecovatelku " & stara.ID & ", " & nova.ID, False)
+        modul.ExecuteActionCommand(db, "spZmenKlicoveho " & stara.ID & ", " & nova.ID, False)
+        modul.ExecuteActionCommand(db, "spZmenCenuUkonu @UkonID = " & hygiena.ID & ", @StaraCena=135, @NovaCena=150, @DoSeznamu=0, @DoRozhodnuti=1, @DoBudoucich=0, @DoPece=1" &
+                                   ", @DoPeceOd=" & modul.SQLDate(#6/1/2021#) & ", @DoPeceDo=" & modul.SQLDate(#6/30/2021#) & ", @Okrsek=''", False)
+        ' M5: the carer off the meal deliveries of June, as frmStart's handler queries them
+        Dim obedy = (From p In db.PECEs Where p.UKONYUKONY.UKONUKON.OBEDOVY And p.DATUM >= #6/1/2021# And p.DATUM <= #6/30/2021# Select p).ToList
+        Assert.Single(obedy)
+        obedy.Single().PECOVATELKA = Nothing
+        db.SubmitChanges()
+
+        Dim kontrola = mod9.GetAnotherContext()
+        Dim k = kontrola.KLIENTs.Single(Function(x) x.ID = klient.ID)
+        Assert.Equal(nova.ID, k.PECOVATELKA)
+        Assert.Equal(nova.ID, k.klicovy)
+        Assert.Equal(150D, kontrola.UKONies.Single(Function(x) x.ID = y.ID).CENA)
+        Assert.Equal({150D, 135D}, kontrola.PECEs.Where(Function(p) p.UKONY = y.ID).OrderBy(Function(p) p.DATUM).Select(Function(p) p.CENAUKONU.Value).ToArray())
+        Assert.Null(kontrola.PECEs.Single(Function(p) p.UKONY = o.ID).PECOVATELKA)
+
+        modul.ExecuteActionCommand(db, "spOdstranPeci " & modul.SQLDate(#6/1/2021#) & ", " & modul.SQLDate(#6/30/2021#) & ", ''", False)
+        Assert.Equal({#7/3/2021#}, mod9.GetAnotherContext().PECEs.Where(Function(p) p.UKONYUKONY.ROZHODNUTIROZHODNUTI.KLIENT = klient.ID).Select(Function(p) p.DATUM.Value).ToArray())
+    End Sub
+
+    <Fact>
+    Public Sub EachLockIsListedAndClosesItsPeriodOnly()
+        Dim db = Prihlas()
+        Dim klient As New KLIENT With {.JMENO = "Ema", .PRIJMENI = "Zámková", .OKRSEK = db.OKRSEKs.First.ID}
+        db.KLIENTs.InsertOnSubmit(klient)
+        db.SubmitChanges()
+        ' a client lock needs care in its month
+        Dim r As New ROZHODNUTI With {.KLIENT = klient.ID, .DZAHAJENI = #1/1/2022#, .PLATNE = True}
+        db.ROZHODNUTIs.InsertOnSubmit(r)
+        db.PECEs.InsertOnSubmit(New PECE With {.UKONYUKONY = New UKONY With {.ROZHODNUTIROZHODNUTI = r, .UKONUKON = db.UKONs.First(), .CENA = 1, .CETNOSTSLOVY = ""}, .DATUM = #4/5/2022#, .POCET = 1})
+        db.SubmitChanges()
+        db.LOCKs.InsertOnSubmit(New LOCK With {.DATUMOD = #3/1/2022#, .DATUMDO = #3/31/2022#, .TYPZAMKU = 1})
+        db.LOCK_KLIENTs.InsertOnSubmit(New LOCK_KLIENT With {.KLIENT = klient.ID, .DATUMOD = #4/1/2022#, .DATUMDO = #4/30/2022#, .TYPZAMKU = 0})
+        db.ODPRAC_ZAMEKs.InsertOnSubmit(New ODPRAC_ZAMEK With {.DATUMOD = #3/1/2022#, .DATUMDO = #3/31/2022#})
+        Dim brezen As New KONTROLA With {.KLIENT = klient.ID, .DATUM = #3/10/2022#, .SKUPINA1 = "", .SKUPINA2 = ""}
+        Dim duben As New KONTROLA With {.KLIENT = klient.ID, .DATUM = #4/10/2022#, .SKUPINA1 = "", .SKUPINA2 = ""}
+        db.KONTROLAs.InsertAllOnSubmit({brezen, duben})
+        db.SubmitChanges()
+
+        ' N1, N2: listed, and the care register marks the locked rows
+        Assert.Equal("Obědové úkony", db.SpSeznamZamku.Single().TypZáMku)
+        Assert.Equal("Zámková Ema", db.SpSeznamZamkuKlientVse(#1/1/2000#, #1/1/2100#).Single().Klient)
+        Dim zamky = db.SpPS9BeginPece2014AddOnZamek(#4/1/2022#, #4/30/2022#)
+        Assert.Equal(klient.ID, zamky.GetResult(Of SpPS9BeginPece2014AddOnZamekResult1).Single().KLIENT)
+        Assert.Empty(zamky.GetResult(Of SpPS9BeginPece2014AddOnZamekResult2))
+        ' N4: a month already closed
+        Assert.True(db.FnOdpracZamekExists(#3/1/2022#))
+        Assert.False(db.FnOdpracZamekExists(#4/1/2022#))
+        ' N3: a record lock to the end of March closes March's record, not April's, and no earlier lock may follow it
+        Assert.Equal(0L, db.FnKontrolaZamek(#3/31/2022#))
+        Dim zamek As New KONTROLA_ZAMEK With {.DATUM = #3/31/2022#}
+        db.KONTROLA_ZAMEKs.InsertOnSubmit(zamek)
+        db.SubmitChanges()
+        zamek.UzavriAgendu(db)
+        Assert.Equal(1L, db.FnKontrolaZamek(#3/15/2022#))
+        Dim kontrola = mod9.GetAnotherContext()
+        Assert.True(kontrola.KONTROLAs.Single(Function(x) x.ID = brezen.ID).ZAMEK)
+        Assert.False(kontrola.KONTROLAs.Single(Function(x) x.ID = duben.ID).ZAMEK)
+        ' cancelled, March's record is open again
+        db.SpZrusUzavirkuKontrola(zamek.ID)
+        Assert.False(mod9.GetAnotherContext().KONTROLAs.Single(Function(x) x.ID = brezen.ID).ZAMEK)
+        Assert.Equal(0L, db.FnKontrolaZamek(#3/31/2022#))
+        Assert.Equal(0L, db.FnIPPZamek(#3/31/2022#))
+    End Sub
+
+End Class
