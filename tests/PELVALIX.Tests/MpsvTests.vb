@@ -32,18 +32,19 @@ Public Class MpsvTests
         Dim jan As New KLIENT With {.JMENO = "Jan", .PRIJMENI = "Dvořák", .MUZ = True, .OSCIS = 2, .RODNE = "380701/4567", .NAROZENDNE = #7/1/1938#, .OKRSEK = okrsek}
         db.KLIENTs.InsertAllOnSubmit({marie, jan})
         db.SubmitChanges()
-        Dim smlouvaMarie As ROZHODNUTI = Nothing
-        For Each k In {marie, jan}
-            Dim r As New ROZHODNUTI With {.KLIENT = k.ID, .DZAHAJENI = #1/1/2019#, .PLATNE = True}
-            db.ROZHODNUTIs.InsertOnSubmit(r)
-            If k Is marie Then smlouvaMarie = r
-            Dim y As New UKONY With {.ROZHODNUTIROZHODNUTI = r, .UKONUKON = hygiena, .CENA = 135, .CETNOSTSLOVY = ""}
-            db.PECEs.InsertAllOnSubmit({New PECE With {.UKONYUKONY = y, .DATUM = #3/2/2020#, .POCET = 2, .CENAUKONU = 135},
-                                        New PECE With {.UKONYUKONY = y, .DATUM = #3/3/2020#, .POCET = 1, .CENAUKONU = 135},
-                                        New PECE With {.UKONYUKONY = y, .DATUM = #5/2/2023#, .POCET = 3, .CENAUKONU = 135}})
+        Dim smlouvy = {marie, jan}.Select(Function(k) New ROZHODNUTI With {.KLIENT = k.ID, .DZAHAJENI = #1/1/2019#, .PLATNE = True}).ToArray()
+        db.ROZHODNUTIs.InsertAllOnSubmit(smlouvy)
+        db.SubmitChanges()
+        Dim ukony = smlouvy.Select(Function(r) New UKONY With {.ROZHODNUTI = r.ID, .UKON = hygiena.ID, .CENA = 135, .CETNOSTSLOVY = ""}).ToList()
+        ukony.Add(New UKONY With {.ROZHODNUTI = smlouvy(0).ID, .UKON = dovoz.ID, .CENA = 35, .CETNOSTSLOVY = ""})
+        db.UKONies.InsertAllOnSubmit(ukony)
+        db.SubmitChanges()
+        For Each y In ukony.Take(2)
+            db.PECEs.InsertAllOnSubmit({New PECE With {.UKONY = y.ID, .DATUM = #3/2/2020#, .POCET = 2, .CENAUKONU = 135},
+                                        New PECE With {.UKONY = y.ID, .DATUM = #3/3/2020#, .POCET = 1, .CENAUKONU = 135},
+                                        New PECE With {.UKONY = y.ID, .DATUM = #5/2/2023#, .POCET = 3, .CENAUKONU = 135}})
         Next
-        Dim obed As New UKONY With {.ROZHODNUTIROZHODNUTI = smlouvaMarie, .UKONUKON = dovoz, .CENA = 35, .CETNOSTSLOVY = ""}
-        db.PECEs.InsertOnSubmit(New PECE With {.UKONYUKONY = obed, .DATUM = #3/3/2020#, .POCET = 1, .CENAUKONU = 35, .CENAOBEDA = 90})
+        db.PECEs.InsertOnSubmit(New PECE With {.UKONY = ukony(2).ID, .DATUM = #3/3/2020#, .POCET = 1, .CENAUKONU = 35, .CENAOBEDA = 90})
         Dim jana As New PRACOVNIK With {.JMENO = "Jana", .PRIJMENI = "Svobodová", .MUZ = False, .OSCIS = 11, .VZDELANI = 3, .VYKAZ_MPSV = True, .AKTUALNI = True, .EMAIL = ""}
         Dim petr As New PRACOVNIK With {.JMENO = "Petr", .PRIJMENI = "Černý", .MUZ = True, .OSCIS = 12, .VZDELANI = 2, .VYKAZ_MPSV = True, .AKTUALNI = True, .EMAIL = ""}
         db.KARIERAs.InsertAllOnSubmit({New KARIERA With {.PRACOVNIKPRACOVNIK = jana, .DATUMOD = #4/1/2012#, .FORMA_ZENTETRO = 1, .UVAZEK_ZENTETRO = 1},

@@ -79,11 +79,14 @@ Public Class UzivateleZamkyTests
         db.SubmitChanges()
         Dim r As New ROZHODNUTI With {.KLIENT = klient.ID, .DZAHAJENI = #1/1/2020#, .PLATNE = True}
         db.ROZHODNUTIs.InsertOnSubmit(r)
-        Dim y As New UKONY With {.ROZHODNUTIROZHODNUTI = r, .UKONUKON = hygiena, .CENA = 135, .CETNOSTSLOVY = ""}
-        Dim o As New UKONY With {.ROZHODNUTIROZHODNUTI = r, .UKONUKON = dovoz, .CENA = 35, .CETNOSTSLOVY = ""}
-        db.PECEs.InsertAllOnSubmit({New PECE With {.UKONYUKONY = y, .DATUM = #6/3/2021#, .POCET = 1, .CENAUKONU = 135},
-                                    New PECE With {.UKONYUKONY = y, .DATUM = #7/3/2021#, .POCET = 1, .CENAUKONU = 135},
-                                    New PECE With {.UKONYUKONY = o, .DATUM = #6/4/2021#, .POCET = 1, .CENAUKONU = 35, .PECOVATELKA = stara.ID}})
+        db.SubmitChanges()
+        Dim y As New UKONY With {.ROZHODNUTI = r.ID, .UKON = hygiena.ID, .CENA = 135, .CETNOSTSLOVY = ""}
+        Dim o As New UKONY With {.ROZHODNUTI = r.ID, .UKON = dovoz.ID, .CENA = 35, .CETNOSTSLOVY = ""}
+        db.UKONies.InsertAllOnSubmit({y, o})
+        db.SubmitChanges()
+        db.PECEs.InsertAllOnSubmit({New PECE With {.UKONY = y.ID, .DATUM = #6/3/2021#, .POCET = 1, .CENAUKONU = 135},
+                                    New PECE With {.UKONY = y.ID, .DATUM = #7/3/2021#, .POCET = 1, .CENAUKONU = 135},
+                                    New PECE With {.UKONY = o.ID, .DATUM = #6/4/2021#, .POCET = 1, .CENAUKONU = 35, .PECOVATELKA = stara.ID}})
         db.SubmitChanges()
 
         ' M1, M4 and M2 send these commands (frmHZPecovatelky, frmHZKlicoveho, frmHZCeny), M3 spOdstranPeci (HromadnaZmena)
@@ -118,7 +121,11 @@ Public Class UzivateleZamkyTests
         ' a client lock needs care in its month
         Dim r As New ROZHODNUTI With {.KLIENT = klient.ID, .DZAHAJENI = #1/1/2022#, .PLATNE = True}
         db.ROZHODNUTIs.InsertOnSubmit(r)
-        db.PECEs.InsertOnSubmit(New PECE With {.UKONYUKONY = New UKONY With {.ROZHODNUTIROZHODNUTI = r, .UKONUKON = db.UKONs.First(), .CENA = 1, .CETNOSTSLOVY = ""}, .DATUM = #4/5/2022#, .POCET = 1})
+        db.SubmitChanges()
+        Dim y As New UKONY With {.ROZHODNUTI = r.ID, .UKON = db.UKONs.First().ID, .CENA = 1, .CETNOSTSLOVY = ""}
+        db.UKONies.InsertOnSubmit(y)
+        db.SubmitChanges()
+        db.PECEs.InsertOnSubmit(New PECE With {.UKONY = y.ID, .DATUM = #4/5/2022#, .POCET = 1})
         db.SubmitChanges()
         db.LOCKs.InsertOnSubmit(New LOCK With {.DATUMOD = #3/1/2022#, .DATUMDO = #3/31/2022#, .TYPZAMKU = 1})
         db.LOCK_KLIENTs.InsertOnSubmit(New LOCK_KLIENT With {.KLIENT = klient.ID, .DATUMOD = #4/1/2022#, .DATUMDO = #4/30/2022#, .TYPZAMKU = 0})
