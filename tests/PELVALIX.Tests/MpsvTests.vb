@@ -28,8 +28,8 @@ Public Class MpsvTests
         hygiena.VYHLASKOVA_KATEGORIE = 2
         dovoz.VYHLASKOVA_KATEGORIE = 3
         Dim okrsek = db.OKRSEKs.First.ID
-        Dim marie As New KLIENT With {.JMENO = "Marie", .PRIJMENI = "Nováková", .MUZ = False, .OSCIS = 1, .RODNE = "405305/1234", .NAROZENDNE = #3/5/1940#, .OKRSEK = okrsek}
-        Dim jan As New KLIENT With {.JMENO = "Jan", .PRIJMENI = "Dvořák", .MUZ = True, .OSCIS = 2, .RODNE = "380701/4567", .NAROZENDNE = #7/1/1938#, .OKRSEK = okrsek}
+        Dim marie As New KLIENT With {.JMENO = "Marie", .PRIJMENI = "Nováková", .MUZ = False, .OSCIS = 1, .NAROZENDNE = #3/5/1940#, .OKRSEK = okrsek}
+        Dim jan As New KLIENT With {.JMENO = "Jan", .PRIJMENI = "Dvořák", .MUZ = True, .OSCIS = 2, .NAROZENDNE = #7/1/1938#, .OKRSEK = okrsek}
         db.KLIENTs.InsertAllOnSubmit({marie, jan})
         db.SubmitChanges()
         Dim smlouvy = {marie, jan}.Select(Function(k) New ROZHODNUTI With {.KLIENT = k.ID, .DZAHAJENI = #1/1/2019#, .PLATNE = True}).ToArray()
@@ -40,18 +40,29 @@ Public Class MpsvTests
         db.UKONies.InsertAllOnSubmit(ukony)
         db.SubmitChanges()
         For Each y In ukony.Take(2)
-            db.PECEs.InsertAllOnSubmit({New PECE With {.UKONY = y.ID, .DATUM = #3/2/2020#, .POCET = 2, .CENAUKONU = 135},
-                                        New PECE With {.UKONY = y.ID, .DATUM = #3/3/2020#, .POCET = 1, .CENAUKONU = 135},
-                                        New PECE With {.UKONY = y.ID, .DATUM = #5/2/2023#, .POCET = 3, .CENAUKONU = 135}})
+            Pece(db, y.ID, #3/2/2020#, 2, 135)
+            Pece(db, y.ID, #3/3/2020#, 1, 135)
+            Pece(db, y.ID, #5/2/2023#, 3, 135)
         Next
-        db.PECEs.InsertOnSubmit(New PECE With {.UKONY = ukony(2).ID, .DATUM = #3/3/2020#, .POCET = 1, .CENAUKONU = 35, .CENAOBEDA = 90})
+        Pece(db, ukony(2).ID, #3/3/2020#, 1, 35, 90)
         Dim jana As New PRACOVNIK With {.JMENO = "Jana", .PRIJMENI = "Svobodová", .MUZ = False, .OSCIS = 11, .VZDELANI = 3, .VYKAZ_MPSV = True, .AKTUALNI = True, .EMAIL = ""}
         Dim petr As New PRACOVNIK With {.JMENO = "Petr", .PRIJMENI = "Černý", .MUZ = True, .OSCIS = 12, .VZDELANI = 2, .VYKAZ_MPSV = True, .AKTUALNI = True, .EMAIL = ""}
-        db.KARIERAs.InsertAllOnSubmit({New KARIERA With {.PRACOVNIKPRACOVNIK = jana, .DATUMOD = #4/1/2012#, .FORMA_ZENTETRO = 1, .UVAZEK_ZENTETRO = 1},
-                                       New KARIERA With {.PRACOVNIKPRACOVNIK = petr, .DATUMOD = #1/1/2019#, .FORMA_ZENTETRO = 2, .ROZSAH = 20}})
+        Dim funkce As New FUNKCE With {.NAZEV = "Pečovatelka"}
+        db.PRACOVNIKs.InsertAllOnSubmit({jana, petr})
+        db.FUNKCEs.InsertOnSubmit(funkce)
+        db.SubmitChanges()
+        db.KARIERAs.InsertAllOnSubmit({New KARIERA With {.PRACOVNIK = jana.ID, .FUNKCE = funkce.ID, .DATUMOD = #4/1/2012#, .FORMA_ZENTETRO = 1, .UVAZEK_ZENTETRO = 1},
+                                       New KARIERA With {.PRACOVNIK = petr.ID, .FUNKCE = funkce.ID, .DATUMOD = #1/1/2019#, .FORMA_ZENTETRO = 2, .ROZSAH = 20}})
         db.SubmitChanges()
         Return db
     End Function
+
+
+    ''' <summary>Care as the care calendar records it; a new PECE goes to spPrihlasPeciUkonu9 (DDataContext.InsertPECE), which has no
+    ''' body yet, so the row is written by the data layer's command.</summary>
+    Private Shared Sub Pece(db As DDataContext, ukony As Integer, datum As Date, pocet As Decimal, cena As Decimal, Optional obed As Decimal? = Nothing, Optional pecovatelka As Integer? = Nothing)
+        db.ExecuteCommand("INSERT INTO PECE (UKONY, DATUM, POCET, CENAUKONU, CENAOBEDA, PECOVATELKA) VALUES ({0}, {1}, {2}, {3}, NULLIF({4}, -1), NULLIF({5}, -1))", ukony, datum, pocet, cena, If(obed, -1D), If(pecovatelka, -1))
+    End Sub
 
     <Fact>
     Public Sub EachCheckFindsTheMistakeAndPassesWhenMended()
@@ -70,7 +81,10 @@ Public Class MpsvTests
         Assert.Equal(2, db.SpMPSV2013_KontrolaZamestnanci.Count)
         Assert.Empty(db.SpKontrolaOSCIS2013)
         ' mended
-        jan.OSCIS = 2 : marie.MUZ = False : petr.OSCIS = 12
+        db = mod9.GetAnotherContext()
+        db.KLIENTs.Single(Function(k) k.JMENO = "Jan").OSCIS = 2
+        db.KLIENTs.Single(Function(k) k.JMENO = "Marie").MUZ = False
+        db.PRACOVNIKs.Single(Function(p) p.JMENO = "Petr").OSCIS = 12
         db.SubmitChanges()
         Assert.Empty(db.SpKontrolaOSCIS2016(2020))
         Assert.Empty(db.SpMPSV2013_KontrolaZamestnanci)

@@ -35,11 +35,18 @@ Public Class UzivateleZamkyTests
         End Using
     End Sub
 
+
+    ''' <summary>Care as the care calendar records it; a new PECE goes to spPrihlasPeciUkonu9 (DDataContext.InsertPECE), which has no
+    ''' body yet, so the row is written by the data layer's command.</summary>
+    Private Shared Sub Pece(db As DDataContext, ukony As Integer, datum As Date, pocet As Decimal, cena As Decimal, Optional obed As Decimal? = Nothing, Optional pecovatelka As Integer? = Nothing)
+        db.ExecuteCommand("INSERT INTO PECE (UKONY, DATUM, POCET, CENAUKONU, CENAOBEDA, PECOVATELKA) VALUES ({0}, {1}, {2}, {3}, NULLIF({4}, -1), NULLIF({5}, -1))", ukony, datum, pocet, cena, If(obed, -1D), If(pecovatelka, -1))
+    End Sub
+
     <Fact>
     Public Sub AUserMadeHereLogsInWithHisOwnRights()
         Dim db = Prihlas()
         ' frmUzivatel.SaveData of a new user: his login, then his rights (no contracts)
-        Dim tester As New OBEDY With {.NAZEV = "tester", .SMLOUVY = False}
+        Dim tester As New OBEDY With {.NAZEV = "tester", .SMLOUVY = False, .KONTAKTY = True}
         BezHlaseni(Sub() Assert.True(tester.CreateUserDB(db, "Tajne-1")))
         tester.SetUserDBStatus(db)
         db.OBEDies.InsertOnSubmit(tester)
@@ -84,9 +91,9 @@ Public Class UzivateleZamkyTests
         Dim o As New UKONY With {.ROZHODNUTI = r.ID, .UKON = dovoz.ID, .CENA = 35, .CETNOSTSLOVY = ""}
         db.UKONies.InsertAllOnSubmit({y, o})
         db.SubmitChanges()
-        db.PECEs.InsertAllOnSubmit({New PECE With {.UKONY = y.ID, .DATUM = #6/3/2021#, .POCET = 1, .CENAUKONU = 135},
-                                    New PECE With {.UKONY = y.ID, .DATUM = #7/3/2021#, .POCET = 1, .CENAUKONU = 135},
-                                    New PECE With {.UKONY = o.ID, .DATUM = #6/4/2021#, .POCET = 1, .CENAUKONU = 35, .PECOVATELKA = stara.ID}})
+        Pece(db, y.ID, #6/3/2021#, 1, 135)
+        Pece(db, y.ID, #7/3/2021#, 1, 135)
+        Pece(db, o.ID, #6/4/2021#, 1, 35, Nothing, stara.ID)
         db.SubmitChanges()
 
         ' M1, M4 and M2 send these commands (frmHZPecovatelky, frmHZKlicoveho, frmHZCeny), M3 spOdstranPeci (HromadnaZmena)
@@ -104,8 +111,8 @@ Public Class UzivateleZamkyTests
         Dim k = kontrola.KLIENTs.Single(Function(x) x.ID = klient.ID)
         Assert.Equal(nova.ID, k.PECOVATELKA)
         Assert.Equal(nova.ID, k.klicovy)
-        Assert.Equal(150D, kontrola.UKONies.Single(Function(x) x.ID = y.ID).CENA)
-        Assert.Equal({150D, 135D}, kontrola.PECEs.Where(Function(p) p.UKONY = y.ID).OrderBy(Function(p) p.DATUM).Select(Function(p) p.CENAUKONU.Value).ToArray())
+        Assert.Equal(150, CInt(kontrola.UKONies.Single(Function(x) x.ID = y.ID).CENA))
+        Assert.Equal({150, 135}, kontrola.PECEs.Where(Function(p) p.UKONY = y.ID).OrderBy(Function(p) p.DATUM).Select(Function(p) CInt(p.CENAUKONU.Value)).ToArray())
         Assert.Null(kontrola.PECEs.Single(Function(p) p.UKONY = o.ID).PECOVATELKA)
 
         modul.ExecuteActionCommand(db, "spOdstranPeci " & modul.SQLDate(#6/1/2021#) & ", " & modul.SQLDate(#6/30/2021#) & ", ''", False)
@@ -125,15 +132,14 @@ Public Class UzivateleZamkyTests
         Dim y As New UKONY With {.ROZHODNUTI = r.ID, .UKON = db.UKONs.First().ID, .CENA = 1, .CETNOSTSLOVY = ""}
         db.UKONies.InsertOnSubmit(y)
         db.SubmitChanges()
-        db.PECEs.InsertOnSubmit(New PECE With {.UKONY = y.ID, .DATUM = #4/5/2022#, .POCET = 1})
+        Pece(db, y.ID, #4/5/2022#, 1, 0)
         db.SubmitChanges()
-        db.LOCKs.InsertOnSubmit(New LOCK With {.DATUMOD = #3/1/2022#, .DATUMDO = #3/31/2022#, .TYPZAMKU = 1})
-        db.LOCK_KLIENTs.InsertOnSubmit(New LOCK_KLIENT With {.KLIENT = klient.ID, .DATUMOD = #4/1/2022#, .DATUMDO = #4/30/2022#, .TYPZAMKU = 0})
-        db.ODPRAC_ZAMEKs.InsertOnSubmit(New ODPRAC_ZAMEK With {.DATUMOD = #3/1/2022#, .DATUMDO = #3/31/2022#})
-        Dim brezen As New KONTROLA With {.KLIENT = klient.ID, .DATUM = #3/10/2022#, .SKUPINA1 = "", .SKUPINA2 = ""}
-        Dim duben As New KONTROLA With {.KLIENT = klient.ID, .DATUM = #4/10/2022#, .SKUPINA1 = "", .SKUPINA2 = ""}
-        db.KONTROLAs.InsertAllOnSubmit({brezen, duben})
-        db.SubmitChanges()
+        db.ExecuteCommand("INSERT INTO LOCK (DATUMOD, DATUMDO, TYPZAMKU) VALUES ({0}, {1}, 1)", #3/1/2022#, #3/31/2022#)
+        db.ExecuteCommand("INSERT INTO LOCK_KLIENT (KLIENT, DATUMOD, DATUMDO, TYPZAMKU) VALUES ({0}, {1}, {2}, 0)", klient.ID, #4/1/2022#, #4/30/2022#)
+        For Each datum In {#3/10/2022#, #4/10/2022#}
+            db.ExecuteCommand("INSERT INTO KONTROLA (KLIENT, DATUM, DULEZITOST, SKUPINA1, SKUPINA2, ZAMEK) VALUES ({0}, {1}, 1, '', '', 0)", klient.ID, datum)
+        Next
+        Dim zamceno = Function(datum As Date) mod9.GetAnotherContext().ExecuteQuery(Of Boolean)("SELECT ZAMEK FROM KONTROLA WHERE KLIENT = {0} AND DATUM = {1}", klient.ID, datum).Single()
 
         ' N1, N2: listed, and the care register marks the locked rows
         Assert.Equal("Obědové úkony", db.SpSeznamZamku.Single().TypZáMku)
@@ -141,7 +147,8 @@ Public Class UzivateleZamkyTests
         Dim zamky = db.SpPS9BeginPece2014AddOnZamek(#4/1/2022#, #4/30/2022#)
         Assert.Equal(klient.ID, zamky.GetResult(Of SpPS9BeginPece2014AddOnZamekResult1).Single().KLIENT)
         Assert.Empty(zamky.GetResult(Of SpPS9BeginPece2014AddOnZamekResult2))
-        ' N4: a month already closed
+        ' N4: a month already closed (frmOdpracZamek's lock of March)
+        db.ExecuteCommand("INSERT INTO ODPRAC_ZAMEK (DATUMOD, DATUMDO) VALUES ({0}, {1})", #3/1/2022#, #3/31/2022#)
         Assert.True(db.FnOdpracZamekExists(#3/1/2022#))
         Assert.False(db.FnOdpracZamekExists(#4/1/2022#))
         ' N3: a record lock to the end of March closes March's record, not April's, and no earlier lock may follow it
@@ -151,12 +158,11 @@ Public Class UzivateleZamkyTests
         db.SubmitChanges()
         zamek.UzavriAgendu(db)
         Assert.Equal(1L, db.FnKontrolaZamek(#3/15/2022#))
-        Dim kontrola = mod9.GetAnotherContext()
-        Assert.True(kontrola.KONTROLAs.Single(Function(x) x.ID = brezen.ID).ZAMEK)
-        Assert.False(kontrola.KONTROLAs.Single(Function(x) x.ID = duben.ID).ZAMEK)
+        Assert.True(zamceno(#3/10/2022#))
+        Assert.False(zamceno(#4/10/2022#))
         ' cancelled, March's record is open again
         db.SpZrusUzavirkuKontrola(zamek.ID)
-        Assert.False(mod9.GetAnotherContext().KONTROLAs.Single(Function(x) x.ID = brezen.ID).ZAMEK)
+        Assert.False(zamceno(#3/10/2022#))
         Assert.Equal(0L, db.FnKontrolaZamek(#3/31/2022#))
         Assert.Equal(0L, db.FnIPPZamek(#3/31/2022#))
     End Sub
