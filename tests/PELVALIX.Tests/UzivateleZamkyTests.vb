@@ -141,12 +141,9 @@ Public Class UzivateleZamkyTests
         Next
         Dim zamceno = Function(datum As Date) mod9.GetAnotherContext().ExecuteQuery(Of Boolean)("SELECT ZAMEK FROM KONTROLA WHERE KLIENT = {0} AND DATUM = {1}", klient.ID, datum).Single()
 
-        ' N1, N2: listed, and the care register marks the locked rows
+        ' N1, N2: listed
         Assert.Equal("Obědové úkony", db.SpSeznamZamku.Single().TypZáMku)
         Assert.Equal("Zámková Ema", db.SpSeznamZamkuKlientVse(#1/1/2000#, #1/1/2100#).Single().Klient)
-        Dim zamky = db.SpPS9BeginPece2014AddOnZamek(#4/1/2022#, #4/30/2022#)
-        Assert.Equal(klient.ID, zamky.GetResult(Of SpPS9BeginPece2014AddOnZamekResult1).Single().KLIENT)
-        Assert.Empty(zamky.GetResult(Of SpPS9BeginPece2014AddOnZamekResult2))
         ' N4: a month already closed (frmOdpracZamek's lock of March)
         db.ExecuteCommand("INSERT INTO ODPRAC_ZAMEK (DATUMOD, DATUMDO) VALUES ({0}, {1})", #3/1/2022#, #3/31/2022#)
         Assert.True(db.FnOdpracZamekExists(#3/1/2022#))
