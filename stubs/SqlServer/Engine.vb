@@ -267,6 +267,8 @@ Namespace SqlServer
             End Using
             For k = 0 To types.Count - 1
                 Dim t = types(k)
+                ' bytes stay bytes (SUBSTRING of a varbinary column is typed as text by its name)
+                If t IsNot Nothing AndAlso t.Kind <> TypeKind.VarBinary AndAlso rows.Any(Function(r) TypeOf r(k) Is Byte()) Then t = New SqlType(TypeKind.VarBinary, -1)
                 If t Is Nothing Then
                     For Each row In rows
                         Dim vt = SqlType.FromValue(row(k))

@@ -602,6 +602,7 @@ Namespace SqlServer
                 Dim start = i
                 Dim plusAt As New List(Of Integer)
                 Dim anyText = False
+                Dim anyBinary = False
                 Dim opStart = i
                 Dim caseDepth = 0
                 While i < nodes.Count
@@ -611,16 +612,24 @@ Namespace SqlServer
                     If caseDepth = 0 AndAlso IsBreaker(n) Then Exit While
                     If caseDepth = 0 AndAlso n.IsKind(TokKind.Op) AndAlso n.T.Text = "+" Then
                         If IsTextOperand(nodes.GetRange(opStart, i - opStart)) Then anyText = True
+                        If IsBinaryOperand(nodes.GetRange(opStart, i - opStart)) Then anyBinary = True
                         plusAt.Add(i) : opStart = i + 1
                     End If
                     i += 1
                 End While
                 If plusAt.Count > 0 Then
                     If IsTextOperand(nodes.GetRange(opStart, i - opStart)) Then anyText = True
-                    If anyText Then
+                    If IsBinaryOperand(nodes.GetRange(opStart, i - opStart)) Then anyBinary = True
+                    If anyText OrElse anyBinary Then
                         For Each p In plusAt
                             nodes(p) = New Node(New Tok(TokKind.Op, "||"))
                         Next
+                    End If
+                    If anyBinary AndAlso Not anyText Then
+                        ' varbinary + joins the bytes: SQLite's || gives them as text, the CAST keeps them a BLOB
+                        nodes.Insert(i, Raw(" AS BLOB)"))
+                        nodes.Insert(start, Raw("CAST("))
+                        i += 2
                     End If
                 End If
                 i += 1
@@ -643,6 +652,11 @@ Namespace SqlServer
         Private Function IsTextOperand(op As List(Of Node)) As Boolean
             Dim t = TypeOf_(op, False)
             Return t IsNot Nothing AndAlso t.IsText
+        End Function
+
+        Private Function IsBinaryOperand(op As List(Of Node)) As Boolean
+            Dim t = TypeOf_(op, False)
+            Return t IsNot Nothing AndAlso t.Kind = TypeKind.VarBinary
         End Function
 
         ''' <summary>The SQL type of an expression of the rewritten tree, when it can be told without running it.</summary>
