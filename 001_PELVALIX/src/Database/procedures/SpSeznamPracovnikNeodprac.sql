@@ -1,7 +1,7 @@
 -- params: @pracovnik, @filtr
 -- The worker card's absences (NEODPRAC) of the worker, the latest first, with the day's name and the hours. @filtr as the
 -- card's combo: 0 all, 1 the last 10, 2 this month, 3 the month before, 4 this year, 5 the year before.
-SELECT X.ID, X.Od, X.Do, X.Den, X.Hodin, X.[Důvod]
+SELECT X.ID, X.Od, X.Do, X.Den, CAST(X.Hodin AS money) AS Hodin, X.[Důvod]
 FROM (SELECT N.ID AS ID, N.DATUMOD AS Od, N.DATUMDO AS Do,
     CAST(CASE DATEPART(weekday, N.DATUMOD) WHEN 1 THEN 'neděle' WHEN 2 THEN 'pondělí' WHEN 3 THEN 'úterý' WHEN 4 THEN 'středa'
       WHEN 5 THEN 'čtvrtek' WHEN 6 THEN 'pátek' ELSE 'sobota' END AS nvarchar(39)) AS Den,

@@ -2,7 +2,7 @@
 -- The lines of a client's receipt and invoice for meals (the meals register, spPS9BeginObedNEW 'K'): his meals recorded
 -- (PECE of meal services, UKON.OBEDOVY) from @DatumOd through the day @DatumDo, the board (UKON.OBED_NA_STVRZENCE, CENAX the
 -- meal price CENAOBEDA) and the delivery (the service, CENAX its price CENAUKONU), one line per price.
-SELECT X.NAZEV, X.POCETX, X.CENAX, X.CELKEM
+SELECT X.NAZEV, CAST(X.POCETX AS money) AS POCETX, CAST(X.CENAX AS money) AS CENAX, CAST(X.CELKEM AS money) AS CELKEM
 FROM (SELECT CAST(ISNULL(NULLIF(U.OBED_NA_STVRZENCE, ''), 'Oběd') AS varchar(212)) AS NAZEV, CAST(SUM(PE.POCET) AS money) AS POCETX,
     CAST(PE.CENAOBEDA AS money) AS CENAX, CAST(SUM(PE.POCET * PE.CENAOBEDA) AS money) AS CELKEM, 1 AS PORADI
   FROM PECE PE

@@ -1,7 +1,7 @@
 -- params: @KlientID, @DatumOd, @DatumDo
 -- The lines of spSeznamObeduNaStvrzence for the receipt with refunds (clsStvrzenkaBase.vratka 1): the board and the delivery
 -- of the client's meals and, as one line, the refunds (Klient-obědy-vratka, SLOUPEC 4, negative) booked for the month.
-SELECT X.NAZEV, X.POCETX, X.CENAX, X.CELKEM
+SELECT X.NAZEV, CAST(X.POCETX AS money) AS POCETX, CAST(X.CENAX AS money) AS CENAX, CAST(X.CELKEM AS money) AS CELKEM
 FROM (SELECT CAST(ISNULL(NULLIF(U.OBED_NA_STVRZENCE, ''), 'Oběd') AS varchar(212)) AS NAZEV, CAST(SUM(PE.POCET) AS money) AS POCETX,
     CAST(PE.CENAOBEDA AS money) AS CENAX, CAST(SUM(PE.POCET * PE.CENAOBEDA) AS money) AS CELKEM, 1 AS PORADI
   FROM PECE PE

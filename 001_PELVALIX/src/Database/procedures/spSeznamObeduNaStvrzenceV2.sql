@@ -1,7 +1,7 @@
 -- params: @KlientID, @DatumOd, @DatumDo
 -- The lines of spSeznamObeduNaStvrzence itemised by day (clsStvrzenkaBase.vratka 2): one board line per day's meals with its
 -- date, then the delivery.
-SELECT X.NAZEV, X.POCETX, X.CENAX, X.CELKEM
+SELECT X.NAZEV, CAST(X.POCETX AS money) AS POCETX, CAST(X.CENAX AS money) AS CENAX, CAST(X.CELKEM AS money) AS CELKEM
 FROM (SELECT CAST(ISNULL(NULLIF(U.OBED_NA_STVRZENCE, ''), 'Oběd') + ' ' + CAST(DAY(PE.DATUM) AS varchar(2)) + '.' + CAST(MONTH(PE.DATUM) AS varchar(2)) + '.' AS varchar(212)) AS NAZEV, CAST(SUM(PE.POCET) AS money) AS POCETX,
     CAST(PE.CENAOBEDA AS money) AS CENAX, CAST(SUM(PE.POCET * PE.CENAOBEDA) AS money) AS CELKEM, 1 AS PORADI, PE.DATUM AS DATUM
   FROM PECE PE

@@ -1,7 +1,7 @@
 -- params: @KlientID, @DatumOd, @DatumDo, @SkupinaUkonu
 -- The lines of a receipt and an invoice for the combined payment with the meals ahead (spPS9BeginSpojenaPlatbaDopredu): the
 -- task lines of the month (STRAVA 0) and the board of the next month's meals (STRAVA 1), paid ahead.
-SELECT X.NAZEV, X.FAKULTATIVNI, X.JEDNOTKA_NA_STVRZENCE, X.POCETX, X.CENAX, X.CELKEM, X.STRAVA
+SELECT X.NAZEV, CAST(X.FAKULTATIVNI AS bit) AS FAKULTATIVNI, X.JEDNOTKA_NA_STVRZENCE, CAST(X.POCETX AS money) AS POCETX, CAST(X.CENAX AS money) AS CENAX, CAST(X.CELKEM AS money) AS CELKEM, X.STRAVA
 FROM (SELECT U.NAZEV AS NAZEV, U.FAKULTATIVNI AS FAKULTATIVNI, ISNULL(U.JEDNOTKA_NA_STVRZENCE, U.JEDNOTKA) AS JEDNOTKA_NA_STVRZENCE,
     CAST(SUM(PE.POCET) AS money) AS POCETX, CAST(PE.CENAUKONU AS money) AS CENAX, CAST(SUM(PE.POCET * PE.CENAUKONU) AS money) AS CELKEM, 0 AS STRAVA
   FROM PECE PE

@@ -1,7 +1,7 @@
 -- params: @KlientID, @DatumOd, @DatumDo, @SkupinaUkonu
 -- The lines of spSeznamSpojenychUkonuNaStvrzenceDopredu and the settling of this month's board (spPS9BeginSpojenaPlatba-
 -- DopreduVratka's VRATKA): the board of the month's meals less what was paid for them, a refund below 0.
-SELECT X.NAZEV, X.FAKULTATIVNI, X.JEDNOTKA_NA_STVRZENCE, X.POCETX, X.CENAX, X.CELKEM
+SELECT X.NAZEV, CAST(X.FAKULTATIVNI AS bit) AS FAKULTATIVNI, X.JEDNOTKA_NA_STVRZENCE, CAST(X.POCETX AS money) AS POCETX, CAST(X.CENAX AS money) AS CENAX, CAST(X.CELKEM AS money) AS CELKEM
 FROM (SELECT U.NAZEV AS NAZEV, U.FAKULTATIVNI AS FAKULTATIVNI, ISNULL(U.JEDNOTKA_NA_STVRZENCE, U.JEDNOTKA) AS JEDNOTKA_NA_STVRZENCE,
     CAST(SUM(PE.POCET) AS money) AS POCETX, CAST(PE.CENAUKONU AS money) AS CENAX, CAST(SUM(PE.POCET * PE.CENAUKONU) AS money) AS CELKEM, 0 AS PORADI
   FROM PECE PE

@@ -1,7 +1,7 @@
 -- params: @KlientID, @DatumOd, @DatumDo, @Skupinaukonu
 -- The lines of spSeznamSpojenychUkonuNaStvrzenceDopredu grouped by typ: 'úkony', 'obědy' (the meal services) and
 -- 'stravné na další měsíc' (the board paid ahead).
-SELECT X.NAZEV, X.JEDNOTKA_NA_STVRZENCE, CAST(X.typ AS varchar(23)) AS typ, X.POCETX, X.CENAX, X.CELKEM
+SELECT X.NAZEV, X.JEDNOTKA_NA_STVRZENCE, CAST(X.typ AS varchar(23)) AS typ, CAST(X.POCETX AS money) AS POCETX, CAST(X.CENAX AS money) AS CENAX, CAST(X.CELKEM AS money) AS CELKEM
 FROM (SELECT U.NAZEV AS NAZEV, U.FAKULTATIVNI AS FAKULTATIVNI, ISNULL(U.JEDNOTKA_NA_STVRZENCE, U.JEDNOTKA) AS JEDNOTKA_NA_STVRZENCE,
     CAST(SUM(PE.POCET) AS money) AS POCETX, CAST(PE.CENAUKONU AS money) AS CENAX, CAST(SUM(PE.POCET * PE.CENAUKONU) AS money) AS CELKEM, CASE WHEN U.OBEDOVY = 1 THEN 'obědy' ELSE 'úkony' END AS typ, CASE WHEN U.OBEDOVY = 1 THEN 2 ELSE 1 END AS PORADI
   FROM PECE PE

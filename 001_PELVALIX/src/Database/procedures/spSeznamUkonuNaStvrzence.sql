@@ -2,7 +2,7 @@
 -- The lines of a receipt and an invoice for the tasks (TypAgendy.Platba_Klasicky, spPS9BeginPlatba): the client's care
 -- recorded (PECE) from @DatumOd through the day @DatumDo, one line per service and price (POCETX the count, CENAX the price
 -- CENAUKONU, CELKEM their product), the basic services first; @SkupinaUkonu a service group (UKON.SKUPINAUKONU), 0 all.
-SELECT X.NAZEV, X.FAKULTATIVNI, X.JEDNOTKA_NA_STVRZENCE, X.POCETX, X.CENAX, X.CELKEM
+SELECT X.NAZEV, CAST(X.FAKULTATIVNI AS bit) AS FAKULTATIVNI, X.JEDNOTKA_NA_STVRZENCE, CAST(X.POCETX AS money) AS POCETX, CAST(X.CENAX AS money) AS CENAX, CAST(X.CELKEM AS money) AS CELKEM
 FROM (SELECT U.NAZEV AS NAZEV, U.FAKULTATIVNI AS FAKULTATIVNI, ISNULL(U.JEDNOTKA_NA_STVRZENCE, U.JEDNOTKA) AS JEDNOTKA_NA_STVRZENCE,
     CAST(SUM(PE.POCET) AS money) AS POCETX, CAST(PE.CENAUKONU AS money) AS CENAX, CAST(SUM(PE.POCET * PE.CENAUKONU) AS money) AS CELKEM
   FROM PECE PE
