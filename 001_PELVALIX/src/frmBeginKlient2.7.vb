@@ -118,7 +118,7 @@ Partial Public Class frmBeginKlient2
                 frmPokladna.ID = 0
 
                 If Agenda = TypAgendy.Pokladna_VsichniKlienti Then
-                    frmPokladna.Obdobi = CType(Filtr, PokladnaFiltr).Mesic
+                    frmPokladna.Obdobi = CType(Filtr, PokladnaFiltr).prvniho
                 ElseIf Agenda = TypAgendy.Pokladna_JedenKlient Then
                     frmPokladna.Stravnik = CType(Filtr, PokladnaFiltrJedenKlient).klientid
                 End If

@@ -163,7 +163,7 @@ Partial Friend Class frmPokladna
     ''' <summary> připravy před uložením - kontroly a přepočty </summary>
     ''' <returns></returns>
     Protected Overrides Function prepareToSave() As Boolean
-        Dim Nazev = NazevSloupce(tatoEntita.SLOUPEC)
+        Dim Nazev = NazevSloupce(tatoEntita.SLOUPEC.GetValueOrDefault)
         ' korekce záporných částek na vstupu - vynásobit *(-1)
         Dim kladna As Boolean? = tatoEntita.CASTKA > 0
         ' The names must match NazevSloupce exactly. A positive amount on these types is flipped,
