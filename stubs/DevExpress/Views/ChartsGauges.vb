@@ -1,6 +1,6 @@
 ' Stand-in for DevExpress XtraCharts and XtraGauges: plain replacements built on WinForms drawing,
 ' with only the members the programs call. A ChartControl draws its titles and the points of its
-' series as bars; a GaugeControl draws its circular gauges: scale ranges, ticks, labels and a needle
+' series (and of its DataSource's rows through the series template) as bars; a GaugeControl draws its circular gauges: scale ranges, ticks, labels and a needle
 ' at the scale's value.
 Imports System.ComponentModel
 Imports System.Drawing
@@ -183,6 +183,16 @@ Namespace DevExpress.XtraCharts
                 area = New Rectangle(area.X, area.Y + CInt(sz.Height) + 4, area.Width, area.Height - CInt(sz.Height) - 4)
             Next
             Dim shown = Series.Where(Function(s) s.Visible AndAlso s.Points.Count > 0).ToList()
+            ' a DataSource draws one series of the template: a point per row, its argument and value by the template's members
+            If TypeOf DataSource Is IEnumerable AndAlso SeriesTemplate.ArgumentDataMember <> "" AndAlso SeriesTemplate.ValueDataMembersSerializable <> "" Then
+                Dim bound As New Series With {.Label = SeriesTemplate.Label, .Color = SeriesTemplate.Color}
+                For Each row In CType(DataSource, IEnumerable)
+                    Dim arg = TypeDescriptor.GetProperties(row)(SeriesTemplate.ArgumentDataMember)
+                    Dim val = TypeDescriptor.GetProperties(row)(SeriesTemplate.ValueDataMembersSerializable.Split(";"c)(0))
+                    If arg IsNot Nothing AndAlso val IsNot Nothing AndAlso val.GetValue(row) IsNot Nothing Then bound.Points.Add(New SeriesPoint(arg.GetValue(row), Convert.ToDouble(val.GetValue(row), CultureInfo.InvariantCulture)))
+                Next
+                If bound.Points.Count > 0 Then shown.Add(bound)
+            End If
             If shown.Count = 0 Then Return
             Dim args = shown.SelectMany(Function(s) s.Points.Select(Function(p) p.Argument)).Distinct().ToList()
             Dim maxV = Math.Max(1.0, shown.SelectMany(Function(s) s.Points.Select(Function(p) If(p.Values.Length > 0, p.Values(0), 0))).Max())
