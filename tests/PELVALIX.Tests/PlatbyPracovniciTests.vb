@@ -1,0 +1,161 @@
+Imports PELVALIX
+Imports Xunit
+
+''' <summary>
+''' Workers, shifts and QR (jobs D1–D7) and payments and the cash desk (E1–E6) over a client, two workers and a month of
+''' care stored through the program's data layer: Novák has a contract with hygiene (135 Kč an hour) and meal delivery
+''' (35 Kč and a 90 Kč meal); in November 2026 Horáková gave him two hours of hygiene and three meals, in December two
+''' meals are ordered. The jobs read the procedures of 001's Database folder as the program's own code calls them.
+''' </summary>
+Public Class PlatbyPracovniciTests
+    Implements IClassFixture(Of StandInServer)
+
+    Private Shared ReadOnly Listopad As New Date(2026, 11, 1)
+    Private Shared ReadOnly KonecListopadu As New Date(2026, 11, 30)
+    Private Shared ulozeno As StandInServer
+    Private Shared klient, horakova, dvorak As Integer
+
+    Public Sub New(sql As StandInServer)
+        Assert.True(mod9.ZkusSePripojit(sql.Address, "psx", "psx", StandInServer.User, StandInServer.Password))
+        If ulozeno Is sql Then Exit Sub
+        Dim db = mod9.GetAnotherContext()
+        Dim novak As New KLIENT With {.PRIJMENI = "Novák", .JMENO = "Jan", .OKRSEK = db.OKRSEKs.First.ID, .PLANOVAT = True}
+        Dim eva As New PRACOVNIK With {.PRIJMENI = "Horáková", .JMENO = "Eva", .EMAIL = ""}
+        Dim petr As New PRACOVNIK With {.PRIJMENI = "Dvořák", .JMENO = "Petr", .EMAIL = ""}
+        db.KLIENTs.InsertOnSubmit(novak)
+        db.PRACOVNIKs.InsertOnSubmit(eva)
+        db.PRACOVNIKs.InsertOnSubmit(petr)
+        db.SubmitChanges()
+        klient = novak.ID : horakova = eva.ID : dvorak = petr.ID
+        Dim smlouva = modul.PrazdneRozhodnuti(klient, db)
+        smlouva.DZAHAJENI = New Date(2026, 10, 1)
+        Dim hygiena As New UKONY With {.UKON = 1, .CENA = 135, .CAS = 60, .CETNOSTSLOVY = ""}
+        Dim dovoz As New UKONY With {.UKON = 2, .CENA = 35, .CENAOBEDA = 90, .CAS = 10, .CETNOSTSLOVY = ""}
+        smlouva.UKONies.Add(hygiena)
+        smlouva.UKONies.Add(dovoz)
+        db.SubmitChanges()
+        ' DDataContext inserts PECE through spPrihlasPeciUkonu9 (the care register's, without a body here): the care goes in as
+        ' the program's own command
+        For Each den In {2, 4}
+            db.ExecuteCommand("INSERT INTO PECE (UKONY, DATUM, POCET, CENAUKONU, PECOVATELKA) VALUES ({0}, {1}, 1, 135, {2})", hygiena.ID, New Date(2026, 11, den), horakova)
+        Next
+        For Each den In {New Date(2026, 11, 2), New Date(2026, 11, 3), New Date(2026, 11, 4), New Date(2026, 12, 1), New Date(2026, 12, 2)}
+            db.ExecuteCommand("INSERT INTO PECE (UKONY, DATUM, POCET, CENAUKONU, CENAOBEDA, PECOVATELKA) VALUES ({0}, {1}, 1, 35, 90, {2})", dovoz.ID, den, horakova)
+        Next
+        ulozeno = sql
+    End Sub
+
+    <Fact>
+    Public Sub AnInvoiceForTasksListsTheServicesAndTheirSumIsTheAmountToPay()
+        ' E1: Tisk › Faktury builds the invoice of a register row (TiskFaktur → Faktury.FakturaUhradaKlasicky)
+        Dim db = mod9.GetAnotherContext()
+        Dim radek = db.SpPS9BeginPlatba(Listopad, KonecListopadu, 2, "", "", "", "", "", "").Single()
+        Assert.Equal({270D, 105D, 375D}, {radek.NEOBEDY.Value, radek.OBEDY.Value, CDec(radek.BUDEPLATIT)})
+        Dim faktura = New Faktury(db, modul.LoadDBConfig(db), clsKonfiguraceUser.GetSingleton).FakturaUhradaKlasicky(radek, Listopad, New KeyValuePair(Of Integer, String)(0, ""), False, New Date(2026, 12, 1))
+        Assert.Equal({"Dovoz nebo donáška jídla", "Pomoc při osobní hygieně"}, faktura.FAKDETAILs.Select(Function(r) r.POPIS))
+        Assert.Equal({3D, 2D}, faktura.FAKDETAILs.Select(Function(r) r.POCET))
+        Assert.Equal(faktura.SDPH, faktura.FAKDETAILs.Sum(Function(r) r.SDPH))
+        ' the variable symbol "RAyyyy" takes the client's document number of the month, kept with it in the series
+        Assert.Equal("12026", faktura.VS)
+        Assert.Equal("12026", db.RADAs.Single(Function(r) r.KLIENT = klient).VS)
+    End Sub
+
+    <Fact>
+    Public Sub CombinedPaymentsAddTheBoardOfTheMonthOfTheNextMonthAndSettleTheOnePaidAhead()
+        Dim db = mod9.GetAnotherContext()
+        ' E2: the tasks and the board of November's three meals
+        Dim spojena = db.SpPS9BeginSpojenaPlatba(Listopad, KonecListopadu, 2, "", "", "", "", "", "").Single()
+        Assert.Equal({270D, 375D + 270D}, {spojena.STRAVA.Value, CDec(spojena.BUDEPLATIT)})
+        ' E3: the tasks of November and the board of December's two meals, paid ahead
+        Dim dopredu = db.SpPS9BeginSpojenaPlatbaDopredu(Listopad, KonecListopadu, 2, "", "", "", "", "", "").Single()
+        Assert.Equal({180D, 375D + 180D}, {dopredu.STRAVA.Value, CDec(dopredu.BUDEPLATIT)})
+        ' E4: 200 Kč was paid ahead for November's meals, so 70 Kč are still to pay for them
+        Dim db2 = mod9.GetAnotherContext()
+        db2.POKLADNAs.InsertOnSubmit(New POKLADNA With {.STRAVNIK = klient, .SLOUPEC = 1, .CASTKA = 200, .DATUM = New Date(2026, 10, 30), .OBDOBI = Listopad})
+        Assert.True(mod9.SaveToDB(db2, False, False))
+        Dim vratka = db.SpPS9BeginSpojenaPlatbaDopreduVratka(Listopad, KonecListopadu, 2, "", "", "", "", "", "").Single()
+        Assert.Equal({70D, 375D + 180D + 70D}, {vratka.VRATKA.Value, CDec(vratka.BUDEPLATIT)})
+        db2.POKLADNAs.DeleteOnSubmit(db2.POKLADNAs.Single(Function(p) p.SLOUPEC = 1))
+        Assert.True(mod9.SaveToDB(db2, False, False))
+    End Sub
+
+    <Fact>
+    Public Sub ACashDeskPaymentIsListedForItsClientAndMonthAndLowersWhatHeOwes()
+        Dim db = mod9.GetAnotherContext()
+        Dim pokladna As New DRUHpokladny With {.NAZEV = "Hlavní"}
+        db.DRUHpokladnies.InsertOnSubmit(pokladna)
+        ' E1 › Do pokladny: the tasks of November charged to the client; E5: he pays 300 Kč on 3 December for November
+        db.POKLADNAs.InsertOnSubmit(New POKLADNA With {.STRAVNIK = klient, .SLOUPEC = -2, .CASTKA = 375, .DATUM = KonecListopadu, .OBDOBI = Listopad, .DRUHPOKLADNYDRUHpokladny = pokladna})
+        db.POKLADNAs.InsertOnSubmit(New POKLADNA With {.STRAVNIK = klient, .SLOUPEC = 2, .CASTKA = 300, .DATUM = New Date(2026, 12, 3), .OBDOBI = Listopad, .DRUHPOKLADNYDRUHpokladny = pokladna})
+        Assert.True(mod9.SaveToDB(db, False, False))
+        ' an entry without operation, date and amount is refused by the save's validation (OK on an empty cash form)
+        db.POKLADNAs.InsertOnSubmit(New POKLADNA With {.STRAVNIK = klient, .DRUHPOKLADNYDRUHpokladny = pokladna})
+        Assert.False(mod9.SaveToDB(db, False, False))
+
+        Dim db2 = mod9.GetAnotherContext()
+        Dim prosinec = db2.SpPS9Pokladna(0, New Date(2026, 12, 1), New Date(2026, 12, 31), 0, 2, "").Single()
+        Assert.Equal({"Novák Jan", "Klient-úkony"}, {prosinec.PRAJM, prosinec.POPIS})
+        Assert.Equal(300D, prosinec.CASTKA.Value)
+        Assert.Equal(Listopad, prosinec.OBDOBI.Value)
+        Assert.Equal(300D, db2.SpPS9CisPokladny().Single().StavPokladny.Value)
+        ' E6: after the charge he owes 375 Kč, after the payment 75 Kč; the payment register counts it as paid for November
+        Assert.Equal({375D, 75D}, db2.SpPohybyUctuKlienta(klient, "").Select(Function(r) r.DLUZI.Value))
+        Assert.Equal(300D, db2.SpPS9BeginPlatba(Listopad, KonecListopadu, 2, "", "", "", "", "", "").Single().ZAPLACENO.Value)
+    End Sub
+
+    <Fact>
+    Public Sub AShiftTakesItsPlannedClientsAndTheBulkCopyCarriesThemToAnotherDay()
+        ' D2: a shift of Horáková on 15 December with Novák in the morning (frmOdprac's plan), copied to the 16th
+        Dim db = mod9.GetAnotherContext()
+        Dim smena As New ODPRAC With {.PRACOVNIK = horakova, .DATUMOD = New Date(2026, 12, 15, 7, 0, 0), .DATUMDO = New Date(2026, 12, 15, 15, 0, 0)}
+        db.ODPRACs.InsertOnSubmit(smena)
+        Assert.True(mod9.SaveToDB(db, False, False))
+        db.SpOdpracKlientSet(smena.ID, CStr(klient), "R")
+        Assert.Equal(klient, db.FnOdpracKlientiCastDne(smena.ID, "R").Single().KLIENT.Value)
+        Assert.Equal(1, db.SpOdpracHromadneKopie(CStr(smena.ID), New Date(2026, 12, 16)))
+        Dim kopie = mod9.GetAnotherContext().ODPRACs.Single(Function(o) o.DATUMOD = New Date(2026, 12, 16, 7, 0, 0))
+        Assert.Equal(klient, mod9.GetAnotherContext().FnOdpracKlientiCastDne(kopie.ID, "R").Single().KLIENT.Value)
+        ' D3: the client plan marks his morning of the 15th taken (G), its noon taken in another part (Y), the 17th to plan (R)
+        Dim plan = mod9.GetAnotherContext().SpSeznamPlanKlientuCastiDne(2, "", "", "", "", "", New Date(2026, 12, 15), 7).Single()
+        Assert.Equal({"G", "Y", "R"}, {plan.DEN1_RANO, plan.DEN1_POLEDNE, plan.DEN3_RANO})
+        Assert.Equal("Horáková", plan.PRACOVNIK1_RANO)
+        ' D4: the visualisation shows Horáková's two shifts
+        Assert.Equal(2, mod9.GetAnotherContext().SpSeznamPracovnikSmenyVizualizace(New Date(2026, 12, 14), New Date(2026, 12, 20), horakova).Count(Function(s) s.TYP = "O"))
+    End Sub
+
+    <Fact>
+    Public Sub TheWorkerCardListsHisCareerAbsencesAndTheValueOfHisCare()
+        ' D1: the tabs of Horáková's card
+        Dim db = mod9.GetAnotherContext()
+        db.ExecuteCommand("INSERT INTO KARIERA (PRACOVNIK, FUNKCE, DATUMOD, FORMA_ZENTETRO, UVAZEK_ZENTETRO, ROZSAH) VALUES ({0}, NULL, {1}, 1, 1, 40)", horakova, New Date(2025, 1, 1))
+        db.NEODPRACs.InsertOnSubmit(New NEODPRAC With {.PRACOVNIK = horakova, .DATUMOD = New Date(2026, 12, 10, 7, 0, 0), .DATUMDO = New Date(2026, 12, 10, 15, 30, 0), .DUVOD = "Dovolená"})
+        Assert.True(mod9.SaveToDB(db, False, False))
+        Assert.Equal("hlavní pracovní poměr", db.SpKariera(horakova).Single().Forma)
+        Assert.Equal(8.5D, db.SpSeznamPracovnikNeodprac(horakova, 0).Single().Hodin.Value)
+        Assert.Empty(db.SpSeznamPracovnikNeodprac(dvorak, 0))
+        Dim graf = db.SpGrafPecePracovnikKarta(horakova, 12).ToDictionary(Function(m) m.MESIC.Value, Function(m) m.CELKEM.Value)
+        Assert.Equal(270D + 105D, graf(Listopad))
+    End Sub
+
+    <Fact>
+    Public Sub TheQrReportAndDispatcherShowTheScansOfTheWorkersWithTheirDistanceFromTheClient()
+        ' D6, D7: QR scans of the mobile application (the reader 999999): Horáková at Novák's door and 7 km away, Dvořák now
+        Dim db = mod9.GetAnotherContext()
+        db.ExecuteCommand("UPDATE KLIENT SET LAT = 49.1951, LNG = 16.6068 WHERE ID = {0}", klient)
+        Dim sken = Function(cas As Date, pracovnik As Integer, lat As Double?, lng As Double?) New CTECKADATA With {.CTECKA = 999999, .BC_TIMESTAMP = cas, .BC_STRID = CStr(pracovnik), .BC_BARDATA = $"psx|K{klient}|U1", .LAT = lat, .LNG = lng}
+        db.CTECKADATAs.InsertOnSubmit(sken(New Date(2026, 12, 14, 8, 5, 0), horakova, 49.1955, 16.607))
+        db.CTECKADATAs.InsertOnSubmit(sken(New Date(2026, 12, 14, 9, 0, 0), horakova, 49.25, 16.65))
+        db.CTECKADATAs.InsertOnSubmit(sken(Now, dvorak, Nothing, Nothing))
+        Assert.True(mod9.SaveToDB(db, False, False))
+        Dim vykaz = db.SpQrVykaz(New Date(2026, 12, 14), horakova).ToList()
+        Assert.Equal({"Novák Jan", "Novák Jan"}, vykaz.Select(Function(v) v.K_PRAJM))
+        Assert.Equal("Pomoc při osobní hygieně", vykaz(0).U_NAZEV)
+        Assert.InRange(vykaz(0).VZDALENOST.Value, 40, 60)
+        Assert.InRange(vykaz(1).VZDALENOST.Value, 6500, 7200)
+        Assert.Equal("Horáková Eva", db.SpQrVykazScammers(New Date(2026, 12, 1), New Date(2026, 12, 31), CStr(horakova), False).Single().P_PRAJM)
+        Dim dispecer = db.SpQrDispecer(600)
+        Assert.Equal("Dvořák Petr", dispecer.GetResult(Of SpQrDispecerResult1).Single().P_PRAJM)
+        Assert.Equal(db.FnCheckSumQr(), dispecer.GetResult(Of SpQrDispecerResult2).Single().CHECK_SUM)
+    End Sub
+
+End Class
