@@ -247,9 +247,10 @@ Public Class frmReportDialog2
     ''' not preselected next time.
     ''' </summary>
     Private Sub frmReportDialog2_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        myKonfigurace.DatumOd = Me.DatumOd
-        ' DatumDo is the default Date only when no report is selected. A report without a calendar
-        ' yields Posledniho(Now), which is stored.
+        ' DatumOd is the default Date when no report or one without a calendar is selected, DatumDo
+        ' only when no report is selected (without a calendar it is Posledniho(Now), which is stored);
+        ' the default Date is not stored, so the next report's calendar keeps the last real dates.
+        If Me.DatumOd <> Nothing Then myKonfigurace.DatumOd = Me.DatumOd
         If Me.DatumDo <> Nothing Then myKonfigurace.DatumDo = Me.DatumDo
         If selectedPolozka IsNot Nothing Then 'pouze pokud byl skutečně report vybrán 
             zobrazHlasku = False 'priznak ze nemusim ukazovat hlasku ze nemam cloud

@@ -158,4 +158,17 @@ Public Class PlatbyPracovniciTests
         Assert.Equal(db.FnCheckSumQr(), dispecer.GetResult(Of SpQrDispecerResult2).Single().CHECK_SUM)
     End Sub
 
+    <Fact>
+    Public Sub TheReportDialogKeepsTheLastPeriodWhenClosedWithoutACalendar()
+        ' D6 › Tisk › Podezřelé kódy takes its period from the dialog's calendar, which shows the last one the user chose
+        Dim volby = clsKonfiguraceUser.GetSingleton
+        volby.DatumOd = New Date(2026, 12, 1)
+        Using dialog As New frmReportDialog2
+            dialog.AddReport("Export do formátu JSON", TypKategorie.Exporty, PozadujeKalendar.Zadny, Nothing, Nothing, Nothing, True)
+            dialog.Show()
+            dialog.Close()
+        End Using
+        Assert.Equal(New Date(2026, 12, 1), volby.DatumOd)
+    End Sub
+
 End Class
