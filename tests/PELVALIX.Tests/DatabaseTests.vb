@@ -133,9 +133,10 @@ Public Class DatabaseTests
     Public Sub ProceduresAndFunctionsWithoutABodyAnswerWithTheirDeclaredShape()
         Prihlas()
         Dim db = mod9.GetAnotherContext()
-        Dim vysledky = db.SpQrDispecer(10)
-        Assert.Empty(vysledky.GetResult(Of SpQrDispecerResult1)().ToList())
-        Assert.Empty(vysledky.GetResult(Of SpQrDispecerResult2)().ToList())
+        Dim pocet As Integer? = Nothing
+        Dim vysledky = db.SpPecAppkaKlientiHledej2("Novák", pocet)
+        Assert.Empty(vysledky.GetResult(Of SpPecAppkaKlientiHledej2Result1)().ToList())
+        Assert.Empty(vysledky.GetResult(Of SpPecAppkaKlientiHledej2Result2)().ToList())
         Assert.Null(db.PosledniSekundaDen(Date.Today))
         ' a function with a body in the template folder still runs it
         Assert.InRange(db.LocalDbTimeDiff(Date.Now).Value, 0, 5)
