@@ -59,6 +59,8 @@ Public Class AKTUALIZACE
     Public Function DesifrujHeslo(ByVal strText As String, ByVal sDecrKey As String) As String
 
         Dim byKey() As Byte = {&H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0}
+        ' A new row has no password yet.
+        If strText Is Nothing Then Return Nothing
         Dim inputByteArray(strText.Length) As Byte
 
         Try
