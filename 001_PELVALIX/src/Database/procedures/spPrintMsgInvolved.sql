@@ -1,0 +1,8 @@
+-- params: @udalost
+-- Sub-report rptMsgInvolve: the clients and workers the event @udalost involves (MSG_INVOLVE), grouped by ENTITA, by name.
+SELECT I.ENTITA AS ENTITA, ISNULL(K.PRAJM, P.PRAJM) AS PRAJM
+FROM MSG_INVOLVE I
+  LEFT JOIN KLIENT K ON I.ENTITA = 'KLIENT' AND K.ID = I.ENTITA_ID
+  LEFT JOIN PRACOVNIK P ON I.ENTITA = 'PRACOVNIK' AND P.ID = I.ENTITA_ID
+WHERE I.UDALOST = @udalost
+ORDER BY I.ENTITA, ISNULL(K.PRAJM, P.PRAJM)
