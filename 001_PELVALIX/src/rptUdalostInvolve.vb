@@ -280,7 +280,7 @@ Public Class rptUdalostInvolve
         '
         'TextBox2
         '
-        Me.TextBox2.DataField = "SKUPINA1"
+        Me.TextBox2.DataField = "SKUPINA2"
         Me.TextBox2.Height = 0.1480315!
         Me.TextBox2.Left = 2.997638!
         Me.TextBox2.Name = "TextBox2"
