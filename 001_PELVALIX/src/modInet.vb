@@ -3,8 +3,8 @@ Imports System.Net
 Module modInet
     ''' <summary>
     ''' Returns an empty string instead of throwing on any failure, and callers treat an empty
-    ''' string as no data. With no proxy configured, the system's proxy is used (on Mono the one of
-    ''' http_proxy), else the connection is direct.
+    ''' string as no data. With no proxy configured, Proxy is set to Nothing, which means a direct
+    ''' connection with no system proxy.
     ''' </summary>
     Public Function DownloadFile(ByRef sURL As String) As String
 
@@ -18,6 +18,8 @@ Module modInet
             If config.proxy <> "" Then
                 proxy = New WebProxy(config.proxy)
                 webClient.Proxy = proxy
+            Else
+                webClient.Proxy = Nothing
             End If
 
             ret = webClient.DownloadString(New Uri(sURL))
@@ -43,7 +45,7 @@ Module modInet
             ' DateDiff counts calendar days. With a limit of 7, a check done 7 days ago stops here
             ' and one done 8 days ago goes on. The default of -1 lets the check run unless the
             ' stored date lies in the future.
-            If DateDiff(DateInterval.Day, CDate(dtLastUpdateCheck), Now()) <= PokudUbehloViceNez Then Exit Sub
+            If DateDiff(DateInterval.Day, dtLastUpdateCheck, Now()) <= PokudUbehloViceNez Then Exit Sub
 
             ' The time is stored before the download, so a failed or empty download still counts
             ' as a check.
