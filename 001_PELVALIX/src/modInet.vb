@@ -45,7 +45,7 @@ Module modInet
             ' DateDiff counts calendar days. With a limit of 7, a check done 7 days ago stops here
             ' and one done 8 days ago goes on. The default of -1 lets the check run unless the
             ' stored date lies in the future.
-            If DateDiff(DateInterval.Day, dtLastUpdateCheck, Now()) <= PokudUbehloViceNez Then Exit Sub
+            If DateDiff(DateInterval.Day, CDate(dtLastUpdateCheck), Now()) <= PokudUbehloViceNez Then Exit Sub
 
             ' The time is stored before the download, so a failed or empty download still counts
             ' as a check.
