@@ -113,7 +113,7 @@ Public Class frmKalendar2
             If dgwObedy.Columns("TRASA") IsNot Nothing Then dgwObedy.Columns("TRASA").Visible = False
         End If
         dgwObedy.Columns("DATUM").DefaultCellStyle.Format = "ddd d"
-        dgwObedy.Columns("Datum").DisplayIndex = 0
+        dgwObedy.Columns("DATUM").DisplayIndex = 0
         dgwObedy.Columns("PRIHLASIT").DisplayIndex = 1
         dgwObedy.Columns("PECOVATELKA").DisplayIndex = 2
         dgwObedy.Columns("POCET").DisplayIndex = 3
@@ -132,7 +132,7 @@ Public Class frmKalendar2
         Else
             dgwObedy.Columns("CENAOBEDA").Visible = False
         End If
-        dgwObedy.Columns("Datum").HeaderText = Me.Mesic.ToString("MMMM yyyy")
+        dgwObedy.Columns("DATUM").HeaderText = Me.Mesic.ToString("MMMM yyyy")
 
         If TytoUkony.UKONUKON.JEDNOTKA IsNot Nothing Then
             If TytoUkony.UKONUKON.Hodinovy Then
