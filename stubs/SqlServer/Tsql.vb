@@ -596,6 +596,23 @@ Namespace SqlServer
         ''' <summary>Turns T-SQL's string + into SQLite's || where an operand is text.</summary>
         Private Function Concatenation(nodes As List(Of Node)) As List(Of Node)
             If Not nodes.Any(Function(x) x.IsKind(TokKind.Op) AndAlso x.T.Text = "+") Then Return nodes
+            ' the branches of a CASE … END are expressions of their own (CASE WHEN … ELSE a + ' ' + b END)
+            Dim k = 0
+            While k < nodes.Count
+                If nodes(k).IsWord("CASE") Then
+                    Dim depth = 1, e = k + 1
+                    While e < nodes.Count
+                        If nodes(e).IsWord("CASE") Then depth += 1
+                        If nodes(e).IsWord("END") Then depth -= 1
+                        If depth = 0 Then Exit While
+                        e += 1
+                    End While
+                    Dim inner = Concatenation(nodes.GetRange(k + 1, e - k - 1))
+                    For j = 0 To inner.Count - 1 : nodes(k + 1 + j) = inner(j) : Next
+                    k = e
+                End If
+                k += 1
+            End While
             ' split into runs separated by chain breakers; within a run, operands separated by +
             Dim i = 0
             While i < nodes.Count
