@@ -1,0 +1,34 @@
+-- params: @Klient
+-- Deletes a client (Odstranit › Úplně vymazat z databáze) with everything he had: his contracts (spOdstranRozhodnuti each, with
+-- their services and care), contacts, representatives, records (KONTROLA with their documents and subscriptions), care plans
+-- (revize, UKONYR), self-sufficiency tests, care allowance, social service cards, documents, locks, loans, planned shifts, reader
+-- records, receipts and the events' links to him. The sheltered-housing book keeps its entries without the client.
+DECLARE @Rozhodnuti int
+SET @Rozhodnuti = (SELECT MIN(ID) FROM ROZHODNUTI WHERE KLIENT = @Klient)
+WHILE @Rozhodnuti IS NOT NULL
+BEGIN
+  EXEC spOdstranRozhodnuti @RozhodnutiID = @Rozhodnuti
+  SET @Rozhodnuti = (SELECT MIN(ID) FROM ROZHODNUTI WHERE KLIENT = @Klient)
+END
+DELETE FROM KONTAKT WHERE KLIENT = @Klient
+DELETE FROM ZASTUPCE WHERE KLIENT = @Klient
+DELETE FROM DOKUMENTYKONTROLA WHERE KONTROLA IN (SELECT K.ID FROM KONTROLA K WHERE K.KLIENT = @Klient)
+DELETE FROM KONTROLA_ODBER WHERE KONTROLA IN (SELECT K.ID FROM KONTROLA K WHERE K.KLIENT = @Klient)
+DELETE FROM KONTROLA WHERE KLIENT = @Klient
+DELETE FROM UKONYR WHERE REVIZE IN (SELECT R.ID FROM revize R WHERE R.KLIENT = @Klient)
+DELETE FROM revize WHERE KLIENT = @Klient
+DELETE FROM TEST_HODNOCENI WHERE TEST_KLIENT IN (SELECT T.ID FROM TEST_KLIENT T WHERE T.KLIENT = @Klient)
+DELETE FROM TEST_KLIENT WHERE KLIENT = @Klient
+DELETE FROM ZAVISLOST WHERE KLIENT = @Klient
+DELETE FROM KSSPOLOZKYPOMUCKY WHERE KSSPOLOZKY IN (SELECT P.ID FROM KSSPOLOZKY P INNER JOIN KSS S ON S.ID = P.KSS WHERE S.KLIENT = @Klient)
+DELETE FROM KSSPOLOZKY WHERE KSS IN (SELECT S.ID FROM KSS S WHERE S.KLIENT = @Klient)
+DELETE FROM KSS WHERE KLIENT = @Klient
+DELETE FROM DOKUMENTYKLIENT WHERE KLIENT = @Klient
+DELETE FROM LOCK_KLIENT WHERE KLIENT = @Klient
+DELETE FROM POHYB WHERE KLIENT = @Klient
+UPDATE KNIHADPS SET KLIENT = NULL WHERE KLIENT = @Klient
+DELETE FROM ODPRAC_KLIENT WHERE KLIENT = @Klient
+DELETE FROM CTECKAZPRACOVANI WHERE KLIENT = @Klient
+DELETE FROM DOKLAD WHERE KLIENT = @Klient
+DELETE FROM MSG_INVOLVE WHERE ENTITA = 'Klient' AND ENTITA_ID = @Klient
+DELETE FROM KLIENT WHERE ID = @Klient
