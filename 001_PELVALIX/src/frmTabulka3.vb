@@ -1183,7 +1183,7 @@ Public Class frmTabulka3
             Dim f As New PeceFiltr
             With f
                 SyncLock klientIDLock
-                    .KLIENT = klientID
+                    If klientID > 0 Then .KLIENT = klientID
                 End SyncLock
                 SyncLock klientMesicLock
                     .Mesic = klientMesicOd
