@@ -97,6 +97,16 @@ Public Class frmTestSobestacnost
     End Function
 
     ''' <summary>
+    ''' The ratings are keyed by the test's ID, so they are stored after the test itself; an unfinished test is not saved.
+    ''' </summary>
+    Protected Overrides Function SaveData(Optional ByVal AndClose As Boolean = True) As Boolean
+        If Not KontrolaVyplneniTestu() OrElse Not MyBase.SaveData(False) Then Return False
+        ZpracujHodnoceni()
+        If AndClose Then Me.Close()
+        Return True
+    End Function
+
+    ''' <summary>
     ''' Stores one rating per activity, but only when the test was filled in. It needs tatoEntita.ID
     ''' to be the saved key, because every insert and delete is keyed by it. The ratings are re-read
     ''' here so the comparison uses current database rows.

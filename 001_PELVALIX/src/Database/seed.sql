@@ -103,3 +103,28 @@ GO
 INSERT INTO JMENA (JMENO, MUZ) VALUES ('Jan', 1), ('Josef', 1), ('Jiří', 1), ('Petr', 1), ('Pavel', 1), ('Jaroslav', 1), ('Miroslav', 1), ('Martin', 1), ('Tomáš', 1), ('František', 1), ('Zdeněk', 1), ('Václav', 1), ('Karel', 1), ('Milan', 1), ('Vladimír', 1), ('Ladislav', 1), ('Stanislav', 1), ('Antonín', 1), ('Jaromír', 1), ('Oldřich', 1)
 INSERT INTO JMENA (JMENO, MUZ) VALUES ('Marie', 0), ('Jana', 0), ('Eva', 0), ('Anna', 0), ('Hana', 0), ('Věra', 0), ('Alena', 0), ('Jaroslava', 0), ('Ludmila', 0), ('Helena', 0), ('Lenka', 0), ('Zdeňka', 0), ('Jiřina', 0), ('Milada', 0), ('Vlasta', 0), ('Božena', 0), ('Libuše', 0), ('Zdenka', 0), ('Dagmar', 0), ('Olga', 0)
 GO
+-- The activities of the self-sufficiency tests (TEST_CINNOST; frmTestSobestacnost offers each activity's ratings by PORADI):
+-- Barthel's test of basic activities of daily living (ADL, 0–100 points) and the test of instrumental activities (IADL, 0–80).
+INSERT INTO TEST_CINNOST (TYP, PORADI, CINNOST, PROVEDENI, BODY) VALUES
+  ('ADL', 1, 'Najedení, napití', 'samostatně bez pomoci', 10), ('ADL', 1, 'Najedení, napití', 's pomocí', 5), ('ADL', 1, 'Najedení, napití', 'neprovede', 0),
+  ('ADL', 2, 'Oblékání', 'samostatně bez pomoci', 10), ('ADL', 2, 'Oblékání', 's pomocí', 5), ('ADL', 2, 'Oblékání', 'neprovede', 0),
+  ('ADL', 3, 'Koupání', 'samostatně nebo s pomocí', 5), ('ADL', 3, 'Koupání', 'neprovede', 0),
+  ('ADL', 4, 'Osobní hygiena', 'samostatně nebo s pomocí', 5), ('ADL', 4, 'Osobní hygiena', 'neprovede', 0),
+  ('ADL', 5, 'Kontinence moči', 'plně kontinentní', 10), ('ADL', 5, 'Kontinence moči', 'občas inkontinentní', 5), ('ADL', 5, 'Kontinence moči', 'trvale inkontinentní', 0),
+  ('ADL', 6, 'Kontinence stolice', 'plně kontinentní', 10), ('ADL', 6, 'Kontinence stolice', 'občas inkontinentní', 5), ('ADL', 6, 'Kontinence stolice', 'trvale inkontinentní', 0),
+  ('ADL', 7, 'Použití WC', 'samostatně bez pomoci', 10), ('ADL', 7, 'Použití WC', 's pomocí', 5), ('ADL', 7, 'Použití WC', 'neprovede', 0),
+  ('ADL', 8, 'Přesun lůžko-židle', 'samostatně bez pomoci', 15), ('ADL', 8, 'Přesun lůžko-židle', 's malou pomocí', 10),
+  ('ADL', 8, 'Přesun lůžko-židle', 'vydrží sedět', 5), ('ADL', 8, 'Přesun lůžko-židle', 'neprovede', 0),
+  ('ADL', 9, 'Chůze po rovině', 'samostatně nad 50 m', 15), ('ADL', 9, 'Chůze po rovině', 's pomocí 50 m', 10),
+  ('ADL', 9, 'Chůze po rovině', 'na vozíku 50 m', 5), ('ADL', 9, 'Chůze po rovině', 'neprovede', 0),
+  ('ADL', 10, 'Chůze po schodech', 'samostatně bez pomoci', 10), ('ADL', 10, 'Chůze po schodech', 's pomocí', 5), ('ADL', 10, 'Chůze po schodech', 'neprovede', 0)
+INSERT INTO TEST_CINNOST (TYP, PORADI, CINNOST, PROVEDENI, BODY) VALUES
+  ('IADL', 1, 'Telefonování', 'samostatně', 10), ('IADL', 1, 'Telefonování', 's pomocí', 5), ('IADL', 1, 'Telefonování', 'neprovede', 0),
+  ('IADL', 2, 'Nakupování', 'samostatně', 10), ('IADL', 2, 'Nakupování', 's pomocí', 5), ('IADL', 2, 'Nakupování', 'neprovede', 0),
+  ('IADL', 3, 'Příprava jídla', 'samostatně', 10), ('IADL', 3, 'Příprava jídla', 's pomocí', 5), ('IADL', 3, 'Příprava jídla', 'neprovede', 0),
+  ('IADL', 4, 'Domácí práce', 'samostatně', 10), ('IADL', 4, 'Domácí práce', 's pomocí', 5), ('IADL', 4, 'Domácí práce', 'neprovede', 0),
+  ('IADL', 5, 'Praní prádla', 'samostatně', 10), ('IADL', 5, 'Praní prádla', 's pomocí', 5), ('IADL', 5, 'Praní prádla', 'neprovede', 0),
+  ('IADL', 6, 'Doprava', 'samostatně', 10), ('IADL', 6, 'Doprava', 's pomocí', 5), ('IADL', 6, 'Doprava', 'neprovede', 0),
+  ('IADL', 7, 'Užívání léků', 'samostatně ve správných dávkách', 10), ('IADL', 7, 'Užívání léků', 's pomocí', 5), ('IADL', 7, 'Užívání léků', 'neprovede', 0),
+  ('IADL', 8, 'Hospodaření s penězi', 'samostatně', 10), ('IADL', 8, 'Hospodaření s penězi', 's pomocí', 5), ('IADL', 8, 'Hospodaření s penězi', 'neprovede', 0)
+GO
