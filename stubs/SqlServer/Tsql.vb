@@ -516,7 +516,13 @@ Namespace SqlServer
             If fn = "CAST" OrElse fn = "TRY_CAST" Then
                 Dim asAt = argNodes.FindLastIndex(Function(x) x.IsWord("AS"))
                 Dim typeText = Emit(argNodes.Skip(asAt + 1))
-                Return Call_("TSQL_CONVERT", One(Tok.Literal(typeText)), Rewrite(argNodes.Take(asAt).ToList()))
+                Dim value = Rewrite(argNodes.Take(asAt).ToList())
+                ' to binary: SQLite's own CAST … AS BLOB keeps the bytes of a substr/|| of blobs, which SQLite hands over as text
+                If typeText.TrimStart("["c).StartsWith("varbinary", StringComparison.OrdinalIgnoreCase) OrElse typeText.TrimStart("["c).StartsWith("binary", StringComparison.OrdinalIgnoreCase) Then
+                    value.Add(New Node(New Tok(TokKind.Word, "AS"))) : value.Add(New Node(New Tok(TokKind.Word, "BLOB")))
+                    value = Call_("CAST", value)
+                End If
+                Return Call_("TSQL_CONVERT", One(Tok.Literal(typeText)), value)
             End If
             Dim args = SplitArgs(argNodes)
             If fn = "CONVERT" OrElse fn = "TRY_CONVERT" Then
