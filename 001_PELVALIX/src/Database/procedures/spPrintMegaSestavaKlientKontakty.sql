@@ -1,0 +1,11 @@
+-- params: @id
+-- The full report's contacts: the client's contacts with phone, e-mail, contact type, relation, default and whether to inform.
+SELECT ISNULL(KO.PRIJMENI, '') + ' ' + ISNULL(KO.JMENO, '') AS JMENO,
+  KO.TELEFON AS TELEFON, KO.EMAIL AS EMAIL, T.NAZEV AS TYP, P.NAZEV AS VZTAH,
+  CASE WHEN KO.JEVYCHOZI = 1 THEN 'Ano' ELSE 'Ne' END AS VYCHOZI,
+  CASE WHEN KO.INFORMOVAT = 1 THEN 'Ano' ELSE 'Ne' END AS Informace
+FROM KONTAKT KO
+  LEFT JOIN TYPKONTAKTU T ON T.ID = KO.TYPKONTAKTU
+  LEFT JOIN PRIBUZNY P ON P.ID = KO.VZTAH
+WHERE KO.KLIENT = @id
+ORDER BY KO.JEVYCHOZI DESC, KO.PRIJMENI, KO.JMENO

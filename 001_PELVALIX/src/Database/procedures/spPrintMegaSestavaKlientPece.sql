@@ -1,0 +1,14 @@
+-- params: @id
+-- The full report's care by service over time: per service, the count of care given, the average price and the total
+-- (services and meals).
+SELECT U.NAZEV AS UKON,
+  CAST(SUM(PE.POCET) AS money) AS POCET,
+  CAST(CASE WHEN SUM(PE.POCET) = 0 THEN 0 ELSE SUM(PE.POCET * ISNULL(PE.CENAUKONU, 0)) / SUM(PE.POCET) END AS money) AS CENAUKONU,
+  CAST(SUM(PE.POCET * ISNULL(PE.CENAUKONU, 0) + PE.POCET * ISNULL(PE.CENAOBEDA, 0)) AS money) AS CELKEM
+FROM PECE PE
+  INNER JOIN UKONY Y ON Y.ID = PE.UKONY
+  INNER JOIN ROZHODNUTI R ON R.ID = Y.ROZHODNUTI
+  INNER JOIN UKON U ON U.ID = Y.UKON
+WHERE R.KLIENT = @id AND PE.POCET <> 0
+GROUP BY U.ID, U.NAZEV
+ORDER BY U.NAZEV
