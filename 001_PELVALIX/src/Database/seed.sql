@@ -128,3 +128,32 @@ INSERT INTO TEST_CINNOST (TYP, PORADI, CINNOST, PROVEDENI, BODY) VALUES
   ('IADL', 7, 'Užívání léků', 'samostatně ve správných dávkách', 10), ('IADL', 7, 'Užívání léků', 's pomocí', 5), ('IADL', 7, 'Užívání léků', 'neprovede', 0),
   ('IADL', 8, 'Hospodaření s penězi', 'samostatně', 10), ('IADL', 8, 'Hospodaření s penězi', 's pomocí', 5), ('IADL', 8, 'Hospodaření s penězi', 'neprovede', 0)
 GO
+-- The areas of the social service cards (KSSOBLAST, themes KSSTEMA) of Pečovatelská služba (OKPSLUZBY 1): the basic activities
+-- the law names for the service, with their standard needs and detailed needs (KSSPOTREBA, KSSPOTREBADETAIL; a card's custom
+-- needs are added in frmKSSPotreba). The Karty sociálních služeb agenda opens only for a service that has areas.
+INSERT INTO KSSOBLAST (ID, OKPSLUZBA, NAZEV, VYSLEDNA_KOMPETENCE, PORADI) VALUES
+  (1, 1, 'Pomoc při zvládání běžných úkonů péče o vlastní osobu', 'Uživatel zvládá péči o vlastní osobu s podporou, kterou potřebuje.', 1),
+  (2, 1, 'Pomoc při osobní hygieně nebo poskytnutí podmínek pro osobní hygienu', 'Uživatel dodržuje osobní hygienu s podporou, kterou potřebuje.', 2),
+  (3, 1, 'Poskytnutí stravy nebo pomoc při zajištění stravy', 'Uživatel má zajištěnou stravu odpovídající jeho potřebám.', 3),
+  (4, 1, 'Pomoc při zajištění chodu domácnosti', 'Uživatel má zajištěn chod domácnosti.', 4),
+  (5, 1, 'Zprostředkování kontaktu se společenským prostředím', 'Uživatel udržuje kontakt se společenským prostředím.', 5)
+INSERT INTO KSSTEMA (ID, OBLAST, NAZEV, PORADI) VALUES
+  (1, 1, 'Oblékání a svlékání', 1), (2, 1, 'Pohyb v domácnosti', 2),
+  (3, 2, 'Osobní hygiena', 1),
+  (4, 3, 'Strava', 1),
+  (5, 4, 'Úklid a údržba domácnosti', 1), (6, 4, 'Nákupy a pochůzky', 2),
+  (7, 5, 'Doprovod', 1)
+INSERT INTO KSSPOTREBA (ID, TEMA, NAZEV, PORADI, CUSTOMIZED) VALUES
+  (1, 1, 'Obléknout se a svléknout', 1, 0), (2, 2, 'Pohybovat se v domácnosti', 1, 0), (3, 2, 'Přesunout se na lůžko nebo vozík', 2, 0),
+  (4, 3, 'Umýt se', 1, 0), (5, 3, 'Vykonat osobní hygienu', 2, 0),
+  (6, 4, 'Mít zajištěnou stravu', 1, 0), (7, 4, 'Najíst se a napít', 2, 0),
+  (8, 5, 'Mít uklizenou domácnost', 1, 0), (9, 6, 'Mít nakoupeno', 1, 0),
+  (10, 7, 'Dostat se k lékaři a na úřady', 1, 0)
+INSERT INTO KSSPOTREBADETAIL (ID, POTREBA, NAZEV, PORADI, CUSTOMIZED) VALUES
+  (1, 1, 'Obléknout se ráno', 1, 0), (2, 1, 'Svléknout se večer', 2, 0),
+  (3, 2, 'Chůze po bytě', 1, 0), (4, 3, 'Přesun z lůžka na vozík', 1, 0),
+  (5, 4, 'Celková koupel', 1, 0), (6, 4, 'Mytí vlasů', 2, 0), (7, 5, 'Použití WC', 1, 0),
+  (8, 6, 'Dovoz oběda', 1, 0), (9, 6, 'Příprava snídaně', 2, 0), (10, 7, 'Podání jídla', 1, 0),
+  (11, 8, 'Běžný úklid', 1, 0), (12, 8, 'Praní prádla', 2, 0), (13, 9, 'Běžný nákup', 1, 0),
+  (14, 10, 'Doprovod k lékaři', 1, 0), (15, 10, 'Doprovod na úřad', 2, 0)
+GO

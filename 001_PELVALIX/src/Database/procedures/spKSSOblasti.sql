@@ -1,0 +1,19 @@
+-- params: @zentetroSluzba, @kss
+-- The tree of a social service card (frmKSS): one row per need (KSSPOTREBA) of the areas (KSSOBLAST) of the service
+-- @zentetroSluzba and their themes (KSSTEMA), in order, with how many of the need's detailed needs the card @kss addresses
+-- (its items, KSSPOLOZKY) and how many it has.
+SELECT OB.ID AS OBLAST_ID,
+  OB.NAZEV AS OBLAST,
+  OB.PORADI AS OBLAST_PORADI,
+  T.ID AS TEMA_ID,
+  T.NAZEV AS TEMA,
+  P.ID AS POTREBA_ID,
+  P.NAZEV AS POTREBA,
+  P.CUSTOMIZED AS POTREBA_CUSTOMIZED,
+  (SELECT COUNT(*) FROM KSSPOLOZKY PL INNER JOIN KSSPOTREBADETAIL D ON D.ID = PL.KSSPOTREBADETAIL WHERE D.POTREBA = P.ID AND PL.KSS = @kss) AS DETAILU_POUZITO,
+  (SELECT COUNT(*) FROM KSSPOTREBADETAIL D WHERE D.POTREBA = P.ID) AS DETAILU_CELKEM
+FROM KSSOBLAST OB
+  INNER JOIN KSSTEMA T ON T.OBLAST = OB.ID
+  INNER JOIN KSSPOTREBA P ON P.TEMA = T.ID
+WHERE OB.OKPSLUZBA = @zentetroSluzba
+ORDER BY OB.PORADI, T.PORADI, P.PORADI
