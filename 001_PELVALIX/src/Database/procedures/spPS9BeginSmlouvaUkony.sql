@@ -12,7 +12,7 @@ SELECT Y.ID AS ID,
   R.CJEDNACI AS [Číslo jednací],
   R.DZAHAJENI AS [Platí od],
   R.DUKONCENI AS [Platí do],
-  CASE WHEN R.PLATNE = 1 THEN 'Ano' ELSE 'Ne' END AS [Platné],
+  CASE WHEN EXISTS (SELECT A.ID FROM vwIntervalAktivni A WHERE A.ID = R.ID) THEN 'Ano' ELSE 'Ne' END AS [Platné],
   U.NAZEV AS [Úkon],
   Y.CENA AS [Sml. cena],
   U.BEZNACENA AS [Čís. cena],
@@ -38,7 +38,7 @@ WHERE (ISNULL(@ukon, '') = '' OR U.NAZEV = @ukon)
   AND (ISNULL(@Okrsek, '') = '' OR O.NAZEV LIKE @Okrsek + '%')
   AND (ISNULL(@Donator, '') = '' OR D.NAZEV = @Donator)
   AND (ISNULL(@rsablona, '') = '' OR S.NAZEV = @rsablona)
-  AND (ISNULL(@JenPlatne, 0) = 0 OR R.PLATNE = 1)
+  AND (ISNULL(@JenPlatne, 0) = 0 OR EXISTS (SELECT A.ID FROM vwIntervalAktivni A WHERE A.ID = R.ID))
   AND (@dzahajeniOd IS NULL OR R.DZAHAJENI >= @dzahajeniOd)
   AND (@dzahajeniDo IS NULL OR R.DZAHAJENI <= @dzahajeniDo)
 ORDER BY K.PRIJMENI, K.JMENO, R.DZAHAJENI DESC, U.NAZEV
