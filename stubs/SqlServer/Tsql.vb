@@ -147,7 +147,8 @@ Namespace SqlServer
                     If c = "0"c AndAlso i + 1 < n AndAlso (sql(i + 1) = "x"c OrElse sql(i + 1) = "X"c) Then
                         j = i + 2
                         While j < n AndAlso Uri.IsHexDigit(sql(j)) : j += 1 : End While
-                        r.Add(New Tok(TokKind.Raw, "X'" & sql.Substring(i + 2, j - i - 2) & "'"))
+                        ' 0x0 is one byte: SQLite wants whole bytes (X'00')
+                        r.Add(New Tok(TokKind.Raw, "X'" & If((j - i) Mod 2 = 1, "0", "") & sql.Substring(i + 2, j - i - 2) & "'"))
                     Else
                         While j < n AndAlso (Char.IsDigit(sql(j)) OrElse sql(j) = "."c) : j += 1 : End While
                         If j < n AndAlso (sql(j) = "e"c OrElse sql(j) = "E"c) AndAlso j + 1 < n AndAlso (Char.IsDigit(sql(j + 1)) OrElse sql(j + 1) = "-"c OrElse sql(j + 1) = "+"c) Then
