@@ -1969,11 +1969,11 @@ FROM KLIENT K
   INNER JOIN UKON U ON U.ID = Y.UKON
 GO
 CREATE VIEW [dbo].[vwInterval] AS
--- Each dated contract (or end of care, typ 4) holds from its start until its own end date, the day before the client's next
--- contract starts or the day an end of care (typ 4) is dated, whichever comes first; without either until 31.12.9999.
+-- Each dated contract (not an end of care, typ 4) holds from its start until its own end date, the day before the client's next
+-- contract starts or the day an end of care is dated, whichever comes first; without either until 31.12.9999.
 SELECT R.ID AS id, R.KLIENT AS klient, R.DZAHAJENI AS dzahajeni, R.DUKONCENI AS dukonceni, R.TYP AS typ
 FROM ROZHODNUTI R
-WHERE R.DZAHAJENI IS NOT NULL AND R.DUKONCENI IS NOT NULL
+WHERE R.DZAHAJENI IS NOT NULL AND ISNULL(R.TYP, 0) <> 4 AND R.DUKONCENI IS NOT NULL
   AND NOT EXISTS (SELECT N.ID FROM ROZHODNUTI N WHERE N.KLIENT = R.KLIENT AND N.DZAHAJENI > R.DZAHAJENI
     AND CASE WHEN N.TYP = 4 THEN N.DZAHAJENI ELSE DATEADD(day, -1, N.DZAHAJENI) END < R.DUKONCENI)
 UNION ALL
@@ -1982,16 +1982,16 @@ SELECT R.ID, R.KLIENT, R.DZAHAJENI,
     WHERE N.KLIENT = R.KLIENT AND N.DZAHAJENI > R.DZAHAJENI), CONVERT(datetime, '99991231')),
   R.TYP
 FROM ROZHODNUTI R
-WHERE R.DZAHAJENI IS NOT NULL
+WHERE R.DZAHAJENI IS NOT NULL AND ISNULL(R.TYP, 0) <> 4
   AND (R.DUKONCENI IS NULL OR EXISTS (SELECT N.ID FROM ROZHODNUTI N WHERE N.KLIENT = R.KLIENT AND N.DZAHAJENI > R.DZAHAJENI
     AND CASE WHEN N.TYP = 4 THEN N.DZAHAJENI ELSE DATEADD(day, -1, N.DZAHAJENI) END < R.DUKONCENI))
 GO
 CREATE VIEW [dbo].[vwIntervalAktivni] AS
--- The contracts in force today (not an end of care), one per client.
+-- The contracts in force today, one per client.
 SELECT R.ID AS ID, R.KLIENT AS KLIENT, R.DZAHAJENI AS DZAHAJENI, R.DUKONCENI AS dukonceni, R.TYP AS typ
 FROM vwInterval I
   INNER JOIN ROZHODNUTI R ON R.ID = I.id
-WHERE ISNULL(I.typ, 0) <> 4 AND I.dzahajeni <= GETDATE() AND I.dukonceni > DATEADD(day, -1, GETDATE())
+WHERE I.dzahajeni <= GETDATE() AND I.dukonceni > DATEADD(day, -1, GETDATE())
 GO
 CREATE VIEW [dbo].[vwKlientSkupina1] AS
 SELECT DISTINCT SKUPINA1 FROM KLIENT WHERE SKUPINA1 IS NOT NULL AND SKUPINA1 <> ''

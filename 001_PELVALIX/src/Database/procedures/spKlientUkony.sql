@@ -14,5 +14,5 @@ SELECT Y.ID AS ID,
 FROM UKONY Y
   INNER JOIN UKON U ON U.ID = Y.UKON
   INNER JOIN vwInterval I ON I.id = Y.ROZHODNUTI
-WHERE I.klient = @klient AND ISNULL(I.typ, 0) <> 4 AND I.dzahajeni <= @datumDo AND I.dukonceni >= @datumOd
+WHERE I.klient = @klient AND I.dzahajeni <= @datumDo AND I.dukonceni >= @datumOd
 ORDER BY U.NAZEV

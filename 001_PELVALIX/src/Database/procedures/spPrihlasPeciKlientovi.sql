@@ -32,7 +32,7 @@ BEGIN
     INNER JOIN UKON U ON U.ID = Y.UKON
     INNER JOIN vwInterval I ON I.id = Y.ROZHODNUTI
     INNER JOIN KLIENT K ON K.ID = I.klient
-  WHERE K.ID = @Klient AND ISNULL(I.typ, 0) <> 4 AND I.dzahajeni <= @Den AND I.dukonceni >= @Den
+  WHERE K.ID = @Klient AND I.dzahajeni <= @Den AND I.dukonceni >= @Den
     AND ((ISNULL(Y.JENSOUCTYZAMESIC, 0) = 0 AND (@Volno = 0 OR @DenTydne >= 6 OR Y.TAKEVESVATEK = 1)
         AND CASE @DenTydne WHEN 1 THEN Y.[1] WHEN 2 THEN Y.[2] WHEN 3 THEN Y.[3] WHEN 4 THEN Y.[4] WHEN 5 THEN Y.[5]
           WHEN 6 THEN Y.[6] ELSE Y.[7] END = 1

@@ -11,7 +11,7 @@ WHILE @Klient IS NOT NULL
 BEGIN
   SET @Klient = (SELECT MIN(K.ID) FROM KLIENT K LEFT JOIN OKRSEK O ON O.ID = K.OKRSEK
     WHERE K.ID > @Klient AND (ISNULL(@Okrsek, '') = '' OR O.NAZEV LIKE @Okrsek + '%')
-      AND EXISTS (SELECT I.id FROM vwInterval I WHERE I.klient = K.ID AND ISNULL(I.typ, 0) <> 4 AND I.dzahajeni <= @Do AND I.dukonceni >= @Od))
+      AND EXISTS (SELECT I.id FROM vwInterval I WHERE I.klient = K.ID AND I.dzahajeni <= @Do AND I.dukonceni >= @Od))
   IF @Klient IS NOT NULL
     EXEC spPrihlasPeciKlientovi @Mesic = @Mesic, @Rok = @Rok, @Klient = @Klient, @Stroj = @Stroj, @CenaObedaVS = @CenaObedaVS, @CenaObedaNe = @CenaObedaNe
 END
