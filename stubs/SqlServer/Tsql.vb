@@ -147,7 +147,8 @@ Namespace SqlServer
                     If c = "0"c AndAlso i + 1 < n AndAlso (sql(i + 1) = "x"c OrElse sql(i + 1) = "X"c) Then
                         j = i + 2
                         While j < n AndAlso Uri.IsHexDigit(sql(j)) : j += 1 : End While
-                        r.Add(New Tok(TokKind.Raw, "X'" & sql.Substring(i + 2, j - i - 2) & "'"))
+                        ' 0x0 is one byte: SQLite wants whole bytes (X'00')
+                        r.Add(New Tok(TokKind.Raw, "X'" & If((j - i) Mod 2 = 1, "0", "") & sql.Substring(i + 2, j - i - 2) & "'"))
                     Else
                         While j < n AndAlso (Char.IsDigit(sql(j)) OrElse sql(j) = "."c) : j += 1 : End While
                         If j < n AndAlso (sql(j) = "e"c OrElse sql(j) = "E"c) AndAlso j + 1 < n AndAlso (Char.IsDigit(sql(j + 1)) OrElse sql(j + 1) = "-"c OrElse sql(j + 1) = "+"c) Then
@@ -516,7 +517,13 @@ Namespace SqlServer
             If fn = "CAST" OrElse fn = "TRY_CAST" Then
                 Dim asAt = argNodes.FindLastIndex(Function(x) x.IsWord("AS"))
                 Dim typeText = Emit(argNodes.Skip(asAt + 1))
-                Return Call_("TSQL_CONVERT", One(Tok.Literal(typeText)), Rewrite(argNodes.Take(asAt).ToList()))
+                Dim value = Rewrite(argNodes.Take(asAt).ToList())
+                ' to binary: SQLite's own CAST … AS BLOB keeps the bytes of a substr/|| of blobs, which SQLite hands over as text
+                If typeText.TrimStart("["c).StartsWith("varbinary", StringComparison.OrdinalIgnoreCase) OrElse typeText.TrimStart("["c).StartsWith("binary", StringComparison.OrdinalIgnoreCase) Then
+                    value.Add(New Node(New Tok(TokKind.Word, "AS"))) : value.Add(New Node(New Tok(TokKind.Word, "BLOB")))
+                    value = Call_("CAST", value)
+                End If
+                Return Call_("TSQL_CONVERT", One(Tok.Literal(typeText)), value)
             End If
             Dim args = SplitArgs(argNodes)
             If fn = "CONVERT" OrElse fn = "TRY_CONVERT" Then
@@ -596,6 +603,23 @@ Namespace SqlServer
         ''' <summary>Turns T-SQL's string + into SQLite's || where an operand is text.</summary>
         Private Function Concatenation(nodes As List(Of Node)) As List(Of Node)
             If Not nodes.Any(Function(x) x.IsKind(TokKind.Op) AndAlso x.T.Text = "+") Then Return nodes
+            ' the branches of a CASE … END are expressions of their own (CASE WHEN … ELSE a + ' ' + b END)
+            Dim k = 0
+            While k < nodes.Count
+                If nodes(k).IsWord("CASE") Then
+                    Dim depth = 1, e = k + 1
+                    While e < nodes.Count
+                        If nodes(e).IsWord("CASE") Then depth += 1
+                        If nodes(e).IsWord("END") Then depth -= 1
+                        If depth = 0 Then Exit While
+                        e += 1
+                    End While
+                    Dim inner = Concatenation(nodes.GetRange(k + 1, e - k - 1))
+                    For j = 0 To inner.Count - 1 : nodes(k + 1 + j) = inner(j) : Next
+                    k = e
+                End If
+                k += 1
+            End While
             ' split into runs separated by chain breakers; within a run, operands separated by +
             Dim i = 0
             While i < nodes.Count

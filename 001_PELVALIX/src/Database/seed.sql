@@ -156,4 +156,57 @@ INSERT INTO VYHLASKOVA_KATEGORIE (ID, NAZEV) VALUES (9, 'Pomoc při uplatňován
 INSERT INTO VYHLASKOVA_KATEGORIE (ID, NAZEV) VALUES (10, 'Sociálně terapeutické činnosti')
 INSERT INTO VYHLASKOVA_KATEGORIE (ID, NAZEV) VALUES (11, 'Zajištění nepřetržité hlasové a elektronické komunikace')
 INSERT INTO VYHLASKOVA_KATEGORIE (ID, NAZEV) VALUES (12, 'Pomoc při zajištění okamžité pomoci při krizové situaci')
+-- The activities of the self-sufficiency tests (TEST_CINNOST; frmTestSobestacnost offers each activity's ratings by PORADI):
+-- Barthel's test of basic activities of daily living (ADL, 0–100 points) and the test of instrumental activities (IADL, 0–80).
+INSERT INTO TEST_CINNOST (TYP, PORADI, CINNOST, PROVEDENI, BODY) VALUES
+  ('ADL', 1, 'Najedení, napití', 'samostatně bez pomoci', 10), ('ADL', 1, 'Najedení, napití', 's pomocí', 5), ('ADL', 1, 'Najedení, napití', 'neprovede', 0),
+  ('ADL', 2, 'Oblékání', 'samostatně bez pomoci', 10), ('ADL', 2, 'Oblékání', 's pomocí', 5), ('ADL', 2, 'Oblékání', 'neprovede', 0),
+  ('ADL', 3, 'Koupání', 'samostatně nebo s pomocí', 5), ('ADL', 3, 'Koupání', 'neprovede', 0),
+  ('ADL', 4, 'Osobní hygiena', 'samostatně nebo s pomocí', 5), ('ADL', 4, 'Osobní hygiena', 'neprovede', 0),
+  ('ADL', 5, 'Kontinence moči', 'plně kontinentní', 10), ('ADL', 5, 'Kontinence moči', 'občas inkontinentní', 5), ('ADL', 5, 'Kontinence moči', 'trvale inkontinentní', 0),
+  ('ADL', 6, 'Kontinence stolice', 'plně kontinentní', 10), ('ADL', 6, 'Kontinence stolice', 'občas inkontinentní', 5), ('ADL', 6, 'Kontinence stolice', 'trvale inkontinentní', 0),
+  ('ADL', 7, 'Použití WC', 'samostatně bez pomoci', 10), ('ADL', 7, 'Použití WC', 's pomocí', 5), ('ADL', 7, 'Použití WC', 'neprovede', 0),
+  ('ADL', 8, 'Přesun lůžko-židle', 'samostatně bez pomoci', 15), ('ADL', 8, 'Přesun lůžko-židle', 's malou pomocí', 10),
+  ('ADL', 8, 'Přesun lůžko-židle', 'vydrží sedět', 5), ('ADL', 8, 'Přesun lůžko-židle', 'neprovede', 0),
+  ('ADL', 9, 'Chůze po rovině', 'samostatně nad 50 m', 15), ('ADL', 9, 'Chůze po rovině', 's pomocí 50 m', 10),
+  ('ADL', 9, 'Chůze po rovině', 'na vozíku 50 m', 5), ('ADL', 9, 'Chůze po rovině', 'neprovede', 0),
+  ('ADL', 10, 'Chůze po schodech', 'samostatně bez pomoci', 10), ('ADL', 10, 'Chůze po schodech', 's pomocí', 5), ('ADL', 10, 'Chůze po schodech', 'neprovede', 0)
+INSERT INTO TEST_CINNOST (TYP, PORADI, CINNOST, PROVEDENI, BODY) VALUES
+  ('IADL', 1, 'Telefonování', 'samostatně', 10), ('IADL', 1, 'Telefonování', 's pomocí', 5), ('IADL', 1, 'Telefonování', 'neprovede', 0),
+  ('IADL', 2, 'Nakupování', 'samostatně', 10), ('IADL', 2, 'Nakupování', 's pomocí', 5), ('IADL', 2, 'Nakupování', 'neprovede', 0),
+  ('IADL', 3, 'Příprava jídla', 'samostatně', 10), ('IADL', 3, 'Příprava jídla', 's pomocí', 5), ('IADL', 3, 'Příprava jídla', 'neprovede', 0),
+  ('IADL', 4, 'Domácí práce', 'samostatně', 10), ('IADL', 4, 'Domácí práce', 's pomocí', 5), ('IADL', 4, 'Domácí práce', 'neprovede', 0),
+  ('IADL', 5, 'Praní prádla', 'samostatně', 10), ('IADL', 5, 'Praní prádla', 's pomocí', 5), ('IADL', 5, 'Praní prádla', 'neprovede', 0),
+  ('IADL', 6, 'Doprava', 'samostatně', 10), ('IADL', 6, 'Doprava', 's pomocí', 5), ('IADL', 6, 'Doprava', 'neprovede', 0),
+  ('IADL', 7, 'Užívání léků', 'samostatně ve správných dávkách', 10), ('IADL', 7, 'Užívání léků', 's pomocí', 5), ('IADL', 7, 'Užívání léků', 'neprovede', 0),
+  ('IADL', 8, 'Hospodaření s penězi', 'samostatně', 10), ('IADL', 8, 'Hospodaření s penězi', 's pomocí', 5), ('IADL', 8, 'Hospodaření s penězi', 'neprovede', 0)
+GO
+-- The areas of the social service cards (KSSOBLAST, themes KSSTEMA) of Pečovatelská služba (OKPSLUZBY 1): the basic activities
+-- the law names for the service, with their standard needs and detailed needs (KSSPOTREBA, KSSPOTREBADETAIL; a card's custom
+-- needs are added in frmKSSPotreba). The Karty sociálních služeb agenda opens only for a service that has areas.
+INSERT INTO KSSOBLAST (ID, OKPSLUZBA, NAZEV, VYSLEDNA_KOMPETENCE, PORADI) VALUES
+  (1, 1, 'Pomoc při zvládání běžných úkonů péče o vlastní osobu', 'Uživatel zvládá péči o vlastní osobu s podporou, kterou potřebuje.', 1),
+  (2, 1, 'Pomoc při osobní hygieně nebo poskytnutí podmínek pro osobní hygienu', 'Uživatel dodržuje osobní hygienu s podporou, kterou potřebuje.', 2),
+  (3, 1, 'Poskytnutí stravy nebo pomoc při zajištění stravy', 'Uživatel má zajištěnou stravu odpovídající jeho potřebám.', 3),
+  (4, 1, 'Pomoc při zajištění chodu domácnosti', 'Uživatel má zajištěn chod domácnosti.', 4),
+  (5, 1, 'Zprostředkování kontaktu se společenským prostředím', 'Uživatel udržuje kontakt se společenským prostředím.', 5)
+INSERT INTO KSSTEMA (ID, OBLAST, NAZEV, PORADI) VALUES
+  (1, 1, 'Oblékání a svlékání', 1), (2, 1, 'Pohyb v domácnosti', 2),
+  (3, 2, 'Osobní hygiena', 1),
+  (4, 3, 'Strava', 1),
+  (5, 4, 'Úklid a údržba domácnosti', 1), (6, 4, 'Nákupy a pochůzky', 2),
+  (7, 5, 'Doprovod', 1)
+INSERT INTO KSSPOTREBA (ID, TEMA, NAZEV, PORADI, CUSTOMIZED) VALUES
+  (1, 1, 'Obléknout se a svléknout', 1, 0), (2, 2, 'Pohybovat se v domácnosti', 1, 0), (3, 2, 'Přesunout se na lůžko nebo vozík', 2, 0),
+  (4, 3, 'Umýt se', 1, 0), (5, 3, 'Vykonat osobní hygienu', 2, 0),
+  (6, 4, 'Mít zajištěnou stravu', 1, 0), (7, 4, 'Najíst se a napít', 2, 0),
+  (8, 5, 'Mít uklizenou domácnost', 1, 0), (9, 6, 'Mít nakoupeno', 1, 0),
+  (10, 7, 'Dostat se k lékaři a na úřady', 1, 0)
+INSERT INTO KSSPOTREBADETAIL (ID, POTREBA, NAZEV, PORADI, CUSTOMIZED) VALUES
+  (1, 1, 'Obléknout se ráno', 1, 0), (2, 1, 'Svléknout se večer', 2, 0),
+  (3, 2, 'Chůze po bytě', 1, 0), (4, 3, 'Přesun z lůžka na vozík', 1, 0),
+  (5, 4, 'Celková koupel', 1, 0), (6, 4, 'Mytí vlasů', 2, 0), (7, 5, 'Použití WC', 1, 0),
+  (8, 6, 'Dovoz oběda', 1, 0), (9, 6, 'Příprava snídaně', 2, 0), (10, 7, 'Podání jídla', 1, 0),
+  (11, 8, 'Běžný úklid', 1, 0), (12, 8, 'Praní prádla', 2, 0), (13, 9, 'Běžný nákup', 1, 0),
+  (14, 10, 'Doprovod k lékaři', 1, 0), (15, 10, 'Doprovod na úřad', 2, 0)
 GO
