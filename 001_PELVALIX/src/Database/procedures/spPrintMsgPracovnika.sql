@@ -1,11 +1,9 @@
 -- params: @pracovnik
--- The print of a worker's events (frmSchranka): the events (MSG_UDALOST, not deleted) that name the worker (MSG_INVOLVE
--- 'PRACOVNIK') from today on, with the days left and the severity in words.
-SELECT U.ID AS ID, U.PREDMET AS PREDMET, U.BODY AS BODY, U.ORIGINATOR AS ORIGINATOR, U.DATUM_UDALOSTI AS DATUM_UDALOSTI,
-  DATEDIFF(day, GETDATE(), U.DATUM_UDALOSTI) AS ZBYVA_DNU,
-  CAST(CASE U.ZAVAZNOST WHEN 0 THEN 'Informace' WHEN 1 THEN 'Upozornění' ELSE 'Důležité' END AS varchar(16)) AS ZAVAZNOST_TEXT,
-  U.SKUPINA1 AS SKUPINA1, U.SKUPINA2 AS SKUPINA2
+-- Report "Události pracovníka" (rptUdalostInvolve): every event that involves the worker @pracovnik, in date order, with the days
+-- left until each (negative for past ones).
+SELECT U.ID AS ID, U.PREDMET AS PREDMET, U.BODY AS BODY, U.DATUM_UDALOSTI AS DATUM_UDALOSTI, U.ORIGINATOR AS ORIGINATOR,
+  CASE U.ZAVAZNOST WHEN 0 THEN 'Informace' WHEN 1 THEN 'Upozornění' ELSE 'Důležité' END AS ZAVAZNOST_TEXT,
+  U.SKUPINA1 AS SKUPINA1, U.SKUPINA2 AS SKUPINA2, DATEDIFF(day, GETDATE(), U.DATUM_UDALOSTI) AS ZBYVA_DNU
 FROM MSG_UDALOST U
-  INNER JOIN MSG_INVOLVE I ON I.UDALOST = U.ID AND I.ENTITA = 'PRACOVNIK' AND I.ENTITA_ID = @pracovnik
-WHERE U.DELETED = 0 AND U.DATUM_UDALOSTI >= DATEADD(day, DATEDIFF(day, 0, GETDATE()), 0)
+WHERE U.DELETED = 0 AND EXISTS (SELECT 1 FROM MSG_INVOLVE I WHERE I.UDALOST = U.ID AND I.ENTITA = 'PRACOVNIK' AND I.ENTITA_ID = @pracovnik)
 ORDER BY U.DATUM_UDALOSTI
