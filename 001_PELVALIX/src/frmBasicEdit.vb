@@ -110,6 +110,62 @@ Public Class frmBasicEdit
     Private Sub frmBasicEdit_Load(sender As Object, e As EventArgs) Handles Me.Load
     End Sub
 
+    ''' <summary>
+    ''' Mono's Binding does less than .NET's: it hands DBNull for an empty control to Parse handlers and fields where
+    ''' .NET gives Nothing, turns no value into the type under a Nullable (a SpinEdit's Decimal into Byte?) and no
+    ''' Boolean into a CheckState. Each binding of the form, also one added later, is given that here, before the
+    ''' controls' handles (made after the form's) first show a value.
+    ''' </summary>
+    Protected Overrides Sub OnHandleCreated(e As EventArgs)
+        VazbyJakoNET(Me)
+        MyBase.OnHandleCreated(e)
+    End Sub
+
+    Private Sub VazbyJakoNET(control As Control)
+        RemoveHandler control.DataBindings.CollectionChanged, AddressOf VazbaPridana
+        AddHandler control.DataBindings.CollectionChanged, AddressOf VazbaPridana
+        For Each b As Binding In control.DataBindings
+            VazbaPridana(Nothing, New ComponentModel.CollectionChangeEventArgs(ComponentModel.CollectionChangeAction.Add, b))
+        Next
+        If control.DataBindings.Count > 0 AndAlso control.BindingContext IsNot Nothing Then
+            ' Mono's BindingContext getter keeps the parent's context without raising BindingContextChanged, so designer
+            ' bindings under an MDI child never find their BindingSource: emptying it raises that change.
+            control.BindingContext = Nothing
+        End If
+        For Each child As Control In control.Controls
+            VazbyJakoNET(child)
+        Next
+    End Sub
+
+    Private Shared Sub VazbaPridana(sender As Object, e As ComponentModel.CollectionChangeEventArgs)
+        Dim b = TryCast(e.Element, Binding)
+        If b Is Nothing OrElse e.Action <> ComponentModel.CollectionChangeAction.Add Then Exit Sub
+        b.DataSourceNullValue = Nothing
+        RemoveHandler b.Format, AddressOf FormatJakoNET
+        AddHandler b.Format, AddressOf FormatJakoNET
+        RemoveHandler b.Parse, AddressOf ParseJakoNET
+        AddHandler b.Parse, AddressOf ParseJakoNET
+    End Sub
+
+    Private Shared Sub FormatJakoNET(sender As Object, e As ConvertEventArgs)
+        If e.DesiredType Is GetType(CheckState) AndAlso Not TypeOf e.Value Is CheckState Then
+            e.Value = If(TypeOf e.Value Is Boolean, If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked), CheckState.Indeterminate)
+        End If
+    End Sub
+
+    Private Shared Sub ParseJakoNET(sender As Object, e As ConvertEventArgs)
+        Dim typ = If(Nullable.GetUnderlyingType(e.DesiredType), e.DesiredType)
+        If TypeOf e.Value Is CheckState Then
+            e.Value = If(CType(e.Value, CheckState) = CheckState.Indeterminate, Nothing, CObj(CType(e.Value, CheckState) = CheckState.Checked))
+        End If
+        If TypeOf e.Value Is DBNull AndAlso (typ IsNot e.DesiredType OrElse Not typ.IsValueType) Then
+            e.Value = Nothing
+        ElseIf TypeOf e.Value Is IConvertible AndAlso Not TypeOf e.Value Is String AndAlso Not TypeOf e.Value Is DBNull AndAlso
+               Not typ.IsInstanceOfType(e.Value) AndAlso GetType(IConvertible).IsAssignableFrom(typ) Then
+            e.Value = Convert.ChangeType(e.Value, typ)
+        End If
+    End Sub
+
     Private Sub panCudliky_okClicked() Handles panCudliky.okClicked
         If Me.Validate Then
             ' Set before SaveData so a Close issued from SaveData skips the prompt. It is never
