@@ -166,6 +166,27 @@ Public Class frmBasicEdit
         End If
     End Sub
 
+    ''' <summary>
+    ''' Mono's ContainerControl.Validate validates nothing. As on .NET, the focused control and the controls around it
+    ''' raise Validating (which writes what was typed into their bindings) and Validated; False when one cancels.
+    ''' </summary>
+    Public Shadows Function Validate() As Boolean
+        Dim c As Control = Me.ActiveControl
+        While TypeOf c Is ContainerControl AndAlso DirectCast(c, ContainerControl).ActiveControl IsNot Nothing
+            c = DirectCast(c, ContainerControl).ActiveControl
+        End While
+        While c IsNot Nothing AndAlso c IsNot Me
+            If c.CausesValidation Then
+                Dim e As New ComponentModel.CancelEventArgs
+                GetType(Control).GetMethod("OnValidating", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {e})
+                If e.Cancel Then Return False
+                GetType(Control).GetMethod("OnValidated", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+            End If
+            c = c.Parent
+        End While
+        Return True
+    End Function
+
     Private Sub panCudliky_okClicked() Handles panCudliky.okClicked
         If Me.Validate Then
             ' Set before SaveData so a Close issued from SaveData skips the prompt. It is never
