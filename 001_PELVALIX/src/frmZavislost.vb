@@ -4,7 +4,6 @@ Imports DevExpress.XtraScheduler
 Friend Class frmZavislost : Inherits frmBasicEdit : Implements IEditForm
 
 
-    Dim myContext As DDataContext
     Dim tatoEntita As ZAVISLOST
     Public Klient As Integer
 
