@@ -27,7 +27,7 @@ Public Class frmBasicEdit
     ''' </summary>
     Protected Overridable Function prepareToSave() As Boolean
         ''tyto musíme mít informaci už v edit formu a současně ve frmStart (object je global entita, jejich refresh ma byt provaden ve vstupnich objektech,: tj. frmStart )
-        Return False
+        Return True
     End Function
 
     ''' <summary>
@@ -37,12 +37,15 @@ Public Class frmBasicEdit
     ''' </summary>
     Protected Overridable Function SaveData(Optional ByVal AndClose As Boolean = True) As Boolean
         ' A form without its own save stores the record it edits, its field tatoEntita that the ID
-        ' setter fills; a new one (ID 0) is queued for insert first.
+        ' setter fills, unless its prepareToSave refuses; a new one (ID 0) is queued for insert first.
         Dim pole As FieldInfo = Me.GetType.GetField("tatoEntita", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.IgnoreCase)
         If pole Is Nothing OrElse myContext Is Nothing Then Return False
-        prepareToSave()
-        Dim entita As Object = pole.GetValue(Me)
-        If entita Is Nothing Then Return False
+        Dim entita As Object = Nothing
+        If prepareToSave() Then entita = pole.GetValue(Me)
+        If entita Is Nothing Then
+            ClosedByButton = False
+            Return False
+        End If
         If Me.ID = 0 AndAlso Not myContext.GetChangeSet.Inserts.Contains(entita) Then myContext.GetTable(entita.GetType).InsertOnSubmit(entita)
         If Not SaveToDB(myContext, True, True) Then
             ClosedByButton = False
