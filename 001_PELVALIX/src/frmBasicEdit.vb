@@ -114,10 +114,11 @@ Public Class frmBasicEdit
     End Sub
 
     ''' <summary>
-    ''' Mono's Binding does less than .NET's: it hands DBNull for an empty control to Parse handlers and fields where
-    ''' .NET gives Nothing, turns no value into the type under a Nullable (a SpinEdit's Decimal into Byte?) and no
-    ''' Boolean into a CheckState. Each binding of the form, also one added later, is given that here, before the
-    ''' controls' handles (made after the form's) first show a value.
+    ''' Mono's Binding does less than .NET's: it drops the constructor's formattingEnabled (so format strings are not
+    ''' applied and a value that can't be written throws), hands DBNull for an empty control to Parse handlers and fields
+    ''' where .NET gives Nothing, turns no value into the type under a Nullable (a SpinEdit's Decimal into Byte?), no
+    ''' formatted text ("35,00 Kč") into a number and no Boolean into a CheckState. Each binding of the form, also one
+    ''' added later, is given that here, before the controls' handles (made after the form's) first show a value.
     ''' </summary>
     Protected Overrides Sub OnHandleCreated(e As EventArgs)
         VazbyJakoNET(Me)
@@ -143,6 +144,7 @@ Public Class frmBasicEdit
     Private Shared Sub VazbaPridana(sender As Object, e As ComponentModel.CollectionChangeEventArgs)
         Dim b = TryCast(e.Element, Binding)
         If b Is Nothing OrElse e.Action <> ComponentModel.CollectionChangeAction.Add Then Exit Sub
+        b.FormattingEnabled = True
         b.DataSourceNullValue = Nothing
         RemoveHandler b.Format, AddressOf FormatJakoNET
         AddHandler b.Format, AddressOf FormatJakoNET
@@ -153,13 +155,20 @@ Public Class frmBasicEdit
     Private Shared Sub FormatJakoNET(sender As Object, e As ConvertEventArgs)
         If e.DesiredType Is GetType(CheckState) AndAlso Not TypeOf e.Value Is CheckState Then
             e.Value = If(TypeOf e.Value Is Boolean, If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked), CheckState.Indeterminate)
+        ElseIf e.DesiredType Is GetType(String) AndAlso TypeOf e.Value Is IFormattable AndAlso DirectCast(sender, Binding).FormatString = "" Then
+            ' Without a format string .NET shows the value through its type converter (a date without its midnight).
+            e.Value = ComponentModel.TypeDescriptor.GetConverter(e.Value).ConvertToString(e.Value)
         End If
     End Sub
 
     Private Shared Sub ParseJakoNET(sender As Object, e As ConvertEventArgs)
         Dim typ = If(Nullable.GetUnderlyingType(e.DesiredType), e.DesiredType)
+        Dim cislo As Decimal
         If TypeOf e.Value Is CheckState Then
             e.Value = If(CType(e.Value, CheckState) = CheckState.Indeterminate, Nothing, CObj(CType(e.Value, CheckState) = CheckState.Checked))
+        ElseIf TypeOf e.Value Is String AndAlso Type.GetTypeCode(typ) >= TypeCode.SByte AndAlso Type.GetTypeCode(typ) <= TypeCode.Decimal AndAlso
+               Decimal.TryParse(CStr(e.Value), Globalization.NumberStyles.Any, If(DirectCast(sender, Binding).FormatInfo, Globalization.CultureInfo.CurrentCulture), cislo) Then
+            e.Value = cislo
         End If
         If TypeOf e.Value Is DBNull AndAlso (typ IsNot e.DesiredType OrElse Not typ.IsValueType) Then
             e.Value = Nothing
