@@ -179,6 +179,25 @@ Public Class frmBasicEdit
     End Sub
 
     ''' <summary>
+    ''' A form taken out of the main window (MdiParent = Nothing, to be shown with ShowDialog) keeps on Mono the handlers
+    ''' of its MDI window manager, which throw when its title, size, place or visibility changes: they are taken off first.
+    ''' </summary>
+    Public Shadows Property MdiParent As Form
+        Get
+            Return MyBase.MdiParent
+        End Get
+        Set(value As Form)
+            Dim spravce = GetType(Form).GetField("window_manager", BindingFlags.Instance Or BindingFlags.NonPublic)?.GetValue(Me)
+            If value Is Nothing AndAlso spravce IsNot Nothing AndAlso MyBase.MdiParent IsNot Nothing Then
+                For Each udalost In {"TextChanged", "SizeChanged", "LocationChanged", "VisibleChanged"}
+                    GetType(Control).GetEvent(udalost).RemoveEventHandler(Me, [Delegate].CreateDelegate(GetType(EventHandler), spravce, "Form" & udalost & "Handler"))
+                Next
+            End If
+            MyBase.MdiParent = value
+        End Set
+    End Property
+
+    ''' <summary>
     ''' Mono's ContainerControl.Validate validates nothing. As on .NET, the focused control and the controls around it
     ''' raise Validating (which writes what was typed into their bindings) and Validated; False when one cancels.
     ''' </summary>
