@@ -145,7 +145,6 @@ Public Class frmBasicEdit
         Dim b = TryCast(e.Element, Binding)
         If b Is Nothing OrElse e.Action <> ComponentModel.CollectionChangeAction.Add Then Exit Sub
         b.FormattingEnabled = True
-        b.DataSourceNullValue = Nothing
         RemoveHandler b.Format, AddressOf FormatJakoNET
         AddHandler b.Format, AddressOf FormatJakoNET
         RemoveHandler b.Parse, AddressOf ParseJakoNET
