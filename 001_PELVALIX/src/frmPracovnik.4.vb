@@ -254,7 +254,7 @@ Partial Friend Class frmPracovnik
                  Where v.STAV = 1 _
                  And Not myContext.VZDELAVANI_PRACOVNIKs.Where(Function(vp) vp.PRACOVNIK = tatoEntita.ID).Select(Function(vp) vp.VZDELAVANI).Distinct().ToArray().Contains(v.ID)
                  Order By v.DATUM
-                 Select Vybrat = False, ID = v.ID, Datum = v.DATUM, Název = v.NAZEV).ToList()
+                 Select New With {.Vybrat = False, .ID = v.ID, .Datum = v.DATUM, .Název = v.NAZEV}).ToList()
 
         If vr.Count = 0 Then
             ' The new activity is not linked to the worker here, so the method returns after
