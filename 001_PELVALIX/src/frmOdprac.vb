@@ -152,6 +152,17 @@ Public Class frmOdprac
         Return True
 
     End Function
+    ''' <summary>
+    ''' The shift is stored first (a new one gets its ID), then the plan of each part of the day whose tab was opened.
+    ''' </summary>
+    Protected Overrides Function SaveData(Optional ByVal AndClose As Boolean = True) As Boolean
+        If Not MyBase.SaveData(False) Then Return False
+        If planRanoNacten Then SavePlanRano()
+        If planPoledneNacten Then SavePlanPoledne()
+        If planVecerNacten Then SavePlanVecer()
+        If AndClose Then Me.Close()
+        Return True
+    End Function
     Private Sub SavePlanRano()
 
         Dim oznaceneRano = GetOznaceneRano()
