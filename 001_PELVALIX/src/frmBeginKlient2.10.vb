@@ -152,10 +152,8 @@ Partial Public Class frmBeginKlient2
         ' character.
         Dim szOutput As Byte() = Encoding.Convert(Encoding.Unicode, utf8, utf16)
 
-        ' place result into string
-        Dim szOutputString As String = Encoding.Default.GetString(szOutput)
-        ' In binary mode FilePut writes the string without a length prefix.
-        FilePut(1, szOutputString)
+        ' In binary mode FilePut writes the bytes as they are.
+        FilePut(1, szOutput)
 
 
         FileClose(1)
@@ -273,9 +271,7 @@ Partial Public Class frmBeginKlient2
 
         Dim szOutput As Byte() = Encoding.Convert(Encoding.Unicode, utf8, utf16)
 
-        ' place result into string
-        Dim szOutputString As String = Encoding.Default.GetString(szOutput)
-        FilePut(1, szOutputString)
+        FilePut(1, szOutput)
 
 
         FileClose(1)

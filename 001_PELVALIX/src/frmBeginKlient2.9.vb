@@ -145,9 +145,8 @@ Partial Public Class frmBeginKlient2
         ' the conversion.
         Dim west852 = System.Text.Encoding.GetEncoding(852)
         Dim west852Bytes = System.Text.Encoding.Convert(System.Text.Encoding.Unicode, west852, utf8Bytes)
-        Dim finalString = System.Text.Encoding.Default.GetString(west852Bytes)
         ' ted napis se zkonvetovanou delkou jen jestli funguje tak v podstate jsem to psani zvuci delky jen na teto pozici
-        FilePut(1, finalString)
+        FilePut(1, west852Bytes)
         FileClose(1)
 
 
@@ -247,9 +246,8 @@ Partial Public Class frmBeginKlient2
         Dim utf8Bytes = System.Text.Encoding.Unicode.GetBytes(radek)
         Dim west852 = System.Text.Encoding.GetEncoding(852)
         Dim west852Bytes = System.Text.Encoding.Convert(System.Text.Encoding.Unicode, west852, utf8Bytes)
-        Dim finalString = System.Text.Encoding.Default.GetString(west852Bytes)
         ' ted napis se zkonvetovanou delkou jen jestli funguje tak v podstate jsem to psani zvuci delky jen na teto pozici
-        FilePut(1, finalString)
+        FilePut(1, west852Bytes)
         FileClose(1)
 
 
