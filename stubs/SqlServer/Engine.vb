@@ -23,6 +23,8 @@ Namespace SqlServer
         Private ReadOnly computedColumns As New List(Of Tuple(Of String, String))
         Private computedTable As String
         Private statementTables As New List(Of String)
+        ''' <summary>The aliases the statement gives its tables after FROM/JOIN (alias → table or view).</summary>
+        Private ReadOnly statementAliases As New Dictionary(Of String, String)(StringComparer.OrdinalIgnoreCase)
         Private returnValue As Integer?
 
         ''' <summary>Runs a batch (split on GO lines); results go to w as DONE (batch) or DONEINPROC (inside an RPC or procedure).</summary>
@@ -1025,6 +1027,11 @@ Namespace SqlServer
             Dim named = Function(i As Integer) i > 0 AndAlso (toks(i - 1).IsWord("FROM", "JOIN", "INTO", "UPDATE") OrElse
                                                              (i > 2 AndAlso toks(i - 1).Kind = TokKind.Dot AndAlso toks(i - 3).IsWord("FROM", "JOIN", "INTO", "UPDATE")))
             Dim found = toks.Select(Function(x, i) Tuple.Create(x, i)).Where(Function(p) p.Item1.IsIdent AndAlso t.Contains(p.Item1.Name)).ToList()
+            statementAliases.Clear()
+            For Each p In found.Where(Function(x) named(x.Item2))
+                Dim j = p.Item2 + If(p.Item2 + 1 < toks.Count AndAlso toks(p.Item2 + 1).IsWord("AS"), 2, 1)
+                If j < toks.Count AndAlso toks(j).IsIdent AndAlso Not toks(j).IsWord("WHERE", "ON", "INNER", "LEFT", "RIGHT", "FULL", "CROSS", "OUTER", "JOIN", "GROUP", "ORDER", "UNION", "HAVING", "SET", "VALUES", "SELECT", "WITH", "OPTION", "EXCEPT", "INTERSECT", "OUTPUT", "DEFAULT") Then statementAliases(toks(j).Name) = p.Item1.Name
+            Next
             Return found.Where(Function(p) named(p.Item2)).Concat(found.Where(Function(p) Not named(p.Item2))).
                 Select(Function(p) p.Item1.Name).Distinct(StringComparer.OrdinalIgnoreCase).ToList()
         End Function
@@ -1056,7 +1063,12 @@ Namespace SqlServer
             Return r
         End Function
 
-        Public Function ColumnType(column As String) As SqlType Implements IRewriteContext.ColumnType
+        Public Function ColumnType(column As String, Optional qualifier As String = Nothing) As SqlType Implements IRewriteContext.ColumnType
+            Dim table As String = Nothing
+            If qualifier IsNot Nothing AndAlso (statementAliases.TryGetValue(qualifier, table) OrElse Tables().Contains(qualifier)) Then
+                Dim declared As String = Nothing
+                If Columns(If(table, qualifier)).TryGetValue(column, declared) Then Return SqlType.FromDeclared(declared)
+            End If
             For Each t In statementTables
                 Dim decl As String = Nothing
                 If Columns(t).TryGetValue(column, decl) Then Return SqlType.FromDeclared(decl)

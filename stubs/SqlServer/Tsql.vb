@@ -356,7 +356,8 @@ Namespace SqlServer
     ''' <summary>What the rewriter asks of the session: variables, column types and system values.</summary>
     Public Interface IRewriteContext
         Function VariableType(name As String) As SqlType
-        Function ColumnType(column As String) As SqlType
+        ''' <summary>A column's declared type; a qualified column (F.FORMA) first from the table or view its qualifier names.</summary>
+        Function ColumnType(column As String, Optional qualifier As String = Nothing) As SqlType
         Function SystemFunction(name As String, args As List(Of Object)) As Node
         ''' <summary>A user function with a body file: its parameter names, result type (may be Nothing) and body; Nothing when it has none.</summary>
         Function UserFunction(name As String) As UserFunctionBody
@@ -674,7 +675,7 @@ Namespace SqlServer
                 Return Nothing
             End If
             ' column reference a.b
-            If op.Count = 3 AndAlso op(1).IsKind(TokKind.Dot) AndAlso op(2).T IsNot Nothing AndAlso op(2).T.IsIdent Then Return ctx.ColumnType(op(2).T.Name)
+            If op.Count = 3 AndAlso op(1).IsKind(TokKind.Dot) AndAlso op(2).T IsNot Nothing AndAlso op(2).T.IsIdent Then Return ctx.ColumnType(op(2).T.Name, If(op(0).T IsNot Nothing AndAlso op(0).T.IsIdent, op(0).T.Name, Nothing))
             ' function call
             If op.Count = 2 AndAlso op(0).T IsNot Nothing AndAlso op(0).T.Kind = TokKind.Word AndAlso op(1).IsGroup Then
                 Dim fn = op(0).T.Text.ToUpperInvariant()
