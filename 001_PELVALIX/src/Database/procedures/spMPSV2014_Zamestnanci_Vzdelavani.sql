@@ -3,7 +3,7 @@
 -- VZDELAVANI_PRACOVNIK; not cancelled ones, STAV 3): date, name, form in words and its MPSV code
 -- (vwVzdelavaciAktivityFormy),
 -- hours. The employee statistics list it and the export sums the hours per code.
-SELECT V.DATUM AS DATUM, V.NAZEV AS NAZEV, CAST(F.FORMA AS varchar(62)) AS FORMA, V.HODINY AS HODINY, F.KOD AS KOD
+SELECT V.DATUM AS DATUM, V.NAZEV AS NAZEV, F.FORMA AS FORMA, V.HODINY AS HODINY, F.KOD AS KOD
 FROM VZDELAVANI V
   INNER JOIN VZDELAVANI_PRACOVNIK VP ON VP.VZDELAVANI = V.ID
   LEFT JOIN vwVzdelavaciAktivityFormy F ON F.ID = V.FORMA
