@@ -56,7 +56,7 @@ Public Class rptMPSV_Zamestnanci2020
                       Order By p.DATUMOD
                       Select New With {p.DATUMOD, p.DATUMDO,
                                        .POZICE = If(p.PRACOVNI_POZICEPRACOVNI_POZICE Is Nothing, "", p.PRACOVNI_POZICEPRACOVNI_POZICE.NAZEV),
-                                       .UVAZEK = p.UVAZEK_ZENTETRO, p.ROZSAH, f.FORMA}).ToArray
+                                       .UVAZEK = p.UVAZEK_ZENTETRO, p.ROZSAH, f.FORMA, .FORMA_ID = f.ID}).ToArray
         subPozice.Visible = pozice.Count > 0
         If pozice.Count > 0 Then subPozice.Report.DataSource = pozice
     End Sub
