@@ -291,7 +291,7 @@ Public Class SpPS9BeginPece2014AddOnZamekResult1
     ''' <summary>
     ''' ID řádku agendy péče, ke kterému zámek patří, tj. klient (není sloupcem výsledku).
     ''' </summary>
-    Public ReadOnly Property ID As Integer?
+    Friend ReadOnly Property ID As Integer?
         Get
             Return Me._KLIENT
         End Get
