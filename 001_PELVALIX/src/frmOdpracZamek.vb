@@ -27,6 +27,16 @@ Public Class frmOdpracZamek
         NastavMaxLength(Me)
     End Sub
 
+    Protected Overrides Function SaveData(Optional ByVal AndClose As Boolean = True) As Boolean
+        ' The shifts and absences of the closed month are locked once the lock is saved (frmOdprac and frmNeodprac
+        ' refuse a locked record; spZrusUzavirkuOdprac opens them again).
+        If Not MyBase.SaveData(False) Then Return False
+        myContext.ExecuteCommand("UPDATE ODPRAC SET ZAMEK = 1 WHERE DATUMOD >= {0} AND DATUMOD <= {1}", tatoEntita.DATUMOD, tatoEntita.DATUMDO)
+        myContext.ExecuteCommand("UPDATE NEODPRAC SET ZAMEK = 1 WHERE DATUMOD >= {0} AND DATUMOD <= {1}", tatoEntita.DATUMOD, tatoEntita.DATUMDO)
+        If AndClose Then Me.Close()
+        Return True
+    End Function
+
     Protected Overrides Function prepareToSave() As Boolean
 
         ' Returning False here stops the save when a lock already exists for this month, so a
