@@ -17,7 +17,7 @@ Public Class MpsvTests
         Me.sql = sql
     End Sub
 
-    ''' <summary>Two clients with a contract each and care in 2020 and 2023 (hygiene 60 minutes a unit, a meal delivery), two workers
+    ''' <summary>Two clients with a contract each and care in 2009, 2020 and 2023 (hygiene 60 minutes a unit, a meal delivery), two workers
     ''' employed since 2012 and 2019.</summary>
     Private Function Data() As DDataContext
         Assert.True(mod9.ZkusSePripojit(sql.Address, "psx", "psx", StandInServer.User, StandInServer.Password))
@@ -32,7 +32,7 @@ Public Class MpsvTests
         Dim jan As New KLIENT With {.JMENO = "Jan", .PRIJMENI = "Dvořák", .MUZ = True, .OSCIS = 2, .NAROZENDNE = #7/1/1938#, .OKRSEK = okrsek}
         db.KLIENTs.InsertAllOnSubmit({marie, jan})
         db.SubmitChanges()
-        Dim smlouvy = {marie, jan}.Select(Function(k) New ROZHODNUTI With {.KLIENT = k.ID, .DZAHAJENI = #1/1/2019#, .PLATNE = True}).ToArray()
+        Dim smlouvy = {marie, jan}.Select(Function(k) New ROZHODNUTI With {.KLIENT = k.ID, .DZAHAJENI = #1/1/2009#, .PLATNE = True}).ToArray()
         db.ROZHODNUTIs.InsertAllOnSubmit(smlouvy)
         db.SubmitChanges()
         Dim ukony = smlouvy.Select(Function(r) New UKONY With {.ROZHODNUTI = r.ID, .UKON = hygiena.ID, .CENA = 135, .CETNOSTSLOVY = ""}).ToList()
@@ -40,6 +40,7 @@ Public Class MpsvTests
         db.UKONies.InsertAllOnSubmit(ukony)
         db.SubmitChanges()
         For Each y In ukony.Take(2)
+            Pece(db, y.ID, #3/2/2009#, 2, 135)
             Pece(db, y.ID, #3/2/2020#, 2, 135)
             Pece(db, y.ID, #3/3/2020#, 1, 135)
             Pece(db, y.ID, #5/2/2023#, 3, 135)
@@ -105,6 +106,14 @@ Public Class MpsvTests
         Assert.Equal({"Černý Petr", "Svobodová Jana"}, zamestnanci.Select(Function(z) z.PRAJM).ToArray())
         Assert.Equal(11D, zamestnanci.Single(Function(z) z.OSCIS = 11).POCET_LET)
         Assert.Equal({"Svobodová Jana"}, db.SpMPSV2020_Zamestnanci(True).Select(Function(z) z.PRAJM).ToArray())
+        ' J7's report: each worker's positions, a part-time agreement with its hours a year
+        Dim podklady As New rptMPSV_Zamestnanci2020(#1/1/2023#, #12/31/2023#) With {.DataSource = zamestnanci.ToArray()}
+        podklady.Run()
+        Assert.Contains("20 hod/rok", podklady.Document.Pages.SelectMany(Function(p) p.Texts))
+        ' J6 of 2009 (rptMPSV over spMPSV2009, as the menu shows it): the hygiene of the year's field care
+        Dim rok2009 As New rptMPSV With {.DataSource = New GrapeCity.ActiveReports.Data.SqlDBDataSource With {.ConnectionString = mod9.myConnection.ConnectionString, .SQL = "spMPSV2009"}}
+        rok2009.Run()
+        Assert.Equal(2, rok2009.Document.Pages.SelectMany(Function(p) p.Texts).Count(Function(t) t = "1940" OrElse t = "1938"))
 
         ' J8: the export of 2023 (DoIT, as the menu calls it once the provider has its identifier)
         Dim zentetro = db.OKPs.Single()

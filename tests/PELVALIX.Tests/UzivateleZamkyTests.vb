@@ -135,7 +135,8 @@ Public Class UzivateleZamkyTests
         Pece(db, y.ID, #4/5/2022#, 1, 0)
         db.SubmitChanges()
         db.ExecuteCommand("INSERT INTO LOCK (DATUMOD, DATUMDO, TYPZAMKU) VALUES ({0}, {1}, 1)", #3/1/2022#, #3/31/2022#)
-        db.ExecuteCommand("INSERT INTO LOCK_KLIENT (KLIENT, DATUMOD, DATUMDO, TYPZAMKU) VALUES ({0}, {1}, {2}, 0)", klient.ID, #4/1/2022#, #4/30/2022#)
+        ' N2 as the care register locks the marked clients for April
+        Assert.Equal(klient.ID, db.SpZamekKlientCreate(klient.ID.ToString(), #4/1/2022#, #4/30/2022#, 0).GetResult(Of SpZamekKlientCreateResult)().Single().ID)
         For Each datum In {#3/10/2022#, #4/10/2022#}
             db.ExecuteCommand("INSERT INTO KONTROLA (KLIENT, DATUM, DULEZITOST, SKUPINA1, SKUPINA2, ZAMEK) VALUES ({0}, {1}, 1, '', '', 0)", klient.ID, datum)
         Next
@@ -144,10 +145,19 @@ Public Class UzivateleZamkyTests
         ' N1, N2: listed
         Assert.Equal("Obědové úkony", db.SpSeznamZamku.Single().TypZáMku)
         Assert.Equal("Zámková Ema", db.SpSeznamZamkuKlientVse(#1/1/2000#, #1/1/2100#).Single().Klient)
-        ' N4: a month already closed (frmOdpracZamek's lock of March)
-        db.ExecuteCommand("INSERT INTO ODPRAC_ZAMEK (DATUMOD, DATUMDO) VALUES ({0}, {1})", #3/1/2022#, #3/31/2022#)
-        Assert.True(db.FnOdpracZamekExists(#3/1/2022#))
-        Assert.False(db.FnOdpracZamekExists(#4/1/2022#))
+        Assert.Equal(New Date?(#4/1/2022#), db.SpPrintZamkyKlient(Today, Today, klient.ID).Single().New_from)
+        ' the care register's lock column (frmBeginKlient2.LoadPeceZamky) reads the client's lock of April
+        Assert.Equal(klient.ID, db.SpPS9BeginPece2014AddOnZamek(#4/1/2022#, #4/30/2022#).GetResult(Of SpPS9BeginPece2014AddOnZamekResult1)().Single().ID)
+        ' N4: frmOdpracZamek closes this month (its default), so its shift is locked (frmOdprac refuses it) and last month's not
+        For Each den In {Today, Today.AddMonths(-1)}
+            db.ExecuteCommand("INSERT INTO ODPRAC (DATUMOD, DATUMDO, ZAMEK) VALUES ({0}, {1}, 0)", den.AddHours(7), den.AddHours(15))
+        Next
+        Using smeny As New frmOdpracZamek With {.ID = 0}
+            smeny.Show()
+            Assert.True(smeny.CallSaveData())
+        End Using
+        Assert.True(db.FnOdpracZamekExists(mod9.Prvniho(Today)))
+        Assert.Equal({True, False}, mod9.GetAnotherContext().ODPRACs.OrderByDescending(Function(o) o.DATUMOD).Select(Function(o) o.ZAMEK).ToArray())
         ' N3: a record lock to the end of March closes March's record, not April's, and no earlier lock may follow it
         Assert.Equal(0L, db.FnKontrolaZamek(#3/31/2022#))
         Dim zamek As New KONTROLA_ZAMEK With {.DATUM = #3/31/2022#}
