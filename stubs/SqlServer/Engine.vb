@@ -1022,11 +1022,13 @@ Namespace SqlServer
 
         Private Function FindTables(toks As List(Of Tok)) As List(Of String)
             Dim t = Tables()
-            ' the tables named after FROM, JOIN, INTO, UPDATE (also as [dbo].[x]) come first: they decide a column's type before a
-            ' column that only bears a table's name (PECE.CISOBEDA) brings in that table
+            ' a name after "alias." or "AS" is a column or an alias (PECE's CISOBEDA), not the table of that name; "dbo." still names a table.
+            ' The tables named after FROM, JOIN, INTO, UPDATE (also as [dbo].[x]) come first: they decide a column's type.
             Dim named = Function(i As Integer) i > 0 AndAlso (toks(i - 1).IsWord("FROM", "JOIN", "INTO", "UPDATE") OrElse
                                                              (i > 2 AndAlso toks(i - 1).Kind = TokKind.Dot AndAlso toks(i - 3).IsWord("FROM", "JOIN", "INTO", "UPDATE")))
-            Dim found = toks.Select(Function(x, i) Tuple.Create(x, i)).Where(Function(p) p.Item1.IsIdent AndAlso t.Contains(p.Item1.Name)).ToList()
+            Dim found = toks.Select(Function(x, i) Tuple.Create(x, i)).Where(Function(p) p.Item1.IsIdent AndAlso t.Contains(p.Item1.Name) AndAlso
+                                        Not (p.Item2 >= 1 AndAlso toks(p.Item2 - 1).IsWord("AS")) AndAlso
+                                        Not (p.Item2 >= 2 AndAlso toks(p.Item2 - 1).Kind = TokKind.Dot AndAlso Not String.Equals(toks(p.Item2 - 2).Name, "dbo", StringComparison.OrdinalIgnoreCase))).ToList()
             statementAliases.Clear()
             For Each p In found.Where(Function(x) named(x.Item2))
                 Dim j = p.Item2 + If(p.Item2 + 1 < toks.Count AndAlso toks(p.Item2 + 1).IsWord("AS"), 2, 1)
