@@ -6,6 +6,8 @@
 -- KOLIKRAT times a month (ZAKOLIK 28) one record of KOLIKRAT on the first such day, its date not binding; one "as needed" none.
 -- A meal service (UKON.OBEDOVY) takes the client's meal price, route and meal number for weekdays or for weekends and holidays,
 -- else the contract's meal price, else @CenaObedaVS / @CenaObedaNe. @Stroj is not used.
+-- A day locked for the service gets no record: a lock of all clients (LOCK) or of the client (LOCK_KLIENT) covering it, of all care
+-- (TYPZAMKU 0) or of the service's kind (1 meal services, 2 the others), as the care calendar reads them.
 DECLARE @Od datetime
 DECLARE @Do datetime
 DECLARE @Den datetime
@@ -33,6 +35,10 @@ BEGIN
     INNER JOIN vwInterval I ON I.id = Y.ROZHODNUTI
     INNER JOIN KLIENT K ON K.ID = I.klient
   WHERE K.ID = @Klient AND I.dzahajeni <= @Den AND I.dukonceni >= @Den
+    AND NOT EXISTS (SELECT Z.ID FROM LOCK Z WHERE Z.DATUMOD <= @Den AND Z.DATUMDO >= @Den
+      AND (Z.TYPZAMKU = 0 OR (Z.TYPZAMKU = 1 AND U.OBEDOVY = 1) OR (Z.TYPZAMKU = 2 AND U.OBEDOVY = 0)))
+    AND NOT EXISTS (SELECT Z.ID FROM LOCK_KLIENT Z WHERE Z.KLIENT = K.ID AND Z.DATUMOD <= @Den AND Z.DATUMDO >= @Den
+      AND (Z.TYPZAMKU = 0 OR (Z.TYPZAMKU = 1 AND U.OBEDOVY = 1) OR (Z.TYPZAMKU = 2 AND U.OBEDOVY = 0)))
     AND ((ISNULL(Y.JENSOUCTYZAMESIC, 0) = 0 AND (@Volno = 0 OR @DenTydne >= 6 OR Y.TAKEVESVATEK = 1)
         AND CASE @DenTydne WHEN 1 THEN Y.[1] WHEN 2 THEN Y.[2] WHEN 3 THEN Y.[3] WHEN 4 THEN Y.[4] WHEN 5 THEN Y.[5]
           WHEN 6 THEN Y.[6] ELSE Y.[7] END = 1
