@@ -129,7 +129,7 @@ Public Class UzivateleZamkyTests
         Dim r As New ROZHODNUTI With {.KLIENT = klient.ID, .DZAHAJENI = #1/1/2022#, .PLATNE = True}
         db.ROZHODNUTIs.InsertOnSubmit(r)
         db.SubmitChanges()
-        Dim y As New UKONY With {.ROZHODNUTI = r.ID, .UKON = db.UKONs.First().ID, .CENA = 1, .CETNOSTSLOVY = ""}
+        Dim y As New UKONY With {.ROZHODNUTI = r.ID, .UKON = db.UKONs.First().ID, .CENA = 1, .CETNOSTSLOVY = "", .JENSOUCTYZAMESIC = False, ._1 = True, ._3 = True}
         db.UKONies.InsertOnSubmit(y)
         db.SubmitChanges()
         Pece(db, y.ID, #4/5/2022#, 1, 0)
@@ -137,6 +137,13 @@ Public Class UzivateleZamkyTests
         db.ExecuteCommand("INSERT INTO LOCK (DATUMOD, DATUMDO, TYPZAMKU) VALUES ({0}, {1}, 1)", #3/1/2022#, #3/31/2022#)
         ' N2 as the care register locks the marked clients for April
         Assert.Equal(klient.ID, db.SpZamekKlientCreate(klient.ID.ToString(), #4/1/2022#, #4/30/2022#, 0).GetResult(Of SpZamekKlientCreateResult)().Single().ID)
+        ' Předpokládat péči (Mondays and Wednesdays) fills his open May, not his locked April
+        For Each mesic As Short In {4, 5}
+            modul.PrihlasPeciKlientovi(db, mesic, 2022, klient.ID, clsKonfiguraceUser.GetSingleton)
+        Next
+        Dim dny = mod9.GetAnotherContext().PECEs.Where(Function(p) p.UKONY = y.ID).Select(Function(p) p.DATUM.Value).ToList()
+        Assert.Equal({#4/5/2022#}, dny.Where(Function(d) d.Month = 4))
+        Assert.Equal(9, dny.Where(Function(d) d.Month = 5).Count())
         For Each datum In {#3/10/2022#, #4/10/2022#}
             db.ExecuteCommand("INSERT INTO KONTROLA (KLIENT, DATUM, DULEZITOST, SKUPINA1, SKUPINA2, ZAMEK) VALUES ({0}, {1}, 1, '', '', 0)", klient.ID, datum)
         Next
