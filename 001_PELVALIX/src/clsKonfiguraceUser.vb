@@ -79,7 +79,7 @@ Public Class clsKonfiguraceUser
     Public Property FiltrPracovnikNeodprac As Integer = 1
 
     Public Property Certifikat As String
-    Public Property CisloSmlouvy As Char
+    Public Property CisloSmlouvy As String
 
     Public Property pokladna_Datum As Nullable(Of Date)                    'datum zobrazeni před posledním vložen0 
     Public Property pokladna_Obdobi As Nullable(Of Date)                    'datum zobrazeni před posledním vložen0 

@@ -101,9 +101,9 @@ Public Class frmDashboard
             dlazCloud.picIkonka.Size = New Size(96, 64)
             dlazCloud.picIkonka.Left = 15
 
-            ' GetPathRoot turns, for example, "C:\Windows\System32" into "C:\". The HDD bar
-            ' therefore shows the system drive.
-            HDDInfo = My.Computer.FileSystem.GetDriveInfo(IO.Path.GetPathRoot(Environment.SystemDirectory))
+            ' GetPathRoot turns, for example, "C:\Windows\System32\" into "C:\". The HDD bar
+            ' therefore shows the system drive (on Mono the system folder is empty: "/").
+            HDDInfo = My.Computer.FileSystem.GetDriveInfo(IO.Path.GetPathRoot(Environment.SystemDirectory & IO.Path.DirectorySeparatorChar))
 
         Catch ex As Exception
             ' Outside the IDE, errors are ignored and the dashboard opens with whatever was set.

@@ -41,6 +41,9 @@ Friend Class frmNastaveniRozhodnuti
         ' appear, and no other RSABLONA properties are shown.
         dbgData.AutoGenerateColumns = False
         dbgData.Columns.Clear()
+        ' Mono sizes an added column over the new-item row before that row gets its cell, so the
+        ' row is left out while the columns are added.
+        dbgData.AllowUserToAddRows = False
         dbgData.Columns.Add(VytvorSloupec("NAZEV", "Název typu smlouvy", DataGridViewContentAlignment.MiddleLeft, "", False))
 
         ' According to the Makra help text, this number replaces # and #### in the number format.
@@ -49,6 +52,7 @@ Friend Class frmNastaveniRozhodnuti
         dbgData.Columns.Add(VytvorSloupec("CJEDNACI", "Formát čísla smlouvy", DataGridViewContentAlignment.MiddleLeft, "", False))
 
         dbgData.Columns.Add(VytvorSloupec("FILENAME", "Šablona smlouvy", DataGridViewContentAlignment.MiddleLeft, "", False))
+        dbgData.AllowUserToAddRows = True
 
 
         dbgData.DataSource = bsRsablona

@@ -27,6 +27,10 @@ INSERT INTO KRAJE (ZKRATKA, NAZEV, KRAJSKEMESTO) VALUES ('B', 'Jihomoravský', '
 INSERT INTO KRAJE (ZKRATKA, NAZEV, KRAJSKEMESTO) VALUES ('Z', 'Zlínský', 'Zlín')
 INSERT INTO KRAJE (ZKRATKA, NAZEV, KRAJSKEMESTO) VALUES ('J', 'Vysočina', 'Jihlava')
 GO
+-- The provider's configuration (KONFIGURACE, read by LoadDBConfig) as upgrade steps 4226, 4227 and 4229 leave it, which the version
+-- stamp skips: the receipt and invoice signature captions and empty payment-slip texts; every other setting keeps its default.
+INSERT INTO KONFIGURACE (DATA) VALUES ('<clsKonfigurace><StvrzenkaTextVlevo /><StvrzenkaTextVpravo>Přijal:</StvrzenkaTextVpravo><FakturaTextVlevo>Vystavil:</FakturaTextVlevo><FakturaTextVpravo>Razítko:</FakturaTextVpravo><SlozenkaUcelPlatby /><SlozenkaZpravaProPrijemce /></clsKonfigurace>')
+GO
 -- Kinds of social service (OK-Poskytovatel) and the provider with its region, so frmKraje does not open.
 INSERT INTO OKPSLUZBY (NAZEV, PARAGRAF) VALUES ('Pečovatelská služba', 40)
 INSERT INTO OKPSLUZBY (NAZEV, PARAGRAF) VALUES ('Osobní asistence', 39)

@@ -572,7 +572,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("0")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("14")>  _
         Public Property fsplatnost() As Double
             Get
                 Return CType(Me("fsplatnost"),Double)
