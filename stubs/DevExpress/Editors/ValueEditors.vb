@@ -660,6 +660,14 @@ Namespace DevExpress.XtraEditors
     ''' <summary>A track bar: the value is an Integer between Minimum and Maximum.</summary>
     Public Class TrackBarControl
         Inherits BaseEdit
+        Implements ISupportInitialize
+
+        ''' <summary>Designer code brackets the setup with these; the bar takes its values as they come.</summary>
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
 
         Private ReadOnly fBar As TrackBar
 
