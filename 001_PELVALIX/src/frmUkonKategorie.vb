@@ -86,4 +86,12 @@ Public Class frmUkonKategorie
         bsData.EndEdit()
         Return True
     End Function
+
+    Protected Overrides Function SaveData(Optional ByVal AndClose As Boolean = True) As Boolean
+        ' The ticked tasks are stored under the category's ID, so the category is saved first.
+        If Not MyBase.SaveData(False) Then Return False
+        SaveUkony()
+        If AndClose Then Me.Close()
+        Return True
+    End Function
 End Class
