@@ -147,9 +147,7 @@ Namespace SqlServer
                     If c = "0"c AndAlso i + 1 < n AndAlso (sql(i + 1) = "x"c OrElse sql(i + 1) = "X"c) Then
                         j = i + 2
                         While j < n AndAlso Uri.IsHexDigit(sql(j)) : j += 1 : End While
-                        ' An odd count of hex digits gets a leading 0, as SQL Server reads 0x0 as the byte 0x00
-                        Dim hex = sql.Substring(i + 2, j - i - 2)
-                        r.Add(New Tok(TokKind.Raw, "X'" & If(hex.Length Mod 2 = 1, "0", "") & hex & "'"))
+                        r.Add(New Tok(TokKind.Raw, "X'" & sql.Substring(i + 2, j - i - 2) & "'"))
                     Else
                         While j < n AndAlso (Char.IsDigit(sql(j)) OrElse sql(j) = "."c) : j += 1 : End While
                         If j < n AndAlso (sql(j) = "e"c OrElse sql(j) = "E"c) AndAlso j + 1 < n AndAlso (Char.IsDigit(sql(j + 1)) OrElse sql(j + 1) = "-"c OrElse sql(j + 1) = "+"c) Then
