@@ -31,10 +31,6 @@ GO
 -- stamp skips: the receipt and invoice signature captions and empty payment-slip texts; every other setting keeps its default.
 INSERT INTO KONFIGURACE (DATA) VALUES ('<clsKonfigurace><StvrzenkaTextVlevo /><StvrzenkaTextVpravo>Přijal:</StvrzenkaTextVpravo><FakturaTextVlevo>Vystavil:</FakturaTextVlevo><FakturaTextVpravo>Razítko:</FakturaTextVpravo><SlozenkaUcelPlatby /><SlozenkaZpravaProPrijemce /></clsKonfigurace>')
 GO
--- Kinds of social service (OK-Poskytovatel) and the provider with its region, so frmKraje does not open.
-INSERT INTO OKPSLUZBY (NAZEV, PARAGRAF) VALUES ('Pečovatelská služba', 40)
-INSERT INTO OKPSLUZBY (NAZEV, PARAGRAF) VALUES ('Osobní asistence', 39)
-INSERT INTO OKPSLUZBY (NAZEV, PARAGRAF) VALUES ('Odlehčovací služby', 44)
 -- Kinds of social service (OK-Poskytovatel): the program's own code list modOKPoskytovatel.DruhSocialniSluzbyEnum
 -- (ID = the code that the MPSV menus and exports select by, e.g. 4 care service, 8 respite care), with the paragraph
 -- of the social services act. The provider is a care service (4) with its region, so frmKraje does not open; its
