@@ -54,7 +54,12 @@ Public Class frmUdalostUser
         PripojCombo(cmbDulezitost, CreateKontrolaDulezitostDictionary(False), "key", "value", bsData, "ZAVAZNOST")
         PripojLookUpEdit(cmbNotifikace, CreateMsgNotifikaceDictionary(), "Key", "Value", bsMyOdber, "NOTIFIKACE", "Čas připomenutí")
 
+        ' Mono's BindingSource drops the designer's DataMember of bsInvolve while bsData is still
+        ' initialising: bsInvolve is bound to the event's links again once bsData holds the event.
+        bsInvolve.DataSource = Nothing
         bsData.DataSource = tatoEntita
+        bsInvolve.DataMember = NameOf(tatoEntita.MSG_INVOLVEs)
+        bsInvolve.DataSource = bsData
 
         ' The document helper is also used on closing to check pending documents.
         dokument = New Dokumenty(myContext, "DOKUMENTYUDALOST", "SpLoadDokumentUdalost", "SpSaveDokumentUdalost")

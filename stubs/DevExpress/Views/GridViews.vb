@@ -748,6 +748,8 @@ Namespace DevExpress.XtraGrid.Views.Base
             Dim selectedItems = If(reset, New List(Of Object), SelectedHandles().Select(Function(h) GetRow(h)).Where(Function(o) o IsNot Nothing).ToList())
             Dim newRows As New List(Of Integer)
             If _list IsNot Nothing Then
+                ' While filtering and sorting, handle i is list row i, so that display-text handlers can GetRow(e.RowHandle).
+                Rows = Enumerable.Range(0, _list.Count).ToList()
                 For i = 0 To _list.Count - 1
                     Dim item = _list(i)
                     If RowFits(item, i) Then newRows.Add(i)
