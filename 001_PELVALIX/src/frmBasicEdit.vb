@@ -108,6 +108,9 @@ Public Class frmBasicEdit
     End Sub
 
     Private Sub frmBasicEdit_Load(sender As Object, e As EventArgs) Handles Me.Load
+        ' Mono docks nothing in a form that sizes itself: the OK/Zrušit band would stay where this
+        ' base form's designer put it, behind or below the derived form's controls.
+        Me.AutoSize = False
     End Sub
 
     Private Sub panCudliky_okClicked() Handles panCudliky.okClicked
