@@ -209,8 +209,9 @@ Partial Public Class frmBeginKlient2
             Case TypAgendy.HistorieTisku
 
             Case TypAgendy.Stiznosti
-                frmStiznost.ID = 0
-                frmStiznost.Show()
+                Dim frm As New frmStiznost
+                frm.ID = 0
+                frm.Show()
             Case TypAgendy.Civilisti
                 Dim frm As New frmCivilista
                 frm.ID = 0
