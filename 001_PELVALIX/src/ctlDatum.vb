@@ -42,6 +42,8 @@ Public Class ctlDatum
 
     Sub OnPropertyChanged(ByVal name As String)
         RaiseEvent PropertyChanged(Me, New PropertyChangedEventArgs(name))
+        ' Mono shows a changed item's value in its bound box only when the list is reset.
+        Me.bsDatum.ResetBindings(False)
     End Sub
 
 

@@ -59,6 +59,12 @@ Public Class ctlMesic
         InitializeComponent()
 
         ' Add any initialization after the InitializeComponent() call.
+        ' Mono's year box runs its text under the spin buttons (right-aligned, the last digits hide)
+        ' in a font wider than Segoe UI: the year is left-aligned and takes 20 pixels from the
+        ' month list, so that its four digits show.
+        Me.nudRokOd.TextAlign = HorizontalAlignment.Left
+        Me.cmbMesicOd.Width -= 20
+        Me.nudRokOd.SetBounds(Me.nudRokOd.Left - 20, Me.nudRokOd.Top, Me.nudRokOd.Width + 20, Me.nudRokOd.Height)
         PripojCombo(Me.cmbMesicOd, CreateMesiceDictionary(), "key", "value", Me.bsMesicARok, "mesic")
         ' Set after the combo receives its month list, so bound values reach a filled combo.
         Me.bsMesicARok.DataSource = Me
@@ -67,6 +73,8 @@ Public Class ctlMesic
 
     Sub OnPropertyChanged(ByVal name As String)
         RaiseEvent PropertyChanged(Me, New PropertyChangedEventArgs(name))
+        ' Mono shows a changed item's values in its bound boxes only when the list is reset.
+        Me.bsMesicARok.ResetBindings(False)
     End Sub
 
     Private Sub btnObdobiOdDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnObdobiOdDown.Click

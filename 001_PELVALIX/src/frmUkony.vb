@@ -101,8 +101,9 @@ Friend Class frmUkony
             If tentoUkon.OBEDOVY Then
                 IsInitializing = True
                 ' A lunch task offers only the calendar entries (keys 3 to 5), not "as needed" or
-                ' "x times a month".
-                bsCetnosti.DataSource = cetnosti.Where(Function(k) k.Key >= 3).Select(Function(c) c)
+                ' "x times a month". A list: Mono's BindingSource resets the enumerator of what it
+                ' is given, which a query's doesn't allow.
+                bsCetnosti.DataSource = cetnosti.Where(Function(k) k.Key >= 3).Select(Function(c) c).ToList()
                 IsInitializing = False
                 txtCenaObeda.Visible = True
                 lblCenaObeda.Visible = True
@@ -159,7 +160,7 @@ Friend Class frmUkony
                 'cena pro jeden oběd prodělám na obědy jako pro ostatní záležitosti
                 If tentoUkon.OBEDOVY Then
                     IsInitializing = True
-                    bsCetnosti.DataSource = cetnosti.Where(Function(c) c.Key >= 3).Select(Function(c) c)
+                    bsCetnosti.DataSource = cetnosti.Where(Function(c) c.Key >= 3).Select(Function(c) c).ToList()
                     IsInitializing = False
                     cmbCetnostJak_SelectedValueChanged(Nothing, Nothing)
                     txtCenaObeda.Visible = True
@@ -185,6 +186,8 @@ Friend Class frmUkony
                 lblJednotka.Text = tentoUkon.JEDNOTKA
                 tatoEntita.DOTACE = tentoUkon.DOTACE
                 tatoEntita.CAS = tentoUkon.CAS
+                ' Mono shows values set in code in the bound boxes only when the list is reset.
+                bsData.ResetBindings(False)
         End Select
     End Sub
 
