@@ -20,6 +20,24 @@ Namespace DevExpress.XtraEditors
 
         Public Sub New(item As RepositoryItem)
             MyBase.New(item)
+            AddHandler MaskBox.KeyPress, AddressOf Box_MaskKeyPress
+        End Sub
+
+        ''' <summary>Under a mask, typing overwrites the date in place: a digit replaces the digit at the caret, a separator steps over the
+        ''' same one in the text, dropping the digits before it (typing "1." in "15." leaves "1.").</summary>
+        Private Sub Box_MaskKeyPress(sender As Object, e As KeyPressEventArgs)
+            Dim box = MaskBox
+            If Properties.Mask.EditMask = "" OrElse Char.IsControl(e.KeyChar) OrElse box.SelectionLength > 0 OrElse box.SelectionStart >= box.TextLength Then Return
+            Dim at = box.SelectionStart
+            If Char.IsDigit(e.KeyChar) Then
+                If Char.IsDigit(box.Text(at)) Then box.SelectionLength = 1
+                Return
+            End If
+            Dim sep = box.Text.IndexOf(e.KeyChar, at)
+            If sep < 0 OrElse box.Text.Substring(at, sep - at).Any(Function(c) Not Char.IsDigit(c)) Then Return
+            box.Text = box.Text.Remove(at, sep - at)
+            box.SelectionStart = at + 1
+            e.Handled = True
         End Sub
 
         Protected Overrides ReadOnly Property CommitWhileTyping As Boolean
@@ -76,7 +94,7 @@ Namespace DevExpress.XtraEditors
         Protected Overrides Function GetEditText() As String
             If TypeOf EditValue Is DateTime Then
                 Dim d = DirectCast(EditValue, DateTime)
-                If Not Properties.EditFormat.IsEmpty Then Return Properties.EditFormat.GetDisplayText(d)
+                If Not Properties.EditFormat.IsEmpty AndAlso Properties.Mask.EditMask = "" Then Return Properties.EditFormat.GetDisplayText(d)
                 Return d.ToString(Properties.GetDateFormat())
             End If
             Return MyBase.GetEditText()
