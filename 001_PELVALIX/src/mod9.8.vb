@@ -476,6 +476,9 @@ Partial Public Module mod9
             End If
         Next
         Dim ff As New frmNovyKlient2
+        ' The wizard is a window of its own. When it closes, Mono raises no Activated on the main
+        ' window's active register (Windows does, and the registers reload on it): raised here.
+        AddHandler ff.FormClosed, Sub() If frmStart.ActiveMdiChild IsNot Nothing Then GetType(Form).GetMethod("OnActivated", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(frmStart.ActiveMdiChild, {EventArgs.Empty})
         ff.Show()
     End Sub
 
