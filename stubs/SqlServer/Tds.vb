@@ -334,7 +334,7 @@ Namespace SqlServer
             Dim tt = B()
             Select Case tt
                 Case &H30 : p.Type = New SqlType(TypeKind.Int, 1) : p.Value = B()
-                Case &H34 : p.Type = New SqlType(TypeKind.Int, 2) : p.Value = CShort(U16())
+                Case &H34 : p.Type = New SqlType(TypeKind.Int, 2) : p.Value = BitConverter.ToInt16(Take(2), 0)
                 Case &H38 : p.Type = New SqlType(TypeKind.Int, 4) : p.Value = I32()
                 Case &H7F : p.Type = New SqlType(TypeKind.Int, 8) : p.Value = I64()
                 Case &H32 : p.Type = New SqlType(TypeKind.Bit, 1) : p.Value = B() <> 0
@@ -351,7 +351,7 @@ Namespace SqlServer
                     Select Case tt
                         Case &H26
                             p.Type = New SqlType(TypeKind.Int, max)
-                            If len = 1 Then p.Value = B() Else If len = 2 Then p.Value = CShort(U16()) Else If len = 4 Then p.Value = I32() Else If len = 8 Then p.Value = I64()
+                            If len = 1 Then p.Value = B() Else If len = 2 Then p.Value = BitConverter.ToInt16(Take(2), 0) Else If len = 4 Then p.Value = I32() Else If len = 8 Then p.Value = I64()
                         Case &H68 : p.Type = New SqlType(TypeKind.Bit, 1) : If len > 0 Then p.Value = B() <> 0
                         Case &H6D
                             p.Type = New SqlType(TypeKind.Float, 8)
@@ -391,7 +391,7 @@ Namespace SqlServer
                             p.Value = BaseDate + time
                         Else
                             p.Value = ReadDate() + time
-                            If tt = &H2B Then p.Value = CDate(p.Value).AddMinutes(CShort(U16()))
+                            If tt = &H2B Then p.Value = CDate(p.Value).AddMinutes(BitConverter.ToInt16(Take(2), 0))
                         End If
                     End If
                 Case &HE7, &HEF, &HA7, &HAF, &HA5, &HAD
