@@ -7,7 +7,7 @@ Imports Xunit
 ''' Issue 15, items 9–14: the program's registers and edit windows on Mono, inside the started program (frmStart logged in
 ''' through frmLogon, as PrintTests starts it): a new event lists the client it concerns and takes a date typed with dots,
 ''' the OK/Zrušit band of an edit form sits below its content, every Nový of complaints opens a window, a contract service
-''' takes price and time of the chosen service, the period pickers show the agenda's period, and the client register lists
+''' takes price and time of the chosen service and is saved, the period pickers show the agenda's period, and the client register lists
 ''' a client added while its new-client wizard was open once the wizard closes.
 ''' </summary>
 Public Class EditWindowTests
@@ -124,13 +124,14 @@ Public Class EditWindowTests
     End Sub
 
     <Fact>
-    Public Sub AContractServiceTakesPriceAndTimeOfTheChosenService()
+    Public Sub AContractServiceTakesPriceAndTimeOfTheChosenServiceAndIsSaved()
         Dim klient = NovyKlient("Nová", "Eva")
         Dim db = mod9.GetAnotherContext()
         Dim smlouva = modul.PrazdneRozhodnuti(klient.ID, db)
         db.SubmitChanges()
-        ' a lunch service: the form offers it the calendar frequencies only
+        ' a lunch service (the form offers it the calendar frequencies only), then a service on chosen days
         Dim obed = db.UKONs.First(Function(u) u.OBEDOVY)
+        Dim nakup = db.UKONs.First(Function(u) Not u.OBEDOVY)
         VHlavnimOkne(Sub(hlavni)
                          Dim sluzba As New frmUkony With {.ID = 0, .RozhodnutiID = smlouva.ID}
                          ' until issue 15's Boolean→CheckState binding lands, the day boxes take their stored flags this way
@@ -144,8 +145,14 @@ Public Class EditWindowTests
                          sluzba.cmbUkon2.EditValue = obed.ID
                          Assert.Equal(obed.BEZNACENA.Value, Decimal.Parse(sluzba.txtCena.Text))
                          Assert.Equal(CStr(obed.CAS), sluzba.txtCAS.Text)
-                         sluzba.panCudliky.cmdZrusit.PerformClick()
+                         sluzba.cmbUkon2.EditValue = nakup.ID
+                         sluzba.panCudliky.cmdOK.PerformClick()
+                         Assert.True(sluzba.IsDisposed)
                      End Sub)
+        Dim ulozena = mod9.GetAnotherContext().UKONies.Single(Function(u) u.ROZHODNUTI = smlouva.ID)
+        Assert.Equal(nakup.ID, ulozena.UKON)
+        Assert.Equal(nakup.BEZNACENA, ulozena.CENA)
+        Assert.Equal(-1S, ulozena.ZAKOLIK.Value)
     End Sub
 
     <Fact>
