@@ -1,4 +1,4 @@
-Imports System.Reflection
+﻿Imports System.Reflection
 Imports System.Windows.Forms
 Imports PELVALIX
 Imports Xunit
@@ -48,7 +48,14 @@ Public Class EditWindowTests
             End Using
             Zavirej(Sub() akce(hlavni))
         Finally
-            Zavirej(Sub() hlavni.Close())
+            Zavirej(Sub()
+                        ' the main window's and the dashboard's workers hand their results to the window (Invoke): let them finish first
+                        Dim konec = Now.AddSeconds(1)
+                        While Now < konec
+                            Application.DoEvents()
+                        End While
+                        hlavni.Close()
+                    End Sub)
             modStart.SaveToRegistry("UsedServer", ulozenyServer)
             Threading.Thread.CurrentThread.CurrentCulture = kultura
         End Try
@@ -134,13 +141,6 @@ Public Class EditWindowTests
         Dim nakup = db.UKONs.First(Function(u) Not u.OBEDOVY)
         VHlavnimOkne(Sub(hlavni)
                          Dim sluzba As New frmUkony With {.ID = 0, .RozhodnutiID = smlouva.ID}
-                         ' until issue 15's Boolean→CheckState binding lands, the day boxes take their stored flags this way
-                         For Each den In sluzba.fraMaska.Controls.OfType(Of CheckBox)
-                             For Each vazba As Binding In den.DataBindings
-                                 AddHandler vazba.Format, Sub(s, e) If TypeOf e.Value Is Boolean Then e.Value = If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked)
-                                 AddHandler vazba.Parse, Sub(s, e) If TypeOf e.Value Is CheckState Then e.Value = (CType(e.Value, CheckState) = CheckState.Checked)
-                             Next
-                         Next
                          sluzba.Show()
                          sluzba.cmbUkon2.EditValue = obed.ID
                          Assert.Equal(obed.BEZNACENA.Value, Decimal.Parse(sluzba.txtCena.Text))
