@@ -660,8 +660,14 @@ Namespace DevExpress.XtraEditors
     ''' <summary>A track bar: the value is an Integer between Minimum and Maximum.</summary>
     Public Class TrackBarControl
         Inherits BaseEdit
+        Implements ISupportInitialize
 
         Private ReadOnly fBar As TrackBar
+
+        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
+        End Sub
+        Public Sub EndInit() Implements ISupportInitialize.EndInit
+        End Sub
 
         Public Event ValueChanged As EventHandler
         Public Event Scroll As EventHandler
