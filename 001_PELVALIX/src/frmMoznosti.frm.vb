@@ -17,6 +17,7 @@ Partial Friend Class frmMoznosti
 
             With myUserSettings
                 .podporalogin = txtPodpora.Text
+                .proxy = txtProxy.Text
 
                 ' CSng and CDec throw on text that is not a number. Control then jumps to the
                 ' Catch, so the later fields are not assigned and neither SaveDBConfig nor .Save
@@ -274,6 +275,7 @@ Partial Friend Class frmMoznosti
         Center(Me)
 
         Me.txtPodpora.Text = myUserSettings.podporalogin
+        Me.txtProxy.Text = myUserSettings.proxy
 
         Me.txtALeft.Text = CStr(myUserSettings.aleft)
         Me.txtATop.Text = CStr(myUserSettings.atop)
