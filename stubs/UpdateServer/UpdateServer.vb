@@ -13,6 +13,12 @@
 '   maps.googleapis.com/maps/api/geocode/xml?address=A        -> the coordinates of A from data\maps.txt
 '   maps.googleapis.com/maps/api/elevation/xml?locations=L,G  -> the altitude of the place at L,G from data\maps.txt
 ' data\maps.txt: one place a line, "address;latitude;longitude;altitude in metres" (# starts a comment).
+' It also stands in for the maker's servers that 001 asks (through its own proxy setting): the new-version check's
+' www.updates-server.example (the answers of the update server), and over https, for the database's service broker GUID G:
+'   download.sluzba-vyrobce.example/faktura.php?dbguid=G  -> the links of G's unpaid invoices, separated by |, or "Ok"
+'   download.sluzba-vyrobce.example/faktury/F             -> the invoice PDF data\faktury\F
+'   skoleni.sluzba-vyrobce.example/lecture.php?dbguid=G   -> the date of G's last training (dd/MM/yyyy), or "Ok"
+' data\faktury.txt: one unpaid invoice a line, "G;F"; data\skoleni.txt: "G;yyyy-MM-dd" (or +N/-N days from today).
 Imports System.IO
 Imports System.Net
 Imports System.Net.Security
@@ -45,6 +51,10 @@ Public Class UpdateServer
 
     Public Const ServerHost As String = "updates.example"
     Public Const MapsHost As String = "maps.googleapis.com"
+    Public Const InvoiceHost As String = "download.sluzba-vyrobce.example"
+    Public Const TrainingHost As String = "skoleni.sluzba-vyrobce.example"
+    ''' <summary>The hosts answered over https (CONNECT): the names of the stand-in's certificate.</summary>
+    Public Shared ReadOnly TlsHosts() As String = {ServerHost, "www." & ServerHost, InvoiceHost, TrainingHost}
     Private Const PfxPassword As String = "updates.example"
     Private Const SessionCookie As String = "standin_session"
 
@@ -61,6 +71,9 @@ Public Class UpdateServer
         hosts(ServerHost) = AddressOf AnswerUpdates
         hosts("www." & ServerHost) = AddressOf AnswerUpdates
         hosts(MapsHost) = AddressOf AnswerMaps
+        hosts("www.updates-server.example") = AddressOf AnswerUpdates
+        hosts(InvoiceHost) = AddressOf AnswerInvoices
+        hosts(TrainingHost) = AddressOf AnswerTraining
     End Sub
 
     Public ReadOnly Property Port As Integer
@@ -107,11 +120,14 @@ Public Class UpdateServer
 
     Private Function LoadOrCreateCertificate() As X509Certificate2
         Dim pfx As String = Path.Combine(dataDir, ServerHost & ".pfx")
-        If Not File.Exists(pfx) Then
+        Dim names As String = Path.Combine(dataDir, ServerHost & ".hosts")
+        ' made again when an earlier one lacks a host served now
+        If Not File.Exists(pfx) OrElse Not File.Exists(names) OrElse File.ReadAllText(names) <> String.Join(",", TlsHosts) Then
             Dim key As String = Path.Combine(dataDir, ServerHost & ".key")
             RunOpenSsl("req -x509 -newkey rsa:2048 -nodes -days 3650 -subj /CN=www." & ServerHost &
-                       " -addext subjectAltName=DNS:" & ServerHost & ",DNS:www." & ServerHost &
+                       " -addext subjectAltName=" & String.Join(",", TlsHosts.Select(Function(h) "DNS:" & h)) &
                        " -keyout """ & key & """ -out """ & CertificatePemPath & """")
+            File.WriteAllText(names, String.Join(",", TlsHosts))
             ' Mono's TLS (BoringSSL) reads only the older PKCS#12 encryption
             RunOpenSsl("pkcs12 -export -certpbe PBE-SHA1-3DES -keypbe PBE-SHA1-3DES -macalg sha1 -passout pass:" & PfxPassword &
                        " -inkey """ & key & """ -in """ & CertificatePemPath & """ -out """ & pfx & """")
@@ -145,10 +161,10 @@ Public Class UpdateServer
                 If req Is Nothing Then Return
                 Dim host As String = Nothing
                 If req.Method = "CONNECT" Then
-                    ' TLS only for the update server, whose certificate the stand-in has
+                    ' TLS only for the hosts of the stand-in's certificate
                     host = req.Target.Split(":"c)(0)
-                    If Not IsServerHost(host) Then
-                        WriteResponse(stream, "502 Bad Gateway", "text/plain", Encoding.UTF8.GetBytes("Only " & ServerHost & " is served here over https"), Nothing)
+                    If Not TlsHosts.Contains(host.ToLowerInvariant()) Then
+                        WriteResponse(stream, "502 Bad Gateway", "text/plain", Encoding.UTF8.GetBytes("Only " & String.Join(", ", TlsHosts) & " are served here over https"), Nothing)
                         Return
                     End If
                     WriteAscii(stream, "HTTP/1.1 200 Connection established" & vbCrLf & vbCrLf)
@@ -166,10 +182,6 @@ Public Class UpdateServer
         End Try
     End Sub
 
-    Private Shared Function IsServerHost(ByVal host As String) As Boolean
-        host = host.ToLowerInvariant()
-        Return host = ServerHost OrElse host = "www." & ServerHost
-    End Function
 
     Private Shared Function ReadRequest(ByVal stream As Stream) As Request
         Dim head As New StringBuilder
@@ -297,6 +309,46 @@ Public Class UpdateServer
         End Select
     End Sub
 
+    ''' <summary>The maker's invoice server: the links of the database's unpaid invoices (data\faktury.txt) and their PDFs.</summary>
+    Private Sub AnswerInvoices(ByVal stream As Stream, ByVal req As Request, ByVal pathAndQuery As String)
+        Dim q As Integer = pathAndQuery.IndexOf("?"c)
+        Dim pagePath As String = If(q < 0, pathAndQuery, pathAndQuery.Substring(0, q))
+        Dim dbguid As String = Value(ParseForm(If(q < 0, "", pathAndQuery.Substring(q + 1))), "dbguid")
+        If pagePath.Equals("/faktura.php", StringComparison.OrdinalIgnoreCase) Then
+            Dim links As New List(Of String)
+            Dim file As String = Path.Combine(dataDir, "faktury.txt")
+            If dbguid <> "" AndAlso IO.File.Exists(file) Then
+                For Each line As String In IO.File.ReadAllLines(file)
+                    Dim kv() As String = line.Split(New Char() {";"c}, 2)
+                    If Not line.StartsWith("#") AndAlso kv.Length = 2 AndAlso kv(0).Trim().Equals(dbguid, StringComparison.OrdinalIgnoreCase) Then
+                        links.Add("https://" & InvoiceHost & "/faktury/" & Uri.EscapeDataString(kv(1).Trim()))
+                    End If
+                Next
+            End If
+            WriteText(stream, "200 OK", If(links.Count = 0, "Ok", String.Join("|", links)))
+            Return
+        End If
+        Dim name As String = Uri.UnescapeDataString(pagePath.Substring(pagePath.LastIndexOf("/"c) + 1))
+        Dim pdf As String = Path.Combine(dataDir, "faktury", name)
+        If pagePath.StartsWith("/faktury/", StringComparison.OrdinalIgnoreCase) AndAlso name.Trim("."c) <> "" AndAlso
+           name.IndexOfAny(Path.GetInvalidFileNameChars()) < 0 AndAlso IO.File.Exists(pdf) Then
+            WriteResponse(stream, "200 OK", "application/pdf", IO.File.ReadAllBytes(pdf), Nothing)
+        Else
+            WriteText(stream, "404 Not Found", "Stránka neexistuje")
+        End If
+    End Sub
+
+    ''' <summary>The maker's training server: the date of the database's last training (data\skoleni.txt) as dd/MM/yyyy.</summary>
+    Private Sub AnswerTraining(ByVal stream As Stream, ByVal req As Request, ByVal pathAndQuery As String)
+        Dim q As Integer = pathAndQuery.IndexOf("?"c)
+        If Not If(q < 0, pathAndQuery, pathAndQuery.Substring(0, q)).Equals("/lecture.php", StringComparison.OrdinalIgnoreCase) Then
+            WriteText(stream, "404 Not Found", "Stránka neexistuje")
+            Return
+        End If
+        Dim day As String = DateOf(LookUp("skoleni.txt", Value(ParseForm(If(q < 0, "", pathAndQuery.Substring(q + 1))), "dbguid")))
+        WriteText(stream, "200 OK", If(day Is Nothing, "Ok", day.Substring(8, 2) & "/" & day.Substring(5, 2) & "/" & day.Substring(0, 4)))
+    End Sub
+
     ''' <summary>The places of data\maps.txt: address, latitude, longitude, altitude.</summary>
     Private Function Places() As List(Of Tuple(Of String, Double, Double, Double))
         Dim result As New List(Of Tuple(Of String, Double, Double, Double))
@@ -347,7 +399,11 @@ Public Class UpdateServer
     End Function
 
     Private Function SupportEnd(ByVal user As String) As String
-        Dim value As String = LookUp("podpora.txt", user)
+        Return DateOf(LookUp("podpora.txt", user))
+    End Function
+
+    ' a data file's date: yyyy-MM-dd as written, or +N/-N days from today
+    Private Shared Function DateOf(ByVal value As String) As String
         If value Is Nothing Then Return Nothing
         If value.StartsWith("+") OrElse value.StartsWith("-") Then
             Return Date.Today.AddDays(CInt(value)).ToString("yyyy-MM-dd")
