@@ -27,7 +27,7 @@ Public Class frmBasicEdit
     ''' </summary>
     Protected Overridable Function prepareToSave() As Boolean
         ''tyto musíme mít informaci už v edit formu a současně ve frmStart (object je global entita, jejich refresh ma byt provaden ve vstupnich objektech,: tj. frmStart )
-        Return False
+        Return True
     End Function
 
     ''' <summary>
@@ -37,12 +37,15 @@ Public Class frmBasicEdit
     ''' </summary>
     Protected Overridable Function SaveData(Optional ByVal AndClose As Boolean = True) As Boolean
         ' A form without its own save stores the record it edits, its field tatoEntita that the ID
-        ' setter fills; a new one (ID 0) is queued for insert first.
+        ' setter fills, unless its prepareToSave refuses; a new one (ID 0) is queued for insert first.
         Dim pole As FieldInfo = Me.GetType.GetField("tatoEntita", BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public Or BindingFlags.IgnoreCase)
         If pole Is Nothing OrElse myContext Is Nothing Then Return False
-        If Not prepareToSave() Then Return False
-        Dim entita As Object = pole.GetValue(Me)
-        If entita Is Nothing Then Return False
+        Dim entita As Object = Nothing
+        If prepareToSave() Then entita = pole.GetValue(Me)
+        If entita Is Nothing Then
+            ClosedByButton = False
+            Return False
+        End If
         If Me.ID = 0 AndAlso Not myContext.GetChangeSet.Inserts.Contains(entita) Then myContext.GetTable(entita.GetType).InsertOnSubmit(entita)
         If Not SaveToDB(myContext, True, True) Then
             ClosedByButton = False
@@ -109,6 +112,110 @@ Public Class frmBasicEdit
 
     Private Sub frmBasicEdit_Load(sender As Object, e As EventArgs) Handles Me.Load
     End Sub
+
+    ''' <summary>
+    ''' Mono's Binding does less than .NET's: it drops the constructor's formattingEnabled (so format strings are not
+    ''' applied and a value that can't be written throws), hands DBNull for an empty control to Parse handlers and fields
+    ''' where .NET gives Nothing, turns no value into the type under a Nullable (a SpinEdit's Decimal into Byte?), no
+    ''' formatted text ("35,00 Kč") into a number and no Boolean into a CheckState. Each binding of the form, also one
+    ''' added later, is given that here, before the controls' handles (made after the form's) first show a value.
+    ''' </summary>
+    Protected Overrides Sub OnHandleCreated(e As EventArgs)
+        VazbyJakoNET(Me)
+        MyBase.OnHandleCreated(e)
+    End Sub
+
+    Private Sub VazbyJakoNET(control As Control)
+        RemoveHandler control.DataBindings.CollectionChanged, AddressOf VazbaPridana
+        AddHandler control.DataBindings.CollectionChanged, AddressOf VazbaPridana
+        For Each b As Binding In control.DataBindings
+            VazbaPridana(Nothing, New ComponentModel.CollectionChangeEventArgs(ComponentModel.CollectionChangeAction.Add, b))
+        Next
+        If control.DataBindings.Count > 0 AndAlso control.BindingContext IsNot Nothing Then
+            ' Mono's BindingContext getter keeps the parent's context without raising BindingContextChanged, so designer
+            ' bindings under an MDI child never find their BindingSource: emptying it raises that change.
+            control.BindingContext = Nothing
+        End If
+        For Each child As Control In control.Controls
+            VazbyJakoNET(child)
+        Next
+    End Sub
+
+    Private Shared Sub VazbaPridana(sender As Object, e As ComponentModel.CollectionChangeEventArgs)
+        Dim b = TryCast(e.Element, Binding)
+        If b Is Nothing OrElse e.Action <> ComponentModel.CollectionChangeAction.Add Then Exit Sub
+        b.FormattingEnabled = True
+        RemoveHandler b.Format, AddressOf FormatJakoNET
+        AddHandler b.Format, AddressOf FormatJakoNET
+        RemoveHandler b.Parse, AddressOf ParseJakoNET
+        AddHandler b.Parse, AddressOf ParseJakoNET
+    End Sub
+
+    Private Shared Sub FormatJakoNET(sender As Object, e As ConvertEventArgs)
+        If e.DesiredType Is GetType(CheckState) AndAlso Not TypeOf e.Value Is CheckState Then
+            e.Value = If(TypeOf e.Value Is Boolean, If(CBool(e.Value), CheckState.Checked, CheckState.Unchecked), CheckState.Indeterminate)
+        ElseIf e.DesiredType Is GetType(String) AndAlso TypeOf e.Value Is IFormattable AndAlso DirectCast(sender, Binding).FormatString = "" Then
+            ' Without a format string .NET shows the value through its type converter (a date without its midnight).
+            e.Value = ComponentModel.TypeDescriptor.GetConverter(e.Value).ConvertToString(e.Value)
+        End If
+    End Sub
+
+    Private Shared Sub ParseJakoNET(sender As Object, e As ConvertEventArgs)
+        Dim typ = If(Nullable.GetUnderlyingType(e.DesiredType), e.DesiredType)
+        Dim cislo As Decimal
+        If TypeOf e.Value Is CheckState Then
+            e.Value = If(CType(e.Value, CheckState) = CheckState.Indeterminate, Nothing, CObj(CType(e.Value, CheckState) = CheckState.Checked))
+        ElseIf TypeOf e.Value Is String AndAlso Type.GetTypeCode(typ) >= TypeCode.SByte AndAlso Type.GetTypeCode(typ) <= TypeCode.Decimal AndAlso
+               Decimal.TryParse(CStr(e.Value), Globalization.NumberStyles.Any, If(DirectCast(sender, Binding).FormatInfo, Globalization.CultureInfo.CurrentCulture), cislo) Then
+            e.Value = cislo
+        End If
+        If TypeOf e.Value Is DBNull AndAlso (typ IsNot e.DesiredType OrElse Not typ.IsValueType) Then
+            e.Value = Nothing
+        ElseIf TypeOf e.Value Is IConvertible AndAlso Not TypeOf e.Value Is String AndAlso Not TypeOf e.Value Is DBNull AndAlso
+               Not typ.IsInstanceOfType(e.Value) AndAlso GetType(IConvertible).IsAssignableFrom(typ) Then
+            e.Value = Convert.ChangeType(e.Value, typ)
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' A form taken out of the main window (MdiParent = Nothing, to be shown with ShowDialog) keeps on Mono the handlers
+    ''' of its MDI window manager, which throw when its title, size, place or visibility changes: they are taken off first.
+    ''' </summary>
+    Public Shadows Property MdiParent As Form
+        Get
+            Return MyBase.MdiParent
+        End Get
+        Set(value As Form)
+            Dim spravce = GetType(Form).GetField("window_manager", BindingFlags.Instance Or BindingFlags.NonPublic)?.GetValue(Me)
+            If value Is Nothing AndAlso spravce IsNot Nothing AndAlso MyBase.MdiParent IsNot Nothing Then
+                For Each udalost In {"TextChanged", "SizeChanged", "LocationChanged", "VisibleChanged"}
+                    GetType(Control).GetEvent(udalost).RemoveEventHandler(Me, [Delegate].CreateDelegate(GetType(EventHandler), spravce, "Form" & udalost & "Handler"))
+                Next
+            End If
+            MyBase.MdiParent = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Mono's ContainerControl.Validate validates nothing. As on .NET, the focused control and the controls around it
+    ''' raise Validating (which writes what was typed into their bindings) and Validated; False when one cancels.
+    ''' </summary>
+    Public Shadows Function Validate() As Boolean
+        Dim c As Control = Me.ActiveControl
+        While TypeOf c Is ContainerControl AndAlso DirectCast(c, ContainerControl).ActiveControl IsNot Nothing
+            c = DirectCast(c, ContainerControl).ActiveControl
+        End While
+        While c IsNot Nothing AndAlso c IsNot Me
+            If c.CausesValidation Then
+                Dim e As New ComponentModel.CancelEventArgs
+                GetType(Control).GetMethod("OnValidating", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {e})
+                If e.Cancel Then Return False
+                GetType(Control).GetMethod("OnValidated", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(c, {EventArgs.Empty})
+            End If
+            c = c.Parent
+        End While
+        Return True
+    End Function
 
     Private Sub panCudliky_okClicked() Handles panCudliky.okClicked
         If Me.Validate Then

@@ -267,6 +267,8 @@ Namespace SqlServer
             End Using
             For k = 0 To types.Count - 1
                 Dim t = types(k)
+                ' bytes stay bytes (SUBSTRING of a varbinary column is typed as text by its name)
+                If t IsNot Nothing AndAlso t.Kind <> TypeKind.VarBinary AndAlso rows.Any(Function(r) TypeOf r(k) Is Byte()) Then t = New SqlType(TypeKind.VarBinary, -1)
                 If t Is Nothing Then
                     For Each row In rows
                         Dim vt = SqlType.FromValue(row(k))
@@ -1020,11 +1022,13 @@ Namespace SqlServer
 
         Private Function FindTables(toks As List(Of Tok)) As List(Of String)
             Dim t = Tables()
-            ' the tables named after FROM, JOIN, INTO, UPDATE (also as [dbo].[x]) come first: they decide a column's type before a
-            ' column that only bears a table's name (PECE.CISOBEDA) brings in that table
+            ' a name after "alias." or "AS" is a column or an alias (PECE's CISOBEDA), not the table of that name; "dbo." still names a table.
+            ' The tables named after FROM, JOIN, INTO, UPDATE (also as [dbo].[x]) come first: they decide a column's type.
             Dim named = Function(i As Integer) i > 0 AndAlso (toks(i - 1).IsWord("FROM", "JOIN", "INTO", "UPDATE") OrElse
                                                              (i > 2 AndAlso toks(i - 1).Kind = TokKind.Dot AndAlso toks(i - 3).IsWord("FROM", "JOIN", "INTO", "UPDATE")))
-            Dim found = toks.Select(Function(x, i) Tuple.Create(x, i)).Where(Function(p) p.Item1.IsIdent AndAlso t.Contains(p.Item1.Name)).ToList()
+            Dim found = toks.Select(Function(x, i) Tuple.Create(x, i)).Where(Function(p) p.Item1.IsIdent AndAlso t.Contains(p.Item1.Name) AndAlso
+                                        Not (p.Item2 >= 1 AndAlso toks(p.Item2 - 1).IsWord("AS")) AndAlso
+                                        Not (p.Item2 >= 2 AndAlso toks(p.Item2 - 1).Kind = TokKind.Dot AndAlso Not String.Equals(toks(p.Item2 - 2).Name, "dbo", StringComparison.OrdinalIgnoreCase))).ToList()
             Return found.Where(Function(p) named(p.Item2)).Concat(found.Where(Function(p) Not named(p.Item2))).
                 Select(Function(p) p.Item1.Name).Distinct(StringComparer.OrdinalIgnoreCase).ToList()
         End Function
