@@ -27,6 +27,10 @@ INSERT INTO KRAJE (ZKRATKA, NAZEV, KRAJSKEMESTO) VALUES ('B', 'Jihomoravský', '
 INSERT INTO KRAJE (ZKRATKA, NAZEV, KRAJSKEMESTO) VALUES ('Z', 'Zlínský', 'Zlín')
 INSERT INTO KRAJE (ZKRATKA, NAZEV, KRAJSKEMESTO) VALUES ('J', 'Vysočina', 'Jihlava')
 GO
+-- The provider's configuration (KONFIGURACE, read by LoadDBConfig) as upgrade steps 4226, 4227 and 4229 leave it, which the version
+-- stamp skips: the receipt and invoice signature captions and empty payment-slip texts; every other setting keeps its default.
+INSERT INTO KONFIGURACE (DATA) VALUES ('<clsKonfigurace><StvrzenkaTextVlevo /><StvrzenkaTextVpravo>Přijal:</StvrzenkaTextVpravo><FakturaTextVlevo>Vystavil:</FakturaTextVlevo><FakturaTextVpravo>Razítko:</FakturaTextVpravo><SlozenkaUcelPlatby /><SlozenkaZpravaProPrijemce /></clsKonfigurace>')
+GO
 -- Kinds of social service (OK-Poskytovatel): the program's own code list modOKPoskytovatel.DruhSocialniSluzbyEnum
 -- (ID = the code that the MPSV menus and exports select by, e.g. 4 care service, 8 respite care), with the paragraph
 -- of the social services act. The provider is a care service (4) with its region, so frmKraje does not open; its
@@ -111,6 +115,18 @@ INSERT INTO PLACENI (PLACENI) VALUES ('SIPO')
 INSERT INTO OKPCILOVA (NAZEV, NABIZET, VYCHOZI) VALUES ('Senioři', 1, 1)
 INSERT INTO OKPCILOVA (NAZEV, NABIZET, VYCHOZI) VALUES ('Osoby se zdravotním postižením', 1, 0)
 INSERT INTO OKPCILOVA (NAZEV, NABIZET, VYCHOZI) VALUES ('Osoby s chronickým onemocněním', 1, 0)
+-- The subsistence minima (životní minimum) for food by age band (DOLNI to HORNI years, the last band open) and for the household by
+-- number of persons (5 stands for five and more): the registers ZivMinVyziva and ZivMinDomacnost only change amounts, add no rows.
+INSERT INTO ZMVYZIVA (CASTKA, DOLNI, HORNI) VALUES (1600, 0, 6)
+INSERT INTO ZMVYZIVA (CASTKA, DOLNI, HORNI) VALUES (1780, 6, 10)
+INSERT INTO ZMVYZIVA (CASTKA, DOLNI, HORNI) VALUES (2110, 10, 15)
+INSERT INTO ZMVYZIVA (CASTKA, DOLNI, HORNI) VALUES (2320, 15, 26)
+INSERT INTO ZMVYZIVA (CASTKA, DOLNI, HORNI) VALUES (2160, 26, NULL)
+INSERT INTO ZMDOMACNOST (CASTKA, POCET) VALUES (2060, 1)
+INSERT INTO ZMDOMACNOST (CASTKA, POCET) VALUES (2680, 2)
+INSERT INTO ZMDOMACNOST (CASTKA, POCET) VALUES (3330, 3)
+INSERT INTO ZMDOMACNOST (CASTKA, POCET) VALUES (3330, 4)
+INSERT INTO ZMDOMACNOST (CASTKA, POCET) VALUES (3670, 5)
 GO
 -- A few services of the service register (UKON).
 INSERT INTO UKON (BEZNACENA, CENAOBEDA, CISLO, JEDNOTKA, LIMITCENA, NAZEV, OBEDOVY, POUZELENKA, ROZVOZSOLO, ZKRATKA, JEDNOTKA_NA_STVRZENCE, CAS,

@@ -662,12 +662,14 @@ Namespace DevExpress.XtraEditors
         Inherits BaseEdit
         Implements ISupportInitialize
 
-        Private ReadOnly fBar As TrackBar
-
+        ''' <summary>Designer code brackets the setup with these; the bar takes its values as they come.</summary>
         Public Sub BeginInit() Implements ISupportInitialize.BeginInit
         End Sub
+
         Public Sub EndInit() Implements ISupportInitialize.EndInit
         End Sub
+
+        Private ReadOnly fBar As TrackBar
 
         Public Event ValueChanged As EventHandler
         Public Event Scroll As EventHandler
