@@ -38,8 +38,10 @@ Public Class ZpravyProgramTests
 
         ' frmSchranka.NactiPostu with the inbox's default filter (current events)
         Dim filtr As New UdalostiFiltr
-        Dim posta = db.SpMsgUdalosti(modul.UserName, filtr.Status, filtr.Involve, filtr.Skupina1, filtr.Skupina2)
-        Assert.Equal({"Kontrola u Nováků"}, posta.Select(Function(u) u.PREDMET).ToArray())
+        Dim posta = db.SpMsgUdalosti(modul.UserName, filtr.Status, filtr.Involve, filtr.Skupina1, filtr.Skupina2).Single()
+        Assert.Equal("Kontrola u Nováků", posta.PREDMET)
+        ' the importance as the inbox's column shows it (CreateGridColumnSchrankaZavaznost); a system event is a note
+        Assert.Equal("poznámka", posta.ZAVAZNOST_TEXT)
 
         ' frmSchranka.btnTisk_Click's "Nadcházející události"
         mod9.ZobrazReport(New rptMsgAktualni() With {.ReportName = "Nadcházející události"}, String.Format("spPrintMsgAktualni '{0}'", modul.UserName.Replace("'", "''")))
