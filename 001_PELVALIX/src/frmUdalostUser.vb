@@ -396,6 +396,10 @@ Public Class frmUdalostUser
             If tatoEntita.ID = 0 Then
                 Dim bs As BindingSource = New BindingSource
                 bs.DataSource = tatoEntita
+                ' From a client's or worker's card this runs before Load, while bsInvolve still lacks the DataMember
+                ' Mono's BindingSource drops (see Load).
+                bsInvolve.DataSource = Nothing
+                bsInvolve.DataMember = NameOf(tatoEntita.MSG_INVOLVEs)
                 bsInvolve.DataSource = bs
             End If
 
