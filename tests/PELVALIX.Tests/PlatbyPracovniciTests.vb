@@ -171,4 +171,14 @@ Public Class PlatbyPracovniciTests
         Assert.Equal(New Date(2026, 12, 1), volby.DatumOd)
     End Sub
 
+    <Fact>
+    Public Sub ANewEventFromTheWorkerCardConcernsTheWorker()
+        ' D1: the card's Nová… on its events tab links the worker before the event window is shown (btnMsgNova_Click)
+        Dim udalost As New frmUdalostUser With {.ID = 0}
+        udalost.PridatInvolve(Nothing, mod9.GetAnotherContext().PRACOVNIKs.Single(Function(p) p.ID = horakova))
+        udalost.Show()
+        Assert.Equal("Horáková Eva", udalost.grdInvolveView.GetRowCellDisplayText(0, udalost.colInvolveJmeno))
+        udalost.Dispose()
+    End Sub
+
 End Class
