@@ -897,6 +897,7 @@ Namespace DevExpress.XtraEditors
     Public Class PopupBaseEdit
         Inherits ButtonEdit
         Implements DevExpress.Utils.Win.IPopupControl
+        Implements IMessageFilter
 
         Private fPopupForm As DevExpress.XtraEditors.Popup.PopupBaseForm
         Private fClosing As Boolean
@@ -1004,6 +1005,7 @@ Namespace DevExpress.XtraEditors
             f.Location = p
             fPopupForm = f
             AddHandler f.Deactivate, AddressOf PopupForm_Deactivate
+            Application.AddMessageFilter(Me)
             f.Show(FindForm())
             RaiseEvent Popup(Me, EventArgs.Empty)
             Properties.RaisePopup(Me, EventArgs.Empty)
@@ -1014,6 +1016,16 @@ Namespace DevExpress.XtraEditors
         Private Sub PopupForm_Deactivate(sender As Object, e As EventArgs)
             If Not fClosing Then ClosePopupCore(False)
         End Sub
+
+        ''' <summary>As a drop-down does, the open popup closes without its value when a mouse button goes down outside it
+        ''' and this editor (where no window manager moves the focus, no Deactivate comes).</summary>
+        Private Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+            If m.Msg = &H201 OrElse m.Msg = &H204 OrElse m.Msg = &H207 OrElse m.Msg = &HA1 OrElse m.Msg = &HA4 OrElse m.Msg = &HA7 Then
+                Dim c = Control.FromChildHandle(m.HWnd)
+                If c Is Nothing OrElse (c.TopLevelControl IsNot fPopupForm AndAlso c IsNot Me AndAlso Not Contains(c)) Then CancelPopup()
+            End If
+            Return False
+        End Function
 
         ''' <summary>Closes the popup taking its value.</summary>
         Public Sub ClosePopup()
@@ -1035,6 +1047,7 @@ Namespace DevExpress.XtraEditors
             Try
                 Dim value = If(accept, GetPopupValue(), EditValue)
                 Dim f = fPopupForm
+                Application.RemoveMessageFilter(Me)
                 f.Hide()
                 Dim ce As New CloseUpEventArgs(value, accept)
                 RaiseEvent CloseUp(Me, ce)
