@@ -48,6 +48,8 @@ Public Class frmKSSPolozka
         ' tatoEntita must already be set through ID by now, because the form binds to whatever it
         ' holds at this point.
         bsData.DataSource = tatoEntita
+        ' Mono's BindingSource drops the designer's DataMember of a BindingSource whose source still initialises.
+        bsPomucky.DataMember = NameOf(tatoEntita.KSSPOLOZKYPOMUCKies)
 
         bsPomuckyZajisteni.DataSource = modul.CreateKSSPomuckyZajisteniDictionary
 

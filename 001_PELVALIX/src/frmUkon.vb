@@ -50,6 +50,8 @@ Public Class frmUkon : Implements IEditForm
             PripojCombo(cmbKategorieF, Kategorie, "ID", "NAZEV", bsData, "OKPFAKULTATIVNI")
         End If
         bsData.DataSource = tatoEntita
+        ' Mono's BindingSource drops the designer's DataMember of a BindingSource whose source still initialises.
+        UKONHsBindingSource.DataMember = NameOf(tatoEntita.UKONHs)
 
         NastavMaxLength(Me)
     End Sub
