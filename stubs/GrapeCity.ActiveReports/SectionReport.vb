@@ -53,7 +53,21 @@ Namespace GrapeCity.ActiveReports
         Public ReadOnly Property StyleSheet As New StyleSheet
         Public ReadOnly Property Fields As FieldCollection
         Public ReadOnly Property CalculatedFields As FieldCollection
+        ''' <summary>The report's data. Assigning it fills the bound Fields with its columns at once (the programs read them before Run); Run reads the data again.</summary>
         Public Property DataSource As Object
+            Get
+                Return _dataSource
+            End Get
+            Set(value As Object)
+                _dataSource = value
+                Try
+                    OpenData()
+                Catch ex As Exception
+                    ' a source that can't be read yet (its query unset or failing) is read, and fails, at Run
+                End Try
+            End Set
+        End Property
+        Private _dataSource As Object
         Public Property DataMember As String = ""
         Public Property MasterReport As Boolean
         Public Property PrintWidth As Single = 6.5!
