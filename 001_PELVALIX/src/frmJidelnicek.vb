@@ -371,8 +371,8 @@ Partial Friend Class frmJidelnicek
         Loop
 
         ' The combo is editable, so the saved week is shown even when it is not among the listed
-        ' Mondays.
-        cmbDatum.Text = myuserSettings.jideldatum.ToShortDateString
+        ' Mondays. With no week saved yet the text stays empty and the default below applies.
+        If myuserSettings.jideldatum <> Date.MinValue Then cmbDatum.Text = myuserSettings.jideldatum.ToShortDateString
         If cmbDatum.Text = "" Then cmbDatum.SelectedIndex = 5
 
         Try

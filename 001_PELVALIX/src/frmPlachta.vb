@@ -26,8 +26,8 @@ Friend Class frmPlachta
     Private _prvniho, _posledniho As Date
     Private _pocetDnu As Integer
     ''' <summary>
-    ''' Set by the designer constructor and by Load. While true, Natazeni, RoztahniSloupce and the
-    ''' option and month handlers do nothing.
+    ''' Set by the designer constructor, by Load and while Natazeni turns counts into ticks. While true,
+    ''' Natazeni, RoztahniSloupce, the option and month handlers and a changed tick do nothing.
     ''' </summary>
     Private IsInitializing As Boolean
 
@@ -366,6 +366,15 @@ End With
                     If _pocetDnu = 31 Then dbgObedy.Rows.Add(dr.ID, dr.PRAJM, dr._1, dr._2, dr._3, dr._4, dr._5, dr._6, dr._7, dr._8, dr._9, dr._10, dr._11, dr._12, dr._13, dr._14, dr._15, dr._16, dr._17, dr._18, dr._19, dr._20, dr._21, dr._22, dr._23, dr._24, dr._25, dr._26, dr._27, dr._28, dr._29, dr._30, dr._31, 0)
                 Next
             End If
+            ' Mono's check box cell ticks only a Boolean (.NET also a number), so the loaded counts become ticks here,
+            ' without booking them again.
+            IsInitializing = True
+            For Each dr As DataGridViewRow In dbgObedy.Rows
+                For c = 1 To _pocetDnu
+                    dr.Cells(c.ToString).Value = dr.Cells(c.ToString).Value >= 1
+                Next
+            Next
+            IsInitializing = False
             ' This width was measured while autosizing was on; RoztahniSloupce starts from it.
             SirkaSloupcePrijmeni = dbgObedy.Columns("stravnik").Width
             dbgObedy.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
@@ -639,6 +648,7 @@ End With
     End Sub
 
     Private Sub dbgObedy_CellValueChanged(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles dbgObedy.CellValueChanged
+        If IsInitializing Then Exit Sub
         Dim clmn As DataGridViewCell = CType(sender, DataGridView).Rows(e.RowIndex).Cells(e.ColumnIndex)
 
         If TypeOf clmn Is DataGridViewCheckBoxCell Then

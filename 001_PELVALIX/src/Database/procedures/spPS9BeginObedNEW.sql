@@ -5,12 +5,13 @@
 -- @TypStravnika 0 (or empty) all, 1 clients, 2 workers, 3 outside diners; @Trasa the name of the route the meals went by;
 -- @Okrsek a prefix of the client's district (workers and outside diners have none and are left out by it); @JenPlatici 1
 -- only those with something to pay; @seznamID a comma-separated list of IDs (empty: any). ZAPLACENO sums the client's cash
--- book entries (POKLADNA) in the period.
+-- book entries (POKLADNA) in the period. PRACOVNIK tells what ID is: 0 a client, 1 a worker, 2 an outside diner (the agenda
+-- opens frmKalendar2, frmKalendarP or frmKalendarC by it).
 SELECT CAST(K.DVOJICE AS int) AS DVOJICE, 'K' AS ENTITA, K.ID AS ID, K.PRAJM AS PRAJM, K.TITUL AS TITUL, K.OSCIS AS OSCIS, K.ULICE AS ULICE, K.PSC AS PSC, K.MESTO AS MESTO,
   RIGHT('0' + CAST(MONTH(@DatumOd) AS varchar(2)), 2) + RIGHT(CAST(YEAR(@DatumOd) AS varchar(4)), 2) AS MESICROK,
   dbo.nahoru(M.DOVOZ, @Zaokrouhleni) AS NEOBEDY, dbo.nahoru(M.CENA, @Zaokrouhleni) AS OBEDY,
   dbo.nahoru(M.CENA + M.DOVOZ, @Zaokrouhleni) AS MAPLATIT, dbo.nahoru(M.CENA + M.DOVOZ, @Zaokrouhleni) AS BUDEPLATIT,
-  CAST(M.POCET AS money) AS POCET, K.JMENO AS JMENO, K.PRIJMENI AS PRIJMENI, CAST(M.CENA AS money) AS CENA, CAST(NULL AS int) AS PRACOVNIK,
+  CAST(M.POCET AS money) AS POCET, K.JMENO AS JMENO, K.PRIJMENI AS PRIJMENI, CAST(M.CENA AS money) AS CENA, CAST(0 AS int) AS PRACOVNIK,
   K.slozenka AS SLOZENKA, Z.PLACENI AS ZPUSOBUHRADY, K.RODNE AS RODNE, CAST(NULL AS varchar(1)) AS CJEDNACI,
   O.CISLO AS OKRSEK, O.ID AS OKRSEKID, O.NAZEV AS NAZEVOKRSKU, O.BARVA AS OKRSEK_BARVA,
   T.ID AS IDTRASY, CASE WHEN T.ID IS NULL THEN NULL ELSE T.NAZEV + '-' + ISNULL(CAST(K.PORADIVS AS varchar(3)), '') END AS NAZEVTRASY, T.BARVA AS TRASA_BARVA,
@@ -38,7 +39,7 @@ UNION ALL
 SELECT CAST(0 AS int), 'P', P.ID, P.PRAJM, P.TITUL, P.OSCIS, P.ULICE, P.PSC, P.MESTO,
   RIGHT('0' + CAST(MONTH(@DatumOd) AS varchar(2)), 2) + RIGHT(CAST(YEAR(@DatumOd) AS varchar(4)), 2),
   0, dbo.nahoru(M.CENA, @Zaokrouhleni), dbo.nahoru(M.CENA, @Zaokrouhleni), dbo.nahoru(M.CENA, @Zaokrouhleni),
-  CAST(M.POCET AS money), P.JMENO, P.PRIJMENI, CAST(M.CENA AS money), P.ID,
+  CAST(M.POCET AS money), P.JMENO, P.PRIJMENI, CAST(M.CENA AS money), 1,
   NULL, NULL, P.RODNE, NULL,
   NULL, NULL, NULL, NULL,
   T.ID, T.NAZEV, T.BARVA,
@@ -59,7 +60,7 @@ UNION ALL
 SELECT CAST(0 AS int), 'C', C.ID, C.PRAJM, NULL, C.OSCIS, C.ULICE, C.PSC, C.MESTO,
   RIGHT('0' + CAST(MONTH(@DatumOd) AS varchar(2)), 2) + RIGHT(CAST(YEAR(@DatumOd) AS varchar(4)), 2),
   0, dbo.nahoru(M.CENA, @Zaokrouhleni), dbo.nahoru(M.CENA, @Zaokrouhleni), dbo.nahoru(M.CENA, @Zaokrouhleni),
-  CAST(M.POCET AS money), C.JMENO, C.PRIJMENI, CAST(M.CENA AS money), NULL,
+  CAST(M.POCET AS money), C.JMENO, C.PRIJMENI, CAST(M.CENA AS money), 2,
   NULL, NULL, NULL, NULL,
   NULL, NULL, NULL, NULL,
   T.ID, T.NAZEV, T.BARVA,
