@@ -220,12 +220,16 @@ Friend Class frmPrevodka
         dbgData2.DataSource = VsechnyPohyby
 
         'Definice a vložení sloupců
+        ' Mono sizes an auto-sized column over the new row before giving that row the column's cell, so
+        ' the columns are added without it.
+        dbgData2.AllowUserToAddRows = False
         dbgData2.Columns.Add(VytvorSloupecCombo("ZBOZI", "Zboží", "SELECT ID, NAZEV FROM ZBOZI ORDER BY NAZEV"))
         dbgData2.Columns.Add(VytvorSloupec("POCET", "Počet", DataGridViewContentAlignment.MiddleRight, "", False))
         If Smer = SmerEnum.SMER_PUJCIT Then
             ' The rental price column is only added for loans and is shown in currency format.
             dbgData2.Columns.Add(VytvorSloupec("PUJCOVNE", "Půjčovné", DataGridViewContentAlignment.MiddleRight, "c", False))
         End If
+        dbgData2.AllowUserToAddRows = True
 
         If VizDoklad = "" Then
             txtDatum.Text = Today.ToShortDateString()

@@ -177,6 +177,9 @@ Friend Class frmPrijemka
         End If
 
 
+        ' Mono sizes an auto-sized column over the new row before giving that row the column's cell, so
+        ' the columns are added without it.
+        dbgData2.AllowUserToAddRows = False
         If typ = 1 Then
 
             dbgData2.Columns.Clear()
@@ -214,6 +217,7 @@ Friend Class frmPrijemka
             lblSoucty.Visible = False
             lblDodOdb.Text = "Odběratel:"
         End If
+        dbgData2.AllowUserToAddRows = True
 
     End Sub
 

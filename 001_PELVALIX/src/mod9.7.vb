@@ -182,6 +182,7 @@ Partial Public Module mod9
         Dim Obraz As New DataGridViewComboBoxColumn
 
         With Obraz
+            .CellTemplate = New ComboBunka
             .DataPropertyName = Nazev
             .DisplayMember = "value"
             .HeaderText = Popis
@@ -219,6 +220,7 @@ Partial Public Module mod9
         Dim Obraz As New DataGridViewComboBoxColumn
 
         With Obraz
+            .CellTemplate = New ComboBunka
             .DataPropertyName = Nazev
             .DisplayMember = "value"
             .HeaderText = Popis
@@ -417,3 +419,28 @@ Partial Public Module mod9
 
 
 End Module
+
+''' <summary>
+''' The cell of the combo columns of mod9 (VytvorSloupecCombo…; set first, as the column keeps its members in it): it keeps
+''' the chosen item's value (ValueMember) and shows the item's text (DisplayMember). Mono's own combo cell parses the shown
+''' text as the value, which fails for a key column and holds the grid on the cell, and shows the bare value.
+''' </summary>
+Public Class ComboBunka
+    Inherits DataGridViewComboBoxCell
+
+    Public Overrides Function ParseFormattedValue(formattedValue As Object, cellStyle As DataGridViewCellStyle, formattedValueTypeConverter As System.ComponentModel.TypeConverter, valueTypeConverter As System.ComponentModel.TypeConverter) As Object
+        Dim vyber = TryCast(DataGridView.EditingControl, ComboBox)
+        If vyber IsNot Nothing AndAlso vyber.SelectedValue IsNot Nothing Then Return vyber.SelectedValue
+        Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
+    End Function
+
+    Protected Overrides Function GetFormattedValue(value As Object, rowIndex As Integer, ByRef cellStyle As DataGridViewCellStyle, valueTypeConverter As System.ComponentModel.TypeConverter, formattedValueTypeConverter As System.ComponentModel.TypeConverter, context As DataGridViewDataErrorContexts) As Object
+        If value IsNot Nothing AndAlso TypeOf DataSource Is IEnumerable Then
+            For Each polozka In DirectCast(DataSource, IEnumerable)
+                Dim vlastnosti = System.ComponentModel.TypeDescriptor.GetProperties(polozka)
+                If Object.Equals(vlastnosti.Find(ValueMember, True).GetValue(polozka), value) Then Return vlastnosti.Find(DisplayMember, True).GetValue(polozka)
+            Next
+        End If
+        Return MyBase.GetFormattedValue(value, rowIndex, cellStyle, valueTypeConverter, formattedValueTypeConverter, context)
+    End Function
+End Class
