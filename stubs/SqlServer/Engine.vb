@@ -972,8 +972,9 @@ Namespace SqlServer
 
         Private Function FindTables(toks As List(Of Tok)) As List(Of String)
             Dim t = Tables()
-            ' a name after an alias ([t0].[CISOBEDA]) is a column, even where a table has that name; a table stands bare or after dbo.
-            Return toks.Where(Function(x, i) x.IsIdent AndAlso t.Contains(x.Name) AndAlso
+            ' a name after an alias ([t0].[CISOBEDA]) is a column and one after AS an alias, even where a table has that name; a
+            ' table stands bare or after dbo.
+            Return toks.Where(Function(x, i) x.IsIdent AndAlso t.Contains(x.Name) AndAlso Not (i > 0 AndAlso toks(i - 1).IsWord("AS")) AndAlso
                                   Not (i > 1 AndAlso toks(i - 1).Kind = TokKind.Dot AndAlso Not String.Equals(toks(i - 2).Name, "dbo", StringComparison.OrdinalIgnoreCase))).
                 Select(Function(x) x.Name).Distinct(StringComparer.OrdinalIgnoreCase).ToList()
         End Function
