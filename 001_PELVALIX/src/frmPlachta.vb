@@ -26,8 +26,8 @@ Friend Class frmPlachta
     Private _prvniho, _posledniho As Date
     Private _pocetDnu As Integer
     ''' <summary>
-    ''' Set by the designer constructor, by Load and while Natazeni turns counts into ticks. While true,
-    ''' Natazeni, RoztahniSloupce, the option and month handlers and a changed tick do nothing.
+    ''' Set by the designer constructor, by Load and while Natazeni loads the rows. While true, Natazeni,
+    ''' RoztahniSloupce, the option and month handlers and a changed tick do nothing.
     ''' </summary>
     Private IsInitializing As Boolean
 
@@ -331,6 +331,8 @@ End With
             ' AllCells sizes the name column to its longest entry. That width is stored below, and
             ' autosizing is then turned off so RoztahniSloupce can set widths by hand.
             dbgObedy.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.AllCells
+            ' Mono raises CellValueChanged for each cell a loaded row brings, so loading books nothing while this is set.
+            IsInitializing = True
             If PlachtaPro = Stravnici.Klienti_DleTras Then
                 ' The same PravaNaOkrsek("", False) value is passed to the print procedures, so
                 ' the screen and the printout rest on the same filter.
@@ -366,9 +368,7 @@ End With
                     If _pocetDnu = 31 Then dbgObedy.Rows.Add(dr.ID, dr.PRAJM, dr._1, dr._2, dr._3, dr._4, dr._5, dr._6, dr._7, dr._8, dr._9, dr._10, dr._11, dr._12, dr._13, dr._14, dr._15, dr._16, dr._17, dr._18, dr._19, dr._20, dr._21, dr._22, dr._23, dr._24, dr._25, dr._26, dr._27, dr._28, dr._29, dr._30, dr._31, 0)
                 Next
             End If
-            ' Mono's check box cell ticks only a Boolean (.NET also a number), so the loaded counts become ticks here,
-            ' without booking them again.
-            IsInitializing = True
+            ' Mono's check box cell ticks only a Boolean (.NET also a number), so the loaded counts become ticks.
             For Each dr As DataGridViewRow In dbgObedy.Rows
                 For c = 1 To _pocetDnu
                     dr.Cells(c.ToString).Value = dr.Cells(c.ToString).Value >= 1
