@@ -371,9 +371,9 @@ Partial Friend Class frmJidelnicek
         Loop
 
         ' The combo is editable, so the saved week is shown even when it is not among the listed
-        ' Mondays. With no week saved yet the text stays empty and the default below applies.
-        If myuserSettings.jideldatum <> Date.MinValue Then cmbDatum.Text = myuserSettings.jideldatum.ToShortDateString
-        If cmbDatum.Text = "" Then cmbDatum.SelectedIndex = 5
+        ' Mondays. With no week saved yet the next week is chosen.
+        cmbDatum.Text = myuserSettings.jideldatum.ToShortDateString
+        If myuserSettings.jideldatum = Date.MinValue Then cmbDatum.SelectedIndex = 5
 
         Try
             ' Monday plus 5 days is that week's Saturday, and its month and year go to
