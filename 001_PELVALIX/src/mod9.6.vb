@@ -124,11 +124,14 @@ Partial Public Module mod9
         combo.DataBindings.Clear()
         If IsNothing(comboListSource) = False Then
             Try
-                ' Any binding error is swallowed, which can leave the combo bound only in part.
-                combo.DataBindings.Add(New Binding("SelectedValue", DataSource, DataField, True, DataSourceUpdateMode.OnPropertyChanged))
+                ' Any binding error is swallowed, which can leave the combo bound only in part. An empty
+                ' DataField binds to no field: nothing is chosen until the caller chooses (Mono's Binding
+                ' throws on a member-less binding as the value changes).
+                If DataField <> "" Then combo.DataBindings.Add(New Binding("SelectedValue", DataSource, DataField, True, DataSourceUpdateMode.OnPropertyChanged))
                 combo.DataSource = bind
                 combo.DisplayMember = DisplayMember
                 combo.ValueMember = ValueMember
+                If DataField = "" Then combo.SelectedIndex = -1
             Catch ex As Exception
             End Try
         End If
