@@ -147,7 +147,8 @@ Namespace SqlServer
                     If c = "0"c AndAlso i + 1 < n AndAlso (sql(i + 1) = "x"c OrElse sql(i + 1) = "X"c) Then
                         j = i + 2
                         While j < n AndAlso Uri.IsHexDigit(sql(j)) : j += 1 : End While
-                        r.Add(New Tok(TokKind.Raw, "X'" & sql.Substring(i + 2, j - i - 2) & "'"))
+                        ' 0x0 is one byte: SQLite wants whole bytes (X'00')
+                        r.Add(New Tok(TokKind.Raw, "X'" & If((j - i) Mod 2 = 1, "0", "") & sql.Substring(i + 2, j - i - 2) & "'"))
                     Else
                         While j < n AndAlso (Char.IsDigit(sql(j)) OrElse sql(j) = "."c) : j += 1 : End While
                         If j < n AndAlso (sql(j) = "e"c OrElse sql(j) = "E"c) AndAlso j + 1 < n AndAlso (Char.IsDigit(sql(j + 1)) OrElse sql(j + 1) = "-"c OrElse sql(j + 1) = "+"c) Then
@@ -356,7 +357,8 @@ Namespace SqlServer
     ''' <summary>What the rewriter asks of the session: variables, column types and system values.</summary>
     Public Interface IRewriteContext
         Function VariableType(name As String) As SqlType
-        Function ColumnType(column As String) As SqlType
+        ''' <summary>A column's declared type; a qualified column (F.FORMA) first from the table or view its qualifier names.</summary>
+        Function ColumnType(column As String, Optional qualifier As String = Nothing) As SqlType
         Function SystemFunction(name As String, args As List(Of Object)) As Node
         ''' <summary>A user function with a body file: its parameter names, result type (may be Nothing) and body; Nothing when it has none.</summary>
         Function UserFunction(name As String) As UserFunctionBody
@@ -516,7 +518,13 @@ Namespace SqlServer
             If fn = "CAST" OrElse fn = "TRY_CAST" Then
                 Dim asAt = argNodes.FindLastIndex(Function(x) x.IsWord("AS"))
                 Dim typeText = Emit(argNodes.Skip(asAt + 1))
-                Return Call_("TSQL_CONVERT", One(Tok.Literal(typeText)), Rewrite(argNodes.Take(asAt).ToList()))
+                Dim value = Rewrite(argNodes.Take(asAt).ToList())
+                ' to binary: SQLite's own CAST … AS BLOB keeps the bytes of a substr/|| of blobs, which SQLite hands over as text
+                If typeText.TrimStart("["c).StartsWith("varbinary", StringComparison.OrdinalIgnoreCase) OrElse typeText.TrimStart("["c).StartsWith("binary", StringComparison.OrdinalIgnoreCase) Then
+                    value.Add(New Node(New Tok(TokKind.Word, "AS"))) : value.Add(New Node(New Tok(TokKind.Word, "BLOB")))
+                    value = Call_("CAST", value)
+                End If
+                Return Call_("TSQL_CONVERT", One(Tok.Literal(typeText)), value)
             End If
             Dim args = SplitArgs(argNodes)
             If fn = "CONVERT" OrElse fn = "TRY_CONVERT" Then
@@ -596,12 +604,30 @@ Namespace SqlServer
         ''' <summary>Turns T-SQL's string + into SQLite's || where an operand is text.</summary>
         Private Function Concatenation(nodes As List(Of Node)) As List(Of Node)
             If Not nodes.Any(Function(x) x.IsKind(TokKind.Op) AndAlso x.T.Text = "+") Then Return nodes
+            ' the branches of a CASE … END are expressions of their own (CASE WHEN … ELSE a + ' ' + b END)
+            Dim k = 0
+            While k < nodes.Count
+                If nodes(k).IsWord("CASE") Then
+                    Dim depth = 1, e = k + 1
+                    While e < nodes.Count
+                        If nodes(e).IsWord("CASE") Then depth += 1
+                        If nodes(e).IsWord("END") Then depth -= 1
+                        If depth = 0 Then Exit While
+                        e += 1
+                    End While
+                    Dim inner = Concatenation(nodes.GetRange(k + 1, e - k - 1))
+                    For j = 0 To inner.Count - 1 : nodes(k + 1 + j) = inner(j) : Next
+                    k = e
+                End If
+                k += 1
+            End While
             ' split into runs separated by chain breakers; within a run, operands separated by +
             Dim i = 0
             While i < nodes.Count
                 Dim start = i
                 Dim plusAt As New List(Of Integer)
                 Dim anyText = False
+                Dim anyBinary = False
                 Dim opStart = i
                 Dim caseDepth = 0
                 While i < nodes.Count
@@ -611,16 +637,24 @@ Namespace SqlServer
                     If caseDepth = 0 AndAlso IsBreaker(n) Then Exit While
                     If caseDepth = 0 AndAlso n.IsKind(TokKind.Op) AndAlso n.T.Text = "+" Then
                         If IsTextOperand(nodes.GetRange(opStart, i - opStart)) Then anyText = True
+                        If IsBinaryOperand(nodes.GetRange(opStart, i - opStart)) Then anyBinary = True
                         plusAt.Add(i) : opStart = i + 1
                     End If
                     i += 1
                 End While
                 If plusAt.Count > 0 Then
                     If IsTextOperand(nodes.GetRange(opStart, i - opStart)) Then anyText = True
-                    If anyText Then
+                    If IsBinaryOperand(nodes.GetRange(opStart, i - opStart)) Then anyBinary = True
+                    If anyText OrElse anyBinary Then
                         For Each p In plusAt
                             nodes(p) = New Node(New Tok(TokKind.Op, "||"))
                         Next
+                    End If
+                    If anyBinary AndAlso Not anyText Then
+                        ' varbinary + joins the bytes: SQLite's || gives them as text, the CAST keeps them a BLOB
+                        nodes.Insert(i, Raw(" AS BLOB)"))
+                        nodes.Insert(start, Raw("CAST("))
+                        i += 2
                     End If
                 End If
                 i += 1
@@ -643,6 +677,11 @@ Namespace SqlServer
         Private Function IsTextOperand(op As List(Of Node)) As Boolean
             Dim t = TypeOf_(op, False)
             Return t IsNot Nothing AndAlso t.IsText
+        End Function
+
+        Private Function IsBinaryOperand(op As List(Of Node)) As Boolean
+            Dim t = TypeOf_(op, False)
+            Return t IsNot Nothing AndAlso t.Kind = TypeKind.VarBinary
         End Function
 
         ''' <summary>The SQL type of an expression of the rewritten tree, when it can be told without running it.</summary>
@@ -674,7 +713,7 @@ Namespace SqlServer
                 Return Nothing
             End If
             ' column reference a.b
-            If op.Count = 3 AndAlso op(1).IsKind(TokKind.Dot) AndAlso op(2).T IsNot Nothing AndAlso op(2).T.IsIdent Then Return ctx.ColumnType(op(2).T.Name)
+            If op.Count = 3 AndAlso op(1).IsKind(TokKind.Dot) AndAlso op(2).T IsNot Nothing AndAlso op(2).T.IsIdent Then Return ctx.ColumnType(op(2).T.Name, If(op(0).T IsNot Nothing AndAlso op(0).T.IsIdent, op(0).T.Name, Nothing))
             ' function call
             If op.Count = 2 AndAlso op(0).T IsNot Nothing AndAlso op(0).T.Kind = TokKind.Word AndAlso op(1).IsGroup Then
                 Dim fn = op(0).T.Text.ToUpperInvariant()
