@@ -38,6 +38,9 @@ Public Class frmTisk
     ''' </summary>
     Public Sub New(ByVal reportName As String)
         InitializeComponent() ' This call is required by the Windows Form Designer.
+        ' A child of the main window before it is shown (made one in Load, Mono's MDI window manager
+        ' painted the closed preview's frame once another child was open, and the program ended).
+        MdiParent = frmStart
         Me.reportName = reportName
     End Sub
 
@@ -46,12 +49,14 @@ Public Class frmTisk
     ''' </summary>
     Public Sub New(ByVal reportName As String, ByVal Report As clsWelberioReport, ByVal sql As String)
         InitializeComponent() ' This call is required by the Windows Form Designer.
+        MdiParent = frmStart
         Me.reportName = reportName
         Me.report = Report
         Me.originalDataSourceSQL = sql
     End Sub
     Public Sub New(ByVal reportName As String, ByVal Report As clsWelberioReport)
         InitializeComponent() ' This call is required by the Windows Form Designer.
+        MdiParent = frmStart
         Me.reportName = reportName
         Me.report = Report
     End Sub
@@ -101,7 +106,6 @@ Public Class frmTisk
         viewer.ReportViewer.Zoom = 1
 
         'Roztahni window
-        MdiParent = frmStart
         Roztahni(Me)
 
         ' A date still at its default value counts as unset and shows no panel. Unlike the other
