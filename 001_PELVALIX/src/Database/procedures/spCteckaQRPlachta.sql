@@ -1,7 +1,7 @@
 -- params: @datumOd, @datumDo
--- The month's sheet of codes scanned per worker (rptPlachta, "Počet nasnímaných kódů dle pečovatelky - plachta"): the reader
--- scans (CTECKADATA) from @datumOd through the day @datumDo, pairing codes not counted, per worker they are assigned to
--- (BC_STRID, see spCteckyPracovnici): the worker's ID and name, the count on each day of the month [1]…[31] and in all.
+-- The month's sheet of codes scanned per worker (rptPlachta, "Počet nasnímaných kódů dle pečovatelky - plachta"): the
+-- reader scans (CTECKADATA) from @datumOd through the day @datumDo, pairing codes not counted, per worker they are assigned
+-- to (BC_STRID, see spCteckyPracovnici): the worker's ID and name, the count on each day of the month [1]…[31] and in all.
 SELECT PR.ID AS ID, PR.PRAJM AS PRAJM,
   SUM(CASE WHEN DAY(D.BC_TIMESTAMP) = 1 THEN 1 ELSE 0 END) AS [1],
   SUM(CASE WHEN DAY(D.BC_TIMESTAMP) = 2 THEN 1 ELSE 0 END) AS [2],

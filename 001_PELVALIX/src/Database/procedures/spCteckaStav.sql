@@ -1,10 +1,10 @@
 -- params: @DatumOd, @DatumDo
 -- The state of the readers used (rptCteckyStav): for each reader with scans (CTECKADATA) from @DatumOd through the day
--- @DatumDo, its worker (as spCteckyPodleStazeni) and four criteria in order, each with its value, state (0 fine, 1 warning, 2
--- critical) and a description: the last download (CTECKA.PosledniPripojeni; over a week ago 1, over a month 2), the
+-- @DatumDo, its worker (as spCteckyPodleStazeni) and four criteria in order, each with its value, state (0 fine, 1 warning,
+-- 2 critical) and a description: the last download (CTECKA.PosledniPripojeni; over a week ago 1, over a month 2), the
 -- reader's clock against the computer's at that download (CasVeCtecce; over 5 minutes 1, over an hour 2), the scans not yet
--- processed (any: 1) and those with no worker (BC_STRID '0', see spCteckyPracovnici; any: 2); MAX_STAV is the reader's
--- worst state.
+-- processed (pairing codes aside, as the dashboard counts them; any: 1) and those with no worker (BC_STRID '0', see
+-- spCteckyPracovnici; any: 2); MAX_STAV is the reader's worst state.
 CREATE TABLE #stav (DeviceID int, PRACOVNIK nvarchar(36), PORADI int, KRITERIUM varchar(29), HODNOTA nvarchar(100), STAV int, POPISEK varchar(44))
 INSERT INTO #stav (DeviceID, PRACOVNIK, PORADI, KRITERIUM, HODNOTA, STAV, POPISEK)
 SELECT C.DeviceID, NULL, 1, 'Poslední stažení dat',
@@ -27,7 +27,7 @@ SELECT C.DeviceID, NULL, 3, 'Nezpracované záznamy', CAST(COUNT(D.ID) AS varcha
   CASE WHEN COUNT(D.ID) = 0 THEN 0 ELSE 1 END,
   CASE WHEN COUNT(D.ID) = 0 THEN 'Všechny záznamy jsou zpracovány' ELSE 'Čtečka má nezpracované záznamy' END
 FROM CTECKA C
-  LEFT JOIN CTECKADATA D ON D.CTECKA = C.ID AND D.ZPRACOVANO = 0
+  LEFT JOIN CTECKADATA D ON D.CTECKA = C.ID AND D.ZPRACOVANO = 0 AND (D.BC_BARDATA NOT LIKE '%|P|%' OR D.BC_BARDATA LIKE '%UNIV%')
 WHERE C.DeviceID IN (SELECT S.DeviceID FROM #stav S)
 GROUP BY C.DeviceID
 INSERT INTO #stav (DeviceID, PRACOVNIK, PORADI, KRITERIUM, HODNOTA, STAV, POPISEK)
@@ -36,6 +36,7 @@ SELECT C.DeviceID, NULL, 4, 'Záznamy bez pracovníka', CAST(COUNT(D.ID) AS varc
   CASE WHEN COUNT(D.ID) = 0 THEN 'Všechny záznamy mají pracovníka' ELSE 'Čtečka není spárována s pracovníkem' END
 FROM CTECKA C
   LEFT JOIN CTECKADATA D ON D.CTECKA = C.ID AND D.ZPRACOVANO = 0 AND D.BC_STRID = '0'
+    AND (D.BC_BARDATA NOT LIKE '%|P|%' OR D.BC_BARDATA LIKE '%UNIV%')
 WHERE C.DeviceID IN (SELECT S.DeviceID FROM #stav S)
 GROUP BY C.DeviceID
 SELECT S.DeviceID AS DeviceID, W.pracovnik AS PRACOVNIK, S.PORADI AS PORADI, S.KRITERIUM AS KRITERIUM, S.HODNOTA AS HODNOTA,
