@@ -101,7 +101,7 @@ Partial Class frmKalendarC
         '
         'bsData
         '
-        Me.bsData.DataSource = GetType(PELVALIX.PECE)
+        Me.bsData.DataSource = GetType(PELVALIX.OBEDYC)
         '
         'btnDoIt
         '

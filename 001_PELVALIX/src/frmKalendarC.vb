@@ -60,14 +60,14 @@ Public Class frmKalendarC
         CType(dgwObedy.Columns("TRASA"), DataGridViewComboBoxColumn).DisplayStyleForCurrentCellOnly = True
 
         dgwObedy.Columns("DATUM").DefaultCellStyle.Format = "ddd d"
-        dgwObedy.Columns("Datum").DisplayIndex = 0
+        dgwObedy.Columns("DATUM").DisplayIndex = 0
         dgwObedy.Columns("PRIHLASIT").DisplayIndex = 1
         dgwObedy.Columns("POCET").DisplayIndex = 2
         dgwObedy.Columns("TRASA").DisplayIndex = 3
         dgwObedy.Columns("CISOBEDA").DisplayIndex = 4
         dgwObedy.Columns("CENAOBEDA").DisplayIndex = 5
 
-        dgwObedy.Columns("Datum").HeaderText = Mesic.ToString("MMMM yyyy")
+        dgwObedy.Columns("DATUM").HeaderText = Mesic.ToString("MMMM yyyy")
 
         ' This runs before the query below so that rows the procedure writes for this client and
         ' date range are part of what the grid binds to.

@@ -116,7 +116,7 @@ Partial Class frmKalendarP
         '
         'bsData
         '
-        Me.bsData.DataSource = GetType(PELVALIX.PECE)
+        Me.bsData.DataSource = GetType(PELVALIX.OBEDYP)
         '
         'btnOk
         '

@@ -60,8 +60,7 @@ Public Class frmKalendarP
         dgwObedy.Columns("DATUM").DefaultCellStyle.Format = "ddd d"
 
 
-        ' Column names are matched without regard to case, so "Datum" finds DATUM.
-        dgwObedy.Columns("Datum").DisplayIndex = 0
+        dgwObedy.Columns("DATUM").DisplayIndex = 0
         dgwObedy.Columns("PRIHLASIT").DisplayIndex = 1
         dgwObedy.Columns("POCET").DisplayIndex = 2
         ' The two combo columns are added after the designer columns, so these lines place them
@@ -70,7 +69,7 @@ Public Class frmKalendarP
         dgwObedy.Columns("CISOBEDA").DisplayIndex = 4
         dgwObedy.Columns("CENAOBEDA").DisplayIndex = 5
 
-        dgwObedy.Columns("Datum").HeaderText = Me.Mesic.ToString("MMMM yyyy")
+        dgwObedy.Columns("DATUM").HeaderText = Me.Mesic.ToString("MMMM yyyy")
 
         ' Runs before the query so the rows it writes for the month are part of the binding.
         ExecuteActionCommand(myContext,
