@@ -43,15 +43,15 @@ Public Class ZpravyProgramTests
         ' the importance as the inbox's column shows it (CreateGridColumnSchrankaZavaznost); a system event is a note
         Assert.Equal("poznámka", posta.ZAVAZNOST_TEXT)
 
-        ' frmSchranka.btnTisk_Click's "Nadcházející události"
-        mod9.ZobrazReport(New rptMsgAktualni() With {.ReportName = "Nadcházející události"}, String.Format("spPrintMsgAktualni '{0}'", modul.UserName.Replace("'", "''")))
-        Dim tisk = Application.OpenForms.OfType(Of frmTisk).Single()
+        ' frmSchranka.btnTisk_Click's "Nadcházející události", the preview a child of the main window
+        Dim start = Hlavni.Otevri(sql)
         Try
-            Dim texty = tisk.viewer.Document.Pages.SelectMany(Function(p) p.Texts).ToList()
+            mod9.ZobrazReport(New rptMsgAktualni() With {.ReportName = "Nadcházející události"}, String.Format("spPrintMsgAktualni '{0}'", modul.UserName.Replace("'", "''")))
+            Dim texty = Application.OpenForms.OfType(Of frmTisk).Single().viewer.Document.Pages.SelectMany(Function(p) p.Texts).ToList()
             Assert.Contains(texty, Function(t) t.Contains("Kontrola u Nováků"))
             Assert.DoesNotContain(texty, Function(t) t.Contains("Minulá porada"))
         Finally
-            tisk.Close()
+            Hlavni.Zavri(start)
         End Try
     End Sub
 
