@@ -175,6 +175,8 @@ Friend Class frmPrijemka
             myHlavickaPrijemky.Datum = VsechnyPohyby.First.DATUM.Value
             myHlavickaPrijemky.SkladID = VsechnyPohyby.First.KLIENT 'volal jsem to klient kvuli mapovani
         End If
+        ' Mono's binding doesn't show a date set on the header after it was bound.
+        txtDatum.DataBindings("Text").ReadValue()
 
 
         ' Mono sizes an auto-sized column over the new row before giving that row the column's cell, so
