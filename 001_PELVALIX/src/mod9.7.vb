@@ -179,7 +179,7 @@ Partial Public Module mod9
         Dim mycontext = GetContext(False)
 
 
-        Dim Obraz As New DataGridViewComboBoxColumn
+        Dim Obraz As New DataGridViewComboBoxColumn With {.CellTemplate = New clsComboBoxCell}
 
         With Obraz
             .DataPropertyName = Nazev
@@ -216,7 +216,7 @@ Partial Public Module mod9
         Dim mycontext = GetContext(False)
 
 
-        Dim Obraz As New DataGridViewComboBoxColumn
+        Dim Obraz As New DataGridViewComboBoxColumn With {.CellTemplate = New clsComboBoxCell}
 
         With Obraz
             .DataPropertyName = Nazev
