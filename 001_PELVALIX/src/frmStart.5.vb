@@ -373,6 +373,9 @@ Partial Friend Class frmStart
     Private Sub Klienti2ToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles Klienti2ToolStripMenuItem.Click
         If JePravo(PravaEnum.Klienti, "") Then
             With New frmTabulka3
+                ' It joins the main window before it is shown: Mono raises Load again when Load does so, and the second
+                ' Load's workers, which closing doesn't stop, then call Invoke on the closed window (the program ended).
+                .MdiParent = Me
                 .Show()
             End With
         Else
