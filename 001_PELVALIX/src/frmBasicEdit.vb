@@ -125,7 +125,7 @@ Public Class frmBasicEdit
         MyBase.OnHandleCreated(e)
     End Sub
 
-    Private Sub VazbyJakoNET(control As Control)
+    Friend Shared Sub VazbyJakoNET(control As Control)
         RemoveHandler control.DataBindings.CollectionChanged, AddressOf VazbaPridana
         AddHandler control.DataBindings.CollectionChanged, AddressOf VazbaPridana
         For Each b As Binding In control.DataBindings

@@ -25,6 +25,8 @@ Partial Friend Class frmSmlouvaKonec
         If myContext Is Nothing Then
             myContext = GetContext(True)
         End If
+        ' The bindings do on Mono what they do on .NET, as in the edit forms (an empty reason is Nothing, not DBNull).
+        frmBasicEdit.VazbyJakoNET(Me)
         PripojCombo(cmbUkonceni, VsechnyDuvodyUkonceni, "id", "nazev", bsSmlouva, "UKONCENI")
         bsSmlouva.DataSource = _tatoSmlouva
 
@@ -35,6 +37,8 @@ Partial Friend Class frmSmlouvaKonec
         _tatoSmlouva.TYP = 4
         _tatoSmlouva.DZAHAJENI = Today
         _tatoSmlouva.CJEDNACI = ""
+        ' Mono shows values set in code in the bound boxes only when the list is reset (the end date).
+        bsSmlouva.ResetBindings(False)
     End Sub
 
     Private Sub cmdOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOk.Click
