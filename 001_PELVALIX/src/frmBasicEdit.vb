@@ -149,6 +149,19 @@ Public Class frmBasicEdit
         AddHandler b.Format, AddressOf FormatJakoNET
         RemoveHandler b.Parse, AddressOf ParseJakoNET
         AddHandler b.Parse, AddressOf ParseJakoNET
+        Dim zdroj = TryCast(b.DataSource, BindingSource)
+        If zdroj Is Nothing Then Exit Sub
+        RemoveHandler zdroj.ListChanged, AddressOf ZaznamZmenen
+        AddHandler zdroj.ListChanged, AddressOf ZaznamZmenen
+    End Sub
+
+    ''' <summary>Mono's CurrencyManager shows no value that the code sets on the record (a chosen document's name and
+    ''' size): as on .NET, its bindings read the changed record again.</summary>
+    Private Shared Sub ZaznamZmenen(sender As Object, e As ComponentModel.ListChangedEventArgs)
+        If e.ListChangedType <> ComponentModel.ListChangedType.ItemChanged Then Exit Sub
+        For Each b As Binding In DirectCast(sender, BindingSource).CurrencyManager.Bindings
+            b.ReadValue()
+        Next
     End Sub
 
     Private Shared Sub FormatJakoNET(sender As Object, e As ConvertEventArgs)
