@@ -73,9 +73,6 @@ Public Class frmTestSobestacnost
         End Select
 
         bsData.DataSource = tatoEntita
-        ' Mono's BindingSource doesn't show the test's changed values in the bound controls, as .NET's does (the points
-        ' and their evaluation as the ratings are chosen, the client's district, which way the points are given).
-        AddHandler tatoEntita.PropertyChanged, Sub(s, ev) bsData.ResetBindings(False)
         NastavMaxLength(Me)
     End Sub
 
