@@ -143,7 +143,18 @@ Namespace GrapeCity.ActiveReports.SectionReportModel
         Public Property Angle As Integer
         Public Property ForeColor As Color = Color.Empty
         Public Property BackColor As Color = Color.Empty
+        Friend FontSet As Font
+
+        ''' <summary>The font set on the control, else the one its style gives in its report (never Nothing there).</summary>
         Public Property Font As Font
+            Get
+                If FontSet Is Nothing AndAlso Parent?.Report IsNot Nothing Then Return Parent.Report.StyleFont(ClassName, Style)
+                Return FontSet
+            End Get
+            Set(value As Font)
+                FontSet = value
+            End Set
+        End Property
         Public Property Alignment As Global.GrapeCity.ActiveReports.Drawing.TextAlignment? = Nothing
         Public Property VerticalAlignment As Global.GrapeCity.ActiveReports.Drawing.VerticalTextAlignment? = Nothing
         Public Property WrapMode As Global.GrapeCity.ActiveReports.Drawing.WrapMode? = Nothing

@@ -73,9 +73,9 @@ Namespace GrapeCity.ActiveReports
             End Select
         End Function
 
-        ''' <summary>The page item of a text control, with its resolved font, colours, alignment, padding and borders.</summary>
-        Friend Function TextItem(t As TextControlBase) As PageItem
-            Dim css = ResolveStyle(t.ClassName, t.Style)
+        ''' <summary>The font that the style of a control (its class and own style) gives.</summary>
+        Friend Function StyleFont(className As String, style As String) As Font
+            Dim css = ResolveStyle(className, style)
             Dim family = CssValue(css, "font-family")
             If family = "" Then family = "Arial"
             Dim size = 10.0!
@@ -89,9 +89,14 @@ Namespace GrapeCity.ActiveReports
             Dim deco = CssValue(css, "text-decoration").ToLowerInvariant()
             If deco.Contains("underline") Then fs = fs Or FontStyle.Underline
             If deco.Contains("line-through") Then fs = fs Or FontStyle.Strikeout
+            Return GetFont(family, size, fs)
+        End Function
 
+        ''' <summary>The page item of a text control, with its resolved font, colours, alignment, padding and borders.</summary>
+        Friend Function TextItem(t As TextControlBase) As PageItem
+            Dim css = ResolveStyle(t.ClassName, t.Style)
             Dim item As New PageItem With {.Kind = PageItemKind.Text, .Name = t.Name, .Text = If(t.Text, ""), .Angle = t.Angle}
-            item.Font = If(t.Font, GetFont(family, size, fs))
+            item.Font = If(t.FontSet, StyleFont(t.ClassName, t.Style))
             item.ForeColor = If(t.ForeColor.IsEmpty, ParseColor(CssValue(css, "color"), Color.Black), t.ForeColor)
             item.BackColor = If(t.BackColor.IsEmpty, ParseColor(CssValue(css, "background-color"), Color.Transparent), t.BackColor)
 
