@@ -221,14 +221,14 @@ Public Class KlientiPeceTests
     Public Sub ASocialServiceCardCountsTheDetailsItAddresses()
         Dim db = mod9.GetAnotherContext()
         Dim klient = KlientSeSmlouvou("Kartový", db).ROZHODNUTIROZHODNUTI.KLIENT.Value
-        Dim karta As New KSS With {.KLIENT = klient, .DATUM = Today, .OKPSLUZBA = 1}
+        Dim karta As New KSS With {.KLIENT = klient, .DATUM = Today, .OKPSLUZBA = 4}
         db.KSSes.InsertOnSubmit(karta)
         db.SubmitChanges()
-        Dim potreba = db.SpKSSOblasti(1, karta.ID).First()
+        Dim potreba = db.SpKSSOblasti(4, karta.ID).First()
         Dim detail = db.SpKSSPotrebaDetaily(potreba.POTREBA_ID, karta.ID).First()
         db.ExecuteCommand("INSERT INTO KSSPOLOZKY (KSS, KSSPOTREBADETAIL, UKON) VALUES ({0}, {1}, 1)", karta.ID, detail.ID)
 
-        Dim strom = db.SpKSSOblasti(1, karta.ID).Single(Function(o) o.POTREBA_ID = potreba.POTREBA_ID)
+        Dim strom = db.SpKSSOblasti(4, karta.ID).Single(Function(o) o.POTREBA_ID = potreba.POTREBA_ID)
         Assert.Equal(1, strom.DETAILU_POUZITO)
         Assert.DoesNotContain(db.SpKSSPotrebaDetaily(potreba.POTREBA_ID, karta.ID), Function(d) d.ID = detail.ID)
         Assert.Equal(1, db.SpSeznamKSS(Today, Today, 2, 2).Single(Function(k) k.ID = karta.ID).ŘešenýchPotřeb)

@@ -197,15 +197,15 @@ INSERT INTO TEST_CINNOST (TYP, PORADI, CINNOST, PROVEDENI, BODY) VALUES
   ('IADL', 7, 'Užívání léků', 'samostatně ve správných dávkách', 10), ('IADL', 7, 'Užívání léků', 's pomocí', 5), ('IADL', 7, 'Užívání léků', 'neprovede', 0),
   ('IADL', 8, 'Hospodaření s penězi', 'samostatně', 10), ('IADL', 8, 'Hospodaření s penězi', 's pomocí', 5), ('IADL', 8, 'Hospodaření s penězi', 'neprovede', 0)
 GO
--- The areas of the social service cards (KSSOBLAST, themes KSSTEMA) of Pečovatelská služba (OKPSLUZBY 1): the basic activities
+-- The areas of the social service cards (KSSOBLAST, themes KSSTEMA) of Pečovatelská služba (OKPSLUZBY 4): the basic activities
 -- the law names for the service, with their standard needs and detailed needs (KSSPOTREBA, KSSPOTREBADETAIL; a card's custom
 -- needs are added in frmKSSPotreba). The Karty sociálních služeb agenda opens only for a service that has areas.
 INSERT INTO KSSOBLAST (ID, OKPSLUZBA, NAZEV, VYSLEDNA_KOMPETENCE, PORADI) VALUES
-  (1, 1, 'Pomoc při zvládání běžných úkonů péče o vlastní osobu', 'Uživatel zvládá péči o vlastní osobu s podporou, kterou potřebuje.', 1),
-  (2, 1, 'Pomoc při osobní hygieně nebo poskytnutí podmínek pro osobní hygienu', 'Uživatel dodržuje osobní hygienu s podporou, kterou potřebuje.', 2),
-  (3, 1, 'Poskytnutí stravy nebo pomoc při zajištění stravy', 'Uživatel má zajištěnou stravu odpovídající jeho potřebám.', 3),
-  (4, 1, 'Pomoc při zajištění chodu domácnosti', 'Uživatel má zajištěn chod domácnosti.', 4),
-  (5, 1, 'Zprostředkování kontaktu se společenským prostředím', 'Uživatel udržuje kontakt se společenským prostředím.', 5)
+  (1, 4, 'Pomoc při zvládání běžných úkonů péče o vlastní osobu', 'Uživatel zvládá péči o vlastní osobu s podporou, kterou potřebuje.', 1),
+  (2, 4, 'Pomoc při osobní hygieně nebo poskytnutí podmínek pro osobní hygienu', 'Uživatel dodržuje osobní hygienu s podporou, kterou potřebuje.', 2),
+  (3, 4, 'Poskytnutí stravy nebo pomoc při zajištění stravy', 'Uživatel má zajištěnou stravu odpovídající jeho potřebám.', 3),
+  (4, 4, 'Pomoc při zajištění chodu domácnosti', 'Uživatel má zajištěn chod domácnosti.', 4),
+  (5, 4, 'Zprostředkování kontaktu se společenským prostředím', 'Uživatel udržuje kontakt se společenským prostředím.', 5)
 INSERT INTO KSSTEMA (ID, OBLAST, NAZEV, PORADI) VALUES
   (1, 1, 'Oblékání a svlékání', 1), (2, 1, 'Pohyb v domácnosti', 2),
   (3, 2, 'Osobní hygiena', 1),
