@@ -1,0 +1,205 @@
+Imports System.Windows.Forms
+Imports PELVALIX
+Imports Xunit
+
+''' <summary>
+''' Clients, contracts and care (jobs B1–B12, C1–C4) through their own forms in the logged-in main window: a new contract's
+''' date and number, the end of a contract, the calendar's carer, the self-sufficiency test's points, a card's own need,
+''' the client card's charts and the printed contacts.
+''' </summary>
+Public Class KlientiFormyTests
+    Implements IClassFixture(Of StandInServer), IDisposable
+
+    Private ReadOnly sql As StandInServer
+    Private ReadOnly hlavni As frmStart
+    Private ReadOnly db As DDataContext
+
+    Public Sub New(sql As StandInServer)
+        Me.sql = sql
+        ' frmStart's Load logs in through frmLogon; the message boxes of the runner's own version are closed.
+        Assert.True(mod9.ZkusSePripojit(sql.Address, "psx", "psx", StandInServer.User, StandInServer.Password))
+        PELVALIX.My.MyProject.Forms.frmStart = Nothing
+        hlavni = PELVALIX.My.MyProject.Forms.frmStart
+        Dim ulozenyServer As String = modStart.LoadFromRegistry("UsedServer", ".")
+        Using prihlaseni As New Timer With {.Interval = 200}
+            AddHandler prihlaseni.Tick, Sub()
+                                            For Each f In Application.OpenForms.OfType(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                                                f.Close()
+                                            Next
+                                            Dim logon = Application.OpenForms.OfType(Of frmLogon).FirstOrDefault(Function(f) f.Visible AndAlso f.txtPassword.Text = "")
+                                            If logon Is Nothing Then Exit Sub
+                                            logon.cmbServer.Text = sql.Address
+                                            logon.txtName.Text = StandInServer.User
+                                            logon.txtPassword.Text = StandInServer.Password
+                                            logon.cmdOk.PerformClick()
+                                        End Sub
+            prihlaseni.Start()
+            hlavni.Show()
+            prihlaseni.Stop()
+        End Using
+        modStart.SaveToRegistry("UsedServer", ulozenyServer)
+        db = mod9.GetAnotherContext()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Zavirej(Sub()
+                    For Each f In Application.OpenForms.OfType(Of Form).Where(Function(x) x IsNot hlavni).ToList()
+                        f.Close()
+                    Next
+                    hlavni.Close()
+                End Sub)
+        PELVALIX.My.MyProject.Forms.frmStart = Nothing
+    End Sub
+
+    ''' <summary>A client with a contract from the 1st of last month: personal hygiene (the seeded service 1) every day.</summary>
+    Private Function KlientSeSmlouvou(prijmeni As String) As UKONY
+        Dim klient As New KLIENT With {.JMENO = "Jan", .PRIJMENI = prijmeni, .OKRSEK = db.OKRSEKs.First.ID, .RSABLONA = db.RSABLONAs.First.ID}
+        db.KLIENTs.InsertOnSubmit(klient)
+        db.SubmitChanges()
+        Dim smlouva = modul.PrazdneRozhodnuti(klient.ID, db)
+        smlouva.DZAHAJENI = DateSerial(Today.Year, Today.Month, 1).AddMonths(-1)
+        smlouva.TYP = 0
+        Dim ukon As New UKONY With {.UKON = 1, .CENA = 135, ._1 = True, ._2 = True, ._3 = True, ._4 = True, ._5 = True, ._6 = True, ._7 = True,
+                                    .ZAKOLIK = 1, .KOLIKRAT = 1, .JENSOUCTYZAMESIC = False, .VYCHOZIPOCET = 1, .CETNOSTSLOVY = "denně"}
+        smlouva.UKONies.Add(ukon)
+        db.SubmitChanges()
+        modul.PrihlasPeciKlientovi(mod9.GetAnotherContext(), CShort(smlouva.DZAHAJENI.Value.Month), CShort(smlouva.DZAHAJENI.Value.Year), klient.ID, clsKonfiguraceUser.GetSingleton)
+        Return ukon
+    End Function
+
+    <Fact>
+    Public Sub ANewContractIsDatedTodayAndNumberedFromItsTemplate()
+        Dim sablona = db.RSABLONAs.First
+        sablona.CJEDNACI = "####/YYYY"
+        sablona.CISLO = 7
+        db.SubmitChanges()
+        Dim klient As New KLIENT With {.JMENO = "Jan", .PRIJMENI = "Smluvní", .OKRSEK = db.OKRSEKs.First.ID, .RSABLONA = sablona.ID}
+        db.KLIENTs.InsertOnSubmit(klient)
+        db.SubmitChanges()
+
+        ' the client card's Nová…
+        Dim f As New frmSmlouva
+        f.ID = modul.PrazdneRozhodnuti(klient.ID, db).ID
+        Assert.Empty(Zavirej(Sub() f.Show()))
+        Assert.Equal(Today, Date.Parse(f.txtUkonyOd.Text))
+        Assert.Equal("0007/" & Today.Year, f.txtCjednaci.Text)
+        Zavirej(Sub() f.panCudliky.cmdOK.PerformClick())
+        Dim smlouva = mod9.GetAnotherContext().ROZHODNUTIs.Single(Function(r) r.KLIENT = klient.ID)
+        Assert.Equal("0007/" & Today.Year, smlouva.CJEDNACI)
+        Assert.Equal(Today, smlouva.DZAHAJENI.Value)
+    End Sub
+
+    <Fact>
+    Public Sub AContractEndGetsTypeFourTheChosenReasonAndZeroesTheLaterCare()
+        Dim ukon = KlientSeSmlouvou("Ukončený")
+        Dim klient = ukon.ROZHODNUTIROZHODNUTI.KLIENT.Value
+        Dim konec = ukon.ROZHODNUTIROZHODNUTI.DZAHAJENI.Value.AddDays(9)
+
+        ' Ukončit smluvní vztah: the card gives the form the client's empty contract; its question about the later care is
+        ' answered Yes
+        Dim f As New frmSmlouvaKonec
+        f.TatoSmlouvaID = modul.PrazdneRozhodnuti(klient, db).ID
+        f.Show()
+        Assert.Equal(Today, Date.Parse(f.txtUkonyOd.Text))
+        f.txtUkonyOd.Text = konec.ToShortDateString()
+        f.txtUkonyOd.DataBindings(0).WriteValue()       ' the user leaves the box
+        f.cmbUkonceni.SelectedIndex = 1
+        Using ano As New Timer With {.Interval = 150}
+            AddHandler ano.Tick, Sub()
+                                     For Each b In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).SelectMany(Function(x) x.Controls.OfType(Of Button)).Where(Function(x) x.Text.Contains("Yes") OrElse x.Text.Contains("Ano")).ToList()
+                                         b.PerformClick()
+                                     Next
+                                 End Sub
+            ano.Start()
+            f.cmdOk.PerformClick()
+        End Using
+
+        Dim db2 = mod9.GetAnotherContext()
+        Dim zaznam = db2.ROZHODNUTIs.Single(Function(r) r.KLIENT = klient AndAlso r.TYP = 4)
+        Assert.Equal(konec, zaznam.DZAHAJENI.Value)
+        Assert.Equal(db2.UKONCENIs.OrderBy(Function(u) u.ID).Skip(1).First.ID, zaznam.UKONCENI.Value)
+        Assert.True(db2.PECEs.Where(Function(p) p.UKONY = ukon.ID AndAlso p.DATUM > konec).All(Function(p) p.POCET = 0))
+        Assert.Equal(10, db2.PECEs.Where(Function(p) p.UKONY = ukon.ID AndAlso p.POCET > 0).Count())
+    End Sub
+
+    <Fact>
+    Public Sub TheCalendarShowsTheCarersNameAndStoresTheChosenOnesID()
+        db.PRACOVNIKs.InsertAllOnSubmit({New PRACOVNIK With {.JMENO = "Eva", .PRIJMENI = "Pečová", .AKTUALNI = True},
+                                         New PRACOVNIK With {.JMENO = "Petra", .PRIJMENI = "Malá", .AKTUALNI = True}})
+        db.SubmitChanges()
+        Dim eva = db.PRACOVNIKs.Single(Function(p) p.JMENO = "Eva")
+        Dim dny As New List(Of PECE) From {New PECE With {.PECOVATELKA = eva.ID}, New PECE}
+
+        ' the carer column as frmKalendar2 adds it
+        Using mrizka As New clsBetterGridView With {.AutoGenerateColumns = False}
+            mrizka.Columns.Add(mod9.VytvorSloupecCombo("PECOVATELKA", "Pečovatelka", "SELECT ID, PRAJM AS NAZEV FROM PRACOVNIK WHERE AKTUALNI = 1 ORDER BY PRAJM"))
+            mrizka.DataSource = dny
+            Dim okno As New Form
+            okno.Controls.Add(mrizka)
+            okno.Show()
+            Assert.Equal("Pečová Eva", mrizka.Rows(0).Cells(0).FormattedValue)
+            Dim bunka = mrizka.Rows(1).Cells(0)
+            Assert.Equal(db.PRACOVNIKs.Single(Function(p) p.JMENO = "Petra").ID, bunka.ParseFormattedValue("Malá Petra", bunka.InheritedStyle, Nothing, Nothing))
+            okno.Close()
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub TheTestsPointsFollowTheChosenRatings()
+        Dim ukon = KlientSeSmlouvou("Hodnocený")
+        Dim f As New frmTestSobestacnost
+        f.ID = 0
+        f.TYP = TestSobestacnostiTypEnum.ADL
+        Assert.Empty(Zavirej(Sub()
+                                 f.Show()
+                                 Application.DoEvents()
+                             End Sub))
+        Dim hodnoceni = f.XtraScrollableControlADL.Controls.OfType(Of DevExpress.XtraEditors.ComboBoxEdit).ToList()
+        Assert.Equal(10, hodnoceni.Count)
+        hodnoceni(0).SelectedIndex = 1      ' the best of the first activity
+        hodnoceni(1).SelectedIndex = 2      ' with help
+        Assert.Equal("15", f.lblPocetBodu.Text)
+        Assert.NotEmpty(f.lblHodnoceniText.Text)
+        Zavirej(Sub() f.Close())
+    End Sub
+
+    <Fact>
+    Public Sub ANewOwnNeedOfACardGetsItsOwnNumber()
+        ' a card's own need of the first theme (frmKSS: Přidat vlastní potřebu)
+        Dim f As New frmKSSPotreba
+        f.ID = 0
+        f.Tema = 1
+        Assert.Empty(Zavirej(Sub() f.Show()))
+        f.ActiveControl = f.txtNazev
+        f.txtNazev.Text = "Vlastní potřeba"
+        Assert.Empty(Zavirej(Sub() f.panCudliky.cmdOK.PerformClick()))
+        Dim potreba = mod9.GetAnotherContext().KSSPOTREBAs.Single(Function(p) p.NAZEV = "Vlastní potřeba")
+        Assert.NotEqual(0, potreba.ID)
+        Assert.True(potreba.CUSTOMIZED)
+    End Sub
+
+    <Fact>
+    Public Sub TheClientCardsChartsTotalHisCare()
+        Dim ukon = KlientSeSmlouvou("Grafový")
+        Dim klient = ukon.ROZHODNUTIROZHODNUTI.KLIENT
+        Dim mesic = ukon.ROZHODNUTIROZHODNUTI.DZAHAJENI.Value
+        Dim dnu = Date.DaysInMonth(mesic.Year, mesic.Month)
+        Assert.Equal(135D * dnu, db.SpGrafPeceKlient(klient, 3).Single(Function(g) g.MESIC = mesic).CELKEM.Value)
+        Assert.Equal(False, db.SpGrafPeceZaklFakKlient(klient, 3).Single(Function(g) g.MESIC = mesic).FAKULTATIVNI)
+        Assert.Equal(CDec(dnu), db.SpGrafOdebraneUkonyKlient(klient, 3).Single().CELKEM.Value)
+        Assert.Equal("Základní", db.SpGrafUkonyZaklFakKlient(klient, 3).Single().NAZEV)
+        Assert.Empty(db.SpGrafObedyKlient(klient, 3))
+    End Sub
+
+    <Fact>
+    Public Sub ThePrintedContactsShowTheClientAndHisDefaultContact()
+        Dim klient = KlientSeSmlouvou("Kontaktní").ROZHODNUTIROZHODNUTI.KLIENT.Value
+        db.KONTAKTs.InsertOnSubmit(New KONTAKT With {.KLIENT = klient, .PRIJMENI = "Syn", .JEVYCHOZI = True, .INFORMOVAT_TEXT = "", .HESLO = ""})
+        db.SubmitChanges()
+        Dim tisk As New rptKontakty
+        tisk.DataSource = db.SpKontakt(klient).ToList()
+        tisk.Run()
+        Assert.Equal(1, tisk.Document.Pages.Count)
+    End Sub
+
+End Class
