@@ -370,8 +370,9 @@ Partial Public Module mod9
         ' Falls back to the report's class name so the preview window always has a title.
         If String.IsNullOrEmpty(Nazev) Then Nazev = Report.GetType().Name
         ' The viewer joins the main window before it is shown: Mono recreates the handle of a form that does so in its
-        ' Load and leaves the first one behind, which fails to paint once the viewer is closed (the program ended).
-        Dim frm As New frmTisk(Nazev, Report) With {.MdiParent = frmStart}
+        ' Load and leaves the first one behind, which fails to paint once the viewer is closed (the program ended). A main
+        ' window not yet up (no handle) would keep the viewer hidden on Mono; its Load joins it then, as before.
+        Dim frm As New frmTisk(Nazev, Report) With {.MdiParent = If(frmStart.IsHandleCreated, frmStart, Nothing)}
         ' Pass Run = False only when the caller has already run the report; otherwise the viewer
         ' gets an empty Document.
         If Run Then Report.Run()
@@ -384,7 +385,7 @@ Partial Public Module mod9
 
         Dim Nazev As String = Report.ReportName
         If String.IsNullOrEmpty(Nazev) Then Nazev = Report.GetType().Name
-        Dim frm As New frmTisk(Nazev, Report, SQL) With {.MdiParent = frmStart}
+        Dim frm As New frmTisk(Nazev, Report, SQL) With {.MdiParent = If(frmStart.IsHandleCreated, frmStart, Nothing)}
 
         Dim MySQLsource As New SqlDBDataSource
         ' myConnection must be assigned before this call, because only its connection string is
@@ -408,7 +409,7 @@ Partial Public Module mod9
         If report.SmimJiVidet Then
             Dim Nazev As String = report.ReportName
             If String.IsNullOrEmpty(Nazev) Then Nazev = report.GetType().Name
-            Dim frm As New frmTisk(Nazev, report) With {.MdiParent = frmStart}
+            Dim frm As New frmTisk(Nazev, report) With {.MdiParent = If(frmStart.IsHandleCreated, frmStart, Nothing)}
             frm.viewer.Document = report.Document
             frm.Show()
         Else
