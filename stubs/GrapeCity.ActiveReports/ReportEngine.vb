@@ -643,7 +643,9 @@ Namespace GrapeCity.ActiveReports
                 PutBand(b, PageSettings.Margins.Left, _y)
                 _y += b.Height
             Else
-                If _pageBody Then BreakPage()
+                ' A band taller than a fresh page starts where it is (the page keeps what fits) and goes on over the next pages.
+                Dim freshTop = PageSettings.Margins.Top + If(_pageHeader IsNot Nothing AndAlso _pageHeader.Visible, _pageHeader.Height, 0!)
+                If _pageBody AndAlso freshTop + b.Height <= BodyBottom Then BreakPage()
                 If _y + b.Height <= BodyBottom Then
                     PutBand(b, PageSettings.Margins.Left, _y)
                     _y += b.Height
