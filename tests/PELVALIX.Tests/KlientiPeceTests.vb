@@ -215,6 +215,15 @@ Public Class KlientiPeceTests
         Dim ukony = db.SpPS9TiskRevizeSub(plan.ID).Single()
         Assert.Equal("Pomoc při osobní hygieně", ukony.NAZEV)
         Assert.Equal("pád", db.SpKSSRizikaPopisIPP(klient, 1).Single().RIZIKA)
+
+        ' frmIPP2's "Vytisknout IPP...": the plan, taller than a page, begins on the first page below the title
+        mod9.ZobrazReport(New rptIPP("Individuální plán péče"), $"spps9TiskRevize {plan.ID}")
+        Dim nahled = Windows.Forms.Application.OpenForms.OfType(Of frmTisk).Single()
+        Try
+            Assert.Contains(nahled.viewer.Document.Pages(0).Texts, Function(t) t.Contains("Domácnost"))
+        Finally
+            nahled.Close()
+        End Try
     End Sub
 
     <Fact>
