@@ -215,20 +215,29 @@ Public Class KlientiPeceTests
         Dim ukony = db.SpPS9TiskRevizeSub(plan.ID).Single()
         Assert.Equal("Pomoc při osobní hygieně", ukony.NAZEV)
         Assert.Equal("pád", db.SpKSSRizikaPopisIPP(klient, 1).Single().RIZIKA)
+
+        ' frmIPP2's "Vytisknout IPP...": the plan, taller than a page, begins on the first page below the title
+        mod9.ZobrazReport(New rptIPP("Individuální plán péče"), $"spps9TiskRevize {plan.ID}")
+        Dim nahled = Windows.Forms.Application.OpenForms.OfType(Of frmTisk).Single()
+        Try
+            Assert.Contains(nahled.viewer.Document.Pages(0).Texts, Function(t) t.Contains("Domácnost"))
+        Finally
+            nahled.Close()
+        End Try
     End Sub
 
     <Fact>
     Public Sub ASocialServiceCardCountsTheDetailsItAddresses()
         Dim db = mod9.GetAnotherContext()
         Dim klient = KlientSeSmlouvou("Kartový", db).ROZHODNUTIROZHODNUTI.KLIENT.Value
-        Dim karta As New KSS With {.KLIENT = klient, .DATUM = Today, .OKPSLUZBA = 1}
+        Dim karta As New KSS With {.KLIENT = klient, .DATUM = Today, .OKPSLUZBA = 4}
         db.KSSes.InsertOnSubmit(karta)
         db.SubmitChanges()
-        Dim potreba = db.SpKSSOblasti(1, karta.ID).First()
+        Dim potreba = db.SpKSSOblasti(4, karta.ID).First()
         Dim detail = db.SpKSSPotrebaDetaily(potreba.POTREBA_ID, karta.ID).First()
         db.ExecuteCommand("INSERT INTO KSSPOLOZKY (KSS, KSSPOTREBADETAIL, UKON) VALUES ({0}, {1}, 1)", karta.ID, detail.ID)
 
-        Dim strom = db.SpKSSOblasti(1, karta.ID).Single(Function(o) o.POTREBA_ID = potreba.POTREBA_ID)
+        Dim strom = db.SpKSSOblasti(4, karta.ID).Single(Function(o) o.POTREBA_ID = potreba.POTREBA_ID)
         Assert.Equal(1, strom.DETAILU_POUZITO)
         Assert.DoesNotContain(db.SpKSSPotrebaDetaily(potreba.POTREBA_ID, karta.ID), Function(d) d.ID = detail.ID)
         Assert.Equal(1, db.SpSeznamKSS(Today, Today, 2, 2).Single(Function(k) k.ID = karta.ID).ŘešenýchPotřeb)
