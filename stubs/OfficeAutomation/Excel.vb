@@ -445,7 +445,7 @@ Namespace OfficeAutomation.Excel
             Dim text As String = CStr(value)
             If text.StartsWith("'") Then Return text.Substring(1)
             Dim number As Double
-            If Double.TryParse(text, NumberStyles.Float, CultureInfo.CurrentCulture, number) Then Return number
+            If Double.TryParse(text, NumberStyles.Float, CultureInfo.CurrentCulture, number) AndAlso Not Double.IsNaN(number) AndAlso Not Double.IsInfinity(number) Then Return number
             Dim dateValue As Date
             If Regex.IsMatch(text, "\d") AndAlso Date.TryParse(text, CultureInfo.CurrentCulture, DateTimeStyles.None, dateValue) Then Return dateValue
             Return text

@@ -48,11 +48,15 @@ Public Class MaleKnihovnyTests
     <Fact>
     Public Sub KontingencniTabulkaDoExceluZapiseSesitSeZdrojemASouctem()
         Dim zacatek = Date.Now.AddSeconds(-1)
-        Dim data = {New With {.Trasa = "A", .Typ = "Oběd", .Pocet = 2}, New With {.Trasa = "A", .Typ = "Oběd", .Pocet = 3}, New With {.Trasa = "B", .Typ = "Večeře", .Pocet = 4}}.ToList()
+        Dim data = {New With {.Trasa = "A", .Typ = "Oběd", .Pocet = 2, .Pozn = ""}, New With {.Trasa = "A", .Typ = "Oběd", .Pocet = 3, .Pozn = ""}, New With {.Trasa = "B", .Typ = "Večeře", .Pocet = 4, .Pozn = ""}}.ToList()
+        ' the program runs in Czech, where Mono reads empty text as a number (NaN); Excel keeps it as text
+        Dim kultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("cs")
         Zavirej(Sub()
                     PELVALIX.PivotUnivIList(data, {"Trasa"}, {"Typ"}, "Pocet", PELVALIX.ExcelSummaryTypeEnum.xlSum)
                     Application.RaiseIdle(EventArgs.Empty)
                 End Sub)
+        Threading.Thread.CurrentThread.CurrentCulture = kultura
         Dim soubor = New DirectoryInfo(Path.GetTempPath()).GetFiles("*.xlsx").Where(Function(f) f.LastWriteTime >= zacatek).OrderBy(Function(f) f.LastWriteTime).Last()
         Using sesit As New XLWorkbook(soubor.FullName)
             Dim zdroj = sesit.Worksheet("zdroj")
