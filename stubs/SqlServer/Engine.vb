@@ -630,8 +630,10 @@ Namespace SqlServer
                     cols.Add("[" & colName & "] INTEGER PRIMARY KEY AUTOINCREMENT")
                     Continue For
                 End If
-                Dim sb As New Text.StringBuilder("[" & colName & "] " & typeText)
                 Dim st = SqlType.FromDeclared(typeText)
+                ' money and decimals with a scale get SQLite's REAL affinity ("money REAL"), so that whole amounts too divide with their fraction as in SQL Server
+                If st IsNot Nothing AndAlso (st.Kind = TypeKind.Money OrElse (st.Kind = TypeKind.Decimal AndAlso st.Scale > 0)) Then typeNodes.Insert(1, New Node(New Tok(TokKind.Word, "REAL"))) : typeText = Emit(typeNodes)
+                Dim sb As New Text.StringBuilder("[" & colName & "] " & typeText)
                 If st IsNot Nothing AndAlso st.IsText Then sb.Append(" COLLATE CZ")
                 While j < d.Count
                     If d(j).IsWord("NOT") AndAlso j + 1 < d.Count AndAlso d(j + 1).IsWord("NULL") Then
