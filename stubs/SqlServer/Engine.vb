@@ -1158,7 +1158,7 @@ Namespace SqlServer
                             For Each c In Columns(o.Item1)
                                 pos += 1
                                 Dim st = SqlType.FromDeclared(c.Value)
-                                Dim dt = If(c.Value.Contains("("), c.Value.Substring(0, c.Value.IndexOf("("c)), c.Value).ToLowerInvariant()
+                                Dim dt = If(c.Value.Contains("("), c.Value.Substring(0, c.Value.IndexOf("("c)), c.Value).ToLowerInvariant().Split(" "c)(0)
                                 rows.Add(New Object() {Database, "dbo", o.Item1, c.Key, pos, "YES", If(dt = "integer", "int", dt), If(st IsNot Nothing AndAlso st.IsText, CObj(st.Size), Nothing)})
                             Next
                         Next
