@@ -60,8 +60,17 @@ Public Class frmUkon : Implements IEditForm
         ' before EndEdit or the last typed value is lost.
         Me.Validate()
         bsData.EndEdit()
+        ' Mono's grid adds an empty price each time its new row is entered; such a row is not stored.
+        For Each prazdna In tatoEntita.UKONHs.Where(Function(h) h.DATUM = Nothing).ToList
+            tatoEntita.UKONHs.Remove(prazdna)
+        Next
         Return True
     End Function
+    Private Sub DataGridView1_CellEndEdit(sender As Object, e As DataGridViewCellEventArgs) Handles DataGridView1.CellEndEdit
+        ' Mono's grid takes a typed cell of its new row for the whole row and, moving on to the next new row, cancels
+        ' the add still pending (the typed price is dropped and the grid throws): the price is committed here first.
+        UKONHsBindingSource.EndEdit()
+    End Sub
     Private Sub FrmHelpRequested(ByVal sender As Object, ByVal hlpevent As System.Windows.Forms.HelpEventArgs) Handles Me.HelpRequested
         mod9.Napoveda("")
     End Sub
