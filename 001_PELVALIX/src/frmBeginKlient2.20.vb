@@ -198,7 +198,7 @@ Partial Public Class frmBeginKlient2
         If lst Is Nothing OrElse lst.Count = 0 Then
             Return
         Else
-            Dim Klendar As New frmKalendar2
+            Dim Klendar As New frmKalendar2 With {.MdiParent = frmStart}
 
             ' Only the first action in name order is shown.
             Klendar.TytoUkony = lst.First

@@ -114,7 +114,7 @@ Partial Public Class frmBeginKlient2
                         ' query has no ordering, so which one comes first is left to the database.
                         ' If nothing matches, nothing opens.
                         For Each u In ec
-                            Dim fk As New frmKalendar2
+                            Dim fk As New frmKalendar2 With {.MdiParent = frmStart}
                             fk.TytoUkony = u
                             fk.Mesic = f.prvniho
                             fk.Show()
@@ -122,14 +122,14 @@ Partial Public Class frmBeginKlient2
                         Next
 
                     Case 1
-                        Dim fk As New frmKalendarP
+                        Dim fk As New frmKalendarP With {.MdiParent = frmStart}
                         fk.TentoPracovnik = FindPracovnik(obed.ID, myContext)
                         fk.Mesic = f.prvniho
 
                         fk.Show()
 
                     Case 2
-                        Dim fk As New frmKalendarC
+                        Dim fk As New frmKalendarC With {.MdiParent = frmStart}
                         fk.TentoCivilista = FindCivilista(obed.ID, myContext)
                         fk.Mesic = f.prvniho
 
@@ -610,7 +610,7 @@ Partial Public Class frmBeginKlient2
             Case TypAgendy.Pece2023
                 ' As in the other calendar branches, the month shown is the filter's first day.
                 Dim f = CType(Filtr, PeceFiltr)
-                Dim fk As New frmKalendar2
+                Dim fk As New frmKalendar2 With {.MdiParent = frmStart}
                 Dim idu = GetFocusedRowID(grdTabulkaView, "UKONYID")
                 fk.TytoUkony = FindUkony(idu, myContext)
 

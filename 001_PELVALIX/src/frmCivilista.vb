@@ -59,7 +59,7 @@ Public Class frmCivilista
     Private Sub cmdPrihlasit_Click(sender As System.Object, e As EventArgs) Handles cmdPrihlasit.Click
 
         ' The calendar gets this same entity and the first day of the chosen month.
-        Dim frm1 As New frmKalendarC With {.TentoCivilista = tatoEntita, .Mesic = DateSerial(CInt(upDownRok.Value), CInt(upDownMesic.Value), 1)}
+        Dim frm1 As New frmKalendarC With {.MdiParent = frmStart, .TentoCivilista = tatoEntita, .Mesic = DateSerial(CInt(upDownRok.Value), CInt(upDownMesic.Value), 1)}
         frm1.Show()
 
     End Sub

@@ -77,6 +77,7 @@ Public Class frmKalendar2
         If myContext Is Nothing Then
             myContext = GetAnotherContext()
         End If
+        ' Its openers join it to the main window before Show: on Mono a form that first does so here gets Load twice
         Me.MdiParent = frmStart
         Me.Left = 0
         Me.Top = 0

@@ -364,7 +364,7 @@ Partial Friend Class frmKlient
         ' Both this check and the Current check above must pass before the calendar opens.
         If cmbUkon.Items.Count = 0 Then InformacniHlaseni("Tento klient nemá žádný úkon svázaný s obědem, nemá tento úkon na platné smlouvě nebo nemá v současnosti platnou smlouvu vůbec. Není možno přihlašovat / odhlašovat mu obědy.") : Exit Sub
 
-        Dim fr As New frmKalendar2
+        Dim fr As New frmKalendar2 With {.MdiParent = frmStart}
 
         fr.TytoUkony = FindUkony(cmbUkon.SelectedItem.id, myContext)
         fr.Mesic = d

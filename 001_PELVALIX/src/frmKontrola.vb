@@ -149,7 +149,7 @@ Friend Class frmKontrola
                 Exit Sub
             End If
 
-            Dim frm As New frmKalendar2 With {.TytoUkony = aUkony,
+            Dim frm As New frmKalendar2 With {.MdiParent = frmStart, .TytoUkony = aUkony,
                                               .Mesic = prvniDen}
             frm.Show()
         Catch ex As Exception

@@ -71,7 +71,7 @@ Public Class frmObedyCDetail
     End Sub
 
     Private Sub llblKalendar_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles llblKalendar.LinkClicked
-        Dim frmKal As New frmKalendarC
+        Dim frmKal As New frmKalendarC With {.MdiParent = frmStart}
         ' DATUM must have a value before the calendar opens.
         frmKal.Mesic = tatoEntita.DATUM.Value
         frmKal.TentoCivilista = tatoEntita.CIVILISTACIVILISTA

@@ -78,7 +78,7 @@ Friend Class frmObedyPDetail
 
     Private Sub llblKalendar_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles llblKalendar.LinkClicked
         ' Requires DATUM to be filled in.
-        Dim kalen As New frmKalendarP With {.Mesic = Me.tatoEntita.DATUM.Value, .TentoPracovnik = tatoEntita.PRACOVNIKPRACOVNIK}
+        Dim kalen As New frmKalendarP With {.MdiParent = frmStart, .Mesic = Me.tatoEntita.DATUM.Value, .TentoPracovnik = tatoEntita.PRACOVNIKPRACOVNIK}
         kalen.Show()
     End Sub
 

@@ -210,7 +210,7 @@ Public Class frmPece80Hodin
         If Me.grdKlientiView.CalcHitInfo(me2.Location).InRowCell Then
             Dim klient_id As Integer = modDevExpress.GetFocusedRowID(Me.grdKlientiView, "ID")
             If klient_id Then
-                Dim f As New frmKalendar2
+                Dim f As New frmKalendar2 With {.MdiParent = frmStart}
                 ' Opens the calendar for the care row focused in the care grid, in the chosen
                 ' month.
                 Dim ukony_id As Integer = modDevExpress.GetFocusedRowID(Me.grdPeceView, "UKONY_ID")
@@ -227,7 +227,7 @@ Public Class frmPece80Hodin
         If Me.grdPeceView.CalcHitInfo(me2.Location).InRowCell Then
             Dim klient_id As Integer = modDevExpress.GetFocusedRowID(Me.grdKlientiView, "ID")
             If klient_id Then
-                Dim f As New frmKalendar2
+                Dim f As New frmKalendar2 With {.MdiParent = frmStart}
                 Dim ukony_id As Integer = modDevExpress.GetFocusedRowID(Me.grdPeceView, "UKONY_ID")
                 f.TytoUkony = mod9.FindByID(Of UKONY)(ukony_id, Me.DB)
                 f.Mesic = Me.filtr.Datum

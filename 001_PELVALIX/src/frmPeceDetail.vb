@@ -64,7 +64,7 @@ Friend Class frmPeceDetail
     End Sub
 
     Private Sub lnkMesic_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles lnkMesic.LinkClicked
-        Dim frm As New frmKalendar2
+        Dim frm As New frmKalendar2 With {.MdiParent = frmStart}
         frm.TytoUkony = TatoPece.UKONYUKONY
         ' The calendar opens on the first day of the record's month. Fails if DATUM is empty.
         frm.Mesic = DateSerial(Year(TatoPece.DATUM.Value), Month(TatoPece.DATUM.Value), 1)

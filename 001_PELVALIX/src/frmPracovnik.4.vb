@@ -99,7 +99,7 @@ Partial Friend Class frmPracovnik
     End Sub
 
     Private Sub cmdPrihlasit_Click(eventSender As Object, eventArgs As EventArgs) Handles cmdPrihlasit.Click
-        Dim ff As New frmKalendarP()
+        Dim ff As New frmKalendarP() With {.MdiParent = frmStart}
         ff.TentoPracovnik = tatoEntita
         ' The calendar opens on the first day of the chosen year and month.
         ff.Mesic = DateSerial(upDownRok.Value, upDownMesic.Value, 1)

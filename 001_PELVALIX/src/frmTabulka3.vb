@@ -1148,7 +1148,7 @@ Public Class frmTabulka3
 
     Private Sub btnUkon_Click(sender As Object, e As EventArgs)
         Dim btn As Button = sender
-        Dim f As New frmKalendar2
+        Dim f As New frmKalendar2 With {.MdiParent = frmStart}
         Dim ukonid As Integer = btn.Tag
         ' The calendar opens for the act stored in the button Tag and for the currently selected
         ' month.
