@@ -77,7 +77,8 @@ Public Class frmKalendar2
         If myContext Is Nothing Then
             myContext = GetAnotherContext()
         End If
-        ' Its openers join it to the main window before Show: on Mono a form that first does so here gets Load twice
+        ' Its openers join it to the main window before Show: on Mono a form that first does so here gets a new handle and leaves
+        ' the first one behind, which fails to paint once the calendar is closed (the program ended)
         Me.MdiParent = frmStart
         Me.Left = 0
         Me.Top = 0
