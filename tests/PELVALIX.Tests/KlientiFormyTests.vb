@@ -145,6 +145,24 @@ Public Class KlientiFormyTests
     End Sub
 
     <Fact>
+    Public Sub TheCareAgendaOpensTheServicesCalendarInTheMainWindow()
+        Dim ukon = KlientSeSmlouvou("Kalendářový")
+        modul.PrihlasPeciKlientovi(mod9.GetAnotherContext(), CShort(Today.Month), CShort(Today.Year), ukon.ROZHODNUTIROZHODNUTI.KLIENT.Value, clsKonfiguraceUser.GetSingleton)
+        ' Péče, Otevřít… on the client's service
+        modul.NahrajAgendu(TypAgendy.Pece2023)
+        Application.DoEvents()
+        Dim agenda = hlavni.MdiChildren.OfType(Of frmBeginKlient2).Single(Function(f) f.Agenda = TypAgendy.Pece2023)
+        agenda.cmdOtevrit.PerformClick()
+        Application.DoEvents()
+        Dim kalendar = hlavni.MdiChildren.OfType(Of frmKalendar2).Single()
+        Assert.Equal(ukon.ID, kalendar.TytoUkony.ID)
+        ' at the top left, where its Load puts it: a calendar joining the main window only in its Load got a new handle
+        ' there (away from that place) and left the first one behind, which ended the program once the calendar closed
+        Assert.Equal(0, kalendar.Left)
+        kalendar.Close()
+    End Sub
+
+    <Fact>
     Public Sub TheTestsPointsFollowTheChosenRatings()
         Dim ukon = KlientSeSmlouvou("Hodnocený")
         Dim f As New frmTestSobestacnost
