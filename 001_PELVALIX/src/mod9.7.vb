@@ -182,7 +182,6 @@ Partial Public Module mod9
         Dim Obraz As New DataGridViewComboBoxColumn With {.CellTemplate = New clsComboBoxCell}
 
         With Obraz
-            .CellTemplate = New ComboBunka
             .DataPropertyName = Nazev
             .DisplayMember = "value"
             .HeaderText = Popis
@@ -220,7 +219,6 @@ Partial Public Module mod9
         Dim Obraz As New DataGridViewComboBoxColumn With {.CellTemplate = New clsComboBoxCell}
 
         With Obraz
-            .CellTemplate = New ComboBunka
             .DataPropertyName = Nazev
             .DisplayMember = "value"
             .HeaderText = Popis
@@ -371,10 +369,7 @@ Partial Public Module mod9
         Dim Nazev As String = Report.ReportName
         ' Falls back to the report's class name so the preview window always has a title.
         If String.IsNullOrEmpty(Nazev) Then Nazev = Report.GetType().Name
-        ' The viewer joins the main window before it is shown: Mono recreates the handle of a form that does so in its
-        ' Load and leaves the first one behind, which fails to paint once the viewer is closed (the program ended). A main
-        ' window not yet up (no handle) would keep the viewer hidden on Mono; its Load joins it then, as before.
-        Dim frm As New frmTisk(Nazev, Report) With {.MdiParent = If(frmStart.IsHandleCreated, frmStart, Nothing)}
+        Dim frm As New frmTisk(Nazev, Report)
         ' Pass Run = False only when the caller has already run the report; otherwise the viewer
         ' gets an empty Document.
         If Run Then Report.Run()
@@ -387,7 +382,7 @@ Partial Public Module mod9
 
         Dim Nazev As String = Report.ReportName
         If String.IsNullOrEmpty(Nazev) Then Nazev = Report.GetType().Name
-        Dim frm As New frmTisk(Nazev, Report, SQL) With {.MdiParent = If(frmStart.IsHandleCreated, frmStart, Nothing)}
+        Dim frm As New frmTisk(Nazev, Report, SQL)
 
         Dim MySQLsource As New SqlDBDataSource
         ' myConnection must be assigned before this call, because only its connection string is
@@ -411,7 +406,7 @@ Partial Public Module mod9
         If report.SmimJiVidet Then
             Dim Nazev As String = report.ReportName
             If String.IsNullOrEmpty(Nazev) Then Nazev = report.GetType().Name
-            Dim frm As New frmTisk(Nazev, report) With {.MdiParent = If(frmStart.IsHandleCreated, frmStart, Nothing)}
+            Dim frm As New frmTisk(Nazev, report)
             frm.viewer.Document = report.Document
             frm.Show()
         Else
@@ -422,28 +417,3 @@ Partial Public Module mod9
 
 
 End Module
-
-''' <summary>
-''' The cell of the combo columns of mod9 (VytvorSloupecCombo…; set first, as the column keeps its members in it): it keeps
-''' the chosen item's value (ValueMember) and shows the item's text (DisplayMember). Mono's own combo cell parses the shown
-''' text as the value, which fails for a key column and holds the grid on the cell, and shows the bare value.
-''' </summary>
-Public Class ComboBunka
-    Inherits DataGridViewComboBoxCell
-
-    Public Overrides Function ParseFormattedValue(formattedValue As Object, cellStyle As DataGridViewCellStyle, formattedValueTypeConverter As System.ComponentModel.TypeConverter, valueTypeConverter As System.ComponentModel.TypeConverter) As Object
-        Dim vyber = TryCast(DataGridView.EditingControl, ComboBox)
-        If vyber IsNot Nothing AndAlso vyber.SelectedValue IsNot Nothing Then Return vyber.SelectedValue
-        Return MyBase.ParseFormattedValue(formattedValue, cellStyle, formattedValueTypeConverter, valueTypeConverter)
-    End Function
-
-    Protected Overrides Function GetFormattedValue(value As Object, rowIndex As Integer, ByRef cellStyle As DataGridViewCellStyle, valueTypeConverter As System.ComponentModel.TypeConverter, formattedValueTypeConverter As System.ComponentModel.TypeConverter, context As DataGridViewDataErrorContexts) As Object
-        If value IsNot Nothing AndAlso TypeOf DataSource Is IEnumerable Then
-            For Each polozka In DirectCast(DataSource, IEnumerable)
-                Dim vlastnosti = System.ComponentModel.TypeDescriptor.GetProperties(polozka)
-                If Object.Equals(vlastnosti.Find(ValueMember, True).GetValue(polozka), value) Then Return vlastnosti.Find(DisplayMember, True).GetValue(polozka)
-            Next
-        End If
-        Return MyBase.GetFormattedValue(value, rowIndex, cellStyle, valueTypeConverter, formattedValueTypeConverter, context)
-    End Function
-End Class

@@ -42,6 +42,10 @@ Public Class KlientiFormyTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        Dim konec = Now.AddSeconds(1)
+        While Now < konec
+            Application.DoEvents()
+        End While
         Zavirej(Sub()
                     For Each f In Application.OpenForms.OfType(Of Form).Where(Function(x) x IsNot hlavni).ToList()
                         f.Close()

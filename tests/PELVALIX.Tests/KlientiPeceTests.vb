@@ -217,12 +217,13 @@ Public Class KlientiPeceTests
         Assert.Equal("pád", db.SpKSSRizikaPopisIPP(klient, 1).Single().RIZIKA)
 
         ' frmIPP2's "Vytisknout IPP...": the plan, taller than a page, begins on the first page below the title
-        mod9.ZobrazReport(New rptIPP("Individuální plán péče"), $"spps9TiskRevize {plan.ID}")
-        Dim nahled = Windows.Forms.Application.OpenForms.OfType(Of frmTisk).Single()
+        Dim start = Hlavni.Otevri(sql)
         Try
+            mod9.ZobrazReport(New rptIPP("Individuální plán péče"), $"spps9TiskRevize {plan.ID}")
+            Dim nahled = Windows.Forms.Application.OpenForms.OfType(Of frmTisk).Single()
             Assert.Contains(nahled.viewer.Document.Pages(0).Texts, Function(t) t.Contains("Domácnost"))
         Finally
-            nahled.Close()
+            Hlavni.Zavri(start)
         End Try
     End Sub
 

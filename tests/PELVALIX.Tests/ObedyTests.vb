@@ -115,6 +115,11 @@ Friend Module Hlavni
     End Function
 
     Sub Zavri(hlavni As frmStart)
+        ' the main window's and the dashboard's workers hand their results to the window (Invoke): let them finish first
+        Dim konec = Now.AddSeconds(1)
+        While Now < konec
+            Application.DoEvents()
+        End While
         For Each f In hlavni.MdiChildren
             f.Close()
         Next
