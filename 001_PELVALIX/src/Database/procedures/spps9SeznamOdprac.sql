@@ -1,8 +1,8 @@
 -- params: @DatumOd, @DatumDo
 -- The shifts register (TypAgendy.Smeny): the worked shifts (ODPRAC, TYP 'O') and the absences (NEODPRAC, TYP 'N') that begin
 -- from @DatumOd through @DatumDo, with the worker's function and position from his career record (KARIERA) valid that day,
--- the day's name, SONESV 1 on a Saturday, Sunday or holiday (SVATKY), the hours and the count of clients planned for the
--- worker that day (PLANPRACE). GPS_OD/GPS_DO are 1 where the start/end has coordinates.
+-- the day's name, SONESV 1 on a Saturday, Sunday or holiday (SVATKY), the hours and the count of clients planned in the
+-- shift (ODPRAC_KLIENT, the plan frmOdprac stores and the info panel lists). GPS_OD/GPS_DO are 1 where the start/end has coordinates.
 SELECT 'odpracováno' AS Agenda, 'O' AS TYP, X.ID AS ID, P.ID AS PRACOVNIK_ID, P.PRAJM AS [Příjmení a jméno], P.OSCIS AS [Osobní číslo],
   (SELECT TOP 1 F.NAZEV FROM KARIERA KA INNER JOIN FUNKCE F ON F.ID = KA.FUNKCE WHERE KA.PRACOVNIK = P.ID AND KA.DATUMOD <= X.DATUMOD ORDER BY KA.DATUMOD DESC) AS [Funkce],
   (SELECT TOP 1 PP.NAZEV FROM KARIERA KA INNER JOIN PRACOVNI_POZICE PP ON PP.ID = KA.PRACOVNI_POZICE WHERE KA.PRACOVNIK = P.ID AND KA.DATUMOD <= X.DATUMOD ORDER BY KA.DATUMOD DESC) AS [Pozice],
@@ -12,8 +12,7 @@ SELECT 'odpracováno' AS Agenda, 'O' AS TYP, X.ID AS ID, P.ID AS PRACOVNIK_ID, P
   CONVERT(varchar(5), X.DATUMOD, 108) + ' - ' + CONVERT(varchar(5), X.DATUMDO, 108) AS [Čas],
   CAST(DATEDIFF(minute, X.DATUMOD, X.DATUMDO) / 60.0 AS money) AS [Hodin],
   X.POZNAMKA AS [Poznámka],
-  (SELECT COUNT(DISTINCT R.KLIENT) FROM PLANPRACE PL INNER JOIN UKONY Y ON Y.ID = PL.UKONY INNER JOIN ROZHODNUTI R ON R.ID = Y.ROZHODNUTI
-    WHERE PL.PRACOVNIK = P.ID AND PL.DATUM >= DATEADD(day, DATEDIFF(day, 0, X.DATUMOD), 0) AND PL.DATUM < DATEADD(day, DATEDIFF(day, 0, X.DATUMOD) + 1, 0)) AS [Plán. klienti],
+  (SELECT COUNT(DISTINCT OK.KLIENT) FROM ODPRAC_KLIENT OK WHERE OK.ODPRAC = X.ID) AS [Plán. klienti],
   0 AS NEODPRAC, X.ZAMEK AS ZAMEK, P.BARVA AS PRACOVNIK_BARVA,
   CASE WHEN X.LAT_OD IS NULL THEN 0 ELSE 1 END AS GPS_OD, CASE WHEN X.LAT_DO IS NULL THEN 0 ELSE 1 END AS GPS_DO,
   X.LAT_OD AS LAT_OD, X.LNG_OD AS LNG_OD, X.LAT_DO AS LAT_DO, X.LNG_DO AS LNG_DO
