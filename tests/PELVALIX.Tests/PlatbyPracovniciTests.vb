@@ -115,6 +115,8 @@ Public Class PlatbyPracovniciTests
         Assert.Equal(1, db.SpOdpracHromadneKopie(CStr(smena.ID), New Date(2026, 12, 16)))
         Dim kopie = mod9.GetAnotherContext().ODPRACs.Single(Function(o) o.DATUMOD = New Date(2026, 12, 16, 7, 0, 0))
         Assert.Equal(klient, mod9.GetAnotherContext().FnOdpracKlientiCastDne(kopie.ID, "R").Single().KLIENT.Value)
+        ' the shifts register counts the copy's planned client
+        Assert.Equal(1, mod9.GetAnotherContext().Spps9SeznamOdprac(New Date(2026, 12, 16), New Date(2026, 12, 16, 23, 59, 0)).Single(Function(s) s.TYP = "O").PláN_Klienti.Value)
         ' D3: the client plan marks his morning of the 15th taken (G), its noon taken in another part (Y), the 17th to plan (R)
         Dim plan = mod9.GetAnotherContext().SpSeznamPlanKlientuCastiDne(2, "", "", "", "", "", New Date(2026, 12, 15), 7).Single()
         Assert.Equal({"G", "Y", "R"}, {plan.DEN1_RANO, plan.DEN1_POLEDNE, plan.DEN3_RANO})
