@@ -299,12 +299,12 @@ Public Enum OKPSSlozkaEnum
 End Enum
 
 ''' <summary>
-''' Sloupec pokladny (POKLADNA.SLOUPEC), ke kterému se úhrada vztahuje: 1 strava, 2 péče (pohledávka),
-''' stejně jako v frmABO.
+''' Sloupec pokladny (POKLADNA.SLOUPEC), do kterého spojené úhrady předepisují závazek klienta: -1 předpis
+''' obědů, -2 předpis úkonů, stejně jako předpisy úhrad za úkony a obědů (mod9.VsechnyOperace).
 ''' </summary>
 Public Enum ePlatbaVztazeno
-    DavkaNaPecovatelskouSluzbu_Vyuctovani = 1
-    DavkaNaPecovatelskouSluzbu_Rozhodnuti = 2
+    DavkaNaPecovatelskouSluzbu_Vyuctovani = -1
+    DavkaNaPecovatelskouSluzbu_Rozhodnuti = -2
 End Enum
 
 ''' <summary>
