@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports PELVALIX
 Imports Xunit
 
@@ -76,6 +77,27 @@ Public Class PlatbyPracovniciTests
         Dim vratka = db.SpPS9BeginSpojenaPlatbaDopreduVratka(Listopad, KonecListopadu, 2, "", "", "", "", "", "").Single()
         Assert.Equal({70D, 375D + 180D + 70D}, {vratka.VRATKA.Value, CDec(vratka.BUDEPLATIT)})
         db2.POKLADNAs.DeleteOnSubmit(db2.POKLADNAs.Single(Function(p) p.SLOUPEC = 1))
+        Assert.True(mod9.SaveToDB(db2, False, False))
+    End Sub
+
+    <Fact>
+    Public Sub CombinedPaymentsGoToTheCashDeskAsTheClientsCharges()
+        ' E2 › Do pokladny: November's tasks (375 Kč) and board (270 Kč) are charged to the client, not paid by him
+        Dim db = mod9.GetAnotherContext()
+        Dim pokladna As New DRUHpokladny With {.NAZEV = "Spojené"}
+        db.DRUHpokladnies.InsertOnSubmit(pokladna)
+        db.SubmitChanges()
+        Dim spojene As New frmBeginKlient2 With {.Agenda = TypAgendy.Platba_Spojeny}
+        spojene.Filtr = New PlatbaFiltr With {.Mesic = Listopad}
+        Dim sada = db.SpPS9BeginSpojenaPlatba(Listopad, KonecListopadu, 2, "", "", "", "", "", "")
+        GetType(frmBeginKlient2).GetMethod("DoPokladnyJakoPredpisSpojenychUhrad", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(spojene, {sada, pokladna.ID})
+        spojene.Dispose()
+        Dim db2 = mod9.GetAnotherContext()
+        Dim zapsane = db2.POKLADNAs.Where(Function(p) p.DRUHPOKLADNY = pokladna.ID).OrderBy(Function(p) p.SLOUPEC).ToList
+        Assert.Equal({-2, -1}, zapsane.Select(Function(p) p.SLOUPEC.Value))
+        Assert.Equal({375D, 270D}, zapsane.Select(Function(p) p.CASTKA.Value))
+        db2.POKLADNAs.DeleteAllOnSubmit(zapsane)
+        db2.DRUHpokladnies.DeleteOnSubmit(db2.DRUHpokladnies.Single(Function(d) d.ID = pokladna.ID))
         Assert.True(mod9.SaveToDB(db2, False, False))
     End Sub
 
