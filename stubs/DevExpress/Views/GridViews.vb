@@ -744,6 +744,7 @@ Namespace DevExpress.XtraGrid.Views.Base
         ''' <summary>Builds the shown rows anew from the list: filter, then sort. Focus stays on the same data row where it can.</summary>
         Friend Sub RebuildRows(reset As Boolean)
             If _sortLock > 0 OrElse Initializing Then Return
+            Dim prevFocus = _focused
             Dim focusedItem = If(reset, Nothing, GetRow(_focused))
             Dim selectedItems = If(reset, New List(Of Object), SelectedHandles().Select(Function(h) GetRow(h)).Where(Function(o) o IsNot Nothing).ToList())
             Dim newRows As New List(Of Integer)
@@ -785,6 +786,8 @@ Namespace DevExpress.XtraGrid.Views.Base
                     SetRowSelected(h, keep.Contains(_list(Rows(h))))
                 Next
             End If
+            ' A multi-select grid selects the row it focuses, and the new selection is reported.
+            If MultiSelectOn AndAlso newFocus <> prevFocus Then OnSelectionChanged(New SelectionChangedEventArgs(CollectionChangeAction.Refresh, InvalidRowHandle))
         End Sub
 
         Friend Overridable ReadOnly Property MultiSelectOn As Boolean
