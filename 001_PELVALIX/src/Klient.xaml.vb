@@ -592,7 +592,7 @@ Partial Public Class frmBeginKlient2
                     Case "Pokladna"
                         Dim _Filtr = DirectCast(Filtr, PokladnaFiltr)
                         Dim pokladna = myContext.SpPS9Pokladna(0, _Filtr.prvniho, _Filtr.posledniho, cmbRaditPokladnu.SelectedIndex, 2, _Filtr.DruhPokladny).ToList
-                        ZobrazReport(New rptPokladna(_Filtr.DruhPokladny) With {.ReportName = frmRD2.SelectedReport}, pokladna)
+                        ZobrazReport(New rptPokladna(_Filtr.DruhPokladny) With {.ReportName = frmRD2.SelectedReport, .DatumOd = _Filtr.prvniho, .DatumDo = _Filtr.posledniho}, pokladna)
                     Case "Pokladní doklady"
                         Dim doklad As New rptPokladniDoklad With {.ReportName = frmRD2.SelectedReport}
                         ' PredalPrijalPakarna sets the signature labels on ReportDD.
