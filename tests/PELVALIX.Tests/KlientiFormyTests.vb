@@ -156,6 +156,8 @@ Public Class KlientiFormyTests
         modul.NahrajAgendu(TypAgendy.Pece2023)
         Application.DoEvents()
         Dim agenda = hlavni.MdiChildren.OfType(Of frmBeginKlient2).Single(Function(f) f.Agenda = TypAgendy.Pece2023)
+        ' its own row (Klienti2 foresees this month's care of the client it shows first)
+        agenda.grdTabulkaView.FocusedRowHandle = Enumerable.Range(0, agenda.grdTabulkaView.DataRowCount).First(Function(i) CInt(agenda.grdTabulkaView.GetRowCellValue(i, "UKONYID")) = ukon.ID)
         agenda.cmdOtevrit.PerformClick()
         Application.DoEvents()
         Dim kalendar = hlavni.MdiChildren.OfType(Of frmKalendar2).Single()
@@ -164,6 +166,50 @@ Public Class KlientiFormyTests
         ' there (away from that place) and left the first one behind, which ended the program once the calendar closed
         Assert.Equal(0, kalendar.Left)
         kalendar.Close()
+    End Sub
+
+    <Fact>
+    Public Sub KlientiTwoShowsItsFirstClientWithoutAClick()
+        KlientSeSmlouvou("Prvý")
+        ' Kartotéky › Klienti2: the focused first row's details (without its SelectionChanged they waited for a click)
+        hlavni.Klienti2ToolStripMenuItem.PerformClick()
+        Dim klienti = hlavni.MdiChildren.OfType(Of frmTabulka3).Single()
+        Dim klient = CStr(modDevExpress.GetFocusedRowValue(klienti.grdTabulkaView, "Klient"))
+        Dim konec = Now.AddSeconds(10)
+        While Not klienti.lblKlient.Text.StartsWith(klient & ",") AndAlso Now < konec
+            Application.DoEvents()
+        End While
+        Assert.StartsWith(klient & ",", klienti.lblKlient.Text)
+        klienti.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ThePrintedCashBookStartsFromTheBalanceBeforeItsMonth()
+        Dim klient = KlientSeSmlouvou("Pokladní").ROZHODNUTIROZHODNUTI.KLIENT.Value
+        Dim pokladna As New DRUHpokladny With {.NAZEV = "Hlavní"}
+        db.DRUHpokladnies.InsertOnSubmit(pokladna)
+        db.SubmitChanges()
+        db.POKLADNAs.InsertOnSubmit(New POKLADNA With {.DRUHPOKLADNY = pokladna.ID, .SLOUPEC = 2, .STRAVNIK = klient, .CASTKA = 500, .DATUM = Today, .OBDOBI = Today.AddDays(1 - Today.Day)})
+        db.SubmitChanges()
+        ' Klienti2 › Pokladna, Tisk… › Pokladna
+        modul.NahrajAgendu(TypAgendy.Pokladna_VsichniKlienti, New PokladnaFiltr With {.Mesic = Today.AddDays(1 - Today.Day)})
+        Application.DoEvents()
+        Dim agenda = hlavni.MdiChildren.OfType(Of frmBeginKlient2).Single(Function(f) f.Agenda = TypAgendy.Pokladna_VsichniKlienti)
+        clsKonfiguraceUser.GetSingleton.zvolenasestava = "Pokladna"
+        Using hlidac As New Timer With {.Interval = 200}
+            AddHandler hlidac.Tick, Sub()
+                                        For Each f In Application.OpenForms.OfType(Of frmReportDialog2).Where(Function(x) x.Visible).ToList()
+                                            f.DialogResult = DialogResult.OK
+                                        Next
+                                    End Sub
+            hlidac.Start()
+            agenda.cmdTisk.PerformClick()
+            hlidac.Stop()
+        End Using
+        Dim tisk = Application.OpenForms.OfType(Of frmTisk).Single()
+        Assert.Contains(tisk.viewer.Document.Pages.SelectMany(Function(p) p.Texts), Function(t) t.Contains("Pokladní Jan"))
+        tisk.Close()
+        agenda.Close()
     End Sub
 
     <Fact>
