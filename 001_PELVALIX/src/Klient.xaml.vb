@@ -564,6 +564,17 @@ Partial Public Class frmBeginKlient2
                         ZobrazReport(New rptStiznost With {.ReportName = frmRD2.SelectedReport}, myContext.SpPrintStiznosti(SeznamIDdevx(grdTabulka, MetodaVyberuEnum.Oznacene, "ID")).ToList)
                 End Select
 
+            Case TypAgendy.Smlouvy
+                frmRD2.AddReport("Seznam platných smluv", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                Select Case frmRD2.SelectedReport
+                    Case "Seznam platných smluv"
+                        Dim idSmluv = SeznamPoleID(grdTabulka, MetodaVyberuEnum.Oznacene, "ID")
+                        Dim smlouvy = (From r In myContext.ROZHODNUTIs Where idSmluv.Contains(r.ID) Order By r.KLIENTKLIENT.PRIJMENI, r.KLIENTKLIENT.JMENO, r.DZAHAJENI
+                                       Select r.KLIENTKLIENT.PRAJM, r.KLIENTKLIENT.ULICE, r.KLIENTKLIENT.PSC, r.KLIENTKLIENT.MESTO, r.DZAHAJENI, r.CJEDNACI).ToList
+                        ZobrazReport(New rptSeznamPlatnychSmluv With {.ReportName = frmRD2.SelectedReport}, smlouvy)
+                End Select
+
             Case TypAgendy.Dokumenty
                 frmRD2.AddReport("Největší dokumenty", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
                 If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
