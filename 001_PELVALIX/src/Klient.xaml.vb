@@ -564,6 +564,17 @@ Partial Public Class frmBeginKlient2
                         ZobrazReport(New rptStiznost With {.ReportName = frmRD2.SelectedReport}, myContext.SpPrintStiznosti(SeznamIDdevx(grdTabulka, MetodaVyberuEnum.Oznacene, "ID")).ToList)
                 End Select
 
+            Case TypAgendy.Smlouvy
+                frmRD2.AddReport("Seznam platných smluv", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                Select Case frmRD2.SelectedReport
+                    Case "Seznam platných smluv"
+                        Dim idSmluv = SeznamPoleID(grdTabulka, MetodaVyberuEnum.Oznacene, "ID")
+                        Dim smlouvy = (From r In myContext.ROZHODNUTIs Where idSmluv.Contains(r.ID) Order By r.KLIENTKLIENT.PRIJMENI, r.KLIENTKLIENT.JMENO, r.DZAHAJENI
+                                       Select r.KLIENTKLIENT.PRAJM, r.KLIENTKLIENT.ULICE, r.KLIENTKLIENT.PSC, r.KLIENTKLIENT.MESTO, r.DZAHAJENI, r.CJEDNACI).ToList
+                        ZobrazReport(New rptSeznamPlatnychSmluv With {.ReportName = frmRD2.SelectedReport}, smlouvy)
+                End Select
+
             Case TypAgendy.Dokumenty
                 frmRD2.AddReport("Největší dokumenty", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
                 If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
@@ -592,7 +603,7 @@ Partial Public Class frmBeginKlient2
                     Case "Pokladna"
                         Dim _Filtr = DirectCast(Filtr, PokladnaFiltr)
                         Dim pokladna = myContext.SpPS9Pokladna(0, _Filtr.prvniho, _Filtr.posledniho, cmbRaditPokladnu.SelectedIndex, 2, _Filtr.DruhPokladny).ToList
-                        ZobrazReport(New rptPokladna(_Filtr.DruhPokladny) With {.ReportName = frmRD2.SelectedReport}, pokladna)
+                        ZobrazReport(New rptPokladna(_Filtr.DruhPokladny) With {.ReportName = frmRD2.SelectedReport, .DatumOd = _Filtr.prvniho, .DatumDo = _Filtr.posledniho}, pokladna)
                     Case "Pokladní doklady"
                         Dim doklad As New rptPokladniDoklad With {.ReportName = frmRD2.SelectedReport}
                         ' PredalPrijalPakarna sets the signature labels on ReportDD.
