@@ -532,6 +532,20 @@ Partial Public Class frmBeginKlient2
                         ZobrazReport(New rptJubileaKnihaDPS($"{frmRD2.DatumOdJakoRetezec} - {frmRD2.DatumDoJakoRetezec}, {frmRD2.ComboBoxData.Value}") With {.ReportName = frmRD2.SelectedReport}, jubilea)
                 End Select
 
+            Case TypAgendy.Pece2023
+                frmRD2.AddReport("Seznam péče", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                frmRD2.AddReport("Rozbor péče", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                Dim _Filtr = DirectCast(Filtr, PeceFiltr)
+                Select Case frmRD2.SelectedReport
+                    Case "Seznam péče"
+                        Dim idUkonu = SeznamPoleID(grdTabulka, MetodaVyberuEnum.Oznacene, "UKONYID")
+                        Dim pece = myContext.SpPS9BeginPece2014(_Filtr.prvniho, _Filtr.posledniho, _Filtr.Okrsek, _Filtr.Ukon, _Filtr.ZpusobPlaceni, SeznamIDdevx(grdTabulka, MetodaVyberuEnum.Oznacene, "ID"), _Filtr.Donator, _Filtr.Pecovatelka).Where(Function(p) idUkonu.Contains(p.UKONYID.GetValueOrDefault)).OrderBy(Function(p) p.FAKULTATIVNI).ThenBy(Function(p) p.PRAJM).ToList
+                        ZobrazReport(New rptSeznamPece(_Filtr.Okrsek) With {.ReportName = frmRD2.SelectedReport, .DatumOd = _Filtr.prvniho, .DatumDo = _Filtr.posledniho}, pece)
+                    Case "Rozbor péče"
+                        ZobrazReport(New rptRozborPece(_Filtr.Okrsek, _Filtr.Donator) With {.ReportName = frmRD2.SelectedReport, .DatumOd = _Filtr.prvniho, .DatumDo = _Filtr.posledniho}, myContext.SpPS9RozborPece(_Filtr.prvniho, _Filtr.posledniho, _Filtr.Okrsek, _Filtr.Donator).ToList)
+                End Select
+
             Case TypAgendy.Pracovnici
                 frmRD2.AddReport("Seznam pracovníků", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
                 frmRD2.AddReport("Vzdělávání pracovníků", KategorieTiskuEnum.Zakladni, PozadujeKalendar.LibovolneObdobi)
