@@ -546,6 +546,24 @@ Partial Public Class frmBeginKlient2
                         ZobrazReport(New rptRozborPece(_Filtr.Okrsek, _Filtr.Donator) With {.ReportName = frmRD2.SelectedReport, .DatumOd = _Filtr.prvniho, .DatumDo = _Filtr.posledniho}, myContext.SpPS9RozborPece(_Filtr.prvniho, _Filtr.posledniho, _Filtr.Okrsek, _Filtr.Donator).ToList)
                 End Select
 
+            Case TypAgendy.Zavislost
+                frmRD2.AddReport("Závislost za období", KategorieTiskuEnum.Zakladni, PozadujeKalendar.LibovolneObdobi)
+                frmRD2.AddReport("Stupně závislosti", KategorieTiskuEnum.Zakladni, PozadujeKalendar.LibovolneObdobi)
+                frmRD2.AddReport("Graf stupňů závislosti", KategorieTiskuEnum.Zakladni, PozadujeKalendar.LibovolneObdobi)
+                frmRD2.AddReport("Součty závislosti", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                Select Case frmRD2.SelectedReport
+                    Case "Závislost za období"
+                        ZobrazReport(New rptZavislostObdobi With {.ReportName = frmRD2.SelectedReport, .DatumOd = frmRD2.DatumOd, .DatumDo = frmRD2.DatumDo}, myContext.SpPrintKlientZavislostiObdobi(frmRD2.DatumOd, frmRD2.DatumDo).ToList)
+                    Case "Stupně závislosti", "Graf stupňů závislosti"
+                        Dim report As clsWelberioSeasonReport = If(frmRD2.SelectedReport = "Stupně závislosti", New rptZavislostiStupne, CType(New rptZavislostiGraf, clsWelberioSeasonReport))
+                        report.ReportName = frmRD2.SelectedReport
+                        report.SetDataSourceObecneP2(0, 1, frmRD2.DatumOd, frmRD2.DatumDo)
+                        ZobrazReport(report, True)
+                    Case "Součty závislosti"
+                        ZobrazReport(New rptZavislostSoucty With {.ReportName = frmRD2.SelectedReport, .DatumOd = Today}, myContext.SpPrintKlientZavislosti().ToList)
+                End Select
+
             Case TypAgendy.Pracovnici
                 frmRD2.AddReport("Seznam pracovníků", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
                 frmRD2.AddReport("Vzdělávání pracovníků", KategorieTiskuEnum.Zakladni, PozadujeKalendar.LibovolneObdobi)
