@@ -564,6 +564,21 @@ Partial Public Class frmBeginKlient2
                         ZobrazReport(New rptZavislostSoucty With {.ReportName = frmRD2.SelectedReport, .DatumOd = Today}, myContext.SpPrintKlientZavislosti().ToList)
                 End Select
 
+            Case TypAgendy.TestySobestacnosti
+                frmRD2.AddReport("Hodnocení soběstačnosti", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                frmRD2.AddReport("Prázdný test ADL", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                frmRD2.AddReport("Prázdný test IADL", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                Dim _Filtr = DirectCast(Filtr, TestSobestacnostFiltr)
+                Select Case frmRD2.SelectedReport
+                    Case "Hodnocení soběstačnosti"
+                        ZobrazReport(New rptTestSobestacnosti(If(_Filtr.okrsek = 0, "", Udaj(_Filtr.okrsek, "NAZEV", "OKRSEK"))) With {.ReportName = frmRD2.SelectedReport}, myContext.SpPrintHodnoceniSobestacnosti(_Filtr.DatumOd, _Filtr.DatumDo, _Filtr.okrsek).ToList)
+                    Case "Prázdný test ADL"
+                        ZobrazReport(New rptTestADL_blank With {.ReportName = frmRD2.SelectedReport}, True)
+                    Case "Prázdný test IADL"
+                        ZobrazReport(New rptTestIADL_blank With {.ReportName = frmRD2.SelectedReport}, True)
+                End Select
+
             Case TypAgendy.Pracovnici
                 frmRD2.AddReport("Seznam pracovníků", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
                 frmRD2.AddReport("Vzdělávání pracovníků", KategorieTiskuEnum.Zakladni, PozadujeKalendar.LibovolneObdobi)
