@@ -579,6 +579,28 @@ Partial Public Class frmBeginKlient2
                         ZobrazReport(New rptTestIADL_blank With {.ReportName = frmRD2.SelectedReport}, True)
                 End Select
 
+            Case TypAgendy.IPP
+                frmRD2.AddReport("Termíny revizí", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                frmRD2.AddReport("Osobní cíle", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                frmRD2.AddReport("Chybějící IPP", KategorieTiskuEnum.Zakladni, PozadujeKalendar.JedenDen)
+                If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                Dim _Filtr = DirectCast(Filtr, IPPFiltr)
+                Dim idPlanu = SeznamPoleID(grdTabulka, MetodaVyberuEnum.Oznacene, "ID")
+                Select Case frmRD2.SelectedReport
+                    Case "Termíny revizí"
+                        Dim terminy = (From r In myContext.SpSeznamIPP(_Filtr.DatumOd, _Filtr.DatumDo, _Filtr.Status, _Filtr.Okrsek, _Filtr.StatusIPP, _Filtr.DatumOdRevize, _Filtr.DatumDoRevize).ToList
+                                       Where idPlanu.Contains(r.ID.GetValueOrDefault) Order By r.DatumPříšTíRevize
+                                       Select PRAJM = r.Klient, KLICOVY = r.KlíčOvýPracovníK, DSESTAVENI = r.DatumSestavení, DATUM = r.DatumPříšTíRevize,
+                                           DNU = If(r.DatumPříšTíRevize.HasValue, CStr((r.DatumPříšTíRevize.Value - Today).Days), ""), PRERUSEN = If(r.Akt_Klient_ = "Ano", "Ne", "Ano")).ToList
+                        ZobrazReport(New rptTerminyRevizi(lblFiltr.Text) With {.ReportName = frmRD2.SelectedReport}, terminy)
+                    Case "Osobní cíle"
+                        Dim cile = (From r In myContext.Revizes Where idPlanu.Contains(r.ID) Order By r.KLIENTKLIENT.PRIJMENI, r.KLIENTKLIENT.JMENO, r.DATUM
+                                    Select r.KLIENTKLIENT.PRAJM, DSESTAVENI = r.DATUM, OSCIL = r.Oscil).ToList
+                        ZobrazReport(New rptOsobniCile(lblFiltr.Text) With {.ReportName = frmRD2.SelectedReport}, cile)
+                    Case "Chybějící IPP"
+                        ZobrazReport(New rptIPPNeexistujici With {.ReportName = frmRD2.SelectedReport, .DatumOd = frmRD2.DatumOd}, myContext.SpPrintIPPNeexistujici(frmRD2.DatumOd).ToList)
+                End Select
+
             Case TypAgendy.Pracovnici
                 frmRD2.AddReport("Seznam pracovníků", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
                 frmRD2.AddReport("Vzdělávání pracovníků", KategorieTiskuEnum.Zakladni, PozadujeKalendar.LibovolneObdobi)
