@@ -601,6 +601,23 @@ Partial Public Class frmBeginKlient2
                         ZobrazReport(New rptIPPNeexistujici With {.ReportName = frmRD2.SelectedReport, .DatumOd = frmRD2.DatumOd}, myContext.SpPrintIPPNeexistujici(frmRD2.DatumOd).ToList)
                 End Select
 
+            Case TypAgendy.Kontroly
+                frmRD2.AddReport("Záznamy", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                frmRD2.AddReport("Počet a doba záznamů", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                Dim _Filtr = DirectCast(Filtr, KontrolaFiltr)
+                Dim idZaznamu = SeznamPoleID(grdTabulka, MetodaVyberuEnum.Oznacene, "ID")
+                Dim zaznamy = (From k In myContext.KONTROLAs Where idZaznamu.Contains(k.ID) Order By k.DATUM, k.CASOD
+                               Select k.DATUM, k.KLIENTKLIENT.PRAJM, k.TEXT, k.CASOD, k.CASDO, k.PROVEDL).ToList
+                Select Case frmRD2.SelectedReport
+                    Case "Záznamy"
+                        ZobrazReport(New rptKontrola2(_Filtr.Provedl) With {.ReportName = frmRD2.SelectedReport, .DatumOd = _Filtr.DatumOd, .DatumDo = _Filtr.DatumDo}, zaznamy)
+                    Case "Počet a doba záznamů"
+                        Dim doby = (From k In zaznamy Group By k.PROVEDL Into Group Order By PROVEDL
+                                    Select PROVEDL, POCET = Group.Count, DOBA = Group.Sum(Function(z) If(z.CASOD.HasValue AndAlso z.CASDO.HasValue, (z.CASDO.Value - z.CASOD.Value).TotalHours, 0))).ToList
+                        ZobrazReport(New rptDobaKontrol With {.ReportName = frmRD2.SelectedReport, .DatumOd = _Filtr.DatumOd, .DatumDo = _Filtr.DatumDo}, doby)
+                End Select
+
             Case TypAgendy.Pracovnici
                 frmRD2.AddReport("Seznam pracovníků", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
                 frmRD2.AddReport("Vzdělávání pracovníků", KategorieTiskuEnum.Zakladni, PozadujeKalendar.LibovolneObdobi)
