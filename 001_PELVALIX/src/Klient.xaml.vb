@@ -549,6 +549,32 @@ Partial Public Class frmBeginKlient2
                         ZobrazReport(New rptPracovniciObedy With {.ReportName = frmRD2.SelectedReport}, myContext.SpPrintPracovniciObedy(frmRD2.DatumOd, frmRD2.DatumDo, SeznamIDdevx(grdTabulka, MetodaVyberuEnum.Oznacene, "ID")).ToList)
                 End Select
 
+            Case TypAgendy.Smeny
+                frmRD2.AddReport("Výkaz práce pracovníka", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                frmRD2.AddReport("Výkaz práce za den", KategorieTiskuEnum.Zakladni, PozadujeKalendar.JedenDen)
+                frmRD2.AddReport("Výkaz práce za měsíc", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                frmRD2.AddReport("Výkaz práce za měsíc s péčí", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                frmRD2.AddReport("Snímek dne pracovníka", KategorieTiskuEnum.Zakladni, PozadujeKalendar.JedenDen)
+                If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                Dim _Filtr = DirectCast(Filtr, OdpracFiltr)
+                Dim prvniho = mod9.Prvniho(_Filtr.Mesic)
+                Dim posledniho = mod9.PosledniSekunda(_Filtr.Mesic.Month, _Filtr.Mesic.Year)
+                Dim pracovnikID = modDevExpress.GetFocusedRowID(grdTabulkaView, "PRACOVNIK_ID")
+                Select Case frmRD2.SelectedReport
+                    Case "Výkaz práce pracovníka"
+                        Dim smeny = (From r In myContext.Spps9SeznamOdprac(prvniho, posledniho) Where r.PRACOVNIK_ID = pracovnikID
+                                     Select DATUM = r.DatumOd, CASOD = r.DatumOd, CASDO = r.DatumDo, CAS = r.ČAs, POZNAMKA = If(r.PoznáMka, ""), HODIN = r.Hodin).ToList
+                        ZobrazReport(New rptVykazPrace(Udaj(pracovnikID, "PRAJM", "PRACOVNIK")) With {.ReportName = frmRD2.SelectedReport, .DatumOd = prvniho, .DatumDo = posledniho}, smeny)
+                    Case "Výkaz práce za den"
+                        ZobrazReport(New rptVykazPraceDen With {.ReportName = frmRD2.SelectedReport, .DatumOd = frmRD2.DatumOd}, myContext.SpPrintOdpracDen(frmRD2.DatumOd).ToList)
+                    Case "Výkaz práce za měsíc"
+                        ZobrazReport(New rptVykazPraceMesic With {.ReportName = frmRD2.SelectedReport, .DatumOd = prvniho, .DatumDo = posledniho}, myContext.SpPrintOdpracMesic(prvniho, posledniho).ToList)
+                    Case "Výkaz práce za měsíc s péčí"
+                        ZobrazReport(New rptVykazPraceMesicPece With {.ReportName = frmRD2.SelectedReport, .DatumOd = prvniho, .DatumDo = posledniho}, myContext.SpPrintOdpracMesic(prvniho, posledniho).ToList)
+                    Case "Snímek dne pracovníka"
+                        ZobrazReport(New rptSnimekDneGraf(Udaj(pracovnikID, "PRAJM", "PRACOVNIK"), pracovnikID) With {.ReportName = frmRD2.SelectedReport, .DatumOd = frmRD2.DatumOd}, myContext.SpPrintOdpracSnimekDneGraf(frmRD2.DatumOd, pracovnikID).ToList)
+                End Select
+
             Case TypAgendy.Stiznosti
                 frmRD2.AddReport("Seznam stížností", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
                 frmRD2.AddReport("Seznam označených stížností", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)

@@ -1,0 +1,12 @@
+-- params: @DatumOd, @DatumDo
+-- The month's work per worker (rptVykazPraceMesic, rptVykazPraceMesicPece): the hours of his shifts (ODPRAC) beginning from
+-- @DatumOd through @DatumDo, the price of the care he recorded (PECE.PECOVATELKA) in that period and that price per hour.
+SELECT P.ID AS ID, P.PRAJM AS PRACOVNIK, P.OSCIS AS OSCIS, CAST(S.HODIN AS money) AS HODIN,
+  CAST(ISNULL(C.CENA, 0) AS money) AS PECE_CELKEM,
+  CAST(CASE WHEN S.HODIN > 0 THEN ISNULL(C.CENA, 0) / S.HODIN ELSE 0 END AS money) AS PODIL_PRACE
+FROM (SELECT O.PRACOVNIK, SUM(DATEDIFF(minute, O.DATUMOD, O.DATUMDO)) / 60.0 AS HODIN FROM ODPRAC O
+    WHERE O.DATUMOD >= @DatumOd AND O.DATUMOD <= @DatumDo GROUP BY O.PRACOVNIK) S
+  INNER JOIN PRACOVNIK P ON P.ID = S.PRACOVNIK
+  LEFT JOIN (SELECT PE.PECOVATELKA, SUM(PE.POCET * ISNULL(PE.CENAUKONU, 0)) AS CENA FROM PECE PE
+    WHERE PE.DATUM >= @DatumOd AND PE.DATUM <= @DatumDo GROUP BY PE.PECOVATELKA) C ON C.PECOVATELKA = P.ID
+ORDER BY P.PRIJMENI, P.JMENO
