@@ -575,6 +575,15 @@ Partial Public Class frmBeginKlient2
                         ZobrazReport(New rptSnimekDneGraf(Udaj(pracovnikID, "PRAJM", "PRACOVNIK"), pracovnikID) With {.ReportName = frmRD2.SelectedReport, .DatumOd = frmRD2.DatumOd}, myContext.SpPrintOdpracSnimekDneGraf(frmRD2.DatumOd, pracovnikID).ToList)
                 End Select
 
+            Case TypAgendy.PlanKlienti
+                frmRD2.AddReport("Plán práce pečovatelek", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                Dim _Filtr = DirectCast(Filtr, PlanKlientiFiltr)
+                Select Case frmRD2.SelectedReport
+                    Case "Plán práce pečovatelek"
+                        ZobrazReport(New rptPlanProPecovatelky($"{_Filtr.DatumOd:d} - {_Filtr.DatumDo:d}") With {.ReportName = frmRD2.SelectedReport}, myContext.SpPlanPracePecovatelky(0, _Filtr.DatumOd, _Filtr.DatumDo).ToList)
+                End Select
+
             Case TypAgendy.Stiznosti
                 frmRD2.AddReport("Seznam stížností", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
                 frmRD2.AddReport("Seznam označených stížností", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
