@@ -584,6 +584,20 @@ Partial Public Class frmBeginKlient2
                         ZobrazReport(New rptPlanProPecovatelky($"{_Filtr.DatumOd:d} - {_Filtr.DatumDo:d}") With {.ReportName = frmRD2.SelectedReport}, myContext.SpPlanPracePecovatelky(0, _Filtr.DatumOd, _Filtr.DatumDo).ToList)
                 End Select
 
+            Case TypAgendy.VzdelavaciAktivita
+                frmRD2.AddReport("Účastníci vzdělávání", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                Dim _Filtr = DirectCast(Filtr, VzdelavaniFiltr)
+                Select Case frmRD2.SelectedReport
+                    Case "Účastníci vzdělávání"
+                        Dim idAktivit = SeznamPoleID(grdTabulka, MetodaVyberuEnum.Oznacene, "ID")
+                        Dim ucastnici = (From vp In myContext.VZDELAVANI_PRACOVNIKs Where idAktivit.Contains(vp.VZDELAVANI)
+                                         Join f In myContext.VwVzdelavaciAktivityFormies On vp.VZDELAVANIVZDELAVANI.FORMA Equals f.ID
+                                         Order By vp.PRACOVNIKPRACOVNIK.PRIJMENI, vp.PRACOVNIKPRACOVNIK.JMENO, vp.VZDELAVANIVZDELAVANI.DATUM
+                                         Select vp.PRACOVNIKPRACOVNIK.PRAJM, vp.VZDELAVANIVZDELAVANI.DATUM, VZDELAVANI = vp.VZDELAVANIVZDELAVANI.NAZEV, f.FORMA, vp.VZDELAVANIVZDELAVANI.HODINY).ToList
+                        ZobrazReport(New rptPracovniciVzdelavani With {.ReportName = frmRD2.SelectedReport, .DatumOd = _Filtr.DatumOd.GetValueOrDefault, .DatumDo = _Filtr.DatumDo.GetValueOrDefault}, ucastnici)
+                End Select
+
             Case TypAgendy.Stiznosti
                 frmRD2.AddReport("Seznam stížností", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
                 frmRD2.AddReport("Seznam označených stížností", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
