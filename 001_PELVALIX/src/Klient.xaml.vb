@@ -555,6 +555,7 @@ Partial Public Class frmBeginKlient2
                 frmRD2.AddReport("Výkaz práce za měsíc", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
                 frmRD2.AddReport("Výkaz práce za měsíc s péčí", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
                 frmRD2.AddReport("Snímek dne pracovníka", KategorieTiskuEnum.Zakladni, PozadujeKalendar.JedenDen)
+                frmRD2.AddReport("Graf péče a směn pracovníka", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
                 If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
                 Dim _Filtr = DirectCast(Filtr, OdpracFiltr)
                 Dim prvniho = mod9.Prvniho(_Filtr.Mesic)
@@ -573,6 +574,13 @@ Partial Public Class frmBeginKlient2
                         ZobrazReport(New rptVykazPraceMesicPece With {.ReportName = frmRD2.SelectedReport, .DatumOd = prvniho, .DatumDo = posledniho}, myContext.SpPrintOdpracMesic(prvniho, posledniho).ToList)
                     Case "Snímek dne pracovníka"
                         ZobrazReport(New rptSnimekDneGraf(Udaj(pracovnikID, "PRAJM", "PRACOVNIK"), pracovnikID) With {.ReportName = frmRD2.SelectedReport, .DatumOd = frmRD2.DatumOd}, myContext.SpPrintOdpracSnimekDneGraf(frmRD2.DatumOd, pracovnikID).ToList)
+                    Case "Graf péče a směn pracovníka"
+                        ' Per day of the month, the hours of the worker's shifts and of the care he recorded (the day chart's services).
+                        Dim smeny = myContext.Spps9SeznamOdprac(prvniho, posledniho).Where(Function(r) r.PRACOVNIK_ID = pracovnikID AndAlso r.TYP = "O").ToList
+                        Dim dny = (From d In Enumerable.Range(0, Date.DaysInMonth(prvniho.Year, prvniho.Month)) Let den = prvniho.AddDays(d)
+                                   Select DEN = den.Day, SMENA_HODIN = smeny.Where(Function(r) r.DatumOd.Value.Date = den).Sum(Function(r) r.Hodin),
+                                       PECE_HODIN = myContext.SpPrintOdpracSnimekDneGraf(den, pracovnikID).Where(Function(r) r.NAZEV <> "Nečinnost").Sum(Function(r) r.HODIN)).ToList
+                        ZobrazReport(New rptVykazPraceGrafPece(Udaj(pracovnikID, "PRAJM", "PRACOVNIK")) With {.ReportName = frmRD2.SelectedReport, .DatumOd = prvniho, .DatumDo = posledniho}, dny)
                 End Select
 
             Case TypAgendy.PlanKlienti
