@@ -635,6 +635,63 @@ Partial Public Class frmBeginKlient2
                         ZobrazReport(New rptPracovniciObedy With {.ReportName = frmRD2.SelectedReport}, myContext.SpPrintPracovniciObedy(frmRD2.DatumOd, frmRD2.DatumDo, SeznamIDdevx(grdTabulka, MetodaVyberuEnum.Oznacene, "ID")).ToList)
                 End Select
 
+            Case TypAgendy.Smeny
+                frmRD2.AddReport("Výkaz práce pracovníka", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                frmRD2.AddReport("Výkaz práce za den", KategorieTiskuEnum.Zakladni, PozadujeKalendar.JedenDen)
+                frmRD2.AddReport("Výkaz práce za měsíc", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                frmRD2.AddReport("Výkaz práce za měsíc s péčí", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                frmRD2.AddReport("Snímek dne pracovníka", KategorieTiskuEnum.Zakladni, PozadujeKalendar.JedenDen)
+                frmRD2.AddReport("Graf péče a směn pracovníka", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                Dim _Filtr = DirectCast(Filtr, OdpracFiltr)
+                Dim prvniho = mod9.Prvniho(_Filtr.Mesic)
+                Dim posledniho = mod9.PosledniSekunda(_Filtr.Mesic.Month, _Filtr.Mesic.Year)
+                Dim pracovnikID = modDevExpress.GetFocusedRowID(grdTabulkaView, "PRACOVNIK_ID")
+                Select Case frmRD2.SelectedReport
+                    Case "Výkaz práce pracovníka"
+                        Dim smeny = (From r In myContext.Spps9SeznamOdprac(prvniho, posledniho) Where r.PRACOVNIK_ID = pracovnikID
+                                     Select DATUM = r.DatumOd, CASOD = r.DatumOd, CASDO = r.DatumDo, CAS = r.ČAs, POZNAMKA = If(r.PoznáMka, ""), HODIN = r.Hodin).ToList
+                        ZobrazReport(New rptVykazPrace(Udaj(pracovnikID, "PRAJM", "PRACOVNIK")) With {.ReportName = frmRD2.SelectedReport, .DatumOd = prvniho, .DatumDo = posledniho}, smeny)
+                    Case "Výkaz práce za den"
+                        ZobrazReport(New rptVykazPraceDen With {.ReportName = frmRD2.SelectedReport, .DatumOd = frmRD2.DatumOd}, myContext.SpPrintOdpracDen(frmRD2.DatumOd).ToList)
+                    Case "Výkaz práce za měsíc"
+                        ZobrazReport(New rptVykazPraceMesic With {.ReportName = frmRD2.SelectedReport, .DatumOd = prvniho, .DatumDo = posledniho}, myContext.SpPrintOdpracMesic(prvniho, posledniho).ToList)
+                    Case "Výkaz práce za měsíc s péčí"
+                        ZobrazReport(New rptVykazPraceMesicPece With {.ReportName = frmRD2.SelectedReport, .DatumOd = prvniho, .DatumDo = posledniho}, myContext.SpPrintOdpracMesic(prvniho, posledniho).ToList)
+                    Case "Snímek dne pracovníka"
+                        ZobrazReport(New rptSnimekDneGraf(Udaj(pracovnikID, "PRAJM", "PRACOVNIK"), pracovnikID) With {.ReportName = frmRD2.SelectedReport, .DatumOd = frmRD2.DatumOd}, myContext.SpPrintOdpracSnimekDneGraf(frmRD2.DatumOd, pracovnikID).ToList)
+                    Case "Graf péče a směn pracovníka"
+                        ' Per day of the month, the hours of the worker's shifts and of the care he recorded (the day chart's services).
+                        Dim smeny = myContext.Spps9SeznamOdprac(prvniho, posledniho).Where(Function(r) r.PRACOVNIK_ID = pracovnikID AndAlso r.TYP = "O").ToList
+                        Dim dny = (From d In Enumerable.Range(0, Date.DaysInMonth(prvniho.Year, prvniho.Month)) Let den = prvniho.AddDays(d)
+                                   Select DEN = den.Day, SMENA_HODIN = smeny.Where(Function(r) r.DatumOd.Value.Date = den).Sum(Function(r) r.Hodin),
+                                       PECE_HODIN = myContext.SpPrintOdpracSnimekDneGraf(den, pracovnikID).Where(Function(r) r.NAZEV <> "Nečinnost").Sum(Function(r) r.HODIN)).ToList
+                        ZobrazReport(New rptVykazPraceGrafPece(Udaj(pracovnikID, "PRAJM", "PRACOVNIK")) With {.ReportName = frmRD2.SelectedReport, .DatumOd = prvniho, .DatumDo = posledniho}, dny)
+                End Select
+
+            Case TypAgendy.PlanKlienti
+                frmRD2.AddReport("Plán práce pečovatelek", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                Dim _Filtr = DirectCast(Filtr, PlanKlientiFiltr)
+                Select Case frmRD2.SelectedReport
+                    Case "Plán práce pečovatelek"
+                        ZobrazReport(New rptPlanProPecovatelky($"{_Filtr.DatumOd:d} - {_Filtr.DatumDo:d}") With {.ReportName = frmRD2.SelectedReport}, myContext.SpPlanPracePecovatelky(0, _Filtr.DatumOd, _Filtr.DatumDo).ToList)
+                End Select
+
+            Case TypAgendy.VzdelavaciAktivita
+                frmRD2.AddReport("Účastníci vzdělávání", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                Dim _Filtr = DirectCast(Filtr, VzdelavaniFiltr)
+                Select Case frmRD2.SelectedReport
+                    Case "Účastníci vzdělávání"
+                        Dim idAktivit = SeznamPoleID(grdTabulka, MetodaVyberuEnum.Oznacene, "ID")
+                        Dim ucastnici = (From vp In myContext.VZDELAVANI_PRACOVNIKs Where idAktivit.Contains(vp.VZDELAVANI)
+                                         Join f In myContext.VwVzdelavaciAktivityFormies On vp.VZDELAVANIVZDELAVANI.FORMA Equals f.ID
+                                         Order By vp.PRACOVNIKPRACOVNIK.PRIJMENI, vp.PRACOVNIKPRACOVNIK.JMENO, vp.VZDELAVANIVZDELAVANI.DATUM
+                                         Select vp.PRACOVNIKPRACOVNIK.PRAJM, vp.VZDELAVANIVZDELAVANI.DATUM, VZDELAVANI = vp.VZDELAVANIVZDELAVANI.NAZEV, f.FORMA, vp.VZDELAVANIVZDELAVANI.HODINY).ToList
+                        ZobrazReport(New rptPracovniciVzdelavani With {.ReportName = frmRD2.SelectedReport, .DatumOd = _Filtr.DatumOd.GetValueOrDefault, .DatumDo = _Filtr.DatumDo.GetValueOrDefault}, ucastnici)
+                End Select
+
             Case TypAgendy.Stiznosti
                 frmRD2.AddReport("Seznam stížností", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
                 frmRD2.AddReport("Seznam označených stížností", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
