@@ -630,7 +630,7 @@ Partial Public Class frmBeginKlient2
                         Dim pracovnici = myContext.SpPS9SeznamPracovniku(_Filtr.Status, _Filtr.Skupina1, _Filtr.Skupina2).Where(Function(p) idPracovniku.Contains(p.ID)).ToList
                         ZobrazReport(New rptSeznamPracovniku(lblFiltr.Text) With {.ReportName = frmRD2.SelectedReport}, pracovnici)
                     Case "Vzdělávání pracovníků"
-                        ZobrazReport(New rptPracovniciVzdelavani With {.ReportName = frmRD2.SelectedReport}, myContext.SpPrintVzdelavani(SeznamIDdevx(grdTabulka, MetodaVyberuEnum.Oznacene, "ID"), frmRD2.DatumOd, frmRD2.DatumDo).ToList)
+                        ZobrazReport(New rptPracovniciVzdelavani With {.ReportName = frmRD2.SelectedReport, .DatumOd = frmRD2.DatumOd, .DatumDo = frmRD2.DatumDo}, myContext.SpPrintVzdelavani(SeznamIDdevx(grdTabulka, MetodaVyberuEnum.Oznacene, "ID"), frmRD2.DatumOd, frmRD2.DatumDo).ToList)
                     Case "Obědy pracovníků"
                         ZobrazReport(New rptPracovniciObedy With {.ReportName = frmRD2.SelectedReport}, myContext.SpPrintPracovniciObedy(frmRD2.DatumOd, frmRD2.DatumDo, SeznamIDdevx(grdTabulka, MetodaVyberuEnum.Oznacene, "ID")).ToList)
                 End Select
