@@ -583,6 +583,16 @@ Partial Public Class frmBeginKlient2
                         ZobrazReport(New rptDokumentyNejvetsi With {.ReportName = frmRD2.SelectedReport}, myContext.SpPrintDokumentyNejvetsi().ToList)
                 End Select
 
+            Case TypAgendy.Ukony
+                frmRD2.AddReport("Seznam úkonů", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                Select Case frmRD2.SelectedReport
+                    Case "Seznam úkonů"
+                        Dim idUkonu = SeznamPoleID(grdTabulka, MetodaVyberuEnum.Oznacene, "ID")
+                        Dim ukony = (From u In myContext.UKONs Where idUkonu.Contains(u.ID) Order By u.NAZEV Select u.NAZEV, u.BEZNACENA, u.LIMITCENA, u.JEDNOTKA).ToList
+                        ZobrazReport(New rptSeznamUkonu With {.ReportName = frmRD2.SelectedReport}, ukony)
+                End Select
+
             Case TypAgendy.Obedy
                 frmRD2.AddReport("Faktury za stravné", KategorieTiskuEnum.Zakladni, PozadujeKalendar.JedenDen)
                 frmRD2.AddReport("Stravenky", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
