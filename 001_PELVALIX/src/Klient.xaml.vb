@@ -593,6 +593,18 @@ Partial Public Class frmBeginKlient2
                         ZobrazReport(New rptSeznamUkonu With {.ReportName = frmRD2.SelectedReport}, ukony)
                 End Select
 
+            Case TypAgendy.Tankovani
+                frmRD2.AddReport("Seznam tankování", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                Dim _Filtr = DirectCast(Filtr, TankovaniFiltr)
+                Select Case frmRD2.SelectedReport
+                    Case "Seznam tankování"
+                        Dim idTankovani = SeznamPoleID(grdTabulka, MetodaVyberuEnum.Oznacene, "ID")
+                        Dim tankovani = (From t In myContext.TANKOVANIs Where idTankovani.Contains(t.ID) Order By t.AUTOAuto.SPZ, t.DATUM
+                                         Select t.DATUM, t.KC, t.LITRU, t.TACHOMETR, auto = t.AUTOAuto.SPZ & " " & t.AUTOAuto.POPIS, AUTOID = t.AUTO).ToList
+                        ZobrazReport(New rptSeznamTankovani With {.ReportName = frmRD2.SelectedReport, .DatumOd = _Filtr.DatumOd, .DatumDo = _Filtr.DatumDo}, tankovani)
+                End Select
+
             Case TypAgendy.Obedy
                 frmRD2.AddReport("Faktury za stravné", KategorieTiskuEnum.Zakladni, PozadujeKalendar.JedenDen)
                 frmRD2.AddReport("Stravenky", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
