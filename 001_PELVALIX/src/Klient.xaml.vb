@@ -605,6 +605,19 @@ Partial Public Class frmBeginKlient2
                         ZobrazReport(New rptSeznamTankovani With {.ReportName = frmRD2.SelectedReport, .DatumOd = _Filtr.DatumOd, .DatumDo = _Filtr.DatumDo}, tankovani)
                 End Select
 
+            Case TypAgendy.Vydejky
+                frmRD2.AddReport("Výdejka", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                Select Case frmRD2.SelectedReport
+                    Case "Výdejka"
+                        ' A marked row's ID is the first movement of its document; its lines are the movements of that document.
+                        Dim idPohybu = SeznamPoleID(grdTabulka, MetodaVyberuEnum.Oznacene, "ID")
+                        Dim doklady = (From p In myContext.POHYBs Where idPohybu.Contains(p.ID) Select p.DOKLAD).ToList
+                        Dim polozky = (From p In myContext.POHYBs Where doklady.Contains(p.DOKLAD) Order By p.DOKLAD, p.ID
+                                       Select p.DATUM, p.DOKLAD, POCET = -p.POCET, p.CENA, CELKEM = -p.POCET * p.CENA, NAZEVZBOZI = p.ZBOZIZBOZI.NAZEV, p.LEGENDA).ToList
+                        ZobrazReport(New rptVydejka(frmRD2.SelectedReport) With {.ReportName = frmRD2.SelectedReport}, polozky)
+                End Select
+
             Case TypAgendy.Obedy
                 frmRD2.AddReport("Faktury za stravné", KategorieTiskuEnum.Zakladni, PozadujeKalendar.JedenDen)
                 frmRD2.AddReport("Stravenky", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
