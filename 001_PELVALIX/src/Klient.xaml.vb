@@ -618,6 +618,17 @@ Partial Public Class frmBeginKlient2
                         ZobrazReport(New rptVydejka(frmRD2.SelectedReport) With {.ReportName = frmRD2.SelectedReport}, polozky)
                 End Select
 
+            Case TypAgendy.Klice
+                frmRD2.AddReport("Seznam klientů s klíči", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                Select Case frmRD2.SelectedReport
+                    Case "Seznam klientů s klíči"
+                        Dim idKlicu = SeznamPoleID(grdTabulka, MetodaVyberuEnum.Oznacene, "ID")
+                        Dim klice = (From k In myContext.KLIENTs, c In myContext.KLICs Where k.KLIC = c.ID AndAlso idKlicu.Contains(c.ID) Order By k.PRIJMENI, k.JMENO
+                                     Select k.PRIJMENI, k.JMENO, KLICOD = c.NAZEV).ToList
+                        ZobrazReport(New rptKlice(lblFiltr.Text) With {.ReportName = frmRD2.SelectedReport}, klice)
+                End Select
+
             Case TypAgendy.Obedy
                 frmRD2.AddReport("Faktury za stravné", KategorieTiskuEnum.Zakladni, PozadujeKalendar.JedenDen)
                 frmRD2.AddReport("Stravenky", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
