@@ -585,12 +585,25 @@ Partial Public Class frmBeginKlient2
 
             Case TypAgendy.Ukony
                 frmRD2.AddReport("Seznam úkonů", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                frmRD2.AddReport("Čárové kódy úkonů", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                frmRD2.AddReport("QR kódy úkonů", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
                 If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                Dim idUkonu = SeznamPoleID(grdTabulka, MetodaVyberuEnum.Oznacene, "ID")
                 Select Case frmRD2.SelectedReport
                     Case "Seznam úkonů"
-                        Dim idUkonu = SeznamPoleID(grdTabulka, MetodaVyberuEnum.Oznacene, "ID")
                         Dim ukony = (From u In myContext.UKONs Where idUkonu.Contains(u.ID) Order By u.NAZEV Select u.NAZEV, u.BEZNACENA, u.LIMITCENA, u.JEDNOTKA).ToList
                         ZobrazReport(New rptSeznamUkonu With {.ReportName = frmRD2.SelectedReport}, ukony)
+                    Case "Čárové kódy úkonů", "QR kódy úkonů"
+                        ' One label per client whose valid contract has the marked task, with the code the reader scans (database|K<client>|U<task>).
+                        Dim stitky = (From y In myContext.UKONies Where idUkonu.Contains(y.UKON) AndAlso y.ROZHODNUTIROZHODNUTI.DZAHAJENI <= Today AndAlso (y.ROZHODNUTIROZHODNUTI.DUKONCENI Is Nothing OrElse y.ROZHODNUTIROZHODNUTI.DUKONCENI >= Today)
+                                      Let k = y.ROZHODNUTIROZHODNUTI.KLIENTKLIENT
+                                      Order By k.OKRSEKOKRSEK.NAZEV, y.UKONUKON.NAZEV, k.PRIJMENI, k.JMENO
+                                      Select OKRSEK = k.OKRSEKOKRSEK.NAZEV, y.UKONUKON.NAZEV, k.PRAJM, BARCODE = GlobaldbName & "|K" & k.ID & "|U" & y.UKON).ToList
+                        If frmRD2.SelectedReport = "QR kódy úkonů" Then
+                            ZobrazReport(New rptQRUkon With {.ReportName = frmRD2.SelectedReport}, stitky)
+                        Else
+                            ZobrazReport(New rptBCUkon With {.ReportName = frmRD2.SelectedReport}, stitky)
+                        End If
                 End Select
 
             Case TypAgendy.Tankovani
