@@ -606,6 +606,27 @@ Partial Public Class frmBeginKlient2
                         End If
                 End Select
 
+            Case TypAgendy.Trasy
+                frmRD2.AddReport("Čárové kódy trasy", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                frmRD2.AddReport("QR kódy trasy", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                Select Case frmRD2.SelectedReport
+                    Case "Čárové kódy trasy", "QR kódy trasy"
+                        ' The meal tasks of the valid contracts of the clients on the marked routes (weekday or weekend), as spTrasaDenKody codes them.
+                        Dim idTras = SeznamPoleID(grdTabulka, MetodaVyberuEnum.Oznacene, "ID")
+                        Dim stitky = (From y In myContext.UKONies Where y.UKONUKON.OBEDOVY AndAlso y.ROZHODNUTIROZHODNUTI.DZAHAJENI <= Today AndAlso (y.ROZHODNUTIROZHODNUTI.DUKONCENI Is Nothing OrElse y.ROZHODNUTIROZHODNUTI.DUKONCENI >= Today)
+                                      Let k = y.ROZHODNUTIROZHODNUTI.KLIENTKLIENT
+                                      Where (k.TRASAVS.HasValue AndAlso idTras.Contains(k.TRASAVS.Value)) OrElse (k.TRASANE.HasValue AndAlso idTras.Contains(k.TRASANE.Value))
+                                      Let trasa = If(k.TRASAVS.HasValue AndAlso idTras.Contains(k.TRASAVS.Value), k.TRASAVSTRASY.NAZEV, k.TRASY.NAZEV)
+                                      Order By trasa, k.PRIJMENI, k.JMENO, y.UKONUKON.NAZEV
+                                      Select TRASA = trasa, KLIENTID = k.ID, k.PRAJM, NAZEVUKONU = y.UKONUKON.NAZEV, BARCODE = GlobaldbName & "|K" & k.ID & "|U" & y.UKON).ToList
+                        If frmRD2.SelectedReport = "QR kódy trasy" Then
+                            ZobrazReport(New rptQRTrasa With {.ReportName = frmRD2.SelectedReport}, stitky)
+                        Else
+                            ZobrazReport(New rptBCTrasa With {.ReportName = frmRD2.SelectedReport}, stitky)
+                        End If
+                End Select
+
             Case TypAgendy.Tankovani
                 frmRD2.AddReport("Seznam tankování", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
                 If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
