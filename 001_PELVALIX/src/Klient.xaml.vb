@@ -726,6 +726,86 @@ Partial Public Class frmBeginKlient2
                         ZobrazReport(New rptDokumentyNejvetsi With {.ReportName = frmRD2.SelectedReport}, myContext.SpPrintDokumentyNejvetsi().ToList)
                 End Select
 
+            Case TypAgendy.Ukony
+                frmRD2.AddReport("Seznam úkonů", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                frmRD2.AddReport("Čárové kódy úkonů", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                frmRD2.AddReport("QR kódy úkonů", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                Dim idUkonu = SeznamPoleID(grdTabulka, MetodaVyberuEnum.Oznacene, "ID")
+                Select Case frmRD2.SelectedReport
+                    Case "Seznam úkonů"
+                        Dim ukony = (From u In myContext.UKONs Where idUkonu.Contains(u.ID) Order By u.NAZEV Select u.NAZEV, u.BEZNACENA, u.LIMITCENA, u.JEDNOTKA).ToList
+                        ZobrazReport(New rptSeznamUkonu With {.ReportName = frmRD2.SelectedReport}, ukony)
+                    Case "Čárové kódy úkonů", "QR kódy úkonů"
+                        ' One label per client whose valid contract has the marked task, with the code the reader scans (database|K<client>|U<task>).
+                        Dim stitky = (From y In myContext.UKONies Where idUkonu.Contains(y.UKON) AndAlso y.ROZHODNUTIROZHODNUTI.DZAHAJENI <= Today AndAlso (y.ROZHODNUTIROZHODNUTI.DUKONCENI Is Nothing OrElse y.ROZHODNUTIROZHODNUTI.DUKONCENI >= Today)
+                                      Let k = y.ROZHODNUTIROZHODNUTI.KLIENTKLIENT
+                                      Order By k.OKRSEKOKRSEK.NAZEV, y.UKONUKON.NAZEV, k.PRIJMENI, k.JMENO
+                                      Select OKRSEK = k.OKRSEKOKRSEK.NAZEV, y.UKONUKON.NAZEV, k.PRAJM, BARCODE = GlobaldbName & "|K" & k.ID & "|U" & y.UKON).ToList
+                        If frmRD2.SelectedReport = "QR kódy úkonů" Then
+                            ZobrazReport(New rptQRUkon With {.ReportName = frmRD2.SelectedReport}, stitky)
+                        Else
+                            ZobrazReport(New rptBCUkon With {.ReportName = frmRD2.SelectedReport}, stitky)
+                        End If
+                End Select
+
+            Case TypAgendy.Trasy
+                frmRD2.AddReport("Čárové kódy trasy", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                frmRD2.AddReport("QR kódy trasy", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                Select Case frmRD2.SelectedReport
+                    Case "Čárové kódy trasy", "QR kódy trasy"
+                        ' The meal tasks of the valid contracts of the clients on the marked routes (weekday or weekend), as spTrasaDenKody codes them.
+                        Dim idTras = SeznamPoleID(grdTabulka, MetodaVyberuEnum.Oznacene, "ID")
+                        Dim stitky = (From y In myContext.UKONies Where y.UKONUKON.OBEDOVY AndAlso y.ROZHODNUTIROZHODNUTI.DZAHAJENI <= Today AndAlso (y.ROZHODNUTIROZHODNUTI.DUKONCENI Is Nothing OrElse y.ROZHODNUTIROZHODNUTI.DUKONCENI >= Today)
+                                      Let k = y.ROZHODNUTIROZHODNUTI.KLIENTKLIENT
+                                      Where (k.TRASAVS.HasValue AndAlso idTras.Contains(k.TRASAVS.Value)) OrElse (k.TRASANE.HasValue AndAlso idTras.Contains(k.TRASANE.Value))
+                                      Let trasa = If(k.TRASAVS.HasValue AndAlso idTras.Contains(k.TRASAVS.Value), k.TRASAVSTRASY.NAZEV, k.TRASY.NAZEV)
+                                      Order By trasa, k.PRIJMENI, k.JMENO, y.UKONUKON.NAZEV
+                                      Select TRASA = trasa, KLIENTID = k.ID, k.PRAJM, NAZEVUKONU = y.UKONUKON.NAZEV, BARCODE = GlobaldbName & "|K" & k.ID & "|U" & y.UKON).ToList
+                        If frmRD2.SelectedReport = "QR kódy trasy" Then
+                            ZobrazReport(New rptQRTrasa With {.ReportName = frmRD2.SelectedReport}, stitky)
+                        Else
+                            ZobrazReport(New rptBCTrasa With {.ReportName = frmRD2.SelectedReport}, stitky)
+                        End If
+                End Select
+
+            Case TypAgendy.Tankovani
+                frmRD2.AddReport("Seznam tankování", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                Dim _Filtr = DirectCast(Filtr, TankovaniFiltr)
+                Select Case frmRD2.SelectedReport
+                    Case "Seznam tankování"
+                        Dim idTankovani = SeznamPoleID(grdTabulka, MetodaVyberuEnum.Oznacene, "ID")
+                        Dim tankovani = (From t In myContext.TANKOVANIs Where idTankovani.Contains(t.ID) Order By t.AUTOAuto.SPZ, t.DATUM
+                                         Select t.DATUM, t.KC, t.LITRU, t.TACHOMETR, auto = t.AUTOAuto.SPZ & " " & t.AUTOAuto.POPIS, AUTOID = t.AUTO).ToList
+                        ZobrazReport(New rptSeznamTankovani With {.ReportName = frmRD2.SelectedReport, .DatumOd = _Filtr.DatumOd, .DatumDo = _Filtr.DatumDo}, tankovani)
+                End Select
+
+            Case TypAgendy.Vydejky
+                frmRD2.AddReport("Výdejka", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                Select Case frmRD2.SelectedReport
+                    Case "Výdejka"
+                        ' A marked row's ID is the first movement of its document; its lines are the movements of that document.
+                        Dim idPohybu = SeznamPoleID(grdTabulka, MetodaVyberuEnum.Oznacene, "ID")
+                        Dim doklady = (From p In myContext.POHYBs Where idPohybu.Contains(p.ID) Select p.DOKLAD).ToList
+                        Dim polozky = (From p In myContext.POHYBs Where doklady.Contains(p.DOKLAD) Order By p.DOKLAD, p.ID
+                                       Select p.DATUM, p.DOKLAD, POCET = -p.POCET, p.CENA, CELKEM = -p.POCET * p.CENA, NAZEVZBOZI = p.ZBOZIZBOZI.NAZEV, p.LEGENDA).ToList
+                        ZobrazReport(New rptVydejka(frmRD2.SelectedReport) With {.ReportName = frmRD2.SelectedReport}, polozky)
+                End Select
+
+            Case TypAgendy.Klice
+                frmRD2.AddReport("Seznam klientů s klíči", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
+                If frmRD2.ShowDialog() <> Windows.Forms.DialogResult.OK Then Exit Sub
+                Select Case frmRD2.SelectedReport
+                    Case "Seznam klientů s klíči"
+                        Dim idKlicu = SeznamPoleID(grdTabulka, MetodaVyberuEnum.Oznacene, "ID")
+                        Dim klice = (From k In myContext.KLIENTs, c In myContext.KLICs Where k.KLIC = c.ID AndAlso idKlicu.Contains(c.ID) Order By k.PRIJMENI, k.JMENO
+                                     Select k.PRIJMENI, k.JMENO, KLICOD = c.NAZEV).ToList
+                        ZobrazReport(New rptKlice(lblFiltr.Text) With {.ReportName = frmRD2.SelectedReport}, klice)
+                End Select
+
             Case TypAgendy.Obedy
                 frmRD2.AddReport("Faktury za stravné", KategorieTiskuEnum.Zakladni, PozadujeKalendar.JedenDen)
                 frmRD2.AddReport("Stravenky", KategorieTiskuEnum.Zakladni, PozadujeKalendar.Zadny)
