@@ -169,6 +169,8 @@ Friend Class frmPrijemka
 
         If VizDoklad = "" Then
             myHlavickaPrijemky.Datum = Today
+            ' the store the combo offers first, which Mono's combo doesn't hand to the header as .NET's does
+            myHlavickaPrijemky.SkladID = CType(cmbSklad.SelectedValue, Integer?)
         Else
             ' First throws when the document has no lines, and DATUM.Value throws when the first
             ' line's date is null.

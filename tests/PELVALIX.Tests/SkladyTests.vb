@@ -16,14 +16,12 @@ Public Class SkladyTests
         Assert.True(mod9.ZkusSePripojit(sql.Address, "psx", "psx", StandInServer.User, StandInServer.Password))
     End Sub
 
-    ''' <summary>The document as the user fills it in (the date is today's): the partner, the store chosen, one line; then OK.</summary>
+    ''' <summary>The document as the user fills it in (the date is today's, the store the one offered first): the partner, one line; then OK.</summary>
     Private Shared Sub Doklad(typ As Short, partner As String, zbozi As ZBOZI, pocet As Decimal, cena As Decimal?)
         Dim frm As New frmPrijemka With {.typ = typ}
         frm.Show()
         frm.txtDodavatel.Text = partner
         frm.ValidateChildren()
-        ' the store offered first, picked (Mono gives the bound header the combo's first choice only when it is picked)
-        frm.cmbSklad.DataBindings("SelectedValue").WriteValue()
         ' the line begun in the grid's new row, as a click into it begins it
         frm.dbgData2.CurrentCell = frm.dbgData2.Rows(frm.dbgData2.NewRowIndex).Cells(1)
         Dim radek = CType(frm.bsData.Current, POHYB_)
