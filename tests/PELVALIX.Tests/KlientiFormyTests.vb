@@ -16,41 +16,17 @@ Public Class KlientiFormyTests
 
     Public Sub New(sql As StandInServer)
         Me.sql = sql
-        ' frmStart's Load logs in through frmLogon; the message boxes of the runner's own version are closed.
         Assert.True(mod9.ZkusSePripojit(sql.Address, "psx", "psx", StandInServer.User, StandInServer.Password))
-        PELVALIX.My.MyProject.Forms.frmStart = Nothing
-        hlavni = PELVALIX.My.MyProject.Forms.frmStart
-        Dim ulozenyServer As String = modStart.LoadFromRegistry("UsedServer", ".")
-        Using prihlaseni As New Timer With {.Interval = 200}
-            AddHandler prihlaseni.Tick, Sub()
-                                            For Each f In Application.OpenForms.OfType(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
-                                                f.Close()
-                                            Next
-                                            Dim logon = Application.OpenForms.OfType(Of frmLogon).FirstOrDefault(Function(f) f.Visible AndAlso f.txtPassword.Text = "")
-                                            If logon Is Nothing Then Exit Sub
-                                            logon.cmbServer.Text = sql.Address
-                                            logon.txtName.Text = StandInServer.User
-                                            logon.txtPassword.Text = StandInServer.Password
-                                            logon.cmdOk.PerformClick()
-                                        End Sub
-            prihlaseni.Start()
-            hlavni.Show()
-            prihlaseni.Stop()
-        End Using
-        modStart.SaveToRegistry("UsedServer", ulozenyServer)
+        hlavni = Global.PELVALIX.Tests.Hlavni.Otevri(sql)
         db = mod9.GetAnotherContext()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        Dim konec = Now.AddSeconds(1)
-        While Now < konec
-            Application.DoEvents()
-        End While
         Zavirej(Sub()
                     For Each f In Application.OpenForms.OfType(Of Form).Where(Function(x) x IsNot hlavni).ToList()
                         f.Close()
                     Next
-                    hlavni.Close()
+                    Global.PELVALIX.Tests.Hlavni.Zavri(hlavni)
                 End Sub)
         PELVALIX.My.MyProject.Forms.frmStart = Nothing
     End Sub
