@@ -23,40 +23,15 @@ Public Class EditWindowTests
     ''' version is closed); the modal dialogs the job meets are closed, the main window at the end.</summary>
     Private Sub VHlavnimOkne(akce As Action(Of frmStart))
         Assert.True(mod9.ZkusSePripojit(sql.Address, "psx", "psx", StandInServer.User, StandInServer.Password))
-        PELVALIX.My.MyProject.Forms.frmStart = Nothing
-        Dim hlavni = PELVALIX.My.MyProject.Forms.frmStart
-        Dim ulozenyServer As String = modStart.LoadFromRegistry("UsedServer", ".")
         Dim kultura = Threading.Thread.CurrentThread.CurrentCulture
         ' Czech, as the program's start (My.Application) sets it
         Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("cs")
+        Dim hlavni As frmStart = Nothing
         Try
-            Using prihlaseni As New Timer With {.Interval = 200}
-                AddHandler prihlaseni.Tick, Sub()
-                                                For Each f In Application.OpenForms.OfType(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
-                                                    f.Close()
-                                                Next
-                                                Dim logon = Application.OpenForms.OfType(Of frmLogon).FirstOrDefault(Function(f) f.Visible AndAlso f.txtPassword.Text = "")
-                                                If logon Is Nothing Then Exit Sub
-                                                logon.cmbServer.Text = sql.Address
-                                                logon.txtName.Text = StandInServer.User
-                                                logon.txtPassword.Text = StandInServer.Password
-                                                logon.cmdOk.PerformClick()
-                                            End Sub
-                prihlaseni.Start()
-                hlavni.Show()
-                prihlaseni.Stop()
-            End Using
+            hlavni = Global.PELVALIX.Tests.Hlavni.Otevri(sql)
             Zavirej(Sub() akce(hlavni))
         Finally
-            Zavirej(Sub()
-                        ' the main window's and the dashboard's workers hand their results to the window (Invoke): let them finish first
-                        Dim konec = Now.AddSeconds(1)
-                        While Now < konec
-                            Application.DoEvents()
-                        End While
-                        hlavni.Close()
-                    End Sub)
-            modStart.SaveToRegistry("UsedServer", ulozenyServer)
+            If hlavni IsNot Nothing Then Zavirej(Sub() Global.PELVALIX.Tests.Hlavni.Zavri(hlavni))
             Threading.Thread.CurrentThread.CurrentCulture = kultura
         End Try
     End Sub
