@@ -1,4 +1,4 @@
-' Stand-in for GrapeCity ActiveReports (section reports): the run cycle. Run() raises ReportStart, DataInitialize, FetchData per record (a bound report stops when its records end; an unbound one when FetchEventArgs.EOF stays True), NoData, each section's Format/BeforePrint/AfterPrint and ReportEnd; it fills bound controls from the current record, computes summaries and stacks the printed sections on pages (a new page when one is full).
+' Stand-in for GrapeCity ActiveReports (section reports): the run cycle. Run() raises ReportStart, DataInitialize, FetchData per record (a bound report stops when its records end; an unbound one when FetchEventArgs.EOF stays True; one without data at all prints its Detail once), NoData, each section's Format/BeforePrint/AfterPrint and ReportEnd; it fills bound controls from the current record, computes summaries and stacks the printed sections on pages (a new page when one is full).
 Imports System.ComponentModel
 Imports System.Data
 Imports System.Drawing
@@ -187,7 +187,7 @@ Namespace GrapeCity.ActiveReports
                 End If
                 RaiseFetchData(e)
                 If _cancelled Then Return
-                If e.EOF OrElse (_rows IsNot Nothing AndAlso _rowIndex >= _rows.Count) Then Exit Do
+                If e.EOF AndAlso (_rows IsNot Nothing OrElse count > 0) OrElse (_rows IsNot Nothing AndAlso _rowIndex >= _rows.Count) Then Exit Do
                 count += 1
                 If Not headerPrinted Then PrintAndPlace(reportHeader) : headerPrinted = True
 
@@ -662,7 +662,8 @@ Namespace GrapeCity.ActiveReports
                     _y += b.Height - offset
                 End If
             End If
-            _pageBody = True
+            ' A section that prints nothing (an empty report header) leaves the page free for a section that starts a new page.
+            If b.Height > 0 Then _pageBody = True
             If _headerDeferred Then
                 _headerDeferred = False
                 PrintPageHeader()
