@@ -236,7 +236,7 @@ Namespace DevExpress.XtraNavBar
                 For Each l In g.ItemLinks
                     If Not l.Item.Visible Then Continue For
                     Dim link = l
-                    Dim ll As New LinkLabel With {.Text = l.Item.Caption, .Width = w, .Height = 20, .Enabled = l.Item.Enabled, .Padding = New Padding(8, 2, 0, 0), .Image = l.Item.SmallImage, .ImageAlign = ContentAlignment.MiddleLeft}
+                    Dim ll As New LinkLabel With {.Text = l.Item.Caption, .Width = w - 8, .Height = 20, .Enabled = l.Item.Enabled, .Margin = New Padding(11, 2, 3, 0), .Image = l.Item.SmallImage, .ImageAlign = ContentAlignment.MiddleLeft}
                     If l.Item.SmallImage IsNot Nothing Then ll.Padding = New Padding(l.Item.SmallImage.Width + 10, 2, 0, 0)
                     AddHandler ll.LinkClicked, Sub() PerformLinkClick(link)
                     fPanel.Controls.Add(ll)
