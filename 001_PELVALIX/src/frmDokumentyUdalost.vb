@@ -104,6 +104,23 @@ Partial Public Class frmDokumentyUdalost
 
     End Sub
 
+    ''' <summary>
+    ''' A chosen file is stored as the record with an empty document; its bytes follow in pieces on another thread (the
+    ''' bar shows how far), whose end closes the form.
+    ''' </summary>
+    Protected Overrides Function SaveData(Optional ByVal AndClose As Boolean = True) As Boolean
+        If Not modified Then Return MyBase.SaveData(AndClose)
+        tatoEntita.DOKUMENT = New System.Data.Linq.Binary({})
+        tatoEntita.MD5HASH = GetMD5HashFromFile(filePath)
+        tatoEntita.ETAG = GetEtagFromFile(filePath, 16)
+        If Not MyBase.SaveData(False) Then Return False
+        modified = False
+        enableControls(False)
+        Dim nahravani As New Threading.Thread(AddressOf dokument.UploadDokument)
+        nahravani.Start(New UploadDokumentParam(tatoEntita.ID, tatoEntita.SOUBOR, filePath, tatoEntita.MD5HASH, tatoEntita.ETAG, tatoEntita.VELIKOST))
+        Return True
+    End Function
+
     Private Sub frmHelpRequested(sender As Object, hlpevent As System.Windows.Forms.HelpEventArgs) Handles Me.HelpRequested
         Napoveda("Dokumenty")
     End Sub
