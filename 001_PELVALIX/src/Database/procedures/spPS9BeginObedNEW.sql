@@ -4,7 +4,7 @@
 -- workers ('P', OBEDYP) and outside diners ('C', OBEDYC). BUDEPLATIT is the total rounded by dbo.nahoru with @Zaokrouhleni.
 -- @TypStravnika 0 (or empty) all, 1 clients, 2 workers, 3 outside diners; @Trasa the name of the route the meals went by;
 -- @Okrsek a prefix of the client's district (workers and outside diners have none and are left out by it); @JenPlatici 1
--- only those with something to pay; @seznamID a comma-separated list of IDs (empty: any). ZAPLACENO sums the client's cash
+-- only those with something to pay; @seznamID a comma-separated list of ENTITA_A_ID (K1,P2,C3; empty: any). ZAPLACENO sums the client's cash
 -- book entries (POKLADNA) in the period. PRACOVNIK tells what ID is: 0 a client, 1 a worker, 2 an outside diner (the agenda
 -- opens frmKalendar2, frmKalendarP or frmKalendarC by it).
 SELECT CAST(K.DVOJICE AS int) AS DVOJICE, 'K' AS ENTITA, K.ID AS ID, K.PRAJM AS PRAJM, K.TITUL AS TITUL, K.OSCIS AS OSCIS, K.ULICE AS ULICE, K.PSC AS PSC, K.MESTO AS MESTO,
@@ -34,7 +34,7 @@ FROM (SELECT R.KLIENT AS KLIENT, SUM(PE.POCET) AS POCET, SUM(PE.POCET * ISNULL(P
 WHERE ISNULL(@TypStravnika, 0) IN (0, 1)
   AND (ISNULL(@Okrsek, '') = '' OR O.NAZEV LIKE @Okrsek + '%')
   AND (ISNULL(@JenPlatici, 0) = 0 OR dbo.nahoru(M.CENA + M.DOVOZ, @Zaokrouhleni) > 0)
-  AND (ISNULL(@seznamID, '') = '' OR ',' + @seznamID + ',' LIKE '%,' + CAST(K.ID AS varchar(12)) + ',%')
+  AND (ISNULL(@seznamID, '') = '' OR ',' + @seznamID + ',' LIKE '%,K' + CAST(K.ID AS varchar(12)) + ',%')
 UNION ALL
 SELECT CAST(0 AS int), 'P', P.ID, P.PRAJM, P.TITUL, P.OSCIS, P.ULICE, P.PSC, P.MESTO,
   RIGHT('0' + CAST(MONTH(@DatumOd) AS varchar(2)), 2) + RIGHT(CAST(YEAR(@DatumOd) AS varchar(4)), 2),
@@ -55,7 +55,7 @@ FROM (SELECT OP.PRACOVNIK AS PRACOVNIK, SUM(OP.POCET) AS POCET, SUM(OP.POCET * I
   LEFT JOIN TRASY T ON T.ID = P.PRACOVISTE
 WHERE ISNULL(@TypStravnika, 0) IN (0, 2) AND ISNULL(@Okrsek, '') = ''
   AND (ISNULL(@JenPlatici, 0) = 0 OR dbo.nahoru(M.CENA, @Zaokrouhleni) > 0)
-  AND (ISNULL(@seznamID, '') = '' OR ',' + @seznamID + ',' LIKE '%,' + CAST(P.ID AS varchar(12)) + ',%')
+  AND (ISNULL(@seznamID, '') = '' OR ',' + @seznamID + ',' LIKE '%,P' + CAST(P.ID AS varchar(12)) + ',%')
 UNION ALL
 SELECT CAST(0 AS int), 'C', C.ID, C.PRAJM, NULL, C.OSCIS, C.ULICE, C.PSC, C.MESTO,
   RIGHT('0' + CAST(MONTH(@DatumOd) AS varchar(2)), 2) + RIGHT(CAST(YEAR(@DatumOd) AS varchar(4)), 2),
@@ -76,5 +76,5 @@ FROM (SELECT OC.CIVILISTA AS CIVILISTA, SUM(OC.POCET) AS POCET, SUM(OC.POCET * I
   LEFT JOIN TRASY T ON T.ID = C.TRASA
 WHERE ISNULL(@TypStravnika, 0) IN (0, 3) AND ISNULL(@Okrsek, '') = ''
   AND (ISNULL(@JenPlatici, 0) = 0 OR dbo.nahoru(M.CENA, @Zaokrouhleni) > 0)
-  AND (ISNULL(@seznamID, '') = '' OR ',' + @seznamID + ',' LIKE '%,' + CAST(C.ID AS varchar(12)) + ',%')
+  AND (ISNULL(@seznamID, '') = '' OR ',' + @seznamID + ',' LIKE '%,C' + CAST(C.ID AS varchar(12)) + ',%')
 ORDER BY 17, 16
