@@ -772,6 +772,22 @@ Public Class FAKTURA
     End Property
 
     ''' <summary>
+    ''' The customer's (O) and the final recipient's (P) names the same way, for the invoice's name boxes;
+    ''' a name the invoice wasn't given prints empty.
+    ''' </summary>
+    Public ReadOnly Property OPRAJM() As String
+        Get
+            Return Me.OPRIJMENI & " " & Me.OJMENO
+        End Get
+    End Property
+
+    Public ReadOnly Property PPRAJM() As String
+        Get
+            Return Me.PPRIJMENI & " " & Me.PJMENO
+        End Get
+    End Property
+
+    ''' <summary>
     ''' This and every property below have no ColumnAttribute. They are neither loaded nor saved,
     ''' raise no change events, and setting them never marks the row as modified. Any value is lost
     ''' when the entity is re-read from the database.
