@@ -359,6 +359,8 @@ Namespace DevExpress.XtraGrid.Views.Base
                     _props = ItemProperties(_list)
                     If Columns.Count = 0 AndAlso AutoPopulateColumns AndAlso _props.Count > 0 Then PopulateColumns()
                     RebuildRows(False)
+                    ' The columns take the new fields' types and whether they can be written.
+                    OnColumnsLayoutChanged()
                 Case Else
                     RebuildRows(False)
             End Select
