@@ -25,9 +25,9 @@ Public Class UdalostKomuTests
             f.tabData.SelectedTab = f.tabOdber
             Dim komu = f.grdTabulka.Controls.OfType(Of DataGridView)().Single()
             komu.CurrentCell = komu.Rows(0).Cells(komu.Columns("colSEVERITY").Index)
-            ' F2 on the cell; 2 is the level "blokující"
+            ' F2 on the cell and "blokující" picked from its drop-down
             Assert.True(komu.BeginEdit(True))
-            komu.EditingControl.Text = "2"
+            CType(komu.EditingControl, ComboBox).SelectedItem = "blokující"
             komu.EndEdit()
             Zavirej(Sub() f.panCudliky.cmdOK.PerformClick())
             Assert.Equal(2, mod9.GetAnotherContext().MSG_ODBERs.Single().SEVERITY)

@@ -496,7 +496,7 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 If same Then
                     For i = 0 To wanted.Count - 1
                         Dim dc = g.Columns(i)
-                        If dc.Tag IsNot wanted(i) OrElse (TypeOf dc Is DataGridViewCheckBoxColumn) <> ShowsCheckBox(wanted(i)) Then same = False : Exit For
+                        If dc.Tag IsNot wanted(i) OrElse (TypeOf dc Is DataGridViewCheckBoxColumn) <> ShowsCheckBox(wanted(i)) OrElse (TypeOf dc Is DataGridViewComboBoxColumn) <> (TypeOf wanted(i).ColumnEdit Is XtraEditors.Repository.RepositoryItemImageComboBox) Then same = False : Exit For
                     Next
                 End If
                 If same Then
@@ -511,6 +511,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
                         Dim dc As DataGridViewColumn
                         If ShowsCheckBox(c) Then
                             dc = New DataGridViewCheckBoxColumn() With {.ThreeState = c.ColumnType IsNot GetType(Boolean)}
+                        ElseIf TypeOf c.ColumnEdit Is XtraEditors.Repository.RepositoryItemImageComboBox Then
+                            dc = New DataGridViewComboBoxColumn() With {.CellTemplate = New ImageComboCell()}
                         Else
                             dc = New DataGridViewTextBoxColumn()
                             Dim t = If(Nullable.GetUnderlyingType(c.ColumnType), c.ColumnType)
@@ -974,6 +976,8 @@ Namespace DevExpress.XtraGrid.Views.Grid
             If c Is Nothing Then Return
             Dim r = _attachedGrid.GetCellDisplayRectangle(e.ColumnIndex, e.RowIndex, False)
             Dim p = ToGridPoint(r.X + e.X, r.Y + e.Y)
+            ' A click on an editable cell opens its editor (a tick box ticks by itself).
+            If e.Button = MouseButtons.Left AndAlso Not TypeOf _attachedGrid.CurrentCell Is DataGridViewCheckBoxCell Then _attachedGrid.BeginEdit(True)
             RaiseEvent RowCellClick(Me, New RowCellClickEventArgs(e.Button, e.Clicks, p.X, p.Y, RowHandleOf(e.RowIndex), c, GetRowCellValue(e.RowIndex, c)))
         End Sub
 
@@ -1357,6 +1361,28 @@ Namespace DevExpress.XtraGrid.Views.Grid
                 rowsText.Add(cols.Select(Function(c) GetRowCellDisplayText(h, c)).ToArray())
             Next
             Return Tuple.Create(cols, rowsText)
+        End Function
+    End Class
+
+    ''' <summary>A cell of an image combo column: edited as a drop-down of the items' descriptions, it stores the chosen item's value.</summary>
+    Friend Class ImageComboCell
+        Inherits DataGridViewComboBoxCell
+
+        Private ReadOnly Property EditItems As XtraEditors.Controls.ImageComboBoxItemCollection
+            Get
+                Return CType(CType(OwningColumn.Tag, GridColumn).ColumnEdit, XtraEditors.Repository.RepositoryItemImageComboBox).Items
+            End Get
+        End Property
+
+        Public Overrides Sub InitializeEditingControl(rowIndex As Integer, initialFormattedValue As Object, dataGridViewCellStyle As DataGridViewCellStyle)
+            Items.Clear()
+            Items.AddRange(EditItems.Select(Function(it) it.Description).ToArray())
+            MyBase.InitializeEditingControl(rowIndex, initialFormattedValue, dataGridViewCellStyle)
+        End Sub
+
+        Public Overrides Function ParseFormattedValue(formattedValue As Object, cellStyle As DataGridViewCellStyle, formattedValueTypeConverter As TypeConverter, valueTypeConverter As TypeConverter) As Object
+            Dim it = EditItems.FirstOrDefault(Function(i) i.Description = CStr(formattedValue))
+            Return If(it IsNot Nothing, it.Value, Value)
         End Function
     End Class
 
