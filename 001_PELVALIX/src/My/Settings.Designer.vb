@@ -392,7 +392,8 @@ Namespace My
         End Property
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
-         Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute(" ")>  _
         Public Property CisloSmlouvy() As Char
             Get
                 Return CType(Me("CisloSmlouvy"),Char)
