@@ -632,7 +632,7 @@ Partial Public Class frmBeginKlient2
                     Case "Vzdělávání pracovníků"
                         ZobrazReport(New rptPracovniciVzdelavani With {.ReportName = frmRD2.SelectedReport, .DatumOd = frmRD2.DatumOd, .DatumDo = frmRD2.DatumDo}, myContext.SpPrintVzdelavani(SeznamIDdevx(grdTabulka, MetodaVyberuEnum.Oznacene, "ID"), frmRD2.DatumOd, frmRD2.DatumDo).ToList)
                     Case "Obědy pracovníků"
-                        ZobrazReport(New rptPracovniciObedy With {.ReportName = frmRD2.SelectedReport}, myContext.SpPrintPracovniciObedy(frmRD2.DatumOd, frmRD2.DatumDo, SeznamIDdevx(grdTabulka, MetodaVyberuEnum.Oznacene, "ID")).ToList)
+                        ZobrazReport(New rptPracovniciObedy With {.ReportName = frmRD2.SelectedReport, .DatumOd = frmRD2.DatumOd, .DatumDo = frmRD2.DatumDo}, myContext.SpPrintPracovniciObedy(frmRD2.DatumOd, frmRD2.DatumDo, SeznamIDdevx(grdTabulka, MetodaVyberuEnum.Oznacene, "ID")).ToList)
                 End Select
 
             Case TypAgendy.Smeny
@@ -815,7 +815,7 @@ Partial Public Class frmBeginKlient2
                     Case "Faktury za stravné"
                         TiskFakturObedy(_Filtr, frmRD2.DatumOd)
                     Case "Stravenky"
-                        ZobrazReport(New rptStravenky With {.ReportName = frmRD2.SelectedReport}, myContext.SpPrintStravenky(SeznamIDdevx(grdTabulka, MetodaVyberuEnum.Oznacene, "ENTITA_A_ID"), _Filtr.prvniho, _Filtr.posledniho).ToList)
+                        ZobrazReport(New rptStravenky With {.ReportName = frmRD2.SelectedReport, .DatumOd = _Filtr.prvniho, .DatumDo = _Filtr.posledniho}, myContext.SpPrintStravenky(SeznamIDdevx(grdTabulka, MetodaVyberuEnum.Oznacene, "ENTITA_A_ID"), _Filtr.prvniho, _Filtr.posledniho).ToList)
                 End Select
 
             Case TypAgendy.Pokladna_VsichniKlienti, TypAgendy.Pokladna_JedenKlient
