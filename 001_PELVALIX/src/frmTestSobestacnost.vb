@@ -68,6 +68,8 @@ Public Class frmTestSobestacnost
                 TabControl.TabPages.Remove(tabIADL)
                 nudBody.Maximum = 100
             Case TestSobestacnostiTypEnum.IADL
+                ' Mono keeps the page that follows a removed selected page hidden: IADL is selected first.
+                TabControl.SelectedTab = tabIADL
                 TabControl.TabPages.Remove(tabADL)
                 nudBody.Maximum = 80
         End Select
