@@ -95,7 +95,8 @@ Partial Friend Class frmPracovnik
         ' The lunch panel needs both the checkbox and a non-zero user setting typ. The price and
         ' detail panels follow the checkbox alone.
         fraObed.Visible = IIf(chkMaObedy.CheckState = CheckState.Checked, myuserSettings.typ <> 0, False)
-        fraUpresnit.Visible = fraCeny.Visible
+        ' Mono's binding sets the box while the Obědy page is still hidden, where fraCeny.Visible reads False.
+        fraUpresnit.Visible = (chkMaObedy.CheckState = CheckState.Checked)
     End Sub
 
     Private Sub cmdPrihlasit_Click(eventSender As Object, eventArgs As EventArgs) Handles cmdPrihlasit.Click
