@@ -28,6 +28,10 @@ Friend Class frmNastaveniRozhodnuti
     Private Sub cmdOk_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOk.Click
         ' Grid edits are saved only here, through the same context that loaded them. Closing the
         ' form any other way skips this save.
+        ' Mono's grid adds an empty template each time its new row is entered; such a row is not stored.
+        For Each prazdna In myContext.GetChangeSet.Inserts.OfType(Of RSABLONA).Where(Function(s) s.NAZEV Is Nothing).ToList
+            myContext.RSABLONAs.DeleteOnSubmit(prazdna)
+        Next
         SaveToDB(myContext, True, False)
         Me.Close()
     End Sub
