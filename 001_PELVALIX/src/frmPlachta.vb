@@ -260,6 +260,8 @@ End With
         ElseIf PlachtaPro = Stravnici.Klienti_DleTypu Then
             PripojCombo(cmbTrasa, VsechnaCislaObedu, "id", "nazev", Me, "TYPOBEDA")
             TypObeda = myuserSettings.PlachtaTypobeda
+            ' A new user has no meal type saved (0): the sheet lists the type the combo shows.
+            If TypObeda = 0 Then TypObeda = cmbTrasa.SelectedValue
         End If
 
         Me.Mesic = myuserSettings.PlachtaMesic
