@@ -152,6 +152,8 @@ Public Class frmBasicEdit
         AddHandler b.Format, AddressOf FormatJakoNET
         RemoveHandler b.Parse, AddressOf ParseJakoNET
         AddHandler b.Parse, AddressOf ParseJakoNET
+        RemoveHandler b.BindingComplete, AddressOf Zapsano
+        AddHandler b.BindingComplete, AddressOf Zapsano
         Dim zdroj = TryCast(b.DataSource, BindingSource)
         If zdroj Is Nothing Then Exit Sub
         RemoveHandler zdroj.ListChanged, AddressOf ZaznamZmenen
@@ -159,12 +161,20 @@ Public Class frmBasicEdit
     End Sub
 
     ''' <summary>Mono's CurrencyManager shows no value that the code sets on the record (a chosen document's name and
-    ''' size): as on .NET, its bindings read the changed record again.</summary>
+    ''' size): as on .NET, its bindings read the changed record again, but for one that writes on each change
+    ''' (OnPropertyChanged) while it writes: the box being typed into keeps its text and caret.</summary>
     Private Shared Sub ZaznamZmenen(sender As Object, e As ComponentModel.ListChangedEventArgs)
         If e.ListChangedType <> ComponentModel.ListChangedType.ItemChanged Then Exit Sub
         For Each b As Binding In DirectCast(sender, BindingSource).CurrencyManager.Bindings
-            b.ReadValue()
+            If Not zapisujici.Contains(b) OrElse b.DataSourceUpdateMode <> DataSourceUpdateMode.OnPropertyChanged Then b.ReadValue()
         Next
+    End Sub
+
+    ''' <summary>The bindings writing their control's value into the record (from their Parse to their BindingComplete).</summary>
+    Private Shared ReadOnly zapisujici As New HashSet(Of Binding)
+
+    Private Shared Sub Zapsano(sender As Object, e As BindingCompleteEventArgs)
+        zapisujici.Remove(e.Binding)
     End Sub
 
     Private Shared Sub FormatJakoNET(sender As Object, e As ConvertEventArgs)
@@ -177,6 +187,7 @@ Public Class frmBasicEdit
     End Sub
 
     Private Shared Sub ParseJakoNET(sender As Object, e As ConvertEventArgs)
+        zapisujici.Add(DirectCast(sender, Binding))
         Dim typ = If(Nullable.GetUnderlyingType(e.DesiredType), e.DesiredType)
         Dim cislo As Decimal
         If TypeOf e.Value Is CheckState Then

@@ -1,0 +1,51 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports PELVALIX
+Imports Xunit
+
+''' <summary>
+''' Issue 27, items 1, 2 and 4: edit forms opened in the logged-in main window as their registers open them, typed into
+''' as the keyboard types: a box that writes each keystroke into the record keeps what is typed (frmKnihaDPS).
+''' </summary>
+Public Class EditFormMonoTests
+    Implements IClassFixture(Of StandInServer), IDisposable
+
+    Private ReadOnly start As frmStart
+    Private ReadOnly kultura As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+
+    Public Sub New(sql As StandInServer)
+        Assert.True(mod9.ZkusSePripojit(sql.Address, "psx", "psx", StandInServer.User, StandInServer.Password))
+        ' Czech, as the program's start (My.Application) sets it
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("cs")
+        start = Hlavni.Otevri(sql)
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Zavirej(Sub() Hlavni.Zavri(start))
+        Threading.Thread.CurrentThread.CurrentCulture = kultura
+    End Sub
+
+    ''' <summary>The user clicks into the box and types the text (one WM_CHAR a character).</summary>
+    Private Shared Sub Napis(f As Form, box As TextBox, text As String)
+        f.ActiveControl = box
+        box.Select(box.TextLength, 0)
+        Dim wndProc = GetType(Control).GetMethod("WndProc", BindingFlags.Instance Or BindingFlags.NonPublic)
+        For Each znak In text
+            wndProc.Invoke(box, {System.Windows.Forms.Message.Create(box.Handle, &H102, New IntPtr(AscW(znak)), IntPtr.Zero)})
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ADateTypedIntoABoxThatWritesEachKeystrokeIsKeptAsTyped()
+        Dim f As New frmKnihaDPS With {.ID = 0}
+        Assert.Empty(Zavirej(Sub() f.Show()))
+        Napis(f, f.txtJmeno, "Marie")
+        Napis(f, f.txtPrijmeni, "Nová")
+        Napis(f, f.txtNarozendne, "02.02.1938")
+        Assert.Equal("02.02.1938", f.txtNarozendne.Text)
+        Assert.Empty(Zavirej(Sub() f.panCudliky.cmdOK.PerformClick()))
+        Assert.True(f.IsDisposed)
+        Assert.Equal(New Date(1938, 2, 2), mod9.GetAnotherContext().KNIHADPS.Single().NAROZENDNE.Value)
+    End Sub
+
+End Class
