@@ -5,7 +5,8 @@ Imports Xunit
 
 ''' <summary>
 ''' Issue 27, items 1, 2 and 4: edit forms opened in the logged-in main window as their registers open them, typed into
-''' as the keyboard types: a box that writes each keystroke into the record keeps what is typed (frmKnihaDPS).
+''' as the keyboard types: a box that writes each keystroke into the record keeps what is typed (frmKnihaDPS), a date
+''' editor that takes no empty value gives the record's date back when it is cleared (frmZavislost).
 ''' </summary>
 Public Class EditFormMonoTests
     Implements IClassFixture(Of StandInServer), IDisposable
@@ -46,6 +47,22 @@ Public Class EditFormMonoTests
         Assert.Empty(Zavirej(Sub() f.panCudliky.cmdOK.PerformClick()))
         Assert.True(f.IsDisposed)
         Assert.Equal(New Date(1938, 2, 2), mod9.GetAnotherContext().KNIHADPS.Single().NAROZENDNE.Value)
+    End Sub
+
+    <Fact>
+    Public Sub AClearedDateOfANewCareAllowanceGetsItsDateBackAndIsSaved()
+        Dim db = mod9.GetAnotherContext()
+        Dim klient As New KLIENT With {.JMENO = "Jan", .PRIJMENI = "Závislý", .OKRSEK = db.OKRSEKs.First.ID}
+        db.KLIENTs.InsertOnSubmit(klient)
+        db.SubmitChanges()
+        Dim f As New frmZavislost With {.ID = 0, .Klient = klient.ID}
+        Assert.Empty(Zavirej(Sub() f.Show()))
+        Dim datum = f.deDatum.EditValue
+        f.ActiveControl = f.deDatum
+        f.deDatum.MaskBox.Text = ""
+        Assert.Empty(Zavirej(Sub() f.panCudliky.cmdOK.PerformClick()))
+        Assert.True(f.IsDisposed)
+        Assert.Equal(datum, mod9.GetAnotherContext().ZAVISLOSTs.Single(Function(z) z.KLIENT = klient.ID).DATUM)
     End Sub
 
 End Class

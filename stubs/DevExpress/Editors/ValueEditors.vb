@@ -101,7 +101,7 @@ Namespace DevExpress.XtraEditors
         End Function
 
         Protected Overrides Function ParseEditText(text As String) As Object
-            If text.Trim = "" Then Return Nothing
+            If text.Trim = "" AndAlso Properties.AllowNullInput <> DefaultBoolean.False Then Return Nothing
             Dim d As DateTime
             Dim fmt = Properties.GetDateFormat()
             If fmt <> "" AndAlso DateTime.TryParseExact(text, fmt, Globalization.CultureInfo.CurrentCulture, Globalization.DateTimeStyles.AllowWhiteSpaces, d) Then Return d
