@@ -37,4 +37,20 @@ Module Dialogy
         End Try
     End Sub
 
+    ''' <summary>Tisk… of an agenda with the report chosen in its dialog (frmReportDialog2, answered OK); the report window.</summary>
+    Function Tiskni(agenda As PELVALIX.frmBeginKlient2, sestava As String) As PELVALIX.frmTisk
+        PELVALIX.clsKonfiguraceUser.GetSingleton.zvolenasestava = sestava
+        Using hlidac As New Timer With {.Interval = 200}
+            AddHandler hlidac.Tick, Sub()
+                                        For Each f In Application.OpenForms.OfType(Of PELVALIX.frmReportDialog2).Where(Function(x) x.Visible).ToList()
+                                            f.DialogResult = DialogResult.OK
+                                        Next
+                                    End Sub
+            hlidac.Start()
+            agenda.cmdTisk.PerformClick()
+            hlidac.Stop()
+        End Using
+        Return Application.OpenForms.OfType(Of PELVALIX.frmTisk).Single()
+    End Function
+
 End Module

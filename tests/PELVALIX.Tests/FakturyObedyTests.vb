@@ -45,18 +45,7 @@ Public Class FakturyObedyTests
         For i = 0 To view.DataRowCount - 1
             If oznacene.Contains(CStr(view.GetRowCellValue(i, sloupec))) Then view.SelectRow(i)
         Next
-        clsKonfiguraceUser.GetSingleton.zvolenasestava = sestava
-        Using hlidac As New Timer With {.Interval = 200}
-            AddHandler hlidac.Tick, Sub()
-                                        For Each f In Application.OpenForms.OfType(Of frmReportDialog2).Where(Function(x) x.Visible).ToList()
-                                            f.DialogResult = DialogResult.OK
-                                        Next
-                                    End Sub
-            hlidac.Start()
-            agenda.cmdTisk.PerformClick()
-            hlidac.Stop()
-        End Using
-        Return Application.OpenForms.OfType(Of frmTisk).Single().viewer.Document.Pages.Select(Function(p) p.Texts.ToList()).ToList()
+        Return Dialogy.Tiskni(agenda, sestava).viewer.Document.Pages.Select(Function(p) p.Texts.ToList()).ToList()
     End Function
 
     Private Shared Sub ZavriTisky(okno As frmStart)

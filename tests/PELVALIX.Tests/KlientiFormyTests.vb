@@ -171,18 +171,7 @@ Public Class KlientiFormyTests
         modul.NahrajAgendu(TypAgendy.Pokladna_VsichniKlienti, New PokladnaFiltr With {.Mesic = Today.AddDays(1 - Today.Day)})
         Application.DoEvents()
         Dim agenda = hlavni.MdiChildren.OfType(Of frmBeginKlient2).Single(Function(f) f.Agenda = TypAgendy.Pokladna_VsichniKlienti)
-        clsKonfiguraceUser.GetSingleton.zvolenasestava = "Pokladna"
-        Using hlidac As New Timer With {.Interval = 200}
-            AddHandler hlidac.Tick, Sub()
-                                        For Each f In Application.OpenForms.OfType(Of frmReportDialog2).Where(Function(x) x.Visible).ToList()
-                                            f.DialogResult = DialogResult.OK
-                                        Next
-                                    End Sub
-            hlidac.Start()
-            agenda.cmdTisk.PerformClick()
-            hlidac.Stop()
-        End Using
-        Dim tisk = Application.OpenForms.OfType(Of frmTisk).Single()
+        Dim tisk = Tiskni(agenda, "Pokladna")
         Assert.Contains(tisk.viewer.Document.Pages.SelectMany(Function(p) p.Texts), Function(t) t.Contains("Pokladní Jan"))
         tisk.Close()
         agenda.Close()

@@ -38,18 +38,7 @@ Public Class Obedy80HodinTests
 
     ''' <summary>Tisk… of the register, the report chosen in the dialog; the texts of the report's pages.</summary>
     Private Function Tiskni(agenda As frmBeginKlient2, sestava As String) As List(Of String)
-        clsKonfiguraceUser.GetSingleton.zvolenasestava = sestava
-        Using hlidac As New Timer With {.Interval = 200}
-            AddHandler hlidac.Tick, Sub()
-                                        For Each f In Application.OpenForms.OfType(Of frmReportDialog2).Where(Function(x) x.Visible).ToList()
-                                            f.DialogResult = DialogResult.OK
-                                        Next
-                                    End Sub
-            hlidac.Start()
-            agenda.cmdTisk.PerformClick()
-            hlidac.Stop()
-        End Using
-        Dim tisk = Application.OpenForms.OfType(Of frmTisk).Single()
+        Dim tisk = Dialogy.Tiskni(agenda, sestava)
         Dim texty = tisk.viewer.Document.Pages.SelectMany(Function(p) p.Texts).ToList()
         tisk.Close()
         Return texty

@@ -62,18 +62,7 @@ Public Class SmenyTiskTests
         modul.NahrajAgendu(TypAgendy.Smeny, New OdpracFiltr With {.Mesic = mesic})
         Application.DoEvents()
         Dim agenda = hlavni.MdiChildren.OfType(Of frmBeginKlient2).Single(Function(f) f.Agenda = TypAgendy.Smeny)
-        clsKonfiguraceUser.GetSingleton.zvolenasestava = "Výkaz práce za měsíc"
-        Using hlidac As New Timer With {.Interval = 200}
-            AddHandler hlidac.Tick, Sub()
-                                        For Each f In Application.OpenForms.OfType(Of frmReportDialog2).Where(Function(x) x.Visible).ToList()
-                                            f.DialogResult = DialogResult.OK
-                                        Next
-                                    End Sub
-            hlidac.Start()
-            agenda.cmdTisk.PerformClick()
-            hlidac.Stop()
-        End Using
-        Dim tisk = Application.OpenForms.OfType(Of frmTisk).Single()
+        Dim tisk = Tiskni(agenda, "Výkaz práce za měsíc")
         Dim texty = tisk.viewer.Document.Pages.SelectMany(Function(p) p.Texts).ToList()
         Assert.Contains(texty, Function(t) t.Contains("Směnová Jana"))
         Assert.Contains(texty, Function(t) t.Contains("11,5") OrElse t.Contains("11.5"))

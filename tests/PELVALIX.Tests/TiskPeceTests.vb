@@ -64,18 +64,7 @@ Public Class TiskPeceTests
             view.ClearSelection()
             view.SelectRow(Enumerable.Range(0, view.DataRowCount).First(Function(i) CInt(view.GetRowCellValue(i, "UKONYID")) = ukony(0).ID))
 
-            clsKonfiguraceUser.GetSingleton.zvolenasestava = "Seznam péče"
-            Using hlidac As New Timer With {.Interval = 200}
-                AddHandler hlidac.Tick, Sub()
-                                            For Each f In Application.OpenForms.OfType(Of frmReportDialog2).Where(Function(x) x.Visible).ToList()
-                                                f.DialogResult = DialogResult.OK
-                                            Next
-                                        End Sub
-                hlidac.Start()
-                agenda.cmdTisk.PerformClick()
-                hlidac.Stop()
-            End Using
-            Dim tisk = Application.OpenForms.OfType(Of frmTisk).Single()
+            Dim tisk = Tiskni(agenda, "Seznam péče")
             Dim texty = tisk.viewer.Document.Pages.SelectMany(Function(p) p.Texts).ToList()
             Assert.Contains(texty, Function(t) t.Contains("Tiskový Jan"))
             Assert.DoesNotContain(texty, Function(t) t.Contains("Vynechaný"))

@@ -62,18 +62,7 @@ Public Class TiskTrasyTests
                 If CInt(view.GetRowCellValue(i, "ID")) = trasa.ID Then view.SelectRow(i)
             Next
 
-            clsKonfiguraceUser.GetSingleton.zvolenasestava = "Čárové kódy trasy"
-            Using hlidac As New Timer With {.Interval = 200}
-                AddHandler hlidac.Tick, Sub()
-                                            For Each f In Application.OpenForms.OfType(Of frmReportDialog2).Where(Function(x) x.Visible).ToList()
-                                                f.DialogResult = DialogResult.OK
-                                            Next
-                                        End Sub
-                hlidac.Start()
-                agenda.cmdTisk.PerformClick()
-                hlidac.Stop()
-            End Using
-            Dim texty = Application.OpenForms.OfType(Of frmTisk).Single().viewer.Document.Pages.SelectMany(Function(p) p.Texts).ToList()
+            Dim texty = Tiskni(agenda, "Čárové kódy trasy").viewer.Document.Pages.SelectMany(Function(p) p.Texts).ToList()
             Assert.Contains(texty, Function(t) t.Contains("Trasa Jih"))
             Assert.Contains(texty, Function(t) t.Contains("Rozvozová Eva"))
             Assert.Contains(texty, Function(t) t.Contains("Dovoz nebo donáška jídla"))
