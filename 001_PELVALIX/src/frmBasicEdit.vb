@@ -95,9 +95,11 @@ Public Class frmBasicEdit
                         e.Cancel = True
                     Case MsgBoxResult.Yes
                         ' Yes cancels this close. SaveData runs with AndClose = True, so whether
-                        ' the form then closes is up to the override.
+                        ' the form then closes is up to the override; it runs once this close is
+                        ' over, as a form closed inside it is disposed under the MDI title button
+                        ' that started it (Mono's repaints the form after a cancelled close).
                         e.Cancel = True
-                        Me.SaveData()
+                        Me.BeginInvoke(New Action(Sub() Me.SaveData()))
                     Case MsgBoxResult.No
                         e.Cancel = False
                         Exit Sub

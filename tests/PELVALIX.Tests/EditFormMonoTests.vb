@@ -6,7 +6,8 @@ Imports Xunit
 ''' <summary>
 ''' Issue 27, items 1, 2 and 4: edit forms opened in the logged-in main window as their registers open them, typed into
 ''' as the keyboard types: a box that writes each keystroke into the record keeps what is typed (frmKnihaDPS), a date
-''' editor that takes no empty value gives the record's date back when it is cleared (frmZavislost).
+''' editor that takes no empty value gives the record's date back when it is cleared (frmZavislost), and one closed
+''' with its title-bar X and saved with Yes closes.
 ''' </summary>
 Public Class EditFormMonoTests
     Implements IClassFixture(Of StandInServer), IDisposable
@@ -63,6 +64,30 @@ Public Class EditFormMonoTests
         Assert.Empty(Zavirej(Sub() f.panCudliky.cmdOK.PerformClick()))
         Assert.True(f.IsDisposed)
         Assert.Equal(datum, mod9.GetAnotherContext().ZAVISLOSTs.Single(Function(z) z.KLIENT = klient.ID).DATUM)
+    End Sub
+
+    <Fact>
+    Public Sub ClosedWithItsTitleBarXAndSavedWithYesTheFormCloses()
+        Dim db = mod9.GetAnotherContext()
+        Dim klient As New KLIENT With {.JMENO = "Petr", .PRIJMENI = "Zavřený", .OKRSEK = db.OKRSEKs.First.ID}
+        db.KLIENTs.InsertOnSubmit(klient)
+        db.SubmitChanges()
+        Dim f As New frmZavislost With {.ID = 0, .Klient = klient.ID}
+        Assert.Empty(Zavirej(Sub() f.Show()))
+        ' Mono's MDI title bar: the mouse released over the X (TitleButtons.MouseUp), the question answered Yes
+        Dim skryte = BindingFlags.Instance Or BindingFlags.NonPublic Or BindingFlags.Public
+        Dim okno = GetType(Form).GetField("window_manager", skryte).GetValue(f)
+        Dim tlacitka = okno.GetType().GetProperty("TitleButtons", skryte).GetValue(okno)
+        Dim x = tlacitka.GetType().GetField("CloseButton").GetValue(tlacitka)
+        Dim ramec As Drawing.Rectangle = x.Rectangle
+        Using ano As New Timer With {.Interval = 150}
+            AddHandler ano.Tick, Sub() Application.OpenForms.OfType(Of Form).Where(Function(d) d.Modal).ToList().ForEach(Sub(d) d.DialogResult = DialogResult.Yes)
+            ano.Start()
+            tlacitka.GetType().GetMethod("MouseUp").Invoke(tlacitka, {ramec.X + ramec.Width \ 2, ramec.Y + ramec.Height \ 2})
+        End Using
+        Application.DoEvents()
+        Assert.True(f.IsDisposed)
+        Assert.NotEmpty(mod9.GetAnotherContext().ZAVISLOSTs.Where(Function(z) z.KLIENT = klient.ID))
     End Sub
 
 End Class
