@@ -154,8 +154,6 @@ Public Class frmBasicEdit
         AddHandler b.Format, AddressOf FormatJakoNET
         RemoveHandler b.Parse, AddressOf ParseJakoNET
         AddHandler b.Parse, AddressOf ParseJakoNET
-        RemoveHandler b.BindingComplete, AddressOf Zapsano
-        AddHandler b.BindingComplete, AddressOf Zapsano
         Dim zdroj = TryCast(b.DataSource, BindingSource)
         If zdroj Is Nothing Then Exit Sub
         RemoveHandler zdroj.ListChanged, AddressOf ZaznamZmenen
@@ -168,16 +166,14 @@ Public Class frmBasicEdit
     Private Shared Sub ZaznamZmenen(sender As Object, e As ComponentModel.ListChangedEventArgs)
         If e.ListChangedType <> ComponentModel.ListChangedType.ItemChanged Then Exit Sub
         For Each b As Binding In DirectCast(sender, BindingSource).CurrencyManager.Bindings
-            If Not zapisujici.Contains(b) OrElse b.DataSourceUpdateMode <> DataSourceUpdateMode.OnPropertyChanged Then b.ReadValue()
+            If b IsNot zapisujici OrElse b.DataSourceUpdateMode <> DataSourceUpdateMode.OnPropertyChanged Then b.ReadValue()
         Next
+        zapisujici = Nothing
     End Sub
 
-    ''' <summary>The bindings writing their control's value into the record (from their Parse to their BindingComplete).</summary>
-    Private Shared ReadOnly zapisujici As New HashSet(Of Binding)
-
-    Private Shared Sub Zapsano(sender As Object, e As BindingCompleteEventArgs)
-        zapisujici.Remove(e.Binding)
-    End Sub
+    ''' <summary>The binding writing its control's value into the record, from its Parse to the change of the record it
+    ''' makes (Mono raises no BindingComplete).</summary>
+    Private Shared zapisujici As Binding
 
     Private Shared Sub FormatJakoNET(sender As Object, e As ConvertEventArgs)
         If e.DesiredType Is GetType(CheckState) AndAlso Not TypeOf e.Value Is CheckState Then
@@ -189,7 +185,7 @@ Public Class frmBasicEdit
     End Sub
 
     Private Shared Sub ParseJakoNET(sender As Object, e As ConvertEventArgs)
-        zapisujici.Add(DirectCast(sender, Binding))
+        zapisujici = DirectCast(sender, Binding)
         Dim typ = If(Nullable.GetUnderlyingType(e.DesiredType), e.DesiredType)
         Dim cislo As Decimal
         If TypeOf e.Value Is CheckState Then
