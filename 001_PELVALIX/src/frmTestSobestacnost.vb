@@ -68,9 +68,10 @@ Public Class frmTestSobestacnost
                 TabControl.TabPages.Remove(tabIADL)
                 nudBody.Maximum = 100
             Case TestSobestacnostiTypEnum.IADL
-                ' Mono keeps the page that follows a removed selected page hidden: IADL is selected first.
-                TabControl.SelectedTab = tabIADL
+                ' Mono keeps the page that follows a removed selected page hidden: IADL is shown. Selecting it
+                ' (Mono's SelectedTab) focuses the tab control before this window is active, and its register then misses Activated.
                 TabControl.TabPages.Remove(tabADL)
+                tabIADL.Show()
                 nudBody.Maximum = 80
         End Select
 

@@ -7,7 +7,7 @@ Imports Xunit
 ''' Issue 27, items 3, 5, 7 and 11: forms of the started program on Mono (frmStart logged in through frmLogon), each
 ''' opened from the menu or register that opens it: an IADL test shows its activities, the contract templates store no
 ''' empty row of the grid, the meal sheet by meal type lists its clients on opening, a worker who gets meals shows
-''' where he gets them.
+''' where he gets them; issue 31: a saved IADL test is listed in its register at once.
 ''' </summary>
 Public Class FormyMonoTests
     Implements IClassFixture(Of StandInServer)
@@ -55,6 +55,25 @@ Public Class FormyMonoTests
         Dim nejvic = db.TEST_CINNOSTs.Where(Function(c) c.TYP = "IADL").GroupBy(Function(c) c.PORADI).Sum(Function(g) g.Max(Function(c) c.BODY))
         Dim ulozeny = db.SpSeznamTestySobestacnosti(Today.AddDays(-1), Today, True, 0).Single(Function(t) t.Klient = "Soběstačná Eva")
         Assert.Equal(nejvic, ulozeny.PočetBodů.Value)
+    End Sub
+
+    <Fact>
+    Public Sub ASavedIadlTestIsListedInItsRegisterAtOnce()
+        Dim klient As New KLIENT With {.PRIJMENI = "Hodnocená", .JMENO = "Jana", .OKRSEK = db.OKRSEKs.First.ID}
+        db.KLIENTs.InsertOnSubmit(klient)
+        db.SubmitChanges()
+        VHlavnimOkne(Sub(hlavni)
+                         modul.NahrajAgendu(TypAgendy.TestySobestacnosti)
+                         Dim agenda = hlavni.MdiChildren.OfType(Of frmBeginKlient2).Single()
+                         Dim predtim = agenda.grdTabulkaView.DataRowCount
+                         agenda.cmdNovy.PerformClick()                       ' Nový… › IADL
+                         agenda.IADLToolStripMenuItem.PerformClick()
+                         Dim test = hlavni.MdiChildren.OfType(Of frmTestSobestacnost).Single()
+                         test.XtraScrollableControlIADL.Controls.OfType(Of ComboBoxEdit).ToList().ForEach(Sub(c) c.SelectedIndex = 1)
+                         test.cmbKlient2.EditValue = klient.ID
+                         test.panCudliky.cmdOK.PerformClick()
+                         Assert.Equal(predtim + 1, agenda.grdTabulkaView.DataRowCount)
+                     End Sub)
     End Sub
 
     <Fact>
