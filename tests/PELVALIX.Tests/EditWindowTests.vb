@@ -17,23 +17,7 @@ Public Class EditWindowTests
 
     Public Sub New(sql As StandInServer)
         Me.sql = sql
-    End Sub
-
-    ''' <summary>Runs a job in a freshly started main window (the start's message that the database is newer than the test runner's
-    ''' version is closed); the modal dialogs the job meets are closed, the main window at the end.</summary>
-    Private Sub VHlavnimOkne(akce As Action(Of frmStart))
         Assert.True(mod9.ZkusSePripojit(sql.Address, "psx", "psx", StandInServer.User, StandInServer.Password))
-        Dim kultura = Threading.Thread.CurrentThread.CurrentCulture
-        ' Czech, as the program's start (My.Application) sets it
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("cs")
-        Dim hlavni As frmStart = Nothing
-        Try
-            hlavni = Global.PELVALIX.Tests.Hlavni.Otevri(sql)
-            Zavirej(Sub() akce(hlavni))
-        Finally
-            If hlavni IsNot Nothing Then Zavirej(Sub() Global.PELVALIX.Tests.Hlavni.Zavri(hlavni))
-            Threading.Thread.CurrentThread.CurrentCulture = kultura
-        End Try
     End Sub
 
     Private Shared Function NovyKlient(prijmeni As String, jmeno As String) As KLIENT
@@ -55,7 +39,7 @@ Public Class EditWindowTests
     <Fact>
     Public Sub ANewEventListsTheClientItConcerns()
         Dim klient = NovyKlient("Dvořák", "Jan")
-        VHlavnimOkne(Sub(hlavni)
+        VHlavnimOkne(sql, Sub(hlavni)
                          Dim udalost As New frmUdalostUser With {.ID = 0}
                          udalost.Show()
                          udalost.PridatInvolve(Nothing, klient)
@@ -68,7 +52,7 @@ Public Class EditWindowTests
 
     <Fact>
     Public Sub ADateTypedWithDotsOverwritesTheMaskedDate()
-        VHlavnimOkne(Sub(hlavni)
+        VHlavnimOkne(sql, Sub(hlavni)
                          Dim udalost As New frmUdalostUser With {.ID = 0}
                          udalost.Show()
                          Dim datum = udalost.DateEdit1
@@ -84,7 +68,7 @@ Public Class EditWindowTests
 
     <Fact>
     Public Sub TheOkCancelBandOfAnEditFormSitsBelowItsContent()
-        VHlavnimOkne(Sub(hlavni)
+        VHlavnimOkne(sql, Sub(hlavni)
                          Dim zaznam As New frmKontrola With {.ID = 0}
                          zaznam.Show()
                          Assert.Equal(zaznam.ClientSize.Height, zaznam.panCudliky.Bottom)
@@ -96,7 +80,7 @@ Public Class EditWindowTests
 
     <Fact>
     Public Sub EveryNewComplaintOpensItsOwnWindow()
-        VHlavnimOkne(Sub(hlavni)
+        VHlavnimOkne(sql, Sub(hlavni)
                          modul.NahrajAgendu(TypAgendy.Stiznosti)
                          Dim agenda = hlavni.MdiChildren.OfType(Of frmBeginKlient2).Single()
                          agenda.cmdNovy.PerformClick()
@@ -114,7 +98,7 @@ Public Class EditWindowTests
         ' a lunch service (the form offers it the calendar frequencies only), then a service on chosen days
         Dim obed = db.UKONs.First(Function(u) u.OBEDOVY)
         Dim nakup = db.UKONs.First(Function(u) Not u.OBEDOVY)
-        VHlavnimOkne(Sub(hlavni)
+        VHlavnimOkne(sql, Sub(hlavni)
                          Dim sluzba As New frmUkony With {.ID = 0, .RozhodnutiID = smlouva.ID}
                          sluzba.Show()
                          sluzba.cmbUkon2.EditValue = obed.ID
@@ -132,7 +116,7 @@ Public Class EditWindowTests
 
     <Fact>
     Public Sub ThePeriodPickersOfTheAgendasShowTheAgendasPeriod()
-        VHlavnimOkne(Sub(hlavni)
+        VHlavnimOkne(sql, Sub(hlavni)
                          modul.NahrajAgendu(TypAgendy.Obedy)
                          Dim obedy = hlavni.MdiChildren.OfType(Of frmBeginKlient2).Single(Function(f) f.Agenda = TypAgendy.Obedy)
                          Dim obdobi = DirectCast(obedy.Filtr, ObedFiltr).Mesic
@@ -146,7 +130,7 @@ Public Class EditWindowTests
 
     <Fact>
     Public Sub TheClientRegisterListsAClientAddedWhileItsWizardWasOpen()
-        VHlavnimOkne(Sub(hlavni)
+        VHlavnimOkne(sql, Sub(hlavni)
                          modul.NahrajAgendu(TypAgendy.Klienti)
                          Dim agenda = hlavni.MdiChildren.OfType(Of frmBeginKlient2).Single()
                          agenda.Filtr = New KlientFiltr()

@@ -21,26 +21,12 @@ Public Class FormyMonoTests
         db = mod9.GetAnotherContext()
     End Sub
 
-    ''' <summary>Runs a job in a freshly started main window; the modal dialogs the job meets are closed.</summary>
-    Private Sub VHlavnimOkne(akce As Action(Of frmStart))
-        Dim kultura = Threading.Thread.CurrentThread.CurrentCulture
-        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("cs")
-        Dim hlavni As frmStart = Nothing
-        Try
-            hlavni = Global.PELVALIX.Tests.Hlavni.Otevri(sql)
-            Zavirej(Sub() akce(hlavni))
-        Finally
-            If hlavni IsNot Nothing Then Zavirej(Sub() Global.PELVALIX.Tests.Hlavni.Zavri(hlavni))
-            Threading.Thread.CurrentThread.CurrentCulture = kultura
-        End Try
-    End Sub
-
     <Fact>
     Public Sub AnIadlTestShowsItsActivitiesAndIsSavedWithItsPoints()
         Dim klient As New KLIENT With {.PRIJMENI = "Soběstačná", .JMENO = "Eva", .OKRSEK = db.OKRSEKs.First.ID}
         db.KLIENTs.InsertOnSubmit(klient)
         db.SubmitChanges()
-        VHlavnimOkne(Sub(hlavni)
+        VHlavnimOkne(sql, Sub(hlavni)
                          modul.NahrajAgendu(TypAgendy.TestySobestacnosti)
                          hlavni.MdiChildren.OfType(Of frmBeginKlient2).Single().IADLToolStripMenuItem.PerformClick()
                          Dim test = hlavni.MdiChildren.OfType(Of frmTestSobestacnost).Single()
@@ -62,7 +48,7 @@ Public Class FormyMonoTests
         Dim klient As New KLIENT With {.PRIJMENI = "Hodnocená", .JMENO = "Jana", .OKRSEK = db.OKRSEKs.First.ID}
         db.KLIENTs.InsertOnSubmit(klient)
         db.SubmitChanges()
-        VHlavnimOkne(Sub(hlavni)
+        VHlavnimOkne(sql, Sub(hlavni)
                          modul.NahrajAgendu(TypAgendy.TestySobestacnosti)
                          Dim agenda = hlavni.MdiChildren.OfType(Of frmBeginKlient2).Single()
                          Dim predtim = agenda.grdTabulkaView.DataRowCount
@@ -79,7 +65,7 @@ Public Class FormyMonoTests
     <Fact>
     Public Sub TheContractTemplatesStoreNoEmptyRowOfTheirGrid()
         Dim predtim = db.RSABLONAs.Count()
-        VHlavnimOkne(Sub(hlavni)
+        VHlavnimOkne(sql, Sub(hlavni)
                          hlavni.MožnostiToolStripMenuItem.PerformClick()
                          Dim moznosti = Application.OpenForms.OfType(Of frmMoznosti).Single()
                          moznosti.tabMoznosti.SelectedTab = moznosti.tabSetreniASmlouvy
@@ -107,7 +93,7 @@ Public Class FormyMonoTests
         ' a new user: no meal type saved yet
         clsKonfiguraceUser.GetSingleton.PlachtaTypobeda = 0
         clsKonfiguraceUser.GetSingleton.PlachtaMesic = mesic
-        VHlavnimOkne(Sub(hlavni)
+        VHlavnimOkne(sql, Sub(hlavni)
                          hlavni.PlachtaKlientůPodleTypuObědaToolStripMenuItem.PerformClick()
                          Dim plachta = Application.OpenForms.OfType(Of frmPlachta).Single()
                          Assert.Equal(db.CISOBEDAs.First.NAZEV, plachta.cmbTrasa.Text)
@@ -121,7 +107,7 @@ Public Class FormyMonoTests
         Dim pracovnik As New PRACOVNIK With {.JMENO = "Eva", .PRIJMENI = "Obědová", .MAOBEDY = True, .CENAOBEDAVS = 80, .EMAIL = ""}
         db.PRACOVNIKs.InsertOnSubmit(pracovnik)
         db.SubmitChanges()
-        VHlavnimOkne(Sub(hlavni)
+        VHlavnimOkne(sql, Sub(hlavni)
                          ' Pracovníci › Otevřít…
                          Dim karta As New frmPracovnik With {.ID = pracovnik.ID}
                          karta.Show()

@@ -114,6 +114,22 @@ Friend Module Hlavni
         Return hlavni
     End Function
 
+    ''' <summary>Runs a job in a freshly started main window, in Czech as the program's start (My.Application) sets it (the
+    ''' start's message that the database is newer than the test runner's version is closed); the modal dialogs the job
+    ''' meets are closed, the main window at the end.</summary>
+    Sub VHlavnimOkne(sql As StandInServer, akce As Action(Of frmStart))
+        Dim kultura = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("cs")
+        Dim okno As frmStart = Nothing
+        Try
+            okno = Otevri(sql)
+            Zavirej(Sub() akce(okno))
+        Finally
+            If okno IsNot Nothing Then Zavirej(Sub() Zavri(okno))
+            Threading.Thread.CurrentThread.CurrentCulture = kultura
+        End Try
+    End Sub
+
     Sub Zavri(hlavni As frmStart)
         ' the main window's and the dashboard's workers hand their results to the window (Invoke): let them finish first
         Dim konec = Now.AddSeconds(1)
