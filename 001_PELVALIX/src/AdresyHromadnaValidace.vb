@@ -109,7 +109,7 @@ Public Class AdresyHromadnaValidace
                 If Not (radek.ADRESA_VALID = 1 And radek.GPS IsNot Nothing) AndAlso Not String.IsNullOrWhiteSpace(radek.ULICE) Then
                     Dim psc = 0
                     ' A postcode that is empty or not numeric is passed as 0.
-                    Int32.TryParse(radek.PSC, psc)
+                    Int32.TryParse(Replace(radek.PSC, " ", ""), psc)
                     ' The 1/-1 result from ExistsAdresa is only provisional. Any hit from
                     ' FindUlice below overrides it with 1.
                     If validace.ExistsAdresa(radek.MESTO, radek.ULICE, psc) = ValidaceAdresyEnum.VALID Then
@@ -142,6 +142,10 @@ Public Class AdresyHromadnaValidace
             BeginInvoke(SetControlDelegate, True)
         Catch abex As System.Threading.ThreadAbortException
             ' ok, just finish
+        Catch ex As Exception
+            Dim zprava = String.Format("Validace adres se nezdařila. Chyba '{0}'", ex.Message)
+            BeginInvoke(SetControlDelegate, True)
+            BeginInvoke(New Action(Sub() ChyboveHlaseni(zprava)))
         End Try
     End Sub
     ''' <summary>
