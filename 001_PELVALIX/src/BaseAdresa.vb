@@ -181,9 +181,9 @@ Public Class BaseAdresa
 
         Dim mojePSC As Integer = 0
 
-        ' A PSC that does not parse stays 0. For example, "110 00" has an inner space and is
-        ' checked as 0.
-        Integer.TryParse(PSC, mojePSC)
+        ' A PSC that does not parse stays 0. Spaces are removed first, so "110 00" is read as
+        ' 11000.
+        Integer.TryParse(PSC.Replace(" ", ""), mojePSC)
 
         Select Case validace.ExistsAdresa(mesto, ulice, mojePSC)
             Case ValidaceAdresyEnum.ADRESA_OK
@@ -257,7 +257,7 @@ Public Class BaseAdresa
                     String.IsNullOrWhiteSpace(PSC)) Then
                     Dim mojePSC As Integer = 0
 
-                    Integer.TryParse(PSC, mojePSC)
+                    Integer.TryParse(PSC.Replace(" ", ""), mojePSC)
                     validace.OtevriCustomAdresu(mesto, ulice, mojePSC)
                     KontrolaAdresy()
                 End If
@@ -579,8 +579,14 @@ Public Class BaseAdresa
 
     End Sub
 
+    Private infoTip As New ToolTip
+
+    Private Sub BaseAdresa_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+        infoTip.Dispose()
+    End Sub
+
     Public Sub ZobrazInfoVBalonu(ByVal titulek As String, ByVal Info As String, ByVal myControl As Control)
-        Dim myTip As New ToolTip
+        Dim myTip As ToolTip = infoTip
 
         myTip.ToolTipTitle = titulek
         myTip.UseFading = True
