@@ -76,7 +76,7 @@ Partial Public Class KSSPOTREBA
 
                 ' Names are compared ignoring case. Rows with this ID are left out, so an update
                 ' does not match itself.
-                If (From p In ctx.KSSPOTREBAs Where p.ID <> Me.ID AndAlso p.NAZEV.ToLower = Me.NAZEV.ToLower).Count > 0 Then
+                If Not String.IsNullOrEmpty(Me.NAZEV) AndAlso (From p In ctx.KSSPOTREBAs Where p.ID <> Me.ID AndAlso p.NAZEV.ToLower = Me.NAZEV.ToLower).Count > 0 Then
                     Me.PridejValidacniChybu("Tato potřeba již v databázi existuje. Zvolte, prosím, jiný název.", Me.GetPropertyName(Function(p) p.NAZEV))
                 End If
 
@@ -97,7 +97,7 @@ Partial Public Class KSSPOTREBA
                     ' If the highest ID is 120, the new one is 121.
                     If Me.ID = 0 Then
                         'doplnění primárního klíče
-                        Me.ID = (From p In ctx.KSSPOTREBAs Order By p.ID Descending Select p.ID).First + 1
+                        Me.ID = (From p In ctx.KSSPOTREBAs Order By p.ID Descending Select p.ID).FirstOrDefault + 1
                     End If
 
                 End If
