@@ -166,14 +166,14 @@ Public Class CTECKADATA
                     Dim nasledovnik = (From d In myCache.CteckaDataCache Where d.ID > Me.ID And d.CTECKA = Me.CTECKA Order By d.ID Ascending Select d).FirstOrDefault
 
                     ' A first row starts a task only if the next scan has the same client, task
-                    ' name and BC_TIMESTAMP.Day. Otherwise it is an orphan.
+                    ' name and BC_TIMESTAMP.Date. Otherwise it is an orphan.
                     If predchudce Is Nothing Then 'prvni radek ze čtečky
                         If nasledovnik Is Nothing Then
                             _druh = DruhKoduEnum.Ukon_Sirotek
 
                         ElseIf nasledovnik.myKlientID.Equals(Me.myKlientID) And
                                nasledovnik.myUkonNazev.Equals(Me.myUkonNazev) And
-                               nasledovnik.BC_TIMESTAMP.Day = Me.BC_TIMESTAMP.Day Then
+                               nasledovnik.BC_TIMESTAMP.Date = Me.BC_TIMESTAMP.Date Then
                             ' následující je toto samé
                             _druh = DruhKoduEnum.Ukon_Zahajeni
 
@@ -213,7 +213,7 @@ Public Class CTECKADATA
 
                         If nasledovnik.myKlientID.Equals(myKlientID) And
                            nasledovnik.myUkonNazev.Equals(myUkonNazev) And
-                           nasledovnik.BC_TIMESTAMP.Day = BC_TIMESTAMP.Day Then
+                           nasledovnik.BC_TIMESTAMP.Date = BC_TIMESTAMP.Date Then
 
                             If predchudce.Druh = DruhKoduEnum.Ukon_Zahajeni Then
                                 _druh = DruhKoduEnum.Ukon_Ukonceni
@@ -224,7 +224,7 @@ Public Class CTECKADATA
 
                         ElseIf predchudce.myKlientID.Equals(Me.myKlientID) And
                               predchudce.myUkonNazev.Equals(Me.myUkonNazev) And
-                              predchudce.BC_TIMESTAMP.Day = Me.BC_TIMESTAMP.Day And
+                              predchudce.BC_TIMESTAMP.Date = Me.BC_TIMESTAMP.Date And
                               predchudce.Druh = DruhKoduEnum.Ukon_Zahajeni Then
 
                             _druh = DruhKoduEnum.Ukon_Ukonceni
