@@ -111,13 +111,19 @@ Public Class CertifikatPodpis
         Dim uloziste = New X509Store(StoreName.My, StoreLocation.CurrentUser)
         Try
             uloziste.Open(OpenFlags.OpenExistingOnly)
-            ' Subject-name search matches substrings, and only the first match is used.
+            ' Subject-name search matches substrings, so only a single certificate whose simple name
+            ' equals the remembered name is used; otherwise the user picks one.
             Dim certifikaty = uloziste.Certificates.Find(X509FindType.FindBySubjectName, SubjectName, pouzeValidniCertifikaty)
-            If certifikaty.Count > 0 Then
-                Return certifikaty(0)
-            Else
-                Return Nothing
-            End If
+            Dim nalezeny As X509Certificate2 = Nothing
+            For Each c As X509Certificate2 In certifikaty
+                If String.Equals(c.GetNameInfo(X509NameType.SimpleName, False), SubjectName, StringComparison.Ordinal) Then
+                    If nalezeny IsNot Nothing Then
+                        Return Nothing
+                    End If
+                    nalezeny = c
+                End If
+            Next
+            Return nalezeny
         Catch ex As Exception
             ChyboveHlaseni(ex.Message)
             Return Nothing
