@@ -27,7 +27,12 @@ Public Class clsCteckaCache
         If _thisInstance Is Nothing Then
             _thisInstance = New clsCteckaCache
             myContext = GetContext(False)
-            _thisInstance.ReloadCache(myContext)
+            Try
+                _thisInstance.ReloadCache(myContext)
+            Catch
+                _thisInstance = Nothing
+                Throw
+            End Try
 
             _thisInstance.ReloadApplicationCache()
 
@@ -42,7 +47,7 @@ Public Class clsCteckaCache
     End Sub
 
     Public Sub ReloadCache(ByVal myContext As DDataContext)
-        ' Any exception is swallowed. Lists assigned before the failure hold the new data, and the
+        ' Any exception is passed on to the caller. Lists assigned before the failure hold the new data, and the
         ' rest keep their previous values.
         Try
             KlientiCache2 = myContext.SpSeznamKlientuCtecky().ToList
@@ -68,7 +73,7 @@ Public Class clsCteckaCache
             UkonyCache = (From o In myContext.UKONs Select o).ToList
             CteckaDataCache = (From o In myContext.CTECKADATAs Where o.ZPRACOVANO = False Select o).ToList
         Catch ex As Exception
-
+            Throw
         End Try
 
 
