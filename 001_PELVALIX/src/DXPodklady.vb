@@ -122,10 +122,9 @@ Public Class CustomizedLabel
 
     Public Function CompareTo(other As CustomizedLabel) As Integer Implements IComparable(Of CustomizedLabel).CompareTo
         Try
-            If Me.LabelName.CompareTo(other.LabelName) <> 0 Then Return Me.LabelName.CompareTo(other.LabelName)
-            If Me.OriginalText.CompareTo(other.OriginalText) <> 0 Then Return Me.OriginalText.CompareTo(other.OriginalText)
-            ' Only CustomizedText is guarded against Nothing. A Nothing LabelName or OriginalText
-            ' throws, and the catch then returns 0, ranking the pair as equal.
+            If (If(Me.LabelName, "")).CompareTo(If(other.LabelName, "")) <> 0 Then Return (If(Me.LabelName, "")).CompareTo(If(other.LabelName, ""))
+            If (If(Me.OriginalText, "")).CompareTo(If(other.OriginalText, "")) <> 0 Then Return (If(Me.OriginalText, "")).CompareTo(If(other.OriginalText, ""))
+            ' Each text is guarded against Nothing, which compares as "", matching Equals.
             Return (If(Me.CustomizedText, "")).CompareTo(If(other.CustomizedText, ""))
 
         Catch ex As Exception
