@@ -316,7 +316,7 @@ Public Class LOG_ZAZNAM
             If (String.Equals(Me._STRING, value) = False) Then
                 Me.SendPropertyChanging()
                 Me._STRING = value
-                Me.SendPropertyChanged("[STRING]")
+                Me.SendPropertyChanged("STRING")
             End If
         End Set
     End Property
