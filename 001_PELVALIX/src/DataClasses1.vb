@@ -22,12 +22,13 @@ Partial Public Class ODPRAC_ZAMEK
     Private _mesic As Date = Prvniho(Today)
     Public Property MESIC As Date
         Get
-            Return _mesic
+            If _mesic.Year = Me.DATUMOD.Year AndAlso _mesic.Month = Me.DATUMOD.Month Then Return _mesic
+            Return mod9.Prvniho(Me.DATUMOD)
         End Get
         Set(value As Date)
             ' Only a different date recomputes the period. Any other day in the same month
             ' also counts as different, because the full date is compared.
-            If Not value = _mesic Then
+            If Not value = MESIC Then
                 ' The period is set before _mesic, so DATUMOD and DATUMDO raise their own
                 ' change events. No event is raised for MESIC itself.
                 DATUMOD = mod9.Prvniho(value)
