@@ -63,7 +63,7 @@ Partial Public Class KSSPOTREBADETAIL
         '#AUTO PŘEČÍSLOVÁNÍ PO STLAČENÍ INSERT
         If action = ChangeAction.Insert Then
             PORADI = db.KSSPOTREBADETAILs.Where(Function(p) p.POTREBA = Me.POTREBA).OrderByDescending(Function(p) p.PORADI).Select(Function(p) p.PORADI).FirstOrDefault() + 1
-            If Me.ID = 0 Then Me.ID = db.KSSPOTREBADETAILs.OrderByDescending(Function(p) p.ID).Select(Function(p) p.ID).First() + 1
+            If Me.ID = 0 Then Me.ID = db.KSSPOTREBADETAILs.OrderByDescending(Function(p) p.ID).Select(Function(p) p.ID).FirstOrDefault() + 1
         End If
 
         VyhodChyby()
