@@ -14,12 +14,12 @@ Public Class clsMdiClientWrapper : Inherits NativeWindow
             Dim scrollType As ScrollEventType = CType(m.WParam.ToInt32 And &HFFFF, ScrollEventType)
             ' The high word holds the thumb position, meaningful only for thumb-track and
             ' thumb-position codes.
-            Dim newPos As Int32 = m.WParam.ToInt32 >> 16
-            RaiseEvent Scroll(Me, New ScrollEventArgs(scrollType, oldPos, newPos))
+            Dim newPos As Int32 = If(scrollType = ScrollEventType.ThumbTrack OrElse scrollType = ScrollEventType.ThumbPosition, m.WParam.ToInt32 >> 16, oldPos)
+            RaiseEvent Scroll(Me, New ScrollEventArgs(scrollType, oldPos, newPos, ScrollOrientation.VerticalScroll))
             oldPos = newPos
         ElseIf m.Msg = &H114 Then ' WM_HSCROLL
             Dim scrollType As ScrollEventType = CType(m.WParam.ToInt32 And &HFFFF, ScrollEventType)
-            Dim newPos As Int32 = m.WParam.ToInt32 >> 16
+            Dim newPos As Int32 = If(scrollType = ScrollEventType.ThumbTrack OrElse scrollType = ScrollEventType.ThumbPosition, m.WParam.ToInt32 >> 16, oldPos)
             RaiseEvent Scroll(Me, New ScrollEventArgs(scrollType, oldPos, newPos))
             oldPos = newPos
         End If
