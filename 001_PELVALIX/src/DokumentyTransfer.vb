@@ -165,6 +165,7 @@ Public Class DokumentyTransfer
             If dokumentyKTransferu.Count <> 0 Then
                 Dim idDokumentu As Integer
                 Dim nazevDokumentu As String = ""
+                Dim nenactene As New HashSet(Of Integer)
 
                 ' ziskat dokumenty
                 For Each transferovyDokument As KeyValuePair(Of Integer, TranferDokument) In dokumentyKTransferu
@@ -175,10 +176,10 @@ Public Class DokumentyTransfer
                     Dim dokumentPath As String = Path.Combine(downloadPath, nazevSouboru)
 
                     RaiseEvent StatusInfo($"{entita}: '{nazevDokumentu}' (ID={idDokumentu}).")
+                    Dim fs As FileStream = Nothing
                     Try
                         'cokoliv by asi šlo udělat lépe, ale protože nemáme jiný doklad toho co je v "a" tak jen kodujeme :-/
                         Dim metodaNacteniDokumentu As MethodInfo = nacteniDokumentu
-                        Dim fs As FileStream
                         Try
                             ' FileMode.Create truncates a file left over from an earlier run. A
                             ' file held open elsewhere raises IOException, and the document is
@@ -187,6 +188,7 @@ Public Class DokumentyTransfer
                         Catch ex As IOException
                             RaiseEvent StatusChyba("Dokument již využívá v systému jiný proces.")
                             result = False
+                            nenactene.Add(idDokumentu)
                             Continue For
                         End Try
                         Dim bw = New BinaryWriter(fs)
@@ -226,6 +228,8 @@ Public Class DokumentyTransfer
                     Catch ex As Exception
                         RaiseEvent StatusChyba(ex.Message)
                         result = False
+                        nenactene.Add(idDokumentu)
+                        If fs IsNot Nothing Then fs.Close()
                     End Try
 
                 Next
@@ -241,6 +245,7 @@ Public Class DokumentyTransfer
                 Dim fileStream As FileStream = Nothing
                 For Each transferovyDokument As KeyValuePair(Of Integer, TranferDokument) In dokumentyKTransferu
                     idDokumentu = transferovyDokument.Key
+                    If nenactene.Contains(idDokumentu) Then Continue For
                     nazevDokumentu = transferovyDokument.Value.SOUBOR
                     Dim dokument As New DownloadDokumentParam(idDokumentu, nazevDokumentu, False)
                     Dim nazevSouboru As String = GetNazevSouboru(entita, dokument)
@@ -474,6 +479,7 @@ Public Class DokumentyTransfer
                                .WithSSL() _
                                .Build()
 
+                Dim neprevedene As New HashSet(Of Integer)
                 Dim GetObjectArgs As GetObjectArgs = Nothing
                 Dim fileStream As FileStream = Nothing
                 For Each transferovyDokument As KeyValuePair(Of Integer, String) In dokumentyKTransferu
@@ -505,15 +511,17 @@ Public Class DokumentyTransfer
                                                               End Try
                                                           End Function).GetAwaiter().GetResult()
 
-                        ' A failed download is reported, but the document stays in the save and
-                        ' removal phases below.
+                        ' A failed download is reported and the document stays in the save phase
+                        ' below, but its object is kept in storage.
                         If Not result3 Then
                             RaiseEvent StatusChyba("Nepodařilo se stáhnout soubor z úložiště.")
                             result = False
+                            neprevedene.Add(idDokumentu)
                         End If
                     Catch ex As Exception
                         RaiseEvent StatusChyba(ex.Message)
                         result = False
+                        neprevedene.Add(idDokumentu)
                         Continue For
                     Finally
                         If fileStream IsNot Nothing Then
@@ -549,6 +557,8 @@ Public Class DokumentyTransfer
                         transfer.UploadDokument_MSSQL(uploadParams, True)
                     Catch ex As Exception
                         RaiseEvent StatusChyba(ex.Message)
+                        result = False
+                        neprevedene.Add(transferovyDokument.Key)
                         Continue For
                     End Try
                 Next
@@ -557,6 +567,7 @@ Public Class DokumentyTransfer
                 Dim RemoveObjectArgs As RemoveObjectArgs = Nothing
                 For Each transferovyDokument As KeyValuePair(Of Integer, String) In dokumentyKTransferu
                     idDokumentu = transferovyDokument.Key
+                    If neprevedene.Contains(idDokumentu) Then Continue For
                     nazevDokumentu = transferovyDokument.Value
                     Dim dokument As New DownloadDokumentParam(idDokumentu, nazevDokumentu, False)
                     Dim nazevSouboru As String = GetNazevSouboru(entita, dokument)
