@@ -100,7 +100,7 @@ Public Class DokumentyZaloha
 
                                 Catch ex As Exception
                                     If showInfoError Then
-                                        Me.HlaseniMinIOException("Nepodařilo získat seznam počítačů. {0}", ex)
+                                        Me.HlaseniMinIOException("Nepodařilo získat seznam počítačů.", ex)
                                     End If
                                     Return False
                                 End Try
@@ -138,6 +138,7 @@ Public Class DokumentyZaloha
 
             If String.IsNullOrEmpty(nazevPC) Then
                 If showInfoError Then ChyboveHlaseni("Nevybrán název počítače.")
+                Return
             End If
 
             Dim minioClient As MinioClient = New MinioClient() _
@@ -159,7 +160,7 @@ Public Class DokumentyZaloha
 
                                 Catch ex As Exception
                                     If showInfoError Then
-                                        Me.HlaseniMinIOException("Nepodařilo získat seznam souborů. {0}", ex)
+                                        Me.HlaseniMinIOException("Nepodařilo získat seznam souborů.", ex)
                                     End If
                                     Return False
                                 End Try
@@ -179,7 +180,7 @@ Public Class DokumentyZaloha
 
                     ' A file that another process holds open is reported and skipped rather than
                     ' overwritten.
-                    If FileInUse(fileName) Then
+                    If FileInUse(Path.Combine(dialog.SelectedPath, fileName)) Then
                         ChyboveHlaseni("Soubor je již používán. {0}", {fileName})
                         Continue For
                     End If
@@ -341,8 +342,9 @@ Public Class DokumentyZaloha
                                  End Function).GetAwaiter().GetResult()
 
                         ' A file counts as backed up only when the stored ETag matches one of the
-                        ' local hashes after upload.
-                        If objStat.ETag.ToLower <> md5Hash.ToLower And objStat.ETag.ToLower <> etag.ToLower Then
+                        ' local hashes after upload. A failed stat leaves the file uncounted.
+                        If objStat Is Nothing Then
+                        ElseIf objStat.ETag.ToLower <> md5Hash.ToLower And objStat.ETag.ToLower <> etag.ToLower Then
                             If showInfoError Then ChyboveHlaseni("Nesouhlasí MD5 hash dokumentů. ({0})", fileName)
                         Else
                             pocetZaloz += 1
