@@ -24,9 +24,10 @@ Module ExportJsonXml
     End Sub
 
     Private Sub ExportDataTableToXML(dt As DataTable, fileName As String)
-        Dim writer As StreamWriter = New StreamWriter(fileName)
-        dt.WriteXml(writer, XmlWriteMode.WriteSchema, False)
-        writer.Close()
+        Using writer As StreamWriter = New StreamWriter(fileName)
+            dt.WriteXml(writer, XmlWriteMode.WriteSchema, False)
+            writer.Close()
+        End Using
     End Sub
 
 
@@ -103,7 +104,7 @@ Module ExportJsonXml
                 If rtype Is GetType(String) Then
                     fields(colIndex) = $"""{Replace(fld, """", """""")}"""
                 ElseIf rtype Is GetType(Date) Then
-                    fields(colIndex) = CType(fld, Date).ToString("yyyy-dd-MM HH:mm:ss")
+                    fields(colIndex) = CType(fld, Date).ToString("yyyy-MM-dd HH:mm:ss")
                 ElseIf rtype Is GetType(Decimal) Then
                     fields(colIndex) = CType(fld, Decimal).ToString(New Globalization.CultureInfo("en-US"))
                 ElseIf rtype Is GetType(Single) Then
