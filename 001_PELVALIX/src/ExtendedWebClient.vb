@@ -12,6 +12,7 @@ Public Class ExtendedWebClient
     Public Sub New(ByVal address As Uri)
         MyBase.New()
         GetWebRequest(address)
+        Me.BaseAddress = address.ToString()
     End Sub
     Protected Overrides Function GetWebRequest(ByVal address As System.Uri) As System.Net.WebRequest
         Dim request As System.Net.WebRequest = MyBase.GetWebRequest(address)
