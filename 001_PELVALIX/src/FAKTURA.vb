@@ -756,6 +756,7 @@ Public Class FAKTURA
     ''' </summary>
     Public ReadOnly Property DPSC2() As String
         Get
+            If DPSC Is Nothing Then Return ""
             If DPSC.Length <> 5 Then Return DPSC
             Return (Microsoft.VisualBasic.Left(DPSC, 3) & " ") + Microsoft.VisualBasic.Right(DPSC, 2)
         End Get
