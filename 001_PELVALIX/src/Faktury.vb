@@ -123,7 +123,7 @@ Public Class Faktury
         FAKTURA.DUCET = myConfig.fucet
         Dim myKlient As KLIENT = FindKlient(data.ID, myContext)
         FAKTURA.ID = myKlient.ID
-        FAKTURA.OSCIS = myKlient.OSCIS
+        FAKTURA.OSCIS = If(myKlient.OSCIS.HasValue, myKlient.OSCIS.ToString, "")
         FAKTURA.RODNE = myKlient.RODNE
         FAKTURA.OKRSEK = myKlient.OKRSEK
         FAKTURA.IDTRASY = IIf(myKlient.TRASAVS.HasValue, myKlient.TRASAVS, 0)
@@ -203,7 +203,7 @@ Public Class Faktury
         FAKTURA.DUCET = myConfig.fucet
         Dim myKlient As KLIENT = FindKlient(data.ID, myContext)
         FAKTURA.ID = myKlient.ID
-        FAKTURA.OSCIS = myKlient.OSCIS
+        FAKTURA.OSCIS = If(myKlient.OSCIS.HasValue, myKlient.OSCIS.ToString, "")
         FAKTURA.RODNE = myKlient.RODNE
         FAKTURA.OKRSEK = myKlient.OKRSEK
         FAKTURA.IDTRASY = IIf(myKlient.TRASAVS.HasValue, myKlient.TRASAVS, 0)
@@ -266,7 +266,7 @@ Public Class Faktury
         FAKTURA.DUCET = myConfig.fucet
         Dim myKlient As KLIENT = FindKlient(data.ID, myContext)
         FAKTURA.ID = myKlient.ID
-        FAKTURA.OSCIS = myKlient.OSCIS
+        FAKTURA.OSCIS = If(myKlient.OSCIS.HasValue, myKlient.OSCIS.ToString, "")
         FAKTURA.RODNE = myKlient.RODNE
         FAKTURA.OKRSEK = myKlient.OKRSEK
         FAKTURA.IDTRASY = IIf(myKlient.TRASAVS.HasValue, myKlient.TRASAVS, 0)
@@ -320,8 +320,8 @@ Public Class Faktury
         ' their place.
         Dim VS As String = myFaktura.VS & myConfig.VsFaktury
         Dim SS As String = myFaktura.SS & myConfig.SSFaktury
-        ' Any failure in this block is swallowed. VS and SS keep the replacements done so far, and
-        ' the prefix and the write-back below still run.
+        ' Any failure in this block is passed on to the caller, so the prefix and the write-back
+        ' below do not run.
         Try
             ' "yyyy" must be replaced before "yy". In the other order, each "yyyy" would turn into
             ' the two-digit year written twice.
@@ -329,7 +329,7 @@ Public Class Faktury
             VS = Replace(VS, "yy", Prvniho.ToString("yy"))
             VS = Replace(VS, "mm", Prvniho.ToString("MM"))
             VS = Replace(VS, "OC", myFaktura.OSCIS.ToString())
-            If VS.Contains("OK") Then VS = Replace(VS, "OK", NTS(Udaj(myFaktura.OKRSEK, "CISLO", "OKRSEK")))
+            If Not String.IsNullOrEmpty(VS) AndAlso VS.Contains("OK") Then VS = Replace(VS, "OK", NTS(Udaj(myFaktura.OKRSEK, "CISLO", "OKRSEK")))
             ' Only types "K" and "C" resolve RA and RB, so for any other type those letters stay
             ' in the symbol. "K" passes the invoice ID as the first argument of NajdiRACislo, and
             ' "C" passes it as the second.
@@ -375,7 +375,7 @@ Public Class Faktury
             Zalomeni = Replace(Zalomeni, "/", "")
             SS = Zalomeni
         Catch ex As Exception
-
+            Throw
         End Try
 
         ' The prefix is added only when it is greater than zero. It is added after stripping, so
