@@ -47,10 +47,21 @@ Public Class VizualizaceFiltr
     End Property
 
     ''' <summary>
-    ''' This is an auto-property, so changing it raises no PropertyChanged. Bound views will not see
-    ''' a new day count until another property changes.
+    ''' Like the other properties, changing it raises PropertyChanged, so bound views see a new day
+    ''' count at once.
     ''' </summary>
-    Property SchedulerDayCount As Integer = 1
+    Private _SchedulerDayCount As Integer = 1
+    Property SchedulerDayCount As Integer
+        Get
+            Return _SchedulerDayCount
+        End Get
+        Set(value As Integer)
+            If value <> Me._SchedulerDayCount Then
+                Me._SchedulerDayCount = value
+                OnPropertyChanged("SchedulerDayCount")
+            End If
+        End Set
+    End Property
 
     Private _CteckyVizualPecovatelka As Integer = 0
     Property Pecovatelka As Integer
@@ -134,7 +145,18 @@ Public Class VizualizaceKlientFiltr
         End Set
     End Property
 
-    Property SchedulerDayCount As Integer = 1
+    Private _SchedulerDayCount As Integer = 1
+    Property SchedulerDayCount As Integer
+        Get
+            Return _SchedulerDayCount
+        End Get
+        Set(value As Integer)
+            If value <> Me._SchedulerDayCount Then
+                Me._SchedulerDayCount = value
+                OnPropertyChanged("SchedulerDayCount")
+            End If
+        End Set
+    End Property
 
     Private _CteckyVizualKlient As Integer = 0
     Property Klient As Integer
