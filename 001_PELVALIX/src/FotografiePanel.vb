@@ -160,6 +160,7 @@ Public Class FotografiePanel
         '
         Dim manipulator As New ImageManipulator()
         Dim noImageName As String = manipulator.ZmensiObrazek(imgImage)
+        imgImage.Dispose()
         '
         Try
             ' The stream is closed before the delete, because an open file cannot be deleted.
