@@ -198,12 +198,11 @@ Public Class ISDOCFaktura
 
         ' radky
         Dim ZakladSum As Decimal = 0
-        ' These three sums feed the VAT summary, the monetary totals and the payment. The summary
-        ' rate is derived as CelkemSum*100/ZakladSum - 100, e.g. 8470*100/7000 - 100 = 21. Mixed
-        ' line rates give a blended percent, and a zero ZakladSum makes Decimal division throw an
-        ' exception that is not an ISDOCException.
+        ' These three sums feed the VAT total, the monetary totals and the payment. The VAT summary
+        ' has one subtotal per line rate (DPHPROCENT), holding that rate's base, VAT and total.
         Dim DphSum As Decimal = 0
         Dim CelkemSum As Decimal = 0
+        Dim sazby As New Dictionary(Of Decimal, Decimal())
 
         Dim isdocLines As New List(Of InvoiceLineType)
         ' An invoice with no lines is rejected, so the sums always cover at least one line.
@@ -234,6 +233,11 @@ Public Class ISDOCFaktura
                 CelkemSum += fakDetail.SDPH
                 .LineExtensionTaxAmount = fakDetail.DPH
                 DphSum += fakDetail.DPH
+                Dim sazba As Decimal = fakDetail.DPHPROCENT
+                If Not sazby.ContainsKey(sazba) Then sazby.Add(sazba, New Decimal(2) {})
+                sazby(sazba)(0) += fakDetail.BEZDPH
+                sazby(sazba)(1) += fakDetail.DPH
+                sazby(sazba)(2) += fakDetail.SDPH
                 .UnitPrice = fakDetail.BEZDPH1
                 .UnitPriceTaxInclusive = fakDetail.SDPH1
                 Dim taxSum As New ClassifiedTaxCategoryType
@@ -260,33 +264,37 @@ Public Class ISDOCFaktura
         ' souhrn dph
         ' <TaxTotal>
         Dim isdocTaxTotal As New TaxTotalType
-        ' <TaxSubTotal>
-        Dim isDocTaxSubTotal As New TaxSubTotalType
-        ' <TaxableAmount>7000</TaxableAmount>
-        isDocTaxSubTotal.TaxableAmount = ZakladSum
-        ' <TaxAmount>1470</TaxAmount>
-        isDocTaxSubTotal.TaxAmount = DphSum
-        ' <TaxInclusiveAmount>8470</TaxInclusiveAmount>
-        isDocTaxSubTotal.TaxInclusiveAmount = CelkemSum
-        ' <AlreadyClaimedTaxableAmount>0</AlreadyClaimedTaxableAmount>
-        isDocTaxSubTotal.AlreadyClaimedTaxableAmount = 0
-        ' <AlreadyClaimedTaxAmount>0</AlreadyClaimedTaxAmount>
-        isDocTaxSubTotal.AlreadyClaimedTaxAmount = 0
-        ' <AlreadyClaimedTaxInclusiveAmount>0</AlreadyClaimedTaxInclusiveAmount>
-        isDocTaxSubTotal.AlreadyClaimedTaxInclusiveAmount = 0
-        ' <DifferenceTaxableAmount>7000</DifferenceTaxableAmount>
-        isDocTaxSubTotal.DifferenceTaxableAmount = ZakladSum
-        ' <DifferenceTaxAmount>1470</DifferenceTaxAmount>
-        isDocTaxSubTotal.DifferenceTaxAmount = DphSum
-        ' <DifferenceTaxInclusiveAmount>8470</DifferenceTaxInclusiveAmount>
-        isDocTaxSubTotal.DifferenceTaxInclusiveAmount = CelkemSum
-        ' <TaxCategory>
-        isDocTaxSubTotal.TaxCategory = New TaxCategoryType With {
-            .Percent = (CelkemSum * 100 / ZakladSum) - 100,
-            .VATApplicableSpecified = False,
-            .LocalReverseChargeFlagSpecified = False
-        }
-        isdocTaxTotal.TaxSubTotal = {isDocTaxSubTotal}
+        Dim isdocSubTotals As New List(Of TaxSubTotalType)
+        For Each sazbaDph In sazby
+            ' <TaxSubTotal>
+            Dim isDocTaxSubTotal As New TaxSubTotalType
+            ' <TaxableAmount>7000</TaxableAmount>
+            isDocTaxSubTotal.TaxableAmount = sazbaDph.Value(0)
+            ' <TaxAmount>1470</TaxAmount>
+            isDocTaxSubTotal.TaxAmount = sazbaDph.Value(1)
+            ' <TaxInclusiveAmount>8470</TaxInclusiveAmount>
+            isDocTaxSubTotal.TaxInclusiveAmount = sazbaDph.Value(2)
+            ' <AlreadyClaimedTaxableAmount>0</AlreadyClaimedTaxableAmount>
+            isDocTaxSubTotal.AlreadyClaimedTaxableAmount = 0
+            ' <AlreadyClaimedTaxAmount>0</AlreadyClaimedTaxAmount>
+            isDocTaxSubTotal.AlreadyClaimedTaxAmount = 0
+            ' <AlreadyClaimedTaxInclusiveAmount>0</AlreadyClaimedTaxInclusiveAmount>
+            isDocTaxSubTotal.AlreadyClaimedTaxInclusiveAmount = 0
+            ' <DifferenceTaxableAmount>7000</DifferenceTaxableAmount>
+            isDocTaxSubTotal.DifferenceTaxableAmount = sazbaDph.Value(0)
+            ' <DifferenceTaxAmount>1470</DifferenceTaxAmount>
+            isDocTaxSubTotal.DifferenceTaxAmount = sazbaDph.Value(1)
+            ' <DifferenceTaxInclusiveAmount>8470</DifferenceTaxInclusiveAmount>
+            isDocTaxSubTotal.DifferenceTaxInclusiveAmount = sazbaDph.Value(2)
+            ' <TaxCategory>
+            isDocTaxSubTotal.TaxCategory = New TaxCategoryType With {
+                .Percent = sazbaDph.Key,
+                .VATApplicableSpecified = False,
+                .LocalReverseChargeFlagSpecified = False
+            }
+            isdocSubTotals.Add(isDocTaxSubTotal)
+        Next
+        isdocTaxTotal.TaxSubTotal = isdocSubTotals.ToArray
         isdocTaxTotal.TaxAmount = DphSum
         isdocTaxTotal.TaxAmountCurrSpecified = False
         xinv.TaxTotal = isdocTaxTotal
