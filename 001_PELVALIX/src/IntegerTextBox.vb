@@ -1,3 +1,4 @@
+Imports System.Linq
 Imports System.Windows.Forms
 Public Class IntegerTextBox
     Inherits TextBox
@@ -10,8 +11,8 @@ Public Class IntegerTextBox
     End Sub
 
     Private Sub IntegerTextBox_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.TextChanged
-        ' Pasted text skips KeyPress, so text IsNumeric rejects is cleared entirely.
-        If Not IsNumeric(Me.Text) Then
+        ' Pasted text skips KeyPress, so text that is not all digits is cleared entirely.
+        If Not Me.Text.All(AddressOf Char.IsDigit) Then
             Me.Text = ""
         End If
     End Sub
