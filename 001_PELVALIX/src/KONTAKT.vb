@@ -158,11 +158,11 @@ Partial Public Class KONTAKT
 
     Private Sub OnTYPKONTAKTUChanged()
         ' The derived name has no setter, so a change of the contact type is raised for it here.
-        SendPropertyChanged("TYPKONTAKTUNAZEV")
+        SendPropertyChanged("TypKontaktuNazev")
     End Sub
 
     Private Sub OnVZTAHChanged()
-        SendPropertyChanged("VZTAHNAZEV")
+        SendPropertyChanged("VztahNazev")
     End Sub
 
     Private Sub OnINFORMOVATChanged()
