@@ -12,8 +12,8 @@ Partial Public Class KONTROLA
         ' The copy leaves out ID, DATUM, LAT, LNG and ZAMEK, so it gets today's date from
         ' OnCreated and no map position. It sets the KLIENT key, not KLIENTKLIENT.
         With Me
-            Return New KONTROLA With {.KLIENT = .KLIENT, .PROVEDL = .PROVEDL, .VEC = .VEC, .TEXT = .TEXT, .CASOD = .CASOD, .CASDO = .CASDO, .MISTO = .MISTO, .DULEZITOST = .DULEZITOST, _
-                                      .SKUPINA1 = .SKUPINA1, .SKUPINA2 = .SKUPINA2}
+            Return New KONTROLA With {.KLIENT = Me.KLIENT, .PROVEDL = Me.PROVEDL, .VEC = Me.VEC, .TEXT = Me.TEXT, .CASOD = Me.CASOD, .CASDO = Me.CASDO, .MISTO = Me.MISTO, .DULEZITOST = Me.DULEZITOST, _
+                                      .SKUPINA1 = Me.SKUPINA1, .SKUPINA2 = Me.SKUPINA2}
         End With
     End Function
 
