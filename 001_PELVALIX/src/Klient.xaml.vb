@@ -45,9 +45,10 @@ Partial Public Class frmBeginKlient2
             If KLIENT.ENTITA = "K" Then
                 Dim vlastnikKlient As KLIENT = FindKlient(KLIENT.ID, myContext)
                 novaFaktura.ID = vlastnikKlient.ID
-                novaFaktura.OSCIS = vlastnikKlient.OSCIS
+                novaFaktura.OSCIS = If(vlastnikKlient.OSCIS.HasValue, vlastnikKlient.OSCIS.ToString, "")
                 novaFaktura.RODNE = vlastnikKlient.RODNE
                 novaFaktura.OKRSEK = vlastnikKlient.OKRSEK
+                novaFaktura.Typ = "K"
                 ' IIf evaluates both branches; a client with no TRASAVS gets route 0.
                 novaFaktura.IDTRASY = IIf(vlastnikKlient.TRASAVS.HasValue, vlastnikKlient.TRASAVS, 0)
                 ' With a title, the name is built from title, surname and first name. Without one,
@@ -164,7 +165,7 @@ Partial Public Class frmBeginKlient2
             sSS = Replace(sSS, "yy", Prvniho.ToString("yy"))
             sSS = Replace(sSS, "mm", Prvniho.ToString("MM"))
             sSS = Replace(sSS, "OC", myFaktura.OSCIS.ToString)
-            sVS = Replace(sVS, "OC", myFaktura.OKRSEK.ToString)
+            If InStr(sSS, "OK") > 0 Then sSS = Replace(sSS, "OK", NTS(Udaj(myFaktura.OKRSEK, "CISLO", "OKRSEK")))
             If myFaktura.Typ = "K" Then
                 If InStr(sSS, "RA") > 0 Then sSS = Replace(sSS, "RA", NajdiRACislo(myFaktura.ID, 0, Prvniho, myContext).Value)
                 If InStr(sSS, "RB") > 0 Then sSS = Replace(sSS, "RB", String.Format("{0:0000}", NajdiRACislo(myFaktura.ID, 0, Prvniho, myContext)))
@@ -192,7 +193,11 @@ Partial Public Class frmBeginKlient2
             myFaktura.VS = sVS
         End If
         ' Stores the final VS for this invoice's ID and period.
-        myContext.SpRadaAktualizujVS(myFaktura.ID, 0, Prvniho, myFaktura.VS)
+        If myFaktura.Typ = "C" Then
+            myContext.SpRadaAktualizujVS(0, myFaktura.ID, Prvniho, myFaktura.VS)
+        Else
+            myContext.SpRadaAktualizujVS(myFaktura.ID, 0, Prvniho, myFaktura.VS)
+        End If
         myFaktura.SS = sSS
     End Sub
 
