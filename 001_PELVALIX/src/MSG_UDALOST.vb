@@ -40,13 +40,13 @@ Partial Public Class MSG_UDALOST
     Function VytvorKopii(ByVal DB As DDataContext) As Integer
         Dim m As MSG_UDALOST = Me
         ' The copy gets a new creator, creation time and DELETED = False from OnCreated, not from
-        ' the source. The subject grows by " - Kopie" (8 characters), so it fits VarChar(255) only
-        ' while the original is at most 247 characters.
+        ' the source. The subject grows by " - Kopie" (8 characters), so the original is cut to
+        ' at most 247 characters to fit VarChar(255).
         Dim k As New MSG_UDALOST
 
         ' původní neobsahuje, ani jeden parametr výjimkou je důležitost na indexech!!!
 
-        k.PREDMET = m.PREDMET & " - Kopie"
+        k.PREDMET = Microsoft.VisualBasic.Strings.Left(m.PREDMET, 247) & " - Kopie"
         k.BODY = m.BODY
         k.SKUPINA1 = m.SKUPINA1
         k.SKUPINA2 = m.SKUPINA2
