@@ -255,9 +255,10 @@ Public Class Messenger
                     exportnidialog1.RestoreDirectory = True
                     If exportnidialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
                         Try
-                            ' Write failures are ignored without any message.
+                            ' Write failures are reported to the user.
                             File.WriteAllText(exportnidialog1.FileName, ics, Encoding.UTF8)
                         Catch ex As Exception
+                            modul.ChyboveHlaseni(ex.Message)
                         End Try
                     End If
 
@@ -269,11 +270,16 @@ Public Class Messenger
                         ' A file from the same day is overwritten, because the name holds only the
                         ' date in yyyy-MM-dd form.
                         File.WriteAllText(fullpath, ics, Encoding.UTF8)
-                        System.Diagnostics.Process.Start(fullpath)
+                        ' The file is written; a missing program for .ics is not reported.
+                        Try
+                            System.Diagnostics.Process.Start(fullpath)
+                        Catch
+                        End Try
                     Catch ex As Exception
-
+                        modul.ChyboveHlaseni(ex.Message)
                     End Try
             End Select
+            frm.Dispose()
 
 
         End Sub
