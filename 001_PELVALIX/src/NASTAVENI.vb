@@ -253,7 +253,7 @@ Public Class NASTAVENI
                         OrElse (Not (String.Equals(Me._To, value) = True))) Then
                 Me.SendPropertyChanging()
                 Me._To = value
-                Me.SendPropertyChanged("[To]")
+                Me.SendPropertyChanged("To")
             End If
         End Set
     End Property
@@ -851,7 +851,7 @@ Public Class NASTAVENI
                         OrElse (Not (String.Equals(Me._On, value) = True))) Then
                 Me.SendPropertyChanging()
                 Me._On = value
-                Me.SendPropertyChanged("[On]")
+                Me.SendPropertyChanged("On")
             End If
         End Set
     End Property
