@@ -129,6 +129,8 @@ Partial Public Class OBEDY
 
 
         Catch ex As Exception
+            ChyboveHlaseni("Při zakládání nového uživatele došlo k chybě: '{0}'.", ex.Message)
+            Return False
         End Try
 
     End Function
@@ -219,6 +221,8 @@ Partial Public Class OBEDY
                     Return False
                 End If
             Catch ex As Exception
+                ChyboveHlaseni("Při odstraňování uživatele došlo k chybě: '{0}'.", ex.Message)
+                Return False
             End Try
         End If
 
