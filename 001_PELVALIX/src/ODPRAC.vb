@@ -38,7 +38,7 @@ Imports System.Data.Linq
         End Property
 
         Public Function VytvorKopii(DB As DDataContext) As Integer
-            Dim fr As New frmDialogOdpracKopie
+            Using fr As New frmDialogOdpracKopie
             If fr.ShowDialog = DialogResult.Cancel Then
                 ' -2 tells the caller the dialog was cancelled.
                 Return -2
@@ -55,6 +55,7 @@ Imports System.Data.Linq
             End If
 
             Return VytvorKopiiDen(den, DB)
+            End Using
         End Function
         Private Function VytvorKopiiDen(den As Date, DB As DDataContext) As Integer
             Dim old As ODPRAC = Nothing
