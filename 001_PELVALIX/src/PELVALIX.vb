@@ -39,7 +39,13 @@ Module modRemotebackup
             sql = $"SELECT * FROM [{tbl}] FOR XML AUTO"
             xmlFile = $"{tempPath}\{tbl}.xml"
             xmls.Add(xmlFile)
-            backupSQLToFile(myContext, sql, xmlFile)
+            Try
+                backupSQLToFile(myContext, sql, xmlFile)
+            Catch ex As Exception
+                ChyboveHlaseni(ex.ToString)
+                IO.Directory.Delete(tempPath, True)
+                Return False
+            End Try
         Next
 
         'compress files
@@ -54,13 +60,14 @@ Module modRemotebackup
         Next
 
         'upload file
-        UploadFile(backupFilename)
+        If Not UploadFile(backupFilename) Then Return False
 
         ' delete temp ZIP files
         IO.File.Delete(backupFilename)
 
         'remove temp directory
         IO.Directory.Delete(tempPath)
+        Return True
 
     End Function
 
@@ -82,14 +89,15 @@ Module modRemotebackup
             Dim myCmd As New SqlClient.SqlCommand(SQL, myConn)
             Dim myReader As SqlClient.SqlDataReader
             myReader = myCmd.ExecuteReader()
-            Dim fs As New IO.StreamWriter(OutputFilename)
-            While myReader.Read()
-                ' Rows are written back to back with no separator, which rejoins the split XML
-                ' into one document.
-                fs.Write(myReader(0))
-            End While
-            fs.Dispose()
+            Using fs As New IO.StreamWriter(OutputFilename)
+                While myReader.Read()
+                    ' Rows are written back to back with no separator, which rejoins the split XML
+                    ' into one document.
+                    fs.Write(myReader(0))
+                End While
+            End Using
         Catch e As Exception
+            Throw
         Finally
             myConn.Close()
         End Try
