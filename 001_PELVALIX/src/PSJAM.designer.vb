@@ -47,7 +47,7 @@ Partial Public Class PECE
         Set(ByVal value As System.Nullable(Of Decimal))
             Me.SendPropertyChanging()
             Me._minut = value
-            Me.SendPropertyChanged("MINUT")
+            Me.SendPropertyChanged("Minut")
             If Me.POCET <> Me.Minut / 60 Then
                 Me.POCET = Me.Minut / 60
             End If
@@ -64,7 +64,7 @@ Partial Public Class PECE
         Set(value As Boolean)
             Me.SendPropertyChanging()
             If value Then
-                If Not Me.UKONYUKONY.VYCHOZIPOCET.HasValue Then
+                If Me.UKONYUKONY Is Nothing OrElse Not Me.UKONYUKONY.VYCHOZIPOCET.HasValue Then
                     Me.POCET = 1
                 Else
                     Me.POCET = Me.UKONYUKONY.VYCHOZIPOCET
@@ -224,7 +224,7 @@ Partial Public Class PECE
 
     Private Sub OnPOCETChanged()
         Me.Minut = Me.POCET * 60
-        Me.SendPropertyChanged("CELKEM")
+        Me.SendPropertyChanged("Celkem")
     End Sub
 
 	Public Sub New()
