@@ -199,6 +199,11 @@ Public Class QRKodPlatba
                 ' The limit applies after escaping, so each escape sequence counts as three
                 ' characters toward the 60.
                 e = Left(e, 60) ' omezit řetězec na 60 znaků
+                If e.Length >= 1 AndAlso e(e.Length - 1) = "%"c Then
+                    e = e.Substring(0, e.Length - 1)
+                ElseIf e.Length >= 2 AndAlso e(e.Length - 2) = "%"c Then
+                    e = e.Substring(0, e.Length - 2)
+                End If
                 vystup = String.Format("MSG:{0}*", e)
 
             Case QRKlicEnum.XVS
@@ -207,23 +212,25 @@ Public Class QRKodPlatba
                     Throw New QRKodPlatbaException("VS musí být textový řetězec.")
                 End If
 
-                Dim vs As String = CType(hodnota, String)
+                ' The report pads VS with spaces to ten boxes, so surrounding whitespace is
+                ' trimmed first.
+                Dim vs As String = CType(hodnota, String).Trim()
 
-                ' The length is checked on the raw text. With default styles, TryParse also
-                ' accepts a leading sign and surrounding whitespace. The raw text is written
+                ' The length is checked on the trimmed text. TryParse accepts digits only, with no
+                ' sign. The trimmed text is written
                 ' rather than the parsed number, so leading zeros are kept.
                 If vs.Length > 10 Then
                     Throw New QRKodPlatbaException("VS může mít max. 10 znaků.")
                 End If
 
                 Dim vsNum As Long = 0
-                Dim jeVs = Long.TryParse(vs, vsNum)
+                Dim jeVs = Long.TryParse(vs, NumberStyles.None, CultureInfo.InvariantCulture, vsNum)
 
                 If Not jeVs Then
                     Throw New QRKodPlatbaException("VS musí být celé číslo.")
                 End If
 
-                vystup = String.Format("X-VS:{0}*", hodnota)
+                vystup = String.Format("X-VS:{0}*", vs)
 
             Case QRKlicEnum.XSS
 
@@ -293,7 +300,7 @@ Public Class QRKodPlatba
         For i As Integer = 0 To originalString.Length - 1
             ' Non-ASCII characters left after diacritic removal are percent-encoded by
             ' Uri.EscapeDataString as their UTF-8 bytes.
-            If Asc(originalString(i)) > &H7F Then
+            If AscW(originalString(i)) > &H7F Then
                 result = result & Uri.EscapeDataString(originalString(i))
             Else
                 Select Case originalString(i)
