@@ -172,7 +172,7 @@ Public Class ROZHODNUTI
         ' with the same start date counts.
         Dim vadne = (From sml In MyContext.ROZHODNUTIs Where ((sml.ID <> Me.ID) And (sml.DZAHAJENI = Me.DZAHAJENI And sml.KLIENT = Me.KLIENT)) Select New With {sml.ID, sml.CJEDNACI}).ToList
         If vadne.Count > 0 Then
-            PridejValidacniChybu("Nelze mít dvě smlouvy jednoho klienta se stejným datem zahájení úkonů. Pak nejde rozeznat, která z nich je platná. Máte smlouvu číslo " & vadne.First.CJEDNACI.ToString() & " se stejným datumem jako smlouvu, kterou se chystáte uložit.", "DZAHAJENI")
+            PridejValidacniChybu("Nelze mít dvě smlouvy jednoho klienta se stejným datem zahájení úkonů. Pak nejde rozeznat, která z nich je platná. Máte smlouvu číslo " & If(vadne.First.CJEDNACI, String.Empty) & " se stejným datumem jako smlouvu, kterou se chystáte uložit.", "DZAHAJENI")
         End If
         ' The increment below comes after VyhodChyby, so it runs only if that call returns. Keep
         ' the order if the duplicate check must be able to stop the counter change.
@@ -200,11 +200,11 @@ Public Class ROZHODNUTI
     ''' Assigning KLIENTKLIENT writes _KLIENT directly and does not trigger it.
     ''' </summary>
     Private Sub OnKLIENTChanged()
-        ' Setting the template id first works only while RSABLONARSABLONA has no loaded or
-        ' assigned value. Otherwise the RSABLONA setter throws
+        ' The template id is set first only while RSABLONARSABLONA has no loaded or
+        ' assigned value, because otherwise the RSABLONA setter throws
         ' ForeignKeyReferenceAlreadyHasValueException. The next line sets the id again through the
         ' reference.
-        Me.RSABLONA = FindKlient(Me.KLIENT, MyContext).RSABLONA
+        If Not Me._RSABLONARSABLONA.HasLoadedOrAssignedValue Then Me.RSABLONA = FindKlient(Me.KLIENT, MyContext).RSABLONA
         Me.RSABLONARSABLONA = FindKlient(Me.KLIENT, MyContext).RSABLONARSABLONA
     End Sub
 
