@@ -59,7 +59,7 @@ Partial Public Class Revize
     ''' was cancelled. ZAMEK is not copied, so the copy starts unlocked.
     ''' </summary>
     Public Function VytvorKopii(DB As DDataContext) As Integer
-        Dim f As New frmDialogIPPKopie
+        Using f As New frmDialogIPPKopie
         If f.ShowDialog = Windows.Forms.DialogResult.Cancel Then Return -2
 
         Dim novyRevize As Nullable(Of Date)
@@ -76,8 +76,8 @@ Partial Public Class Revize
         revize = Me
         With revize
             Nova_Revize = New Revize
-            ' The date always comes from the dialog, whichever date option was chosen there.
-            Nova_Revize.DATUM = f.GetKopie.DATUM
+            ' The date is today's unless another date was chosen in the dialog.
+            Nova_Revize.DATUM = novyRevize.Value.Date
             Nova_Revize.KLIENT = .KLIENT
             Nova_Revize.Zamerenipece = .Zamerenipece
             Nova_Revize.Oscil = .Oscil
@@ -109,6 +109,7 @@ Partial Public Class Revize
         SaveToDB(DB, True, False)
 
         Return Nova_Revize.ID
+        End Using
     End Function
 
 
