@@ -43,9 +43,9 @@ Partial Public Class DataGDPR
             Serializer.Serialize(w, Me)
             ms.Seek(0, SeekOrigin.Begin)
             ' The reader picks the encoding from a byte order mark if there is one and
-            ' otherwise decodes as UTF-8. With the default UTF-8 the mark is written and then
-            ' stripped here.
-            sr = New StreamReader(ms)
+            ' otherwise decodes with the given encoding. With the default UTF-8 the mark is
+            ' written and then stripped here.
+            sr = New StreamReader(ms, encoding)
             result = sr.ReadToEnd()
         Finally
             If sr IsNot Nothing Then
@@ -232,7 +232,7 @@ Partial Public Class Údaj
 
             Serializer.Serialize(w, Me)
             ms.Seek(0, SeekOrigin.Begin)
-            sr = New StreamReader(ms)
+            sr = New StreamReader(ms, encoding)
             result = sr.ReadToEnd()
         Finally
             If sr IsNot Nothing Then
