@@ -114,7 +114,7 @@ Partial Public Class TANKOVANI
                 End If
                 Me.SendPropertyChanging
                 Me._AUTO = value
-                Me.SendPropertyChanged("[AUTO]")
+                Me.SendPropertyChanged("AUTO")
             End If
         End Set
     End Property
