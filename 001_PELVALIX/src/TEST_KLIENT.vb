@@ -135,13 +135,13 @@ Partial Public Class TEST_KLIENT
             'Načtení dat z vazební tabulky - jelikož tak velká aplikace nemusí mít načtenu
             Dim k = mod9.FindKlient(KLIENT, GetContext(False))
             Me.OKRSEK_NAZEV = k.OKRSEKOKRSEK.NAZEV
-            ' Throws ForeignKeyReferenceAlreadyHasValueException if OKRSEKOKRSEK is already loaded
-            ' or assigned.
+            ' Only the key is set here: k comes from the shared context, and its district must not be
+            ' tied to a record of another context.
             Me.OKRSEK = k.OKRSEK.Value
         Else
             'Naplní se, zde pokud je otevřena celá aplikace
             Me.OKRSEK_NAZEV = Me.KLIENTKLIENT.OKRSEKOKRSEK.NAZEV
-            Me.OKRSEK = Me.KLIENTKLIENT.OKRSEK.Value
+            Me.OKRSEKOKRSEK = Me.KLIENTKLIENT.OKRSEKOKRSEK
         End If
     End Sub
 
