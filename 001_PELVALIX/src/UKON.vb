@@ -170,7 +170,7 @@ Public Class UKON
             ' This matches the letters hod anywhere in the unit, ignoring case under the current
             ' culture, so both "hod" and "1 Hod" count as hourly. An empty unit, as set by
             ' OnCreated, gives False.
-            Return Me.JEDNOTKA.Contains("hod", StringComparison.CurrentCultureIgnoreCase)
+            Return Me.JEDNOTKA IsNot Nothing AndAlso Me.JEDNOTKA.Contains("hod", StringComparison.CurrentCultureIgnoreCase)
         End Get
     End Property
 
@@ -807,8 +807,10 @@ Public Class UKON
                 Else
                     ' The key is a non-nullable Int, so removing the group leaves 0. While validuj
                     ' is set, OnValidate replaces that with the lowest-ID group on the next insert
-                    ' or update.
+                    ' or update. The reference is left unmarked, as the save would refuse a key 0
+                    ' whose reference is assigned Nothing, and so would the key setter.
                     Me._SKUPINAUKONU = 0
+                    Me._SKUPINAUKONUSkupinaukonu = Nothing
                 End If
                 Me.SendPropertyChanged("SKUPINAUKONUSkupinaukonu")
             End If
