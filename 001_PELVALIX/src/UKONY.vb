@@ -100,9 +100,11 @@ Public Class UKONY
 
   Public ReadOnly Property NazevKlienta() As String
     Get
-      ' The text is empty only when no contract is set; otherwise the client name is read through
-      ' the related contract.
+      ' The text is empty when no contract is set or the related contract is not available;
+      ' otherwise the client name is read through the related contract.
       If Me.ROZHODNUTI = 0 Then
+        Return String.Empty
+      ElseIf Me.ROZHODNUTIROZHODNUTI Is Nothing Then
         Return String.Empty
       Else
         Return Me.ROZHODNUTIROZHODNUTI.KLIENTKLIENT.PRAJM
@@ -129,9 +131,9 @@ Public Class UKONY
       ElseIf Me.ZAKOLIK = 7 Then
         _cetnostSlovyOld = "ve všední dny"
       ElseIf Me.ZAKOLIK = -1 Then
-        ' With nullable flags this is True only when all seven days are False. Any True flag, or a
-        ' Nothing flag with no True ones, sends it to the Else branch.
-        If Not Me._1 And Not Me._2 And Not Me._3 And Not Me._4 And Not Me._5 And Not Me._6 And Not Me._7 Then
+        ' This is True when no day is ticked; a Nothing flag counts as not ticked. Any True flag
+        ' sends it to the Else branch.
+        If Not (Me._1.GetValueOrDefault() Or Me._2.GetValueOrDefault() Or Me._3.GetValueOrDefault() Or Me._4.GetValueOrDefault() Or Me._5.GetValueOrDefault() Or Me._6.GetValueOrDefault() Or Me._7.GetValueOrDefault()) Then
           _cetnostSlovyOld = "týdně"
         Else
           ' Example: KOLIKRAT 2 with _1 and _3 set gives "2 x týdně (PO,ST)".
@@ -268,10 +270,10 @@ Public Class UKONY
     SendPropertyChanged("VYCHOZIPOCET")
   End Sub
   ''' <summary>
-  ''' Switching ZAKOLIK to -1 does not recount KOLIKRAT. The count follows the day flags only after
-  ''' one of them changes.
+  ''' Switching ZAKOLIK to -1 recounts KOLIKRAT from the day flags.
   ''' </summary>
   Private Sub OnZAKOLIKChanged()
+    If Me.ZAKOLIK = -1 Then PrepocitejPocet()
     SendPropertyChanged("CetnostSlovyOld")
     Me.CETNOSTSLOVY = Me.CetnostSlovyOld
   End Sub
