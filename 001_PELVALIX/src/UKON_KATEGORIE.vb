@@ -50,10 +50,10 @@ Partial Public Class UKON_KATEGORIE
         For Each vkategorie In povolene
             If modifikovane.Contains(vkategorie) Then
                 Try
-                    ' Every SqlException from this insert is caught, and the log entry below is
-                    ' written whether or not a row was added.
+                    ' A duplicate-key SqlException from this insert is caught, and the log entry
+                    ' below is then written although no row was added.
                     dbc.ExecuteCommand("INSERT INTO UKONDOKATEGORIE (KATEGORIE, UKON) VALUES ({0}, {1})", ID, vkategorie)
-                Catch ex As System.Data.SqlClient.SqlException
+                Catch ex As System.Data.SqlClient.SqlException When ex.Number = 2627 OrElse ex.Number = 2601
                     'pokud pokusíme vložit duplicitní hodnotu - to nastane vždy při vloženi úkonu, když je kategorie exkluzívní nebo nastavujeme ukony v kategorii a část je již v ní přířazená
                 End Try
 
