@@ -35,7 +35,7 @@ Class VykazPracovnikaFiltr : Implements INotifyPropertyChanged
                 _pracovnik = value
                 ' Only a real change raises the event. Setting the same worker again does not
                 ' trigger another filter refresh.
-                NotifyPropertyChanged("Pacient")
+                NotifyPropertyChanged("Pracovnik")
             End If
         End Set
     End Property
