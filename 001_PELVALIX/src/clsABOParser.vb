@@ -206,10 +206,10 @@ Public Class clsABOParser
 
         s = radek.Substring(48, 12)
         result.Castka = 0
-        ' The last two of the 12 digits are hundredths, so "000000012345" becomes "0000000123,45",
-        ' or 123.45. The comma is read under the current culture. If parsing fails, Castka stays
+        ' The last two of the 12 digits are hundredths, so "000000012345" becomes "0000000123.45",
+        ' or 123.45. The period is read under the invariant culture. If parsing fails, Castka stays
         ' 0.
-        Decimal.TryParse(String.Format("{0},{1}", s.Substring(0, 10), s.Substring(10, 2)), result.Castka)
+        Decimal.TryParse(String.Format("{0}.{1}", s.Substring(0, 10), s.Substring(10, 2)), NumberStyles.Number, CultureInfo.InvariantCulture, result.Castka)
 
         s = radek.Substring(61, 10)
         result.VS = s.TrimStart("0")
