@@ -49,8 +49,8 @@ Public Class clsABOWriter
                 Catch ex As AboWriterException
                     InformacniHlaseni(ex.Message)
                 Catch ex As Exception
-                    ' Any other failure drops the item silently, except when running in the IDE.
-                    If IsIDE() Then ChyboveHlaseni(ex.Message)    '251002-1
+                    ' Any other failure drops the item and is reported as an error.
+                    ChyboveHlaseni(ex.Message)    '251002-1
                 End Try
             Next
         ElseIf agenda = TypAgendy.Platba_Spojeny Then
@@ -64,7 +64,7 @@ Public Class clsABOWriter
                 Catch ex As AboWriterException
                     InformacniHlaseni(ex.Message)
                 Catch ex As Exception
-                    If IsIDE() Then ChyboveHlaseni(ex.Message)    '251002-1
+                    ChyboveHlaseni(ex.Message)    '251002-1
                 End Try
             Next
         ElseIf agenda = TypAgendy.Platba_Spojeny_Dopredu Then
@@ -78,7 +78,7 @@ Public Class clsABOWriter
                 Catch ex As AboWriterException
                     InformacniHlaseni(ex.Message)
                 Catch ex As Exception
-                    If IsIDE() Then ChyboveHlaseni(ex.Message)    '251002-1
+                    ChyboveHlaseni(ex.Message)    '251002-1
                 End Try
             Next
         ElseIf agenda = TypAgendy.Platba_Spojeny_Dopredu_Vratka Then
@@ -91,7 +91,7 @@ Public Class clsABOWriter
                 Catch ex As AboWriterException
                     InformacniHlaseni(ex.Message)
                 Catch ex As Exception
-                    If IsIDE() Then ChyboveHlaseni(ex.Message)    '251002-1
+                    ChyboveHlaseni(ex.Message)    '251002-1
                 End Try
             Next
         ElseIf agenda = TypAgendy.Obedy Then
@@ -105,7 +105,7 @@ Public Class clsABOWriter
                 Catch ex As AboWriterException
                     InformacniHlaseni(ex.Message)
                 Catch ex As Exception
-                    If IsIDE() Then ChyboveHlaseni(ex.Message)    '251002-1
+                    ChyboveHlaseni(ex.Message)    '251002-1
                 End Try
             Next
         End If
@@ -352,6 +352,8 @@ Public Class clsABOWriter
     Private Function GetVSSS(source As String, datum As Date, klient As Integer, oscis As String, okrsek As Integer) As String
         Dim cs As String = source
         Dim VS As String
+        ' An empty template gives an empty symbol.
+        If String.IsNullOrEmpty(cs) Then Return ""
         Try
             cs = Replace(cs, "yyyy", datum.ToString("yyyy"))
             cs = Replace(cs, "yy", datum.ToString("yy"))
@@ -380,6 +382,7 @@ Public Class clsABOWriter
                 VS = cs
             End If
         Catch ex As Exception
+            Throw
         End Try
         Return VS
     End Function
