@@ -228,6 +228,7 @@ Public Class AdresaParser
         If Not String.IsNullOrEmpty(res.ULICE) And String.IsNullOrEmpty(res.OP) Then
             adresa = ParseAdresaUlice(res.ULICE)
             adresa.mesto = res.OBEC
+            adresa.psc = res.PSC.Value
         Else
             adresa.cisPopisneEvidencni = res.OP
             adresa.cisOrientacni = res.OO
