@@ -11,9 +11,10 @@ Public Class clsAdresaCoordinates
     End Sub
     Function GetCoordinates(adresa As clsAdresa) As clsPoloha
         'url pro stahování XML souboru
-        Dim url = String.Format("https://nominatim.openstreetmap.org/search?street={0}&city={1}&countrycodes=cz&format=xml", adresa.ulice, adresa.mesto)
+        Dim url = String.Format("https://nominatim.openstreetmap.org/search?street={0}&city={1}&countrycodes=cz&format=xml", Uri.EscapeDataString(adresa.ulice & ""), Uri.EscapeDataString(adresa.mesto & ""))
         'stažení souboru a jeho převedení do XmlDocumentu
         Dim xmlSoubor = DownloadFile(url)
+        If String.IsNullOrEmpty(xmlSoubor) Then Return Nothing
         Dim xmlDokument As New XmlDocument
         xmlDokument.LoadXml(xmlSoubor)
         'výběr pozice ze souboru
@@ -36,7 +37,7 @@ Public Class clsAdresaCoordinates
     Private Function DownloadFile(url As String) As String
         Dim oFile As String
         Try
-            oFile = wc.DownloadString(Uri.EscapeUriString(url))
+            oFile = wc.DownloadString(url)
         Catch hlEx As HttpListenerException
             oFile = ""
         Catch ex As Exception
