@@ -107,8 +107,12 @@ Public Class clsAdresyValidaceRemote2
 		Dim adresa As clsAdresa = AdresaParser.ParseAdresaUlice(ulice)
 
 		Me.OpenConnection()
-		Dim existsAdr As Boolean = Me.ExecSpFindAdresa(mesto, adresa.ulice, adresa.cisPopisneEvidencni, adresa.cisOrientacni, psc)
-		Me.CloseConnection()
+		Dim existsAdr As Boolean
+		Try
+			existsAdr = Me.ExecSpFindAdresa(mesto, adresa.ulice, adresa.cisPopisneEvidencni, adresa.cisOrientacni, psc)
+		Finally
+			Me.CloseConnection()
+		End Try
 
 		If existsAdr Then
 			Return ValidaceAdresyEnum.VALID
@@ -144,9 +148,12 @@ Public Class clsAdresyValidaceRemote2
 		popCislo = Nothing
 		If Not popisneCislo Then popCislo = False
 
-		Dim exUlice As List(Of FindUliceResult) = Me.ExecSpFindUlice(ulice, cisPopisneEvidencni, cisOrientacni, lat, lng, popCislo)
-
-		Me.CloseConnection()
+		Dim exUlice As List(Of FindUliceResult) = Nothing
+		Try
+			exUlice = Me.ExecSpFindUlice(ulice, cisPopisneEvidencni, cisOrientacni, lat, lng, popCislo)
+		Finally
+			Me.CloseConnection()
+		End Try
 		Return exUlice
 	End Function
 
@@ -167,8 +174,12 @@ Public Class clsAdresyValidaceRemote2
 		Dim adresa As clsAdresa = AdresaParser.ParseAdresaUlice(ulice)
 
 		Me.OpenConnection()
-		Dim gps As GPS = Me.ExecSpFindGPS(mesto, adresa.ulice, adresa.cisPopisneEvidencni, adresa.cisOrientacni, psc)
-		Me.CloseConnection()
+		Dim gps As GPS = Nothing
+		Try
+			gps = Me.ExecSpFindGPS(mesto, adresa.ulice, adresa.cisPopisneEvidencni, adresa.cisOrientacni, psc)
+		Finally
+			Me.CloseConnection()
+		End Try
 
 		Return gps
 	End Function
@@ -180,8 +191,12 @@ Public Class clsAdresyValidaceRemote2
 		Dim adresa As clsAdresa = AdresaParser.ParseAdresaUlice(ulice)
 
 		Me.OpenConnection()
-		Dim gps As GPS = Me.ExecSpFindGPSHardcore(mesto, adresa.ulice, adresa.cisPopisneEvidencni, adresa.cisOrientacni, psc)
-		Me.CloseConnection()
+		Dim gps As GPS = Nothing
+		Try
+			gps = Me.ExecSpFindGPSHardcore(mesto, adresa.ulice, adresa.cisPopisneEvidencni, adresa.cisOrientacni, psc)
+		Finally
+			Me.CloseConnection()
+		End Try
 
 		Return gps
 	End Function
@@ -190,8 +205,12 @@ Public Class clsAdresyValidaceRemote2
 		Dim adresa As clsAdresa = AdresaParser.ParseAdresaUlice(ulice)
 
 		Me.OpenConnection()
-		Dim orp As String = Me.ExecSpFindORP(mesto, adresa.ulice, adresa.cisPopisneEvidencni, adresa.cisOrientacni, psc)
-		Me.CloseConnection()
+		Dim orp As String = Nothing
+		Try
+			orp = Me.ExecSpFindORP(mesto, adresa.ulice, adresa.cisPopisneEvidencni, adresa.cisOrientacni, psc)
+		Finally
+			Me.CloseConnection()
+		End Try
 
 		Return orp
 	End Function
