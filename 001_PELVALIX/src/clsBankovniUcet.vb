@@ -82,7 +82,7 @@ Public Class clsBankovniUcet
             errors.Add("Kód banky čísla účtu nemá správný formát")
         End If
 
-        Dim cisloregex As New Text.RegularExpressions.Regex("\d+")
+        Dim cisloregex As New Text.RegularExpressions.Regex("^[0-9]+$")
         If cisloregex.IsMatch(predcisli) = False Then
             errors.Add("Předčíslí čísla účtu obsahuje jiné znaky než číslice.")
         End If
@@ -91,7 +91,9 @@ Public Class clsBankovniUcet
         End If
 
         'Převedení na 0000000000
-        predcisli = String.Format("{0:000000}", CInt(predcisli))
+        Dim predcisliCislo As ULong = 0
+        ULong.TryParse(predcisli, predcisliCislo)
+        predcisli = String.Format("{0:000000}", predcisliCislo)
         ' A base part that does not parse becomes 0, i.e. "0000000000".
         zakladniCast = String.Format("{0:0000000000}", ZakladniCastBigInt)
 
