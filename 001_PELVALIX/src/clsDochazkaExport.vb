@@ -27,7 +27,7 @@ Public Class clsDochazkaExport
         ' inside the loop.
         Dim upperOdpracList = From odprac In DB.ODPRACs
                               Join prac In DB.PRACOVNIKs On odprac.PRACOVNIK Equals prac.ID
-        Where odprac.DATUMOD >= #1/1/2022#
+        Where odprac.DATUMOD >= #1/1/2022# AndAlso odprac.DATUMOD.Month = mesic AndAlso odprac.DATUMOD.Year = rok
         Order By odprac.PRACOVNIK, odprac.DATUMOD
 
 
@@ -116,10 +116,12 @@ Public Class clsDochazkaExport
             ' type's XML attributes.
             xs = New XmlSerializer(obj.GetType)
             ' This constructor overwrites any existing file and writes UTF-8.
-            Dim writer As StreamWriter = New StreamWriter(myFile.FullName)
-            xs.Serialize(writer, obj)
-            writer.Close()
+            Using writer As StreamWriter = New StreamWriter(myFile.FullName)
+                xs.Serialize(writer, obj)
+                writer.Close()
+            End Using
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
