@@ -131,6 +131,7 @@ Public Class clsFakturaBase
 
         Try
             ' yyyy must be replaced before yy, or yy would consume half of it.
+            Cislo = Replace(Cislo, "T", ChrW(1))
             Cislo = Replace(Cislo, "yyyy", Format(CInt("20" & Right(CStr(Me.Fields("MESICROK").Value), 2)), "0000"))
             Cislo = Replace(Cislo, "yy", Format(CInt(Right(CStr(Me.Fields("MESICROK").Value), 2)), "00"))
             Cislo = Replace(Cislo, "mm", Format(CInt(Left(CStr(Me.Fields("MESICROK").Value), 2)), "00"))
@@ -143,8 +144,8 @@ Public Class clsFakturaBase
             ' AG becomes (Typ_SlozenkyA2 + 1) * 1111. An enum value of 0 gives "1111" and 1 gives
             ' "2222".
             Cislo = Replace(Cislo, "AG", CStr((Typ_SlozenkyA2 + 1) * 1111))
-            If Cislo.Contains("T") Then
-                Cislo = Replace(Cislo, "T", NTS(Udaj(CInt(Me.Fields("IDTRASY").Value), "ZKRATKA", "TRASY")))
+            If Cislo.Contains(ChrW(1)) Then
+                Cislo = Replace(Cislo, ChrW(1), NTS(Udaj(CInt(Me.Fields("IDTRASY").Value), "ZKRATKA", "TRASY")))
             End If
             If InStr(Cislo, "RA") > 0 Then
                 Dim Rok = 2000 + CInt(Val(Right(CStr(Me.Fields("MESICROK").Value), 2)))
@@ -209,7 +210,7 @@ Public Class clsFakturaBase
         Else
             VS = ReplaceVSSS(myuserSettings.csvsslozenka)
             ' If ReplaceVSSS returned Nothing, Len is 0 and the boxes are left blank.
-            VS = (Space(10 - Len(VS)) & VS)
+            VS = (Space(Math.Max(0, 10 - Len(VS))) & VS)
             Try
                 CType(Sections("Detail").Controls("txtxVS"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = VS
                 For index = 1 To 10
@@ -219,7 +220,7 @@ Public Class clsFakturaBase
             End Try
             If odsaditss <> "0" Then
                 SS = ReplaceVSSS(myuserSettings.csssslozenka)
-                SS = (Space(10 - Len(SS)) & SS)
+                SS = (Space(Math.Max(0, 10 - Len(SS))) & SS)
                 Try
                     CType(Sections("Detail").Controls("txtxSS"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = SS
                     For index = 1 To 10
