@@ -86,10 +86,22 @@ Public Class clsGDPR
                     InformacniHlaseni("Anonymizace entity byla úspěšná.")
                 Else
                     realTransaction.Rollback()
+                    DB.Transaction = Nothing
+                    ZahodNeulozeneZmeny(DB)
                     ChyboveHlaseni("Při anonymizování entity nastala chyba.")
                 End If
             End If
         End If
+    End Sub
+    ''' <summary>
+    ''' Drops pending inserts from the context and reloads pending updates from the database.
+    ''' </summary>
+    Private Sub ZahodNeulozeneZmeny(DB As DDataContext)
+        Dim zmeny = DB.GetChangeSet
+        For Each o In zmeny.Inserts
+            DB.GetTable(o.GetType).DeleteOnSubmit(o)
+        Next
+        DB.Refresh(RefreshMode.OverwriteCurrentValues, zmeny.Updates)
     End Sub
     Public Sub ZacniPseudomizovatEntitu(entita As BaseBusiness, DB As DDataContext)
         If JePravo(PravaEnum.GDPR, "") = False Then
