@@ -40,6 +40,7 @@ Public Class clsOdpracovano
     Public Sub VytvorKopieViceDnu(idcka() As Integer, DB As DDataContext)
         Dim sel() = DB.ODPRACs.Where(Function(n) idcka.Contains(n.ID)).ToArray
         Dim uniqueDates = sel.Select(Function(n) n.DATUMOD.Date).Distinct
+        If Not uniqueDates.Any Then Exit Sub
         If uniqueDates.Count > 1 Then
             ChyboveHlaseni("Hromadně kopírovat směny lze pouze v rámci jednoho dne.")
             Exit Sub
