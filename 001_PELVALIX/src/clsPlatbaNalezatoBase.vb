@@ -85,6 +85,7 @@ Public Class clsPlatbaNalezatoBase
         Dim SourceString = Source
         With Me.DataSource
             Try
+                SourceString = Replace(SourceString, "T", ChrW(1))
                 SourceString = Replace(SourceString, "yyyy", Format(2000 + CType(Strings.Right(CType(Fields("MESICROK").Value, String), 2), Integer), "0000"))
                 SourceString = Replace(SourceString, "yy", Format(CType(Strings.Right(CType(Fields("MESICROK").Value, String), 2), Integer), "00"))
                 SourceString = Replace(SourceString, "mm", Format(CType(Strings.Left(CType(Fields("MESICROK").Value, String), 2), Integer), "00"))
@@ -101,10 +102,9 @@ Public Class clsPlatbaNalezatoBase
                 ' For example, an agenda value of 0 gives 1111, 2 gives 3333, and 9 gives 11110.
                 SourceString = Replace(SourceString, "AG", CStr((Typ_SlozenkyA2 + 1) * 1111))
 
-                ' A single capital T anywhere in the result is replaced, including any T inside
-                ' values inserted earlier.
-                If SourceString.Contains("T") Then
-                    SourceString = Replace(SourceString, "T", NTS(Udaj(CType(Fields("IDTRASY").Value, Integer), "ZKRATKA", "TRASY")))
+                ' A capital T of the template is replaced; a T inside values inserted earlier stays.
+                If SourceString.Contains(ChrW(1)) Then
+                    SourceString = Replace(SourceString, ChrW(1), NTS(Udaj(CType(Fields("IDTRASY").Value, Integer), "ZKRATKA", "TRASY")))
                 End If
 
                 ' The period date is the first day of the MESICROK month.
@@ -177,7 +177,7 @@ Public Class clsPlatbaNalezatoBase
             Else
                 VS = ReplaceVSSS(myuserSettings.csvsslozenka)
                 ' Space padding right-aligns the symbol across the ten boxes.
-                VS = Space(10 - Len(VS)) & VS
+                VS = Space(Math.Max(0, 10 - Len(VS))) & VS
                 Try
                     CType(Me.Sections("Detail").Controls("txtxVS"), TextBox).Text = VS
                     For i = 1 To 10
@@ -188,7 +188,7 @@ Public Class clsPlatbaNalezatoBase
 
                 If csusess <> "0" Then
                     SS = ReplaceVSSS(myuserSettings.csssslozenka)
-                    SS = Space(10 - Len(SS)) & SS
+                    SS = Space(Math.Max(0, 10 - Len(SS))) & SS
                     Try
                         CType(Me.Sections("Detail").Controls("txtxSS"), TextBox).Text = SS
                         For i = 1 To 10
