@@ -199,6 +199,7 @@ Public Class clsStvrzenkaBase
                 ' Any failure in this block leaves the return value unset, so the function returns
                 ' Nothing; yyyy is 2000 plus the last two characters of MESICROK, and the month
                 ' comes from its first two.
+                s = Replace(s, "T", ChrW(1))
                 s = Replace(s, "yyyy", Format(2000 + CInt(Right(Fields("MESICROK").Value, 2)), "0000"))
                 s = Replace(s, "yy", Format(CInt(Right(Fields("MESICROK").Value, 2)), "00"))
                 s = Replace(s, "mm", Format(CInt(Left(Fields("MESICROK").Value, 2)), "00"))
@@ -209,7 +210,7 @@ Public Class clsStvrzenkaBase
                 ' The agenda code repeats its value plus one four times: value 0 gives 1111, value
                 ' 1 gives 2222.
                 s = Replace(s, "AG", ((Typ_SlozenkyA2 + 1) * 1111))
-                If s.Contains("T") Then s = Replace(s, "T", NTS(Udaj(CInt(Fields("IDTRASY").Value), "ZKRATKA", "TRASY")))
+                If s.Contains(ChrW(1)) Then s = Replace(s, ChrW(1), NTS(Udaj(CInt(Fields("IDTRASY").Value), "ZKRATKA", "TRASY")))
                 If InStr(s, "RA") > 0 Then
                     Dim yyyy As Integer = 2000 + CInt(Right(Fields("MESICROK").Value, 2))
                     Dim mm As Integer = CInt(Left(Fields("MESICROK").Value, 2))
