@@ -39,7 +39,7 @@ Public Class clsValidaceXML
 
             'Create a reader and pass it the file to validate and its validation settings.
             'Validation events are raised in the callback function ValidationCallBack() as the XmlReader object reads the specified xml data.
-            Dim textReader As New XmlTextReader(xmlFile)
+            Using textReader As New XmlTextReader(xmlFile)
             ' External DTDs and entities referenced by the file are not fetched through this
             ' reader.
             textReader.XmlResolver = Nothing
@@ -50,6 +50,7 @@ Public Class clsValidaceXML
             End While
 
             reader.Close()
+            End Using
 
             ' True only if no Error-severity event was seen. Warnings never change the result.
             Return bezChyby
@@ -80,7 +81,7 @@ Public Class clsValidaceXML
             'Create a reader and pass it the file to validate and its validation settings.
             'Validation events are raised in the callback function ValidationCallBack() as the XmlReader object reads 
             'the specified xml data.
-            Dim textReader As New XmlTextReader(xmlFile)
+            Using textReader As New XmlTextReader(xmlFile)
             textReader.XmlResolver = Nothing
             Dim reader As XmlReader = XmlReader.Create(textReader, readerSettings)
 
@@ -89,6 +90,7 @@ Public Class clsValidaceXML
             End While
 
             reader.Close()
+            End Using
 
             Return bezChyby
         Catch ex As Exception
@@ -116,7 +118,7 @@ Public Class clsValidaceXML
             'Create a reader and pass it the file to validate and its validation settings.
             'Validation events are raised in the callback function ValidationCallBack() as the XmlReader object reads
             'the specified xml data.
-            Dim textReader As New XmlTextReader(xmlFile)
+            Using textReader As New XmlTextReader(xmlFile)
             textReader.XmlResolver = Nothing
             Dim reader As XmlReader = XmlReader.Create(textReader, readerSettings)
 
@@ -125,6 +127,7 @@ Public Class clsValidaceXML
             End While
 
             reader.Close()
+            End Using
 
             Return bezChyby
         Catch ex As Exception
@@ -149,7 +152,7 @@ Public Class clsValidaceXML
 
             'Create a reader and pass it the file to validate and its validation settings.
             'Validation events are raised in the callback function ValidationCallBack() as the XmlReader object reads the specified xml data.
-            Dim textReader As New XmlTextReader(xmlFile)
+            Using textReader As New XmlTextReader(xmlFile)
             textReader.XmlResolver = Nothing
             Dim reader As XmlReader = XmlReader.Create(textReader, readerSettings)
 
@@ -158,6 +161,7 @@ Public Class clsValidaceXML
             End While
 
             reader.Close()
+            End Using
 
             Return bezChyby
         Catch ex As Exception
