@@ -72,10 +72,10 @@ Public MustInherit Class clsWelberioDynamicReport
         ElseIf indexParamDatum1 = -1 Then
             If IsIDE() Then ChyboveHlaseni("Index parametru datumu od nemůže nabývat hodnoty -1.")
             Exit Sub
-        ElseIf params.Length < indexParamDatum1 Then
+        ElseIf params.Length <= indexParamDatum1 Then
             If IsIDE() Then ChyboveHlaseni("Chybný index parametru datumu od.")
             Exit Sub
-        ElseIf params.Length < indexParamDatum2 Then
+        ElseIf params.Length <= indexParamDatum2 Then
             If IsIDE() Then ChyboveHlaseni("Chybný index parametru datumu do.")
             Exit Sub
         End If
@@ -155,10 +155,10 @@ Public MustInherit Class clsWelberioDynamicReport
         If indexParamDatum1 = -1 Then
             If IsIDE() Then ChyboveHlaseni("Index parametru datumu od nemůže nabývat hodnoty -1.")
             Exit Sub
-        ElseIf params.Length < indexParamDatum1 Then
+        ElseIf params.Length <= indexParamDatum1 Then
             If IsIDE() Then ChyboveHlaseni("Chybný index parametru datumu od.")
             Exit Sub
-        ElseIf params.Length < indexParamDatum2 Then
+        ElseIf params.Length <= indexParamDatum2 Then
             If IsIDE() Then ChyboveHlaseni("Chybný index parametru datumu do.")
             Exit Sub
         End If
