@@ -108,7 +108,7 @@ Public Class clsWelberioMonthlyReport
                                                     CType(params(4), String), CType(params(5), String),
                                                     CType(params(6), String), CType(params(7), String))
                        Where F.POCETUKONU <> 0
-                       Where F.POCETUKONU <> 0).ToList
+                       Order By F.PRAJM, F.ID).ToList
         End If
 
         ' A report type not listed above ends here with an exception.
