@@ -238,6 +238,7 @@ Public Class clsWelberioReport
         ' Unlike LoadLabels, this always re-reads the tagged labels and their current texts and
         ' back colours, replacing any previous capture.
         originalLabelTexty = reportCustomizedLabels.Values.Select(Function(r) r).ToDictionary(Of String, String)(Function(f) f.Name, Function(f) f.Text)
+        originalBackColor = reportCustomizedLabels.Values.Select(Function(r) r).ToDictionary(Of String, Color)(Function(f) f.Name, Function(f) f.BackColor)
 
         CustomizedLabels = GetCustomizedLabels()
     End Sub
