@@ -300,7 +300,7 @@ Public Class clsXtraTabControl
         ' Captures the current layout so the dialog starts from what is on screen.
         SaveLayout()
         Dim zalozkySort As List(Of Zalozka) = (From z As Zalozka In zalozky Order By z.Poradi).ToList
-        Dim frm As New frmZalozky(zalozkySort)
+        Using frm As New frmZalozky(zalozkySort)
         If frm.ShowDialog() = DialogResult.OK Then
             ' Re-sorting by Index makes position i correspond to zalozky(i), which is in Index
             ' order. A result of a different length is ignored.
@@ -318,6 +318,7 @@ Public Class clsXtraTabControl
 
             LoadLayout()
         End If
+        End Using
     End Sub
 
     ''' <summary>
