@@ -39,6 +39,7 @@ Public Class AKTUALIZACE
     End Function
     Private Function SifrujHeslo(ByVal strText As String, ByVal strEncrKey As String) As String
         Dim byKey() As Byte = {&H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0}
+        If strText Is Nothing Then Return Nothing
 
         Try
             Dim byteKey() As Byte = System.Text.Encoding.UTF8.GetBytes(Microsoft.VisualBasic.Left(strEncrKey, 8))
@@ -51,7 +52,7 @@ Public Class AKTUALIZACE
             Return Convert.ToBase64String(ms.ToArray)
 
         Catch ex As Exception
-            Return ex.Message
+            Throw
 
         End Try
 
@@ -74,7 +75,7 @@ Public Class AKTUALIZACE
             Return Encoding.UTF8.GetString(ms.ToArray)
 
         Catch ex As System.Exception
-            Return ex.Message
+            Throw
 
         End Try
     End Function
