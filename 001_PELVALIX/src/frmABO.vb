@@ -21,10 +21,11 @@ Public Class frmABO
     Dim maxUploadFileSize As Integer = 1048576 '1024 * 1024 * 1 MB.
     Dim parser As clsABOParser
     ''' <summary>
-    ''' This lives as long as the form and is never cleared, so each pass through the second page
-    ''' appends to it.
+    ''' This lives as long as the form and is cleared at the start of each pass through the
+    ''' second page.
     ''' </summary>
     Dim probehleTransakce As Text.StringBuilder = New Text.StringBuilder
+    Dim transakceUlozeny As Boolean = False
     Public Sub New(filtr As ObecnyFiltr, agenda As TypAgendy)
         MyBase.New()
 
@@ -238,6 +239,7 @@ Public Class frmABO
                     transakce.KLIENT_PRAJM = FindKlient(f.Vysledek, myContext).PRAJM
                     grdTabulkaView.UpdateCurrentRow()
                 End If
+                f.Dispose()
             End If
         End If
 
@@ -255,6 +257,7 @@ Public Class frmABO
             Exit Sub
         End If
 
+        probehleTransakce.Clear()
         Dim transakcePokladny As List(Of POKLADNA) = New List(Of POKLADNA)
 
         Select Case agenda
@@ -423,11 +426,11 @@ Public Class frmABO
         End Select
 
         ' When there is nothing new, the wizard stays on this page. Lines about existing entries
-        ' remain in probehleTransakce and appear again in the next attempt's summary.
+        ' are rebuilt on the next attempt.
         If transakcePokladny.Count > 0 Then
             VytvorTransakce(transakcePokladny)
 
-            e.Valid = True
+            e.Valid = transakceUlozeny
         Else
             InformacniHlaseni("Nebyly uloženy žádné transakce do pokladny. Je možné, že dané transakce již existují nebo nebyly spárovány žádné pohyby z ABO souboru.")
             e.Valid = False
@@ -459,7 +462,14 @@ Public Class frmABO
     End Function
     Private Sub VytvorTransakce(transakce As List(Of POKLADNA))
         myContext.POKLADNAs.InsertAllOnSubmit(transakce)
-        SaveToDB(myContext, True, False)
+        transakceUlozeny = SaveToDB(myContext, True, False)
+        If Not transakceUlozeny Then
+            ' SaveToDB may have replaced the context; only entries still pending in it are dropped.
+            Dim cekajici = myContext.GetChangeSet.Inserts
+            myContext.POKLADNAs.DeleteAllOnSubmit(transakce.Where(Function(t) cekajici.Contains(t)))
+            lblShrnuti.Text = ""
+            Exit Sub
+        End If
 
         ' This counts cash-desk entries, not payments: a combined payment yields two entries, and
         ' with a refund up to three.
