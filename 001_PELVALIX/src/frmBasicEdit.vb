@@ -244,10 +244,10 @@ Public Class frmBasicEdit
 
     Private Sub panCudliky_okClicked() Handles panCudliky.okClicked
         If Me.Validate Then
-            ' Set before SaveData so a Close issued from SaveData skips the prompt. It is never
-            ' reset, so every later close of this form skips it too.
+            ' Set before SaveData so a Close issued from SaveData (or after it, as an upload's end
+            ' does) skips the prompt. A failed save resets it, so a later close still asks.
             ClosedByButton = True
-            Me.SaveData()
+            If Not Me.SaveData() Then ClosedByButton = False
         End If
     End Sub
 
