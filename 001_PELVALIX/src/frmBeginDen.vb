@@ -155,7 +155,7 @@ Friend Class frmBeginDen
     ''' </summary>
     Sub PripravStrom()
 
-        Dim NodeFont As Font = New Font(Tv.Font, FontStyle.Bold)
+        Static NodeFont As Font = New Font(Tv.Font, FontStyle.Bold)
 
         ' Every rebuild starts from an empty tree. NatazeniPrehleduStrom relies on the node keys
         ' made here, so this must run first.
@@ -295,6 +295,7 @@ Friend Class frmBeginDen
     Private Sub frmBeginDen_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
         If (ZavriTo) Then
             Close()
+            Return
         End If
 
         If (Not JePravo(PravaEnum.Uctovani, "")) Then
@@ -443,11 +444,11 @@ Friend Class frmBeginDen
 
         Dim TrasaID As Integer = 0
 
-        If (TypeOf Tv.SelectedNode.Tag Is SpPS9DenniObedyKlientiResult) Then
+        If (TypeOf Tv.SelectedNode.Tag Is SpPS9DenniObedyKlientiResult) AndAlso DirectCast(Tv.SelectedNode.Tag, SpPS9DenniObedyKlientiResult).Trasa.HasValue Then
             TrasaID = DirectCast(Tv.SelectedNode.Tag, SpPS9DenniObedyKlientiResult).Trasa
-        ElseIf (TypeOf Tv.SelectedNode.Tag Is SpPS9DenniObedyPracovniciResult) Then
+        ElseIf (TypeOf Tv.SelectedNode.Tag Is SpPS9DenniObedyPracovniciResult) AndAlso DirectCast(Tv.SelectedNode.Tag, SpPS9DenniObedyPracovniciResult).Trasa.HasValue Then
             TrasaID = DirectCast(Tv.SelectedNode.Tag, SpPS9DenniObedyPracovniciResult).Trasa
-        ElseIf (TypeOf Tv.SelectedNode.Tag Is SpPS9DenniObedyCivilistiResult) Then
+        ElseIf (TypeOf Tv.SelectedNode.Tag Is SpPS9DenniObedyCivilistiResult) AndAlso DirectCast(Tv.SelectedNode.Tag, SpPS9DenniObedyCivilistiResult).Trasa.HasValue Then
             TrasaID = DirectCast(Tv.SelectedNode.Tag, SpPS9DenniObedyCivilistiResult).Trasa
         ElseIf (TypeOf Tv.SelectedNode.Tag Is Integer) Then
             ' A group node carries its route's ID too, so selecting "Klienti" under a route maps
