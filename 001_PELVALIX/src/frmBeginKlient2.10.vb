@@ -73,12 +73,12 @@ Partial Public Class frmBeginKlient2
                 text = text & "00" ' mena cesky
                 text = text & "110" ' druh platby 
                 ' Zero-padded to 6 and 10 digits, e.g. "123" gives "000123".
-                text = text + String.Format("{0:000000}", CInt(ucet1)) + String.Format("{0:0000000000}", CInt(ucet2)) ' cislo oznaceni kontro skupina
+                text = text + String.Format("{0:000000}", CInt(ucet1)) + String.Format("{0:0000000000}", CLng(ucet2)) ' cislo oznaceni kontro skupina
                 text = text & String.Format("{0:0000}", Val(kodbanky))
 
                 text = text + String.Format("{0:000000}", sablona.OSCIS) + String.Format("{0:0000}", sablona.MESICROK)
 
-                text = text & String.Format("{0:0000}", ksssuctovani) ' css ks  podle navodu keicova palatba
+                text = text & String.Format("{0:0000}", Val(ksssuctovani)) ' css ks  podle navodu keicova palatba
 
                 text = text & String.Format("{0:0000000000}", modul.VSSSSlozenkaAdHoc(myuserSettings.csssslozenka, sablona.MESICROK, sablona.OSCIS, sablona.RODNE, sablona.CJEDNACI, sablona.OKRSEK, 0))  ' variabilní symbol
 
@@ -95,7 +95,7 @@ Partial Public Class frmBeginKlient2
                 text = text & Strings.Left(Replace(NTS(sablona.ULICE), "/", "/"), 30) & Space(30 - Len(Strings.Left(Replace(NTS(sablona.ULICE), "/", "/"), 30))) ' ulice uživatele
                 text = text & Space(30) ' popsis 
                 text = text & Strings.Left(NTS(sablona.MESTO), 30) & Space(30 - Len(Strings.Left(NTS(sablona.MESTO), 30))) ' obec plátce
-                text = text & Strings.Left(NTS(sablona.PSC), 5)  ' PSC plátce
+                text = text & Strings.Left(NTS(sablona.PSC), 5) & Space(5 - Len(Strings.Left(NTS(sablona.PSC), 5)))  ' PSC plátce
 
                 ' Takes the first two and last two characters of MESICROK, e.g. 0324 gives "Úhrada
                 ' PS 03/24".
@@ -209,12 +209,12 @@ Partial Public Class frmBeginKlient2
                 celkempredpis = celkempredpis + sablona.BUDEPLATIT
                 text = text & "00" ' mena cesky
                 text = text & "110" ' druh platby 
-                text = text + String.Format("{0:000000}", CInt(ucet1)) + String.Format("{0:0000000000}", CInt(ucet2)) ' cislo oznaceni kontro skupina
+                text = text + String.Format("{0:000000}", CInt(ucet1)) + String.Format("{0:0000000000}", CLng(ucet2)) ' cislo oznaceni kontro skupina
                 text = text & String.Format("{0:0000}", Val(kodbanky))
 
                 text = text + String.Format("{0:000000}", sablona.OSCIS) + String.Format("{0:0000}", sablona.MESICROK)
 
-                text = text & String.Format("{0:0000}", ksssuctovani) ' css ks  podle navodu keicova palatba
+                text = text & String.Format("{0:0000}", Val(ksssuctovani)) ' css ks  podle navodu keicova palatba
 
                 text = text & String.Format("{0:0000000000}", modul.VSSSSlozenkaAdHoc(myuserSettings.csssslozenka, sablona.MESICROK, sablona.OSCIS, sablona.RODNE, sablona.CJEDNACI, sablona.OKRSEK, 0))  ' variabilní symbol
 
@@ -229,7 +229,7 @@ Partial Public Class frmBeginKlient2
                 text = text & Strings.Left(Replace(NTS(sablona.ULICE), "/", "/"), 30) & Space(30 - Len(Strings.Left(Replace(NTS(sablona.ULICE), "/", "/"), 30))) ' ulice uživatele
                 text = text & Space(30) ' popsis 
                 text = text & Strings.Left(NTS(sablona.MESTO), 30) & Space(30 - Len(Strings.Left(NTS(sablona.MESTO), 30))) ' obec plátce
-                text = text & Strings.Left(NTS(sablona.PSC), 5)  ' PSC plátce
+                text = text & Strings.Left(NTS(sablona.PSC), 5) & Space(5 - Len(Strings.Left(NTS(sablona.PSC), 5)))  ' PSC plátce
 
                 text = text & String.Format("Úhrada PS {0}/{1}     ", Strings.Left(sablona.MESICROK, 2), Strings.Right(sablona.MESICROK, 2)) ' textová informace pro příjemce
                 text = text & "1" ' indikátor aktivace QR kódu
