@@ -113,6 +113,8 @@ Partial Public Class frmBeginKlient2
             Dim SeznamFakturNaUlozeni As New List(Of FAKTURA) From {jednaFaktura}
             If Mujexport.UlozReportdoPDF(New rptFaktura(prvniho, posledniho, SkupinaUkonu.Key, fakultativniZvlast), SeznamFakturNaUlozeni, pathKSoubor, False) Then
                 PocetFaktur += 1
+            Else
+                Continue For
             End If
             ' The invoice ID is used as the KLIENT key for the address lookup.
             Dim KlientId As Integer = jednaFaktura.ID
@@ -122,10 +124,10 @@ Partial Public Class frmBeginKlient2
             ' Nothing when no KLIENT has this ID.
             Dim myEmail = myContext.KLIENTs.Where(Function(k) k.ID = KlientId).Select(Function(k) k.EMAIL).FirstOrDefault
 
-            ' Added whether or not the PDF save above succeeded.
+            ' Added only when the PDF save above succeeded.
             mojekomuposlat.Add(New JmenoKomuPriloha With {.JMENO = komujsem, .KOMU = myEmail, .PRILOHA = pathKSoubor})
         Next
-        ' One entry is added per invoice, so this is false only when SeznamFaktur is empty.
+        ' One entry is added per saved invoice, so this is false when no PDF was saved.
         If mojekomuposlat.Count > 0 Then
             Dim Mujmailing As New Mailing
             Dim MujtextMailu As String
