@@ -1239,6 +1239,7 @@ Partial Public Class frmBeginKlient2
                             smlouva.TatoSmlouvaID = rozhodnuti.ID
 
                             smlouva.ShowDialog()
+                            smlouva.Dispose()
 
                         End If
 
