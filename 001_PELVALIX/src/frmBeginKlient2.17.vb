@@ -10,6 +10,7 @@ Partial Public Class frmBeginKlient2
         ' A new menu and new items are built on every right-click. State such as Tag and
         ' Enabled never carries over from one popup to the next.
         Dim mnu As New ContextMenuStrip
+        AddHandler mnu.Closed, Sub(s, a) Me.BeginInvoke(New MethodInvoker(AddressOf mnu.Dispose))
 
         Dim mnuExcel As New ToolStripMenuItem
         Dim mnuExcelVybrane As New ToolStripMenuItem
@@ -169,8 +170,7 @@ Partial Public Class frmBeginKlient2
                                     ' column.
                                     Dim cmb2 = (From od In myContext.ODPRACs Join pr In myContext.PRACOVNIKs On od.PRACOVNIK Equals pr.ID
                                                 Where od.DENOD = datum And Not myContext.ODPRAC_KLIENTs.Where(Function(k) k.KLIENT = idKlient).Select(Function(k) k.ODPRAC).Contains(od.ID)
-                                                Order By od.DATUMOD, pr.PRAJM
-                                                Select New With {od.ID, pr.PRAJM, od.DATUMOD, od.DATUMDO} Distinct).ToList
+                                                Select New With {od.ID, pr.PRAJM, od.DATUMOD, od.DATUMDO} Distinct).OrderBy(Function(s) s.DATUMOD).ThenBy(Function(s) s.PRAJM).ToList
 
                                     If cmb2.Count > 0 Then
                                         Dim tsiPridatSmenu As New ToolStripMenuItem
