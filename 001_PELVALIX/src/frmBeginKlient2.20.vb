@@ -267,7 +267,7 @@ Partial Public Class frmBeginKlient2
         Dim VsePece = From p In myContext.PECEs Where p.DATUM >= FiltrPece.prvniho And p.DATUM <= FiltrPece.posledniho And p.UKONYUKONY.ROZHODNUTIROZHODNUTI.KLIENTKLIENT.ID = KLIENT.ID Select p
         myContext.PECEs.DeleteAllOnSubmit(VsePece)
         SaveToDB(myContext, True, False)
-        PrihlasPeciKlientovi(Month(FiltrPece.prvniho), Year(FiltrPece.prvniho), FiltrPece.KLIENT, myuserSettings)
+        PrihlasPeciKlientovi(Month(FiltrPece.prvniho), Year(FiltrPece.prvniho), KLIENT.ID, myuserSettings)
         Natazeni()
 
     End Sub
