@@ -30,7 +30,7 @@ Partial Public Class frmBeginKlient2
         ' A null STRAVA counts as 0 here, so any row without a meal amount passes the filter.
         For Each pr1 As SpPS9BeginSpojenaPlatbaResult In Sada.Where(Function(p) (p.BUDEPLATIT >= 0 Or IIf(p.STRAVA.HasValue, p.STRAVA, 0) >= 0))
             'Dopočítat pokladnu
-            If pr1.BUDEPLATIT > 0 Then
+            If pr1.BUDEPLATIT >= 0 Then
                 Dim polozka As POKLADNA = FindPokladna(pr1.ID, prvniho, ePlatbaVztazeno.DavkaNaPecovatelskouSluzbu_Rozhodnuti, myContext)
                 If polozka Is Nothing Then
                     polozka = New POKLADNA
