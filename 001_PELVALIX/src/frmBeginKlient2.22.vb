@@ -4,6 +4,7 @@ Partial Public Class frmBeginKlient2
 #Region "Instanční proměnné"
 
     '' Barvy pro plán péče
+    Private myTucnyFont As Font
 #End Region
 
 #Region "Soukromé metody a funkce"
@@ -152,7 +153,8 @@ Partial Public Class frmBeginKlient2
                                 If Not objHodin Is Nothing AndAlso TypeOf objHodin Is Decimal Then
                                     ' Bold is applied whenever both values are decimals, before
                                     ' the colour is chosen.
-                                    e.Appearance.Font = New System.Drawing.Font(e.Appearance.Font.FontFamily, e.Appearance.Font.Size, FontStyle.Bold)
+                                    If myTucnyFont Is Nothing Then myTucnyFont = New Font(e.Appearance.Font, FontStyle.Bold)
+                                    e.Appearance.Font = myTucnyFont
                                     Dim obarvit As KeyValuePair(Of DateTime, Integer)
                                     ' Exactly 80 hours still uses the under-80 limit. Only Value
                                     ' of the returned pair is used, and a price equal to the limit
@@ -177,7 +179,8 @@ Partial Public Class frmBeginKlient2
                             End If
                         Case "HODIN"
                             If Not e.CellValue Is Nothing AndAlso TypeOf e.CellValue Is Decimal Then
-                                e.Appearance.Font = New System.Drawing.Font(e.Appearance.Font.FontFamily, e.Appearance.Font.Size, FontStyle.Bold)
+                                If myTucnyFont Is Nothing Then myTucnyFont = New Font(e.Appearance.Font, FontStyle.Bold)
+                                e.Appearance.Font = myTucnyFont
                                 Dim hod As Decimal = e.CellValue
                                 ' Above 80 is red, 70 to 80 inclusive is orange and below 70 is
                                 ' green. So 80 is orange, 80.01 is red and 69.99 is green.
@@ -217,7 +220,9 @@ Partial Public Class frmBeginKlient2
                             Dim r As Rectangle = e.Bounds
                             Dim C_ROZD = e.Appearance.BackColor
                             ' The fill covers the bounds plus one pixel on every side.
-                            e.Graphics.FillRectangle(New System.Drawing.SolidBrush(C_ROZD), r.Left - 1, r.Top - 1, r.Width + 2, r.Height + 2)
+                            Using b As New System.Drawing.SolidBrush(C_ROZD)
+                                e.Graphics.FillRectangle(b, r.Left - 1, r.Top - 1, r.Width + 2, r.Height + 2)
+                            End Using
 
                             Dim mezera% = 5
                             ' Leaves room for the 16x16 icon drawn at X+5. With row height 20 and
@@ -250,7 +255,9 @@ Partial Public Class frmBeginKlient2
                     ' Vybarvíme bg
                     Dim r As Rectangle = e.Bounds
                     Dim C_ROZD = e.Appearance.BackColor
-                    e.Graphics.FillRectangle(New System.Drawing.SolidBrush(C_ROZD), r.Left - 1, r.Top - 1, r.Width + 2, r.Height + 2)
+                    Using b As New System.Drawing.SolidBrush(C_ROZD)
+                        e.Graphics.FillRectangle(b, r.Left - 1, r.Top - 1, r.Width + 2, r.Height + 2)
+                    End Using
 
                     ' Disabled users keep the fill just painted, but Handled stays False, so the
                     ' grid draws the text itself.
@@ -307,7 +314,9 @@ Partial Public Class frmBeginKlient2
                                 ' Vybarvíme bg
                                 Dim r As Rectangle = e.Bounds
                                 Dim C_ROZD = e.Appearance.BackColor
-                                e.Graphics.FillRectangle(New System.Drawing.SolidBrush(C_ROZD), r.Left - 1, r.Top - 1, r.Width + 2, r.Height + 2)
+                                Using b As New System.Drawing.SolidBrush(C_ROZD)
+                                    e.Graphics.FillRectangle(b, r.Left - 1, r.Top - 1, r.Width + 2, r.Height + 2)
+                                End Using
 
                                 Dim mezera% = 5
                                 r.X = r.X + (e.Bounds.Height + mezera * 2)
@@ -353,7 +362,9 @@ Partial Public Class frmBeginKlient2
                         '' Vybarvíme bg
                         Dim r As Rectangle = e.Bounds
                         Dim C_ROZD = e.Appearance.BackColor
-                        e.Graphics.FillRectangle(New System.Drawing.SolidBrush(C_ROZD), r.Left - 1, r.Top - 1, r.Width + 2, r.Height + 2)
+                        Using b As New System.Drawing.SolidBrush(C_ROZD)
+                            e.Graphics.FillRectangle(b, r.Left - 1, r.Top - 1, r.Width + 2, r.Height + 2)
+                        End Using
 
                         Dim mezera% = 5
                         r.X = r.X + (e.Bounds.Height + mezera)
