@@ -48,19 +48,22 @@ Partial Public Class frmBeginKlient2
             ' The update bracket stops the grid from refreshing and re-sorting after every
             ' SetRowCellValue.
             grdTabulkaView.BeginDataUpdate()
-            rowCount = grdTabulkaView.DataRowCount - 1
+            Try
+                rowCount = grdTabulkaView.DataRowCount - 1
 
-            For i = 0 To rowCount
-                Dim lUhrada = i
-                Dim id As Integer = grdTabulkaView.GetRowCellValue(lUhrada, "ID")
+                For i = 0 To rowCount
+                    Dim lUhrada = i
+                    Dim id As Integer = grdTabulkaView.GetRowCellValue(lUhrada, "ID")
 
-                ' Rows with no matching ID keep their HODIN value.
-                Dim rsRow As SpPS9BeginPece2014AddOnResult = rs.Where(Function(o) o.ID = id).FirstOrDefault
-                If rsRow IsNot Nothing Then
-                    grdTabulkaView.SetRowCellValue(lUhrada, "HODIN", rsRow.HODIN)
-                End If
-            Next
-            grdTabulkaView.EndDataUpdate()
+                    ' Rows with no matching ID keep their HODIN value.
+                    Dim rsRow As SpPS9BeginPece2014AddOnResult = rs.Where(Function(o) o.ID = id).FirstOrDefault
+                    If rsRow IsNot Nothing Then
+                        grdTabulkaView.SetRowCellValue(lUhrada, "HODIN", rsRow.HODIN)
+                    End If
+                Next
+            Finally
+                grdTabulkaView.EndDataUpdate()
+            End Try
 
             grdTabulkaView.BestFitColumns()
 
@@ -115,12 +118,12 @@ Partial Public Class frmBeginKlient2
             ' shared across threads with myContext.
             Dim subContext As DDataContext = GetAnotherContext()
 
-            ' These fields are written on the worker thread and read later on the UI thread in
-            ' UpdateTabulkyPeceZamky.
-            threadPeceZamkyDatumOd = param(0)
-            threadPeceZamkyDatumDo = param(1)
+            ' The range is kept in locals here and written to the fields on the UI thread, just
+            ' before UpdateTabulkyPeceZamky reads them.
+            Dim datumOd As Date = param(0)
+            Dim datumDo As Date = param(1)
 
-            Dim splResults As Data.Linq.IMultipleResults = subContext.SpPS9BeginPece2014AddOnZamek(threadPeceZamkyDatumOd, threadPeceZamkyDatumDo)
+            Dim splResults As Data.Linq.IMultipleResults = subContext.SpPS9BeginPece2014AddOnZamek(datumOd, datumDo)
             ' IMultipleResults is read in sequence, so the result sets must be taken in the order
             ' the procedure returns them: TERMINY locks first, then úhrady locks.
             Dim TerminyZamky As List(Of SpPS9BeginPece2014AddOnZamekResult1) = splResults.GetResult(Of SpPS9BeginPece2014AddOnZamekResult1).ToList
@@ -128,7 +131,11 @@ Partial Public Class frmBeginKlient2
 
             ' BeginInvoke runs the grid update on the UI thread without waiting, because the grid
             ' must not be touched from this worker.
-            BeginInvoke(DelegateUpdateTabulkyZamky, TerminyZamky, UhradyZamky)
+            BeginInvoke(New Action(Sub()
+                                       threadPeceZamkyDatumOd = datumOd
+                                       threadPeceZamkyDatumDo = datumDo
+                                       UpdateTabulkyPeceZamky(TerminyZamky, UhradyZamky)
+                                   End Sub))
         Catch ex As ThreadAbortException
             'normal state
         Catch ex As Exception
@@ -150,84 +157,87 @@ Partial Public Class frmBeginKlient2
 
             Dim stavZamku As Integer
             grdTabulkaView.BeginDataUpdate()
+            Try
 
-            For i = 0 To grdTabulkaView.DataRowCount - 1
-                Dim lUhrada = i
-                stavZamku = 0
+                For i = 0 To grdTabulkaView.DataRowCount - 1
+                    Dim lUhrada = i
+                    stavZamku = 0
 
-                Dim stornoUhrady As Boolean = grdTabulkaView.GetRowCellValue(lUhrada, "OBEDOVY")
-                ' These checks never look at the row ID. Every row with the same OBEDOVY value
-                ' gets the same level from part A.
-                If UhradyZamky.Any Then
-                    'A)
-                    'info:
-                    '    Porovnání: TYPZAMKU - IDLLP
-                    '    Končí v intervalu | 28.07  - 10.08 (dtOd-dtDo)
-                    '    Agenda mínusu | neobědové > 10.08 - 12.08 > OBĚDY
-                    '    Agenda plusu | obědové > 15.08 - 20.08 > NEOBĚDOVÉ
-                    If stornoUhrady Then
-                        ' For OBEDOVY rows, a type 1 lock whose DATUMDO lies in dtOd..dtDo (dates
-                        ' only, both ends included) gives level 2. Any type 0 or 1 lock at all,
-                        ' whatever its date, gives level 1.
-                        If UhradyZamky.Where(Function(z) z.TYPZAMKU = 1 And z.DATUMDO.valueDate(Am.Datum) >= dtOd.Date And z.DATUMDO.valueDate(Am.Datum) <= dtDo.Date).Any Then
-                            stavZamku = 2
+                    Dim stornoUhrady As Boolean = grdTabulkaView.GetRowCellValue(lUhrada, "OBEDOVY")
+                    ' These checks never look at the row ID. Every row with the same OBEDOVY value
+                    ' gets the same level from part A.
+                    If UhradyZamky.Any Then
+                        'A)
+                        'info:
+                        '    Porovnání: TYPZAMKU - IDLLP
+                        '    Končí v intervalu | 28.07  - 10.08 (dtOd-dtDo)
+                        '    Agenda mínusu | neobědové > 10.08 - 12.08 > OBĚDY
+                        '    Agenda plusu | obědové > 15.08 - 20.08 > NEOBĚDOVÉ
+                        If stornoUhrady Then
+                            ' For OBEDOVY rows, a type 1 lock whose DATUMDO lies in dtOd..dtDo (dates
+                            ' only, both ends included) gives level 2. Any type 0 or 1 lock at all,
+                            ' whatever its date, gives level 1.
+                            If UhradyZamky.Where(Function(z) z.TYPZAMKU = 1 And z.DATUMDO.valueDate(Am.Datum) >= dtOd.Date And z.DATUMDO.valueDate(Am.Datum) <= dtDo.Date).Any Then
+                                stavZamku = 2
 
-                        ElseIf UhradyZamky.Where(Function(z) {0, 1}.Contains(z.TYPZAMKU.Value)).Any Then
-                            stavZamku = 1
+                            ElseIf UhradyZamky.Where(Function(z) {0, 1}.Contains(z.TYPZAMKU.Value)).Any Then
+                                stavZamku = 1
 
+                            Else
+                                stavZamku = 0
+
+                            End If
                         Else
-                            stavZamku = 0
+                            ' Same rule for the other rows, but with type 2 in place of type 1. Type 0
+                            ' counts for both kinds of row.
+                            If UhradyZamky.Where(Function(z) z.TYPZAMKU = 2 And z.DATUMDO.valueDate(Am.Datum) >= dtOd.Date And z.DATUMDO.valueDate(Am.Datum) <= dtDo.Date).Any Then
+                                stavZamku = 2
 
+                            ElseIf UhradyZamky.Where(Function(z) {0, 2}.Contains(z.TYPZAMKU.Value)).Any Then
+                                stavZamku = 1
+
+                            Else
+                                stavZamku = 0
+
+                            End If
                         End If
-                    Else
-                        ' Same rule for the other rows, but with type 2 in place of type 1. Type 0
-                        ' counts for both kinds of row.
-                        If UhradyZamky.Where(Function(z) z.TYPZAMKU = 2 And z.DATUMDO.valueDate(Am.Datum) >= dtOd.Date And z.DATUMDO.valueDate(Am.Datum) <= dtDo.Date).Any Then
-                            stavZamku = 2
-
-                        ElseIf UhradyZamky.Where(Function(z) {0, 2}.Contains(z.TYPZAMKU.Value)).Any Then
-                            stavZamku = 1
-
-                        Else
-                            stavZamku = 0
-
-                        End If
+                        grdTabulkaView.SetRowCellValue(lUhrada, "ZAMEK", stavZamku)
+                        ' Part B can only yield 0 or 2, so a row already at level 2 would not change
+                        ' and part B is skipped for it.
+                        If stavZamku = 2 Then Continue For  'Protože i přes celou kontrolu už nemohou existovat 2 zámky na stejný úkon
                     End If
-                    grdTabulkaView.SetRowCellValue(lUhrada, "ZAMEK", stavZamku)
-                    ' Part B can only yield 0 or 2, so a row already at level 2 would not change
-                    ' and part B is skipped for it.
-                    If stavZamku = 2 Then Continue For  'Protože i přes celou kontrolu už nemohou existovat 2 zámky na stejný úkon
-                End If
 
-                'B)
-                'info:
-                '.FAKTUROVANE = 1 - zámek celý
-                '.FAKTURACISPOJENE = 1 - zámek celý
-                Dim id As Integer = grdTabulkaView.GetRowCellValue(lUhrada, "ID")
+                    'B)
+                    'info:
+                    '.FAKTUROVANE = 1 - zámek celý
+                    '.FAKTURACISPOJENE = 1 - zámek celý
+                    Dim id As Integer = grdTabulkaView.GetRowCellValue(lUhrada, "ID")
 
-                Dim zamekFAKT_FAKTSPOJENE As Integer = 0
-                If stornoUhrady Then
-                    zamekFAKT_FAKTSPOJENE = If(
-                        TerminyZamky.Where(Function(z) z.ID = id).Any,
-                        2, 0)
+                    Dim zamekFAKT_FAKTSPOJENE As Integer = 0
+                    If stornoUhrady Then
+                        zamekFAKT_FAKTSPOJENE = If(
+                            TerminyZamky.Where(Function(z) z.ID = id).Any,
+                            2, 0)
 
-                Else
-                    zamekFAKT_FAKTSPOJENE = If(
-                         TerminyZamky.Where(Function(z) z.ID = id).Any,
-                         2, 0)
-                End If
+                    Else
+                        zamekFAKT_FAKTSPOJENE = If(
+                             TerminyZamky.Where(Function(z) z.ID = id).Any,
+                             2, 0)
+                    End If
 
-                ' The row keeps the higher level of parts A and B. For example, A gives 1 and the
-                ' ID is found in TerminyZamky, so the row gets 2. A gives 1 and the ID is not
-                ' found, so the row stays at 1. With no UhradyZamky, A stays 0 and B alone
-                ' decides.
-                grdTabulkaView.SetRowCellValue(lUhrada,
-                                                "ZAMEK",
-                                                If(stavZamku >= zamekFAKT_FAKTSPOJENE,
-                                                    stavZamku,
-                                                    zamekFAKT_FAKTSPOJENE))
-            Next
-            grdTabulkaView.EndDataUpdate()
+                    ' The row keeps the higher level of parts A and B. For example, A gives 1 and the
+                    ' ID is found in TerminyZamky, so the row gets 2. A gives 1 and the ID is not
+                    ' found, so the row stays at 1. With no UhradyZamky, A stays 0 and B alone
+                    ' decides.
+                    grdTabulkaView.SetRowCellValue(lUhrada,
+                                                    "ZAMEK",
+                                                    If(stavZamku >= zamekFAKT_FAKTSPOJENE,
+                                                        stavZamku,
+                                                        zamekFAKT_FAKTSPOJENE))
+                Next
+            Finally
+                grdTabulkaView.EndDataUpdate()
+            End Try
         Catch ex As Exception
             If IsIDE() Then ChyboveHlaseni(ex.Message)
         End Try
@@ -329,9 +339,9 @@ Partial Public Class frmBeginKlient2
             Dim maxCena As KeyValuePair(Of Date, Integer) = GetMaxCenaPod80Hodin()
             If maxCena.Value = 0 Then Return Nothing
             If cena <= maxCena.Value Then
-                superTipItem1.Contents.Text = $"Celková péče je nižší nebo rovna <b><color=color=50,205,50>80 hodin</color></b>. V takovém případě platí od {maxCena.Key:d} úhrada za hodinu péče: <b>{maxCena.Value} Kč</b>. Vaše cena je <b><b><color=50,205,50>v pořádku</color></b>."
+                superTipItem1.Contents.Text = $"Celková péče je nižší nebo rovna <b><color=50,205,50>80 hodin</color></b>. V takovém případě platí od {maxCena.Key:d} úhrada za hodinu péče: <b>{maxCena.Value} Kč</b>. Vaše cena je <b><color=50,205,50>v pořádku</color></b>."
             Else
-                superTipItem1.Contents.Text = $"Celková péče je nižší nebo rovna <b><color=color=50,205,50>80 hodin</color></b>. V takovém případě platí od {maxCena.Key:d} úhrada za hodinu péče: <b>{maxCena.Value} Kč</b>. Vaše cena je <b><color=red>vyšší</color></b> než má být."
+                superTipItem1.Contents.Text = $"Celková péče je nižší nebo rovna <b><color=50,205,50>80 hodin</color></b>. V takovém případě platí od {maxCena.Key:d} úhrada za hodinu péče: <b>{maxCena.Value} Kč</b>. Vaše cena je <b><color=red>vyšší</color></b> než má být."
             End If
 
         End If
@@ -367,7 +377,7 @@ Partial Public Class frmBeginKlient2
                 Dim maxCenaPod As KeyValuePair(Of Date, Integer) = GetMaxCenaPod80Hodin()
                 ' Only the under-80 rate decides whether this tooltip appears.
                 If maxCenaPod.Value = 0 Then Return Nothing
-                superTipItem1.Contents.Text = $"Celková péče je se blíží přesahu <b><color=255,165,0>80 hodin</color></b>. V takovém případě platí od {maxCenaPod.Key:d} úhrada za hodinu péče: <b>{maxCenaNad.Value} Kč</b>. Jinak platí sazba <b>{maxCenaPod.Value} Kč</b>."
+                superTipItem1.Contents.Text = $"Celková péče je se blíží přesahu <b><color=255,165,0>80 hodin</color></b>. V takovém případě platí od {maxCenaNad.Key:d} úhrada za hodinu péče: <b>{maxCenaNad.Value} Kč</b>. Jinak platí sazba <b>{maxCenaPod.Value} Kč</b>."
 
             Case Else
                 Dim maxCena As KeyValuePair(Of Date, Integer) = GetMaxCenaPod80Hodin()
