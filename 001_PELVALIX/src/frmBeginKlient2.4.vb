@@ -34,7 +34,7 @@ Partial Public Class frmBeginKlient2
         ' Zápis layoutu do databáze
 
         ' Uložit paměťovou proměnnou do databáze.
-        SaveDBConfigGridy(myContext, Me.Agenda, myKonfiguraceGridu, grdTabulkaView.FindFilterText)
+        SaveDBConfigGridy(myContext, Me.Agenda, myKonfiguraceGridu, myFiltr)
     End Sub
 #End Region
 
