@@ -354,6 +354,7 @@ Partial Public Class frmBeginKlient2
         Next
 
         ' The menu opens at the button's right edge.
+        AddHandler cms.Closed, Sub(s2, a2) Me.BeginInvoke(New MethodInvoker(AddressOf cms.Dispose))
         cms.Show(CType(sender, Control), but.Width, 0)
 
     End Sub
