@@ -77,10 +77,10 @@ Partial Public Class frmBeginKlient2
                 radek += "00"
                 radek += "110"
                 ' The account prefix is zero-padded to 6 digits and the account number to 10.
-                radek += String.Format("{0:000000}", CInt(ucet1)) & String.Format("{0:0000000000}", CInt(ucet2))
+                radek += String.Format("{0:000000}", CInt(ucet1)) & String.Format("{0:0000000000}", CLng(ucet2))
                 radek += String.Format("{0:0000}", Val(kodbanky))
                 radek += String.Format("{0:000000}", lp.OSCIS) & String.Format("{0:0000}", lp.MESICROK)
-                radek += String.Format("{0:0000}", ks)
+                radek += String.Format("{0:0000}", Val(ks))
                 radek += String.Format("{0:0000000000}", VSSSSlozenkaAdHoc(myuserSettings.csssslozenka, lp.MESICROK, lp.OSCIS, lp.RODNE, lp.CJEDNACI, lp.OKRSEK, 0))
                 ' Text fields are cut to their width and padded with spaces, so every record keeps
                 ' the same column positions.
@@ -95,7 +95,7 @@ Partial Public Class frmBeginKlient2
                 radek += Microsoft.VisualBasic.Left(Replace(NTS(lp.ULICE), "/", "/"), 30) & Space(30 - Len(Microsoft.VisualBasic.Left(Replace(NTS(lp.ULICE), "/", "/"), 30)))
                 radek += Space(30)
                 radek += Microsoft.VisualBasic.Left(NTS(lp.MESTO), 30) & Space(30 - Len(Microsoft.VisualBasic.Left(NTS(lp.MESTO), 30)))
-                radek += Microsoft.VisualBasic.Left(NTS(lp.PSC), 5)
+                radek += Microsoft.VisualBasic.Left(NTS(lp.PSC), 5) & Space(5 - Len(Microsoft.VisualBasic.Left(NTS(lp.PSC), 5)))
 
                 ' Takes the first two and last two characters of MESICROK, so 1024 gives "Úhrada
                 ' PS 10/24" followed by five spaces.
@@ -192,10 +192,10 @@ Partial Public Class frmBeginKlient2
 
                 radek += "00"
                 radek += "110"
-                radek += String.Format("{0:000000}", CInt(ucet1)) & String.Format("{0:0000000000}", CInt(ucet2))
+                radek += String.Format("{0:000000}", CInt(ucet1)) & String.Format("{0:0000000000}", CLng(ucet2))
                 radek += String.Format("{0:0000}", Val(kodbanky))
                 radek += String.Format("{0:000000}", lp.OSCIS) & String.Format("{0:0000}", lp.MESICROK)
-                radek += String.Format("{0:0000}", ks)
+                radek += String.Format("{0:0000}", Val(ks))
                 radek += String.Format("{0:0000000000}", VSSSSlozenkaAdHoc(myuserSettings.csssslozenka, lp.MESICROK, lp.OSCIS, lp.RODNE, lp.CJEDNACI, lp.OKRSEK, 0))
                 radek += Microsoft.VisualBasic.Left(nazevasidlobanky, 40) & Space(40 - Len(Microsoft.VisualBasic.Left(nazevasidlobanky, 40)))
                 radek += Microsoft.VisualBasic.Left(adresamajitele1, 26) & Space(26 - Len(Microsoft.VisualBasic.Left(adresamajitele1, 26)))
@@ -208,7 +208,7 @@ Partial Public Class frmBeginKlient2
                 radek += Microsoft.VisualBasic.Left(Replace(NTS(lp.ULICE), "/", "/"), 30) & Space(30 - Len(Microsoft.VisualBasic.Left(Replace(NTS(lp.ULICE), "/", "/"), 30)))
                 radek += Space(30)
                 radek += Microsoft.VisualBasic.Left(NTS(lp.MESTO), 30) & Space(30 - Len(Microsoft.VisualBasic.Left(NTS(lp.MESTO), 30)))
-                radek += Microsoft.VisualBasic.Left(NTS(lp.PSC), 5)
+                radek += Microsoft.VisualBasic.Left(NTS(lp.PSC), 5) & Space(5 - Len(Microsoft.VisualBasic.Left(NTS(lp.PSC), 5)))
 
                 radek += String.Format("Úhrada PS {0}/{1}     ", Microsoft.VisualBasic.Left(lp.MESICROK, 2), Microsoft.VisualBasic.Right(lp.MESICROK, 2))
 
