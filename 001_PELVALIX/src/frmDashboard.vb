@@ -213,11 +213,11 @@ Public Class frmDashboard
         Me.WindowState = FormWindowState.Normal
 
         Try
-            ' A thread from the previous activation is aborted only if its ThreadState is exactly
-            ' Running or WaitSleepJoin. Threads in any other state are left alone.
+            ' A thread from the previous activation is aborted only if it is still alive. Threads
+            ' that have finished are left alone.
             For Each thr In threadActivated
                 If Not thr Is Nothing Then
-                    If thr.ThreadState = ThreadState.Running Or thr.ThreadState = ThreadState.WaitSleepJoin Then
+                    If thr.IsAlive Then
                         Try
                             thr.Abort()
                         Catch ex As Exception
@@ -295,7 +295,7 @@ Public Class frmDashboard
         ' silent. An Invoke that runs after the form is gone throws, and the general catch handles
         ' it.
         If Not threadLoginInfo Is Nothing Then
-            If threadLoginInfo.ThreadState = ThreadState.Running Or threadLoginInfo.ThreadState = ThreadState.WaitSleepJoin Then
+            If threadLoginInfo.IsAlive Then
                 Try
                     threadLoginInfo.Abort()
                 Catch ex As Exception
@@ -305,7 +305,7 @@ Public Class frmDashboard
         End If
 
         If Not threadInfoAktualizace Is Nothing Then
-            If threadInfoAktualizace.ThreadState = ThreadState.Running Or threadInfoAktualizace.ThreadState = ThreadState.WaitSleepJoin Then
+            If threadInfoAktualizace.IsAlive Then
                 Try
                     threadInfoAktualizace.Abort()
                 Catch ex As Exception
@@ -315,7 +315,7 @@ Public Class frmDashboard
         End If
 
         If Not threadCloud Is Nothing Then
-            If threadCloud.ThreadState = ThreadState.Running Or threadCloud.ThreadState = ThreadState.WaitSleepJoin Then
+            If threadCloud.IsAlive Then
                 Try
                     threadCloud.Abort()
                 Catch ex As Exception
@@ -325,7 +325,7 @@ Public Class frmDashboard
         End If
 
         If Not threadPodpora Is Nothing Then
-            If threadPodpora.ThreadState = ThreadState.Running Or threadPodpora.ThreadState = ThreadState.WaitSleepJoin Then
+            If threadPodpora.IsAlive Then
                 Try
                     threadPodpora.Abort()
                 Catch ex As Exception
@@ -335,7 +335,7 @@ Public Class frmDashboard
         End If
 
         If Not threadSkoleni Is Nothing Then
-            If threadSkoleni.ThreadState = ThreadState.Running Or threadSkoleni.ThreadState = ThreadState.WaitSleepJoin Then
+            If threadSkoleni.IsAlive Then
                 Try
                     threadSkoleni.Abort()
                 Catch ex As Exception
@@ -346,7 +346,7 @@ Public Class frmDashboard
 
         For Each thr In threadActivated
             If Not thr Is Nothing Then
-                If thr.ThreadState = ThreadState.Running Or thr.ThreadState = ThreadState.WaitSleepJoin Then
+                If thr.IsAlive Then
                     Try
                         thr.Abort()
                     Catch ex As Exception
@@ -787,7 +787,7 @@ Public Class frmDashboard
 
             Dim pocetNeprectenych As Integer = (From up In nepr Where Not up.PRECTENO Select up).Count
 
-            Dim nDneska As Integer = (From ud In nepr Where ud.DATUM_UDALOSTI.Value.Date = Now.Date Select ud).Count
+            Dim nDneska As Integer = (From ud In nepr Where ud.DATUM_UDALOSTI.HasValue AndAlso ud.DATUM_UDALOSTI.Value.Date = Now.Date Select ud).Count
 
             Dim sT As String
             If pocetNeprectenych = 0 Then sT = "Žádné nepřečtené." Else sT = String.Format("Nepřečtené události: {0}", pocetNeprectenych)
@@ -899,16 +899,16 @@ Public Class frmDashboard
             dtInet = Split(strInet, ".")
             dt = Split(verze, ".")
 
-            ' The version parts are compared as strings. Only the first two parts (major, minor)
+            ' The version parts are compared as numbers. Only the first two parts (major, minor)
             ' count, and the revision is ignored.
-            If dtInet(0) > dt(0) Then
+            If CInt(dtInet(0)) > CInt(dt(0)) Then
                 'Nová generace programu.
                 text = "Na internetu je k dispozici nová GENERACE programu." & vbNewLine & "Kontaktuje autora aplikace."
                 Me.Invoke(SetDlazdiceBarvaCallback, dlazAktualizace, barvaJetoBad)
                 SyncLock myLock
                     threadAktualizaceEnabled = False
                 End SyncLock
-            ElseIf dtInet(0) = dt(0) And dtInet(1) > dt(1) Then
+            ElseIf CInt(dtInet(0)) = CInt(dt(0)) And CInt(dtInet(1)) > CInt(dt(1)) Then
                 'Zastaralá verze aktuální generace programu
                 text = "Váš program je zastaralý." & vbNewLine & "Aktualizujte kliknutím sem."
                 Me.Invoke(SetDlazdiceBarvaCallback, dlazAktualizace, barvaJetoBad)
@@ -917,7 +917,7 @@ Public Class frmDashboard
                     ' new major version only tells the user to contact the author.
                     threadAktualizaceEnabled = True
                 End SyncLock
-            ElseIf dtInet(0) = dt(0) And dtInet(1) = dt(1) Then
+            ElseIf CInt(dtInet(0)) = CInt(dt(0)) And CInt(dtInet(1)) = CInt(dt(1)) Then
                 'Aktuální program
                 text = "Vaše verze programu je aktuální."
                 Me.Invoke(SetDlazdiceBarvaCallback, dlazAktualizace, barvaJeToCajk)
