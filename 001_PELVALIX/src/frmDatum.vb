@@ -48,12 +48,22 @@ Chyba:
 	
 	Sub cmdNext_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdNext.Click
 		' Setting Text does not raise Leave, so the call below recomputes the comparison day.
-		txtDatum.Text = DateAdd(Microsoft.VisualBasic.DateInterval.Day, 1, CDate(txtDatum.Text)).ToShortDateString
+		Try
+			txtDatum.Text = DateAdd(Microsoft.VisualBasic.DateInterval.Day, 1, CDate(txtDatum.Text)).ToShortDateString
+		Catch ex As Exception
+			Call ChyboveHlaseni("Jedno z dat je špatně. Opravte jej, prosím.")
+			Exit Sub
+		End Try
 		Call txtDatum_Leave(txtDatum, New System.EventArgs())
 	End Sub
 	
 	Sub cmdPrev_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdPrev.Click
-		txtDatum.Text = DateAdd(Microsoft.VisualBasic.DateInterval.Day, -1, CDate(txtDatum.Text)).ToShortDateString
+		Try
+			txtDatum.Text = DateAdd(Microsoft.VisualBasic.DateInterval.Day, -1, CDate(txtDatum.Text)).ToShortDateString
+		Catch ex As Exception
+			Call ChyboveHlaseni("Jedno z dat je špatně. Opravte jej, prosím.")
+			Exit Sub
+		End Try
 		Call txtDatum_Leave(txtDatum, New System.EventArgs())
 	End Sub
 	
