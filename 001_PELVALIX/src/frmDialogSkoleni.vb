@@ -36,7 +36,7 @@ Public Class frmDialogSkoleni
             Dim xDatumText As String = xmlDoc.SelectSingleNode("pecovatelska_skoleni/datum").InnerText
             Dim xIcoText As String = xmlDoc.SelectSingleNode("pecovatelska_skoleni/ico").InnerText
             Dim xPoznamka As String = xmlDoc.SelectSingleNode("pecovatelska_skoleni/poznamka").InnerText
-            Dim xDatum = DateTime.Parse(xDatumText)
+            Dim xDatum = DateTime.Parse(xDatumText, New System.Globalization.CultureInfo("en-US"))
             With tatoEntita
                 .datum = xDatum
                 .dbguid = ss
