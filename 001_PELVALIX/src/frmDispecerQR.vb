@@ -206,7 +206,9 @@ Public Class frmDispecerQR
     ''' under the lock on its first pass.
     ''' </summary>
     Private Sub VlaknoRestart()
+        Dim stareVlakno As System.Threading.Thread = vlaknoQR
         VlaknoStop()
+        If stareVlakno IsNot Nothing Then stareVlakno.Join()
         VlaknoStart()
     End Sub
 
@@ -235,7 +237,7 @@ Public Class frmDispecerQR
                 If dataChanged Then
                     ' The procedure gets the interval plus 5 (10 gives 15). Records that come back
                     ' again are dropped in ShowAlertMsg2 by QrDispecerEqualityComparer.
-                    Dim results = DB.SpQrDispecer(lastInterval + 5)
+                    Dim results = GetAnotherContext.SpQrDispecer(lastInterval + 5)
                     Dim tmpList = results.GetResult(Of SpQrDispecerResult1).ToList ' vybereme udaje
                     ' The records must be read before the checksum, because the result sets are
                     ' read in the order the procedure returns them.
@@ -345,7 +347,7 @@ Public Class frmDispecerQR
 
         st.Setup(stsa)
         ' INFO and UKON_INFO are shown as plain text even though the controller allows HTML.
-        st.AllowHtmlText = False
+        st.AllowHtmlText = DefaultBoolean.False
 
         ci.SuperTip = st
         Return ci
