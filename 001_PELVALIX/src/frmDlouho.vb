@@ -8,11 +8,15 @@ Friend Class frmDlouho
 
 	Public Zruseno As Boolean
 	''' <summary>
-	''' Checks only that both boxes are non-empty, not that their text parses as a date.
+	''' Checks that both boxes are non-empty and that their text parses as a date.
 	''' </summary>
 	Function VseOK() As Boolean
 		If Me.txtOD.Text = "" Or Me.txtDo.Text = "" Then
 			modul.ChyboveHlaseni("Oba datumy musejí být zadány!")
+			Return False
+		End If
+		If Not IsDate(Me.txtOD.Text) Or Not IsDate(Me.txtDo.Text) Then
+			modul.ChyboveHlaseni("Oba datumy musejí být platné!")
 			Return False
 		End If
 		Return True
