@@ -91,7 +91,7 @@ Private Sub cmdOk_Click(ByVal eventSender As Object, ByVal eventArgs As EventArg
         ' service mode.
         If Rezim = RezimZmenyEnum.RezimZmenyObeda Then
             ' A non-numeric price or date makes CDec or CDate throw here; the Catch below takes it
-            ' and the form still closes with no message.
+            ' and shows the error, leaving the form open.
             sSQL = "spZmenCenuObeda @UkonID = " & CType(cmbUkon.SelectedItem, UKON).ID & ", @StaraCena=" & NaAmeriku(CDec(txtPuvodniCena.Text))
             sSQL = sSQL & ", @NovaCena=" & NaAmeriku(CDec(txtNovaCena.Text)) & ", @DoSeznamu=" & IIf(chkDoCeniku.CheckState = CheckState.Checked, "1", "0") & ", @DoRozhodnuti=" & IIf(chkDoRozhodnuti.CheckState = CheckState.Checked, "1", "0") & ", @DoBudoucich=" & IIf(chkDoBudoucich.CheckState = CheckState.Checked, "1", "0") & ", @DoPece=" & IIf(chkDoPece.CheckState = CheckState.Checked, "1", "0")
             If chkDoPece.CheckState = CheckState.Checked Then
@@ -121,8 +121,10 @@ Private Sub cmdOk_Click(ByVal eventSender As Object, ByVal eventArgs As EventArg
             ChyboveHlaseni("Příkaz byl vrácen. Došlo k chybě č. " & Err.Number & ", '" & Err.Description & "'.")
         End If
     Catch ex As Exception
+        ChyboveHlaseni("Příkaz nebyl proveden. Došlo k chybě: '" & ex.Message & "'.")
+        Exit Sub
     End Try
-    ' Runs on success, on error and after a caught exception alike.
+    ' Runs on success and on error alike.
     Me.Close()
 End Sub
 Private Sub frmHZCeny_Load(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles MyBase.Load
