@@ -46,7 +46,7 @@ Friend Class frmHZKlicoveho
                 ChyboveHlaseni("Příkaz byl vrácen. Došlo k chybě č. " & Err.Number & ", '" & Err.Description & "'.")
             End If
         Catch ex As Exception
-
+            ChyboveHlaseni("Příkaz byl vrácen. Došlo k chybě: '" & ex.Message & "'.")
         End Try
         ' Reached on every outcome, so one click closes the dialog.
         Me.Close()
