@@ -43,7 +43,7 @@ Friend Class frmHZPecovatelky
             End If
 
         Catch ex As Exception
-
+            modul.ChyboveHlaseni("Příkaz byl vrácen. " & "'" & ex.Message & "'.")
         End Try
 
         ' Close runs whether the command succeeds, reports an error or throws, so the dialog never
@@ -68,6 +68,13 @@ Friend Class frmHZPecovatelky
         TytoDvePecovatelky = New DvePecovatelky
         bsDvePecovatelky.DataSource = TytoDvePecovatelky
 
+    End Sub
+
+    Private Sub frmHZPecovatelky_Disposed(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Disposed
+        If myContext IsNot Nothing Then
+            myContext.Dispose()
+            myContext = Nothing
+        End If
     End Sub
 
 End Class
