@@ -203,6 +203,7 @@ Public Class frmIPP2
     Private Sub linkLabelCasto_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles linkLabelCasto.LinkClicked
 
         Dim myMenu As ContextMenuStrip = New ContextMenuStrip
+        AddHandler myMenu.Closed, Sub(s, a) BeginInvoke(New MethodInvoker(Sub() CType(s, ContextMenuStrip).Dispose()))
         Dim myLink As LinkLabel = CType(sender, LinkLabel)
         For Each OsobniCil As OSOBNICILE In mod9.VsechnyOsobniCile
             Dim mnuItem As New ToolStripMenuItem
@@ -334,6 +335,7 @@ Public Class frmIPP2
 
 
             Dim myMenu As ContextMenuStrip = New ContextMenuStrip
+            AddHandler myMenu.Closed, Sub(s, a) BeginInvoke(New MethodInvoker(Sub() CType(s, ContextMenuStrip).Dispose()))
 
             For Each item In dicSmlouvy
                 Dim mnuItem = New ToolStripMenuItem
