@@ -53,6 +53,10 @@ Friend Class frmJubilea
 		
 		' Both boxes must hold dates in the same year; CDate throws on text it cannot read as a
 		' date.
+		If Not IsDate(txtDatumOd.Text) OrElse Not IsDate(txtDatumDo.Text) Then
+			ChyboveHlaseni("Zadejte platné datum.")
+			Exit Sub
+		End If
 		If Year(CDate(txtDatumOd.Text)) <> Year(CDate(txtDatumDo.Text)) Then
 			ChyboveHlaseni("Oba datumy by měly být v témže roce.")
 			Exit Sub
