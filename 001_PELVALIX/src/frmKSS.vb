@@ -196,7 +196,7 @@ Public Class frmKSS : Implements IEditForm
         Dim node = o.GetNode
         If node IsNot Nothing Then
             ' The parent is expanded so the refocused node is visible.
-            node.ParentNode.Expanded = True
+            If node.ParentNode IsNot Nothing Then node.ParentNode.Expanded = True
             TreeList.SetFocusedNode(node)
         End If
     End Sub
@@ -308,6 +308,7 @@ Public Class frmKSS : Implements IEditForm
                 End With
                 AddHandler it.Click, AddressOf mnuPridatVlastniPotrebu_Click
                 menu.Items.Add(it)
+                AddHandler menu.Closed, Sub() Me.BeginInvoke(New Action(AddressOf menu.Dispose))
                 menu.Show(tree, e.Point)
             ElseIf typT = TypKSS.POTREBA Or typT = TypKSS.POTREBA_CUSTOMIZED Then
                 tree.FocusedNode = info.Node
@@ -382,6 +383,7 @@ Public Class frmKSS : Implements IEditForm
 
                 End If
 
+                AddHandler menu.Closed, Sub() Me.BeginInvoke(New Action(AddressOf menu.Dispose))
                 menu.Show(tree, e.Point)
             End If
         End If
