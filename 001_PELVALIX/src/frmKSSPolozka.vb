@@ -233,6 +233,7 @@ Public Class frmKSSPolozka
             menu.Items.Add(item)
             AddHandler item.Click, AddressOf mnuZpusobPodpory_Click
         Next
+        AddHandler menu.Closed, Sub() Me.BeginInvoke(New MethodInvoker(AddressOf menu.Dispose))
 
         menu.Show(lbl, lbl.Width, 0)
     End Sub
@@ -299,6 +300,7 @@ Public Class frmKSSPolozka
             menu.Items.Add(item)
             AddHandler item.Click, AddressOf mnuRizika_Click
         Next
+        AddHandler menu.Closed, Sub() Me.BeginInvoke(New MethodInvoker(AddressOf menu.Dispose))
 
         menu.Show(lbl, lbl.Width, 0)
     End Sub
