@@ -195,7 +195,7 @@ Public Class frmKalendar2
         Else
             Me.Height = Me.GridHeight() + 110
         End If
-        If frmStart.GetMdiClient.ClientSize.Width < Me.GridWidth + 235 Then
+        If frmStart.GetMdiClient.ClientSize.Width < Me.GridWidth + 235 + Me.gpbUkony.Width Then
             Me.Width = frmStart.GetMdiClient.ClientSize.Width
         Else
             Me.Width = Me.GridWidth() + 235 + Me.gpbUkony.Width
@@ -784,6 +784,7 @@ Public Class frmKalendar2
     ''' SeznamUkonu guard stops the list from being rebuilt.
     ''' </summary>
     Private Sub ZmenUkon(sender As Object, e As EventArgs)
+        If Not CType(sender, CheckButton).Checked Then Exit Sub
         TytoUkony = CType(sender.tag, UKONY)
         Call Me.frmKalendar2_Shown(Nothing, Nothing)
     End Sub
@@ -819,15 +820,15 @@ Public Class frmKalendar2
         Dim cm As ContextMenu = New ContextMenu()
         Dim picks As MenuItem = New MenuItem()
         If e.Button = MouseButtons.Right Then
-            ' Pending grid edits must be saved before the context is replaced, or they would be
-            ' lost with the old context.
+            ' Pending grid edits are saved first so that the count from a fresh context includes
+            ' them.
             mod9.SaveToDB(myContext, True, False)
-            myContext = mod9.GetAnotherContext()
+            Dim kontext As DDataContext = mod9.GetAnotherContext()
             Dim p As PECE = CType(dgwObedy.CurrentRow.DataBoundItem, PECE)
             ' The remove item is offered only when at least two rows exist for this service on
             ' this date, so the last row of a day can never be removed here. The count is taken
             ' from a fresh context after saving, so it reflects the database.
-            If (From p2 In myContext.PECEs Where p2.UKONY = p.UKONY And p2.DATUM = p.DATUM Select p2).Count >= 2 Then
+            If (From p2 In kontext.PECEs Where p2.UKONY = p.UKONY And p2.DATUM = p.DATUM Select p2).Count >= 2 Then
                 picks.Text = "&Odebrat řádek"
                 picks.Tag = p.ID
                 cm.MenuItems.Add(picks)
