@@ -37,6 +37,8 @@ Public Class frmKalendarP
     Dim txtCenaUkonu As New TextBox
     Dim txtCenaObeda As New TextBox
     Dim myData As IQueryable(Of OBEDYP)
+    Private _posledniMenu As System.Windows.Forms.ContextMenu = Nothing
+    Private _posledniPolozka As System.Windows.Forms.MenuItem = Nothing
 
 
     Private Sub frmKalendarP_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
@@ -492,6 +494,10 @@ Public Class frmKalendarP
     Private Sub dgwObedy_MouseUp(sender As Object, e As MouseEventArgs) Handles dgwObedy.MouseUp
         Dim contextMenu As System.Windows.Forms.ContextMenu = New System.Windows.Forms.ContextMenu()
         Dim menuItem As System.Windows.Forms.MenuItem = New System.Windows.Forms.MenuItem()
+        If _posledniPolozka IsNot Nothing Then _posledniPolozka.Dispose()
+        If _posledniMenu IsNot Nothing Then _posledniMenu.Dispose()
+        _posledniMenu = contextMenu
+        _posledniPolozka = menuItem
 
         If e.Button = System.Windows.Forms.MouseButtons.Right Then
             SaveToDB(myContext, True, False)
