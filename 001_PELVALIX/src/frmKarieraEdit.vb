@@ -94,11 +94,13 @@ Partial Friend Class frmKarieraEdit
             End If
         ElseIf TypeOf cmbFormaZENTETRO.SelectedValue Is Integer Then
             Dim selectedValue As Integer = cmbFormaZENTETRO.SelectedValue
-            ' A plain integer value only toggles the hours-per-year box.
+            ' A plain integer value toggles both boxes the same way as above.
             If New Integer() {1, 3, 4}.Contains(selectedValue) Then
                 txtRozsah.Enabled = False
+                nudUvazek.Enabled = True
             Else
                 txtRozsah.Enabled = True
+                nudUvazek.Enabled = False
             End If
         End If
     End Sub
