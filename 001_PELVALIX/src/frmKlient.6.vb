@@ -209,7 +209,7 @@ Partial Friend Class frmKlient
                 Select Case .SelectedReport
                     Case "Soupis záznamů a úkonů v měsíci"
                         sql = String.Format("SELECT * FROM KONTROLA WHERE KLIENT = {0} and datum between {1} and {2} ORDER BY DATUM", tatoEntita.ID, .SQLDatumOd, .SQLDatumDo)
-                        Dim rptUkony As New rptKontrolaUkony(String.Format("Záznamy a úkony - {0}", tatoEntita.PRAJM, .DatumOd.ToString("MMMM yyyy")), $"Adresa: {tatoEntita.ULICE}, {tatoEntita.MESTO} Narozen dne: {ToDate(tatoEntita.NAROZENDNE).ToShortDateString}")
+                        Dim rptUkony As New rptKontrolaUkony(String.Format("Záznamy a úkony - {0} - {1}", tatoEntita.PRAJM, .DatumOd.ToString("MMMM yyyy")), $"Adresa: {tatoEntita.ULICE}, {tatoEntita.MESTO} Narozen dne: {ToDate(tatoEntita.NAROZENDNE).ToShortDateString}")
                         rptUkony.ReportName = .SelectedReport
                         ZobrazReport(rptUkony, sql)
 
@@ -268,7 +268,7 @@ Partial Friend Class frmKlient
             Try
                 dtt.SubmitChanges()
             Catch ex As Exception
-
+                ChyboveHlaseni("Odstranění záznamu se nepodařilo. " & ex.Message)
             End Try
             NatazeniKontrol()
 
