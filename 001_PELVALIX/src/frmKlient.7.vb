@@ -131,6 +131,7 @@ Partial Friend Class frmKlient
                     Try
                         context.SubmitChanges()
                     Catch ex As Exception
+                        ChyboveHlaseni("IPP se nepodařilo odstranit." & ControlChars.NewLine & ex.Message)
                     End Try
                     ' The list is reloaded after the submit whether or not it succeeded, so it
                     ' shows what the database holds.
