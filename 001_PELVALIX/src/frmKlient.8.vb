@@ -59,6 +59,8 @@ Partial Friend Class frmKlient
 
 #Region "Tab ZAPUJCKY"
 
+    Private zapujckyMenu As ContextMenuStrip
+
     Private Sub NactiZapujcky()
 
         ' Each grid load sits between BeginInitDXGrid and EndInitDXGrid; keep the two calls
@@ -85,7 +87,9 @@ Partial Friend Class frmKlient
 
 
 
+            If zapujckyMenu IsNot Nothing Then zapujckyMenu.Dispose()
             Dim contextMenu As New ContextMenuStrip()
+            zapujckyMenu = contextMenu
             Dim item As ToolStripMenuItem
 
             item = New ToolStripMenuItem
