@@ -36,23 +36,19 @@ Public Class frmKlientFiltr
         PripojComboText(cmbUlice,
                         (From klient In myContext.KLIENTs
                          Where klient.ULICE IsNot Nothing
-                         Order By klient.ULICE
-                         Select klient.ULICE).Distinct, "item", bsFiltr, "ulice")
+                         Select klient.ULICE).Distinct.OrderBy(Function(hodnota) hodnota), "item", bsFiltr, "ulice")
         PripojComboText(cmbPSC,
                             (From klient In myContext.KLIENTs
                              Where klient.PSC IsNot Nothing
-                             Order By klient.PSC
-                             Select klient.PSC).Distinct, "item", bsFiltr, "psc")
+                             Select klient.PSC).Distinct.OrderBy(Function(hodnota) hodnota), "item", bsFiltr, "psc")
         PripojComboText(cmbMesto,
                             (From klient In myContext.KLIENTs
                              Where klient.MESTO IsNot Nothing
-                             Order By klient.MESTO
-                             Select klient.MESTO).Distinct, "item", bsFiltr, "mesto")
+                             Select klient.MESTO).Distinct.OrderBy(Function(hodnota) hodnota), "item", bsFiltr, "mesto")
         PripojComboText(cmbLekar,
                             (From klient In myContext.KLIENTs
                              Where klient.LEKAR IsNot Nothing
-                             Order By klient.LEKAR
-                             Select klient.LEKAR).Distinct, "item", bsFiltr, "lekar")
+                             Select klient.LEKAR).Distinct.OrderBy(Function(hodnota) hodnota), "item", bsFiltr, "lekar")
         PripojComboText(cmbKlic, VsechnyKlice, "NAZEV", bsFiltr, "klic")
         PripojComboText(cmbUkon,
                             (From ukon In myContext.UKONs
