@@ -65,16 +65,16 @@ Friend Class frmKontakt
         bsData.EndEdit()
         'ošetrit aby nebyli 2 kontakty výchozí
 
-        Dim sqlcommand As String = "SELECT COUNT(*) FROM KONTAKT WHERE KLIENT={0} AND JEVYCHOZI=1"
-        Dim pocet = myContext.ExecuteQuery(Of Integer)(sqlcommand, tatoEntita.KLIENT).First
+        Dim sqlcommand As String = "SELECT COUNT(*) FROM KONTAKT WHERE KLIENT={0} AND JEVYCHOZI=1 AND ID<>{1}"
+        Dim pocet = myContext.ExecuteQuery(Of Integer)(sqlcommand, tatoEntita.KLIENT, tatoEntita.ID).First
         ' isDefault holds the flag as loaded, so the prompt appears only when this contact is
         ' newly being made the default.
         If pocet > 0 And tatoEntita.JEVYCHOZI And Not isDefault Then 'nastavujeme priznak defaultu u ulozeneho zaznamu
             If DotazovaciHlaseni("Klient již má v kontaktech výchozí kontakt. Má se výchozí kontakt přepsat?") = MsgBoxResult.Yes Then ' vsechny kont. nast. na 0
-                ' This runs at once, before the save, and clears the flag on every contact of the
-                ' client; only the in-memory tatoEntita keeps JEVYCHOZI set.
-                sqlcommand = "UPDATE KONTAKT SET JEVYCHOZI=0 WHERE KLIENT={0}"
-                myContext.ExecuteCommand(sqlcommand, tatoEntita.KLIENT)
+                ' This runs at once, before the save, and clears the flag on every other contact of
+                ' the client; this contact keeps JEVYCHOZI set.
+                sqlcommand = "UPDATE KONTAKT SET JEVYCHOZI=0 WHERE KLIENT={0} AND ID<>{1}"
+                myContext.ExecuteCommand(sqlcommand, tatoEntita.KLIENT, tatoEntita.ID)
             Else
                 tatoEntita.JEVYCHOZI = False 'zlob zacal priznak resetujeme
             End If
