@@ -88,6 +88,7 @@ Friend Class frmKontrola
 
     Private Sub frmKontrola_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         dokument.KontrolaDokumentu()
+        If contMenu IsNot Nothing Then contMenu.Dispose()
     End Sub
 
     Protected Overrides Function prepareToSave() As Boolean
@@ -153,9 +154,11 @@ Friend Class frmKontrola
                                               .Mesic = prvniDen}
             frm.Show()
         Catch ex As Exception
-
+            ChyboveHlaseni(ex.Message)
         End Try
     End Sub
+
+    Private contMenu As ContextMenuStrip = Nothing
 
     Public Sub VybranyText(ByVal sender As Object, ByVal e As System.EventArgs)
         tatoEntita.TEXT = CType(sender, ToolStripMenuItem).Tag.ToString()
@@ -171,7 +174,8 @@ Friend Class frmKontrola
             Exit Sub
         End If
 
-        Dim contMenu As New ContextMenuStrip()
+        If contMenu IsNot Nothing Then contMenu.Dispose()
+        contMenu = New ContextMenuStrip()
         For Each a In aSeznam
             Dim ostrata As New ToolStripMenuItem
             ostrata.Tag = a.TEXT
