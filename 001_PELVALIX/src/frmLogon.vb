@@ -70,7 +70,7 @@ Partial Friend Class frmLogon
         txtName.Text = Trim(LoadFromRegistry("UsedUser", "Pecovatelska sluzba"))
 
 
-        lblVersion.Text = "Verze " & My.Application.Info.Version.Major & "." & String.Format(My.Application.Info.Version.Minor, "00") & "." & String.Format(My.Application.Info.Version.Revision, "00")
+        lblVersion.Text = "Verze " & My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor.ToString("00") & "." & My.Application.Info.Version.Revision.ToString("00")
     End Sub
 
     Private Sub txtPassword_TextChanged(ByVal eventSender As Object, ByVal eventArgs As EventArgs) Handles txtPassword.TextChanged
@@ -181,6 +181,7 @@ Partial Friend Class frmLogon
     End Sub
 
     Private Sub _cmdDo_2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdNapoveda.Click
+        If conMenu IsNot Nothing Then conMenu.Dispose()
         conMenu = New ContextMenuStrip()
 
         Dim Menuitem1 As New ToolStripMenuItem
