@@ -159,7 +159,7 @@ Partial Friend Class frmMoznosti
             End With
 
         Catch ex As Exception
-
+            ChyboveHlaseni("{0} Nastavení nebylo uloženo.", ex.Message)
         End Try
 
     End Sub
@@ -173,9 +173,10 @@ Partial Friend Class frmMoznosti
     ''' open through the OpenOffice routine, and .dot and .dotx files open through Word. If the
     ''' folder does not exist, GetFiles throws before the menu is shown.
     ''' </summary>
-    Private Sub cmdSablony_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles cmdSablony.Click
+    Private Sub cmdSablony_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdSablony.Click
 
         Dim cms As New ContextMenuStrip()
+        AddHandler cms.Closed, Sub(s, ev) Me.BeginInvoke(New MethodInvoker(AddressOf cms.Dispose))
         Dim tsmi As New ToolStripMenuItem()
 
 
@@ -225,8 +226,11 @@ Partial Friend Class frmMoznosti
             cms.Items.Add(tsi)
         Next
 
-        ' Shows the menu at the click position relative to the button.
-        cms.Show(CType(eventSender, Control), New Point(eventArgs.X, eventArgs.Y))
+        ' Shows the menu at the click position relative to the button, or below the button when
+        ' it is activated from the keyboard.
+        Dim mea As MouseEventArgs = TryCast(eventArgs, MouseEventArgs)
+        Dim pos As Point = If(mea IsNot Nothing, New Point(mea.X, mea.Y), New Point(0, CType(eventSender, Control).Height))
+        cms.Show(CType(eventSender, Control), pos)
 
     End Sub
 
@@ -341,10 +345,10 @@ Partial Friend Class frmMoznosti
         End If
 
         Me.txtEmailPredmet.Text = myConfig.emailPredmet
-        ' Line breaks are stored as line feeds; they are turned into Environment.NewLine so the
+        ' Line breaks are stored as line feeds or CR-LF; both are turned into Environment.NewLine so the
         ' multiline text box shows them. On save the text is written back as edited, without
         ' converting back.
-        Me.txtEmailText.Text = myConfig.emailtext.Replace(vbLf, Environment.NewLine)
+        Me.txtEmailText.Text = myConfig.emailtext.Replace(vbCrLf, vbLf).Replace(vbLf, Environment.NewLine)
 
         Me.cmbZaokrouhlovani.SelectedIndex = CInt(myConfig.ZpusobZaokrouhlovani)
 
