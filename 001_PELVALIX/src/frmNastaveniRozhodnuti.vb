@@ -67,7 +67,7 @@ Friend Class frmNastaveniRozhodnuti
     End Sub
 
     Private Sub dbgData_DataError(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewDataErrorEventArgs) Handles dbgData.DataError
-
+        VystrazneHlaseni(If(e.Exception IsNot Nothing, e.Exception.Message, "Zadaná hodnota není platná."))
     End Sub
 
 End Class
