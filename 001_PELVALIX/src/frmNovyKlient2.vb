@@ -281,8 +281,8 @@ Public Class frmNovyKlient2
                     mujNovyKlient.ULICE = apc_pracoviste.ULICE
                     mujNovyKlient.MESTO = apc_pracoviste.MESTO
                     mujNovyKlient.PSC = apc_pracoviste.PSC
-                    ' The workplace's district replaces the one picked in the combo.
-                    data.OKRSEK = apc_pracoviste.OKRSEK.Value
+                    ' The workplace's district, when set, replaces the one picked in the combo.
+                    If apc_pracoviste.OKRSEK.HasValue Then data.OKRSEK = apc_pracoviste.OKRSEK.Value
                 End If
             End If
 
