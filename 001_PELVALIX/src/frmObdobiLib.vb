@@ -42,6 +42,8 @@ Friend Class frmObdobiLib
             myuserSettings.frmObdobiLibDatumDo = txtDatumDo.Text
 
             myuserSettings.Save()
+        Else
+            Me.DialogResult = System.Windows.Forms.DialogResult.None
         End If
     End Sub
 
