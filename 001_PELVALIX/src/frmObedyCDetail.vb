@@ -72,8 +72,8 @@ Public Class frmObedyCDetail
 
     Private Sub llblKalendar_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles llblKalendar.LinkClicked
         Dim frmKal As New frmKalendarC With {.MdiParent = frmStart}
-        ' DATUM must have a value before the calendar opens.
-        frmKal.Mesic = tatoEntita.DATUM.Value
+        ' An empty DATUM opens the calendar on today's month.
+        frmKal.Mesic = tatoEntita.DATUM.GetValueOrDefault(Date.Today)
         frmKal.TentoCivilista = tatoEntita.CIVILISTACIVILISTA
         frmKal.Show()
     End Sub
