@@ -418,10 +418,10 @@ Public Class frmOdprac
         Dim oznaceneRano = New List(Of PlanovanaSmena)()
 
         Dim objektVRadku As Object
-        ' RowCount counts only rows the view currently holds. The active filter always keeps
-        ' ticked rows, but find-panel text also narrows RowCount.
-        For r = 0 To grdPlanRanoView.RowCount - 1
-            objektVRadku = grdPlanRanoView.GetRow(r)
+        ' The whole morning list is read, so rows hidden by the grid filter or the find panel
+        ' are included.
+        For r = 0 To If(planRano Is Nothing, 0, planRano.Count) - 1
+            objektVRadku = planRano(r)
             If objektVRadku IsNot Nothing AndAlso TypeOf (objektVRadku) Is PlanovanaSmena Then
                 Dim smena = DirectCast(objektVRadku, PlanovanaSmena)
                 If smena.OZNACEN Then
@@ -620,14 +620,14 @@ Public Class frmOdprac
     End Sub
 
     ''' <summary>
-    ''' Ticked noon rows held by the view, in visiting order.
+    ''' Ticked noon rows of the whole list, in visiting order.
     ''' </summary>
     Private Function GetOznacenePoledne() As List(Of PlanovanaSmena)
         Dim oznacenePoledne = New List(Of PlanovanaSmena)()
 
         Dim objektVRadku As Object
-        For r = 0 To grdPlanPoledneView.RowCount - 1
-            objektVRadku = grdPlanPoledneView.GetRow(r)
+        For r = 0 To If(planPoledne Is Nothing, 0, planPoledne.Count) - 1
+            objektVRadku = planPoledne(r)
             If objektVRadku IsNot Nothing AndAlso TypeOf (objektVRadku) Is PlanovanaSmena Then
                 Dim smena = DirectCast(objektVRadku, PlanovanaSmena)
                 If smena.OZNACEN Then
@@ -821,14 +821,14 @@ Public Class frmOdprac
     End Sub
 
     ''' <summary>
-    ''' Ticked afternoon rows held by the view, in visiting order.
+    ''' Ticked afternoon rows of the whole list, in visiting order.
     ''' </summary>
     Private Function GetOznaceneVecer() As List(Of PlanovanaSmena)
         Dim oznaceneVecer = New List(Of PlanovanaSmena)()
 
         Dim objektVRadku As Object
-        For r = 0 To grdPlanVecerView.RowCount - 1
-            objektVRadku = grdPlanVecerView.GetRow(r)
+        For r = 0 To If(planVecer Is Nothing, 0, planVecer.Count) - 1
+            objektVRadku = planVecer(r)
             If objektVRadku IsNot Nothing AndAlso TypeOf (objektVRadku) Is PlanovanaSmena Then
                 Dim smena = DirectCast(objektVRadku, PlanovanaSmena)
                 If smena.OZNACEN Then
@@ -937,6 +937,8 @@ Public Class frmOdprac
     End Sub
 
     Private Sub OznacitRadky(vybrat As Boolean, Optional visibleOnly As Boolean = False)
+        Try
+            grdPlanRanoView.BeginSort()
         For r = 0 To grdPlanRanoView.RowCount - 1
             ' With visibleOnly left False, every row counted in RowCount is changed. Rows are
             ' taken by their current on-screen index, so the order follows the present sort.
@@ -949,6 +951,9 @@ Public Class frmOdprac
                 grdPlanRanoView.SetRowCellValue(r, "PORADI", r2)
             End If
         Next r
+        Finally
+            grdPlanRanoView.EndSort()
+        End Try
 
         ' The grid rows sit on a plain List, which sends no change notices. ResetBindings makes
         ' the grid redraw the new values.
@@ -975,6 +980,8 @@ Public Class frmOdprac
     ''' 99999.
     ''' </summary>
     Private Sub OznacitRadkyPoledne(vybrat As Boolean, Optional visibleOnly As Boolean = False)
+        Try
+            grdPlanPoledneView.BeginSort()
         For r = 0 To grdPlanPoledneView.RowCount - 1
             If (grdPlanPoledneView.IsRowVisible(r) = DevExpress.XtraGrid.Views.Grid.RowVisibleState.Visible Or Not visibleOnly) AndAlso grdPlanPoledneView.GetRow(r) IsNot Nothing Then
                 grdPlanPoledneView.SetRowCellValue(r, vyberFieldName, vybrat)
@@ -982,6 +989,9 @@ Public Class frmOdprac
                 grdPlanPoledneView.SetRowCellValue(r, "PORADI", r2)
             End If
         Next r
+        Finally
+            grdPlanPoledneView.EndSort()
+        End Try
 
         bsPlanPoledne.ResetBindings(False)
 
@@ -1008,6 +1018,8 @@ Public Class frmOdprac
     ''' 99999.
     ''' </summary>
     Private Sub OznacitRadkyVecer(vybrat As Boolean, Optional visibleOnly As Boolean = False)
+        Try
+            grdPlanVecerView.BeginSort()
         For r = 0 To grdPlanVecerView.RowCount - 1
             If (grdPlanVecerView.IsRowVisible(r) = DevExpress.XtraGrid.Views.Grid.RowVisibleState.Visible Or Not visibleOnly) AndAlso grdPlanVecerView.GetRow(r) IsNot Nothing Then
                 grdPlanVecerView.SetRowCellValue(r, vyberFieldName, vybrat)
@@ -1015,6 +1027,9 @@ Public Class frmOdprac
                 grdPlanVecerView.SetRowCellValue(r, "PORADI", r2)
             End If
         Next r
+        Finally
+            grdPlanVecerView.EndSort()
+        End Try
 
         bsPlanVecer.ResetBindings(False)
 
