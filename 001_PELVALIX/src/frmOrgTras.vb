@@ -228,11 +228,13 @@ Friend Class frmOrgTras
                 ' that route's ID.
                 k.TRASAVS = CInt(IT.Value)
                 lstTrasyVs.Items.Add(lstKlienti.SelectedItem)
+                lstKlienti.Items.Remove(k)
                 lstTrasyVs.SelectedIndex = lstTrasyVs.Items.Count - 1
             Case "_cmdAdd_1"    'odebrání klienta z trasy
                 If lstTrasyVs.SelectedItem Is Nothing Then Exit Sub
                 ' A client with TRASAVS Nothing is listed again by NactiVsedni.
                 CType(lstTrasyVs.SelectedItem, KLIENT).TRASAVS = Nothing
+                lstKlienti.Items.Add(lstTrasyVs.SelectedItem)
                 lstTrasyVs.Items.RemoveAt(lstTrasyVs.SelectedIndex)
                 _cmdAdd_1.Enabled = False
 
@@ -243,10 +245,12 @@ Friend Class frmOrgTras
                 ' Requires a route selected in cmbTrasyNe2.
                 k.TRASANE = CInt(IT.Value)
                 lstTrasyNe.Items.Add(lstKlienti2.SelectedItem)
+                lstKlienti2.Items.Remove(k)
                 lstTrasyNe.SelectedIndex = lstTrasyNe.Items.Count - 1
             Case "_cmdAdd_3"    'odebrání klienta z trasy
                 If lstTrasyNe.SelectedItem Is Nothing Then Exit Sub
                 CType(lstTrasyNe.SelectedItem, KLIENT).TRASANE = Nothing
+                lstKlienti2.Items.Add(lstTrasyNe.SelectedItem)
                 lstTrasyNe.Items.RemoveAt(lstTrasyNe.SelectedIndex)
                 _cmdAdd_3.Enabled = False
 
