@@ -142,7 +142,7 @@ Public Class frmPece80Hodin
     Private Sub LoadPece()
         modDevExpress.BeginInitDXGrid(Me.grdPece)
 
-        ' Only a non-negative ID loads care rows; otherwise the grid keeps its previous rows.
+        ' Only a non-negative ID loads care rows; otherwise the grid is emptied.
         Dim odeslany As Integer = modDevExpress.GetFocusedRowID(Me.grdKlientiView, "ID")
         If odeslany >= 0 Then
             ' Covers the whole month, from the first day through its last second.
@@ -153,9 +153,11 @@ Public Class frmPece80Hodin
             modDevExpress.CreateGridColumnBarevneKolecko(Me.grdPeceView, "BARVA", "BARVA", True)
 
             Me.grdPeceView.BestFitColumns()
-
-            modDevExpress.EndInitDXGrid(Me.grdPece)
+        Else
+            Me.bsPece.DataSource = Nothing
         End If
+
+        modDevExpress.EndInitDXGrid(Me.grdPece)
     End Sub
 
     Private Sub LoadCenaDleMesice()
