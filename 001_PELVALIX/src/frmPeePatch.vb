@@ -43,7 +43,8 @@ Public Class frmPeePatch
                 grdTabulkaView.BestFitMaxRowCount = 10
                 grdTabulkaView.BestFitColumns()
             Catch ex As Exception
-
+                bsCteckadata.DataSource = New List(Of CTECKADATA)
+                ChyboveHlaseni(ex.Message)
             End Try
 
         End Set
@@ -353,7 +354,7 @@ Public Class frmPeePatch
                     schranka = New frmVyberZVicePolozek
 
                     schranka.Seznam = seznam
-                    schranka.ShowDialog()
+                    If schranka.ShowDialog() = DialogResult.Cancel Then Exit Sub
 
                     ' The chosen task IDs are passed as one quoted string argument.
                     qry = String.Format("spExcelCrosstabPracovnici {0}, {1}, '{2}'", chooser.SQLDatumOd, chooser.SQLDatumDo, schranka.VybraneAsSeznamID)
@@ -371,7 +372,7 @@ Public Class frmPeePatch
                     Dim schranka As frmVyberZVicePolozek
                     schranka = New frmVyberZVicePolozek
                     schranka.Seznam = seznam
-                    schranka.ShowDialog()
+                    If schranka.ShowDialog() = DialogResult.Cancel Then Exit Sub
 
                     qry = String.Format("spCteckaDataPracovnik {0}, {1}, {2}, '{3}'", chooser.ComboBoxData.Key, chooser.SQLDatumOd, chooser.SQLDatumDo, schranka.VybraneAsSeznamID)
                     ZobrazReport(New rptCteckaDataPracovnik(String.Format("Pracovník: {0}, Období od {1} do {2}", chooser.ComboBoxData.Value, chooser.DatumOdJakoRetezec, chooser.DatumDoJakoRetezec)) With {.ReportName = chooser.SelectedReport}, qry)
@@ -389,7 +390,7 @@ Public Class frmPeePatch
                     Dim schranka As frmVyberZVicePolozek
                     schranka = New frmVyberZVicePolozek
                     schranka.Seznam = seznam
-                    schranka.ShowDialog()
+                    If schranka.ShowDialog() = DialogResult.Cancel Then Exit Sub
 
                     qry = String.Format("spCteckaDataPracovnikSum {0}, {1}, {2}, '{3}'", chooser.ComboBoxData.Key, chooser.SQLDatumOd, chooser.SQLDatumDo, schranka.VybraneAsSeznamID)
                     ZobrazReport(New rptCteckaDataPracovnikSum(String.Format("Pracovník: {0}, Období od {1} do {2}", chooser.ComboBoxData.Value, chooser.DatumOdJakoRetezec, chooser.DatumDoJakoRetezec)) With {.ReportName = chooser.SelectedReport}, qry)
