@@ -163,17 +163,17 @@ With nrd
 								' The procedure arguments are, in order: route, first day, last
 								' day, order, the PravaNaOkrsek string in quotes, and úkon. The
 								' meal-type variants below take no úkon.
-								strReportDataSrc = "spPlachtaKlientuTisk " & Trasa() & ", " & SQLDate(_prvniho) & ", " & SQLDate(_posledniho) & "," & CStr(pora) & ", '" & PravaNaOkrsek("", False) & "', " & CStr(Ukon) & ";"
+								strReportDataSrc = "spPlachtaKlientuTisk " & If(Trasa().HasValue, CStr(Trasa()), "NULL") & ", " & SQLDate(_prvniho) & ", " & SQLDate(_posledniho) & "," & CStr(pora) & ", '" & PravaNaOkrsek("", False) & "', " & CStr(Ukon) & ";"
 							ElseIf nrd.SelectedReport = "Prázdná plachta s řádky navíc" Then
-								strReportDataSrc = "spPlachtaKlientuTiskPlusPrazdneRadky " & Trasa() & ", " & SQLDate(_prvniho) & ", " & SQLDate(_posledniho) & "," & CStr(pora) & ", '" & PravaNaOkrsek("", False) & "', " & CStr(Ukon) & ";"
+								strReportDataSrc = "spPlachtaKlientuTiskPlusPrazdneRadky " & If(Trasa().HasValue, CStr(Trasa()), "NULL") & ", " & SQLDate(_prvniho) & ", " & SQLDate(_posledniho) & "," & CStr(pora) & ", '" & PravaNaOkrsek("", False) & "', " & CStr(Ukon) & ";"
 							ElseIf nrd.SelectedReport = "Plachta s typy obědů" Then
-								strReportDataSrc = "spPlachtaKlientuTypObedaTisk " & Trasa() & ", " & SQLDate(_prvniho) & ", " & SQLDate(_posledniho) & "," & CStr(pora) & ", '" & PravaNaOkrsek("", False) & "', " & CStr(Ukon) & ";"
+								strReportDataSrc = "spPlachtaKlientuTypObedaTisk " & If(Trasa().HasValue, CStr(Trasa()), "NULL") & ", " & SQLDate(_prvniho) & ", " & SQLDate(_posledniho) & "," & CStr(pora) & ", '" & PravaNaOkrsek("", False) & "', " & CStr(Ukon) & ";"
 							ElseIf nrd.SelectedReport = "Plachta s adresami" Then
-								strReportDataSrc = "spPlachtaKlientuTiskAdresy " & Trasa() & ", " & SQLDate(_prvniho) & ", " & SQLDate(_posledniho) & "," & CStr(pora) & ", '" & PravaNaOkrsek("", False) & "', " & CStr(Ukon) & ";"
+								strReportDataSrc = "spPlachtaKlientuTiskAdresy " & If(Trasa().HasValue, CStr(Trasa()), "NULL") & ", " & SQLDate(_prvniho) & ", " & SQLDate(_posledniho) & "," & CStr(pora) & ", '" & PravaNaOkrsek("", False) & "', " & CStr(Ukon) & ";"
 							End If
 							nadpis = Me.Text & " " & Udaj(Trasa(), "NAZEV", "TRASY")
 						Case Stravnici.Klienti_DleTypu
-							If nrd.SelectedReport = "Plachta" Or nrd.SelectedReport = "Prázdná plachta" Then
+							If nrd.SelectedReport = "Plachta" Or nrd.SelectedReport = "Prázdná plachta" Or nrd.SelectedReport = "Prázdná plachta s řádky navíc" Then
 								strReportDataSrc = "spPlachtaKlientuDleTypuTisk " & TypObeda() & ", " & SQLDate(_prvniho) & ", " & SQLDate(_posledniho) & "," & CStr(pora) & ", '" & PravaNaOkrsek("", False) & "';"
 							ElseIf nrd.SelectedReport = "Plachta s typy obědů" Then
 								strReportDataSrc = "spPlachtaKlientuTypObedaDleTypuTisk " & TypObeda() & ", " & SQLDate(_prvniho) & ", " & SQLDate(_posledniho) & "," & CStr(pora) & ", '" & PravaNaOkrsek("", False) & "';"
@@ -183,9 +183,9 @@ With nrd
 							nadpis = Me.Text & " " & Udaj(TypObeda(), "NAZEV", "CISOBEDA")
 						Case Stravnici.Pracovnici
 							nadpis = Me.Text
-							' Staff are offered only the plain sheets and the address sheet, so
-							' any other choice maps to the address procedure.
-							If nrd.SelectedReport = "Plachta" Or nrd.SelectedReport = "Prázdná plachta" Then
+							' Staff are offered the plain sheets, the sheet with extra rows and
+							' the address sheet; only the address sheet uses the address procedure.
+							If nrd.SelectedReport = "Plachta" Or nrd.SelectedReport = "Prázdná plachta" Or nrd.SelectedReport = "Prázdná plachta s řádky navíc" Then
 								strReportDataSrc = "spPlachtaPracovnikuTisk " & SQLDate(_prvniho) & ", " & SQLDate(_posledniho)
 							Else
 								strReportDataSrc = "spPlachtaPracovnikuTiskAdresy " & SQLDate(_prvniho) & ", " & SQLDate(_posledniho)
@@ -515,8 +515,14 @@ End With
             AddHandler mnuZrusitOznaceniClovekaPracovniDny.Click, AddressOf mnuZrusitOznaceniClovekaPracovniDny_Click
             AddHandler mnuOznacitDen.Click, AddressOf mnuOznacitDen_Click
             AddHandler mnuZrusitDen.Click, AddressOf mnuZrusitOznaceniDne_Click
+            AddHandler mnu.Closed, AddressOf mnu_Closed
             mnu.Show(sender, New System.Drawing.Point(e.X, e.Y))
         End If
+    End Sub
+
+    Private Sub mnu_Closed(ByVal sender As Object, ByVal e As ToolStripDropDownClosedEventArgs)
+        Dim m As ContextMenuStrip = CType(sender, ContextMenuStrip)
+        Me.BeginInvoke(New MethodInvoker(AddressOf m.Dispose))
     End Sub
 
     Public Sub mnuKartaKlienta_Click(ByVal sender As Object, ByVal e As EventArgs)
