@@ -293,6 +293,7 @@ Partial Friend Class frmPracovnik
             Case NameOf(tabNeodpracovano)
                 NatahniNeodprac()
         End Select
+        lastTab = SSTab1.SelectedTabPageIndex
     End Sub
 
     Private Sub _tentoPracovnik_PropertyChanged(sender As Object, e As System.ComponentModel.PropertyChangedEventArgs)
