@@ -166,7 +166,7 @@ Friend Class frmPrevodka
     '--------------------------------------------------
     Function VseOK() As Boolean
         'Kontrola - vyplněn datum
-        If txtDatum.Text = "" Then
+        If txtDatum.Text = "" OrElse Not IsDate(txtDatum.Text) Then
             ChyboveHlaseni("Datum převodky musí být zadáno!")
             txtDatum.Focus()
             VseOK = False
