@@ -192,6 +192,14 @@ Public Class frmQRUkony
 		Return True
 	End Function
 
+	Protected Overrides Function SaveData(Optional ByVal AndClose As Boolean = True) As Boolean
+		' The ticked tasks are stored once the QR code is saved and has its ID.
+		If Not MyBase.SaveData(False) Then Return False
+		SetUkony()
+		If AndClose Then Me.Close()
+		Return True
+	End Function
+
 	Private Sub SetUkony()
 		Dim ukony = GetOznacene()
 		Dim ids() As Integer? = ukony.Select(Function(f) f.U_ID).ToArray
