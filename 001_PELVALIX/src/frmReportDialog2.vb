@@ -819,7 +819,7 @@ Public Class frmReportDialog2
 
     Private Sub OblibenePridatToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OblibeneToolStripMenuItem.Click
         If selectedPolozka IsNot Nothing Then
-            If myKonfigurace.oblibenesestavy.Contains(Me.SelectedReport) = False Then myKonfigurace.oblibenesestavy.Add(Me.SelectedReport)
+            If myKonfigurace.oblibenesestavy.Contains(selectedPolozka.nazev) = False Then myKonfigurace.oblibenesestavy.Add(selectedPolozka.nazev)
             ' The whole tree is rebuilt. Focus goes back to myKonfigurace.zvolenasestava, the
             ' report saved at the last closing, not necessarily the one just changed.
             Me.RenderTree()
@@ -828,7 +828,7 @@ Public Class frmReportDialog2
 
     Private Sub OblibeneOdebratToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles OblibeneOdebratToolStripMenuItem.Click
         If selectedPolozka IsNot Nothing Then
-            If myKonfigurace.oblibenesestavy.Contains(Me.SelectedReport) Then myKonfigurace.oblibenesestavy.Remove(Me.SelectedReport)
+            If myKonfigurace.oblibenesestavy.Contains(selectedPolozka.nazev) Then myKonfigurace.oblibenesestavy.Remove(selectedPolozka.nazev)
             Me.RenderTree()
         End If
     End Sub
@@ -843,7 +843,7 @@ Public Class frmReportDialog2
                     Dim cellInfo As Object = New DevExpress.XtraTreeList.ViewInfo.TreeListCellToolTipInfo(info.Node, info.Column, Nothing)
                     Dim cellValue As Object = info.Node.Item(info.Column)
                     ' Cells holding Nothing get no tooltip.
-                    If TypeOf cellValue Is Boolean Then
+                    If TypeOf cellValue Is Boolean AndAlso CBool(cellValue) Then
                         Dim cellText As String
                         If JsemVCloudu = True Then
                             cellText = "Cloudová sestava."
