@@ -23,6 +23,8 @@ Public Class frmSchranka
     Private StartRowHandle As Integer = -1
     Private CurrentRowHandle As Integer = -1
 
+    Private Shared ReadOnly myTucnyFont As New Font("Segoe UI", 9, FontStyle.Bold)
+
     Public Sub New()
 
         ' This call is required by the designer.
@@ -171,7 +173,7 @@ Public Class frmSchranka
     Private Sub UlozLayoutDB()
 
         SaveLayout()
-        SaveDBConfigGridy(myContext, TypAgendy.MsgUdalosti, myKonfiguraceGridu, grdTabulkaView.FindFilterText)
+        SaveDBConfigGridy(myContext, TypAgendy.MsgUdalosti, myKonfiguraceGridu, myFiltr)
 
     End Sub
 
@@ -219,7 +221,7 @@ Public Class frmSchranka
 
         ' Unread events are shown in bold.
         If Not DirectCast(DirectCast(sender, DevExpress.XtraGrid.Views.Grid.GridView).GetRowCellValue(e.RowHandle, colPRECTENO), Boolean) Then
-            e.Appearance.Font = New Font("Segoe UI", 9, FontStyle.Bold)
+            e.Appearance.Font = myTucnyFont
         End If
 
     End Sub
