@@ -38,7 +38,7 @@ Partial Class frmSearchKlient2
 			bsVysledek.DataSource = myTable
 			Me.LookUpEdit1.Properties.SearchMode = DevExpress.XtraEditors.Controls.SearchMode.AutoComplete
 			Me.LookUpEdit1.Properties.AutoSearchColumnIndex = 1
-			LookUpEdit1.DataBindings.Add("EditValue", bsVysledek, myTable.Columns(0).ColumnName)
+			LookUpEdit1.DataBindings.Add("EditValue", bsVysledek, myTable.Columns(0).ColumnName, False, System.Windows.Forms.DataSourceUpdateMode.Never)
 			LookUpEdit1.Properties.DataSource = bsVysledek
 			LookUpEdit1.Properties.DisplayMember = myTable.Columns(1).ColumnName
 			LookUpEdit1.Properties.ValueMember = myTable.Columns(0).ColumnName
