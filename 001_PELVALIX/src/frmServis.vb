@@ -69,7 +69,7 @@ Public Class frmServis
 
     ''' <summary>
     ''' Turns the DataSource into a host name that Ping can use. "." and "(local)" become loopback,
-    ''' and everything from the first "\", ":" or "," is dropped, e.g. "srv\INST,1433" gives "srv".
+    ''' everything from the first "\" or "," and a protocol prefix up to ":" are dropped, e.g. "tcp:srv\INST,1433" gives "srv".
     ''' </summary>
     Private Function GetHostSQLServer() As String
         Dim server = myConnection.DataSource
@@ -83,7 +83,7 @@ Public Class frmServis
         End If
 
         If server.Contains(":") Then
-            server = Split(server, ":").First
+            server = Split(server, ":").Last
         End If
 
         If server.Contains(",") Then
@@ -114,7 +114,6 @@ Public Class frmServis
                 ' The gauge scale ends at 400 (MaxValue), so longer round trips are clamped, e.g.
                 ' 650 ms shows as 400.
                 grafRoundtripTime = If(reply.RoundtripTime < 400, reply.RoundtripTime, 400)
-                ArcScaleComponent.Value = grafRoundtripTime
             Catch ex As Exception
                 ChyboveHlaseni(ex.Message)
                 keepPinging = False
@@ -130,6 +129,8 @@ Public Class frmServis
             End Try
 
         End While
+
+        pinger.Dispose()
     End Sub
 
     Private Sub UpdatePing(latency)
