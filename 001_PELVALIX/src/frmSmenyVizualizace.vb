@@ -128,8 +128,9 @@ Public Class frmSmenyVizualizace
     End Sub
 
     ''' <summary>
-    ''' Merges the query result into dataCache and the storage. It only adds new rows and replaces
-    ''' changed ones. Entries for other dates or workers stay loaded, and FilterAppointment hides
+    ''' Merges the query result into dataCache and the storage. It adds new rows, replaces changed
+    ''' ones and drops rows of the queried worker (any for 0) overlapping the range that the query no longer
+    ''' returns. Entries for other dates or workers stay loaded, and FilterAppointment hides
     ''' the ones for other workers.
     ''' </summary>
     Private Sub CachujData(datumOd As DateTime, datumDo As DateTime, pracovnik As Integer)
@@ -137,20 +138,23 @@ Public Class frmSmenyVizualizace
         Dim addList As New List(Of Appointment)
         Dim modList As New List(Of Appointment)
         Dim removeList As New List(Of Appointment)
+        Dim loadedIds As New HashSet(Of SMENA_ID)
 
         For Each x In data
             ' The key pairs ID with TYP, so a shift and an absence with the same numeric ID do not
             ' collide. ID must not be null, because .Value throws on a null.
             Dim id As New SMENA_ID(x.ID.Value, x.TYP)
+            loadedIds.Add(id)
             If dataCache.ContainsKey(id) Then
                 '
                 ' pokud to tam je, zkontroluju, jestli to neni zmeneno
                 '
                 Dim cache = dataCache(id)
 
-                ' Only the dates and POPIS count as a change. A row that differs in any other
-                ' column keeps its old appointment.
+                ' Only the dates, POPIS and the worker count as a change. A row that differs in
+                ' any other column keeps its old appointment.
                 Dim somethingHasChanged = _
+                    cache.PRACOVNIK_ID <> x.PRACOVNIK_ID OrElse _
                     cache.DATUMOD <> x.DATUMOD OrElse _
                     cache.DATUMDO <> x.DATUMDO OrElse _
                     cache.POPIS <> x.POPIS
@@ -168,8 +172,25 @@ Public Class frmSmenyVizualizace
             End If
         Next
 
+        Dim removeIds As New List(Of SMENA_ID)
+        For Each kv In dataCache
+            Dim c = kv.Value
+            If Not loadedIds.Contains(kv.Key) AndAlso (pracovnik = 0 OrElse c.PRACOVNIK_ID = pracovnik) AndAlso c.DATUMOD < datumDo.Date.AddDays(1) AndAlso c.DATUMDO >= datumOd.Date Then
+                removeIds.Add(kv.Key)
+            End If
+        Next
+        For Each rid In removeIds
+            dataCache.Remove(rid)
+            Dim goneApt = SchedulerStorage1.Appointments.Items.Find(Function(f) CType(f.Id, SMENA_ID).Equals(rid))
+            If goneApt IsNot Nothing Then removeList.Add(goneApt)
+        Next
+
         ' Batching the changes lets the view redraw once, after EndUpdate.
         SchedulerStorage1.BeginUpdate()
+
+        For Each x In removeList
+            SchedulerStorage1.Appointments.Remove(x)
+        Next
 
         For Each x In modList
             ' Lookup relies on SMENA_ID.Equals comparing by value, the same equality the
