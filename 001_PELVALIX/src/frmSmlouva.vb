@@ -100,6 +100,7 @@ Friend Class frmSmlouva
         TypyRozhodnuti.Add(1, "Nadále poskytovat")
         TypyRozhodnuti.Add(2, "Omezit")
         TypyRozhodnuti.Add(3, "Rozšířit")
+        TypyRozhodnuti.Add(4, "Ukončit")
 
         PripojCombo(Me.cmbUkonceni, VsechnyDuvodyUkonceni, "id", "nazev", bsData, "UKONCENI")
         PripojCombo(Me.cmbTypPece, TypyRozhodnuti, "key", "value", bsData, "TYP")
@@ -373,6 +374,8 @@ Friend Class frmSmlouva
         popupMenu.Items.Add(popupMenuItem)
 
         AddHandler popupMenuItem.Click, AddressOf popupMenuKategoriUkonu_Click
+
+        AddHandler popupMenu.Closed, Sub(s, ev) Me.BeginInvoke(New MethodInvoker(AddressOf popupMenu.Dispose))
 
         ' The menu opens just under the button's lower left corner.
         popupMenu.Show(sender, New Point(0, sender.Height))
