@@ -7,7 +7,6 @@ Partial Class frmSmlouvaKonec
         'This call is required by the Windows Form Designer.
         InitializeComponent()
         IsInitializing = False
-        My.Forms.frmStart.Show()
     End Sub
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()> Protected Overloads Overrides Sub Dispose(ByVal Disposing As Boolean)
