@@ -401,13 +401,15 @@ Partial Friend Class frmStart
             report.SetDataSourceSQL("spUkonyPodleObci {0}, {1}", SQLDate(F.DatumOd), SQLDate(F.DatumDo))
             ZobrazReport(report, True)
         End If
+        F.Dispose()
     End Sub
     Private Sub PoOkrscíchToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PoOkrscíchToolStripMenuItem.Click
         ' Tisková sestava Úkony podle okrsků (varianta B)
         Try
-            ' Any exception from opening the form is swallowed without a message.
+            ' Any exception from opening the form is shown to the user as an error message.
             frmUkonyPoOkrscich.Show()
         Catch ex As Exception
+            ChyboveHlaseni(ex.Message)
         End Try
     End Sub
     Private Sub PoOkrscíchAKlientechToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PoOkrscíchAKlientechToolStripMenuItem.Click
