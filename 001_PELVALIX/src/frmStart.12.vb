@@ -44,7 +44,7 @@ Partial Class frmStart
             Dim FormaVyberu As New frmVyberZVicePolozek
 
             FormaVyberu.Seznam = Seznam
-            FormaVyberu.ShowDialog()
+            If FormaVyberu.ShowDialog() = System.Windows.Forms.DialogResult.Cancel Then Exit Sub
 
 
             Dim Report As New rptKombinace(FormaVyberu.VybraneAsSeznamNazvu)
