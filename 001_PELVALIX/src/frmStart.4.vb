@@ -321,7 +321,7 @@ Partial Friend Class frmStart
             Dim newEvents As List(Of SpMsgAlertResult) = GetContext(True).SpMsgAlert(jmenoUzivatele).ToList
 
             Dim countNewEvents As Integer = newEvents.Where(Function(crs) crs.PRECTENO <> True).Count
-            Dim countTodayEvents As Integer = newEvents.Where(Function(crt) crt.DATUM_UDALOSTI.Value.Date = Now.Date).Count
+            Dim countTodayEvents As Integer = newEvents.Where(Function(crt) crt.DATUM_UDALOSTI.HasValue AndAlso crt.DATUM_UDALOSTI.Value.Date = Now.Date).Count
 
             Dim messageText As String
             If countNewEvents = 0 Then
@@ -353,7 +353,7 @@ Partial Friend Class frmStart
             Next
 
             ' Only events from today onward that have NOTIFIKACE set are scheduled.
-            notifikacniUdalosti = newEvents.Where(Function(crw) crw.DATUM_UDALOSTI.Value >= Now.Date And crw.NOTIFIKACE IsNot Nothing).ToList
+            notifikacniUdalosti = newEvents.Where(Function(crw) crw.DATUM_UDALOSTI.HasValue AndAlso crw.DATUM_UDALOSTI.Value >= Now.Date AndAlso crw.NOTIFIKACE IsNot Nothing).ToList
             Call InitScheduler(notifikacniUdalosti)
 
         Catch ex As Exception
