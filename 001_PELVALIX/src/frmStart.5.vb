@@ -207,8 +207,10 @@ Partial Friend Class frmStart
 
                 End With
             Else
-                ' An existing appointment keeps its Start and End. Only its reminders are rebuilt
+                ' An existing appointment takes the event's current date. Its reminders are rebuilt
                 ' below, along with the subject and body.
+                appointment.Start = u.DATUM_UDALOSTI
+                appointment.End = appointment.Start.AddHours(1)
                 appointment.Reminders.Clear()
             End If
 
@@ -254,13 +256,13 @@ Partial Friend Class frmStart
 
     Private Sub ÚdržbaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ÚdržbaToolStripMenuItem.Click
         Try
-            ' The completion message below is shown whether or not the command raised an
-            ' exception, because the Catch is empty.
+            ' The completion message is shown only when the command finishes without an
+            ' exception.
             ExecuteActionCommand(myContext, "spUdrzba", True)
+            InformacniHlaseni("Údržba databáze byla provedena.")
         Catch ex As Exception
-
+            ChyboveHlaseni("Údržba databáze se nezdařila.")
         End Try
-        InformacniHlaseni("Údržba databáze byla provedena.")
 
     End Sub
 
@@ -556,6 +558,9 @@ Partial Friend Class frmStart
 
         ElseIf context.OKPs.Count = 0 Then
             ChyboveHlaseni("Nemohu zobrazit agendu 'Karty sociálních služeb', protože není nastaven OK-Poskytovatel. (viz nabídka Nastavení -> OK-Poskytovatel )")
+            Exit Sub
+        Else
+            ChyboveHlaseni("Nemohu zobrazit agendu 'Karty sociálních služeb', protože je nastaveno více OK-Poskytovatelů. (viz nabídka Nastavení -> OK-Poskytovatel )")
             Exit Sub
         End If
 
