@@ -34,6 +34,7 @@ Partial Friend Class frmStart
             Try
                 frmDlouho.Show()
             Catch ex As Exception
+                ChyboveHlaseni(ex.Message)
             End Try
         Else
             JePravoChyboveHlaseni(PravaEnum.Uctovani)
