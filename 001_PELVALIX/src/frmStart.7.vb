@@ -13,7 +13,7 @@ Partial Friend Class frmStart
     Private Sub GrafyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GrafyToolStripMenuItem.Click, toolGrafy.Click
         Dim db As New SqlDBDataSource
 
-        Dim f As New frmReportDialog2
+        Using f As New frmReportDialog2
 
         Dim okrsky As Dictionary(Of Integer, String) = VsechnyOkrsky.ToDictionary(Function(p) p.ID, Function(p) p.NAZEV)
         ' Add throws if VsechnyOkrsky already contains an ID of 0.
@@ -25,7 +25,7 @@ Partial Friend Class frmStart
         Dim Context As DataClasses2DataContext = GetContext()
         ' Null units are excluded. Distinct plus Order By yields each unit text once, in sorted
         ' order.
-        Dim unique As String() = (From u In Context.UKONs Where u.JEDNOTKA IsNot Nothing Order By u.JEDNOTKA Select u.JEDNOTKA Distinct).ToArray
+        Dim unique As String() = (From u In Context.UKONs Where u.JEDNOTKA IsNot Nothing Select u.JEDNOTKA Distinct Order By JEDNOTKA).ToArray
         ' Keys are positions 1 to n (ComboBoxData gives key 0 as an empty value). The queries use the Value text, never the key.
         Dim unique2 = New Dictionary(Of Integer, String)()
         For i As Integer = 0 To unique.Count - 1
@@ -269,6 +269,7 @@ Partial Friend Class frmStart
                 End Select
             End If
         End With
+        End Using
 
 
     End Sub
