@@ -392,11 +392,11 @@ Partial Class frmStart
     End Sub
 
     Private Sub NovinkyToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NovinkyToolStripMenuItem.Click
-        ' Any error from UkazNovinky is swallowed, and the click has no visible effect.
+        ' Any error from UkazNovinky is shown to the user as an error message.
         Try
             UkazNovinky()
         Catch ex As Exception
-
+            ChyboveHlaseni(ex.Message)
         End Try
 
     End Sub
