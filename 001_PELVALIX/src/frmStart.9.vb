@@ -432,7 +432,7 @@ Partial Friend Class frmStart
     Private Sub PokusSeAktualizovatAktualizator()
         Dim soubor As String = Path.Combine(My.Application.Info.DirectoryPath, "autoupdate.exe.tmp")
         Try
-            File.Copy(soubor, "autoupdate.exe", True)
+            File.Copy(soubor, Path.Combine(My.Application.Info.DirectoryPath, "autoupdate.exe"), True)
             File.Delete(soubor)
         Catch ex As Exception
 
