@@ -39,7 +39,9 @@ Public Class frmTSQLRunner
         Me.PripravSkripty()
         PripojitDB(connectionString)
         ' GetHostSQLServer reads SQLConnection, so it must run after PripojitDB has assigned it.
-        Me.host = Me.GetHostSQLServer
+        If Me.SQLConnection IsNot Nothing Then
+            Me.host = Me.GetHostSQLServer
+        End If
         Me.lblPingServer.Text = $"Latence k SQL serveru: ({Me.host})"
         Me.threadPing = New Threading.Thread(AddressOf Me.Pinguj)
         threadPing.Start()
@@ -134,6 +136,9 @@ Public Class frmTSQLRunner
     ''' keeps running.
     ''' </summary>
     Private Sub PripojitDB(connectionString As String)
+        If Me.SQLConnection IsNot Nothing Then
+            Me.SQLConnection.Dispose()
+        End If
         Me.SQLConnection = New SqlClient.SqlConnection(connectionString)
         Try
             Me.SQLConnection.Open()
@@ -154,6 +159,7 @@ Public Class frmTSQLRunner
                 Me.host = Me.GetHostSQLServer
             End SyncLock
         Catch ex As Exception
+            Me.SQLConnection.Dispose()
             Me.SQLConnection = Nothing
             Me.SQLRunner = Nothing
             Me.lblSqlStatus.Text = "Nepřipojeno. Viz popis chyby v konzoli."
@@ -215,6 +221,7 @@ Public Class frmTSQLRunner
         For Each tp As TabPage In Me.TabControl1.TabPages
             If Not tp.Equals(Me.tabMessages) Then
                 Me.TabControl1.TabPages.Remove(tp)
+                tp.Dispose()
             End If
         Next
     End Sub
@@ -464,10 +471,10 @@ rows desc")
     End Sub
 
     Private Function TimeToString(cas As TimeSpan) As String
-        If cas.Milliseconds <= 0 Then
+        If cas.TotalMilliseconds <= 0 Then
             Return "0s"
         End If
-        If cas.Hours >= 24 Then
+        If cas.TotalHours >= 24 Then
             Return cas.ToString
         End If
         ' Lists only the non-zero components. For example, 1 min 2.5 s gives "1min 2s 500ms".
@@ -500,7 +507,7 @@ rows desc")
             _host = Split(_host, "\").First
         End If
         If _host.Contains(":") Then
-            _host = Split(_host, ":").First
+            _host = Split(_host, ":").Last
         End If
         If _host.Contains(",") Then
             _host = Split(_host, ",").First
@@ -531,7 +538,7 @@ rows desc")
                 Dim reply As System.Net.NetworkInformation.PingReply = pingSender.Send(_host, 400)
                 ' Clamped to 400 because prgPing.Maximum is 400. A larger Value would throw when
                 ' set.
-                latence = If(reply.RoundtripTime < 400, reply.RoundtripTime, 400)
+                latence = If(reply.Status = System.Net.NetworkInformation.IPStatus.Success AndAlso reply.RoundtripTime < 400, reply.RoundtripTime, 400)
             Catch ex As Exception
                 ChyboveHlaseni(ex.Message)
                 ispingovat = False
