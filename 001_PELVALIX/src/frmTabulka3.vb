@@ -986,7 +986,7 @@ Public Class frmTabulka3
             ss = Replace(ss, "mm", Prvniho.ToString("MM"))
             ss = Replace(ss, "OC", myFaktura.OSCIS.ToString)
 
-            vs = Replace(vs, "OC", myFaktura.OKRSEK.ToString)
+            If ss.Contains("OK") Then ss = Replace(ss, "OK", NTS(Udaj(myFaktura.OKRSEK, "CISLO", "OKRSEK")))
 
             If myFaktura.Typ = "K" Then
                 If InStr(ss, "RA") > 0 Then ss = Replace(ss, "RA", NajdiRACislo(myFaktura.ID, 0, Prvniho, myContext).ToString)
