@@ -218,6 +218,8 @@ Public Class frmTestSobestacnost
                         If cmb.SelectedIndex = -1 OrElse CType(cmb.SelectedItem, clsProvedeni).ID = -1 Then
                             eprError.SetError(cmb, "Test musí být vyplněn.")
                             ok = False
+                        Else
+                            eprError.SetError(cmb, "")
                         End If
 
                     End If
@@ -232,6 +234,8 @@ Public Class frmTestSobestacnost
                         If cmb.SelectedIndex = -1 OrElse CType(cmb.SelectedItem, clsProvedeni).ID = -1 Then
                             eprError.SetError(cmb, "Test musí být vyplněn.")
                             ok = False
+                        Else
+                            eprError.SetError(cmb, "")
                         End If
 
                     End If
