@@ -141,7 +141,7 @@ Public Class frmUdalostUser
 
         bsOdbery.DataSource = odbery
         'nastaveni objektu nad odbery a uzivatelem na me
-        mujOdber = odbery.Where(Function(u) u.JMENO.ToLower = RealUser.ToLower).First
+        mujOdber = odbery.Where(Function(u) u.JMENO.ToLower = RealUser.ToLower).FirstOrDefault
         bsMyOdber.DataSource = mujOdber
     End Sub
 
