@@ -144,7 +144,7 @@ Friend Class frmUkony
         ' its default.
         If tatoEntita.ROZHODNUTIROZHODNUTI Is Nothing And RozhodnutiID > 0 Then
             tatoEntita.ROZHODNUTIROZHODNUTI = FindByID(Of ROZHODNUTI)(RozhodnutiID, myContext)
-            If tatoEntita.ID = 0 Then
+            If tatoEntita.ID = 0 AndAlso Not IsNothing(tatoEntita.ROZHODNUTIROZHODNUTI.KLIENTKLIENT) Then
                 tatoEntita.VYCHOZI_PECOVATELKA = tatoEntita.ROZHODNUTIROZHODNUTI.KLIENTKLIENT.PECOVATELKA
             End If
         End If
