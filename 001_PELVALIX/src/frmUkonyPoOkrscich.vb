@@ -13,9 +13,12 @@ Friend Class frmUkonyPoOkrscich
   End Sub
 
   Function VseOK() As Boolean
-    ' Only checks that both fields are filled, not that they hold valid dates.
+    ' Checks that both fields are filled and hold valid dates.
     If txtOD.Text = "" Or txtDo.Text = "" Then
       ChyboveHlaseni("Oba datumy musejí být zadány!")
+      VseOK = False
+    ElseIf Not IsDate(txtOD.Text) Or Not IsDate(txtDo.Text) Then
+      ChyboveHlaseni("Zadané datumy nejsou platné!")
       VseOK = False
     Else
       VseOK = True
@@ -47,6 +50,7 @@ Friend Class frmUkonyPoOkrscich
             ' ShowDialog blocks, so the hand-entered data is saved before the summary report is
             ' built.
             .ShowDialog()
+            .Dispose()
           End With
         Else
           ' Without manual entry, the statistics entered earlier are cleared before the summary
