@@ -166,11 +166,11 @@ Public Class frmVizualizaceKlient
 
 
   ''' <summary>
-  ''' A day count change alone does not reload.
+  ''' A day count change alone also reloads, as it can widen the visible days into another month.
   ''' </summary>
   Private Sub Filtr_PropertyChanged(ByVal sender As Object, ByVal e As PropertyChangedEventArgs) Handles filtr.PropertyChanged
     Select Case e.PropertyName
-      Case "SchedulerStartDate", "SchedulerViewType", "Klient"
+      Case "SchedulerStartDate", "SchedulerViewType", "SchedulerDayCount", "Klient"
         NactiData()
     End Select
   End Sub
