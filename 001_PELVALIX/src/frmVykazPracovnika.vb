@@ -418,12 +418,16 @@ Public Class frmVykazPracovnika
                 Dim objektInfo As GridHitInfo = view.CalcHitInfo(e.ControlMousePosition)
 
                 If objektInfo.HitTest = GridHitTest.RowCell AndAlso objektInfo.Column.FieldName = "VZDALENOST" Then
-                    Dim hodnota As Double = Me.grdTabulkaView.GetRowCellValue(objektInfo.RowHandle, objektInfo.Column.FieldName)
+                    Dim hodnotaObj As Object = Me.grdTabulkaView.GetRowCellValue(objektInfo.RowHandle, objektInfo.Column.FieldName)
 
-                    'VYFORMOVANÉ TOOLTIP 2
-                    Dim toolTipInfo As ToolTipControlInfo = CreateToolTipVzdalenost(hodnota)
-                    If toolTipInfo IsNot Nothing Then
-                        e.Info = toolTipInfo
+                    If hodnotaObj IsNot Nothing AndAlso Not IsDBNull(hodnotaObj) Then
+                        Dim hodnota As Double = hodnotaObj
+
+                        'VYFORMOVANÉ TOOLTIP 2
+                        Dim toolTipInfo As ToolTipControlInfo = CreateToolTipVzdalenost(hodnota)
+                        If toolTipInfo IsNot Nothing Then
+                            e.Info = toolTipInfo
+                        End If
                     End If
                 End If
             End If
