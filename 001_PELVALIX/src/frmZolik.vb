@@ -184,6 +184,7 @@ Public Class frmZolik
 
                 Case ZolikRezimEnum.Klientsky
                     zObjednavka = Me.cmbUkon.SelectedItem
+                    If zObjednavka Is Nothing Then Me.DialogResult = DialogResult.None : Exit Sub
                     ' The barcode is rewritten to database, client and task, e.g. client 12 and
                     ' task 345 give "name|K12|U345".
                     Me.Zolik.BC_BARDATA = String.Format("{0}|K{1}|U{2}", GlobaldbName, Me.Zolik.myKlientID, zObjednavka.ID)
@@ -193,6 +194,7 @@ Public Class frmZolik
                 Case ZolikRezimEnum.Univerzalni
                     zObjednavka = Me.cmbUkon.SelectedItem
                     zKlient = Me.cmbKlient.SelectedItem
+                    If zKlient Is Nothing OrElse zObjednavka Is Nothing Then Me.DialogResult = DialogResult.None : Exit Sub
                     Me.Zolik.BC_BARDATA = String.Format("{0}|K{1}|U{2}", GlobaldbName, zKlient.ID, zObjednavka.ID)
                     SaveToDB(myContext, True, False)
                     ResetAll()
