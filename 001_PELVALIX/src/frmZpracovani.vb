@@ -120,11 +120,21 @@ Public Class frmZpracovani
                 If TentoZacatek.myUkon.Hodinovy Then
                     ZpracujPar(TentoZacatek, TentoKonec, Me.Rounding, myContext, myUserSettings)
                 Else
-                    ' The count box must hold a number, because CDec raises an exception
-                    ' otherwise.
+                    ' The count box must hold a number; otherwise nothing is saved and the
+                    ' dialog stays open.
+                    If Not IsNumeric(txtPocetUkonu.Text) Then
+                        Me.DialogResult = DialogResult.None
+                        txtPocetUkonu.Focus()
+                        Return
+                    End If
                     ZpracujParNecas(TentoZacatek, TentoKonec, CDec(txtPocetUkonu.Text), myContext, myUserSettings)
                 End If
             Case frmZpracovani.StatusyEnum.Ukon_Sirotekx
+                If Not IsNumeric(txtPocetSirotek.Text) Then
+                    Me.DialogResult = DialogResult.None
+                    txtPocetSirotek.Focus()
+                    Return
+                End If
                 ZpracujSirotka(TentoZacatek, CDec(txtPocetSirotek.Text), myContext, myUserSettings, False)
         End Select
     End Sub
