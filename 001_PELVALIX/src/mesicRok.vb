@@ -16,12 +16,13 @@ Public Class mesicRok
             ' Nothing for a DateTime is DateTime.MinValue, so that value leaves the selection as
             ' it is.
             If Not value = Nothing Then
+                ' A year outside the spinner's 1980–2030 range throws on the next line, before
+                ' anything is stored.
+                upDownRok.Value = Year(value)
                 dat.Mesic = Month(value)
                 dat.Rok = Year(value)
-                ' Combo index equals the month number because index 0 holds the placeholder. A
-                ' year outside the spinner's 1980–2030 range throws on the next line.
+                ' Combo index equals the month number because index 0 holds the placeholder.
                 cmbMesic.SelectedIndex = dat.Mesic
-                upDownRok.Value = dat.Rok
 
             End If
 
@@ -47,9 +48,10 @@ Public Class mesicRok
 #Region "eventhanlers"
 
     Private Sub cmbMesic_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles cmbMesic.SelectedIndexChanged
-        ' Choosing the placeholder stores month 0; prvniho then gives 1 December of the previous
-        ' year and posledniho throws in DaysInMonth.
-        dat.Mesic = cmbMesic.SelectedIndex
+        ' Choosing the placeholder keeps the previously chosen month.
+        If cmbMesic.SelectedIndex > 0 Then
+            dat.Mesic = cmbMesic.SelectedIndex
+        End If
     End Sub
 
     Private Sub upDownRok_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles upDownRok.ValueChanged
