@@ -341,10 +341,10 @@ Partial Module mod9
 			For Each info As MemberInfo In propInfos
 				If info.MemberType = MemberTypes.Property Then
 					Dim pi As PropertyInfo = TryCast(info, PropertyInfo)
-					dataTabled.Columns.Add(pi.Name, pi.PropertyType)
+					dataTabled.Columns.Add(pi.Name, If(System.Nullable.GetUnderlyingType(pi.PropertyType), pi.PropertyType))
 				ElseIf info.MemberType = MemberTypes.Field Then
 					Dim fi As FieldInfo = TryCast(info, FieldInfo)
-					dataTabled.Columns.Add(fi.Name, fi.FieldType)
+					dataTabled.Columns.Add(fi.Name, If(System.Nullable.GetUnderlyingType(fi.FieldType), fi.FieldType))
 				End If
 			Next
 
