@@ -51,6 +51,7 @@ Partial Public Module mod9
             MyCon = "Connect Timeout=10;Data Source=" & servername & ";Initial Catalog='" & dbname & "';Persist Security Info=True;User ID=" & Trim(username) & ";Password=" & password & ";"
         End If
 
+        If myConnection IsNot Nothing Then myConnection.Close()
         myConnection = New SqlConnection(MyCon)
         Try
             myConnection.Open()
