@@ -152,6 +152,7 @@ Partial Public Module mod9
             ' the list.
             Combo.DataBindings.Add("Text", DataSource, DataField)
         Catch ex As Exception
+            MsgBox(ex.ToString)
         End Try
 
     End Sub
@@ -192,7 +193,7 @@ Partial Public Module mod9
         combo.DataBindings.Clear()
         If IsNothing(comboListSource) = False Then
             Try
-                combo.DataBindings.Add("EditValue", DataSource, "NOTIFIKACE")
+                combo.DataBindings.Add("EditValue", DataSource, DataField)
                 combo.Properties.DataSource = bind
                 combo.Properties.ValueMember = ValueMember
                 combo.Properties.DisplayMember = DisplayMember
@@ -224,9 +225,10 @@ Partial Public Module mod9
         End If
         Dim mySerializer As XmlSerializer = New XmlSerializer(obj.GetType)
         ' StreamWriter overwrites any existing file of the same name in the application directory.
-        Dim myWriter As StreamWriter = New StreamWriter(My.Application.Info.DirectoryPath & "\" & Prefix & ".xml")
-        mySerializer.Serialize(myWriter, obj)
-        myWriter.Close()
+        Using myWriter As StreamWriter = New StreamWriter(My.Application.Info.DirectoryPath & "\" & Prefix & ".xml")
+            mySerializer.Serialize(myWriter, obj)
+            myWriter.Close()
+        End Using
     End Sub
 
     Sub ObjectToXML(ByVal obj As Object, ByVal myFile As IO.FileInfo)
@@ -237,14 +239,16 @@ Partial Public Module mod9
             End Try
             Exit Sub
         End If
-        ' Write errors are swallowed, so the caller cannot tell whether the file was saved.
+        ' Write errors are reported, so the user knows that the file was not saved.
         Try
             Dim mySerializer As XmlSerializer = New XmlSerializer(obj.GetType)
-            Dim myWriter As StreamWriter = New StreamWriter(myFile.FullName)
-            mySerializer.Serialize(myWriter, obj)
-            myWriter.Close()
+            Using myWriter As StreamWriter = New StreamWriter(myFile.FullName)
+                mySerializer.Serialize(myWriter, obj)
+                myWriter.Close()
+            End Using
         Catch ex As Exception
             'pro podporu - chyba zapisu xml
+            ChyboveHlaseni(ex.Message)
         End Try
 
     End Sub
@@ -252,7 +256,7 @@ Partial Public Module mod9
         ' objtype must match the type that was saved. A missing file or mismatched XML returns
         ' Nothing.
         Dim mySerializer As XmlSerializer = New XmlSerializer(objtype)
-        Dim myReader As StreamReader
+        Dim myReader As StreamReader = Nothing
         Try
             myReader = New StreamReader(My.Application.Info.DirectoryPath & "\" & Prefix & ".xml")
             Dim obj As Object = mySerializer.Deserialize(myReader)
@@ -260,6 +264,8 @@ Partial Public Module mod9
             Return obj
         Catch ex As Exception
             Return Nothing
+        Finally
+            If myReader IsNot Nothing Then myReader.Close()
         End Try
     End Function
     Public Function ZipIt(ByVal SourceDir As String, ByVal ArchiveName As String, ByVal FilesWildCard As String) As Boolean
@@ -273,26 +279,31 @@ Partial Public Module mod9
         ' Set before the first PutNextEntry so that every entry is encrypted with it.
         strmZipOuputStream.Password = "ZIP_PASSWORD_PLACEHOLDER"
 
-        For Each Filename As String In SourceFiles
-            Dim objFileInfo As New System.IO.FileInfo(Filename)
-            Dim objFileStream As IO.FileStream = System.IO.File.OpenRead(Filename)
+        Try
+            For Each Filename As String In SourceFiles
+                Dim objFileInfo As New System.IO.FileInfo(Filename)
+                Using objFileStream As IO.FileStream = System.IO.File.OpenRead(Filename)
 
-            ' VB array bounds are upper indexes, so a 100-byte file gives buffer(99), which holds
-            ' 100 bytes. An empty file gives an empty array.
-            Dim intBufferSize As Integer = objFileStream.Length - 1
-            Dim buffer(intBufferSize) As Byte
-            objFileStream.Read(buffer, 0, buffer.Length)
+                    ' VB array bounds are upper indexes, so a 100-byte file gives buffer(99), which holds
+                    ' 100 bytes. An empty file gives an empty array.
+                    Dim intBufferSize As Integer = objFileStream.Length - 1
+                    Dim buffer(intBufferSize) As Byte
+                    objFileStream.Read(buffer, 0, buffer.Length)
 
-            Dim objZipEntry As New ICSharpCode.SharpZipLib.Zip.ZipEntry(objFileInfo.Name)
-            objZipEntry.DateTime = DateTime.Now
-            ' Size is set before PutNextEntry, while the stream is still open to read its length.
-            objZipEntry.Size = objFileStream.Length()
-            objFileStream.Close()
-            strmZipOuputStream.PutNextEntry(objZipEntry)
-            strmZipOuputStream.Write(buffer, 0, buffer.Length)
-        Next
-        strmZipOuputStream.Finish()
-        strmZipOuputStream.Close()
+                    Dim objZipEntry As New ICSharpCode.SharpZipLib.Zip.ZipEntry(objFileInfo.Name)
+                    objZipEntry.DateTime = DateTime.Now
+                    ' Size is set before PutNextEntry, while the stream is still open to read its length.
+                    objZipEntry.Size = objFileStream.Length()
+                    objFileStream.Close()
+                    strmZipOuputStream.PutNextEntry(objZipEntry)
+                    strmZipOuputStream.Write(buffer, 0, buffer.Length)
+                End Using
+            Next
+            strmZipOuputStream.Finish()
+        Finally
+            strmZipOuputStream.Close()
+        End Try
+        Return True
     End Function
     <System.Runtime.CompilerServices.Extension>
     Function Prvniho(ByVal DAtum As Date) As Date
