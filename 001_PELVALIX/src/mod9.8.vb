@@ -181,7 +181,7 @@ Partial Public Module mod9
             ' 0 needs no restore.
             If dbgData.Rows.Count > firstIndex And firstIndex > 0 Then dbgData.FirstDisplayedCell = dbgData.Rows(firstIndex).Cells(1)
             Try
-                dbgData.FirstDisplayedScrollingColumnIndex = xPosition + 1
+                dbgData.FirstDisplayedScrollingColumnIndex = xPosition
             Catch ex As Exception
 
             End Try
@@ -298,7 +298,7 @@ Partial Public Module mod9
             ' The fields are joined with "|" and closed with "konec", then sent as UTF-8 Base64. A
             ' field that contains "|" shifts all later fields. The minor version is padded to
             ' three digits, so version 3.7 is sent as 3.007.
-            Dim soubor As String = "http://www.vyvojar-podpora.example/reklama.php?version=" & System.Reflection.Assembly.GetExecutingAssembly.GetName.Version.Major & "." & System.Reflection.Assembly.GetExecutingAssembly.GetName.Version.Minor.ToString("000") & "&info=" & Convert.ToBase64String(System.Text.Encoding.UTF8.GetBytes(info))
+            Dim soubor As String = "http://www.vyvojar-podpora.example/reklama.php?version=" & System.Reflection.Assembly.GetExecutingAssembly.GetName.Version.Major & "." & System.Reflection.Assembly.GetExecutingAssembly.GetName.Version.Minor.ToString("000") & "&info=" & Uri.EscapeDataString(Convert.ToBase64String(System.Text.Encoding.UTF8.GetBytes(info)))
             Return modInet.DownloadFile(soubor)
         Catch ex As Exception
             Return ""
@@ -311,7 +311,7 @@ Partial Public Module mod9
     Public Function NahrajReklamuKraj(ByVal NazevFirmy As String, ByVal PocetKlientu As Integer, ByVal Mesto As String, ByVal Kraj As String) As String
 
         Dim info As String = NazevFirmy & "|" & PocetKlientu & "|" & Mesto & "|" & Kraj
-        Dim soubor As String = "http://www.vyvojar-podpora.example/reklama_kraje.php?version=" & System.Reflection.Assembly.GetExecutingAssembly.GetName.Version.Major & "." & System.Reflection.Assembly.GetExecutingAssembly.GetName.Version.Minor.ToString("000") & "&info=" & Convert.ToBase64String(System.Text.Encoding.UTF8.GetBytes(info))
+        Dim soubor As String = "http://www.vyvojar-podpora.example/reklama_kraje.php?version=" & System.Reflection.Assembly.GetExecutingAssembly.GetName.Version.Major & "." & System.Reflection.Assembly.GetExecutingAssembly.GetName.Version.Minor.ToString("000") & "&info=" & Uri.EscapeDataString(Convert.ToBase64String(System.Text.Encoding.UTF8.GetBytes(info)))
         Return modInet.DownloadFile(soubor)
 
     End Function
