@@ -135,12 +135,12 @@ Partial Module mod9
         With lblCelkem
             If SelectedReportName.Contains("adresa") Then
                 .Height = 0.1965
-                .Left = 2.2 + (PocetDnu - 1) * 7.8 / PocetDnu
+                .Left = 2.2 + PocetDnu * 7.8 / PocetDnu
                 .Width = 10.4333 - .Left
                 .Top = 0.2951
             Else
                 .Height = 0.1965
-                .Left = 1.575 + (PocetDnu - 1) * 8.2688 / PocetDnu
+                .Left = 1.575 + PocetDnu * 8.2688 / PocetDnu
                 .Width = 10.4333 - .Left
                 .Top = 0.2951
             End If
@@ -157,12 +157,12 @@ Partial Module mod9
         With txtDenCelkem
             If SelectedReportName.Contains("adresa") Then
                 .Height = 0.1965
-                .Left = 2.2 + (PocetDnu - 1) * 7.8 / PocetDnu
+                .Left = 2.2 + PocetDnu * 7.8 / PocetDnu
                 .Width = 10.4333 - .Left
                 .Top = 0
             Else
                 .Height = 0.1965
-                .Left = 1.575 + (PocetDnu - 1) * 8.2688 / PocetDnu
+                .Left = 1.575 + PocetDnu * 8.2688 / PocetDnu
                 .Width = 10.4333 - .Left
                 .Top = 0
             End If
@@ -185,12 +185,12 @@ Partial Module mod9
             If SelectedReportName.Contains("adresa") Then
                 .Height = 0.1965
                 .Top = 0
-                .Left = 2.2 + (PocetDnu - 1) * 7.8 / PocetDnu
+                .Left = 2.2 + PocetDnu * 7.8 / PocetDnu
                 .Width = 10.4333 - .Left
             Else
                 .Height = 0.1965
                 .Top = 0
-                .Left = 1.575 + (PocetDnu - 1) * 8.2688 / PocetDnu
+                .Left = 1.575 + PocetDnu * 8.2688 / PocetDnu
                 .Width = 10.4333 - .Left
             End If
             .VerticalAlignment = VerticalTextAlignment.Middle
@@ -289,7 +289,7 @@ Partial Module mod9
         With lblCelkem
             .Style = "font-weight: bold"
             .Height = 0.1965
-            .Left = 1.575 + (PocetDnu - 1) * 8.2688 / PocetDnu
+            .Left = 1.575 + PocetDnu * 8.2688 / PocetDnu
             .Width = 10.4333 - .Left
             .Top = 0.2951
             .VerticalAlignment = VerticalTextAlignment.Middle
@@ -302,7 +302,7 @@ Partial Module mod9
         Dim txtDenCelkem As New TextBox With {.Name = "txtDen" & d}
         With txtDenCelkem
             .Height = 0.1965
-            .Left = 1.575 + (PocetDnu - 1) * 8.2688 / PocetDnu
+            .Left = 1.575 + PocetDnu * 8.2688 / PocetDnu
             .Width = 10.4333 - .Left
             .Top = 0
             .VerticalAlignment = VerticalTextAlignment.Middle
@@ -318,7 +318,7 @@ Partial Module mod9
         With txtDenCelkem
             .Height = 0.1965
             .Top = 0
-            .Left = 1.575 + (PocetDnu - 1) * 8.2688 / PocetDnu
+            .Left = 1.575 + PocetDnu * 8.2688 / PocetDnu
             .Width = 10.4333 - .Left
             .VerticalAlignment = VerticalTextAlignment.Middle
             .Border.RightStyle = BorderLineStyle.Solid
