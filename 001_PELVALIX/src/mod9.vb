@@ -13,8 +13,8 @@ Public MustInherit Class Cache
 	Protected MustOverride Function LoadCheckSumOnly() As CheckSumList
 
 	''' <summary>
-	''' The object is kept with its checksum reset to 0. The next read reloads only if the server
-	''' checksum is not 0.
+	''' The object is kept with its checksum reset to 0 and its list cleared. The next read always
+	''' reloads.
 	''' </summary>
 	Public Sub ClearCache()
 		If CheckSumData IsNot Nothing Then
@@ -33,7 +33,7 @@ Public MustInherit Class Cache
 	''' checksum query.
 	''' </summary>
 	Protected Sub CheckAndLoad()
-		If CheckSumData Is Nothing Then
+		If CheckSumData Is Nothing OrElse CheckSumData.LIST Is Nothing Then
 			CheckSumData = LoadCheckSumData()
 		Else
 			' Any difference triggers a reload, not only an increase.
