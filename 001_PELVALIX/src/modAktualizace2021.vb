@@ -54,14 +54,18 @@ Module modAktualizace2021
         Try
             Dim byKey() As Byte = System.Text.Encoding.UTF8.GetBytes(Left(strEncrKey, 8))
             Dim inputByteArray() As Byte = Encoding.UTF8.GetBytes(strText)
-            Dim des As New DESCryptoServiceProvider()
-            Dim ms As New MemoryStream()
-            Dim cs As New CryptoStream(ms, des.CreateEncryptor(byKey, IV), CryptoStreamMode.Write)
-            cs.Write(inputByteArray, 0, inputByteArray.Length)
-            cs.FlushFinalBlock()
-            Return Convert.ToBase64String(ms.ToArray())
+            Using des As New DESCryptoServiceProvider()
+                Using enc As ICryptoTransform = des.CreateEncryptor(byKey, IV)
+                    Dim ms As New MemoryStream()
+                    Using cs As New CryptoStream(ms, enc, CryptoStreamMode.Write)
+                        cs.Write(inputByteArray, 0, inputByteArray.Length)
+                        cs.FlushFinalBlock()
+                        Return Convert.ToBase64String(ms.ToArray())
+                    End Using
+                End Using
+            End Using
         Catch ex As Exception
-            Return ex.Message
+            Throw
         End Try
     End Function
 End Module
