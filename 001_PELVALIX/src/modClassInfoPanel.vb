@@ -290,13 +290,13 @@ Public Class InfoPanelKlientNarozeniny
         Dim den = (From k In DB.KLIENTs Where k.ID = ID Select k.NAROZENDNE).FirstOrDefault
         If den.HasValue Then
             ' The day is clamped to the month length, so a 29 February birthday counts as the 28th
-            ' in non-leap years. AddYears below keeps that day.
+            ' in non-leap years. The date in the next year is clamped to that year's month length.
             Dim datum As New Date(Today.Year, den.Value.Month, Math.Min(den.Value.Day, Date.DaysInMonth(Today.Year, den.Value.Month)))
             Dim timeSpan As TimeSpan = datum - Today
             ' Today carries no time part, so Days is a whole count. A date before today is pushed
             ' one year ahead.
             If timeSpan.Days < 0 Then
-                timeSpan = datum.AddYears(1) - Today
+                timeSpan = New Date(Today.Year + 1, den.Value.Month, Math.Min(den.Value.Day, Date.DaysInMonth(Today.Year + 1, den.Value.Month))) - Today
             End If
 
             If timeSpan.Days = 0 Then
