@@ -26,7 +26,7 @@ Public Class frmAdresyKanonizace
                 Dim psc_i As Integer = 0
                 ' A PSC that is not a number leaves psc_i at 0, so it is reported below as an
                 ' unfilled address.
-                Integer.TryParse(klient.PSC, psc_i)
+                Integer.TryParse(Replace(klient.PSC, " ", ""), psc_i)
 
                 If String.IsNullOrWhiteSpace(klient.MESTO) Or String.IsNullOrWhiteSpace(klient.ULICE) Or psc_i = 0 Then
                     Invoke(KonzoleTextDelegate, "Nevyplněná adresa", KonzoleTextTyp.SYSTEM)
