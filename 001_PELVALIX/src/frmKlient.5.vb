@@ -124,8 +124,8 @@ Partial Class frmKlient
         Dim adrULICE = tatoEntita.ULICE
         Dim strPSC = tatoEntita.PSC
         Dim adrPSC As Integer = 0
-        ' A postcode that does not parse, for example one containing a space, is passed on as 0.
-        Int32.TryParse(strPSC, adrPSC)
+        ' A postcode that does not parse is passed on as 0. Spaces are removed first.
+        Int32.TryParse(Replace(strPSC, " ", ""), adrPSC)
         Dim zadanaADRESA = validace.FindORP(adrMESTO, adrULICE, adrPSC)
 
         ' The warning is shown, but the empty result is still returned. Callers stop on it, so the
