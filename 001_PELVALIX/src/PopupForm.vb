@@ -109,7 +109,7 @@ Public Class PopupForm
 
     Private Sub UlozLayoutDB()
         SaveLayout()
-        SaveDBConfigGridyPopupForm(DB, UserName, agenda, myKonfiguraceGridu, grdTabulkaView.FindFilterText)
+        SaveDBConfigGridyPopupForm(DB, UserName, agenda, myKonfiguraceGridu, myFiltr)
     End Sub
 
     Private Sub LoadLayout(Optional ByVal invisibleSloupce As String() = Nothing)
