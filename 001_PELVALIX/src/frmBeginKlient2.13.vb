@@ -58,7 +58,7 @@ Partial Public Class frmBeginKlient2
                 'Seznam současného klienta pro fakturu
                 Dim curKlientID = FindKlient(itemKlient.ID, myContext)
                 faktura.ID = curKlientID.ID
-                faktura.OSCIS = curKlientID.OSCIS
+                faktura.OSCIS = If(curKlientID.OSCIS.HasValue, curKlientID.OSCIS.ToString, "")
                 faktura.RODNE = curKlientID.RODNE
                 faktura.OKRSEK = curKlientID.OKRSEK
                 ' IIf evaluates both branches and returns Object. A client without TRASAVS gets
@@ -170,7 +170,7 @@ Partial Public Class frmBeginKlient2
                 'Seznam současného klienta pro fakturu
                 Dim curKlientID As KLIENT = FindKlient(itemKlient.ID, myContext)
                 faktura.ID = curKlientID.ID
-                faktura.OSCIS = curKlientID.OSCIS
+                faktura.OSCIS = If(curKlientID.OSCIS.HasValue, curKlientID.OSCIS.ToString, "")
                 faktura.RODNE = curKlientID.RODNE
                 faktura.OKRSEK = curKlientID.OKRSEK
                 faktura.IDTRASY = IIf(curKlientID.TRASAVS.HasValue = True, curKlientID.TRASAVS, 0)
@@ -243,7 +243,7 @@ Partial Public Class frmBeginKlient2
                 'Seznam současného klienta pro fakturu
                 Dim curKlientID As KLIENT = FindKlient(itemKlient.ID, myContext)
                 faktura.ID = curKlientID.ID
-                faktura.OSCIS = curKlientID.OSCIS
+                faktura.OSCIS = If(curKlientID.OSCIS.HasValue, curKlientID.OSCIS.ToString, "")
                 faktura.RODNE = curKlientID.RODNE
                 faktura.OKRSEK = curKlientID.OKRSEK
                 faktura.IDTRASY = IIf(curKlientID.TRASAVS.HasValue = True, curKlientID.TRASAVS, 0)
@@ -317,7 +317,7 @@ Partial Public Class frmBeginKlient2
                 'Seznam současného klienta pro fakturu
                 Dim curKlientID As KLIENT = FindKlient(itemKlient.ID, myContext)
                 faktura.ID = curKlientID.ID
-                faktura.OSCIS = curKlientID.OSCIS
+                faktura.OSCIS = If(curKlientID.OSCIS.HasValue, curKlientID.OSCIS.ToString, "")
                 faktura.RODNE = curKlientID.RODNE
                 faktura.OKRSEK = curKlientID.OKRSEK
                 faktura.IDTRASY = IIf(curKlientID.TRASAVS.HasValue = True, curKlientID.TRASAVS, 0)
