@@ -83,9 +83,8 @@ Partial Public Class rptSlozenkyA2
             End Try
         Else
             VS = ReplaceVSSS(myuserSettings.csvsslozenka)
-            ' Right-aligns into the ten boxes. A result longer than ten characters makes Space
-            ' throw, and this line is outside the Try.
-            VS = Space(10 - Len(VS)) & VS
+            ' Right-aligns into the ten boxes. A result longer than ten characters gets no padding.
+            VS = Space(Math.Max(0, 10 - Len(VS))) & VS
             Try
                 CType(Me.Sections("Detail").Controls.Item("txtxVS"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = VS
                 For I = 1 To 10
@@ -97,7 +96,7 @@ Partial Public Class rptSlozenkyA2
             ' The specific symbol is filled only in template mode, and only when enabled.
             If txt3 <> "0" Then
                 SS = ReplaceVSSS(myuserSettings.csssslozenka)
-                SS = Space(10 - Len(SS)) & SS
+                SS = Space(Math.Max(0, 10 - Len(SS))) & SS
                 Try
                     CType(Me.Sections("Detail").Controls.Item("txtxSS"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = SS
                     For I = 1 To 10
