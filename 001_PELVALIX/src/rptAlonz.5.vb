@@ -46,7 +46,7 @@ Partial Public Class rptAlonz
                 retval = ReplaceVSSS(myUserSettings.csvsslozenka)
                 ' Left-padding with spaces right-aligns the number in the ten digit boxes. The
                 ' leading boxes stay blank.
-                retval = Space(10 - Len(retval)) & retval
+                retval = Space(Math.Max(0, 10 - Len(retval))) & retval
                 Try
                     CType(Me.Sections("Detail").Controls("txtxVS"), TextBox).Text = retval
                     x = 1
@@ -60,7 +60,7 @@ Partial Public Class rptAlonz
                 ' setting is not "0".
                 If _usesSS <> "0" Then
                     retvalss = ReplaceVSSS(myUserSettings.csssslozenka)
-                    retvalss = Space(10 - Len(retvalss)) & retvalss
+                    retvalss = Space(Math.Max(0, 10 - Len(retvalss))) & retvalss
                     Try
                         CType(Me.Sections("Detail").Controls("txtxSS"), TextBox).Text = retvalss
                         x = 1
