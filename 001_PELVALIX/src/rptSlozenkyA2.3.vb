@@ -12,6 +12,7 @@ Partial Public Class rptSlozenkyA2
         Try
             ' "yyyy" must be replaced before "yy", or each half of it would become a two-digit
             ' year. MESICROK holds month then year, so "0324" gives yyyy 2024, yy 24 and mm 03.
+            vstup = Replace(vstup, "T", ChrW(1))
             vstup = Replace(vstup, "yyyy", Format(2000 + CInt(Strings.Right(Fields("MESICROK").Value.ToString, 2)), "0000"))
             vstup = Replace(vstup, "yy", Format(CInt(Strings.Right(Fields("MESICROK").Value.ToString, 2)), "00"))
             vstup = Replace(vstup, "mm", Format(CInt(Strings.Left(Fields("MESICROK").Value.ToString, 2)), "00"))
@@ -21,7 +22,7 @@ Partial Public Class rptSlozenkyA2
             If vstup.Contains("OK") Then vstup = Replace(vstup, "OK", NTS(Udaj(CInt(Fields("OKRSEK").Value), "CISLO", "OKRSEK")))
             ' Agenda code repeats (enum value + 1) four times, so value 2 gives 3333.
             vstup = Replace(vstup, "AG", ((Typ_SlozenkyA2 + 1) * 1111).ToString)
-            If vstup.Contains("T") Then vstup = Replace(vstup, "T", NTS(Udaj(CInt(Fields("IDTRASY").Value), "ZKRATKA", "TRASY")))
+            If vstup.Contains(ChrW(1)) Then vstup = Replace(vstup, ChrW(1), NTS(Udaj(CInt(Fields("IDTRASY").Value), "ZKRATKA", "TRASY")))
             If InStr(vstup, "RA") > 0 Then
                 Dim Rok = 2000 + CInt(Strings.Right(Fields("MESICROK").Value.ToString, 2))
                 Dim mesic = CInt(Strings.Left(Fields("MESICROK").Value.ToString, 2))
