@@ -119,6 +119,7 @@ Partial Public Class rptAlonz
                 Try
                     ' MESICROK is read as mmyy, with the century fixed at 2000. "0324" gives month
                     ' 03 and year 2024.
+                    _new = Replace(_new, "T", ChrW(1))
                     _new = Replace(_new, "yyyy", Format(2000 + CInt(Right(Fields("MESICROK").Value, 2)), "0000"))
                     _new = Replace(_new, "yy", Format(CInt(Right(Fields("MESICROK").Value, 2)), "00"))
                     _new = Replace(_new, "mm", Format(CInt(Left(Fields("MESICROK").Value, 2)), "00"))
@@ -131,10 +132,9 @@ Partial Public Class rptAlonz
                     ' This maps the agenda to a fixed code: OBEDY gives 1111, Ukony gives 2222,
                     ' UKONY_A_OBEDY gives 3333.
                     _new = Replace(_new, "AG", ((CInt(Typ_SlozenkyA2) + 1) * 1111))
-                    ' Every remaining capital T in the template is taken as the route
-                    ' abbreviation.
-                    If _new.Contains("T") Then
-                        _new = Replace(_new, "T", NTS(Udaj(Fields("IDTRASY").Value, "ZKRATKA", "TRASY")))
+                    ' Every capital T in the template is taken as the route abbreviation.
+                    If _new.Contains(ChrW(1)) Then
+                        _new = Replace(_new, ChrW(1), NTS(Udaj(Fields("IDTRASY").Value, "ZKRATKA", "TRASY")))
                     End If
                     If InStr(_new, "RA") > 0 Then
                         Dim roktmp As Integer
