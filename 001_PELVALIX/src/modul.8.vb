@@ -331,6 +331,7 @@ Partial Public Module modul
 			' mesicrok must start with a two-digit month and end with a two-digit year, e.g.
 			' "0324" gives yyyy "2024", yy "24", mm "03". Years are always taken as 2000 plus the
 			' last two digits.
+			mySource = Replace(mySource, "T", ChrW(1))
 			mySource = Replace(mySource, "yyyy", Format(2000 + CInt(Microsoft.VisualBasic.Right(mesicrok, 2)), "0000"))
 			' yyyy is replaced before yy; in the other order, yyyy would become two short years.
 			mySource = Replace(mySource, "yy", Format(CInt(Microsoft.VisualBasic.Right(mesicrok, 2)), "00"))
@@ -340,8 +341,8 @@ Partial Public Module modul
 			mySource = Replace(mySource, "RC", rodne)
 			mySource = Replace(mySource, "CR", cjednaci)
 			mySource = Replace(mySource, "OK", NTS(Udaj(Okrsek, "CISLO", "OKRSEK")))
-			' OK is replaced before the one-letter token T.
-			mySource = Replace(mySource, "T", NTS(Udaj(trasa, "ZKRATKA", "TRASY")))
+			' The one-letter token T was marked first, so a T inside inserted values stays.
+			mySource = Replace(mySource, ChrW(1), NTS(Udaj(trasa, "ZKRATKA", "TRASY")))
 
 			' Separators are stripped so that only digits remain for CDec.
 			mySource = Replace(mySource, " ", "")
