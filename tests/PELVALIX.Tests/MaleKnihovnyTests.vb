@@ -69,4 +69,12 @@ Public Class MaleKnihovnyTests
         soubor.Delete()
     End Sub
 
+    <Fact>
+    Public Sub QrPlatbaZapiseVsZarovnanyMezeramiBezMezer()
+        ' the pattern mode of the invoice pads VS with spaces to its ten boxes
+        Dim detail As New Detail, bar As New Barcode
+        PELVALIX.QRKodPlatba.SetPlatbaBarCode(detail, bar, "19-2000145399/0800", 100D, #3/5/2024#, "", "    123456", "", "")
+        Assert.EndsWith("*X-VS:123456", bar.Text)
+    End Sub
+
 End Class
