@@ -195,7 +195,7 @@ Partial Public Class frmBeginKlient2
             ' invoices.
             If ret Then x += 1
 
-            If vytvoritEmaily Then
+            If vytvoritEmaily AndAlso ret Then
                 Dim idK = itemFaktura.ID
                 Dim jmeno = Trim(itemFaktura.ONAZEV)
                 ' This looks up the e-mail with the invoice ID as the KLIENT ID, one query per
@@ -208,8 +208,8 @@ Partial Public Class frmBeginKlient2
         Next
 
         If vytvoritEmaily Then
-            ' Every invoice adds an entry when mailing, so this is empty only when no invoice was
-            ' created.
+            ' Every saved invoice adds an entry when mailing, so this is empty when no PDF was
+            ' saved.
             If maily.Count > 0 Then
                 Dim m As New Mailing
                 Dim textovka As String
