@@ -205,4 +205,36 @@ Public Class PlatbyPracovniciTests
         udalost.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub ThePostExportWritesATenDigitAccountAndKeepsItsColumnsFixed()
+        ' E1 › Export pro Českou poštu (ExportSlozenekPosta): a ten-digit account, a one-digit constant symbol, a payer without a postal code
+        Dim volby = clsKonfiguraceUser.GetSingleton
+        Dim puvodni = {volby.ucet1, volby.ucet2, volby.kodbanky, volby.ks, volby.PscMajitele, volby.NazevSouboru}
+        volby.ucet1 = "" : volby.ucet2 = "2800123456" : volby.kodbanky = "2010" : volby.ks = "8" : volby.PscMajitele = "11000" : volby.NazevSouboru = "posta-test.txt"
+        Dim soubor = IO.Path.Combine(PELVALIX.My.MyProject.Application.Info.DirectoryPath, "posta-test.txt")
+        Dim posta As New frmBeginKlient2 With {.Agenda = TypAgendy.Platba_Klasicky}
+        Try
+            GetType(frmBeginKlient2).GetField("myuserSettings", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(posta, volby)
+            Dim platba As New SpPS9BeginPlatbaResult With {.BUDEPLATIT = 375, .OSCIS = 1, .MESICROK = "1126", .OKRSEK = mod9.GetAnotherContext().OKRSEKs.First.ID, .PRAJM = "Novák Jan", .ULICE = "Dlouhá 1", .MESTO = "Praha"}
+            Using zavri As New Windows.Forms.Timer With {.Interval = 200}
+                AddHandler zavri.Tick, Sub()
+                                           For Each f In Windows.Forms.Application.OpenForms.OfType(Of Windows.Forms.Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                                               f.Close()
+                                           Next
+                                       End Sub
+                zavri.Start()
+                GetType(frmBeginKlient2).GetMethod("ExportSlozenekPosta", BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {GetType(List(Of SpPS9BeginPlatbaResult))}, Nothing).Invoke(posta, {New List(Of SpPS9BeginPlatbaResult) From {platba}})
+            End Using
+            Dim radek = IO.File.ReadAllLines(soubor, Text.Encoding.GetEncoding(852)).First()
+            ' account prefix and number from column 23, the constant symbol from column 53, and every record is 370 characters long
+            Assert.Equal("0000002800123456", radek.Substring(22, 16))
+            Assert.Equal("0008", radek.Substring(52, 4))
+            Assert.Equal(370, radek.Length)
+        Finally
+            posta.Dispose()
+            IO.File.Delete(soubor)
+            volby.ucet1 = puvodni(0) : volby.ucet2 = puvodni(1) : volby.kodbanky = puvodni(2) : volby.ks = puvodni(3) : volby.PscMajitele = puvodni(4) : volby.NazevSouboru = puvodni(5)
+        End Try
+    End Sub
+
 End Class
