@@ -734,11 +734,11 @@ Public Class Form1
             serverName = Split(serverName, "\").First
         End If
 
-        'vyber, jestli obsahuje název portu
+        'vyber, jestli obsahuje předponu protokolu
         If serverName.Contains(":") Then
 
-            ' rozdělíme podle ':' a vezmeme 1. hodnotu
-            serverName = Split(serverName, ":").First
+            ' rozdělíme podle ':' a vezmeme poslední hodnotu
+            serverName = Split(serverName, ":").Last
         End If
 
         'vyber, jestli obsahuje název portu
