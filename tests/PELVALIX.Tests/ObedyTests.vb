@@ -84,6 +84,15 @@ Public Class ObedyTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub TheMealSheetPrintsItsTotalAfterTheLastDay()
+        Dim report As New rptPlachta("Plachta")
+        mod9.VyrobPlachtu(report, mesic, "Plachta")
+        Dim posledni = report.Sections("PageHeader").Controls("lblDen30")
+        Dim celkem = report.Sections("PageHeader").Controls("lblCelkem")
+        Assert.True(celkem.Left >= posledni.Left + posledni.Width - 0.001, $"Celkem at {celkem.Left}, day 30 ends at {posledni.Left + posledni.Width}")
+    End Sub
+
 End Class
 
 ''' <summary>The main window as the program starts it (frmStart's Load logs in through frmLogon), for the forms that open in it.</summary>
