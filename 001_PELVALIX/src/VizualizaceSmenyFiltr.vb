@@ -41,10 +41,18 @@ Public Class VizualizaceSmenyFiltr
         End Set
     End Property
 
-    ''' <summary>
-    ''' This property raises no PropertyChanged, so listeners never see its changes.
-    ''' </summary>
-    Public Property SchedulerDayCount As Integer = 1
+    Private _SchedulerDayCount As Integer = 1
+    Public Property SchedulerDayCount() As Integer
+        Get
+            Return _SchedulerDayCount
+        End Get
+        Set(ByVal value As Integer)
+            If value <> _SchedulerDayCount Then
+                _SchedulerDayCount = value
+                OnPropertyChanged("SchedulerDayCount")
+            End If
+        End Set
+    End Property
 
     Private _Pracovnik As Integer = 0
     Public Property Pracovnik() As Integer
