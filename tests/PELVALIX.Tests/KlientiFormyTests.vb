@@ -235,4 +235,51 @@ Public Class KlientiFormyTests
         Assert.Equal(1, tisk.Document.Pages.Count)
     End Sub
 
+    <Fact>
+    Public Sub EditsInTheCalendarAfterARightClickAreSavedByOk()
+        Dim ukon = KlientSeSmlouvou("Pravoklik")
+        Dim kalendar As New frmKalendar2 With {.MdiParent = hlavni}
+        kalendar.TytoUkony = mod9.FindUkony(ukon.ID, mod9.GetAnotherContext())
+        kalendar.Mesic = ukon.ROZHODNUTIROZHODNUTI.DZAHAJENI.Value
+        kalendar.Show()
+        Application.DoEvents()
+        ' a right click on the grid (one row on that day, so no menu), then a changed count and OK
+        kalendar.dgwObedy.CurrentCell = kalendar.dgwObedy.Rows(0).Cells.Cast(Of DataGridViewCell).First(Function(c) c.Visible)
+        GetType(Control).GetMethod("OnMouseUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(kalendar.dgwObedy, {New MouseEventArgs(MouseButtons.Right, 1, 5, 5, 0)})
+        Dim pece = DirectCast(kalendar.dgwObedy.CurrentRow.DataBoundItem, PECE)
+        pece.POCET = 3
+        kalendar.btnOk.PerformClick()
+        Assert.Equal(3D, mod9.GetAnotherContext().PECEs.Single(Function(p) p.ID = pece.ID).POCET.Value)
+    End Sub
+
+    <Fact>
+    Public Sub AContactMadeDefaultStaysDefaultWhenSavedAgain()
+        Dim klient = KlientSeSmlouvou("Výchozí").ROZHODNUTIROZHODNUTI.KLIENT.Value
+        Dim dcera As New KONTAKT With {.KLIENT = klient, .PRIJMENI = "Dcera", .JEVYCHOZI = True, .INFORMOVAT_TEXT = "", .HESLO = ""}
+        Dim syn As New KONTAKT With {.KLIENT = klient, .PRIJMENI = "Syn", .JEVYCHOZI = False, .INFORMOVAT_TEXT = "", .HESLO = ""}
+        db.KONTAKTs.InsertAllOnSubmit({dcera, syn})
+        db.SubmitChanges()
+        Dim f As New frmKontakt
+        f.ID = syn.ID
+        f.Show()
+        f.chkVychozi.Checked = True
+        f.chkVychozi.DataBindings(0).WriteValue()
+        ' saved twice in the same form, the question whether to replace the default answered Yes
+        Dim ulozit = GetType(frmBasicEdit).GetMethod("SaveData", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Using ano As New Timer With {.Interval = 150}
+            AddHandler ano.Tick, Sub()
+                                     For Each b In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).SelectMany(Function(x) x.Controls.OfType(Of Button)).Where(Function(x) x.Text.Contains("Yes") OrElse x.Text.Contains("Ano")).ToList()
+                                         b.PerformClick()
+                                     Next
+                                 End Sub
+            ano.Start()
+            Assert.True(CBool(ulozit.Invoke(f, {False})))
+            Assert.True(CBool(ulozit.Invoke(f, {False})))
+        End Using
+        f.Close()
+        Dim kontakty = mod9.GetAnotherContext().KONTAKTs.Where(Function(k) k.KLIENT = klient).ToList()
+        Assert.True(kontakty.Single(Function(k) k.ID = syn.ID).JEVYCHOZI)
+        Assert.False(kontakty.Single(Function(k) k.ID = dcera.ID).JEVYCHOZI)
+    End Sub
+
 End Class
