@@ -73,4 +73,28 @@ Public Class CteckyTests
         Assert.Equal("Skenovaný Jan", videno.KLIENT)
     End Sub
 
+    <Fact>
+    Public Sub TwoScansOfATaskAMonthApartOnTheSameDayNumberAreOrphans()
+        Dim db = mod9.GetAnotherContext()
+        Dim klient As New KLIENT With {.PRIJMENI = "Měsíční", .JMENO = "Jan", .OKRSEK = db.OKRSEKs.First.ID, .cisobeda = db.CISOBEDAs.First.ID}
+        db.KLIENTs.InsertOnSubmit(klient)
+        Dim bezParovani As New CTECKA With {.DeviceID = 4712}
+        Dim sParovanim As New CTECKA With {.DeviceID = 4713}
+        db.CTECKAs.InsertAllOnSubmit({bezParovani, sParovanim})
+        db.SubmitChanges()
+        Dim kod = String.Format("{0}|K{1}|U{2}", modStart.GlobaldbName, klient.ID, db.UKONs.First(Function(u) u.JEDNOTKA = "hod").ID)
+        ' the task on 2 November and on 2 December, on one reader alone, on the other after a worker's pairing code
+        For Each sken In {Tuple.Create(bezParovani.ID, #11/2/2026 8:00:00 AM#, kod), Tuple.Create(bezParovani.ID, #12/2/2026 8:00:00 AM#, kod),
+                          Tuple.Create(sParovanim.ID, #11/2/2026 7:55:00 AM#, modStart.GlobaldbName & "|P|1"),
+                          Tuple.Create(sParovanim.ID, #11/2/2026 8:00:00 AM#, kod), Tuple.Create(sParovanim.ID, #12/2/2026 8:00:00 AM#, kod)}
+            db.CTECKADATAs.InsertOnSubmit(New CTECKADATA With {.CTECKA = sken.Item1, .BC_TIMESTAMP = sken.Item2, .BC_BARDATA = sken.Item3, .BC_STRID = "00000004712"})
+        Next
+        db.SubmitChanges()
+        clsCteckaCache.GetSingleton.InvalidateCache()
+
+        Dim skeny = mod9.GetAnotherContext().CTECKADATAs.Where(Function(s) s.BC_BARDATA = kod).OrderBy(Function(s) s.ID).ToList()
+        Assert.Equal(4, skeny.Count)
+        Assert.All(skeny, Sub(s) Assert.Equal(CTECKADATA.DruhKoduEnum.Ukon_Sirotek, s.Druh))
+    End Sub
+
 End Class
