@@ -77,8 +77,8 @@ Friend Class frmObedyPDetail
     End Function
 
     Private Sub llblKalendar_LinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles llblKalendar.LinkClicked
-        ' Requires DATUM to be filled in.
-        Dim kalen As New frmKalendarP With {.MdiParent = frmStart, .Mesic = Me.tatoEntita.DATUM.Value, .TentoPracovnik = tatoEntita.PRACOVNIKPRACOVNIK}
+        ' An empty DATUM opens the calendar on today's month.
+        Dim kalen As New frmKalendarP With {.MdiParent = frmStart, .Mesic = Me.tatoEntita.DATUM.GetValueOrDefault(Date.Today), .TentoPracovnik = tatoEntita.PRACOVNIKPRACOVNIK}
         kalen.Show()
     End Sub
 
