@@ -202,7 +202,6 @@ Public Class ISDOCFaktura
         ' has one subtotal per line rate (DPHPROCENT), holding that rate's base, VAT and total.
         Dim DphSum As Decimal = 0
         Dim CelkemSum As Decimal = 0
-        Dim sazby As New Dictionary(Of Decimal, Decimal())
 
         Dim isdocLines As New List(Of InvoiceLineType)
         ' An invoice with no lines is rejected, so the sums always cover at least one line.
@@ -233,11 +232,6 @@ Public Class ISDOCFaktura
                 CelkemSum += fakDetail.SDPH
                 .LineExtensionTaxAmount = fakDetail.DPH
                 DphSum += fakDetail.DPH
-                Dim sazba As Decimal = fakDetail.DPHPROCENT
-                If Not sazby.ContainsKey(sazba) Then sazby.Add(sazba, New Decimal(2) {})
-                sazby(sazba)(0) += fakDetail.BEZDPH
-                sazby(sazba)(1) += fakDetail.DPH
-                sazby(sazba)(2) += fakDetail.SDPH
                 .UnitPrice = fakDetail.BEZDPH1
                 .UnitPriceTaxInclusive = fakDetail.SDPH1
                 Dim taxSum As New ClassifiedTaxCategoryType
@@ -265,15 +259,15 @@ Public Class ISDOCFaktura
         ' <TaxTotal>
         Dim isdocTaxTotal As New TaxTotalType
         Dim isdocSubTotals As New List(Of TaxSubTotalType)
-        For Each sazbaDph In sazby
+        For Each sazbaDph In faktura.FAKDETAILs.GroupBy(Function(d) d.DPHPROCENT)
             ' <TaxSubTotal>
             Dim isDocTaxSubTotal As New TaxSubTotalType
             ' <TaxableAmount>7000</TaxableAmount>
-            isDocTaxSubTotal.TaxableAmount = sazbaDph.Value(0)
+            isDocTaxSubTotal.TaxableAmount = sazbaDph.Sum(Function(d) d.BEZDPH)
             ' <TaxAmount>1470</TaxAmount>
-            isDocTaxSubTotal.TaxAmount = sazbaDph.Value(1)
+            isDocTaxSubTotal.TaxAmount = sazbaDph.Sum(Function(d) d.DPH)
             ' <TaxInclusiveAmount>8470</TaxInclusiveAmount>
-            isDocTaxSubTotal.TaxInclusiveAmount = sazbaDph.Value(2)
+            isDocTaxSubTotal.TaxInclusiveAmount = sazbaDph.Sum(Function(d) d.SDPH)
             ' <AlreadyClaimedTaxableAmount>0</AlreadyClaimedTaxableAmount>
             isDocTaxSubTotal.AlreadyClaimedTaxableAmount = 0
             ' <AlreadyClaimedTaxAmount>0</AlreadyClaimedTaxAmount>
@@ -281,11 +275,11 @@ Public Class ISDOCFaktura
             ' <AlreadyClaimedTaxInclusiveAmount>0</AlreadyClaimedTaxInclusiveAmount>
             isDocTaxSubTotal.AlreadyClaimedTaxInclusiveAmount = 0
             ' <DifferenceTaxableAmount>7000</DifferenceTaxableAmount>
-            isDocTaxSubTotal.DifferenceTaxableAmount = sazbaDph.Value(0)
+            isDocTaxSubTotal.DifferenceTaxableAmount = isDocTaxSubTotal.TaxableAmount
             ' <DifferenceTaxAmount>1470</DifferenceTaxAmount>
-            isDocTaxSubTotal.DifferenceTaxAmount = sazbaDph.Value(1)
+            isDocTaxSubTotal.DifferenceTaxAmount = isDocTaxSubTotal.TaxAmount
             ' <DifferenceTaxInclusiveAmount>8470</DifferenceTaxInclusiveAmount>
-            isDocTaxSubTotal.DifferenceTaxInclusiveAmount = sazbaDph.Value(2)
+            isDocTaxSubTotal.DifferenceTaxInclusiveAmount = isDocTaxSubTotal.TaxInclusiveAmount
             ' <TaxCategory>
             isDocTaxSubTotal.TaxCategory = New TaxCategoryType With {
                 .Percent = sazbaDph.Key,
