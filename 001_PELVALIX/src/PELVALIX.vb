@@ -96,8 +96,6 @@ Module modRemotebackup
                     fs.Write(myReader(0))
                 End While
             End Using
-        Catch e As Exception
-            Throw
         Finally
             myConn.Close()
         End Try

@@ -97,7 +97,6 @@ Partial Public Class frmBeginKlient2
     Dim threadPeceZamky As Thread
     Dim threadPeceZamkyDatumOd As Date
     Dim threadPeceZamkyDatumDo As Date
-    Dim DelegateUpdateTabulkyZamky As CallBackDelegate2 = AddressOf UpdateTabulkyPeceZamky
 
     ' *************************************************************************************************
 
