@@ -1113,6 +1113,7 @@ Module modDevExpress
 
         Dim popupSearchLookUpEditForm As PopupSearchLookUpEditForm = DirectCast(SearchLookUpEdit, IPopupControl).PopupWindow
         Dim findEdit As TextEdit = DirectCast(popupSearchLookUpEditForm.GetType().GetProperty("FindEdit", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(popupSearchLookUpEditForm, Nothing), TextEdit)
+        RemoveHandler findEdit.KeyDown, New KeyEventHandler(AddressOf SearchLookUpEdit_TextEditKeyDown)
         AddHandler findEdit.KeyDown, New KeyEventHandler(AddressOf SearchLookUpEdit_TextEditKeyDown)
 
     End Sub
@@ -1128,6 +1129,7 @@ Module modDevExpress
 
         Dim popupSearchLookUpEditForm As PopupSearchLookUpEditForm = DirectCast(SearchLookUpEdit, IPopupControl).PopupWindow
         Dim findEdit As TextEdit = DirectCast(popupSearchLookUpEditForm.GetType().GetProperty("FindEdit", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(popupSearchLookUpEditForm, Nothing), TextEdit)
+        RemoveHandler findEdit.KeyDown, New KeyEventHandler(AddressOf SearchLookUpEdit_TextEditKeyDown)
         AddHandler findEdit.KeyDown, New KeyEventHandler(AddressOf SearchLookUpEdit_TextEditKeyDown)
 
     End Sub
