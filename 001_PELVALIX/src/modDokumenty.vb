@@ -25,10 +25,12 @@ Module modDokumenty
     Public Function GetHashFromFile(ByVal filePath As String) As String
         If Not IO.File.Exists(filePath) Then Return ""
         ' FileShare.ReadWrite lets a file still open for writing elsewhere be hashed.
-        Dim stream As IO.FileStream = New IO.FileStream(filePath, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite)
-        Dim md5 = New Security.Cryptography.MD5CryptoServiceProvider()
-        Dim hashValue() As Byte = md5.ComputeHash(stream)
-        stream.Close()
+        Dim hashValue() As Byte
+        Using stream As IO.FileStream = New IO.FileStream(filePath, IO.FileMode.Open, IO.FileAccess.Read, IO.FileShare.ReadWrite)
+            Using md5 = New Security.Cryptography.MD5CryptoServiceProvider()
+                hashValue = md5.ComputeHash(stream)
+            End Using
+        End Using
         GetHashFromFile = BitConverter.ToString(hashValue).Replace("-", "")
     End Function
 
