@@ -32,8 +32,8 @@ Module modExcel
                 .CommandText = SQL
                 .Connection = myConnection
             End With
-            Dim dtrV As SqlDataReader = myCommand.ExecuteReader
             Dim pocitadlo As Int32 = 0
+            Using dtrV As SqlDataReader = myCommand.ExecuteReader
             Do While dtrV.Read
                 pocitadlo = pocitadlo + 1
                 objWorkSheet.Range("A" & CStr(pocitadlo)).Value = dtrV.GetValue(0).ToString
@@ -48,6 +48,7 @@ Module modExcel
                 InformacniHlaseni("Sestava neobsahuje žádná data.")
                 Exit Sub
             End If
+            End Using
             Dim oCharts As Object
             ' The position and size given here stop mattering once Location(Where:=1) below moves
             ' the chart to its own chart sheet.
@@ -387,13 +388,13 @@ Module modExcel
             ' Underscores become spaces, so a property First_Name becomes the column and header
             ' "First Name".
             pomstring = Replace(field.Name, "_", " ")
-            table.Columns.Add(pomstring, field.PropertyType)
+            table.Columns.Add(pomstring, If(Nullable.GetUnderlyingType(field.PropertyType), field.PropertyType))
         Next
         For Each item In list
             Dim row As DataRow = table.NewRow()
             For Each field In fields
                 pomstring = Replace(field.Name, "_", " ")
-                row(pomstring) = field.GetValue(item, Nothing)
+                row(pomstring) = If(field.GetValue(item, Nothing), DBNull.Value)
             Next
             table.Rows.Add(row)
         Next
