@@ -8,6 +8,9 @@ Module modExportCSV
         ds = New DataSet
 
         ds = ConnectSQLTable(strExportTable) 'retrieve data
+        If ds Is Nothing OrElse ds.Tables.Count = 0 Then
+            Return "Error reading table " & strExportTable & "<br>" & "Error exporting. Please try again"
+        End If
 
         'The columns names....
         Dim FileColumn As DataColumnCollection = ds.Tables(0).Columns
@@ -82,6 +85,8 @@ Module modExportCSV
                             vals = myValues(j).ToString
                         ElseIf TypeOf myValues(j) Is DBNull Then
                             vals = ""
+                        Else
+                            vals = myValues(j).ToString
                         End If
 
                     Else
