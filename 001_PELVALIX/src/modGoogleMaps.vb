@@ -162,9 +162,9 @@ Module modGoogleMaps
     ''' Runs a stored procedure and returns its first result set as a DataTable.
     ''' </summary>
     Public Function ExecuteDataTable(ByVal storedProcedureName As String, ByVal ParamArray arrParam As SqlParameter()) As DataTable
-        ' The Using block takes the shared mod9.myConnection object and disposes it when the block
-        ' ends, so that object is disposed after every call.
-        Using sqlConnection As SqlConnection = mod9.myConnection
+        ' The shared mod9.myConnection object is only borrowed here and not disposed, so later
+        ' calls can still use it.
+        Dim sqlConnection As SqlConnection = mod9.myConnection
             Using sqlCommand As SqlCommand = New SqlCommand
                 sqlCommand.Connection = sqlConnection
                 sqlCommand.CommandType = CommandType.StoredProcedure
@@ -185,7 +185,6 @@ Module modGoogleMaps
                     Return dataSet
                 End Using
             End Using
-        End Using
     End Function
 
 #End Region
