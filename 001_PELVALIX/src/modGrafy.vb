@@ -46,7 +46,7 @@ Module modGrafy
         Dim pcl As New DevExpress.XtraPrinting.PrintableComponentLink(New DevExpress.XtraPrinting.PrintingSystem())
         pcl.Component = prepare
 
-        graf.OptionsPrint.SizeMode = DevExpress.XtraCharts.Printing.PrintSizeMode.Stretch
+        prepare.OptionsPrint.SizeMode = DevExpress.XtraCharts.Printing.PrintSizeMode.Stretch
         pcl.Landscape = True 'nastaveni orientace strany
 
         pcl.CreateDocument() ' vytvoreni dokumentu a pravdepodobne i pagingu
