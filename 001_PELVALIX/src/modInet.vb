@@ -65,14 +65,14 @@ Module modInet
             ' A newer major version only shows a message and offers no install. When the local
             ' version is newer, nothing is shown. Any exception, including a reply without a dot,
             ' ends the check silently.
-            If ood1(0) > ood2(0) Then
+            If CInt(ood1(0)) > CInt(ood2(0)) Then
                 ' NOVÁ GENERACE
                 sHlaseni = "Na internetu je k dispozici nová GENERACE programu." & vbNewLine & vbNewLine
                 sHlaseni = sHlaseni & "Vaše verze: " & myVersion & vbNewLine
                 sHlaseni = sHlaseni & "Na internetu: " & currentVersion & vbNewLine & vbNewLine
                 sHlaseni = sHlaseni & "Kontaktuje autora aplikace. Dohodneme další postup."
                 InformacniHlaseni(sHlaseni)
-            ElseIf ood1(0) = ood2(0) And ood1(1) > ood2(1) Then
+            ElseIf CInt(ood1(0)) = CInt(ood2(0)) And CInt(ood1(1)) > CInt(ood2(1)) Then
                 ' NOVÁ VERZE
                 sHlaseni = "Na internetu JE k dispozici NOVÁ VERZE programu." & vbNewLine & vbNewLine
                 sHlaseni = sHlaseni & "Vaše verze: " & myVersion & vbNewLine
@@ -87,7 +87,7 @@ Module modInet
                         Process.Start(My.Application.Info.DirectoryPath & "\autoupdate.exe")
                     End If
                 End If
-            ElseIf ood1(0) = ood2(0) And ood1(1) = ood2(1) Then
+            ElseIf CInt(ood1(0)) = CInt(ood2(0)) And CInt(ood1(1)) = CInt(ood2(1)) Then
                 ' NEMÁME NOVOU VERZI
                 If InformujVzdyOVysledku = True Then
                     sHlaseni = "Vaše verze programu je aktuální." & vbNewLine & vbNewLine
