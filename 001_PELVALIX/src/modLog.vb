@@ -85,8 +85,8 @@ Module modLog
     End Sub
 
     Public Sub VytvorLogManualne(DB As DDataContext, entita As Object, action As ChangeAction)
-        ' Any failure in manual logging is swallowed, so logging never stops the calling
-        ' operation.
+        ' Any failure in building the log row is swallowed, so logging never stops the calling
+        ' operation. Errors from SubmitChanges reach the caller.
         Try
             Dim machineName As String = Left(Environment.MachineName, 30)
 
@@ -112,11 +112,12 @@ Module modLog
 
             Dim log As LOG_ZAZNAM = VytvorZaznam(entitaName, id, action, ToString, machineName)
             DB.LOG_ZAZNAMs.InsertOnSubmit(log)
-            ' This submits every pending change on DB, not just the log row.
-            DB.SubmitChanges()
         Catch ex As Exception
             If IsIDE() Then ChyboveHlaseni("Manuální logování: " & ex.Message)
+            Return
         End Try
+        ' This submits every pending change on DB, not just the log row.
+        DB.SubmitChanges()
     End Sub
 
     Public Sub VytvorLogManualne(DB As DDataContext, entita As String, action As ChangeAction, text As String, Optional id As Integer = 0)
