@@ -280,7 +280,7 @@ Partial Module modOKPoskytovatel
                         pob.VychVzdelAktCinnostiSpecified Or pob.ZprostredKontaktSpolProstrANSpecified Then
                         odl.Pobytova = pob
                     End If
-                    If amb.CelkovyPocetHodinSpecified Or amb.PocetSetkaniSpecified Or
+                    If amb.CelkovyPocetDniSpecified Or amb.CelkovyPocetHodinSpecified Or amb.PocetSetkaniSpecified Or
                         amb.PomocOsHygienPoskPodminekSpecified Or amb.PomocPriZajistStravySpecified Or amb.PomocUkonPeceVlOsobaSpecified Or
                         amb.PomocUplPravZajmuAJANSpecified Or amb.PoskytStravySpecified Or amb.PoskytStravySpecified Or
                         amb.SocialneTerapeutCinnostANSpecified Or amb.SocialneTerapeutCinnostANSpecified Or
