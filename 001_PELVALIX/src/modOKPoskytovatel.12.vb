@@ -342,9 +342,10 @@ Partial Module modOKPoskytovatel
                         sluzba.Pobytova = pobytova
                     End If
 
-                    ' The outpatient day count is not part of this test. A row with days but no
-                    ' hours, visits or activities gets no outpatient block.
-                    If ambulantni.CelkovyPocetHodinSpecified _
+                    ' The outpatient day count is part of this test. A row with days but no
+                    ' hours, visits or activities still gets an outpatient block.
+                    If ambulantni.CelkovyPocetDniSpecified _
+                        Or ambulantni.CelkovyPocetHodinSpecified _
                         Or ambulantni.PocetSetkaniSpecified _
                         Or ambulantni.PomocOsHygienPoskPodminekSpecified _
                         Or ambulantni.PomocPriZajistStravySpecified _
