@@ -339,7 +339,7 @@ Partial Module modOKPoskytovatel
                         odlehcovaci.Pobytova = pobytova
                     End If
 
-                    If ambulantni.CelkovyPocetHodinSpecified Or ambulantni.PocetSetkaniSpecified Or ambulantni.PomocOsHygienPoskPodminekSpecified Or ambulantni.PomocPriZajistStravySpecified Or ambulantni.PomocUkonPeceVlOsobaSpecified Or ambulantni.PomocUplPravZajmuAJANSpecified Or ambulantni.PoskytStravySpecified Or ambulantni.PoskytStravySpecified Or ambulantni.SocialneTerapeutCinnostANSpecified Or ambulantni.SocialneTerapeutCinnostANSpecified Or ambulantni.VychVzdelAktCinnostiSpecified Or ambulantni.ZprostredKontaktSpolProstrANSpecified Then
+                    If ambulantni.CelkovyPocetDniSpecified Or ambulantni.CelkovyPocetHodinSpecified Or ambulantni.PocetSetkaniSpecified Or ambulantni.PomocOsHygienPoskPodminekSpecified Or ambulantni.PomocPriZajistStravySpecified Or ambulantni.PomocUkonPeceVlOsobaSpecified Or ambulantni.PomocUplPravZajmuAJANSpecified Or ambulantni.PoskytStravySpecified Or ambulantni.PoskytStravySpecified Or ambulantni.SocialneTerapeutCinnostANSpecified Or ambulantni.SocialneTerapeutCinnostANSpecified Or ambulantni.VychVzdelAktCinnostiSpecified Or ambulantni.ZprostredKontaktSpolProstrANSpecified Then
                         odlehcovaci.Ambulantni = ambulantni
                     End If
 
