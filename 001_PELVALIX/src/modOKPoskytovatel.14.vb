@@ -345,10 +345,10 @@ Partial Module modOKPoskytovatel
                 ' residential counts or flags are computed but never exported.
                 If pobytova.CelkovyPocetHodinSpecified Or pobytova.PocetSetkaniSpecified Or pobytova.PomocOsHygienPoskPodminekSpecified Or pobytova.PomocPriZajistStravySpecified Or pobytova.PomocUkonPeceVlOsobaSpecified Or pobytova.PomocUplPravZajmuAJANSpecified Or pobytova.PoskytStravySpecified Or pobytova.PoskytStravySpecified Or pobytova.SocialneTerapeutCinnostANSpecified Or pobytova.SocialneTerapeutCinnostANSpecified Or pobytova.VychVzdelAktCinnostiSpecified Or pobytova.ZprostredKontaktSpolProstrANSpecified Then odSluzby.Pobytova = pobytova
                 ' A section is attached only when one of its Specified flags is set.
-                ' CelkovyPocetDniSpecified is not part of this test, so a client whose only
-                ' ambulant data is the day count gets no ambulant section and the days are not
+                ' CelkovyPocetDniSpecified is part of this test, so a client whose only ambulant
+                ' data is the day count still gets an ambulant section and the days are
                 ' exported.
-                If ambulatni.CelkovyPocetHodinSpecified Or ambulatni.PocetSetkaniSpecified Or ambulatni.PomocOsHygienPoskPodminekSpecified Or ambulatni.PomocPriZajistStravySpecified Or ambulatni.PomocUkonPeceVlOsobaSpecified Or ambulatni.PomocUplPravZajmuAJANSpecified Or ambulatni.PoskytStravySpecified Or ambulatni.PoskytStravySpecified Or ambulatni.SocialneTerapeutCinnostANSpecified Or ambulatni.SocialneTerapeutCinnostANSpecified Or ambulatni.VychVzdelAktCinnostiSpecified Or ambulatni.ZprostredKontaktSpolProstrANSpecified Then odSluzby.Ambulantni = ambulatni
+                If ambulatni.CelkovyPocetDniSpecified Or ambulatni.CelkovyPocetHodinSpecified Or ambulatni.PocetSetkaniSpecified Or ambulatni.PomocOsHygienPoskPodminekSpecified Or ambulatni.PomocPriZajistStravySpecified Or ambulatni.PomocUkonPeceVlOsobaSpecified Or ambulatni.PomocUplPravZajmuAJANSpecified Or ambulatni.PoskytStravySpecified Or ambulatni.PoskytStravySpecified Or ambulatni.SocialneTerapeutCinnostANSpecified Or ambulatni.SocialneTerapeutCinnostANSpecified Or ambulatni.VychVzdelAktCinnostiSpecified Or ambulatni.ZprostredKontaktSpolProstrANSpecified Then odSluzby.Ambulantni = ambulatni
 
                 'do ukonu uzivatele
                 kuCnosti.Item = odSluzby
