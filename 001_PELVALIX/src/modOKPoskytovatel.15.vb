@@ -117,7 +117,7 @@ Partial Module modOKPoskytovatel
                 Else
                     .RokNarozeniSpecified = False
                 End If
-                If d.VZDELANI.Value <> 0 Then
+                If d.VZDELANI.HasValue AndAlso d.VZDELANI.Value <> 0 Then
                     .KodDosazeneVzdelani = d.VZDELANI
                     .KodDosazeneVzdelaniSpecified = True
                 Else
@@ -187,7 +187,7 @@ Partial Module modOKPoskytovatel
                 Else
                     .RokNarozeniSpecified = False
                 End If
-                If d.VZDELANI.Value <> 0 Then
+                If d.VZDELANI.HasValue AndAlso d.VZDELANI.Value <> 0 Then
                     .KodDosazeneVzdelani = d.VZDELANI.Value
                     .KodDosazeneVzdelaniSpecified = True
                 Else
