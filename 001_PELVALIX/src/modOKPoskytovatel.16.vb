@@ -55,7 +55,7 @@ Partial Module modOKPoskytovatel
                     .RokNarozeniSpecified = False
                 End If
 
-                If z.VZDELANI.Value <> 0 Then
+                If z.VZDELANI.HasValue AndAlso z.VZDELANI.Value <> 0 Then
                     .KodDosazeneVzdelani = z.VZDELANI.Value
                     .KodDosazeneVzdelaniSpecified = True
                 Else
@@ -168,7 +168,7 @@ Partial Module modOKPoskytovatel
                     .RokNarozeniSpecified = False
                 End If
 
-                If z.VZDELANI.Value <> 0 Then
+                If z.VZDELANI.HasValue AndAlso z.VZDELANI.Value <> 0 Then
                     ' Unlike the 2015 export, education code 8 is reported as 2 here; other
                     ' non-zero codes pass through unchanged.
                     .KodDosazeneVzdelani = If(z.VZDELANI.Value <> 8, z.VZDELANI.Value, 2)
