@@ -57,7 +57,7 @@ Partial Module modOKPoskytovatel
                 End If
 
 
-                If zam.VZDELANI.Value <> 0 Then
+                If zam.VZDELANI.HasValue AndAlso zam.VZDELANI.Value <> 0 Then
                     ' Code 8 is written as 2 and other non-zero codes as they are; 0 leaves the
                     ' element out.
                     .KodDosazeneVzdelani = CUShort(If(zam.VZDELANI.Value <> 8, zam.VZDELANI.Value, 2))
@@ -162,7 +162,7 @@ Partial Module modOKPoskytovatel
                 Else
                     .RokNarozeniSpecified = False
                 End If
-                If zam.VZDELANI.Value <> 0 Then
+                If zam.VZDELANI.HasValue AndAlso zam.VZDELANI.Value <> 0 Then
                     .KodDosazeneVzdelani = CUShort(If(zam.VZDELANI.Value <> 8, zam.VZDELANI.Value, 2))
                     .KodDosazeneVzdelaniSpecified = True
                 Else
