@@ -37,7 +37,7 @@ Partial Module modOKPoskytovatel
                 If z.NAROZENDNE.HasValue Then .RokNarozeni = CType(z.NAROZENDNE.Value.Year, UInt16) : .RokNarozeniSpecified = True Else .RokNarozeniSpecified = False
                 ' Education code 0 leaves the element out; code 8 is reported as 2 and every other
                 ' code as stored.
-                If z.VZDELANI.Value <> 0 Then .KodDosazeneVzdelani = CType(If(z.VZDELANI.Value <> 8, z.VZDELANI.Value, 2), UInt16) : .KodDosazeneVzdelaniSpecified = True Else .KodDosazeneVzdelaniSpecified = False
+                If z.VZDELANI.HasValue AndAlso z.VZDELANI.Value <> 0 Then .KodDosazeneVzdelani = CType(If(z.VZDELANI.Value <> 8, z.VZDELANI.Value, 2), UInt16) : .KodDosazeneVzdelaniSpecified = True Else .KodDosazeneVzdelaniSpecified = False
                 If z.PRAXE.HasValue AndAlso z.PRAXE.Value > 0 Then .PocetLetPraxe = Convert.ToUInt16(z.PRAXE.Value) : .PocetLetPraxeSpecified = True Else .PocetLetPraxeSpecified = False
                 If z.POCET_LET.HasValue AndAlso z.POCET_LET.Value > 0 Then .PocetLetPracPomeruVOrg = Convert.ToUInt16(z.POCET_LET.Value) : .PocetLetPracPomeruVOrgSpecified = True Else .PocetLetPracPomeruVOrgSpecified = False
             End With
