@@ -41,7 +41,7 @@ Partial Module modOKPoskytovatel
                 Else
                     .RokNarozeniSpecified = False
                 End If
-                If zam.VZDELANI.Value <> 0 Then
+                If zam.VZDELANI.HasValue AndAlso zam.VZDELANI.Value <> 0 Then
                     ' Code 8 is reported as 2. Zero means no education is reported.
                     .KodDosazeneVzdelani = If(zam.VZDELANI.Value <> 8, zam.VZDELANI.Value(), 2)
                     .KodDosazeneVzdelaniSpecified = True
