@@ -58,6 +58,7 @@ Partial Module modOKPoskytovatel
             Exit Sub
         End Try
         CheckValid(myfile)
+        If myfile Is Nothing Then Exit Sub
         modul.InformacniHlaseni($"Soubor s daty pro MPSV byl exportován na disk jako {myfile.FullName}")
     End Sub
 
