@@ -336,9 +336,9 @@ Partial Module modOKPoskytovatel
 
                     If ds.Beznapece IsNot Nothing Then
                         ambulantni.PomocUkonPeceVlOsoba = AnoNeTyp.A
-                        ambulantni.PomocUkonPeceVlOsoba = CType(-1, AnoNeTyp)
+                        ambulantni.PomocUkonPeceVlOsobaSpecified = True
                     Else
-                        ambulantni.PomocUkonPeceVlOsoba = AnoNeTyp.A
+                        ambulantni.PomocUkonPeceVlOsobaSpecified = False
                     End If
 
                     ' Each activity is marked A when its column is non-null, whatever the value
