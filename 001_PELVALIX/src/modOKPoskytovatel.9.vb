@@ -131,8 +131,9 @@ Partial Module modOKPoskytovatel
                         OdlehcovaciSluzbyPobytova.PocetSetkaniSpecified = False
                     End If
 
-                    If Zaznam.Mastravu.HasValue Then
-                        OdlehcovaciSluzbyAmbulantni.PoskytStravySpecified = False
+                    If Zaznam.Mastravu.HasValue AndAlso Zaznam.Mastravu > 0 Then
+                        OdlehcovaciSluzbyAmbulantni.PoskytStravy = AnoNeTyp.A
+                        OdlehcovaciSluzbyAmbulantni.PoskytStravySpecified = True
                     Else
                         OdlehcovaciSluzbyAmbulantni.PoskytStravySpecified = False
                     End If
