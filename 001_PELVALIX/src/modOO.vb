@@ -146,7 +146,7 @@ Module modOO
             myOpenFileDialog.InitialDirectory = myUserSettings.cestaksablonam
             myOpenFileDialog.Filter = "Šablona Open Office Writer (*.stw;*.ott)|*.stw;*.ott"
             myOpenFileDialog.Title = "Zvolte šablonu"
-            myOpenFileDialog.ShowDialog()
+            If myOpenFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
             Template = myOpenFileDialog.FileName
         ElseIf AskForTemplate = clsKonfiguraceUser.AskForTemplateEnum.AFTIfNotAvailable And (Template = "" Or (Template <> "" And Dir(Template) = "")) Then
             myOpenFileDialog = frmStart.dlgBackupOpen
@@ -483,6 +483,7 @@ Module modOO
             End If
 
         Catch ex As Exception
+            modul.ChyboveHlaseni("Nepodařilo se otevřít šablonu v LibreOffice. " & ex.Message)
             Exit Sub
         End Try
     End Sub
@@ -792,7 +793,15 @@ Module modOO
                 Exit Sub
             End If  ' koec IF, znovu testuje Error a
         Catch ex As Exception
-            ' Smycka NExt i prostě se table nezaplní a uw.
+            ' Šablonu se nepodařilo vytvořit, dokument se zavře a generování se nespustí.
+            modul.ChyboveHlaseni("Nepodařilo se vytvořit šablonu se záložkami. " & ex.Message)
+            If objDokument IsNot Nothing Then
+                Try
+                    objDokument.Close(False)
+                Catch ex2 As Exception
+                End Try
+            End If
+            Exit Sub
         End Try
 
         ' AFTNever skips the template dialog, and the file just stored is used.
