@@ -145,11 +145,11 @@ Module modStart
     End Sub
     Public Sub ToVersion4008()
 
-        ProceedSQL("407.sql")
+        ProceedSQL("408.sql")
 
     End Sub
     Public Sub ToVersion4009()
-        ProceedSQL("407.sql")
+        ProceedSQL("409.sql")
     End Sub
 
 
@@ -466,7 +466,7 @@ Module modStart
         ProceedSQL("493.sql")
     End Sub
     Public Sub ToVersion4094()
-        ProceedSQL("493.sql")
+        ProceedSQL("494.sql")
     End Sub
     Public Sub ToVersion4095()
         ProceedSQL("495.sql")
