@@ -21,7 +21,9 @@ Partial Module modul
     'vytvoreni dictionary pro sklady
     Function CreateSkladyDictionary(DB As DDataContext, Optional PridatVolbuVsechny As Boolean = False) As Dictionary(Of Integer, String)
         Dim columnValueDictionarySklady As Dictionary(Of Integer, String) = (From s In DB.SKLADies Order By s.NAZEV Select s).ToDictionary(Of Integer, String)(Function(p) p.ID, Function(p) p.NAZEV)
-        columnValueDictionarySklady.Add(-100, "---všechny sklady---")
+        If PridatVolbuVsechny Then
+            columnValueDictionarySklady.Add(-100, "---všechny sklady---")
+        End If
         Dim ordered = From elem In columnValueDictionarySklady Order By elem.Key
         columnValueDictionarySklady = ordered.ToDictionary(Of Integer, String)(Function(p) p.Key, Function(p) p.Value)
         Return columnValueDictionarySklady
@@ -128,8 +130,11 @@ Partial Module modul
     End Function
 
     'zobrazeni informace ve forme bubliny
+    Private mBalonToolTip As ToolTip
     Public Sub ZobrazChybuVBalonu(Chyba As String, myControl As Control)
+        If mBalonToolTip IsNot Nothing Then mBalonToolTip.Dispose()
         Dim toolTip As New ToolTip()
+        mBalonToolTip = toolTip
         toolTip.ToolTipTitle = "Je třeba doplnit údaje"
         toolTip.UseFading = True
         toolTip.UseAnimation = True
@@ -198,7 +203,7 @@ Partial Module modul
         Try
             For Each pi As System.Reflection.PropertyInfo In obj.GetType().GetProperties()
                 If pi.PropertyType.Name = "String" Then
-                    If pi.GetValue(obj, Nothing) Is Nothing And pi.Name <> "Error" And pi.Name <> "Item" Then
+                    If pi.CanWrite AndAlso pi.GetValue(obj, Nothing) Is Nothing And pi.Name <> "Error" And pi.Name <> "Item" Then
                         pi.SetValue(obj, "", Nothing)
                     End If
                 End If
