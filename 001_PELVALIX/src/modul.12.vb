@@ -130,7 +130,7 @@ Partial Public Module modul
         Dim output = New Dictionary(Of String, String)
         ' The empty string is the key for the "none" and "all" choices.
         If PridatVolbuZadna Then output.Add("", "(bez pojišťovny)")
-        If PridatVolbuVsechny Then output.Add("", "---všechny pojišťovny---")
+        If PridatVolbuVsechny Then output("") = "---všechny pojišťovny---"
         ' Key and value are both the insurer's name, so the selected value is the displayed text.
         For Each kvp In VsechnyPojistovny
             output.Add(kvp.Value, kvp.Value)
