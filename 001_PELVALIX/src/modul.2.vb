@@ -57,7 +57,7 @@ Partial Module modul
             Prava = (From pr In db.OBEDies Where pr.NAZEV = var.chl Select pr.CTECKY).SingleOrDefault
         End If
 
-        If Prava Is Nothing Then Return True
+        If Prava Is Nothing Then Return False
         Return Prava
     End Function
 
