@@ -231,7 +231,7 @@ Partial Public Module modul
             If CDbl(txt.Text) >= 0 And CDbl(txt.Text) <= 23 Then txt.Text = CShort(txt.Text) & ":00"
         End If
         On Error GoTo Prd
-        txt.Text = CDate(txt.Text).ToString("H:m")
+        txt.Text = CDate(txt.Text).ToString("H:mm")
         Return True
 Prd:
         ' If parsing fails, the user is told, focus returns to the box, and False is returned so
