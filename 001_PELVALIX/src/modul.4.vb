@@ -175,10 +175,10 @@ Partial Public Module modul
         ' The fixed "00000.00" pattern pins each digit's position: 1–2 thousands, 3 hundreds, 4
         ' tens, 5 units. For example, 1234.50 becomes "01234.50" and then
         ' "JedentisícdvěstětřicetčtyřiKč".
-        ot = String.Format("{0:00000.00}", Castka)
+        ot = String.Format("{0:00000.00}", Castka Mod 100000)
 
         ' Thousands words exist only for the values 0 to 20.
-        Select Case CInt(Mid(ot, 1, 2))
+        Select Case Fix(Castka / 1000)
             Case 0
                 dv = ""
             Case 1
@@ -393,7 +393,7 @@ Konec:
             Dim myContext = GetContext(False)
             ' Doubling "]" keeps the column and table names inside their brackets. The value comes
             ' back cast to varchar.
-            Dim mySql As String = "SELECT Cast([" & Replace(JakyUdaj, "]", "]]") & "] as varchar) FROM [" & Replace(Tabulka, "]", "]]") & "] where id = " & ID.ToString
+            Dim mySql As String = "SELECT Cast([" & Replace(JakyUdaj, "]", "]]") & "] as varchar(max)) FROM [" & Replace(Tabulka, "]", "]]") & "] where id = " & ID.ToString
             Dim MyValue = myContext.ExecuteQuery(Of String)(mySql).FirstOrDefault
             Return MyValue
         End If
