@@ -111,6 +111,7 @@ Partial Public Module modul
 
         ' False overwrites any existing file instead of appending to it.
         Dim writer As System.IO.StreamWriter = New System.IO.StreamWriter(fileName, False)
+        Try
         'write out some header definitions
         writer.WriteLine("<?xml version=""1.0""?>")
         ' This processing instruction makes Windows open the .xml file in Excel.
@@ -164,7 +165,7 @@ Partial Public Module modul
                     value = grdView(col.Index, row).FormattedValue
                     cellType = "String"
                 Else
-                    value = grdView(col.Index, row).Value
+                    value = If(IsDBNull(grdView(col.Index, row).Value), "", grdView(col.Index, row).Value)
                     'figure out type
                     If TypeOf (grdView(col.Index, row).Value) Is Int32 Then
                         cellType = "Number"
@@ -205,7 +206,9 @@ Partial Public Module modul
         writer.WriteLine("</ss:Worksheet>")
         writer.WriteLine("</ss:Workbook>")
         ' The file is closed before Process.Start so the opening program does not find it locked.
-        writer.Close()
+        Finally
+            writer.Close()
+        End Try
         Process.Start(fileName)
     End Sub
 
