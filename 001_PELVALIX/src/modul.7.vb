@@ -328,11 +328,12 @@ Partial Public Module modul
             ' are looked up in a second step.
             Pecovatelka = NTS(Udaj(CInt(Udaj(Klient, "PECOVATELKA", "KLIENT")), "PRAJM", "PRACOVNIK"))
             Klicovy = NTS(Udaj(CInt(Udaj(Klient, "KLICOVY", "KLIENT")), "PRAJM", "PRACOVNIK"))
-            ' The first client's report collects every page. Each later report is run and its
-            ' pages are appended to it. A later report is skipped when KlientCanvas returns
+            ' The first report collects every page. Each later report is run and its
+            ' pages are appended to it. A report is skipped when KlientCanvas returns
             ' Nothing.
             If Pocet = 1 Then
                 Report = KlientCanvas(Moje, Klient, Datum, Caption, Pecovatelka, Klicovy, Vylepsene)
+                If Report Is Nothing Then Continue For
                 Report.Run()
             Else
                 Report1 = KlientCanvas(Moje, Klient, Datum, Caption, Pecovatelka, Klicovy, Vylepsene)
