@@ -34,7 +34,7 @@ Partial Public Module modul
 			' DATABASE writes on the machine running SQL Server, so mydir is resolved on that
 			' machine.
 			Dim sql As String = "BACKUP DATABASE [" & Replace(GlobaldbName, "]", "]]") & "] TO DISK='" & Replace(mydir & GlobaldbName, "'", "''") & "_" &
-				Now.ToString("ddMMyyyy_hhmmss") & ".dbb'"
+				Now.ToString("ddMMyyyy_HHmmss") & ".dbb'"
 			Dim ret = ExecuteActionCommand(GetContext, sql, False)
 			If ret = True Then
 				InformacniHlaseni("Databáze byla zálohována na server do složky " & mydir)
@@ -42,6 +42,7 @@ Partial Public Module modul
 				ChyboveHlaseni("Databáze nebyla zazálohována.")
 			End If
 		Catch ex As Exception
+			ChyboveHlaseni("Databáze nebyla zazálohována. " & ex.Message)
 		End Try
 	End Function
 
@@ -83,13 +84,15 @@ Partial Public Module modul
 
 		myProcess = Process.Start(myProcessInfo)
 		myProcess.WaitForExit()
+		Dim ok As Boolean = (myProcess.ExitCode = 0)
 		myProcess.Close()
+		Return ok
 	End Function
 
 	Private Function BackupTableToXML(ByVal connection As SqlConnection, ByVal tableName As String, ByVal directory As String) _
 		As Boolean
 
-		Using adapter As New SqlDataAdapter(String.Format("SELECT * FROM {0}", tableName), myConnection)
+		Using adapter As New SqlDataAdapter(String.Format("SELECT * FROM {0}", tableName), connection)
 
 			' A timeout of 0 means the fill may run without a limit.
 			adapter.SelectCommand.CommandTimeout = 0
@@ -104,6 +107,7 @@ Partial Public Module modul
 					' NOTE: This checks for a Not Authorized error code
 					Return False
 				End Try
+				Return True
 			End Using
 		End Using
 	End Function
@@ -135,7 +139,7 @@ Partial Public Module modul
 	End Sub
 	Public Function RandomNumber(ByVal MaxNumber As Integer, Optional ByVal MinNumber As Integer = 0) As Integer
 		' by default, set the minimum number to 0
-		Dim r As New Random(Date.Now.Millisecond)
+		Static r As New Random()
 		' initialize random number generator
 		If MinNumber > MaxNumber Then
 			' swap Min with Max
