@@ -84,7 +84,7 @@ Partial Public Module modul
             ' The database is not attached yet, so the connection must not name it as its catalog.
             ' Only this exact quoted spelling of the setting is removed.
             ConnectionString = ConnectionString.Replace($"Initial Catalog='{GlobaldbName}';", "")
-            Dim Spojeni As New SqlConnection(ConnectionString)
+            Using Spojeni As New SqlConnection(ConnectionString)
             Spojeni.Open()
 
             Dim Prikaz As New SqlCommand(command, Spojeni)
@@ -94,6 +94,7 @@ Partial Public Module modul
             Prikaz.Parameters.AddWithValue("@filename2", "C:\Program Files\Microsoft SQL Server\MSSQL\Data\" & modStart.GlobaldbName & "_log.LDF")
             Prikaz.ExecuteNonQuery()
             Spojeni.Close()
+            End Using
             Return True
         Catch ex As Exception
             ChyboveHlaseni($"Nepodařilo se připojit k databázi. Server vrátil chybu '{ex.Message}'")
@@ -171,6 +172,7 @@ Partial Public Module modul
         If Len(Digits) < 9 Or Len(Digits) > 10 Then
             Return Nothing
         Else
+            Try
             Rok = CInt(Left(Digits, 2))
             Mesic = CInt(Mid(Digits, 3, 2))
             ' Birth numbers add 50 to the month for women, so 61 becomes November. Other month
@@ -178,12 +180,11 @@ Partial Public Module modul
             If Mesic > 12 Then Mesic -= 50
             Den = CInt(Mid(Digits, 5, 2))
 
-            Try
                 ' A 9-digit number always maps to the 1900s. A 10-digit number maps to the 2000s
                 ' when the two-digit year is below 54, otherwise to the 1900s. For example,
                 ' "0511191234" gives 2005 and "5411192552" gives 1954.
                 Datum = DateSerial(CInt(IIf(Len(Digits) = 9, 1900 + Rok, IIf(Rok < 54, 2000 + Rok, 1900 + Rok))), Mesic, Den)
-                If Err.Number = 0 Then
+                If Err.Number = 0 AndAlso Datum.Month = Mesic AndAlso Datum.Day = Den Then
                     Return Datum
                 Else
                     Return Nothing
