@@ -125,13 +125,13 @@ Inherits clsWelberioReport
   CType(Sections("Detail").Controls("txtVs9"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = Mid(Fields("MESICROK").Value, 3, 1)
   CType(Sections("Detail").Controls("txtVs10"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = Mid(Fields("MESICROK").Value, 4, 1)
   ' Amount boxes run from ten-thousands down to units, and every box above the leading digit gets
-  ' "=". Example: 123.45 formats as "00123", so the boxes read "=", "=", "1", "2", "3", and the
+  ' "=". Example: 123.45 formats as "00123.45", so the boxes read "=", "=", "1", "2", "3", and the
   ' haléř boxes get "4" and "5". The boxes assume the amount is below 100000.
-  CType(Sections("Detail").Controls("txtKc4"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = IIf(Fields("BUDEPLATIT").Value < 10000, "=", Mid(Format(Fields("BUDEPLATIT").Value, "00000"), 1, 1))
-  CType(Sections("Detail").Controls("txtKc5"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = IIf(Fields("BUDEPLATIT").Value < 1000, "=", Mid(Format(Fields("BUDEPLATIT").Value, "00000"), 2, 1))
-  CType(Sections("Detail").Controls("txtKc6"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = IIf(Fields("BUDEPLATIT").Value < 100, "=", Mid(Format(Fields("BUDEPLATIT").Value, "00000"), 3, 1))
-  CType(Sections("Detail").Controls("txtKc7"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = IIf(Fields("BUDEPLATIT").Value < 10, "=", Mid(Format(Fields("BUDEPLATIT").Value, "00000"), 4, 1))
-  CType(Sections("Detail").Controls("txtKc8"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = IIf(Fields("BUDEPLATIT").Value < 1, "=", Mid(Format(Fields("BUDEPLATIT").Value, "00000.0"), 5, 1))
+  CType(Sections("Detail").Controls("txtKc4"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = IIf(Fields("BUDEPLATIT").Value < 10000, "=", Mid(Format(Fields("BUDEPLATIT").Value, "00000.00"), 1, 1))
+  CType(Sections("Detail").Controls("txtKc5"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = IIf(Fields("BUDEPLATIT").Value < 1000, "=", Mid(Format(Fields("BUDEPLATIT").Value, "00000.00"), 2, 1))
+  CType(Sections("Detail").Controls("txtKc6"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = IIf(Fields("BUDEPLATIT").Value < 100, "=", Mid(Format(Fields("BUDEPLATIT").Value, "00000.00"), 3, 1))
+  CType(Sections("Detail").Controls("txtKc7"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = IIf(Fields("BUDEPLATIT").Value < 10, "=", Mid(Format(Fields("BUDEPLATIT").Value, "00000.00"), 4, 1))
+  CType(Sections("Detail").Controls("txtKc8"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = IIf(Fields("BUDEPLATIT").Value < 1, "=", Mid(Format(Fields("BUDEPLATIT").Value, "00000.00"), 5, 1))
   ' In "00000.00" the decimal point is the sixth character, so the two haléř digits are the
   ' seventh and eighth.
   CType(Sections("Detail").Controls("txtKc9"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = Mid(Format(Fields("BUDEPLATIT").Value, "00000.00"), 7, 1)
