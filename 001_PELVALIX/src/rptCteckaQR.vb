@@ -16,7 +16,7 @@ Partial Public Class rptCteckaQR
             txtPoloha.Text = $"{Fields("LAT").Value}N {Fields("LNG").Value}E"
             txtZpracovano.Text = If(CBool(Fields("ZPRACOVANO").Value), "Ano", "Ne")
         Catch ex As Exception
-
+            txtZpracovano.Text = String.Empty
         End Try
 
     End Sub
