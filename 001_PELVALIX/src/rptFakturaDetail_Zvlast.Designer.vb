@@ -310,7 +310,7 @@ Partial Public Class rptFakturaDetail_Zvlast
         Me.TextBox1.OutputFormat = resources.GetString("TextBox1.OutputFormat")
         Me.TextBox1.Style = "font-weight: bold; text-align: right; ddo-char-set: 1"
         Me.TextBox1.SummaryGroup = "grpZakladniFakultativni"
-        Me.TextBox1.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageCount
+        Me.TextBox1.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.TextBox1.Text = "SDPH"
         Me.TextBox1.Top = 0.0!
         Me.TextBox1.Width = 1.181102!
