@@ -38,7 +38,7 @@ Public Class rptGrafPrijmyZakladniFakultativni
             bd = New Chart.Graphics.Backdrop(Color.FromArgb(r, g, b))
             dp.Backdrop = bd
             dp.DisplayInLegend = True
-            dp.LegendText = dp.XValue.ToString + " - " + Format(dp.YValues(0) / celkem, "percent")
+            dp.LegendText = dp.XValue.ToString + " - " + Format(If(celkem = 0, 0, dp.YValues(0) / celkem), "percent")
         Next dp
 
     End Sub
