@@ -43,11 +43,17 @@ Public Class rptIPP
             If TypeOf Me.Fields("HODNOCENI_KLIENT").Value Is DBNull Then
                 Me.Sections("Detail").Controls("lblHodnoceniKlient").Visible = False
                 Me.Sections("Detail").Controls("txtHodnoceniKlient").Visible = False
+            Else
+                Me.Sections("Detail").Controls("lblHodnoceniKlient").Visible = True
+                Me.Sections("Detail").Controls("txtHodnoceniKlient").Visible = True
             End If
 
             If TypeOf Me.Fields("HODNOCENI_ORGANIZACE").Value Is DBNull Then
                 Me.Sections("Detail").Controls("lblHodnoceniOrganizace").Visible = False
                 Me.Sections("Detail").Controls("txtHodnoceniOrganizace").Visible = False
+            Else
+                Me.Sections("Detail").Controls("lblHodnoceniOrganizace").Visible = True
+                Me.Sections("Detail").Controls("txtHodnoceniOrganizace").Visible = True
             End If
 
         Catch ex As Exception
