@@ -25,7 +25,7 @@ Public Class rptKontakty
         sudaLicha = Not sudaLicha
 
         ' A missing or null JEVYCHOZI leaves the previous row's fonts.
-        If Me.Fields("JEVYCHOZI") IsNot Nothing AndAlso Me.Fields("JEVYCHOZI").Value IsNot Nothing Then
+        If Me.Fields("JEVYCHOZI") IsNot Nothing AndAlso Me.Fields("JEVYCHOZI").Value IsNot Nothing AndAlso Not IsDBNull(Me.Fields("JEVYCHOZI").Value) Then
             For Each c As Object In Me.Detail.Controls
                 If TypeOf c Is GrapeCity.ActiveReports.SectionReportModel.TextBox Then
                     Dim tb As GrapeCity.ActiveReports.SectionReportModel.TextBox = CType(c, GrapeCity.ActiveReports.SectionReportModel.TextBox)
