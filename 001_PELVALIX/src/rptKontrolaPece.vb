@@ -25,7 +25,7 @@ Public Class rptKontrolaPece
         lblByliNejsou.Text = String.Format("Klienti, kteří {0} byli a {1} nejsou", MinulyMesicSlovy, TentoMesicSlovy)
 
         If DB Is Nothing Then DB = GetContext(True)
-        Dim MRes As IMultipleResults = DB.SpPrintPeceKontrola(DatumOd, DatumDo)
+        Using MRes As IMultipleResults = DB.SpPrintPeceKontrola(DatumOd, DatumDo)
         ' Result sets must be read in the order the procedure returns them, and each must be
         ' materialized with ToList before the next GetResult call. Reordering these lines mixes up
         ' the four sections.
@@ -33,6 +33,7 @@ Public Class rptKontrolaPece
         data2 = MRes.GetResult(Of SpPrintPeceKontrolaResult1).ToList
         data3 = MRes.GetResult(Of SpPrintPeceKontrolaResult2).ToList
         data4 = MRes.GetResult(Of SpPrintPeceKontrolaResult2).ToList
+        End Using
 
         SubReport1.Report = New rptKontrolaPeceSub1
         SubReport1.Report.DataSource = data1
