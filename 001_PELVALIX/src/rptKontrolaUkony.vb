@@ -19,7 +19,9 @@ Public Class rptKontrolaUkony
         barva2 = True
         ' Gets its SQL per row in Detail_Format.
         rptSub.Report = New rptKontrolaUkonySub()
-        rptSub.Report.DataSource = Me.DataSource
+        Dim subDs As New GrapeCity.ActiveReports.Data.SqlDBDataSource()
+        subDs.ConnectionString = CType(Me.DataSource, GrapeCity.ActiveReports.Data.SqlDBDataSource).ConnectionString
+        rptSub.Report.DataSource = subDs
 
     End Sub
 
