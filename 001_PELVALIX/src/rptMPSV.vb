@@ -16,7 +16,7 @@ Public Class rptMPSV
         Try
 
             If MyBase.Fields("MUZ") IsNot Nothing Then
-                If CBool(MyBase.Fields("MUZ").Value) Then
+                If Not IsDBNull(MyBase.Fields("MUZ").Value) AndAlso CBool(MyBase.Fields("MUZ").Value) Then
                     ' Matches the designer position of the dot, so men keep the default place;
                     ' women move it to 1.9 inches.
                     CType(Me.Sections("Detail").Controls("picTecka"), GrapeCity.ActiveReports.SectionReportModel.Picture).Left = 1.362
@@ -26,7 +26,7 @@ Public Class rptMPSV
 
                 ' The control is reused for every record, so visibility must be set both ways, or
                 ' one zero would hide later values.
-                If CInt(MyBase.Fields("DNU").Value) = 0 Then
+                If MyBase.Fields("DNU").Value Is Nothing OrElse IsDBNull(MyBase.Fields("DNU").Value) OrElse CInt(MyBase.Fields("DNU").Value) = 0 Then
                     CType(Me.Sections("Detail").Controls("txtDnu"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Visible = False
                 Else
                     CType(Me.Sections("Detail").Controls("txtDnu"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Visible = True
