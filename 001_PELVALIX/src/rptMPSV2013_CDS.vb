@@ -34,9 +34,8 @@ Public Class rptMPSV2013_CDS
     sudaLicha = Not sudaLicha
 
     Try
-      ' CInt throws on a null MUZ or MASTRAVU, and the empty Catch then leaves the rest of this
-      ' row's flags showing their raw bound values.
-      If CInt(Fields("MUZ").Value) = 0 Then
+      ' An empty MUZ or MASTRAVU is read as 0, so every flag of this row is still converted.
+      If NaCislo(Fields("MUZ").Value) = 0 Then
         DirectCast(Sections("Detail").Controls("txtPohlavi"), SectionReportModel.TextBox).Text = "Ž"
       Else
         DirectCast(Sections("Detail").Controls("txtPohlavi"), SectionReportModel.TextBox).Text = "M"
@@ -48,7 +47,7 @@ Public Class rptMPSV2013_CDS
       DirectCast(Sections("Detail").Controls("txtVychovne"), SectionReportModel.TextBox).Text = CStr(IIf(txtVychovne.Text = "1", "A", "N"))
       DirectCast(Sections("Detail").Controls("txtPravaZajmy"), SectionReportModel.TextBox).Text = CStr(IIf(txtPravaZajmy.Text = "1", "A", "N"))
       DirectCast(Sections("Detail").Controls("txtTerapeuticke"), SectionReportModel.TextBox).Text = CStr(IIf(txtTerapeuticke.Text = "1", "A", "N"))
-      If CInt(Fields("MASTRAVU").Value) = 1 Then
+      If NaCislo(Fields("MASTRAVU").Value) = 1 Then
         DirectCast(Sections("Detail").Controls("txtStrava"), SectionReportModel.TextBox).Text = "A"
       Else
         DirectCast(Sections("Detail").Controls("txtStrava"), SectionReportModel.TextBox).Text = "N"
@@ -58,5 +57,10 @@ Public Class rptMPSV2013_CDS
     End Try
 
   End Sub
+
+  Private Function NaCislo(hodnota As Object) As Integer
+    If hodnota Is Nothing OrElse IsDBNull(hodnota) OrElse CStr(hodnota).Trim() = "" Then Return 0
+    Return CInt(hodnota)
+  End Function
 
 End Class
