@@ -26,10 +26,11 @@ Public Class rptMPSV2013_DS
         sudaLicha = Not sudaLicha
 
         Try
-            ' If MUZ or MASTRAVU cannot convert to Integer, the exception is swallowed and the
-            ' columns not yet rewritten keep their bound text. Sex goes first, so a bad MUZ leaves
-            ' every care column raw.
-            If CInt(Me.Fields("MUZ").Value) = 0 Then
+            ' A MUZ that is not numeric leaves the sex column blank, and a MASTRAVU that is not
+            ' numeric shows "N", so every care column is still rewritten.
+            If Not IsNumeric(Me.Fields("MUZ").Value) Then
+                CType(Me.Sections("Detail").Controls("txtPohlavi"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = ""
+            ElseIf CInt(Me.Fields("MUZ").Value) = 0 Then
                 CType(Me.Sections("Detail").Controls("txtPohlavi"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = "Ž"
             Else
                 CType(Me.Sections("Detail").Controls("txtPohlavi"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = "M"
@@ -44,7 +45,7 @@ Public Class rptMPSV2013_DS
             CType(Me.Sections("Detail").Controls("txtTerapeuticke"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = CStr(IIf(CType(Me.Sections("Detail").Controls("txtTerapeuticke"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = "1", "A", "N"))
 
             ' Unlike the columns above, this reads the field value, not the formatted text.
-            If CInt(Me.Fields("MASTRAVU").Value) = 1 Then
+            If IsNumeric(Me.Fields("MASTRAVU").Value) AndAlso CInt(Me.Fields("MASTRAVU").Value) = 1 Then
                 CType(Me.Sections("Detail").Controls("txtStrava"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = "A"
             Else
                 CType(Me.Sections("Detail").Controls("txtStrava"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = "N"
