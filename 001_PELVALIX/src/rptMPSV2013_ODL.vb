@@ -29,16 +29,17 @@ Public Class rptMPSV2013_ODL
 		End If
 		sudaLicha = Not (sudaLicha)
 
-		' Any exception here, such as a null MUZ or MASTRAVU that CInt cannot convert, ends the
-		' conversions for this row. The remaining columns then print their raw bound values
-		' instead of A/N.
+		' Any exception here ends the conversions for this row. The remaining columns then print
+		' their raw bound values instead of A/N.
 		Try
-			' Zero prints "Ž" and any other number prints "M". This runs first, so a failure here
-			' leaves every flag column unconverted.
-			If CInt(Me.Fields.Item("MUZ").Value) = 0 Then
-				CType(Me.Sections("Detail").Controls.Item("txtPohlavi"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = "Ž"
-			Else
-				CType(Me.Sections("Detail").Controls.Item("txtPohlavi"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = "M"
+			' Zero prints "Ž" and any other number prints "M". A value that is not a number leaves
+			' this column as bound.
+			If IsNumeric(Me.Fields.Item("MUZ").Value) Then
+				If CInt(Me.Fields.Item("MUZ").Value) = 0 Then
+					CType(Me.Sections("Detail").Controls.Item("txtPohlavi"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = "Ž"
+				Else
+					CType(Me.Sections("Detail").Controls.Item("txtPohlavi"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = "M"
+				End If
 			End If
 
 			' Only text exactly equal to "1" becomes "A". Anything else, including empty, prints
@@ -73,7 +74,7 @@ Public Class rptMPSV2013_ODL
 			CType(Me.Sections("Detail").Controls.Item("txtTerapeutickeA"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = IIf(CType(Me.Sections("Detail").Controls.Item("txtTerapeutickeA"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = "1", "A", "N")
 
 			' This reads the field value, not the box text, so only the number 1 gives "A".
-			If CInt(Me.Fields.Item("MASTRAVU").Value) = 1 Then
+			If IsNumeric(Me.Fields.Item("MASTRAVU").Value) AndAlso CInt(Me.Fields.Item("MASTRAVU").Value) = 1 Then
 				CType(Me.Sections("Detail").Controls.Item("txtStrava"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = "A"
 			Else
 				CType(Me.Sections("Detail").Controls.Item("txtStrava"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = "N"
