@@ -47,12 +47,12 @@ Partial Public Class rptMPSV2017_ODL
         End If
         sudaLicha = Not sudaLicha
 
-        ' If any cast below fails, for example on a null MUZ, the remaining steps are skipped for
-        ' that row and those boxes keep their raw bound values.
+        ' A null or non-numeric MUZ or meal field is read as 0, so it does not stop the remaining
+        ' steps for that row.
         Try
 
             ' A MUZ of 0 prints "Ž". Any other value prints "M".
-            If CType(Me.Fields("MUZ").Value, Integer) = 0 Then
+            If NaCislo(Me.Fields("MUZ").Value) = 0 Then
                 CType(Me.Sections("Detail").Controls("txtPohlavi"), TextBox).Text = "Ž"
             Else
                 CType(Me.Sections("Detail").Controls("txtPohlavi"), TextBox).Text = "M"
@@ -100,19 +100,19 @@ Partial Public Class rptMPSV2017_ODL
 
             ' The meal marks are read from Fields rather than the box text. Only the integer 1
             ' gives "A".
-            If CType(Me.Fields("mastravu_terenni").Value, Integer) = 1 Then
+            If NaCislo(Me.Fields("mastravu_terenni").Value) = 1 Then
                 CType(Me.Sections("Detail").Controls("txtStravaT"), TextBox).Text = "A"
             Else
                 CType(Me.Sections("Detail").Controls("txtStravaT"), TextBox).Text = "N"
             End If
 
-            If CType(Me.Fields("mastravu_ambulatni").Value, Integer) = 1 Then
+            If NaCislo(Me.Fields("mastravu_ambulatni").Value) = 1 Then
                 CType(Me.Sections("Detail").Controls("txtStravaA"), TextBox).Text = "A"
             Else
                 CType(Me.Sections("Detail").Controls("txtStravaA"), TextBox).Text = "N"
             End If
 
-            If CType(Me.Fields("mastravu_pobyt").Value, Integer) = 1 Then
+            If NaCislo(Me.Fields("mastravu_pobyt").Value) = 1 Then
                 CType(Me.Sections("Detail").Controls("txtStravaP"), TextBox).Text = "A"
             Else
                 CType(Me.Sections("Detail").Controls("txtStravaP"), TextBox).Text = "N"
@@ -123,5 +123,13 @@ Partial Public Class rptMPSV2017_ODL
 
 
     End Sub
+
+    Private Function NaCislo(ByVal hodnota As Object) As Integer
+        Try
+            Return CType(hodnota, Integer)
+        Catch ex As Exception
+            Return 0
+        End Try
+    End Function
 
 End Class
