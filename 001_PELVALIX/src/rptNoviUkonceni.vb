@@ -16,9 +16,10 @@ Public Class rptNoviUkonceni
         If Not donator = "" Then
             lblFiltr.Text += ", " & donator
         End If
-        ' Replaces the designer's column heading, so calling without okrsek leaves that column
-        ' untitled.
-        lblOkrsek.Text = okrsek
+        ' Replaces the designer's column heading only when okrsek is given.
+        If Not okrsek = "" Then
+            lblOkrsek.Text = okrsek
+        End If
 
     End Sub
     '*********** Pomucky **************
