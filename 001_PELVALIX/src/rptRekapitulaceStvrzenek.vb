@@ -28,8 +28,8 @@ Public Class rptRekapitulaceStvrzenek
     End Sub
 
     ''' <summary>
-    ''' Holds the PRAJM of the previous detail row. It is not cleared at group breaks, so a run
-    ''' carries across groups.
+    ''' Holds the PRAJM of the previous detail row. It is cleared at group breaks, so a run
+    ''' does not carry across groups.
     ''' </summary>
     Private s As String = ""
 
@@ -41,6 +41,8 @@ Public Class rptRekapitulaceStvrzenek
         ' name.
         If s = "" Then
             s = str
+            Me.txtPrajm.CanGrow = True
+            Me.txtPrajm.Height = 0.1965278!
         Else
             If s = str Then
                 Me.txtPrajm.CanGrow = False
@@ -52,6 +54,10 @@ Public Class rptRekapitulaceStvrzenek
             End If
         End If
 
+    End Sub
+
+    Private Sub ghdVyuctovani_Format(ByVal sender As Object, ByVal e As System.EventArgs) Handles ghdVyuctovani.Format
+        s = ""
     End Sub
 
     ''' <summary>
