@@ -516,9 +516,10 @@ Public Class rptSeznamKlientuKontakty
         ' The designer leaves the subreport empty, so it is filled here once per run.
         ' Detail_Format reads rptKontakty.Report and needs this to have run first.
         Me.rptKontakty.Report = New rptKontakty
-        ' The subreport gets the main report's data source object; its SQL is set per client row
-        ' in Detail_Format.
-        Me.rptKontakty.Report.DataSource = Me.DataSource
+        ' The subreport gets its own data source on the main report's connection; its SQL is set
+        ' per client row in Detail_Format.
+        Dim hlavniZdroj As GrapeCity.ActiveReports.Data.SqlDBDataSource = CType(Me.DataSource, GrapeCity.ActiveReports.Data.SqlDBDataSource)
+        Me.rptKontakty.Report.DataSource = New GrapeCity.ActiveReports.Data.SqlDBDataSource() With {.ConnectionString = hlavniZdroj.ConnectionString}
 
     End Sub
 
