@@ -38,7 +38,7 @@ Partial Public Class rptSeznamNedoplatku
     Private WithEvents GroupFooter1 As GrapeCity.ActiveReports.SectionReportModel.GroupFooter
     Private WithEvents Line3 As GrapeCity.ActiveReports.SectionReportModel.Line
     ''' <summary>
-    ''' Sums NEDOPLATEK per page (PageTotal) in the group footer.
+    ''' Sums NEDOPLATEK over the whole group (SubTotal) in the group footer.
     ''' </summary>
     Private WithEvents Field10 As GrapeCity.ActiveReports.SectionReportModel.TextBox
     Private WithEvents ReportInfo1 As GrapeCity.ActiveReports.SectionReportModel.ReportInfo
@@ -428,7 +428,7 @@ Partial Public Class rptSeznamNedoplatku
         Me.Field10.OutputFormat = resources.GetString("Field10.OutputFormat")
         Me.Field10.Style = "text-align: right"
         Me.Field10.SummaryGroup = "GroupHeader"
-        Me.Field10.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageTotal
+        Me.Field10.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.Field10.Text = "POCET"
         Me.Field10.Top = 0!
         Me.Field10.Width = 2.118652!
