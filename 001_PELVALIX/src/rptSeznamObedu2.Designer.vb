@@ -521,7 +521,7 @@ Partial Public Class rptSeznamObedu2
         Me.Field9.OutputFormat = resources.GetString("Field9.OutputFormat")
         Me.Field9.Style = "text-align: right"
         Me.Field9.SummaryGroup = "GroupHeader"
-        Me.Field9.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageTotal
+        Me.Field9.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.Field9.Text = Nothing
         Me.Field9.Top = 0.1965278!
         Me.Field9.Width = 1.082639!
@@ -560,8 +560,8 @@ Partial Public Class rptSeznamObedu2
         Me.Field10.Name = "Field10"
         Me.Field10.OutputFormat = resources.GetString("Field10.OutputFormat")
         Me.Field10.Style = "text-align: right"
-        Me.Field10.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.All
-        Me.Field10.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.GrandTotal
+        Me.Field10.SummaryGroup = "GroupHeader"
+        Me.Field10.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.Field10.Text = "POCET"
         Me.Field10.Top = 0.1965278!
         Me.Field10.Width = 0.4923611!
