@@ -249,8 +249,8 @@ Public Class rptSeznamPeceSeskupeny
     Me.Field14.Name = "Field14"
     Me.Field14.OutputFormat = resources.GetString("Field14.OutputFormat")
     Me.Field14.Style = "font-weight: bold; text-align: right"
-    Me.Field14.SummaryGroup = "GroupHeader2"
-    Me.Field14.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.Group
+    Me.Field14.SummaryGroup = ""
+    Me.Field14.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.None
     Me.Field14.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.GrandTotal
     Me.Field14.Text = "CELKOVACENA"
     Me.Field14.Top = 0.0!
