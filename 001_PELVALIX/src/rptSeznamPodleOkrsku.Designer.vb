@@ -306,7 +306,7 @@ Partial Public Class rptSeznamPodleOkrsku
         Me.TextBox1.Style = "text-align: right"
         Me.TextBox1.SummaryFunc = GrapeCity.ActiveReports.SectionReportModel.SummaryFunc.Count
         Me.TextBox1.SummaryGroup = "GroupHeader1"
-        Me.TextBox1.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageTotal
+        Me.TextBox1.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.TextBox1.Text = Nothing
         Me.TextBox1.Top = 0.07874014!
         Me.TextBox1.Width = 0.944882!
