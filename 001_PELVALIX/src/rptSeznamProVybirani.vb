@@ -491,7 +491,7 @@ Public Class rptSeznamProVybirani
         Me.Field10.Style = "font-weight: bold; text-align: right"
         Me.Field10.SummaryGroup = "GroupHeader"
         Me.Field10.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.Group
-        Me.Field10.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageTotal
+        Me.Field10.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.Field10.Text = "OSCIS"
         Me.Field10.Top = 0.09861111!
         Me.Field10.Width = 0.9847222!
