@@ -322,7 +322,7 @@ Partial Public Class rptSeznamTankovani
         Me.Field4.OutputFormat = resources.GetString("Field4.OutputFormat")
         Me.Field4.Style = "font-family: 'Arial'; font-size: 10pt; text-align: right; ddo-char-set: 238"
         Me.Field4.SummaryGroup = "GroupHeader"
-        Me.Field4.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.All
+        Me.Field4.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.Group
         Me.Field4.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.Field4.Text = Nothing
         Me.Field4.Top = 0.0!
