@@ -90,21 +90,21 @@ Partial Public Class rptSlozenkyA2
         'kralicky "10." kralicek (pole) ctvrty znak MESICROK (variabilni symbol bez cisla objektu)
         CType(Me.Sections("Detail").Controls("txtVs10"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = Mid(CType(Me.Fields("MESICROK").Value, String), 4, 1)
         'kralicky "14." kralicek (pole) prazdny nebo znak cisly 10 tisic (kc)
-        CType(Me.Sections("Detail").Controls("txtKc4"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = CType(IIf(CType(Me.Fields("BUDEPLATIT").Value, Decimal) < 10000D, "=", Mid(Format(Me.Fields("BUDEPLATIT").Value, "00000"), 1, 1)), String)
+        CType(Me.Sections("Detail").Controls("txtKc4"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = CType(IIf(CType(Me.Fields("BUDEPLATIT").Value, Decimal) < 10000D, "=", Mid(Format(Me.Fields("BUDEPLATIT").Value, "00000.00"), 1, 1)), String)
         'kralicky "15." kralicek (pole) prazdny nebo znak tisic kc
-        CType(Me.Sections("Detail").Controls("txtKc5"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = CType(IIf(CType(Me.Fields("BUDEPLATIT").Value, Decimal) < 1000D, "=", Mid(Format(Me.Fields("BUDEPLATIT").Value, "00000"), 2, 1)), String)
+        CType(Me.Sections("Detail").Controls("txtKc5"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = CType(IIf(CType(Me.Fields("BUDEPLATIT").Value, Decimal) < 1000D, "=", Mid(Format(Me.Fields("BUDEPLATIT").Value, "00000.00"), 2, 1)), String)
         'kralicky "16." kralicek (pole) prazdny nebo znak stovek kc
-        CType(Me.Sections("Detail").Controls("txtKc6"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = CType(IIf(CType(Me.Fields("BUDEPLATIT").Value, Decimal) < 100D, "=", Mid(Format(Me.Fields("BUDEPLATIT").Value, "00000"), 3, 1)), String)
+        CType(Me.Sections("Detail").Controls("txtKc6"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = CType(IIf(CType(Me.Fields("BUDEPLATIT").Value, Decimal) < 100D, "=", Mid(Format(Me.Fields("BUDEPLATIT").Value, "00000.00"), 3, 1)), String)
         'kralicky "17." kralicek (pole) prazdny nebo znak desitek kc
-        CType(Me.Sections("Detail").Controls("txtKc7"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = CType(IIf(CType(Me.Fields("BUDEPLATIT").Value, Decimal) < 10D, "=", Mid(Format(Me.Fields("BUDEPLATIT").Value, "00000"), 4, 1)), String)
+        CType(Me.Sections("Detail").Controls("txtKc7"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = CType(IIf(CType(Me.Fields("BUDEPLATIT").Value, Decimal) < 10D, "=", Mid(Format(Me.Fields("BUDEPLATIT").Value, "00000.00"), 4, 1)), String)
         'kralicky "18." kralicek (pole) prazdny nebo znak jednotek kc
-        CType(Me.Sections("Detail").Controls("txtKc8"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = CType(IIf(CType(Me.Fields("BUDEPLATIT").Value, Decimal) < 1D, "=", Mid(Format(Me.Fields("BUDEPLATIT").Value, "00000.0"), 5, 1)), String)
+        CType(Me.Sections("Detail").Controls("txtKc8"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = CType(IIf(CType(Me.Fields("BUDEPLATIT").Value, Decimal) < 1D, "=", Mid(Format(Me.Fields("BUDEPLATIT").Value, "00000.00"), 5, 1)), String)
         'kralicky "19." kralicek (pole) znak DESETINNE MISTA HAL
         CType(Me.Sections("Detail").Controls("txtKc9"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = Mid(Format(Me.Fields("BUDEPLATIT").Value, "00000.00"), 7, 1)
         'kralicky "20." kralicek (pole) znak JEDNOTKY HAL
         CType(Me.Sections("Detail").Controls("txtKc10"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = Mid(Format(Me.Fields("BUDEPLATIT").Value, "00000.00"), 8, 1)
         'cislovky ve slovnich polich
-        CType(Me.Sections("Detail").Controls("txtCastkaKc"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = "=" & (Format(Me.Fields("BUDEPLATIT").Value, "0"))
+        CType(Me.Sections("Detail").Controls("txtCastkaKc"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = "=" & (Format(Fix(CType(Me.Fields("BUDEPLATIT").Value, Decimal)), "0"))
         ' Both haléř fields get the same two decimal digits. For 345.67 both show "67".
         CType(Me.Sections("Detail").Controls("txtCastkaHal1"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = Mid(Format(Me.Fields("BUDEPLATIT").Value, "00000.00"), 7, 2)
         CType(Me.Sections("Detail").Controls("txtCastkaHal2"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = Mid(Format(Me.Fields("BUDEPLATIT").Value, "00000.00"), 7, 2)
