@@ -77,10 +77,12 @@ Public Class rptStvrzenky1
                             ' VSaSSFormat still runs.
                             If myuserSettings.poznamkaktrase = "0" Then Exit Select
                             ' The route is found through the client's TRASAVS value. If no route
-                            ' is found, the note text is left as it is.
+                            ' is found, the note text is cleared.
                             Dim trasa1 As TRASY = FindTrasa(Udaj(Fields("ID").Value, "TRASAVS", "KLIENT"), myContext)
                             If trasa1 IsNot Nothing Then
                                 txtPoznamka.Text = NTS(trasa1.POZNAMKA)
+                            Else
+                                txtPoznamka.Text = ""
                             End If
 
                         Case 1 ' vratka
@@ -96,6 +98,8 @@ Public Class rptStvrzenky1
                             Dim trasa1 As TRASY = FindTrasa(Udaj(Fields("ID").Value, "TRASAVS", "KLIENT"), myContext)
                             If trasa1 IsNot Nothing Then
                                 txtPoznamka.Text = NTS(trasa1.POZNAMKA)
+                            Else
+                                txtPoznamka.Text = ""
                             End If
 
                         Case 2 ' vize
@@ -112,6 +116,8 @@ Public Class rptStvrzenky1
                             Dim trasa1 As TRASY = FindTrasa(Udaj(Fields("ID").Value, "TRASAVS", "KLIENT"), myContext)
                             If trasa1 IsNot Nothing Then
                                 txtPoznamka.Text = NTS(trasa1.POZNAMKA)
+                            Else
+                                txtPoznamka.Text = ""
                             End If
                     End Select
             End Select
