@@ -38,6 +38,7 @@ Public Class rptStvrzenky2
 
 		Select Case Tag
 			Case TypAgendy.Obedy
+				txtPoznamka.Text = ""
 				' vratka picks the meal list variant for clients only. PRACOVNIK 1 and 2 use the
 				' same procedures in every branch. A PRACOVNIK value outside 0..2 leaves the
 				' subreport SQL as it was for the previous receipt.
