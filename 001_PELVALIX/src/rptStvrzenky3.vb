@@ -58,11 +58,11 @@ Public Class rptStvrzenky3
                             Case 2 : Me.rptSub.Report.DataSource.SQL = "spSeznamObeduNaStvrzenceC @CivilistaID=" & CurrentID & ", @DatumOd=" & SQLDate(DatumOd) & ", @DatumDo=" & SQLDate(DatumDo)
                         End Select
 
-                        ' A poznamkaktrase of "0" turns the route note off. txtPoznamka is written
-                        ' only when a route is found.
+                        ' A poznamkaktrase of "0" turns the route note off. txtPoznamka is emptied
+                        ' when no route is found.
                         If myuserSettings.poznamkaktrase <> "0" Then
                             Dim trasaInfo As TRASY = FindTrasa(Udaj(Fields("ID").Value, "TRASAVS", "KLIENT"), Me.myContext)
-                            If trasaInfo IsNot Nothing Then Me.txtPoznamka.Text = NTS(trasaInfo.POZNAMKA)
+                            If trasaInfo IsNot Nothing Then Me.txtPoznamka.Text = NTS(trasaInfo.POZNAMKA) Else Me.txtPoznamka.Text = ""
                         End If
                     Case 1
                         Select Case CInt(Fields("PRACOVNIK").Value)
@@ -73,7 +73,7 @@ Public Class rptStvrzenky3
 
                         If myuserSettings.poznamkaktrase <> "0" Then
                             Dim trasaInfo As TRASY = FindTrasa(Udaj(Fields("ID").Value, "TRASAVS", "KLIENT"), Me.myContext)
-                            If trasaInfo IsNot Nothing Then Me.txtPoznamka.Text = NTS(trasaInfo.POZNAMKA)
+                            If trasaInfo IsNot Nothing Then Me.txtPoznamka.Text = NTS(trasaInfo.POZNAMKA) Else Me.txtPoznamka.Text = ""
                         End If
                     Case 2
                         Select Case CInt(Fields("PRACOVNIK").Value)
@@ -84,7 +84,7 @@ Public Class rptStvrzenky3
 
                         If myuserSettings.poznamkaktrase <> "0" Then
                             Dim trasaInfo As TRASY = FindTrasa(Udaj(Fields("ID").Value, "TRASAVS", "KLIENT"), Me.myContext)
-                            If trasaInfo IsNot Nothing Then Me.txtPoznamka.Text = NTS(trasaInfo.POZNAMKA)
+                            If trasaInfo IsNot Nothing Then Me.txtPoznamka.Text = NTS(trasaInfo.POZNAMKA) Else Me.txtPoznamka.Text = ""
                         End If
                 End Select
             Case Else
