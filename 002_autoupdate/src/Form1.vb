@@ -33,6 +33,8 @@ Public Class Form1
     Private WithEvents client As New CookieAwareWebClient()
     Private _canUpdate As StatusEnum = StatusEnum.NeniSit
     Private localVersion As System.Diagnostics.FileVersionInfo = Nothing
+    Private downloadDone As Boolean = False
+    Private downloadError As Exception = Nothing
 
     Private Enum StatusEnum
         NeniSit = 0
@@ -71,7 +73,7 @@ Public Class Form1
     ' returns true if the authentication and the download were successful.
     Public Function LoginAndDownloadFile(ByVal Jmeno As String, ByVal Heslo As String, ByVal DownloadUrl As String, Cil As String)
 
-        Dim PostData As String = "user=" + Jmeno + "&pass=" + Heslo + "&logintype=login&pid=43"
+        Dim PostData As String = "user=" + Uri.EscapeDataString(Jmeno) + "&pass=" + Uri.EscapeDataString(Heslo) + "&logintype=login&pid=43"
         Dim LoginUrl As String = "https://www.updates.example/login/"
         Dim retbool As Boolean = False
 
@@ -101,18 +103,23 @@ Public Class Form1
 
             If Response1.Contains("Přihlášení selhalo") Then
                 MsgBox("Vaše přihlášení k aktualizačnímu serveru nebylo úspěšné. Buď máte špatně uživatelské jméno a/nebo heslo, nebo Vám vypršela uživatelská podpora.", MsgBoxStyle.Critical, "Aktualizace programu PS")
-                UpdateStatus = StatusEnum.NeniJmenoHeslo
                 SetLoginFailed()
                 ChangeStatus()
+                UpdateStatus = StatusEnum.NeniJmenoHeslo
                 Return False
             End If
 
 
+            downloadDone = False
+            downloadError = Nothing
             client.DownloadFileAsync(New Uri(DownloadUrl), Cil)
 
-            While client.IsBusy
+            While client.IsBusy OrElse Not downloadDone
                 Application.DoEvents()
             End While
+            If downloadError IsNot Nothing Then
+                Throw downloadError
+            End If
             retbool = True
             SetLoginOK()
 
@@ -201,6 +208,8 @@ Public Class Form1
 
     Private Sub client_DownloadFileCompleted(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs) Handles client.DownloadFileCompleted
         lblPercent.Text = "Soubor byl stažen z internetu"
+        downloadError = e.Error
+        downloadDone = True
     End Sub
 
     Private Sub client_DownloadProgressChanged(sender As Object, e As System.Net.DownloadProgressChangedEventArgs) Handles client.DownloadProgressChanged
@@ -226,6 +235,7 @@ Public Class Form1
             SetLoginFailed()
             SetLoginPasswordVisibility()
         Else
+            Me.UpdateStatus = StatusEnum.VseOk
             lblSupport.Text = PodporaDoSlovy(My.Settings.username)
 
             localVersion = VerzeNaDisku()
@@ -234,7 +244,9 @@ Public Class Form1
                 Me.UpdateStatus = StatusEnum.NenalezenProgram
             Else
                 lblLocal.Text = "Verze programu na PC je " + localVersion.ProductMajorPart.ToString + "." + localVersion.ProductMinorPart.ToString
-                Me.UpdateStatus = StatusEnum.VseOk
+                If Me.UpdateStatus <> StatusEnum.PotizeSDAtumy Then
+                    Me.UpdateStatus = StatusEnum.VseOk
+                End If
             End If
 
             If Me.UpdateStatus = StatusEnum.VseOk Then
@@ -255,13 +267,15 @@ Public Class Form1
                     Dim LocalVersion2(2) As String
                     LocalVersion2(0) = localVersion.FileMajorPart.ToString
                     LocalVersion2(1) = localVersion.FileMinorPart.ToString
-                    Dim RemoteVerze() As String = verzeWeb.Split("."c)
+                    Dim RemoteVerze() As Double = Array.ConvertAll(verzeWeb.Split("."c), Function(s) Val(s))
 
                     If RemoteVerze(0) > LocalVersion2(0) Then
 
                     ElseIf RemoteVerze(0) = LocalVersion2(0) And RemoteVerze(1) > LocalVersion2(1) Then
 
                     ElseIf RemoteVerze(0) = LocalVersion2(0) And RemoteVerze(1) = LocalVersion2(1) Then
+                        Me.UpdateStatus = StatusEnum.MamNejnovejsiVerzi
+                    Else
                         Me.UpdateStatus = StatusEnum.MamNejnovejsiVerzi
                     End If
                 End If
@@ -341,7 +355,7 @@ Public Class Form1
                 Me.UpdateStatus = StatusEnum.PotizeSDAtumy
                 Return New Date(624511296000000000L)
             Else
-                Return Date.MinValue
+                Return New Date(624511296000000000L)
             End If
 
         Finally
