@@ -81,20 +81,20 @@ Public Class SQLRun
 
                 Dim SSs As List(Of String)
                 Dim SSdt As System.Data.DataTable
-                Do While sqlReader.HasRows
+                Do While sqlReader.FieldCount > 0
                     SSdt = New System.Data.DataTable
                     Dim columnsSs As New List(Of String)
                     For index = 0 To sqlReader.FieldCount - 1
                         da = New System.Data.DataColumn()
                         With da
                             ' DataTable column names must be unique, so a repeated name such as
-                            ' two id columns gets a trailing space; Caption and the text header
+                            ' two id columns gets trailing spaces until unique; Caption and the text header
                             ' keep the original.
-                            If SSdt.Columns.Contains(sqlReader.GetName(index)) Then
-                                .ColumnName = sqlReader.GetName(index) & " "
-                            Else
-                                .ColumnName = sqlReader.GetName(index)
-                            End If
+                            Dim uniqueName As String = sqlReader.GetName(index)
+                            Do While SSdt.Columns.Contains(uniqueName)
+                                uniqueName &= " "
+                            Loop
+                            .ColumnName = uniqueName
                             .Caption = sqlReader.GetName(index)
                             .ReadOnly = True
                             ' Every value is stored as text; DBNull becomes an empty string.
@@ -120,7 +120,7 @@ Public Class SQLRun
                     Loop
                     AllDs.Tables.Add(SSdt)
                     'get the next result set 
-                    sqlReader.NextResult()
+                    If Not sqlReader.NextResult() Then Exit Do
                     'różný result sety
                 Loop
                 ' Set only after a batch finishes; if every batch fails, Data keeps its earlier
