@@ -6,10 +6,30 @@ Public Class clsParser
 
         Dim inStringFlag As Boolean = False
         Dim inUnicodeStringFlag As Boolean = False
+        Dim inLineComment As Boolean = False
+        Dim inBlockComment As Boolean = False
+        Dim blockStart As Integer = 0
 
         Dim index As Integer = 0
         For Each c As Char In query.ToArray
-            If c = "'" Then
+            If inLineComment AndAlso c <> vbCr AndAlso c <> vbLf Then
+                promenna += c
+            ElseIf inBlockComment Then
+                promenna += c
+                If c = "/" AndAlso index > blockStart + 2 AndAlso query(index - 1) = "*" Then
+                    inBlockComment = False
+                    AddLexem(lexemy, promenna)
+                End If
+            ElseIf Not inStringFlag AndAlso c = "-" AndAlso index + 1 < query.Count AndAlso query(index + 1) = "-" Then
+                inLineComment = True
+                AddLexem(lexemy, promenna)
+                promenna += c
+            ElseIf Not inStringFlag AndAlso c = "/" AndAlso index + 1 < query.Count AndAlso query(index + 1) = "*" Then
+                inBlockComment = True
+                blockStart = index
+                AddLexem(lexemy, promenna)
+                promenna += c
+            ElseIf c = "'" Then
                 If inStringFlag Then
                     promenna += c
                     inStringFlag = False
@@ -35,7 +55,8 @@ Public Class clsParser
                 Else
                     promenna += c
                 End If
-            ElseIf c = vbCrLf Or c = vbCrLf Or c = vbCr Or c = vbLf Then
+            ElseIf c = vbCr Or (c = vbLf AndAlso Not (index > 0 AndAlso query(index - 1) = vbCr)) Then
+                inLineComment = False
                 AddLexem(lexemy, promenna)
                 lexemy.Add(New LexemNewLine())
             ElseIf Char.IsWhiteSpace(c) Then
