@@ -38,6 +38,7 @@ Public Class frmTSQLConnect
         ' Scanning the network for servers can take seconds, so it runs off the UI thread and the
         ' dialog stays usable.
         Dim nactiServerThread As New Thread(AddressOf NactiServeryThread)
+        nactiServerThread.IsBackground = True
         nactiServerThread.Start()
 
     End Sub
@@ -54,7 +55,12 @@ Public Class frmTSQLConnect
         If Me.InvokeRequired Then
             'v containtingu threadu on InvokeRequired (nevlastni) 
             'proto je musim invoknout
-            Me.Invoke(Sub() NactiComboServer(listServeru))
+            If Me.IsDisposed OrElse Not Me.IsHandleCreated Then Return
+            Try
+                Me.Invoke(Sub() NactiComboServer(listServeru))
+            Catch ex As InvalidOperationException
+                ' Dialog was closed meanwhile; nothing left to fill.
+            End Try
         Else
             For Each server As String In CType(listServeru, List(Of String))
                 cmbServer.Items.Add(server)
