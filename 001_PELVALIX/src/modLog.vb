@@ -126,10 +126,11 @@ Module modLog
 
             Dim log As LOG_ZAZNAM = VytvorZaznam(entita, id, action, text, machineName)
             DB.LOG_ZAZNAMs.InsertOnSubmit(log)
-            DB.SubmitChanges()
         Catch ex As Exception
             If IsIDE() Then ChyboveHlaseni("Manuální logování: " & ex.Message)
+            Return
         End Try
+        DB.SubmitChanges()
     End Sub
 
     Private Function VytvorZaznam(entita As String, id As Integer,
