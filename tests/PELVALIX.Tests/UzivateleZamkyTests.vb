@@ -73,6 +73,15 @@ Public Class UzivateleZamkyTests
     End Sub
 
     <Fact>
+    Public Sub AManualLogLetsTheCallerKnowItsChangesWereNotSaved()
+        Dim db = Prihlas()
+        ' a service added to a contract with no task chosen yet is still pending when a deleted one is logged (frmKlient.5)
+        db.UKONies.InsertOnSubmit(New UKONY With {.ROZHODNUTI = 1})
+        Dim smazany = db.UKONs.First()
+        Assert.Throws(Of ValidacniException)(Sub() modLog.VytvorLogManualne(db, smazany, Data.Linq.ChangeAction.Delete))
+    End Sub
+
+    <Fact>
     Public Sub EachBulkChangeChangesTheRowsItNames()
         Dim db = Prihlas()
         Dim stara As New PRACOVNIK With {.JMENO = "Olga", .PRIJMENI = "Stará", .EMAIL = ""}
