@@ -135,4 +135,35 @@ Public Class MpsvTests
         Assert.Equal(2, System.Text.RegularExpressions.Regex.Matches(xml, "<IdentifikatorUzivatele>").Count)
     End Sub
 
+    ''' <summary>J8 for respite care (OKPSLUZBA 8) of 2023: the days of the clients' field hygiene go in the ambulant part, which
+    ''' the card carries though it has no hours, visits or activities of its own.</summary>
+    <Fact>
+    Public Sub TheRespiteExportKeepsTheDaysOfFieldCare()
+        Dim db = Data()
+        Dim zentetro = db.OKPs.Single()
+        Dim sluzba = zentetro.OKPSLUZBA
+        zentetro.OKPSLUZBA = 8
+        zentetro.IDENTIFIKATORSLUZBY = 1234567
+        db.SubmitChanges()
+        mod9.GetContext(True)
+        Dim soubor = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "okposkytovatel-Odlehčovací služby-1234567-2023.xml")
+        If File.Exists(soubor) Then File.Delete(soubor)
+        Try
+            Using zavri As New Timer With {.Interval = 200}
+                AddHandler zavri.Tick, Sub()
+                                           For Each f In Application.OpenForms.OfType(Of Form).Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                                               f.Close()
+                                           Next
+                                       End Sub
+                zavri.Start()
+                modOKPoskytovatel.DoIT(2023)
+            End Using
+        Finally
+            zentetro.OKPSLUZBA = sluzba
+            db.SubmitChanges()
+            mod9.GetContext(True)
+        End Try
+        Assert.Equal(2, System.Text.RegularExpressions.Regex.Matches(File.ReadAllText(soubor), "<CelkovyPocetDni>1</CelkovyPocetDni>").Count)
+    End Sub
+
 End Class
