@@ -139,14 +139,31 @@ Public Class MpsvTests
     ''' the card carries though it has no hours, visits or activities of its own.</summary>
     <Fact>
     Public Sub TheRespiteExportKeepsTheDaysOfFieldCare()
+        Dim xml = ExportOdlehcovacichSluzeb(Data(), 2023)
+        Assert.Equal(2, System.Text.RegularExpressions.Regex.Matches(xml, "<CelkovyPocetDni>1</CelkovyPocetDni>").Count)
+    End Sub
+
+    ''' <summary>J8 for respite care of 2016: meals are reported for the client who had a meal delivered, not for the other.</summary>
+    <Fact>
+    Public Sub TheRespiteExportOf2016ReportsTheMeals()
         Dim db = Data()
+        Dim ukony = db.UKONies.OrderBy(Function(y) y.ID).ToArray()
+        Pece(db, ukony(0).ID, #4/4/2016#, 1, 135)
+        Pece(db, ukony(1).ID, #4/4/2016#, 1, 135)
+        Pece(db, ukony(2).ID, #4/4/2016#, 1, 35, 90)
+        Dim xml = ExportOdlehcovacichSluzeb(db, 2016)
+        Assert.Equal(1, System.Text.RegularExpressions.Regex.Matches(xml, "<PoskytStravy>A</PoskytStravy>").Count)
+    End Sub
+
+    ''' <summary>The export of the year (DoIT, as the menu calls it) with the provider set to respite care; returns the file's XML.</summary>
+    Private Function ExportOdlehcovacichSluzeb(db As DDataContext, rok As Integer) As String
         Dim zentetro = db.OKPs.Single()
         Dim sluzba = zentetro.OKPSLUZBA
         zentetro.OKPSLUZBA = 8
         zentetro.IDENTIFIKATORSLUZBY = 1234567
         db.SubmitChanges()
         mod9.GetContext(True)
-        Dim soubor = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), "okposkytovatel-Odlehčovací služby-1234567-2023.xml")
+        Dim soubor = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.MyDocuments), $"okposkytovatel-Odlehčovací služby-1234567-{rok}.xml")
         If File.Exists(soubor) Then File.Delete(soubor)
         Try
             Using zavri As New Timer With {.Interval = 200}
@@ -156,14 +173,14 @@ Public Class MpsvTests
                                            Next
                                        End Sub
                 zavri.Start()
-                modOKPoskytovatel.DoIT(2023)
+                modOKPoskytovatel.DoIT(rok)
             End Using
         Finally
             zentetro.OKPSLUZBA = sluzba
             db.SubmitChanges()
             mod9.GetContext(True)
         End Try
-        Assert.Equal(2, System.Text.RegularExpressions.Regex.Matches(File.ReadAllText(soubor), "<CelkovyPocetDni>1</CelkovyPocetDni>").Count)
-    End Sub
+        Return File.ReadAllText(soubor)
+    End Function
 
 End Class
