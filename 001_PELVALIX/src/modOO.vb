@@ -155,7 +155,7 @@ Module modOO
             myOpenFileDialog.InitialDirectory = myUserSettings.cestaksablonam
             myOpenFileDialog.Filter = "Šablona Open Office Writer (*.stw;*.ott)|*.stw;*.ott"
             myOpenFileDialog.Title = "Zvolte šablonu"
-            myOpenFileDialog.ShowDialog()
+            If myOpenFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
             Template = myOpenFileDialog.FileName
         End If
 
@@ -339,7 +339,7 @@ Module modOO
             myOpenFileDialog.InitialDirectory = myUserSettings.cestaksablonam
             myOpenFileDialog.Filter = "Šablona Microsoft Word (*.dot;*.dotx)|*.dot;*.dotx"
             myOpenFileDialog.Title = "Zvolte šablonu"
-            myOpenFileDialog.ShowDialog()
+            If myOpenFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
             Template = myOpenFileDialog.FileName
         ElseIf AskForTemplate = clsKonfiguraceUser.AskForTemplateEnum.AFTIfNotAvailable And (Template = "" Or (Template <> "" And Dir(Template) = "")) Then
             myOpenFileDialog = frmStart.dlgBackupOpen
@@ -348,7 +348,7 @@ Module modOO
             myOpenFileDialog.InitialDirectory = myUserSettings.cestaksablonam
             myOpenFileDialog.Filter = "Šablona Microsoft Word (*.dot;*.dotx)|*.dot;*.dotx"
             myOpenFileDialog.Title = "Zvolte šablonu"
-            myOpenFileDialog.ShowDialog()
+            If myOpenFileDialog.ShowDialog() <> DialogResult.OK Then Exit Sub
             Template = myOpenFileDialog.FileName
         End If
 
