@@ -84,7 +84,7 @@ Partial Public Module modul
             .DefaultExt = "dbb"
             Dim MyPath As String = "C:\Program Files\Microsoft SQL server\MSSQL\Backup"
             .InitialDirectory = MyPath
-            .ShowDialog()
+            If .ShowDialog() <> DialogResult.OK Then Exit Function
             If .FileName = "" Then Exit Function
         End With
 
