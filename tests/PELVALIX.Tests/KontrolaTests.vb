@@ -18,4 +18,12 @@ Public Class KontrolaTests
         Assert.Equal(3, kopie.DULEZITOST)
     End Sub
 
+    <Fact>
+    Public Sub ATimeTypedWithFewMinutesKeepsTwoMinuteDigits()
+        Using box As New TimeTextBox With {.Text = "7:05"}
+            Assert.True(modul.NaCas(box))
+            Assert.Equal("7:05", box.Text)
+        End Using
+    End Sub
+
 End Class
