@@ -136,8 +136,8 @@ Inherits clsWelberioReport
   ' seventh and eighth.
   CType(Sections("Detail").Controls("txtKc9"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = Mid(Format(Fields("BUDEPLATIT").Value, "00000.00"), 7, 1)
   CType(Sections("Detail").Controls("txtKc10"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = Mid(Format(Fields("BUDEPLATIT").Value, "00000.00"), 8, 1)
-  ' The "0" format drops the haléře here because they are printed in their own boxes.
-  CType(Sections("Detail").Controls("txtCastkaKc"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = "=" & Format(Fields("BUDEPLATIT").Value, "0")
+  ' Fix drops the haléře here because they are printed in their own boxes.
+  CType(Sections("Detail").Controls("txtCastkaKc"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = "=" & Format(Fix(Fields("BUDEPLATIT").Value), "0")
   CType(Sections("Detail").Controls("txtCastkaHal1"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = Mid(Format(Fields("BUDEPLATIT").Value, "00000.00"), 7, 2)
   CType(Sections("Detail").Controls("txtCastkaHal2"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = Mid(Format(Fields("BUDEPLATIT").Value, "00000.00"), 7, 2)
   CType(Sections("Detail").Controls("txtxVS"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = CStr(Fields("OSCIS").Value) & Fields("MESICROK").Value
