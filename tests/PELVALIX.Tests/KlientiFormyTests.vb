@@ -212,6 +212,13 @@ Public Class KlientiFormyTests
     End Sub
 
     <Fact>
+    Public Sub ABirthNumberWithADayTheMonthHasNotKeepsTheBirthDate()
+        Dim klient As New KLIENT With {.NAROZENDNE = New Date(1955, 2, 3)}
+        klient.RODNE = "550230/1234"
+        Assert.Equal(New Date(1955, 2, 3), klient.NAROZENDNE.Value)
+    End Sub
+
+    <Fact>
     Public Sub TheClientCardsChartsTotalHisCare()
         Dim ukon = KlientSeSmlouvou("Grafový")
         Dim klient = ukon.ROZHODNUTIROZHODNUTI.KLIENT
