@@ -56,6 +56,19 @@ Public Class ZpravyProgramTests
     End Sub
 
     <Fact>
+    Public Sub ThePrintOfTheComingEventsRunAgainListsTheEventAgain()
+        Dim db = Prihlas()
+        Dialogy.Zavirej(Sub() Call New Messenger().VytvorSysUdalost(db, Today.AddDays(2), "Porada v DPS", ""))
+        ' as mod9.ZobrazReport gives it the SQL, then run again as the preview reruns it (Restart, Run)
+        Dim rpt As New rptMsgAktualni
+        rpt.DataSource = New GrapeCity.ActiveReports.Data.SqlDBDataSource With {.ConnectionString = mod9.myConnection.ConnectionString, .SQL = String.Format("spPrintMsgAktualni '{0}'", modul.UserName.Replace("'", "''"))}
+        rpt.Run()
+        rpt.Restart()
+        rpt.Run()
+        Assert.Contains(rpt.Document.Pages.SelectMany(Function(p) p.Texts), Function(t) t.Contains("Porada v DPS"))
+    End Sub
+
+    <Fact>
     Public Sub MaintenanceRemovesTheCareRowsThatRecordNothing()
         Dim db = Prihlas()
         ' a cancelled day keeps its row with POCET 0 (calendars, meal sheets)
