@@ -47,6 +47,22 @@ Public Class TiskStandInTests
     End Sub
 
     <Fact>
+    Public Sub RekapitulaceStvrzenekTiskneJmenoKazdehoKlienta()
+        ' two clients of the same name, the first with two services
+        Dim data As New DataTable
+        For Each sloupec In {"ID", "PRAJM", "NAZEV"}
+            data.Columns.Add(sloupec)
+        Next
+        data.Rows.Add(1, "Novák Jan", "Nákup")
+        data.Rows.Add(1, "Novák Jan", "Úklid")
+        data.Rows.Add(2, "Novák Jan", "Nákup")
+        Dim rekapitulace As New rptRekapitulaceStvrzenek(#12/1/2025#, #12/31/2025#, 0) With {.DataSource = data}
+        rekapitulace.Run()
+        Dim jmena = rekapitulace.Document.Pages.SelectMany(Function(p) p.Items).Where(Function(i) i.Text = "Novák Jan" AndAlso i.Height > 0)
+        Assert.Equal(2, jmena.Count())
+    End Sub
+
+    <Fact>
     Public Sub Klienti2UkazujeCeleNazvyOdkazu()
         Dim start = Hlavni.Otevri(sql)
         Try
