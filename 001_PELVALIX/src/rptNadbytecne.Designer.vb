@@ -346,7 +346,7 @@ Partial Public Class rptNadbytecne
         Me.TextBox1.SummaryFunc = GrapeCity.ActiveReports.SectionReportModel.SummaryFunc.Count
         Me.TextBox1.SummaryGroup = "GroupHeader1"
         Me.TextBox1.SummaryRunning = GrapeCity.ActiveReports.SectionReportModel.SummaryRunning.Group
-        Me.TextBox1.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.PageTotal
+        Me.TextBox1.SummaryType = GrapeCity.ActiveReports.SectionReportModel.SummaryType.SubTotal
         Me.TextBox1.Text = Nothing
         Me.TextBox1.Top = 0.1145669!
         Me.TextBox1.Width = 1.470472!
