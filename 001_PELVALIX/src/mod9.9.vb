@@ -117,7 +117,7 @@ Partial Module mod9
                     ' in the report.
                     .SummaryGroup = "GroupHeader"
                     .SummaryRunning = SummaryRunning.Group
-                    .SummaryType = SummaryType.PageTotal
+                    .SummaryType = SummaryType.SubTotal
                 ElseIf SelectedReportName = "Plachta s typy obědů" Then
                     .DataField = d
                     ' Uses Count rather than Sum, so the footer shows how many entries each day
@@ -125,7 +125,7 @@ Partial Module mod9
                     .SummaryFunc = SummaryFunc.Count
                     .SummaryGroup = "GroupHeader"
                     .SummaryRunning = SummaryRunning.Group
-                    .SummaryType = SummaryType.PageTotal
+                    .SummaryType = SummaryType.SubTotal
                 End If
             End With
             report.Sections("grpCelkem").Controls.Add(txtDen)
@@ -202,14 +202,14 @@ Partial Module mod9
                 .SummaryFunc = SummaryFunc.Sum
                 .SummaryGroup = "GroupHeader"
                 .SummaryRunning = SummaryRunning.Group
-                .SummaryType = SummaryType.PageTotal
+                .SummaryType = SummaryType.SubTotal
                 .OutputFormat = "0"
             ElseIf SelectedReportName = "Plachta s typy obědů" Then
                 .DataField = "CELKEM"
                 .SummaryFunc = SummaryFunc.Sum
                 .SummaryGroup = "GroupHeader"
                 .SummaryRunning = SummaryRunning.Group
-                .SummaryType = SummaryType.PageTotal
+                .SummaryType = SummaryType.SubTotal
                 .OutputFormat = "0"
             End If
 
@@ -276,7 +276,7 @@ Partial Module mod9
                 .SummaryFunc = SummaryFunc.Sum
                 .SummaryGroup = "GroupHeader"
                 .SummaryRunning = SummaryRunning.Group
-                .SummaryType = SummaryType.PageTotal
+                .SummaryType = SummaryType.SubTotal
 
                 If JeSoNeSv(DateSerial(Year(datum), Month(datum), d)) Then
                     .BackColor = System.Drawing.Color.FromArgb(128, 163, 213)
@@ -328,7 +328,7 @@ Partial Module mod9
             .SummaryFunc = SummaryFunc.Sum
             .SummaryGroup = "GroupHeader"
             .SummaryRunning = SummaryRunning.Group
-            .SummaryType = SummaryType.PageTotal
+            .SummaryType = SummaryType.SubTotal
             .OutputFormat = "0"
         End With
         report.Sections("grpCelkem").Controls.Add(txtDenCelkem)
