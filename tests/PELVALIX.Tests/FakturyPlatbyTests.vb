@@ -41,4 +41,24 @@ Public Class FakturyPlatbyTests
         Assert.Equal("Bezčíselná Jana", faktura.ONAZEV)
     End Sub
 
+    <Fact>
+    Public Sub SeparateFacultativeItemsEndEachGroupWithItsSum()
+        Dim polozky As New DataTable
+        For Each sloupec In {"POPIS", "JEDNOTKA", "FAKULTATIVNISLOVY"}
+            polozky.Columns.Add(sloupec, GetType(String))
+        Next
+        For Each sloupec In {"POCET", "BEZDPH1", "SDPH"}
+            polozky.Columns.Add(sloupec, GetType(Decimal))
+        Next
+        polozky.Rows.Add("Úklid", "ks", "Základní", 1D, 100D, 100D)
+        polozky.Rows.Add("Nákup", "ks", "Základní", 1D, 50D, 50D)
+        polozky.Rows.Add("Dovoz", "ks", "Fakultativní", 1D, 30D, 30D)
+        Dim detail As New rptFakturaDetail_Zvlast With {.DataSource = polozky}
+        detail.Run()
+        Dim texty = detail.Document.Pages.SelectMany(Function(p) p.Texts).ToList()
+        ' each group's "Celkem" is followed by the sum of its amounts with VAT
+        Dim celkem = Enumerable.Range(0, texty.Count).Where(Function(i) texty(i) = "Celkem").Select(Function(i) texty(i + 1))
+        Assert.Equal({"150", "30"}, celkem)
+    End Sub
+
 End Class
