@@ -82,6 +82,25 @@ Public Class TiskStandInTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub SeznamTankovaniSectePenizeKazdehoAutaZvlast()
+        Dim tankovani As New DataTable
+        tankovani.Columns.Add("DATUM", GetType(Date))
+        tankovani.Columns.Add("KC", GetType(Decimal))
+        tankovani.Columns.Add("LITRU", GetType(Decimal))
+        tankovani.Columns.Add("TACHOMETR", GetType(Decimal))
+        tankovani.Columns.Add("auto", GetType(String))
+        tankovani.Columns.Add("AUTOID", GetType(Integer))
+        tankovani.Rows.Add(#11/3/2026#, 1000D, 25D, 12000D, "1A1 1111 Fabia", -1)
+        tankovani.Rows.Add(#11/4/2026#, 800D, 20D, 5000D, "2B2 2222 Octavia", -2)
+        Dim seznam As New rptSeznamTankovani With {.DataSource = tankovani, .DatumOd = #11/1/2026#, .DatumDo = #11/30/2026#}
+        seznam.Run()
+        Dim texty = seznam.Document.Pages.SelectMany(Function(p) p.Texts).ToList()
+        ' "Celkem za auto:" is followed by the car's money and litres
+        Dim celkem = Enumerable.Range(0, texty.Count).Where(Function(i) texty(i) = "Celkem za auto:").Select(Function(i) texty(i + 1))
+        Assert.Equal({"1000", "800"}, celkem)
+    End Sub
+
     ''' <summary>From the first to the last column the control paints in something other than its background.</summary>
     Private Shared Function SirkaPisma(c As Control) As Integer
         Using obraz As New Bitmap(c.Width, c.Height)
