@@ -14,7 +14,7 @@ Public Class UpdateServerFixture
     Public Sub New()
         Directory.CreateDirectory(DataDir)
         File.WriteAllText(Path.Combine(DataDir, "version-ps4.txt"), "5.4")
-        File.WriteAllText(Path.Combine(DataDir, "users.txt"), "novak;tajne-heslo" & vbLf)
+        File.WriteAllText(Path.Combine(DataDir, "users.txt"), "novak;tajne-heslo" & vbLf & "kral;a&b+c%d" & vbLf)
         File.WriteAllText(Path.Combine(DataDir, "podpora.txt"),
                           "daleko;+400" & vbLf & "brzy;+30" & vbLf & "propadla;-10" & vbLf & "neurcito;2020-12-31" & vbLf & "rozbita;zadne datum" & vbLf)
         File.WriteAllBytes(Path.Combine(DataDir, "file77.exe"), New Byte(20000) {})
@@ -121,6 +121,7 @@ Public Class UpdateServerTests
     <Theory>
     <InlineData("5.4", "Aktualizovat")>
     <InlineData("1.0", "Zavřít, program je aktuální")>
+    <InlineData("0.9", "Zavřít, program je aktuální")>
     Public Sub TheInstalledVersionIsComparedWithTheWebVersion(ByVal web As String, ByVal expected As String)
         ' The program is looked for where autoupdate looks (under Program Files); autoupdate.exe (1.0) stands in for it.
         Dim installed As String = Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles) &
@@ -179,6 +180,33 @@ Public Class UpdateServerTests
             Assert.False(autoupdate.My.MySettings.Default.successfulLogin)
             Assert.False(File.Exists(target))
         End Using
+    End Sub
+
+    ' Logs in and downloads as the update button does, closing the program's message boxes the way a user would.
+    Private Shared Function Stahni(ByVal user As String, ByVal pass As String, ByVal file As String, ByVal target As String) As Boolean
+        Threading.SynchronizationContext.SetSynchronizationContext(New WindowsFormsSynchronizationContext())
+        Using f As New autoupdate.Form1, t As New Timer With {.Interval = 200}
+            AddHandler t.Tick, Sub()
+                                   For Each dialog As Form In Application.OpenForms.Cast(Of Form).ToList()
+                                       If dialog IsNot f Then dialog.Close()
+                                   Next
+                               End Sub
+            t.Start()
+            Return f.LoginAndDownloadFile(user, pass, "https://www.updates.example/index.php?id=36&no_cache=1&file=" & file & "&uid=73", target)
+        End Using
+    End Function
+
+    <Fact>
+    Public Sub APasswordWithAmpersandPlusAndPercentLogsIn()
+        Assert.True(Stahni("kral", "a&b+c%d", "77", Path.Combine(fixture.DataDir, "ps4-kral.exe")))
+        autoupdate.My.MySettings.Default.successfulLogin = False
+    End Sub
+
+    <Fact>
+    Public Sub AFailedDownloadIsNoSuccess()
+        ' the server has no file 99
+        Assert.False(Stahni("novak", "tajne-heslo", "99", Path.Combine(fixture.DataDir, "ps4-chybi.exe")))
+        autoupdate.My.MySettings.Default.successfulLogin = False
     End Sub
 
 End Class
