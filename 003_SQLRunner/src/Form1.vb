@@ -120,6 +120,7 @@ Public Class Form1
         End If
 
         Dim selection As DialogResult = frmLogin.ShowDialog()
+        If selection = DialogResult.Cancel Then Return
 
         ' nastavím proměnné
         Me.dbServer = frmLogin.GetServer
@@ -146,9 +147,9 @@ Public Class Form1
             host = GetHostSQLServer()
             lblPingServer.Text = String.Format("Latence k SQL serveru: ({0})", host)
 
-            ' Only one ping thread is ever started. Later reconnects only change host, which the
+            ' Only one ping thread runs at a time. Later reconnects only change host, which the
             ' loop reads on each pass.
-            If threadPing Is Nothing Then
+            If threadPing Is Nothing OrElse Not threadPing.IsAlive Then
                 threadPing = New Threading.Thread(AddressOf Pinguj)
                 threadPing.Start()
             End If
@@ -158,8 +159,8 @@ Public Class Form1
 
     Private Sub btnExecute_Click(sender As Object, e As EventArgs) Handles btnExecute.Click
 
-        ' One script at a time. Both buttons stay disabled until ZpristupniTlacitka runs at the
-        ' end of RunCommands.
+        ' One script at a time. Both buttons and the database list stay disabled until
+        ' ZpristupniTlacitka runs at the end of RunCommands.
         If Not runningThread Is Nothing AndAlso runningThread.IsAlive Then Return
 
         If SQLConnection Is Nothing Then
@@ -178,6 +179,7 @@ Public Class Form1
         SmazTabulky()
         btnConnect.Enabled = False
         btnExecute.Enabled = False
+        cmbDatabaze.Enabled = False
 
         Dim query As String = rtbSkript.Text.Trim()
         ' A non-blank selection wins over the whole editor, so only the selected part is sent.
@@ -222,6 +224,7 @@ Public Class Form1
         SmazTabulky()
 
         ' vytvorime databazove propojeni
+        If Not SQLConnection Is Nothing Then SQLConnection.Dispose()
         SQLConnection = New SqlConnection(connectionString)
 
         Try
@@ -484,6 +487,7 @@ Public Class Form1
             End If
 
             TabControl1.TabPages.Remove(tab)
+            tab.Dispose()
         Next
     End Sub
 
@@ -624,6 +628,7 @@ Public Class Form1
 
         btnConnect.Enabled = True
         btnExecute.Enabled = True
+        cmbDatabaze.Enabled = True
         btnCancel.Enabled = False
     End Sub
 
@@ -792,11 +797,11 @@ Public Class Form1
                 reply = pinger.Send(myHost, 400)
                 ' Capped at 400 because prgPing.Maximum is 400. A higher Value would throw in
                 ' UpdatePing.
-                roundTripTime = If(reply.RoundtripTime < 400, reply.RoundtripTime, 400)
+                roundTripTime = If(reply.Status = IPStatus.Success AndAlso reply.RoundtripTime < 400, reply.RoundtripTime, 400)
 
             Catch ex As Exception
                 ChyboveHlaseni(ex.Message)
-                ' Any failure ends the loop for good. The last update shows the maximum of 400.
+                ' Any failure ends the loop until the next connect. The last update shows the maximum of 400.
                 bContinue = False
                 roundTripTime = 400
 
