@@ -47,6 +47,17 @@ Public Class ParserTests
     End Sub
 
     <Fact>
+    Public Sub ACrLfLineBreakIsOneLine()
+        Assert.Equal({"SELECT 1" & vbCrLf & " FROM t"}, Davky("SELECT 1" & vbCrLf & "FROM t"))
+    End Sub
+
+    <Fact>
+    Public Sub AnApostropheOrGoInACommentSplitsNoBatch()
+        Assert.Equal({"SELECT 1 -- it's one" & vbCrLf & " /* don't" & vbCrLf & "GO */", "SELECT 2"},
+                     Davky("SELECT 1 -- it's one" & vbCrLf & "/* don't" & vbCrLf & "GO */" & vbCrLf & "GO" & vbCrLf & "SELECT 2"))
+    End Sub
+
+    <Fact>
     Public Sub EmptyBatchesBetweenGosComeBackEmpty()
         Assert.Equal({"", "SELECT 1"}, Davky("GO" & vbLf & "SELECT 1" & vbLf & "GO"))
     End Sub

@@ -74,6 +74,33 @@ Public Class SQLRunTests
     End Sub
 
     <Fact>
+    Public Sub AnEmptyResultSetKeepsItsHeaderAndTheResultSetsAfterIt()
+        Using c As New SqlConnection(db.ConnectionString("master"))
+            c.Open()
+            Dim runner As New SQLRun(c)
+            runner.AddQuery("SELECT name FROM master.dbo.sysdatabases WHERE 1 = 0; SELECT 2 AS c")
+            runner.RunCommands()
+
+            Assert.Empty(runner.Data.Tables(0).Rows)
+            Assert.Equal("2", runner.Data.Tables(1).Rows(0)("c"))
+            Assert.StartsWith(String.Join(Environment.NewLine, {"name", "c", "2"}), runner.ResultText)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ThreeColumnsOfOneNameAllComeBack()
+        Using c As New SqlConnection(db.ConnectionString("master"))
+            c.Open()
+            Dim runner As New SQLRun(c)
+            runner.AddQuery("SELECT 1 AS id, 2 AS id, 3 AS id")
+            runner.RunCommands()
+
+            Assert.Equal({"1", "2", "3"}, runner.Data.Tables(0).Rows(0).ItemArray)
+            Assert.Equal({"id", "id", "id"}, runner.Data.Tables(0).Columns.Cast(Of DataColumn).Select(Function(col) col.Caption))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub TheReadyScriptsOnProceduresTablesAndReindexReturnTheirRows()
         Using c As New SqlConnection(db.ConnectionString("master"))
             c.Open()
