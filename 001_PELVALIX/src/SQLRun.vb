@@ -72,9 +72,7 @@ Public Class SQLRun
 
                 MyReader = SQLCmd.ExecuteReader()
                 
-                ' An empty result set ends this loop, so later result sets of the same command are
-                ' not read.
-                While MyReader.HasRows
+                While MyReader.FieldCount > 0
                     Dim dtb As New DataTable
                     Dim radky As New List(Of String)
                     Dim dctb As DataColumn
@@ -83,6 +81,10 @@ Public Class SQLRun
 
                         dctb = New DataColumn
                         dctb.ColumnName = MyReader.GetName(Sloupec)
+                        ' A repeated name, e.g. three id columns of a join, gets trailing spaces until unique.
+                        Do While dtb.Columns.Contains(dctb.ColumnName)
+                            dctb.ColumnName &= " "
+                        Loop
                         dctb.ReadOnly = True
                         ' Every column is a string; values are stored through ToString.
                         dctb.DataType = Type.GetType("System.String")
@@ -109,11 +111,11 @@ Public Class SQLRun
                     End While
                     Data.Tables.Add(dtb)
 
-                    MyReader.NextResult()
-
-                    ' Assigned only once a table has been added; a run with no rows leaves Data as
-                    ' it was.
+                    ' Assigned only once a table has been added; a run with no result set leaves Data
+                    ' as it was.
                     _Data = Data
+
+                    If Not MyReader.NextResult() Then Exit While
                 End While
             Catch ex As Exception
                 ' A failing command is reported here and the loop goes on with the next command.
