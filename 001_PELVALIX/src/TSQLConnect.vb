@@ -43,6 +43,7 @@ Public Class frmTSQLConnect
         Dim thr As New System.Threading.Thread(AddressOf NactiServeryThread)
         ' Enumeration blocks until the network broadcast finishes, so it runs off the UI thread
         ' and the dialog stays usable meanwhile.
+        thr.IsBackground = True
         thr.Start()
 
     End Sub
@@ -60,7 +61,12 @@ Public Class frmTSQLConnect
         If Me.InvokeRequired Then
             ' Runs on the enumeration thread, so the combo items are added on the thread that
             ' created the form; changing them directly from another thread is not allowed.
-            Me.Invoke(Sub() NactiComboServer(listServeru))
+            If Me.IsDisposed OrElse Not Me.IsHandleCreated Then Return
+            Try
+                Me.Invoke(Sub() NactiComboServer(listServeru))
+            Catch ex As InvalidOperationException
+                ' Dialog was closed meanwhile; nothing left to fill.
+            End Try
         Else
 
             For Each item As String In CType(listServeru, List(Of String))
