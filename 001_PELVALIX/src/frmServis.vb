@@ -113,7 +113,7 @@ Public Class frmServis
                 Dim reply = pinger.Send(host)
                 ' The gauge scale ends at 400 (MaxValue), so longer round trips are clamped, e.g.
                 ' 650 ms shows as 400.
-                grafRoundtripTime = If(reply.RoundtripTime < 400, reply.RoundtripTime, 400)
+                grafRoundtripTime = If(reply.Status = IPStatus.Success AndAlso reply.RoundtripTime < 400, reply.RoundtripTime, 400)
             Catch ex As Exception
                 ChyboveHlaseni(ex.Message)
                 keepPinging = False
