@@ -76,10 +76,14 @@ Public Class frmTSQLRunner
             Else
                 f = New frmTSQLConnect(Me.SQLConnection.ConnectionString)
             End If
-            f.ShowDialog()
+            If f.ShowDialog() = DialogResult.Cancel Then Return
             Dim connectionString As String
             connectionString = $"Connect Timeout=10;Data Source={f.GetServer};Initial Catalog='{f.GetDatabaze}';Persist Security Info=True;User ID={f.GetLogin};Password={f.GetHeslo};"
             Me.PripojitDB(connectionString)
+            If Not Me.threadPing.IsAlive Then
+                Me.threadPing = New Threading.Thread(AddressOf Me.Pinguj)
+                threadPing.Start()
+            End If
         End If
     End Sub
 
@@ -517,7 +521,7 @@ rows desc")
 
     ''' <summary>
     ''' Background loop that pings the host every 500 ms with a 400 ms timeout until stopPing is
-    ''' set. After any exception it reports 400 once and stops.
+    ''' set. After any exception it reports 400 once and stops until the next connect.
     ''' </summary>
     Private Sub Pinguj()
         Dim ispingovat As Boolean = True
