@@ -89,4 +89,45 @@ Public Class Form1Tests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub CancellingTheConnectDialogKeepsTheConnection()
+        Dim f As New Form1
+        ' The first dialog is confirmed, the second cancelled, each once its search has shown its message box.
+        Dim boxy = 0, dialogy = 0
+        Dim posledni As frmTSQLConnect = Nothing
+        Dim obsluha As New Timer With {.Interval = 200}
+        AddHandler obsluha.Tick,
+            Sub()
+                For Each box In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.GetType().Name = "MessageBoxForm").ToList()
+                    boxy += 1
+                    box.BeginInvoke(New MethodInvoker(AddressOf box.Close))
+                Next
+                Dim dlg = Application.OpenForms.OfType(Of frmTSQLConnect)().FirstOrDefault()
+                If dlg Is Nothing Then Return
+                If dlg IsNot posledni Then posledni = dlg : dialogy += 1
+                If boxy < dialogy Then Return
+                If dialogy = 1 Then
+                    dlg.cmbServer.Text = db.DataSource
+                    dlg.txtLogin.Text = "sa"
+                    dlg.txtHeslo.Text = "Pelvalix1"
+                    dlg.btnOK.PerformClick()
+                Else
+                    dlg.btnStorno.PerformClick()
+                End If
+            End Sub
+        obsluha.Start()
+        Try
+            f.Show()
+            Assert.True(WaitFor(Function() f.cmbDatabaze.Items.Count > 0))
+            f.btnConnect.PerformClick()
+            Assert.Equal(2, dialogy)
+            Assert.StartsWith("Připojeno k: (" & db.DataSource & ").master (sa)", f.lblSqlStatus.Text)
+        Finally
+            f.Close()
+            f.Dispose()
+            WaitFor(Function() Not Application.OpenForms.Cast(Of Form)().Any(), 3000)
+            obsluha.Dispose()
+        End Try
+    End Sub
+
 End Class
