@@ -29,11 +29,14 @@ Public Class rptMPSV2013_pecovatelska
         End If
         sudaLicha = Not sudaLicha
 
-        ' Any field that cannot convert, such as a null value, stops the rest of this block, so
-        ' later boxes keep their raw field values.
+        ' Any field that cannot convert stops the rest of this block, so later boxes keep their raw
+        ' field values.
         Try
-            ' Zero means female; any other number prints M.
-            If CInt(Me.Fields("MUZ").Value) = 0 Then
+            ' Zero means female; any other number prints M. A MUZ that is not numeric, such as a
+            ' null, leaves the sex column blank.
+            If Not IsNumeric(Me.Fields("MUZ").Value) Then
+                CType(Me.Sections("Detail").Controls("txtPohlavi"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = ""
+            ElseIf CInt(Me.Fields("MUZ").Value) = 0 Then
                 CType(Me.Sections("Detail").Controls("txtPohlavi"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = "Ž"
             Else
                 CType(Me.Sections("Detail").Controls("txtPohlavi"), GrapeCity.ActiveReports.SectionReportModel.TextBox).Text = "M"
