@@ -183,4 +183,21 @@ Public Class MpsvTests
         Return File.ReadAllText(soubor)
     End Function
 
+    <Fact>
+    Public Sub AClientWithoutASexStillGetsTheMarksOfHisCare()
+        ' spMPSV20XXODL's row of a client whose sex is not recorded (KLIENT.MUZ NULL): hygiene once and a meal in the field
+        Assert.True(mod9.ZkusSePripojit(sql.Address, "psx", "psx", StandInServer.User, StandInServer.Password))
+        Dim data As New DataTable
+        data.Columns.Add("PRAJM", GetType(String))
+        data.Columns.Add("MUZ", GetType(Boolean))
+        data.Columns.Add("hygienaterennich", GetType(Integer))
+        data.Columns.Add("mastravu_terenni", GetType(Integer))
+        data.Rows.Add("Dvořák Jan", True, 0, 0)
+        data.Rows.Add("Nováková Marie", DBNull.Value, 1, 1)
+        Dim rpt As New rptMPSV2017_ODL("Odlehčovací služby 2023") With {.DataSource = data}
+        rpt.Run()
+        ' her marks print as A/N like his, not as the stored numbers
+        Assert.DoesNotContain("1", rpt.Document.Pages.SelectMany(Function(p) p.Texts))
+    End Sub
+
 End Class
