@@ -19,6 +19,15 @@ Public Class SestavyTests
     End Sub
 
     <Fact>
+    Public Sub ZaznamZeVcerejsihoVeceraJeStaryJedenDen()
+        Dim kontrola As New List(Of PELVALIX.SpPrintMegaSestavaKlientKontrolaResult) From {
+            New PELVALIX.SpPrintMegaSestavaKlientKontrolaResult With {.POCET = 3, .DATUM = Today.AddDays(-1).AddHours(20), .TEXT = "Návštěva"}}
+        Dim rpt As New PELVALIX.rptMegaZaznamySub With {.DataSource = kontrola}
+        rpt.Run()
+        Assert.Contains("1", rpt.Document.Pages.SelectMany(Function(p) p.Texts))
+    End Sub
+
+    <Fact>
     Public Sub ZapojeniDoZpravySeskupujePodleEntity()
         Dim data As New DataTable
         data.Columns.Add("ENTITA", GetType(String))
