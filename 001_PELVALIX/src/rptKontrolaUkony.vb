@@ -19,9 +19,7 @@ Public Class rptKontrolaUkony
         barva2 = True
         ' Gets its SQL per row in Detail_Format.
         rptSub.Report = New rptKontrolaUkonySub()
-        Dim subDs As New GrapeCity.ActiveReports.Data.SqlDBDataSource()
-        subDs.ConnectionString = CType(Me.DataSource, GrapeCity.ActiveReports.Data.SqlDBDataSource).ConnectionString
-        rptSub.Report.DataSource = subDs
+        rptSub.Report.DataSource = GetEmptyDataSource()
 
     End Sub
 

@@ -2,7 +2,7 @@ Public Class rptMsgAktualni
 
     Private Sub Traparna_ReportStart(sender As Object, e As EventArgs) Handles Me.ReportStart
         Me.subInvolve.Report = New rptMsgInvolve
-        Me.subInvolve.Report.DataSource = New GrapeCity.ActiveReports.Data.SqlDBDataSource With {.ConnectionString = CType(Me.DataSource, GrapeCity.ActiveReports.Data.SqlDBDataSource).ConnectionString}
+        Me.subInvolve.Report.DataSource = GetEmptyDataSource()
     End Sub
 
     Sub New()

@@ -518,8 +518,7 @@ Public Class rptSeznamKlientuKontakty
         Me.rptKontakty.Report = New rptKontakty
         ' The subreport gets its own data source on the main report's connection; its SQL is set
         ' per client row in Detail_Format.
-        Dim hlavniZdroj As GrapeCity.ActiveReports.Data.SqlDBDataSource = CType(Me.DataSource, GrapeCity.ActiveReports.Data.SqlDBDataSource)
-        Me.rptKontakty.Report.DataSource = New GrapeCity.ActiveReports.Data.SqlDBDataSource() With {.ConnectionString = hlavniZdroj.ConnectionString}
+        Me.rptKontakty.Report.DataSource = GetEmptyDataSource()
 
     End Sub
 

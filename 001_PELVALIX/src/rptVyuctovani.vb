@@ -49,10 +49,7 @@ Partial Public Class rptVyuctovani
         subVyuctovani.Report = New rptVyuctovaniValnomexSub
         ' Detail_Format casts this data source to SqlDBDataSource and replaces its SQL for each
         ' client.
-        Dim dsVyuctovani As New GrapeCity.ActiveReports.Data.SqlDBDataSource
-        dsVyuctovani.ConnectionString = CType(Me.DataSource, GrapeCity.ActiveReports.Data.SqlDBDataSource).ConnectionString
-        dsVyuctovani.SQL = "select 1"
-        subVyuctovani.Report.DataSource = dsVyuctovani
+        subVyuctovani.Report.DataSource = GetEmptyDataSource()
 
 
         Dim rptStvrzenkaU As GrapeCity.ActiveReports.SectionReport = New rptSeznamUkonuNaStvrzence

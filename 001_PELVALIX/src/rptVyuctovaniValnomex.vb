@@ -47,7 +47,7 @@ Public Class rptVyuctovaniValnomex
 
     Private Sub rptVyuctovaniValnomex_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
         subVyuctovani.Report = New rptVyuctovaniValnomexSub
-        subVyuctovani.Report.DataSource = New SqlDBDataSource With {.ConnectionString = myConnection.ConnectionString}
+        subVyuctovani.Report.DataSource = GetEmptyDataSource()
 
         Dim subReport As GrapeCity.ActiveReports.SectionReport = New rptSeznamUkonuNaStvrzence
         AddHandler subReport.Sections("gftStvrzenkaCelkem").BeforePrint, AddressOf Stvrzenky_Zaokrouhleni

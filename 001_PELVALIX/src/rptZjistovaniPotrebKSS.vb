@@ -27,7 +27,7 @@ Partial Public Class rptZjistovaniPotrebKSS
     Private Sub rptZjistovaniPotrebKSS_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
         Me.subPomucky.Report = New rptPomuckyKSSSub()
         ' Must be set before Detail_Format, which casts this source to SqlDBDataSource.
-        Me.subPomucky.Report.DataSource = New GrapeCity.ActiveReports.Data.SqlDBDataSource() With {.ConnectionString = CType(Me.DataSource, GrapeCity.ActiveReports.Data.SqlDBDataSource).ConnectionString}
+        Me.subPomucky.Report.DataSource = GetEmptyDataSource()
 
     End Sub
 
