@@ -1,5 +1,0 @@
-Imports System.ComponentModel.DataAnnotations
-
-Namespace Metadata
-
-End Namespace

@@ -1,3 +1,0 @@
-Namespace Metadata
-
-End Namespace
