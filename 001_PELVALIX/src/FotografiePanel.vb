@@ -268,12 +268,12 @@ Public Class FotografiePanel
             End If
         End If
         '
-        If entita.GetType.Equals(GetType(jzContext.KLIENT)) Then
+        If entita.GetType.Equals(GetType(KLIENT)) Then
             ' Both queries return the same columns, with TELEFON2 always empty. Entities that are
             ' neither KLIENT nor PRACOVNIK print nothing.
             ZobrazReport(New rptFotografieKarta(picEdit.Image), $"SELECT PRAJM, ULICE, PSC, MESTO, TELEFON, '' TELEFON2 FROM KLIENT WHERE ID = {entita.GetType.GetProperty("ID").GetValue(entita)}")
             '
-        ElseIf entita.GetType.Equals(GetType(jzContext.PRACOVNIK)) Then
+        ElseIf entita.GetType.Equals(GetType(PRACOVNIK)) Then
             ZobrazReport(New rptFotografieKarta(picEdit.Image), $"SELECT PRAJM, ULICE, PSC, MESTO, TELEFON, '' TELEFON2 FROM PRACOVNIK WHERE ID = {entita.GetType.GetProperty("ID").GetValue(entita)}")
         End If
         '

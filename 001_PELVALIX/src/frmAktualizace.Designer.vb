@@ -35,7 +35,7 @@ Partial Class frmAktualizace
         '
         'bsAktualizace
         '
-        Me.bsAktualizace.DataSource = GetType(Database.AKTUALIZACE)
+        Me.bsAktualizace.DataSource = GetType(AKTUALIZACE)
         '
         'lblJmeno
         '

@@ -1,4 +1,3 @@
-Imports Database
 Public Class frmAktualizace
     Private _myAktualizace As AKTUALIZACE
 

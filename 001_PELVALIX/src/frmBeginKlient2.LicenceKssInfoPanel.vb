@@ -207,7 +207,7 @@ Partial Public Class frmBeginKlient2
             Dim pocPolozek = panPolozkyGrid.Count
 
             'data context pro informacni panel (jiny nez pro tabulku)
-            Dim kontext As DDataContext = modDatabaze.GetAnotherContext
+            Dim kontext As DDataContext = mod9.GetAnotherContext
 
             While bIsCache = True
                 Dim mameNoveID As Boolean
@@ -228,7 +228,7 @@ Partial Public Class frmBeginKlient2
                     polozkyLicence.Clear()
 
                     'znova od zacatku...
-                    kontext = modDatabaze.GetAnotherContext
+                    kontext = mod9.GetAnotherContext
 
                     'resetovat priznak pro vycisteni cache
                     SyncLock myLock

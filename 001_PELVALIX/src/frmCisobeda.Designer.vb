@@ -45,7 +45,7 @@ Partial Class frmCisobeda
         '
         'bsData
         '
-        Me.bsData.DataSource = GetType(DataLayer.CISOBEDA)
+        Me.bsData.DataSource = GetType(CISOBEDA)
         '
         'txtCenaObedaC
         '

@@ -1,4 +1,3 @@
-Imports DataLayer
 
 Public Class frmCisobeda
     Implements IEditForm

@@ -53,7 +53,7 @@ Partial Class frmDokumentKontrola
         '
         'bsData
         '
-        Me.bsData.DataSource = GetType(_5_Entity.DOKUMENTYKNIHADP)
+        Me.bsData.DataSource = GetType(DOKUMENTYKNIHADP)
         '
         'eprError
         '

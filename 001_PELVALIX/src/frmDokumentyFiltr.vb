@@ -5,7 +5,7 @@ Public Class frmDokumentyFiltr
 
         Me.FiltrDatumPanel.Bind(bsFiltr, "DatumOd", "DatumDo")
 
-        modUI.PripojCombo(cmbAgenda, modul.CreateDokumentyAgendaDictionary, "key", "value", bsFiltr, "Agenda")
+        mod9.PripojCombo(cmbAgenda, modul.CreateDokumentyAgendaDictionary, "key", "value", bsFiltr, "Agenda")
 
         bsFiltr.DataSource = Filtr
     End Sub

@@ -15,7 +15,7 @@ Public Class frmHistorieZaznamuFiltr
         ' Key 0 stands for all records, not a zero-row limit.
         dict.Add(0, "všechny záznamy")
 
-        modUI.PripojCombo(cmbPocetZaznamu, dict, "key", "value", bsFiltr, "PocetZaznamu")
+        mod9.PripojCombo(cmbPocetZaznamu, dict, "key", "value", bsFiltr, "PocetZaznamu")
 
         ' Attached only after every binding exists on the type.
         bsFiltr.DataSource = Filtr

@@ -63,7 +63,7 @@ Public Class frmKSS : Implements IEditForm
         Me.Size = New Size(myConfig.KSSWidth, myConfig.KSSHeight)
         NactiTreeList()
         bsData.DataSource = tatoEntita
-        modAll.NastavMaxLength(Me)
+        mod9.NastavMaxLength(Me)
         Me.MdiParent = frmStart
         ' The service name is cached here for the window title set in TreeList_FocusedNodeChanged.
         zentetroSluzba = FindByID(Of OKPSLUZBY)(tatoEntita.OKPSLUZBA, myContext).NAZEV
@@ -468,10 +468,10 @@ Public Class frmKSS : Implements IEditForm
         Dim id = modDevExpress.GetFocusedRowID(Me.grdTabulkaView, "ID")
         If id = 0 Then Exit Sub
         Dim tatoPolozka = FindByID(Of KSSPOLOZKY)(id, Me.myContext)
-        If modAll.DotazovaciHlaseni($"Opravdu chcete smazat: {tatoPolozka}?") <> MsgBoxResult.Yes Then Exit Sub
+        If mod9.DotazovaciHlaseni($"Opravdu chcete smazat: {tatoPolozka}?") <> MsgBoxResult.Yes Then Exit Sub
         Me.myContext.KSSPOLOZKies.DeleteOnSubmit(tatoPolozka)
         ' The deletion is committed at once. The tree is then rebuilt so the counts drop.
-        modAll.SaveToDB(Me.myContext, True, False)
+        mod9.SaveToDB(Me.myContext, True, False)
         NactiTreeList()
     End Sub
 #End Region
@@ -497,7 +497,7 @@ Public Class frmKSS : Implements IEditForm
         Dim idPotreba As Integer = CInt(CType(sender, ToolStripMenuItem).Tag)
         ' The deletion is committed at once, with no confirmation.
         Me.myContext.KSSPOTREBAs.DeleteOnSubmit(FindByID(Of KSSPOTREBA)(idPotreba, Me.myContext))
-        modAll.SaveToDB(Me.myContext, True, False)
+        mod9.SaveToDB(Me.myContext, True, False)
         NactiTreeList()
     End Sub
 

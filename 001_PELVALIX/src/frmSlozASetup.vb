@@ -38,7 +38,7 @@ Partial Friend Class frmSlozASetup
     End Sub
 
     Private Sub cmdHelp_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdHelp.Click
-        modKonstanty.Napoveda("emitace")
+        mod9.Napoveda("emitace")
     End Sub
 
     Private Sub cmdOk_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdOk.Click

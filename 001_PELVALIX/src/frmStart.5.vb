@@ -73,7 +73,7 @@ Partial Friend Class frmStart
         Try
             Dim vysledek As DialogResult
             Dim sazba As SpMsgAlertResult = DirectCast(msg, SpMsgAlertResult)
-            vysledek = (New ZpravyPELDATOR.frmDialogUdalost(sazba)).ShowDialog(Me)
+            vysledek = (New frmDialogUdalost(sazba)).ShowDialog(Me)
             ' OK opens the event detail and marks the subscription read. Retry opens the inbox
             ' instead. Any other result does nothing.
             Select Case vysledek

@@ -22,7 +22,7 @@ Partial Friend Class frmStart
         ' Rebuilt in key order so that the all-districts entry, key 0, is inserted first.
         Dim okrsky2 As Dictionary(Of Integer, String) = okrsky.OrderBy(Function(p) p.Key).ToDictionary(Function(p) p.Key, Function(p) p.Value)
 
-        Dim Context As DataClasses2DataContext = GetContext()
+        Dim Context As DDataContext = GetContext()
         ' Null units are excluded. Distinct plus Order By yields each unit text once, in sorted
         ' order.
         Dim unique As String() = (From u In Context.UKONs Where u.JEDNOTKA IsNot Nothing Select u.JEDNOTKA Distinct Order By JEDNOTKA).ToArray

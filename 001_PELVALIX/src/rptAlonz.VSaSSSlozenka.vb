@@ -93,10 +93,10 @@ Partial Public Class rptAlonz
 
                     _new = Replace(_new, "OC", NTS(Fields("OSCIS").Value))
                     If InStr(_new, "RA") > 0 Then
-                        _new = Replace(_new, "RA", clsSQLgeneralizovany.NajdiRACislo(Fields("ID").Value, 0, DAtumOD, myContext).Value)
+                        _new = Replace(_new, "RA", mod9.NajdiRACislo(Fields("ID").Value, 0, DAtumOD, myContext).Value)
                     End If
                     If InStr(_new, "RB") > 0 Then
-                        _new = Replace(_new, "RB", String.Format("{0:0000}", clsSQLgeneralizovany.NajdiRACislo(Fields("ID").Value, 0, DAtumOD, myContext)))
+                        _new = Replace(_new, "RB", String.Format("{0:0000}", mod9.NajdiRACislo(Fields("ID").Value, 0, DAtumOD, myContext)))
                     End If
 
                     ' Separators are stripped after substitution, so those inside substituted
@@ -142,14 +142,14 @@ Partial Public Class rptAlonz
                         ' The RA lookup uses the first day of the billing period, not DAtumOD.
                         roktmp = 2000 + CInt(Right(Fields("MESICROK").Value, 2))
                         mesictmp = CInt(Left(Fields("MESICROK").Value, 2))
-                        _new = Replace(_new, "RA", clsSQLgeneralizovany.NajdiRACislo(Fields("ID").Value, 0, DateSerial(roktmp, mesictmp, 1), myContext).Value)
+                        _new = Replace(_new, "RA", mod9.NajdiRACislo(Fields("ID").Value, 0, DateSerial(roktmp, mesictmp, 1), myContext).Value)
                     End If
                     If InStr(_new, "RB") > 0 Then
                         Dim roktmp As Integer
                         Dim mesictmp As Integer
                         roktmp = 2000 + CInt(Right(Fields("MESICROK").Value, 2))
                         mesictmp = CInt(Left(Fields("MESICROK").Value, 2))
-                        _new = Replace(_new, "RB", String.Format("{0:0000}", clsSQLgeneralizovany.NajdiRACislo(Fields("ID").Value, 0, DateSerial(roktmp, mesictmp, 1), myContext)))
+                        _new = Replace(_new, "RB", String.Format("{0:0000}", mod9.NajdiRACislo(Fields("ID").Value, 0, DateSerial(roktmp, mesictmp, 1), myContext)))
                     End If
 
                     _new = Replace(_new, " ", "")

@@ -440,12 +440,12 @@ Public Class rptMPSV_Zamestnanci2013
         Me.datumOd = datumOd
         Me.datumDo = datumDo
 
-        Me.DB = modAccount.GetContext(True)
+        Me.DB = mod9.GetContext(True)
         ' Only the year of datumOd appears in the title, even if the period spans two years.
         lblNadpis.Text = $"Podklady zaměstnanci {datumOd.Year}"
 
         ' Loaded once here so group headers look up the education text without a query each.
-        vzdelani = CreateVzdelaniDictionary(modAccount.GetContext(False))
+        vzdelani = CreateVzdelaniDictionary(mod9.GetContext(False))
 
         ' Set after InitializeComponent, which creates subVzdelavani; this one instance is rebound
         ' for every employee.
