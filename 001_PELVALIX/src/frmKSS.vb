@@ -442,8 +442,7 @@ Public Class frmKSS : Implements IEditForm
 
     Private Function NovePotrebyDetailSQL(idPotreba As Integer) As List(Of SpKSSPotrebaDetailyResult)
 
-        Dim novePotrebyDetail = Me.myContext.SpKSSPotrebaDetaily(idPotreba, Me.tatoEntita.ID).ToList
-        Return novePotrebyDetail
+        Return Me.myContext.SpKSSPotrebaDetaily(idPotreba, Me.tatoEntita.ID).ToList
     End Function
 
     Private Sub cmdNovy_Click(sender As Object, e As EventArgs) Handles cmdNovy.Click

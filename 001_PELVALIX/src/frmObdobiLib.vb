@@ -104,9 +104,7 @@ Friend Class frmObdobiLib
             ' In one-month mode the stored DatumDo is ignored and always derived from DatumOd, the
             ' only date the month picker is bound to.
             If RezimJedenMesic Then
-                Dim dummyDate As Date = Posledniho(TytoDvaDatumy.DatumOd)
-
-                Return dummyDate
+                Return Posledniho(TytoDvaDatumy.DatumOd)
             Else
                 Return TytoDvaDatumy.DatumDo
             End If

@@ -7,32 +7,28 @@ Partial Public Module mod9
             ' Returns Nothing both when no row has this ID and when the query itself fails,
             ' because First throws on an empty result. The other Find functions behave the same
             ' way.
-            Dim smeny = (From smena As ODPRAC In myContext.ODPRACs Where smena.ID = ID Select smena).First
-            Return smeny
+            Return (From smena As ODPRAC In myContext.ODPRACs Where smena.ID = ID Select smena).First
         Catch ex As Exception
             Return Nothing
         End Try
     End Function
     Public Function FindKariera(ByVal ID As Integer, myContext As DDataContext) As KARIERA
         Try
-            Dim karieras = (From kar As KARIERA In myContext.KARIERAs Where kar.ID = ID Select kar).First
-            Return karieras
+            Return (From kar As KARIERA In myContext.KARIERAs Where kar.ID = ID Select kar).First
         Catch ex As Exception
             Return Nothing
         End Try
     End Function
     Public Function FindNeodprac(ByVal ID As Integer, myContext As DDataContext) As NEODPRAC
         Try
-            Dim Neodprac = (From kar As NEODPRAC In myContext.NEODPRACs Where kar.ID = ID Select kar).First
-            Return Neodprac
+            Return (From kar As NEODPRAC In myContext.NEODPRACs Where kar.ID = ID Select kar).First
         Catch ex As Exception
             Return Nothing
         End Try
     End Function
     Public Function FindObedyP(ByVal ID As Integer, myContext As DDataContext) As OBEDYP
         Try
-            Dim kars = (From ob As OBEDYP In myContext.OBEDYPs Where ob.ID = ID Select ob).First
-            Return kars
+            Return (From ob As OBEDYP In myContext.OBEDYPs Where ob.ID = ID Select ob).First
         Catch ex As Exception
             Return Nothing
         End Try
@@ -42,32 +38,28 @@ Partial Public Module mod9
     ''' </summary>
     Public Function FindObedyP(ByVal PracovnikID As Integer, ByVal Datum As Date, myContext As DDataContext) As OBEDYP
         Try
-            Dim cars = (From ob As OBEDYP In myContext.OBEDYPs Where (ob.PRACOVNIK = PracovnikID And ob.DATUM = Datum) Select ob).First
-            Return cars
+            Return (From ob As OBEDYP In myContext.OBEDYPs Where (ob.PRACOVNIK = PracovnikID And ob.DATUM = Datum) Select ob).First
         Catch ex As Exception
             Return Nothing
         End Try
     End Function
     Public Function FindObedyC(ByVal ID As Integer, myContext As DDataContext) As OBEDYC
         Try
-            Dim kars = (From ob As OBEDYC In myContext.OBEDYCs Where ob.ID = ID Select ob).First
-            Return kars
+            Return (From ob As OBEDYC In myContext.OBEDYCs Where ob.ID = ID Select ob).First
         Catch ex As Exception
             Return Nothing
         End Try
     End Function
     Public Function FindObedyC(ByVal CivilistaID As Integer, ByVal Datum As Date, myContext As DDataContext) As OBEDYC
         Try
-            Dim cars = (From ob As OBEDYC In myContext.OBEDYCs Where (ob.CIVILISTA = CivilistaID And ob.DATUM = Datum) Select ob).First
-            Return cars
+            Return (From ob As OBEDYC In myContext.OBEDYCs Where (ob.CIVILISTA = CivilistaID And ob.DATUM = Datum) Select ob).First
         Catch ex As Exception
             Return Nothing
         End Try
     End Function
     Public Function FindPece(ByVal ID As Integer, myContext As DDataContext) As PECE
         Try
-            Dim cars = (From pc As PECE In myContext.PECEs Where pc.ID = ID Select pc).First
-            Return cars
+            Return (From pc As PECE In myContext.PECEs Where pc.ID = ID Select pc).First
         Catch ex As Exception
             Return Nothing
         End Try
@@ -76,8 +68,7 @@ Partial Public Module mod9
         Try
             ' Single throws on two matching rows as well as none, so duplicate IDs also give
             ' Nothing here.
-            Dim trasa = (From tr In myContext.TRASies Where tr.ID = ID Select tr).Single
-            Return trasa
+            Return (From tr In myContext.TRASies Where tr.ID = ID Select tr).Single
         Catch ex As Exception
             Return Nothing
         End Try

@@ -22,9 +22,7 @@ Partial Public Module modul
     Public Function CreateVzdelavaciAktivityDictionary(ByVal DB As DDataContext) As Dictionary(Of Integer, String)
 
         ' Ordered by KOD but keyed by ID; a duplicate ID throws.
-        Dim fdictionary = DB.VwVzdelavaciAktivityFormies.OrderBy(Function(f) f.KOD).ToDictionary(Function(f) f.ID, Function(f) f.FORMA)
-
-        Return fdictionary
+        Return DB.VwVzdelavaciAktivityFormies.OrderBy(Function(f) f.KOD).ToDictionary(Function(f) f.ID, Function(f) f.FORMA)
 
     End Function
 

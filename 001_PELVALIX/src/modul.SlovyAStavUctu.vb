@@ -361,8 +361,7 @@ Konec:
     Public Function SQLDate(ByRef Datum As Date) As String
         ' ODBC date escape; the time part is dropped, so a comparison against it reads as midnight
         ' of that day.
-        Dim konv = "{d '" & Datum.ToString("yyyy-MM-dd") & "'}"
-        Return konv
+        Return "{d '" & Datum.ToString("yyyy-MM-dd") & "'}"
     End Function
 
     Public Function StavPokladny(ByVal KeDni As Date, DruhPokladny As String) As Decimal
@@ -394,8 +393,7 @@ Konec:
             ' Doubling "]" keeps the column and table names inside their brackets. The value comes
             ' back cast to varchar.
             Dim mySql As String = "SELECT Cast([" & Replace(JakyUdaj, "]", "]]") & "] as varchar(max)) FROM [" & Replace(Tabulka, "]", "]]") & "] where id = " & ID.ToString
-            Dim MyValue = myContext.ExecuteQuery(Of String)(mySql).FirstOrDefault
-            Return MyValue
+            Return myContext.ExecuteQuery(Of String)(mySql).FirstOrDefault
         End If
     End Function
 
