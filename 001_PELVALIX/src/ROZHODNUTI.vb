@@ -120,7 +120,7 @@ Public Class ROZHODNUTI
         Get
             ' Type 4 yields empty text whatever the amount. A null TYP fails this comparison and
             ' falls through to the payment checks.
-            If Me.TYP = 4 Then Return ""
+            If Me.TYP = TYPSML.UKONCIT Then Return ""
             ' A null MAPLATIT gives "všechny úkony", just like any nonzero amount.
             If Me.MAPLATIT = 0 Then Return "fakultativní činnosti"
             Return "všechny úkony"

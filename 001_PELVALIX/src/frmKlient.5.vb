@@ -240,7 +240,7 @@ Partial Class frmKlient
             Else
                 ' TYP 4 is checked before PLATNE, so an end-of-care record is never labelled as
                 ' the valid contract.
-                If smlouva.TYP = 4 Then
+                If smlouva.TYP = TYPSML.UKONCIT Then
                     tNode = ("Poskytování péče ukončeno ke dni " & smlouva.DZAHAJENI)
                 ElseIf smlouva.PLATNE = True Then
                     tNode = ("Smlouva z " & smlouva.DZAHAJENI & " <PLATNÁ SMLOUVA NEBO DODATEK>")

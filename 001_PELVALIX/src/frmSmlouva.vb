@@ -85,9 +85,9 @@ Friend Class frmSmlouva
             ' A client whose only contract is this one always gets type 0, even if another type
             ' was stored. Otherwise 3 is set only when the type is empty.
             If TatoEntitaProp.KLIENTKLIENT.ROZHODNUTIs.Count = 1 Then
-                tatoEntita.TYP = 0  'zahájit
+                tatoEntita.TYP = TYPSML.ZAHAJIT
             Else
-                If Not tatoEntita.TYP.HasValue Then tatoEntita.TYP = 3 'Rozšířit PP (default)
+                If Not tatoEntita.TYP.HasValue Then tatoEntita.TYP = TYPSML.ROZSIRIT 'default
             End If
 
             lblPrajm.Text = TatoEntitaProp.KLIENTKLIENT.PRAJM + ", " + TatoEntitaProp.KLIENTKLIENT.ULICE + ", " + TatoEntitaProp.KLIENTKLIENT.MESTO
@@ -110,7 +110,7 @@ Friend Class frmSmlouva
         NastavMaxLength(Me)
 
         ' The combo for the reason for ending is shown only for type 4.
-        If TatoEntitaProp.TYP <> 4 Then 'not = Ukončit
+        If TatoEntitaProp.TYP <> TYPSML.UKONCIT Then
             Me.cmbUkonceni.Visible = False
         Else
             Me.cmbUkonceni.Visible = True
@@ -142,7 +142,7 @@ Friend Class frmSmlouva
     Private Sub tatoEntita_PropertyChanged(sender As Object, e As ComponentModel.PropertyChangedEventArgs)
         Select Case e.PropertyName
             Case "TYP"
-                If tatoEntita.TYP = 4 Then 'Ukončit
+                If tatoEntita.TYP = TYPSML.UKONCIT Then
                     cmbUkonceni.Visible = True
                 Else
                     cmbUkonceni.Visible = False

@@ -34,7 +34,7 @@ Partial Friend Class frmSmlouvaKonec
 
         ' These run after binding, so they override whatever the loaded record held; DZAHAJENI is
         ' the end date.
-        _tatoSmlouva.TYP = 4
+        _tatoSmlouva.TYP = TYPSML.UKONCIT
         _tatoSmlouva.DZAHAJENI = Today
         _tatoSmlouva.CJEDNACI = ""
         ' Mono shows values set in code in the bound boxes only when the list is reset (the end date).
