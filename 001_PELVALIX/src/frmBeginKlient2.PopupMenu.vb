@@ -396,18 +396,18 @@ Partial Public Class frmBeginKlient2
 
                 Case TypAgendy.Pece2023
 
-                    Dim s01 = DirectCast(grdTabulkaView.GetFocusedRow, SpPS9BeginPece2014Result)
+                    Dim radek = DirectCast(grdTabulkaView.GetFocusedRow, SpPS9BeginPece2014Result)
 
                     mnuZobrazKlienta.Image = My.Resources.klienti16x16
                     mnuZobrazKlienta.Text = "Otevřít kartu klienta"
                     ' In this agenda the row ID is the client ID. The card item gets the
                     ' looked-up KLIENT record and the contract item gets the raw ID.
-                    mnuZobrazKlienta.Tag = mod9.FindKlient(s01.ID, Me.myContext)
+                    mnuZobrazKlienta.Tag = mod9.FindKlient(radek.ID, Me.myContext)
                     mnu.Items.Add(mnuZobrazKlienta)
 
                     mnuZobrazSmlouvu.Image = My.Resources.smlouva16x16
                     mnuZobrazSmlouvu.Text = "Otevřít aktuální smlouvu"
-                    mnuZobrazSmlouvu.Tag = s01.ID
+                    mnuZobrazSmlouvu.Tag = radek.ID
                     mnu.Items.Add(mnuZobrazSmlouvu)
 
                     mnu.Items.Add(New ToolStripSeparator)
@@ -631,13 +631,13 @@ Partial Public Class frmBeginKlient2
 
                 Case TypAgendy.Obedy
 
-                    Dim s01 = DirectCast(grdTabulkaView.GetFocusedRow, SpPS9BeginObedNEWResult)
+                    Dim radek = DirectCast(grdTabulkaView.GetFocusedRow, SpPS9BeginObedNEWResult)
 
                     ' Only client rows (ENTITA "K") get client-related items. Other meal rows
                     ' fall through to the common items only.
-                    If s01.ENTITA = "K" Then
+                    If radek.ENTITA = "K" Then
 
-                        Dim vpKlient As KLIENT = mod9.FindKlient(s01.ID, Me.myContext)
+                        Dim vpKlient As KLIENT = mod9.FindKlient(radek.ID, Me.myContext)
 
                         mnuZobrazKlienta.Image = My.Resources.klienti16x16
                         mnuZobrazKlienta.Text = "Otevřít kartu klienta"
@@ -653,7 +653,7 @@ Partial Public Class frmBeginKlient2
 
                         mnuZavazkyAPohledavky.Image = My.Resources.prachy16x16
                         mnuZavazkyAPohledavky.Text = "Zobrazit závazky a pohledávky"
-                        mnuZavazkyAPohledavky.Tag = mod9.FindKlient(s01.ID, Me.myContext)
+                        mnuZavazkyAPohledavky.Tag = mod9.FindKlient(radek.ID, Me.myContext)
 
                         mnu.Items.Add(mnuZavazkyAPohledavky)
 
@@ -680,11 +680,11 @@ Partial Public Class frmBeginKlient2
 
                 Case TypAgendy.UkonySmlouvy
 
-                    Dim s01 = CType(grdTabulkaView.GetFocusedRow, SpPS9BeginSmlouvaUkonyResult)
+                    Dim radek = CType(grdTabulkaView.GetFocusedRow, SpPS9BeginSmlouvaUkonyResult)
 
                     mnuZobrazKlienta.Image = My.Resources.klienti16x16
                     mnuZobrazKlienta.Text = "Otevřít kartu klienta"
-                    mnuZobrazKlienta.Tag = mod9.FindKlient(s01.KLIENT_ID, Me.myContext)
+                    mnuZobrazKlienta.Tag = mod9.FindKlient(radek.KLIENT_ID, Me.myContext)
                     mnu.Items.Add(mnuZobrazKlienta)
 
                     mnuZobrazSmlouva.Image = My.Resources.smlouva16x16
@@ -692,12 +692,12 @@ Partial Public Class frmBeginKlient2
                     ' This item opens the contract by ROZHODNUTI_ID through
                     ' mnuSmlouvaID_Click. The generic contract item is different: it takes a
                     ' client ID.
-                    mnuZobrazSmlouva.Tag = s01.ROZHODNUTI_ID
+                    mnuZobrazSmlouva.Tag = radek.ROZHODNUTI_ID
                     mnu.Items.Add(mnuZobrazSmlouva)
 
                     mnuZobrazUkon.Image = My.Resources.ukony16x16
                     mnuZobrazUkon.Text = "Otevřít úkon v číselníku"
-                    mnuZobrazUkon.Tag = s01.UKON_ID
+                    mnuZobrazUkon.Tag = radek.UKON_ID
                     mnu.Items.Add(mnuZobrazUkon)
 
                     mnu.Items.Add(New ToolStripSeparator)

@@ -213,21 +213,21 @@ Friend Class frmKontrola
 
     Private Sub btnVlastnostiDokument_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVlastnostiDokument.Click
         If Not SaveData(False) Then Exit Sub
-        Dim myill = GetFocusedRowID(Me.grdDokumentyView, "ID")
+        Dim idDokumentu = GetFocusedRowID(Me.grdDokumentyView, "ID")
         ' A non-positive ID means no row is focused, and nothing happens.
-        If myill > 0 Then
+        If idDokumentu > 0 Then
             Dim frm As New frmDokumentKontrola
-            frm.ID = myill
+            frm.ID = idDokumentu
             frm.Show()
         End If
     End Sub
 
     Private Sub btnOtevritDokument_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOtevritDokument.Click, grdDokumentyView.DoubleClick
         If Not SaveData(False) Then Exit Sub
-        Dim myill = GetFocusedRowID(Me.grdDokumentyView, "ID")
-        If myill > 0 Then
+        Dim idDokumentu = GetFocusedRowID(Me.grdDokumentyView, "ID")
+        If idDokumentu > 0 Then
             Dim myFile As DOKUMENTYKONTROLA = Nothing
-            myFile = FindByID(Of DOKUMENTYKONTROLA)(myill, myContext)
+            myFile = FindByID(Of DOKUMENTYKONTROLA)(idDokumentu, myContext)
             Dim param As New DownloadDokumentParam(myFile.ID, myFile.SOUBOR, myFile.S3)
             Dim fi As System.IO.FileInfo = dokument.DownloadDokument(param)
             If fi IsNot Nothing Then
@@ -238,10 +238,10 @@ Friend Class frmKontrola
 
     Private Sub btnOdstranitDokument_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOdstranitDokument.Click
         If Not SaveData(False) Then Exit Sub
-        Dim myill = GetFocusedRowID(Me.grdDokumentyView, "ID")
-        If myill <= 0 Then Exit Sub
+        Dim idDokumentu = GetFocusedRowID(Me.grdDokumentyView, "ID")
+        If idDokumentu <= 0 Then Exit Sub
         If DotazovaciHlaseni("Opravdu chcete odstranit tento dokument?") = MsgBoxResult.Yes Then
-            Dim myFile As DOKUMENTYKONTROLA = FindByID(Of DOKUMENTYKONTROLA)(myill, myContext)
+            Dim myFile As DOKUMENTYKONTROLA = FindByID(Of DOKUMENTYKONTROLA)(idDokumentu, myContext)
             Dim param As New DeleteDokumentParam(myFile.ID, myFile.SOUBOR)
             ' The database row is removed only after the file deletion reports success. A failed
             ' file deletion leaves both the row and the grid unchanged.

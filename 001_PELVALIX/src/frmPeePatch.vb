@@ -311,36 +311,36 @@ Public Class frmPeePatch
             If chooser.SelectedReport = "Počet nasnímaných kódů dle pečovatelky - plachta" Then
                 ' The title shows the month name of the start date in the current culture.
                 Dim Titul As String = String.Format("Období: {0:MMMM yyyy}", chooser.DatumOd)
-                Dim zpo As New rptPlachta(Titul)
-                zpo.ReportName = chooser.SelectedReport
-                VyrobPlachtuQR(zpo, chooser.DatumOd, chooser.SelectedReport)
+                Dim rpt As New rptPlachta(Titul)
+                rpt.ReportName = chooser.SelectedReport
+                VyrobPlachtuQR(rpt, chooser.DatumOd, chooser.SelectedReport)
                 Dim qrPlachta = String.Format("spCteckaQRPlachta {0}, {1}", chooser.SQLDatumOd, chooser.SQLDatumDo)
-                ZobrazReport(CType(zpo, clsWelberioReport), qrPlachta)
+                ZobrazReport(CType(rpt, clsWelberioReport), qrPlachta)
 
             ElseIf chooser.SelectedReport = "Přehled nasnímaných QR kódů" Then
-                Dim zpo As New rptCteckaQR
-                zpo.ReportName = chooser.SelectedReport
-                zpo.SetDataSourceSQL("spCteckaQR {0}, {1}", chooser.SQLDatumOd, chooser.SQLDatumDo)
-                ZobrazReport(CType(zpo, clsWelberioReport), True)
+                Dim rpt As New rptCteckaQR
+                rpt.ReportName = chooser.SelectedReport
+                rpt.SetDataSourceSQL("spCteckaQR {0}, {1}", chooser.SQLDatumOd, chooser.SQLDatumDo)
+                ZobrazReport(CType(rpt, clsWelberioReport), True)
 
 
             ElseIf chooser.SelectedReport = "Stav čteček" Then
-                Dim zpo As New rptCteckyStav
-                zpo.ReportName = chooser.SelectedReport
-                zpo.SetDataSourceSQL("spCteckaStav {0}, {1}", chooser.SQLDatumOd, chooser.SQLDatumDo)
-                ZobrazReport(CType(zpo, clsWelberioReport), True)
+                Dim rpt As New rptCteckyStav
+                rpt.ReportName = chooser.SelectedReport
+                rpt.SetDataSourceSQL("spCteckaStav {0}, {1}", chooser.SQLDatumOd, chooser.SQLDatumDo)
+                ZobrazReport(CType(rpt, clsWelberioReport), True)
 
 
             ElseIf chooser.SelectedReport = "Počet nasnímaných kódů dle pečovatelky" Then
-                Dim zpo As New rptCteckaPracovnikPocetKodu
-                zpo.ReportName = chooser.SelectedReport
-                zpo.SetDataSourceSQL2("spPs9PocetNasnimanychKoduDlePracovnikaAObdobi {0}, {1}", chooser.SQLDatumOd, chooser.SQLDatumDo)
-                ZobrazReport(CType(zpo, clsWelberioReport), True)
+                Dim rpt As New rptCteckaPracovnikPocetKodu
+                rpt.ReportName = chooser.SelectedReport
+                rpt.SetDataSourceSQL2("spPs9PocetNasnimanychKoduDlePracovnikaAObdobi {0}, {1}", chooser.SQLDatumOd, chooser.SQLDatumDo)
+                ZobrazReport(CType(rpt, clsWelberioReport), True)
 
             ElseIf chooser.SelectedReport = "Seznam zpracovaných kódů dle pečovatelky" Then
-                Dim zpo As New rptCteckaReport(String.Format("Pracovník: {0}, Období od {1} do {2}", chooser.ComboBoxData.Value, chooser.DatumOdJakoRetezec, chooser.DatumDoJakoRetezec))
-                zpo.ReportName = chooser.SelectedReport
-                ZobrazReport(CType(zpo, clsWelberioReport), String.Format("spcteckareport {0}, {1}, {2}", chooser.ComboBoxData.Key, chooser.SQLDatumOd, chooser.SQLDatumDo))
+                Dim rpt As New rptCteckaReport(String.Format("Pracovník: {0}, Období od {1} do {2}", chooser.ComboBoxData.Value, chooser.DatumOdJakoRetezec, chooser.DatumDoJakoRetezec))
+                rpt.ReportName = chooser.SelectedReport
+                ZobrazReport(CType(rpt, clsWelberioReport), String.Format("spcteckareport {0}, {1}, {2}", chooser.ComboBoxData.Key, chooser.SQLDatumOd, chooser.SQLDatumDo))
 
             ElseIf chooser.SelectedReport = "Souhrn vybraných kódů pro období (Excel)" Then
                 Dim qry = String.Format("select distinct ukon.* from UKON join CTECKAZPRACOVANI ON UKON.ID = CTECKAZPRACOVANI.UKON where dbo.DatumBezCasu(cteckazpracovani.DATUMOD) between {0} and {1}", chooser.SQLDatumOd, chooser.SQLDatumDo)

@@ -337,9 +337,9 @@ Public Class frmVykazPracovnika
     Private Sub PracovnikToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles PracovnikToolStripMenuItem.Click
         Dim hodnota As Object = Me.grdTabulkaView.GetRow(Me.grdTabulkaView.FocusedRowHandle)
         If hodnota IsNot Nothing Then
-            Dim sptest As SpQrVykazResult = hodnota
+            Dim radek As SpQrVykazResult = hodnota
 
-            Dim id As Integer = sptest.P_ID
+            Dim id As Integer = radek.P_ID
             Dim frmKartota As New frmPracovnik()
             frmKartota.ID = id
             frmKartota.Show()
@@ -349,9 +349,9 @@ Public Class frmVykazPracovnika
     Private Sub KlientToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles KlientToolStripMenuItem.Click
         Dim hodnota As Object = Me.grdTabulkaView.GetRow(Me.grdTabulkaView.FocusedRowHandle)
         If hodnota IsNot Nothing Then
-            Dim sptest As SpQrVykazResult = hodnota
+            Dim radek As SpQrVykazResult = hodnota
 
-            Dim id As Integer = sptest.K_ID
+            Dim id As Integer = radek.K_ID
             Dim pravo As PravaEnum = PravaEnum.Klienti
 
             If JePravo(pravo) Then
@@ -367,10 +367,10 @@ Public Class frmVykazPracovnika
     Private Sub SmlouvaToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles SmlouvaToolStripMenuItem.Click
         Dim hodnota As Object = Me.grdTabulkaView.GetRow(Me.grdTabulkaView.FocusedRowHandle)
         If hodnota IsNot Nothing Then
-            Dim sptest As SpQrVykazResult = hodnota
+            Dim radek As SpQrVykazResult = hodnota
             ' Opens the client's current contract, if any. An empty result leads to the
             ' information message.
-            Dim smlouvaPokusDB = Me.DB.SpKlientAktualniSmlouva(sptest.K_ID.Value).FirstOrDefault
+            Dim smlouvaPokusDB = Me.DB.SpKlientAktualniSmlouva(radek.K_ID.Value).FirstOrDefault
 
             If smlouvaPokusDB IsNot Nothing AndAlso smlouvaPokusDB.ID.HasValue Then
                 Dim pravo As PravaEnum = PravaEnum.Smlouvy
