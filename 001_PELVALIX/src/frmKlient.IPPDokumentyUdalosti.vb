@@ -9,7 +9,7 @@ Partial Friend Class frmKlient
 
     Private Function GetGrafExportText() As String
         Dim vysledek As String
-        ' Both combos hold KeyValuePair2 items (frmKlient.4.vb fills them), as in frmPracovnik.
+        ' Both combos hold KeyValuePair2 items (frmKlient_Load fills them), as in frmPracovnik.
         Dim grafy_id As modGrafy.GRAFY_KLIENT = CType(cmbGraf.SelectedValue, KeyValuePair2).Key
         Dim obdobi_id As Integer = CType(cmbGrafMesice.SelectedValue, KeyValuePair2).Key
 
