@@ -309,7 +309,7 @@ Partial Public Module mod9
         Return DateSerial(Year(DAtum), Month(DAtum), DateTime.DaysInMonth(Year(DAtum), Month(DAtum)))
     End Function
 
-    ' Am.Datum asks valueDate for the date part alone (frmBeginKlient2.24.vb); an empty value gives Nothing.
+    ' Am.Datum asks valueDate for the date part alone (frmBeginKlient2.Pece80HodinZamky.vb); an empty value gives Nothing.
     Public Enum Am
         Datum
     End Enum
