@@ -3,9 +3,8 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
-''' Issue 7: the rules of the project code that was written anew (cloud check, the year/month
-''' range panels, the picture combo panel, the SQL colouring box, the tab tree of frmZalozky, the
-''' payment slip's period).
+''' Small parts of the program and their rules: the cloud check, the year/month range panels, the picture combo panel,
+''' the SQL colouring box, the tab tree of frmZalozky, the payment slip's period.
 ''' </summary>
 Public Class ChybejiciKodTests
 

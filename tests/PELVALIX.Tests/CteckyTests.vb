@@ -2,7 +2,7 @@ Imports PELVALIX
 Imports Xunit
 
 ''' <summary>
-''' Barcode readers (jobs H2, H3): a reader's scans as its loader leaves them (CTECKADATA, the reader paired "by code" and the
+''' Barcode readers: a reader's scans as its loader leaves them (CTECKADATA, the reader paired "by code" and the
 ''' worker's pairing code scanned first), the list frmPeePatch shows of them, a start and an end scan turned into a visit
 ''' written to the client's care (modCtecky.ZpracujPar, as the form's Zpracovat does), and the visit as the carer's
 ''' visualisation reads it.
@@ -42,7 +42,7 @@ Public Class CteckyTests
         db.SubmitChanges()
         clsCteckaCache.GetSingleton.InvalidateCache()
 
-        ' H2: the reader is offered under its worker's name, its two scans listed as a visit's start and end (the pairing code not)
+        ' the reader is offered under its worker's name, its two scans listed as a visit's start and end (the pairing code not)
         Dim start = Hlavni.Otevri(sql)
         Dim zpracovani As New frmPeePatch
         Try
@@ -65,7 +65,7 @@ Public Class CteckyTests
         Assert.Equal(1D, navsteva.POCET)
         Assert.Equal(1D, mod9.GetAnotherContext().PECEs.Single(Function(p) p.ID = navsteva.PECE.Value).POCET.Value)
 
-        ' H3: the carer's visualisation shows the visit at the reader's times
+        ' the carer's visualisation shows the visit at the reader's times
         Dim db3 = mod9.GetAnotherContext()
         Assert.Contains(db3.SpPecePecovatelky(#1/1/1900#, #1/1/2500#), Function(p) p.ID = eva.ID)
         Dim videno = db3.SpPeceKlienti(#12/1/2026#, #12/31/2026#, eva.ID, "", "").Single()

@@ -6,7 +6,7 @@ Imports DevExpress.XtraGrid.Views.Grid
 Imports Xunit
 
 ''' <summary>
-''' Issue 3: 001's grid and editor helpers (modDevExpress) on the DevExpress controls as its forms
+''' 001's grid and editor helpers (modDevExpress) on the DevExpress controls as its forms
 ''' use them: the bound rows reach the grid's view and screen, a lookup gives its choice back.
 ''' </summary>
 Public Class DevExpressTests

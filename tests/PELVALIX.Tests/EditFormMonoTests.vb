@@ -4,7 +4,7 @@ Imports PELVALIX
 Imports Xunit
 
 ''' <summary>
-''' Issue 27, items 1, 2 and 4: edit forms opened in the logged-in main window as their registers open them, typed into
+''' Edit forms opened in the logged-in main window as their registers open them, typed into
 ''' as the keyboard types: a box that writes each keystroke into the record keeps what is typed (frmKnihaDPS), a date
 ''' editor that takes no empty value gives the record's date back when it is cleared (frmZavislost), and one closed
 ''' with its title-bar X and saved with Yes closes.

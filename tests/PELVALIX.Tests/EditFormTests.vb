@@ -3,7 +3,7 @@ Imports PELVALIX
 Imports Xunit
 
 ''' <summary>
-''' Issue 15: the edit forms of 001 on Mono, each opened as its register opens it (an MDI child of the logged-in main window),
+''' The edit forms of 001 on Mono, each opened as its register opens it (an MDI child of the logged-in main window),
 ''' typed into and closed with OK or Zrušit. One test per cause: the designer's bindings find their record, an empty value
 ''' reaches a Nullable field (and a combo's Parse handler) as Nothing, a Boolean shows as a check box and back, what is typed
 ''' reaches the record on OK, format strings apply and are read back, a form taken out of the main window opens as a dialog,

@@ -4,7 +4,7 @@ Imports PELVALIX
 Imports Xunit
 
 ''' <summary>
-''' Issue 15, items 9–14: the program's registers and edit windows on Mono, inside the started program (frmStart logged in
+''' The program's registers and edit windows on Mono, inside the started program (frmStart logged in
 ''' through frmLogon, as PrintTests starts it): a new event lists the client it concerns and takes a date typed with dots,
 ''' the OK/Zrušit band of an edit form sits below its content, every Nový of complaints opens a window, a contract service
 ''' takes price and time of the chosen service and is saved, the period pickers show the agenda's period, and the client register lists

@@ -3,7 +3,7 @@ Imports PELVALIX
 Imports Xunit
 
 ''' <summary>
-''' Issue 26, items 4, 5 and 7: the meals register's "Faktury za stravné" (one invoice per marked client with his meals), the
+''' The meals register's "Faktury za stravné" (one invoice per marked client with his meals), the
 ''' bulk change of the meal price (Nastavení › Hromadná změna › Ceny, "Oběda (stravné)") and the client's name on the invoices
 ''' of the payments agendas.
 ''' </summary>

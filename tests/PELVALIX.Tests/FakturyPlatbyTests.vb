@@ -4,7 +4,7 @@ Imports PELVALIX
 Imports Xunit
 
 ''' <summary>
-''' Issue 34: an ABO statement read under a culture with a period as the decimal separator, and the invoice of the
+''' An ABO statement read under a culture with a period as the decimal separator, and the invoice of the
 ''' combined payments for a client without a personal number (OSCIS).
 ''' </summary>
 Public Class FakturyPlatbyTests

@@ -4,10 +4,10 @@ Imports PELVALIX
 Imports Xunit
 
 ''' <summary>
-''' Issue 27, items 3, 5, 7 and 11: forms of the started program on Mono (frmStart logged in through frmLogon), each
+''' Forms of the started program on Mono (frmStart logged in through frmLogon), each
 ''' opened from the menu or register that opens it: an IADL test shows its activities, the contract templates store no
 ''' empty row of the grid, the meal sheet by meal type lists its clients on opening, a worker who gets meals shows
-''' where he gets them; issue 31: a saved IADL test is listed in its register at once.
+''' where he gets them, and a saved IADL test is listed in its register at once.
 ''' </summary>
 Public Class FormyMonoTests
     Implements IClassFixture(Of StandInServer)

@@ -2,7 +2,7 @@ Imports PELVALIX
 Imports Xunit
 
 ''' <summary>
-''' The menu (job F3, frmJidelnicek): meal numbers chosen for days of a week with no care yet are saved as care records (LINQ's
+''' The menu (frmJidelnicek): meal numbers chosen for days of a week with no care yet are saved as care records (LINQ's
 ''' insert of a PECE, spPrihlasPeciUkonu9) with the contract's count and price and the meal type's price, and the week reads them back.
 ''' </summary>
 Public Class JidelnicekTests

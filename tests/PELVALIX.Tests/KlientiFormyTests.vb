@@ -3,7 +3,7 @@ Imports PELVALIX
 Imports Xunit
 
 ''' <summary>
-''' Clients, contracts and care (jobs B1–B12, C1–C4) through their own forms in the logged-in main window: a new contract's
+''' Clients, contracts and care through their own forms in the logged-in main window: a new contract's
 ''' date and number, the end of a contract, the calendar's carer, the self-sufficiency test's points, a card's own need,
 ''' the client card's charts and the printed contacts.
 ''' </summary>

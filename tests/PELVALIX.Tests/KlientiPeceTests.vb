@@ -3,7 +3,7 @@ Imports PELVALIX
 Imports Xunit
 
 ''' <summary>
-''' Clients, contracts and care (jobs B1–B12, C1–C4) through the program's own modules, forms and DDataContext methods against
+''' Clients, contracts and care through the program's own modules, forms and DDataContext methods against
 ''' the stand-in: contract validity, the month's expected care and its calendar, Klienti2, deleting a client, the
 ''' self-sufficiency tests, documents, the printouts of contacts and complaints, care plans and social service cards.
 ''' </summary>

@@ -5,7 +5,7 @@ Imports GrapeCity.ActiveReports.SectionReportModel
 Imports Xunit
 
 ''' <summary>
-''' Issue 5: the small outside libraries as 001's own code uses them (QR payment code with its
+''' The small outside libraries as 001's own code uses them (QR payment code with its
 ''' IBAN, the barcode reader, the month extensions of Date, the Excel pivot export).
 ''' </summary>
 Public Class MaleKnihovnyTests

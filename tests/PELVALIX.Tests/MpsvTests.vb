@@ -4,7 +4,7 @@ Imports PELVALIX
 Imports Xunit
 
 ''' <summary>
-''' The MPSV statistics (jobs J1–J9): the checks the menus run before the statistics find the mistake put in and pass once it
+''' The MPSV statistics: the checks the menus run before the statistics find the mistake put in and pass once it
 ''' is mended; the client and employee figures of the years (2020 and the shared 20XX years) and the export's XML hold them.
 ''' Data go in through the program's data layer.
 ''' </summary>
@@ -106,16 +106,16 @@ Public Class MpsvTests
         Assert.Equal({"Černý Petr", "Svobodová Jana"}, zamestnanci.Select(Function(z) z.PRAJM).ToArray())
         Assert.Equal(11D, zamestnanci.Single(Function(z) z.OSCIS = 11).POCET_LET)
         Assert.Equal({"Svobodová Jana"}, db.SpMPSV2020_Zamestnanci(True).Select(Function(z) z.PRAJM).ToArray())
-        ' J7's report: each worker's positions, a part-time agreement with its hours a year
+        ' the employee basis: each worker's positions, a part-time agreement with its hours a year
         Dim podklady As New rptMPSV_Zamestnanci2020(#1/1/2023#, #12/31/2023#) With {.DataSource = zamestnanci.ToArray()}
         podklady.Run()
         Assert.Contains("20 hod/rok", podklady.Document.Pages.SelectMany(Function(p) p.Texts))
-        ' J6 of 2009 (rptMPSV over spMPSV2009, as the menu shows it): the hygiene of the year's field care
+        ' the client basis of 2009 (rptMPSV over spMPSV2009, as the menu shows it): the hygiene of the year's field care
         Dim rok2009 As New rptMPSV With {.DataSource = New GrapeCity.ActiveReports.Data.SqlDBDataSource With {.ConnectionString = mod9.myConnection.ConnectionString, .SQL = "spMPSV2009"}}
         rok2009.Run()
         Assert.Equal(2, rok2009.Document.Pages.SelectMany(Function(p) p.Texts).Count(Function(t) t = "1940" OrElse t = "1938"))
 
-        ' J8: the export of 2023 (DoIT, as the menu calls it once the provider has its identifier)
+        ' the client data export of 2023 (DoIT, as the menu calls it once the provider has its identifier)
         Dim zentetro = db.OKPs.Single()
         zentetro.IDENTIFIKATORSLUZBY = 1234567
         db.SubmitChanges()
@@ -135,7 +135,7 @@ Public Class MpsvTests
         Assert.Equal(2, System.Text.RegularExpressions.Regex.Matches(xml, "<IdentifikatorUzivatele>").Count)
     End Sub
 
-    ''' <summary>J8 for respite care (OKPSLUZBA 8) of 2023: the days of the clients' field hygiene go in the ambulant part, which
+    ''' <summary>The client data export for respite care (OKPSLUZBA 8) of 2023: the days of the clients' field hygiene go in the ambulant part, which
     ''' the card carries though it has no hours, visits or activities of its own.</summary>
     <Fact>
     Public Sub TheRespiteExportKeepsTheDaysOfFieldCare()
@@ -143,7 +143,7 @@ Public Class MpsvTests
         Assert.Equal(2, System.Text.RegularExpressions.Regex.Matches(xml, "<CelkovyPocetDni>1</CelkovyPocetDni>").Count)
     End Sub
 
-    ''' <summary>J8 for respite care of 2016: meals are reported for the client who had a meal delivered, not for the other.</summary>
+    ''' <summary>The client data export for respite care of 2016: meals are reported for the client who had a meal delivered, not for the other.</summary>
     <Fact>
     Public Sub TheRespiteExportOf2016ReportsTheMeals()
         Dim db = Data()

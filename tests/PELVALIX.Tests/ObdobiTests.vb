@@ -2,7 +2,7 @@ Imports System.Windows.Forms
 Imports Xunit
 
 ''' <summary>
-''' Issue 34: the period dialog (frmObdobiLib) that the report menus show before a report.
+''' The period dialog (frmObdobiLib) that the report menus show before a report.
 ''' </summary>
 Public Class ObdobiTests
 

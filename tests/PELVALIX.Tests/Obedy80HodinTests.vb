@@ -3,7 +3,7 @@ Imports PELVALIX
 Imports Xunit
 
 ''' <summary>
-''' Issue 26, items 1–3 in the logged-in main window: the care over 80 hours (frmPece80Hodin), the workers' meals print of the
+''' In the logged-in main window: the care over 80 hours (frmPece80Hodin), the workers' meals print of the
 ''' workers register and the meal vouchers of the meals register (frmBeginKlient2.cmdTisk_Click), over December 2026.
 ''' </summary>
 Public Class Obedy80HodinTests

@@ -3,7 +3,7 @@ Imports PELVALIX
 Imports Xunit
 
 ''' <summary>
-''' Meals (jobs F1–F5): a client on a route with a contract whose meal service is ticked Monday to Friday, the month of meals
+''' Meals: a client on a route with a contract whose meal service is ticked Monday to Friday, the month of meals
 ''' made by the meal agenda's "Předpokládat vše" (modul.PrihlasObedTrasam), then what the daily order, the billing and the
 ''' meal sheet read from it.
 ''' </summary>
@@ -42,13 +42,13 @@ Public Class ObedyTests
         Dim db = mod9.GetAnotherContext()
         Dim klient = db.KLIENTs.Single(Function(k) k.PRIJMENI = "Objednávková")
 
-        ' F2: 21 working days in November 2026, 21 × (90 + 35); the agenda opens a client's calendar for PRACOVNIK 0
+        ' the monthly billing: 21 working days in November 2026, 21 × (90 + 35); the agenda opens a client's calendar for PRACOVNIK 0
         Dim uctovani = db.SpPS9BeginObedNEW(mesic, New Date(2026, 11, 30), 1, "", "", False, 0, "").Single(Function(r) r.ID = klient.ID)
         Assert.Equal(21D, uctovani.POCET.Value)
         Assert.Equal(2625D, uctovani.BUDEPLATIT.Value)
         Assert.Equal(0, uctovani.PRACOVNIK.Value)
 
-        ' F1: Monday 2 November the client dines on his route, Sunday 1 November not
+        ' the daily order: Monday 2 November the client dines on his route, Sunday 1 November not
         Dim pondeli = db.SpPS9DenniObedyKlienti(New Date(2026, 11, 2), "").Single(Function(r) r.Prajm = klient.PRAJM)
         Assert.Equal(klient.TRASAVS, pondeli.Trasa)
         Assert.Empty(db.SpPS9DenniObedyKlienti(mesic, "").Where(Function(r) r.Prajm = klient.PRAJM))

@@ -3,10 +3,10 @@ Imports PELVALIX
 Imports Xunit
 
 ''' <summary>
-''' Workers, shifts and QR (jobs D1–D7) and payments and the cash desk (E1–E6) over a client, two workers and a month of
+''' Workers, shifts and QR and payments and the cash desk over a client, two workers and a month of
 ''' care stored through the program's data layer: Novák has a contract with hygiene (135 Kč an hour) and meal delivery
 ''' (35 Kč and a 90 Kč meal); in November 2026 Horáková gave him two hours of hygiene and three meals, in December two
-''' meals are ordered. The jobs read the procedures of 001's Database folder as the program's own code calls them.
+''' meals are ordered. The tests read the procedures of 001's Database folder as the program's own code calls them.
 ''' </summary>
 Public Class PlatbyPracovniciTests
     Implements IClassFixture(Of StandInServer)
@@ -48,7 +48,7 @@ Public Class PlatbyPracovniciTests
 
     <Fact>
     Public Sub AnInvoiceForTasksListsTheServicesAndTheirSumIsTheAmountToPay()
-        ' E1: Tisk › Faktury builds the invoice of a register row (TiskFaktur → Faktury.FakturaUhradaKlasicky)
+        ' payments for tasks: Tisk › Faktury builds the invoice of a register row (TiskFaktur → Faktury.FakturaUhradaKlasicky)
         Dim db = mod9.GetAnotherContext()
         Dim radek = db.SpPS9BeginPlatba(Listopad, KonecListopadu, 2, "", "", "", "", "", "").Single()
         Assert.Equal({270D, 105D, 375D}, {radek.NEOBEDY.Value, radek.OBEDY.Value, CDec(radek.BUDEPLATIT)})
@@ -64,13 +64,13 @@ Public Class PlatbyPracovniciTests
     <Fact>
     Public Sub CombinedPaymentsAddTheBoardOfTheMonthOfTheNextMonthAndSettleTheOnePaidAhead()
         Dim db = mod9.GetAnotherContext()
-        ' E2: the tasks and the board of November's three meals
+        ' combined payments: the tasks and the board of November's three meals
         Dim spojena = db.SpPS9BeginSpojenaPlatba(Listopad, KonecListopadu, 2, "", "", "", "", "", "").Single()
         Assert.Equal({270D, 375D + 270D}, {spojena.STRAVA.Value, CDec(spojena.BUDEPLATIT)})
-        ' E3: the tasks of November and the board of December's two meals, paid ahead
+        ' combined payments ahead: the tasks of November and the board of December's two meals, paid ahead
         Dim dopredu = db.SpPS9BeginSpojenaPlatbaDopredu(Listopad, KonecListopadu, 2, "", "", "", "", "", "").Single()
         Assert.Equal({180D, 375D + 180D}, {dopredu.STRAVA.Value, CDec(dopredu.BUDEPLATIT)})
-        ' E4: 200 Kč was paid ahead for November's meals, so 70 Kč are still to pay for them
+        ' combined payments ahead with a refund: 200 Kč was paid ahead for November's meals, so 70 Kč are still to pay for them
         Dim db2 = mod9.GetAnotherContext()
         db2.POKLADNAs.InsertOnSubmit(New POKLADNA With {.STRAVNIK = klient, .SLOUPEC = 1, .CASTKA = 200, .DATUM = New Date(2026, 10, 30), .OBDOBI = Listopad})
         Assert.True(mod9.SaveToDB(db2, False, False))
@@ -82,7 +82,7 @@ Public Class PlatbyPracovniciTests
 
     <Fact>
     Public Sub CombinedPaymentsGoToTheCashDeskAsTheClientsCharges()
-        ' E2 › Do pokladny: November's tasks (375 Kč) and board (270 Kč) are charged to the client, not paid by him
+        ' combined payments › Do pokladny: November's tasks (375 Kč) and board (270 Kč) are charged to the client, not paid by him
         Dim db = mod9.GetAnotherContext()
         Dim pokladna As New DRUHpokladny With {.NAZEV = "Spojené"}
         db.DRUHpokladnies.InsertOnSubmit(pokladna)
@@ -106,7 +106,7 @@ Public Class PlatbyPracovniciTests
         Dim db = mod9.GetAnotherContext()
         Dim pokladna As New DRUHpokladny With {.NAZEV = "Hlavní"}
         db.DRUHpokladnies.InsertOnSubmit(pokladna)
-        ' E1 › Do pokladny: the tasks of November charged to the client; E5: he pays 300 Kč on 3 December for November
+        ' payments for tasks › Do pokladny: the tasks of November charged to the client; the cash desk: he pays 300 Kč on 3 December for November
         db.POKLADNAs.InsertOnSubmit(New POKLADNA With {.STRAVNIK = klient, .SLOUPEC = -2, .CASTKA = 375, .DATUM = KonecListopadu, .OBDOBI = Listopad, .DRUHPOKLADNYDRUHpokladny = pokladna})
         db.POKLADNAs.InsertOnSubmit(New POKLADNA With {.STRAVNIK = klient, .SLOUPEC = 2, .CASTKA = 300, .DATUM = New Date(2026, 12, 3), .OBDOBI = Listopad, .DRUHPOKLADNYDRUHpokladny = pokladna})
         Assert.True(mod9.SaveToDB(db, False, False))
@@ -120,14 +120,14 @@ Public Class PlatbyPracovniciTests
         Assert.Equal(300D, prosinec.CASTKA.Value)
         Assert.Equal(Listopad, prosinec.OBDOBI.Value)
         Assert.Equal(300D, db2.SpPS9CisPokladny().Single().StavPokladny.Value)
-        ' E6: after the charge he owes 375 Kč, after the payment 75 Kč; the payment register counts it as paid for November
+        ' the client's liabilities: after the charge he owes 375 Kč, after the payment 75 Kč; the payment register counts it as paid for November
         Assert.Equal({375D, 75D}, db2.SpPohybyUctuKlienta(klient, "").Select(Function(r) r.DLUZI.Value))
         Assert.Equal(300D, db2.SpPS9BeginPlatba(Listopad, KonecListopadu, 2, "", "", "", "", "", "").Single().ZAPLACENO.Value)
     End Sub
 
     <Fact>
     Public Sub AShiftTakesItsPlannedClientsAndTheBulkCopyCarriesThemToAnotherDay()
-        ' D2: a shift of Horáková on 15 December with Novák in the morning (frmOdprac's plan), copied to the 16th
+        ' shifts: a shift of Horáková on 15 December with Novák in the morning (frmOdprac's plan), copied to the 16th
         Dim db = mod9.GetAnotherContext()
         Dim smena As New ODPRAC With {.PRACOVNIK = horakova, .DATUMOD = New Date(2026, 12, 15, 7, 0, 0), .DATUMDO = New Date(2026, 12, 15, 15, 0, 0)}
         db.ODPRACs.InsertOnSubmit(smena)
@@ -139,17 +139,17 @@ Public Class PlatbyPracovniciTests
         Assert.Equal(klient, mod9.GetAnotherContext().FnOdpracKlientiCastDne(kopie.ID, "R").Single().KLIENT.Value)
         ' the shifts register counts the copy's planned client
         Assert.Equal(1, mod9.GetAnotherContext().Spps9SeznamOdprac(New Date(2026, 12, 16), New Date(2026, 12, 16, 23, 59, 0)).Single(Function(s) s.TYP = "O").PláN_Klienti.Value)
-        ' D3: the client plan marks his morning of the 15th taken (G), its noon taken in another part (Y), the 17th to plan (R)
+        ' the client plan marks his morning of the 15th taken (G), its noon taken in another part (Y), the 17th to plan (R)
         Dim plan = mod9.GetAnotherContext().SpSeznamPlanKlientuCastiDne(2, "", "", "", "", "", New Date(2026, 12, 15), 7).Single()
         Assert.Equal({"G", "Y", "R"}, {plan.DEN1_RANO, plan.DEN1_POLEDNE, plan.DEN3_RANO})
         Assert.Equal("Horáková", plan.PRACOVNIK1_RANO)
-        ' D4: the visualisation shows Horáková's two shifts
+        ' the shift visualisation shows Horáková's two shifts
         Assert.Equal(2, mod9.GetAnotherContext().SpSeznamPracovnikSmenyVizualizace(New Date(2026, 12, 14), New Date(2026, 12, 20), horakova).Count(Function(s) s.TYP = "O"))
     End Sub
 
     <Fact>
     Public Sub TheWorkerCardListsHisCareerAbsencesAndTheValueOfHisCare()
-        ' D1: the tabs of Horáková's card
+        ' the tabs of Horáková's worker card
         Dim db = mod9.GetAnotherContext()
         db.ExecuteCommand("INSERT INTO KARIERA (PRACOVNIK, FUNKCE, DATUMOD, FORMA_ZENTETRO, UVAZEK_ZENTETRO, ROZSAH) VALUES ({0}, NULL, {1}, 1, 1, 40)", horakova, New Date(2025, 1, 1))
         db.NEODPRACs.InsertOnSubmit(New NEODPRAC With {.PRACOVNIK = horakova, .DATUMOD = New Date(2026, 12, 10, 7, 0, 0), .DATUMDO = New Date(2026, 12, 10, 15, 30, 0), .DUVOD = "Dovolená"})
@@ -163,7 +163,7 @@ Public Class PlatbyPracovniciTests
 
     <Fact>
     Public Sub TheQrReportAndDispatcherShowTheScansOfTheWorkersWithTheirDistanceFromTheClient()
-        ' D6, D7: QR scans of the mobile application (the reader 999999): Horáková at Novák's door and 7 km away, Dvořák now
+        ' the QR worker report and dispatcher: QR scans of the mobile application (the reader 999999): Horáková at Novák's door and 7 km away, Dvořák now
         Dim db = mod9.GetAnotherContext()
         db.ExecuteCommand("UPDATE KLIENT SET LAT = 49.1951, LNG = 16.6068 WHERE ID = {0}", klient)
         Dim sken = Function(cas As Date, pracovnik As Integer, lat As Double?, lng As Double?) New CTECKADATA With {.CTECKA = 999999, .BC_TIMESTAMP = cas, .BC_STRID = CStr(pracovnik), .BC_BARDATA = $"psx|K{klient}|U1", .LAT = lat, .LNG = lng}
@@ -184,7 +184,7 @@ Public Class PlatbyPracovniciTests
 
     <Fact>
     Public Sub TheReportDialogKeepsTheLastPeriodWhenClosedWithoutACalendar()
-        ' D6 › Tisk › Podezřelé kódy takes its period from the dialog's calendar, which shows the last one the user chose
+        ' the QR worker report's Tisk › Podezřelé kódy takes its period from the dialog's calendar, which shows the last one the user chose
         Dim volby = clsKonfiguraceUser.GetSingleton
         volby.DatumOd = New Date(2026, 12, 1)
         Using dialog As New frmReportDialog2
@@ -197,7 +197,7 @@ Public Class PlatbyPracovniciTests
 
     <Fact>
     Public Sub ANewEventFromTheWorkerCardConcernsTheWorker()
-        ' D1: the card's Nová… on its events tab links the worker before the event window is shown (btnMsgNova_Click)
+        ' the worker card's Nová… on its events tab links the worker before the event window is shown (btnMsgNova_Click)
         Dim udalost As New frmUdalostUser With {.ID = 0}
         udalost.PridatInvolve(Nothing, mod9.GetAnotherContext().PRACOVNIKs.Single(Function(p) p.ID = horakova))
         udalost.Show()
@@ -207,7 +207,7 @@ Public Class PlatbyPracovniciTests
 
     <Fact>
     Public Sub ThePostExportWritesATenDigitAccountAndKeepsItsColumnsFixed()
-        ' E1 › Export pro Českou poštu (ExportSlozenekPosta): a ten-digit account, a one-digit constant symbol, a payer without a postal code
+        ' payments for tasks › Export pro Českou poštu (ExportSlozenekPosta): a ten-digit account, a one-digit constant symbol, a payer without a postal code
         Dim volby = clsKonfiguraceUser.GetSingleton
         Dim puvodni = {volby.ucet1, volby.ucet2, volby.kodbanky, volby.ks, volby.PscMajitele, volby.NazevSouboru}
         volby.ucet1 = "" : volby.ucet2 = "2800123456" : volby.kodbanky = "2010" : volby.ks = "8" : volby.PscMajitele = "11000" : volby.NazevSouboru = "posta-test.txt"

@@ -2,7 +2,7 @@ Imports System.Collections
 Imports Xunit
 
 ''' <summary>
-''' Issue 34: mod9's shared helpers and the integer box as their callers use them.
+''' mod9's shared helpers and the integer box as their callers use them.
 ''' </summary>
 Public Class PomocneModulyTests
 

@@ -1,7 +1,7 @@
 Imports Xunit
 
 ''' <summary>
-''' Issue 4: 001's own section reports run over data the test hands them, as the program hands
+''' 001's own section reports run over data the test hands them, as the program hands
 ''' them a procedure's result; the values reach the pages.
 ''' </summary>
 Public Class SestavyTests

@@ -2,7 +2,7 @@ Imports PELVALIX
 Imports Xunit
 
 ''' <summary>
-''' Stores (jobs G1–G8): a receipt and an issue entered in their form (frmPrijemka, typ 1 and -1, as the registers open it for
+''' Stores: a receipt and an issue entered in their form (frmPrijemka, typ 1 and -1, as the registers open it for
 ''' Nový), numbered and saved by its OK, then the item's stock, average price and value as the item register, the stores
 ''' register and the stock-taking print read them.
 ''' </summary>

@@ -2,7 +2,7 @@ Imports PELVALIX
 Imports Xunit
 
 ''' <summary>
-''' Statistika (jobs I1–I23) over clients, contracts and a month of care stored through the program's data layer: the statistics
+''' Statistika over clients, contracts and a month of care stored through the program's data layer: the statistics
 ''' read the procedures and views of 001's Database folder as the program's reports and DDataContext methods call them.
 ''' Novák (district 1) is in care since 2025 and has hygiene and meals in November 2026; Dvořáková (district 2) begins on
 ''' 10 November; Svoboda (district 2) ends on 20 November with an ending contract.
@@ -58,7 +58,7 @@ Public Class StatistikyTests
 
     <Fact>
     Public Sub VykazCountsTheClientsAtTheStartTheGrowthTheLossAndAtTheEndPerDistrict()
-        ' I1 (Statistika_Verze3): rptStatistika over spStatPoctyKlientu
+        ' the summary Výkaz (Statistika_Verze3): rptStatistika over spStatPoctyKlientu
         Dim rpt As New rptStatistika
         rpt.SetDataSourceSQL("spStatPoctyKlientu {0}, {1}", SQLDate(Od), SQLDate(Do_))
         rpt.Run()
@@ -70,7 +70,7 @@ Public Class StatistikyTests
 
     <Fact>
     Public Sub CareAnalysisSumsTheCountPriceVisitsAndClientsOfAServiceInADistrict()
-        ' I6 (RozborPeceZaObdobi, district 2): hygiene of Dvořáková and Svoboda
+        ' the care analysis (RozborPeceZaObdobi, district 2): hygiene of Dvořáková and Svoboda
         Dim hygiena = mod9.GetAnotherContext().SpPS9RozborPece(Od, Do_, "Okrsek 2", "").Single()
         Assert.Equal("Pomoc při osobní hygieně", hygiena.NAZEV)
         Assert.Equal({2D, 270D, 2D, 2D}, {hygiena.POCET.Value, hygiena.CELKEM.Value, CDec(hygiena.NAVSTEV), CDec(hygiena.KLIENTU)})
@@ -78,7 +78,7 @@ Public Class StatistikyTests
 
     <Fact>
     Public Sub TaskStatisticsCountTheServicesOfEachDistrict()
-        ' I10 (frmUkonyPoOkrscich): the services of district 1
+        ' the task statistics (frmUkonyPoOkrscich): the services of district 1
         Dim ukony = mod9.GetAnotherContext().SpUkonyPoOkrscichStat(Od, Do_).Where(Function(u) u.OKRSEK = "Okrsek 1").ToDictionary(Function(u) u.UKON, Function(u) u.CELKEM.Value)
         Assert.Equal(2D, ukony("Pomoc při osobní hygieně"))
         Assert.Equal(2D, ukony("Dovoz nebo donáška jídla"))
@@ -86,7 +86,7 @@ Public Class StatistikyTests
 
     <Fact>
     Public Sub MealsAreCountedPerDistrictOfTheClient()
-        ' I8 (Obědy po okrscích): Novák's two meals; no meals in district 2
+        ' the meals per district (Obědy po okrscích): Novák's two meals; no meals in district 2
         Dim obedy = mod9.GetAnotherContext().SpObedyPoOkrscichStat(Od, Do_).ToList()
         Assert.Equal("Okrsek 1", obedy.Single().NAZEV)
         Assert.Equal(2D, obedy.Single().POCET.Value)
@@ -94,10 +94,10 @@ Public Class StatistikyTests
 
     <Fact>
     Public Sub ChartsCountHoursPerMonthAndLeaveEndedClientsOutOfTheActiveOnes()
-        ' I3 "Počty hodin po měsících" (rptHodinyNalezato): 4 hours of hygiene and 2 × 10 minutes of delivery
+        ' the chart "Počty hodin po měsících" (rptHodinyNalezato): 4 hours of hygiene and 2 × 10 minutes of delivery
         Dim mesic = mod9.GetAnotherContext().SpprintGrafHodinyVObdobi(Od, Do_).Single()
         Assert.Equal(4.3333D, Math.Round(mesic.Celkem.Value, 4))
-        ' I3 "Klienti podle věku" reads the clients of vwIntervalAktivni: Svoboda's care has ended
+        ' the chart "Klienti podle věku" reads the clients of vwIntervalAktivni: Svoboda's care has ended
         Dim aktivni = mod9.GetAnotherContext().ExecuteQuery(Of String)("SELECT PRAJM FROM KLIENT WHERE ID IN (SELECT KLIENT FROM vwIntervalAktivni)").ToList()
         Assert.Contains("Novák Jan", aktivni)
         Assert.DoesNotContain("Svoboda Petr", aktivni)

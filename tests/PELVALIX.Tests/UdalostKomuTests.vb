@@ -3,7 +3,7 @@ Imports PELVALIX
 Imports Xunit
 
 ''' <summary>
-''' Issue 27, item 10: an event's recipients (frmUdalostUser, tab Komu) are given their alert level in the grid's Upozornění
+''' An event's recipients (frmUdalostUser, tab Komu) are given their alert level in the grid's Upozornění
 ''' cell, which opens its editor and is stored with the event.
 ''' </summary>
 Public Class UdalostKomuTests

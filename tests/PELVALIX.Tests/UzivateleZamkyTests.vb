@@ -3,7 +3,7 @@ Imports PELVALIX
 Imports Xunit
 
 ''' <summary>
-''' Users, histories, bulk changes and locks (jobs L1–L4, M1–M5, N1–N5) through the program's own code: a user made as
+''' Users, histories, bulk changes and locks through the program's own code: a user made as
 ''' frmUzivatel saves him logs in with his own rights; the record and print histories list what modLog wrote; the bulk
 ''' changes run the commands their forms send and change the rows they name; each lock is listed, refuses a second lock of
 ''' its period and closes its period only.
@@ -105,12 +105,12 @@ Public Class UzivateleZamkyTests
         Pece(db, o.ID, #6/4/2021#, 1, 35, Nothing, stara.ID)
         db.SubmitChanges()
 
-        ' M1, M4 and M2 send these commands (frmHZPecovatelky, frmHZKlicoveho, frmHZCeny), M3 spOdstranPeci (HromadnaZmena)
+        ' the bulk changes of carer, key worker and price send these commands (frmHZPecovatelky, frmHZKlicoveho, frmHZCeny), the removal of a month's care spOdstranPeci (HromadnaZmena)
         modul.ExecuteActionCommand(db, "spZmenPecovatelku " & stara.ID & ", " & nova.ID, False)
         modul.ExecuteActionCommand(db, "spZmenKlicoveho " & stara.ID & ", " & nova.ID, False)
         modul.ExecuteActionCommand(db, "spZmenCenuUkonu @UkonID = " & hygiena.ID & ", @StaraCena=135, @NovaCena=150, @DoSeznamu=0, @DoRozhodnuti=1, @DoBudoucich=0, @DoPece=1" &
                                    ", @DoPeceOd=" & modul.SQLDate(#6/1/2021#) & ", @DoPeceDo=" & modul.SQLDate(#6/30/2021#) & ", @Okrsek=''", False)
-        ' M5: the carer off the meal deliveries of June, as frmStart's handler queries them
+        ' the carer off the meal deliveries of June, as frmStart's handler queries them
         Dim obedy = (From p In db.PECEs Where p.UKONYUKONY.UKONUKON.OBEDOVY And p.DATUM >= #6/1/2021# And p.DATUM <= #6/30/2021# Select p).ToList
         Assert.Single(obedy)
         obedy.Single().PECOVATELKA = Nothing
@@ -144,7 +144,7 @@ Public Class UzivateleZamkyTests
         Pece(db, y.ID, #4/5/2022#, 1, 0)
         db.SubmitChanges()
         db.ExecuteCommand("INSERT INTO LOCK (DATUMOD, DATUMDO, TYPZAMKU) VALUES ({0}, {1}, 1)", #3/1/2022#, #3/31/2022#)
-        ' N2 as the care register locks the marked clients for April
+        ' a client care lock for April, made for the marked clients as the care register makes it
         Assert.Equal(klient.ID, db.SpZamekKlientCreate(klient.ID.ToString(), #4/1/2022#, #4/30/2022#, 0).GetResult(Of SpZamekKlientCreateResult)().Single().ID)
         ' Předpokládat péči (Mondays and Wednesdays) fills his open May, not his locked April
         For Each mesic As Short In {4, 5}
@@ -158,13 +158,13 @@ Public Class UzivateleZamkyTests
         Next
         Dim zamceno = Function(datum As Date) mod9.GetAnotherContext().ExecuteQuery(Of Boolean)("SELECT ZAMEK FROM KONTROLA WHERE KLIENT = {0} AND DATUM = {1}", klient.ID, datum).Single()
 
-        ' N1, N2: listed
+        ' the care lock and the client care lock are listed
         Assert.Equal("Obědové úkony", db.SpSeznamZamku.Single().TypZáMku)
         Assert.Equal("Zámková Ema", db.SpSeznamZamkuKlientVse(#1/1/2000#, #1/1/2100#).Single().Klient)
         Assert.Equal(New Date?(#4/1/2022#), db.SpPrintZamkyKlient(Today, Today, klient.ID).Single().New_from)
         ' the care register's lock column (frmBeginKlient2.LoadPeceZamky) reads the client's lock of April
         Assert.Equal(klient.ID, db.SpPS9BeginPece2014AddOnZamek(#4/1/2022#, #4/30/2022#).GetResult(Of SpPS9BeginPece2014AddOnZamekResult1)().Single().ID)
-        ' N4: frmOdpracZamek closes this month (its default), so its shift is locked (frmOdprac refuses it) and last month's not
+        ' the shifts lock: frmOdpracZamek closes this month (its default), so its shift is locked (frmOdprac refuses it) and last month's not
         For Each den In {Today, Today.AddMonths(-1)}
             db.ExecuteCommand("INSERT INTO ODPRAC (DATUMOD, DATUMDO, ZAMEK) VALUES ({0}, {1}, 0)", den.AddHours(7), den.AddHours(15))
         Next
@@ -174,7 +174,7 @@ Public Class UzivateleZamkyTests
         End Using
         Assert.True(db.FnOdpracZamekExists(mod9.Prvniho(Today)))
         Assert.Equal({True, False}, mod9.GetAnotherContext().ODPRACs.OrderByDescending(Function(o) o.DATUMOD).Select(Function(o) o.ZAMEK).ToArray())
-        ' N3: a record lock to the end of March closes March's record, not April's, and no earlier lock may follow it
+        ' a record lock to the end of March closes March's record, not April's, and no earlier lock may follow it
         Assert.Equal(0L, db.FnKontrolaZamek(#3/31/2022#))
         Dim zamek As New KONTROLA_ZAMEK With {.DATUM = #3/31/2022#}
         db.KONTROLA_ZAMEKs.InsertOnSubmit(zamek)

@@ -5,7 +5,7 @@ Imports PELVALIX
 Imports Xunit
 
 ''' <summary>
-''' Messages, maintenance and program jobs (O1, P2–P7, Q10–Q11, Q17–Q18): an event the program stores is in the inbox and in
+''' Messages, maintenance and the program's own tools: an event the program stores is in the inbox and in
 ''' the print of the coming events; maintenance removes the care rows that record nothing; Aktualizační údaje keeps a typed
 ''' name; the updater started as the toolbar starts it keeps running; the dashboard shows the version, the unpaid invoice
 ''' and the training that the maker's servers (the update-server stand-in, reached through the program's proxy setting)
