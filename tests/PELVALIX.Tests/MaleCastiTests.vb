@@ -6,7 +6,7 @@ Imports Xunit
 ''' Small parts of the program and their rules: the cloud check, the year/month range panels, the picture combo panel,
 ''' the SQL colouring box, the tab tree of frmZalozky, the payment slip's period.
 ''' </summary>
-Public Class ChybejiciKodTests
+Public Class MaleCastiTests
 
     <Fact>
     Public Sub BezPripojeniANaServerKteryNeodpovidaNeniCloud()

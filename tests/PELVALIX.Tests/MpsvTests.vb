@@ -5,7 +5,7 @@ Imports Xunit
 
 ''' <summary>
 ''' The MPSV statistics: the checks the menus run before the statistics find the mistake put in and pass once it
-''' is mended; the client and employee figures of the years (2020 and the shared 20XX years) and the export's XML hold them.
+''' is corrected; the client and employee figures of the years (2020 and the shared 20XX years) and the export's XML hold them.
 ''' Data go in through the program's data layer.
 ''' </summary>
 Public Class MpsvTests
@@ -66,7 +66,7 @@ Public Class MpsvTests
     End Sub
 
     <Fact>
-    Public Sub EachCheckFindsTheMistakeAndPassesWhenMended()
+    Public Sub EachCheckFindsTheMistakeAndPassesWhenCorrected()
         Dim db = Data()
         Dim jan = db.KLIENTs.Single(Function(k) k.JMENO = "Jan")
         Dim marie = db.KLIENTs.Single(Function(k) k.JMENO = "Marie")
@@ -81,7 +81,7 @@ Public Class MpsvTests
         Assert.Equal("Podezřelé pohlaví", db.SpKontrolaPohlavi2016(2020).Single(Function(r) r.PRAJM = "Nováková Marie").PODEZRELY)
         Assert.Equal(2, db.SpMPSV2013_KontrolaZamestnanci.Count)
         Assert.Empty(db.SpKontrolaOSCIS2013)
-        ' mended
+        ' corrected
         db = mod9.GetAnotherContext()
         db.KLIENTs.Single(Function(k) k.JMENO = "Jan").OSCIS = 2
         db.KLIENTs.Single(Function(k) k.JMENO = "Marie").MUZ = False

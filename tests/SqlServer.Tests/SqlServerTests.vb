@@ -131,13 +131,13 @@ Public Class SqlServerTests
             Assert.Equal("sa", Scalar(c, "SELECT SUSER_SNAME()"))
             Assert.Equal(1, Scalar(c, "SELECT IS_SRVROLEMEMBER('sysadmin')"))
         End Using
-        Dim ex = Assert.Throws(Of SqlException)(Sub() Open2(fx.ConnectionString("master", "sa", "wrong")))
+        Dim ex = Assert.Throws(Of SqlException)(Sub() OpenAndClose(fx.ConnectionString("master", "sa", "wrong")))
         Assert.Equal(18456, ex.Number)
-        ex = Assert.Throws(Of SqlException)(Sub() Open2(fx.ConnectionString("nosuchdb")))
+        ex = Assert.Throws(Of SqlException)(Sub() OpenAndClose(fx.ConnectionString("nosuchdb")))
         Assert.Equal(4060, ex.Number)
     End Sub
 
-    Private Shared Sub Open2(cs As String)
+    Private Shared Sub OpenAndClose(cs As String)
         Using c As New SqlConnection(cs)
             c.Open()
         End Using
