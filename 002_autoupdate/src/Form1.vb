@@ -31,7 +31,7 @@ Public Class Form1
     End Class
 
     Private WithEvents client As New CookieAwareWebClient()
-    Private _canUpdate As StatusEnum = StatusEnum.NeniSit
+    Private _updateStatus As StatusEnum = StatusEnum.NeniSit
     Private localVersion As System.Diagnostics.FileVersionInfo = Nothing
     Private downloadDone As Boolean = False
     Private downloadError As Exception = Nothing
@@ -46,10 +46,10 @@ Public Class Form1
     End Enum
     Private Property UpdateStatus() As StatusEnum
         Get
-            Return _canUpdate
+            Return _updateStatus
         End Get
         Set(ByVal value As StatusEnum)
-            _canUpdate = value
+            _updateStatus = value
             Select Case value
                 Case StatusEnum.NenalezenProgram
                     cmdDo.Text = "Zavřít, není co aktualizovat"

@@ -78,10 +78,10 @@ Module modul
         If remoteVer Is Nothing Then Return False
         Dim remoteVerParts(2) As String
         remoteVerParts = remoteVer.Split(".")
-        Dim ldaAssemblu As FileVersionInfo = FileVersionInfo.GetVersionInfo(System.Reflection.Assembly.GetExecutingAssembly.Location)
-        If CDbl(remoteVerParts(0)) > ldaAssemblu.FileMajorPart Then
+        Dim ownVer As FileVersionInfo = FileVersionInfo.GetVersionInfo(System.Reflection.Assembly.GetExecutingAssembly.Location)
+        If CDbl(remoteVerParts(0)) > ownVer.FileMajorPart Then
             Return True
-        ElseIf CDbl(remoteVerParts(0)) = ldaAssemblu.FileMajorPart And CDbl(remoteVerParts(1)) > ldaAssemblu.FileMinorPart Then
+        ElseIf CDbl(remoteVerParts(0)) = ownVer.FileMajorPart And CDbl(remoteVerParts(1)) > ownVer.FileMinorPart Then
             Return True
         Else
             Return False
