@@ -68,7 +68,7 @@ Public Class Form1
         btnConnect_Click(Nothing, Nothing)
         lblVerze.Text = AplikaceVerze
     End Sub
-    Private Sub frmTSQLRunner_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub Form1_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' ukonèení threadu s ping
         SyncLock (myLock)
@@ -89,7 +89,7 @@ Public Class Form1
         End Try
     End Sub
 
-    Private Sub frmTSQLRunner_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub Form1_KeyDown(sender As Object, e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
 
         ' Works from any child control only because KeyPreview is set in the constructor.
         If e.KeyCode = Keys.F5 Then

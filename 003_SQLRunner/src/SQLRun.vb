@@ -76,7 +76,7 @@ Public Class SQLRun
 
                 sqlReader = SQLCmd.ExecuteReader()
 
-                Dim da As System.Data.DataColumn
+                Dim dc As System.Data.DataColumn
                 Dim row As System.Data.DataRow
 
                 Dim SSs As List(Of String)
@@ -85,8 +85,8 @@ Public Class SQLRun
                     SSdt = New System.Data.DataTable
                     Dim columnsSs As New List(Of String)
                     For index = 0 To sqlReader.FieldCount - 1
-                        da = New System.Data.DataColumn()
-                        With da
+                        dc = New System.Data.DataColumn()
+                        With dc
                             ' DataTable column names must be unique, so a repeated name such as
                             ' two id columns gets trailing spaces until unique; Caption and the text header
                             ' keep the original.
@@ -100,7 +100,7 @@ Public Class SQLRun
                             ' Every value is stored as text; DBNull becomes an empty string.
                             .DataType = System.Type.GetType("System.String")
                         End With
-                        SSdt.Columns.Add(da)
+                        SSdt.Columns.Add(dc)
                         columnsSs.Add(sqlReader.GetName(index))
                     Next
                     result.AppendLine(String.Join(vbTab, columnsSs.ToArray))
