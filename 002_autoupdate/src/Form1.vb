@@ -288,9 +288,7 @@ Public Class Form1
 
 
     Public Function VerzeNaDisku() As System.Diagnostics.FileVersionInfo
-        Dim PSProces As New System.Diagnostics.Process
-
-        PSProces = GetPSProcess()
+        Dim PSProces As System.Diagnostics.Process = GetPSProcess()
         If PSProces IsNot Nothing Then
             Return PSProces.MainModule.FileVersionInfo
         Else

@@ -76,8 +76,7 @@ Module modul
     Public Function UpdaterNeedsUpdate() As Boolean
         Dim remoteVer As String = Verzeupdateru()
         If remoteVer Is Nothing Then Return False
-        Dim remoteVerParts(2) As String
-        remoteVerParts = remoteVer.Split(".")
+        Dim remoteVerParts As String() = remoteVer.Split(".")
         Dim ownVer As FileVersionInfo = FileVersionInfo.GetVersionInfo(System.Reflection.Assembly.GetExecutingAssembly.Location)
         If CDbl(remoteVerParts(0)) > ownVer.FileMajorPart Then
             Return True
