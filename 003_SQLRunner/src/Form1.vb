@@ -137,10 +137,9 @@ Public Class Form1
         builder.PersistSecurityInfo = True
         builder.UserID = If(frmLogin.GetLogin, "")
         builder.Password = If(frmLogin.GetHeslo, "")
-        Dim connection As String = builder.ConnectionString
 
         ' připojíme konzoli k té databázi
-        PripojitDB(connection, True)
+        PripojitDB(builder.ConnectionString, True)
 
         If Not SQLConnection Is Nothing Then
 
@@ -331,10 +330,9 @@ Public Class Form1
         builder.PersistSecurityInfo = True
         builder.UserID = If(dbLogin, "")
         builder.Password = If(dbHeslo, "")
-        Dim connection As String = builder.ConnectionString
 
         ' pøipojíme databázi bez reloadu databáze
-        PripojitDB(connection, False)
+        PripojitDB(builder.ConnectionString, False)
     End Sub
 
     ''' <summary>
@@ -367,7 +365,6 @@ Public Class Form1
         ' SPUŠTĚNÍ POST
         SQLRunner.RunCommands()
 
-        Dim konzole As String = SQLRunner.ResultText
         Dim data As DataSet = SQLRunner.Data
         Invoke(Sub() VypisKonzoleText("Uplynulý čas: " & TimeToString(SQLRunner.GetCelkovyCas), KonzoleTextTyp.NORMAL))
         Invoke(Sub() VytvorTabulky(data))
