@@ -1,5 +1,5 @@
 ' Stand-in for the OpenOffice/LibreOffice automation bridge (ProgId com.sun.star.ServiceManager)
-' that modOO.vb and modul.5.vb drive late-bound, with only the services and members 001 calls:
+' that modOO.vb and modul.GridToExcel.vb drive late-bound, with only the services and members 001 calls:
 ' the desktop loading text documents (new, or OpenDocument .odt/.ott/.stw files) and new
 ' spreadsheets, bookmarks, the view cursor with the .uno:InsertText/InsertPara/Delete dispatches,
 ' text tables, cells, text cursors and storeToURL, which writes an OpenDocument text file. A
