@@ -200,7 +200,6 @@ Partial Public Class frmBeginKlient2
                             End Select
 
                             Dim mnuOtevrit As New ToolStripMenuItem
-                            mnuOtevrit = New ToolStripMenuItem
                             mnuOtevrit.Image = My.Resources.open16x16
                             mnuOtevrit.Text = "Otevřít směnu"
                             ' The open-shift submenu is always built from cmb, the unfiltered
