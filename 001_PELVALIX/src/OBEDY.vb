@@ -107,9 +107,6 @@ Partial Public Class OBEDY
 
             End If
 
-            ' Every login created here is added to the securityadmin server role, the same group
-            ' the refusal messages ask for.
-            ExecuteActionCommand(myContext, "exec sp_addsrvrolemember N'" & SqlText(NAZEV) & "', securityadmin", False)
             ' The schema is dropped before the user because SQL Server refuses to drop a user that
             ' owns a schema. Clearing any leftover user with this name lets CREATE USER bind it to
             ' the new login.

@@ -128,8 +128,6 @@ Friend Class frmSpravaUzivatelu
             Else
                 ExecuteActionCommand(myContext, String.Format("CREATE LOGIN [{0}] WITH PASSWORD=N'{1}', DEFAULT_DATABASE=[master], CHECK_EXPIRATION=OFF, CHECK_POLICY=OFF", NazevProSql(jmeno), TextProSql(txtHeslo.Text)), False)
             End If
-            ' The new login joins securityadmin, the role the error message above asks for.
-            ExecuteActionCommand(myContext, "exec sp_addsrvrolemember N'" & TextProSql(jmeno) & "', securityadmin", False)
             ' The schema is dropped before the user because SQL Server will not drop a user that
             ' owns a schema.
             ExecuteActionCommand(myContext, String.Format("DROP SCHEMA [{0}]", NazevProSql(jmeno)), True) 'chyba se ignoruje, protože schema pravděpodobně ještě neexistuje

@@ -56,6 +56,20 @@ Public Class UzivateleZamkyTests
         Assert.False(modul.JePravo(modul.PravaEnum.Smlouvy, "tester"))
         Assert.True(modul.JePravo(modul.PravaEnum.Kontakty, "tester"))
         Assert.Equal(0, mod9.GetContext(False).ExecuteQuery(Of Integer)("select is_srvrolemember('sysadmin')").First())
+        Assert.Equal(0, mod9.GetContext(False).ExecuteQuery(Of Integer)("select is_srvrolemember('securityadmin')").First())
+    End Sub
+
+    <Fact>
+    Public Sub AUserMadeInTheUsersWindowGetsNoServerRole()
+        Prihlas()
+        Using forma As New frmSpravaUzivatelu
+            forma.Show()
+            forma.txtJmeno.Text = "pisar"
+            forma.txtHeslo.Text = "Tajne-2"
+            BezHlaseni(Sub() forma.cmdNewUser.PerformClick())
+        End Using
+        Assert.True(mod9.ZkusSePripojit(sql.Address, "psx", "psx", "pisar", "Tajne-2"))
+        Assert.Equal(0, mod9.GetContext(False).ExecuteQuery(Of Integer)("select is_srvrolemember('securityadmin')").First())
     End Sub
 
     <Fact>
