@@ -38,7 +38,7 @@ Public Class AKTUALIZACE
         Return String.Format("Údaje k aktualizaci: Uživatel: {0}", UZIVATEL)
     End Function
     Private Function SifrujHeslo(ByVal strText As String, ByVal strEncrKey As String) As String
-        Dim byKey() As Byte = {&H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0}
+        Dim byKey() As Byte = {&H12, &H34, &H56, &H78, &H90, &HAB, &HCD, &HEF}
         If strText Is Nothing Then Return Nothing
 
         Try
@@ -59,7 +59,7 @@ Public Class AKTUALIZACE
     End Function
     Public Function DesifrujHeslo(ByVal strText As String, ByVal sDecrKey As String) As String
 
-        Dim byKey() As Byte = {&H0, &H0, &H0, &H0, &H0, &H0, &H0, &H0}
+        Dim byKey() As Byte = {&H12, &H34, &H56, &H78, &H90, &HAB, &HCD, &HEF}
         ' A new row has no password yet.
         If strText Is Nothing Then Return Nothing
         Dim inputByteArray(strText.Length) As Byte

@@ -7,7 +7,7 @@ Imports Xunit
 ''' <summary>
 ''' Messages, maintenance and the program's own tools: an event the program stores is in the inbox and in
 ''' the print of the coming events; maintenance removes the care rows that record nothing; Aktualizační údaje keeps a typed
-''' name; the updater started as the toolbar starts it keeps running; the dashboard shows the version, the unpaid invoice
+''' name and password; the updater started as the toolbar starts it keeps running; the dashboard shows the version, the unpaid invoice
 ''' and the training that the maker's servers (the update-server stand-in, reached through the program's proxy setting)
 ''' answer, and downloads the invoice.
 ''' </summary>
@@ -88,12 +88,16 @@ Public Class ZpravyProgramTests
             Assert.Equal("", f.txtUzivatel.Text)
             f.txtUzivatel.Focus()
             f.txtUzivatel.Text = "novak"
+            f.txtHesloNesifrovane.Focus()
+            f.txtHesloNesifrovane.Text = "tajne-heslo"
             f.btnOk.Focus()
             f.btnOk.PerformClick()
         End Using
         Using f As New frmAktualizace
             f.Show()
             Assert.Equal("novak", f.txtUzivatel.Text)
+            ' the password is kept in the cipher that zavolejMagii writes and autoupdate.ini carries
+            Assert.Equal("tajne-heslo", modul.desifruj(f.MyAktualizace.HESLO, "My.Settings.Password"))
             f.Close()
         End Using
     End Sub
