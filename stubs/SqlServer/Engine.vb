@@ -172,7 +172,7 @@ Namespace SqlServer
                     If Not inTransaction Then
                         Throw New SqlError(If(kw = "COMMIT", 3902, 3903), "The " & kw & " TRANSACTION request has no corresponding BEGIN TRANSACTION.")
                     End If
-                    RunSql(kw)
+                    If kw = "COMMIT" Then RunSql(kw) Else Rollback()
                     inTransaction = False
                     w.Done(doneToken, DoneMore, 0, 0)
                 Case "CREATE" : RunCreate(toks, nodes, w)

@@ -508,7 +508,7 @@ Namespace SqlServer
                         w.EnvChangeBytes(8, BitConverter.GetBytes(transactionId), Nothing)
                     Case 7, 8
                         Dim old = BitConverter.GetBytes(transactionId)
-                        If inTransaction Then RunSql(If(kind = 7, "COMMIT", "ROLLBACK"))
+                        If inTransaction Then If kind = 7 Then RunSql("COMMIT") Else Rollback()
                         inTransaction = False
                         w.EnvChangeBytes(CByte(If(kind = 7, 9, 10)), Nothing, old)
                         r.BVarChar()
@@ -529,6 +529,32 @@ Namespace SqlServer
             RunSql("BEGIN IMMEDIATE")
             inTransaction = True
             transactionId += 1
+        End Sub
+
+        ''' <summary>ROLLBACK; the identity values the transaction took stay taken, as on SQL Server (SQLite's sqlite_sequence would give them again).</summary>
+        Private Sub Rollback()
+            Dim taken As New List(Of Object())
+            Using cmd = conn.CreateCommand()
+                cmd.CommandText = "SELECT name, seq FROM sqlite_sequence"
+                Try
+                    Using rd = cmd.ExecuteReader()
+                        While rd.Read()
+                            taken.Add({rd.GetValue(0), rd.GetValue(1)})
+                        End While
+                    End Using
+                Catch ex As SqliteException
+                    ' no table with an identity yet
+                End Try
+            End Using
+            RunSql("ROLLBACK")
+            For Each t In taken
+                Using cmd = conn.CreateCommand()
+                    cmd.CommandText = "DELETE FROM sqlite_sequence WHERE name = @n; INSERT INTO sqlite_sequence (name, seq) VALUES (@n, @s)"
+                    cmd.Parameters.AddWithValue("@n", t(0))
+                    cmd.Parameters.AddWithValue("@s", t(1))
+                    cmd.ExecuteNonQuery()
+                End Using
+            Next
         End Sub
 
         Private Sub HandleRpc(msg As Byte(), w As TokenWriter)

@@ -199,6 +199,8 @@ Public Class SqlServerTests
                 tx.Commit()
             End Using
             Assert.Equal(1, Scalar(c, "SELECT COUNT(*) FROM LOG"))
+            ' as on SQL Server, the identity value the rolled back row took is not given again
+            Assert.Equal(2, Scalar(c, "SELECT ID FROM LOG"))
         End Using
     End Sub
 
