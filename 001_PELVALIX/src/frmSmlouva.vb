@@ -238,19 +238,25 @@ Friend Class frmSmlouva
         ' The service is loaded before the deletes so the log below can still record its values.
         ukon = FindUkony(ukonId, myContext)
 
+        If myContext.Connection.State <> ConnectionState.Open Then myContext.Connection.Open()
+        myContext.Transaction = myContext.Connection.BeginTransaction
         Try
             ' The reader rows are detached from the care records first, then the care is deleted,
             ' then the reader rows are detached from the service and the service itself is
-            ' deleted. ExecuteCommand runs at once, outside SubmitChanges.
+            ' deleted. ExecuteCommand runs at once, outside SubmitChanges, in one transaction
+            ' with the log entries: a failure anywhere rolls all of it back.
             myContext.ExecuteCommand("update CTECKAZPRACOVANI set PECE = null where PECE in (select id from PECE where UKONY = {0})", ukonId)
             myContext.ExecuteCommand("DELETE FROM PECE WHERE UKONY = {0}", ukonId)
             If pocetPece > 0 Then VytvorLogManualne(myContext, "PECE", ChangeAction.Delete, String.Format("Odstraněno {0} záznamů péče. UKONY={1}", pocetPece, ukonId), 0)
             myContext.ExecuteCommand("update CTECKAZPRACOVANI set UKONY = null where UKONY = {0}", ukonId)
             myContext.ExecuteCommand("DELETE FROM UKONY WHERE ID = {0}", ukonId)
             VytvorLogManualne(myContext, ukon, ChangeAction.Delete)
+            myContext.Transaction.Commit()
         Catch ex As Exception
+            myContext.Transaction.Rollback()
             ChyboveHlaseni(String.Format("Při odstraňování došlo k chybě: {0}", ex.ToString))
         Finally
+            myContext.Transaction = Nothing
             ' This also submits the log entries created inside the Try.
             myContext.SubmitChanges()
             NataZeniUkonu()

@@ -4,7 +4,7 @@ Imports Xunit
 
 ''' <summary>
 ''' Clients, contracts and care through their own forms in the logged-in main window: a new contract's
-''' date and number, the end of a contract, the calendar's carer, the self-sufficiency test's points, a card's own need,
+''' date and number, the end of a contract, a service whose delete the server refuses, the calendar's carer, the self-sufficiency test's points, a card's own need,
 ''' the client card's charts and the printed contacts.
 ''' </summary>
 Public Class KlientiFormyTests
@@ -100,6 +100,62 @@ Public Class KlientiFormyTests
         Assert.Equal(db2.UKONCENIs.OrderBy(Function(u) u.ID).Skip(1).First.ID, zaznam.UKONCENI.Value)
         Assert.True(db2.PECEs.Where(Function(p) p.UKONY = ukon.ID AndAlso p.DATUM > konec).All(Function(p) p.POCET = 0))
         Assert.Equal(10, db2.PECEs.Where(Function(p) p.UKONY = ukon.ID AndAlso p.POCET > 0).Count())
+    End Sub
+
+    <Fact>
+    Public Sub AServiceTheServerRefusesToDeleteKeepsItsCare()
+        Dim ukon = KlientSeSmlouvou("Plánovaný")
+        Dim pece = db.PECEs.Count(Function(p) p.UKONY = ukon.ID)
+        ' work planned on the service: the server's FK_PLANPRACE_UKONY refuses its delete (the stand-in keeps no foreign keys:
+        ' a trigger of its database stands for it)
+        db.PLANPRACEs.InsertOnSubmit(New PLANPRACE With {.UKONY = ukon.ID, .DATUM = Today, .POCET = 1})
+        db.SubmitChanges()
+        Using c = sql.Server.OpenDatabase("psx"), cmd = c.CreateCommand()
+            cmd.CommandText = "CREATE TRIGGER FK_PLANPRACE_UKONY BEFORE DELETE ON UKONY WHEN EXISTS (SELECT 1 FROM PLANPRACE WHERE UKONY = OLD.ID) " &
+                              "BEGIN SELECT RAISE(ABORT, 'The DELETE statement conflicted with the REFERENCE constraint FK_PLANPRACE_UKONY.'); END"
+            cmd.ExecuteNonQuery()
+        End Using
+        Try
+            Dim f As New frmSmlouva
+            f.ID = ukon.ROZHODNUTI
+            Assert.Empty(Zavirej(Sub() f.Show()))
+            ' Smazat úkon: its question about the care answered Yes, then the error
+            Dim okna = 0
+            Dim smaz = Sub()
+                           Using ano As New Timer With {.Interval = 150}
+                               AddHandler ano.Tick, Sub()
+                                                        For Each o In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
+                                                            okna += 1
+                                                            Dim b = o.Controls.OfType(Of Button).FirstOrDefault(Function(x) x.Text.Contains("Yes") OrElse x.Text.Contains("Ano"))
+                                                            If b IsNot Nothing Then b.PerformClick() Else o.Close()
+                                                        Next
+                                                    End Sub
+                               ano.Start()
+                               f.btnSmazatUkon.PerformClick()
+                           End Using
+                       End Sub
+            smaz()
+            Assert.Equal(2, okna)
+            Dim db2 = mod9.GetAnotherContext()
+            Assert.Equal(pece, db2.PECEs.Count(Function(p) p.UKONY = ukon.ID))
+            Assert.Empty(db2.LOG_ZAZNAMs.Where(Function(l) l.ENTITA = "PECE" AndAlso l.STRING.EndsWith("UKONY=" & ukon.ID)))
+
+            ' the plan removed, the service goes with its care
+            db.PLANPRACEs.DeleteAllOnSubmit(db.PLANPRACEs.Where(Function(p) p.UKONY = ukon.ID))
+            db.SubmitChanges()
+            okna = 0
+            smaz()
+            Assert.Equal(1, okna)
+            db2 = mod9.GetAnotherContext()
+            Assert.Empty(db2.UKONies.Where(Function(u) u.ID = ukon.ID))
+            Assert.Empty(db2.PECEs.Where(Function(p) p.UKONY = ukon.ID))
+            Assert.Single(db2.LOG_ZAZNAMs.Where(Function(l) l.ENTITA = "PECE" AndAlso l.STRING.EndsWith("UKONY=" & ukon.ID)))
+        Finally
+            Using c = sql.Server.OpenDatabase("psx"), cmd = c.CreateCommand()
+                cmd.CommandText = "DROP TRIGGER FK_PLANPRACE_UKONY"
+                cmd.ExecuteNonQuery()
+            End Using
+        End Try
     End Sub
 
     <Fact>
