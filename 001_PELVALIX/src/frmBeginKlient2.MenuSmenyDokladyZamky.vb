@@ -210,8 +210,8 @@ Partial Public Class frmBeginKlient2
         }
         Dim defaultpoznamka As String = "(zadejte poznámku)"
         Dim poznamka As String = InputBox("Poznámka", "Přidat poznámku", defaultpoznamka)
-        ' Only an unchanged placeholder skips the insert.
-        If poznamka <> defaultpoznamka Then
+        ' An unchanged placeholder or Cancel (InputBox gives "") skips the insert.
+        If poznamka <> defaultpoznamka AndAlso poznamka <> "" Then
             ' POZNAMKA keeps only the first 10 characters, so "zaplaceno hotově" is stored as
             ' "zaplaceno ".
             d.POZNAMKA = Microsoft.VisualBasic.Left(poznamka, 10)

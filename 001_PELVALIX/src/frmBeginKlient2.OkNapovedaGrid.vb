@@ -95,8 +95,9 @@ Partial Public Class frmBeginKlient2
                         Dim poznamka As String
                         Dim vychozi As String = "(zadejte poznámku)"
                         poznamka = InputBox("Poznámka", "Přidat poznámku", vychozi)
-                        ' Leaving the placeholder text unchanged creates no record.
-                        If poznamka <> vychozi Then
+                        ' Leaving the placeholder text unchanged or Cancel (InputBox gives "") creates
+                        ' no record.
+                        If poznamka <> vychozi AndAlso poznamka <> "" Then
                             ' Only the first 10 characters are stored, so "Zaplaceno hotově"
                             ' becomes "Zaplaceno ".
                             newDOKLAD.POZNAMKA = Strings.Left(poznamka, 10)
@@ -110,8 +111,8 @@ Partial Public Class frmBeginKlient2
                     Else
                         Dim upraveny As DOKLAD = FindByID(Of DOKLAD)(docID, myContext)
                         Dim poznamka As String = InputBox("Poznámka", "Upravit poznámku", upraveny.POZNAMKA)
-                        ' An unchanged note skips the save and the reload.
-                        If poznamka <> upraveny.POZNAMKA Then
+                        ' An unchanged note or Cancel (InputBox gives "") skips the save and the reload.
+                        If poznamka <> upraveny.POZNAMKA AndAlso poznamka <> "" Then
                             upraveny.POZNAMKA = Strings.Left(poznamka, 10)
                             SaveToDB(myContext, True, False)
                             Call Natazeni()

@@ -15,8 +15,10 @@ Public Class PlatbyPracovniciTests
     Private Shared ReadOnly KonecListopadu As New Date(2026, 11, 30)
     Private Shared ulozeno As StandInServer
     Private Shared klient, horakova, dvorak As Integer
+    Private ReadOnly sql As StandInServer
 
     Public Sub New(sql As StandInServer)
+        Me.sql = sql
         Assert.True(mod9.ZkusSePripojit(sql.Address, "psx", "psx", StandInServer.User, StandInServer.Password))
         If ulozeno Is sql Then Exit Sub
         Dim db = mod9.GetAnotherContext()
@@ -234,6 +236,41 @@ Public Class PlatbyPracovniciTests
             posta.Dispose()
             IO.File.Delete(soubor)
             volby.ucet1 = puvodni(0) : volby.ucet2 = puvodni(1) : volby.kodbanky = puvodni(2) : volby.ks = puvodni(3) : volby.PscMajitele = puvodni(4) : volby.NazevSouboru = puvodni(5)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CancellingTheNoteDialogOfAPaymentRowAddsNoNoteAndKeepsTheOneThereIs()
+        ' payments for tasks: the context menu's Přidat poznámku and a double-click on the note column ask for the note in an
+        ' input box, which gives back "" on Cancel
+        Dim okno = Hlavni.Otevri(sql)
+        Try
+            modul.NahrajAgendu(TypAgendy.Platba_Klasicky, New PlatbaFiltr With {.Mesic = Listopad})
+            Windows.Forms.Application.DoEvents()
+            Dim agenda = okno.MdiChildren.OfType(Of frmBeginKlient2).Single()
+            Dim view = agenda.grdTabulkaView
+            Dim poznamky = Function() mod9.GetAnotherContext().DOKLADs.Where(Function(d) d.KLIENT = klient).Select(Function(d) d.POZNAMKA).ToList()
+            Dim poklepej = Sub()
+                               view.FocusedRowHandle = Enumerable.Range(0, view.DataRowCount).Single(Function(i) CInt(view.GetRowCellValue(i, "ID")) = klient)
+                               Dim tabulka = agenda.grdTabulka.Controls.OfType(Of Windows.Forms.DataGridView)().Single()
+                               Dim bunka = tabulka.GetCellDisplayRectangle(tabulka.Columns.Cast(Of Windows.Forms.DataGridViewColumn).Single(Function(c) c.Tag Is view.Columns("POZNAMKA")).Index, view.FocusedRowHandle, False)
+                               ' the window is widened until the note column is in sight
+                               agenda.Width += Math.Max(0, bunka.Right + 20 - tabulka.Width)
+                               Zavirej(Sub() GetType(Windows.Forms.Control).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(tabulka, {New Windows.Forms.MouseEventArgs(Windows.Forms.MouseButtons.Left, 2, bunka.X + 2, bunka.Y + 2, 0)}))
+                           End Sub
+            Zavirej(Sub() GetType(frmBeginKlient2).GetMethod("mnuOznacitDoklad_Click", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(agenda, {New Windows.Forms.ToolStripMenuItem With {.Tag = klient}, EventArgs.Empty}))
+            Assert.Empty(poznamky())
+            poklepej()
+            Assert.Empty(poznamky())
+            Dim db = mod9.GetAnotherContext()
+            db.DOKLADs.InsertOnSubmit(New DOKLAD With {.KLIENT = klient, .DATUM = Listopad, .AGENDA = CByte(FiltrPageEnum.PlatbaKlasicky), .POZNAMKA = "hotově"})
+            db.SubmitChanges()
+            poklepej()
+            Assert.Equal({"hotově"}, poznamky())
+            db.DOKLADs.DeleteAllOnSubmit(db.DOKLADs.Where(Function(d) d.KLIENT = klient))
+            db.SubmitChanges()
+        Finally
+            Hlavni.Zavri(okno)
         End Try
     End Sub
 
