@@ -69,6 +69,36 @@ Public Class ZpravyProgramTests
     End Sub
 
     <Fact>
+    Public Sub TheEventPrintsShowTheSecondGroupUnderSkupina2()
+        Dim db = Prihlas()
+        Dim klient As New KLIENT With {.JMENO = "Jan", .PRIJMENI = "Skupinový", .OKRSEK = db.OKRSEKs.First.ID}
+        db.KLIENTs.InsertOnSubmit(klient)
+        db.SubmitChanges()
+        Dialogy.Zavirej(Sub() Call New Messenger().VytvorSysUdalost(db, Today.AddDays(1), "Návštěva se skupinami", "", {klient}))
+        Dim udalost = db.MSG_UDALOSTs.Single(Function(u) u.PREDMET = "Návštěva se skupinami")
+        udalost.SKUPINA1 = "Terén"
+        udalost.SKUPINA2 = "Domácnost"
+        db.SubmitChanges()
+
+        Try
+            ' frmSchranka.btnTisk_Click's "Nadcházející události" and "Události klienta"
+            For Each tisk In {New KeyValuePair(Of clsWelberioReport, String)(New rptMsgAktualni, String.Format("spPrintMsgAktualni '{0}'", modul.UserName.Replace("'", "''"))),
+                              New KeyValuePair(Of clsWelberioReport, String)(New rptUdalostInvolve(RptUdalostiInvolveEnum.KLIENT, "Skupinový Jan"), String.Format("spPrintMsgKlienta {0}", klient.ID))}
+                Dim rpt = tisk.Key
+                rpt.DataSource = New GrapeCity.ActiveReports.Data.SqlDBDataSource With {.ConnectionString = mod9.myConnection.ConnectionString, .SQL = tisk.Value}
+                rpt.Run()
+                Dim texty = rpt.Document.Pages.SelectMany(Function(p) p.Texts).ToList()
+                Assert.Contains("Terén", texty)
+                Assert.Contains("Domácnost", texty)
+            Next
+        Finally
+            ' out of the inbox that the other cases read
+            udalost.DELETED = True
+            db.SubmitChanges()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub MaintenanceRemovesTheCareRowsThatRecordNothing()
         Dim db = Prihlas()
         ' a cancelled day keeps its row with POCET 0 (calendars, meal sheets)
