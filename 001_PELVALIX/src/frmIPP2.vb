@@ -401,10 +401,12 @@ Public Class frmIPP2
             Message = DotazovaciHlaseni($"Opravdu chcete vyřadit z IPP úkon {myentita.NazevUkonu} včetně popisu?")
             If Message = MsgBoxResult.Yes Then
                 Try
-                    ' The row is deleted straight in the database, outside the context's change
-                    ' tracking, so the change log entry is written by hand. The trigger's abort
+                    ' The row is deleted straight in the database, so the change log entry is
+                    ' written by hand; the context is told of it too (its submit with the log finds
+                    ' the row gone), so the plan's services no longer hold it. The trigger's abort
                     ' text is removed so that only the trigger's own message is shown.
                     myContext.ExecuteCommand("DELETE FROM UKONYR WHERE ID = {0}", myentita.ID)
+                    myContext.UKONYRs.DeleteOnSubmit(myentita)
                     VytvorLogManualne(myContext, myentita, ChangeAction.Delete)
                 Catch ex As System.Data.SqlClient.SqlException
                     ChyboveHlaseni(ex.Message.Replace("The transaction ended in the trigger. The batch has been aborted.", ""))

@@ -228,6 +228,44 @@ Public Class KlientiPeceTests
     End Sub
 
     <Fact>
+    Public Sub AServiceTakenOutOfThePlanComesBackWhenTheCurrentServicesAreLoadedAgain()
+        Dim db = mod9.GetAnotherContext()
+        Dim smlouva = KlientSeSmlouvou("Vyřazený", db).ROZHODNUTIROZHODNUTI
+        Dim klient = smlouva.KLIENT.Value
+        smlouva.KLIENTKLIENT.ROZHODNUTI = smlouva.ID        ' his current contract, whose services vwAktualniUkony lists
+        db.SubmitChanges()
+        Dim start = Hlavni.Otevri(sql)
+        Try
+            ' the client card's Nový plán; "Načíst aktuální úkony" puts the contract's service in it
+            Dim f As New frmIPP2 With {.Klient = klient}
+            f.ID = 0
+            Dialogy.Zavirej(Sub() f.Show())
+            f.WizardControlIPP.SelectedPage = f.WizardPage7
+            Dialogy.Zavirej(Sub() f.btnNacist2.PerformClick())
+            Dim ukony = Function() mod9.GetAnotherContext().UKONYRs.Where(Function(u) u.REVIZE = f.ID).Select(Function(u) u.UKON).ToList()
+            Assert.Equal({1}, ukony())
+
+            ' Delete on its row, the question answered Yes, takes it out of the plan; loading again puts it back
+            f.grdTabulkaUkonyView.FocusedRowHandle = 0
+            Using ano As New Windows.Forms.Timer With {.Interval = 150}
+                AddHandler ano.Tick, Sub()
+                                         For Each b In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form).Where(Function(x) x.Modal).SelectMany(Function(x) x.Controls.OfType(Of Windows.Forms.Button)).Where(Function(x) x.Text.Contains("Yes") OrElse x.Text.Contains("Ano")).ToList()
+                                             b.PerformClick()
+                                         Next
+                                     End Sub
+                ano.Start()
+                Dim tabulka = f.grdTabulkaUkony.Controls.OfType(Of Windows.Forms.DataGridView)().Single()
+                GetType(Windows.Forms.Control).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(tabulka, {New Windows.Forms.KeyEventArgs(Windows.Forms.Keys.Delete)})
+            End Using
+            Assert.Empty(ukony())
+            Dialogy.Zavirej(Sub() f.btnNacist2.PerformClick())
+            Assert.Equal({1}, ukony())
+        Finally
+            Hlavni.Zavri(start)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub ASocialServiceCardCountsTheDetailsItAddresses()
         Dim db = mod9.GetAnotherContext()
         Dim klient = KlientSeSmlouvou("Kartový", db).ROZHODNUTIROZHODNUTI.KLIENT.Value
