@@ -203,10 +203,10 @@ Public Class Dokumenty
                     Dim param As UploadDokumentParam = New UploadDokumentParam(key.Key, key.Value, IO.Path.Combine(downloadPath, nazev), MD5File, ETagFile, (fiTmp.Length / 1024))
 
                     ' Storage follows the row's current S3 flag, not S3.TARGET. An edited file
-                    ' goes back where it came from, and the return values are not checked.
+                    ' goes back where it came from; one that fails to upload is kept on disk.
                     Select Case dbS3
                         Case True 'S3
-                            UploadDokument_MinIO(param)
+                            If Not UploadDokument_MinIO(param) Then Continue For
                         Case False 'MSSQL
                             UploadDokument_MSSQL(param)
                     End Select

@@ -5,7 +5,7 @@ Imports Xunit
 
 ''' <summary>
 ''' An event's documents (frmUdalostUser's tab Dokumenty › Přidat… → frmDokumentyUdalost): the chosen file is stored,
-''' listed with the event and comes back whole.
+''' listed with the event and comes back whole; an edited copy whose upload fails stays on disk.
 ''' </summary>
 Public Class DokumentyUdalostTests
     Implements IClassFixture(Of StandInServer)
@@ -60,6 +60,29 @@ Public Class DokumentyUdalostTests
         Assert.Equal(obsah, File.ReadAllBytes(stazeny.FullName))
         File.Delete(stazeny.FullName)
         File.Delete(soubor)
+    End Sub
+
+    <Fact>
+    Public Sub AnEditedDocumentWhoseUploadFailsStaysOnDisk()
+        Dim db = mod9.GetAnotherContext()
+        Dialogy.Zavirej(Sub() Call New Messenger().VytvorSysUdalost(db, Today, "Porada se zápisem", ""))
+        Dim zaznam As New DOKUMENTYUDALOST With {.UDALOST = db.MSG_UDALOSTs.Single(Function(u) u.PREDMET = "Porada se zápisem").ID, .POPIS = "Zápis", .SOUBOR = "zapis.txt",
+                                                 .VELIKOST = 5, .DOKUMENT = New Data.Linq.Binary(Text.Encoding.ASCII.GetBytes("zapis")), .ORIGINALPC = "", .ORIGINALURL = "", .MD5HASH = "", .ETAG = ""}
+        db.DOKUMENTYUDALOSTs.InsertOnSubmit(zaznam)
+        db.SubmitChanges()
+        ' Otevřít: the document is downloaded and edited; meanwhile it was moved to the storage (S3), which isn't set up here
+        Dim dokument As New Dokumenty(db, "DOKUMENTYUDALOST", "SpLoadDokumentUdalost", "SpSaveDokumentUdalost")
+        Dim stazeny = dokument.DownloadDokument(New DownloadDokumentParam(zaznam.ID, "zapis.txt", False))
+        File.WriteAllText(stazeny.FullName, "zapis s opravou")
+        db.ExecuteCommand("UPDATE DOKUMENTYUDALOST SET S3 = 1 WHERE ID = {0}", zaznam.ID)
+        ' the event's window closes and the change is to be saved (Yes)
+        Using ano As New Timer With {.Interval = 150}
+            AddHandler ano.Tick, Sub() Application.OpenForms.OfType(Of Form).Where(Function(d) d.Modal).ToList().ForEach(Sub(d) d.DialogResult = DialogResult.Yes)
+            ano.Start()
+            dokument.KontrolaDokumentu()
+        End Using
+        Assert.Equal("zapis s opravou", File.ReadAllText(stazeny.FullName))
+        File.Delete(stazeny.FullName)
     End Sub
 
 End Class
