@@ -163,15 +163,20 @@ Public Class ReportDialog
             If value Is Nothing Then
                 panCombo.Visible = False
                 panComboSearch.Visible = False
+                Me.cmbCombo.DataSource = Nothing
+                Me.cmbSearch.EditValue = Nothing
             Else
                 If TypeOf value Is Dictionary(Of Integer, String) Then
                     panCombo.Visible = True
+                    panComboSearch.Visible = False
                     Dim bs As New BindingSource
                     bs.DataSource = value
                     Me.cmbCombo.DisplayMember = "value"
                     Me.cmbCombo.ValueMember = "key"
                     Me.cmbCombo.DataSource = bs
                 ElseIf TypeOf value Is IList Then
+                    panCombo.Visible = False
+                    Me.cmbCombo.DataSource = Nothing
                     panComboSearch.Visible = True
                     panComboSearch.Top = panCombo.Top
                     NactiDataDoSearchCombo(CType(value, IList))

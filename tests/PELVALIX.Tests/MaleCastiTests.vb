@@ -4,7 +4,7 @@ Imports Xunit
 
 ''' <summary>
 ''' Small parts of the program and their rules: the cloud check, the year/month range panels, the picture combo panel,
-''' the SQL colouring box, the tab tree of frmZalozky, the payment slip's period.
+''' the report dialog's combo, the SQL colouring box, the tab tree of frmZalozky, the payment slip's period.
 ''' </summary>
 Public Class MaleCastiTests
 
@@ -43,6 +43,32 @@ Public Class MaleCastiTests
             panel.SetDataDictionary(New Dictionary(Of Integer, String) From {{4, "Trasa C"}}, obrazky)
             Assert.Equal(1, panel.cmbCombo.Properties.Items.Count)
             Assert.Equal(New KeyValuePair(Of Integer, String)(4, "Trasa C"), panel.SelectedData)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DialogSestavNevraciVolbuZComboPredchoziSestavy()
+        Using dialog As New PELVALIX.ReportDialog
+            dialog.AddReport("Trasy", PELVALIX.TypKategorie.Zakladni, Combobox:=New Dictionary(Of Integer, String) From {{3, "Trasa A"}, {8, "Trasa B"}})
+            dialog.AddReport("Klienti", PELVALIX.TypKategorie.Zakladni, Combobox:={New With {.ID = 5, .PRIJMENI = "Novák"}}.ToList())
+            dialog.AddReport("Souhrn", PELVALIX.TypKategorie.Zakladni)
+            dialog.Show()
+            Dim strom = CType(dialog.Controls.Find("tvwMain", True).Single(), TreeView)
+            Dim combo = dialog.Controls.Find("panCombo", True).Single()
+            Dim hledani = dialog.Controls.Find("panComboSearch", True).Single()
+            Dim vyber = Sub(nazev As String) strom.SelectedNode = strom.Nodes("Základní sestavy").Nodes(nazev)
+            vyber("Trasy")
+            Assert.Equal(New KeyValuePair(Of Integer, String)(3, "Trasa A"), dialog.ComboboxData)
+            vyber("Klienti")
+            Assert.False(combo.Visible)
+            Assert.Equal(5, dialog.ComboboxData.Key)
+            vyber("Trasy")
+            Assert.False(hledani.Visible)
+            Assert.Equal(3, dialog.ComboboxData.Key)
+            vyber("Klienti")
+            vyber("Souhrn")
+            Assert.False(combo.Visible)
+            Assert.Equal(0, dialog.ComboboxData.Key)
         End Using
     End Sub
 
