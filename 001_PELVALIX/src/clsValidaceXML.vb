@@ -3,9 +3,8 @@ Imports System.Xml
 Imports System.Xml.Schema
 
 ''' <summary>
-''' Validates one XML file against a schema. bezChyby is set to False by the callback on any schema
-''' error and is never reset to True, so after one failed validation every later call on the same
-''' instance returns False.
+''' Validates one XML file against a schema. bezChyby is set to True at the start of each
+''' validation and to False by the callback on any schema error.
 ''' </summary>
 Public Class clsValidaceXML
     Private xmlFile As String
@@ -20,6 +19,7 @@ Public Class clsValidaceXML
     ''' </summary>
     Public Function ValidaceZENTETRO() As Boolean
 
+        bezChyby = True
         Try
             'Create XmlReaderSettings with which to validate the data.
             Dim readerSettings As XmlReaderSettings = New XmlReaderSettings()
@@ -67,6 +67,7 @@ Public Class clsValidaceXML
     ''' </summary>
     Public Function ValidaceISDOC() As Boolean
 
+        bezChyby = True
         Try
             'Create XmlReaderSettings with which to validate the data.
             Dim readerSettings As XmlReaderSettings = New XmlReaderSettings()
@@ -104,6 +105,7 @@ Public Class clsValidaceXML
     ''' </summary>
     Public Function ValidaceStormware() As Boolean
 
+        bezChyby = True
         Try
             'Create XmlReaderSettings with which to validate the data.
             Dim readerSettings As XmlReaderSettings = New XmlReaderSettings()
@@ -142,6 +144,7 @@ Public Class clsValidaceXML
     ''' </summary>
     Public Function ValidaceBasic() As Boolean
 
+        bezChyby = True
         Try
             'Determine which schema to use to validate the xml data, in this case we are using the same file.
             'Create XmlReaderSettings with which to validate the data.

@@ -4,7 +4,7 @@ Imports Xunit
 
 ''' <summary>
 ''' Small parts of the program and their rules: the cloud check, the year/month range panels, the picture combo panel,
-''' the report dialog's combo, the SQL colouring box, the tab tree of frmZalozky, the payment slip's period.
+''' the report dialog's combo, the XML check, the SQL colouring box, the tab tree of frmZalozky, the payment slip's period.
 ''' </summary>
 Public Class MaleCastiTests
 
@@ -70,6 +70,20 @@ Public Class MaleCastiTests
             Assert.False(combo.Visible)
             Assert.Equal(0, dialog.ComboboxData.Key)
         End Using
+    End Sub
+
+    <Fact>
+    Public Sub ValidaceXMLOpravenehoSouboruProjdeIPoNeuspechu()
+        Dim soubor = IO.Path.GetTempFileName()
+        Try
+            Dim validace As New PELVALIX.clsValidaceXML(soubor)
+            IO.File.WriteAllText(soubor, "<dochazky_zamestnancu xmlns=""http://www.stormware.cz/schema/pamica/dochazka.xsd"">text</dochazky_zamestnancu>")
+            Assert.False(validace.ValidaceStormware())
+            IO.File.WriteAllText(soubor, "<dochazky_zamestnancu xmlns=""http://www.stormware.cz/schema/pamica/dochazka.xsd"" />")
+            Assert.True(validace.ValidaceStormware())
+        Finally
+            IO.File.Delete(soubor)
+        End Try
     End Sub
 
     <Fact>
