@@ -492,6 +492,8 @@ Public Class frmDashboard
                 Else
                     Me.Invoke(SetSQLTextCallback, "")
                 End If
+            Catch ex As Threading.ThreadAbortException
+                ' An abort passes on to the silent catch below; waiting in Invoke here would outlive it.
             Catch ex As Exception
                 Me.Invoke(SetSQLTextCallback, "")
             Finally

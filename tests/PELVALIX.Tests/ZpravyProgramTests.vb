@@ -195,4 +195,18 @@ Public Class ZpravyProgramTests
         End Try
     End Sub
 
+    <Fact>
+    Public Sub ClosingTheMainWindowWhileTheDashboardStillLoadsEndsTheDashboardsWork()
+        Prihlas()
+        ' frmStart.ShowDashboard shows it as a child of the main window, which activates it
+        Dim hlavni As New Form With {.IsMdiContainer = True}
+        hlavni.Show()
+        Dim dash As New frmDashboard With {.MdiParent = hlavni}
+        dash.Show()
+        Dim levyPanel = CType(GetType(frmDashboard).GetField("threadActivated", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(dash), Threading.Thread())(0)
+        ' FormClosing aborts the left panel's worker; one that goes on waiting keeps the program from ending
+        hlavni.Close()
+        Assert.True(levyPanel.Join(5000))
+    End Sub
+
 End Class
