@@ -706,8 +706,8 @@ Public Class ReportDialog
     End Sub
 
     ''' <summary>
-    ''' This runs on Cancel as well as OK. If either date box text cannot be converted by CDate,
-    ''' everything after it, including Save, is skipped.
+    ''' This runs on Cancel as well as OK. A date box whose text CDate cannot convert keeps the
+    ''' stored date, and everything else is still saved.
     ''' </summary>
     Private Sub frmWhatToPrint_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles MyBase.FormClosing
         Try
@@ -718,8 +718,8 @@ Public Class ReportDialog
             If tvwMain.SelectedNode IsNot Nothing Then myuserSettings.zvolenasestava = tvwMain.SelectedNode.Name
             myuserSettings.viceLetRok1 = upDownRok21.Value
             myuserSettings.viceLetRok2 = upDownrok22.Value
-            myuserSettings.DatumOd = CDate(txtDatumOd.Text)
-            myuserSettings.DatumDo = CDate(txtDatumDo.Text)
+            If IsDate(txtDatumOd.Text) Then myuserSettings.DatumOd = CDate(txtDatumOd.Text)
+            If IsDate(txtDatumDo.Text) Then myuserSettings.DatumDo = CDate(txtDatumDo.Text)
             myuserSettings.Rok1 = upDownRok1.Value
             myuserSettings.Rok = upDownRok.Value
             myuserSettings.RokOd = upDownRokOd.Value

@@ -69,6 +69,10 @@ Public Class MaleCastiTests
             vyber("Souhrn")
             Assert.False(combo.Visible)
             Assert.Equal(0, dialog.ComboboxData.Key)
+            ' closing with an empty date box still saves the user's settings, here the chosen report
+            dialog.Controls.Find("txtDatumOd", True).Single().Text = ""
+            dialog.Close()
+            Assert.Equal("Souhrn", CType(PELVALIX.mod9.ObjectFromXML(GetType(PELVALIX.clsKonfiguraceUser), "userconfig"), PELVALIX.clsKonfiguraceUser).zvolenasestava)
         End Using
     End Sub
 
