@@ -140,8 +140,8 @@ Partial Public Class frmBeginKlient2
     Private Sub NahradVSSS(ByRef myFaktura As FAKTURA, Prvniho As Date, myContext As DDataContext)
         Dim sVS = myFaktura.VS & myConfig.VsFaktury
         Dim sSS = myFaktura.SS & myConfig.SSFaktury
-        ' Any exception here is swallowed. The symbols keep the replacements made before it, and
-        ' they are still stored below.
+        ' Any exception here is passed on to the caller, so the prefix and the write-back below
+        ' do not run.
         Try
             ' "yyyy" must be replaced before "yy"; otherwise "yyyy" would turn into the two-digit
             ' year written twice.
@@ -184,7 +184,7 @@ Partial Public Class frmBeginKlient2
             sSS = Replace(sSS, ".", "")
             sSS = Replace(sSS, "/", "")
         Catch ex As Exception
-
+            Throw
         End Try
         ' The prefix is added only when it is above zero; prefix 9 and "12345" give "912345".
         If myConfig.PrefixFaktury > 0 Then

@@ -997,8 +997,8 @@ Public Class frmTabulka3
             End If
 
             ' Separators are stripped after substitution, so inserted values such as numbers with
-            ' slashes or dashes end up as plain characters. If anything above throws, vs and ss
-            ' keep whatever replacements were already made.
+            ' slashes or dashes end up as plain characters. If anything above throws, it is passed
+            ' on to the caller and no symbol is set.
             vs = Replace(vs, " ", "")
             vs = Replace(vs, "-", "")
             vs = Replace(vs, ".", "")
@@ -1009,6 +1009,7 @@ Public Class frmTabulka3
             ss = Replace(ss, ".", "")
             ss = Replace(ss, "/", "")
         Catch ex As Exception
+            Throw
         End Try
 
         '8 - 8;     81 - 81         - Zadané cislo
