@@ -151,7 +151,7 @@ Partial Public Class frmBeginKlient2
             sVS = Replace(sVS, "mm", Prvniho.ToString("MM"))
             sVS = Replace(sVS, "OC", myFaktura.OSCIS.ToString)
             ' The district's CISLO is looked up only when the template contains "OK".
-            If sVS.Contains("OK") Then sVS = Replace(sVS, "OK", NTS(Udaj(myFaktura.OKRSEK, "CISLO", "OKRSEK")))
+            If InStr(sVS, "OK") > 0 Then sVS = Replace(sVS, "OK", NTS(Udaj(myFaktura.OKRSEK, "CISLO", "OKRSEK")))
             If myFaktura.Typ = "K" Then
                 ' RA inserts the series number as is. RB pads it to four digits, so 7 becomes
                 ' "0007". Clients pass their ID first, and civilians pass it second.

@@ -965,7 +965,7 @@ Public Class frmTabulka3
             vs = Replace(vs, "OC", myFaktura.OSCIS.ToString)
             ' The district number needs a lookup, so it is only fetched when the template contains
             ' "OK".
-            If vs.Contains("OK") Then
+            If InStr(vs, "OK") > 0 Then
                 'provádím toto nahrazení jenom tehdy, pokud je to potřeba
                 vs = Replace(vs, "OK", NTS(Udaj(myFaktura.OKRSEK, "CISLO", "OKRSEK")))
             End If
@@ -986,7 +986,7 @@ Public Class frmTabulka3
             ss = Replace(ss, "mm", Prvniho.ToString("MM"))
             ss = Replace(ss, "OC", myFaktura.OSCIS.ToString)
 
-            If ss.Contains("OK") Then ss = Replace(ss, "OK", NTS(Udaj(myFaktura.OKRSEK, "CISLO", "OKRSEK")))
+            If InStr(ss, "OK") > 0 Then ss = Replace(ss, "OK", NTS(Udaj(myFaktura.OKRSEK, "CISLO", "OKRSEK")))
 
             If myFaktura.Typ = "K" Then
                 If InStr(ss, "RA") > 0 Then ss = Replace(ss, "RA", NajdiRACislo(myFaktura.ID, 0, Prvniho, myContext).ToString)

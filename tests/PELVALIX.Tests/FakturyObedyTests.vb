@@ -73,6 +73,24 @@ Public Class FakturyObedyTests
     End Sub
 
     <Fact>
+    Public Sub MealInvoicesArePrintedWithoutAVariableSymbolWhenItHasNoTemplate()
+        Dim k = KlientSObedy("Bezsymbolová", (#12/3/2025#, 4D))
+        Dim db = mod9.GetAnotherContext()
+        Dim nastaveni = modul.LoadDBConfig(db)
+        nastaveni.VsFaktury = ""
+        modul.SaveDBConfig(db, nastaveni)
+        Dim okno = Hlavni.Otevri(sql)
+        Try
+            Dim stranky = Tiskni(okno, TypAgendy.Obedy, New ObedFiltr With {.Mesic = #12/1/2025#}, "Faktury za stravné", "ENTITA_A_ID", "K" & k.Klient.ID)
+            Assert.Contains("Bezsymbolová Jan", stranky.Single())
+        Finally
+            ZavriTisky(okno)
+            nastaveni.VsFaktury = "RAyyyy"
+            modul.SaveDBConfig(db, nastaveni)
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub TheMealPriceChangesOnTheValidContractsAndInTheChosenMonthsCare()
         Dim k = KlientSObedy("Cenová", (#1/10/2023#, 1D), (#2/10/2023#, 1D))
         Dim zpravy As List(Of String) = Nothing

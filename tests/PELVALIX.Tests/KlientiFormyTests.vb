@@ -216,6 +216,26 @@ Public Class KlientiFormyTests
     End Sub
 
     <Fact>
+    Public Sub KlientiTwoPrintsTheInvoiceOfTheChosenClientsMonth()
+        KlientSeSmlouvou("Fakturní")
+        ' Kartotéky › Klienti2: the client's row, the previous month (his care), Tisk. sestavy › Faktura; with no
+        ' template for the specific symbol, as in the default settings
+        hlavni.Klienti2ToolStripMenuItem.PerformClick()
+        Dim klienti = hlavni.MdiChildren.OfType(Of frmTabulka3).Single()
+        Dim view = klienti.grdTabulkaView
+        Dim radek = Enumerable.Range(0, view.DataRowCount).Single(Function(i) CStr(view.GetRowCellValue(i, "Klient")).StartsWith("Fakturní"))
+        view.FocusedRowHandle = radek
+        view.ClearSelection()
+        view.SelectRow(radek)
+        klienti.btnPredMesic.Checked = True
+        klienti.NavBarControl1.PerformLinkClick(klienti.NavBarGroupPlatby.ItemLinks.Cast(Of DevExpress.XtraNavBar.NavBarItemLink).Single(Function(l) l.Item Is klienti.itemFaktura))
+        Dim tisk = Application.OpenForms.OfType(Of frmTisk).Single()
+        Assert.Contains(tisk.viewer.Document.Pages.SelectMany(Function(p) p.Texts), Function(t) t.Contains("Fakturní Jan"))
+        tisk.Close()
+        klienti.Close()
+    End Sub
+
+    <Fact>
     Public Sub ThePrintedCashBookStartsFromTheBalanceBeforeItsMonth()
         Dim klient = KlientSeSmlouvou("Pokladní").ROZHODNUTIROZHODNUTI.KLIENT.Value
         Dim pokladna As New DRUHpokladny With {.NAZEV = "Hlavní"}
