@@ -25,6 +25,27 @@ Module Dialogy
     End Function
 
     ''' <summary>
+    ''' Runs a job and answers each modal question it asks with its Yes button; a message without one
+    ''' is closed. Gives back how many it met.
+    ''' </summary>
+    Function Ano(akce As Action) As Integer
+        Dim pocet = 0
+        Using hlidac As New Timer With {.Interval = 150}
+            AddHandler hlidac.Tick, Sub()
+                                        For Each f In Application.OpenForms.Cast(Of Form)().Where(Function(x) x.Modal).ToList()
+                                            pocet += 1
+                                            Dim b = f.Controls.OfType(Of Button).FirstOrDefault(Function(x) x.Text.Contains("Yes") OrElse x.Text.Contains("Ano"))
+                                            If b IsNot Nothing Then b.PerformClick() Else f.Close()
+                                        Next
+                                    End Sub
+            hlidac.Start()
+            akce()
+            hlidac.Stop()
+        End Using
+        Return pocet
+    End Function
+
+    ''' <summary>
     ''' Runs a job with a connection to a server that isn't there: the program makes its data
     ''' context (as after login) and every query of it fails.
     ''' </summary>

@@ -76,11 +76,7 @@ Public Class DokumentyUdalostTests
         File.WriteAllText(stazeny.FullName, "zapis s opravou")
         db.ExecuteCommand("UPDATE DOKUMENTYUDALOST SET S3 = 1 WHERE ID = {0}", zaznam.ID)
         ' the event's window closes and the change is to be saved (Yes)
-        Using ano As New Timer With {.Interval = 150}
-            AddHandler ano.Tick, Sub() Application.OpenForms.OfType(Of Form).Where(Function(d) d.Modal).ToList().ForEach(Sub(d) d.DialogResult = DialogResult.Yes)
-            ano.Start()
-            dokument.KontrolaDokumentu()
-        End Using
+        Dialogy.Ano(Sub() dokument.KontrolaDokumentu())
         Assert.Equal("zapis s opravou", File.ReadAllText(stazeny.FullName))
         File.Delete(stazeny.FullName)
     End Sub

@@ -80,11 +80,7 @@ Public Class EditFormMonoTests
         Dim tlacitka = okno.GetType().GetProperty("TitleButtons", skryte).GetValue(okno)
         Dim x = tlacitka.GetType().GetField("CloseButton").GetValue(tlacitka)
         Dim ramec As Drawing.Rectangle = x.Rectangle
-        Using ano As New Timer With {.Interval = 150}
-            AddHandler ano.Tick, Sub() Application.OpenForms.OfType(Of Form).Where(Function(d) d.Modal).ToList().ForEach(Sub(d) d.DialogResult = DialogResult.Yes)
-            ano.Start()
-            tlacitka.GetType().GetMethod("MouseUp").Invoke(tlacitka, {ramec.X + ramec.Width \ 2, ramec.Y + ramec.Height \ 2})
-        End Using
+        Ano(Sub() tlacitka.GetType().GetMethod("MouseUp").Invoke(tlacitka, {ramec.X + ramec.Width \ 2, ramec.Y + ramec.Height \ 2}))
         Application.DoEvents()
         Assert.True(f.IsDisposed)
         Assert.NotEmpty(mod9.GetAnotherContext().ZAVISLOSTs.Where(Function(z) z.KLIENT = klient.ID))

@@ -84,15 +84,7 @@ Public Class KlientiFormyTests
         f.txtUkonyOd.Text = konec.ToShortDateString()
         f.txtUkonyOd.DataBindings(0).WriteValue()       ' the user leaves the box
         f.cmbUkonceni.SelectedIndex = 1
-        Using ano As New Timer With {.Interval = 150}
-            AddHandler ano.Tick, Sub()
-                                     For Each b In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).SelectMany(Function(x) x.Controls.OfType(Of Button)).Where(Function(x) x.Text.Contains("Yes") OrElse x.Text.Contains("Ano")).ToList()
-                                         b.PerformClick()
-                                     Next
-                                 End Sub
-            ano.Start()
-            f.cmdOk.PerformClick()
-        End Using
+        Ano(Sub() f.cmdOk.PerformClick())
 
         Dim db2 = mod9.GetAnotherContext()
         Dim zaznam = db2.ROZHODNUTIs.Single(Function(r) r.KLIENT = klient AndAlso r.TYP = 4)
@@ -120,22 +112,7 @@ Public Class KlientiFormyTests
             f.ID = ukon.ROZHODNUTI
             Assert.Empty(Zavirej(Sub() f.Show()))
             ' Smazat úkon: its question about the care answered Yes, then the error
-            Dim okna = 0
-            Dim smaz = Sub()
-                           Using ano As New Timer With {.Interval = 150}
-                               AddHandler ano.Tick, Sub()
-                                                        For Each o In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
-                                                            okna += 1
-                                                            Dim b = o.Controls.OfType(Of Button).FirstOrDefault(Function(x) x.Text.Contains("Yes") OrElse x.Text.Contains("Ano"))
-                                                            If b IsNot Nothing Then b.PerformClick() Else o.Close()
-                                                        Next
-                                                    End Sub
-                               ano.Start()
-                               f.btnSmazatUkon.PerformClick()
-                           End Using
-                       End Sub
-            smaz()
-            Assert.Equal(2, okna)
+            Assert.Equal(2, Ano(Sub() f.btnSmazatUkon.PerformClick()))
             Dim db2 = mod9.GetAnotherContext()
             Assert.Equal(pece, db2.PECEs.Count(Function(p) p.UKONY = ukon.ID))
             Assert.Empty(db2.LOG_ZAZNAMs.Where(Function(l) l.ENTITA = "PECE" AndAlso l.STRING.EndsWith("UKONY=" & ukon.ID)))
@@ -143,9 +120,7 @@ Public Class KlientiFormyTests
             ' the plan removed, the service goes with its care
             db.PLANPRACEs.DeleteAllOnSubmit(db.PLANPRACEs.Where(Function(p) p.UKONY = ukon.ID))
             db.SubmitChanges()
-            okna = 0
-            smaz()
-            Assert.Equal(1, okna)
+            Assert.Equal(1, Ano(Sub() f.btnSmazatUkon.PerformClick()))
             db2 = mod9.GetAnotherContext()
             Assert.Empty(db2.UKONies.Where(Function(u) u.ID = ukon.ID))
             Assert.Empty(db2.PECEs.Where(Function(p) p.UKONY = ukon.ID))
@@ -349,16 +324,10 @@ Public Class KlientiFormyTests
         f.chkVychozi.DataBindings(0).WriteValue()
         ' saved twice in the same form, the question whether to replace the default answered Yes
         Dim ulozit = GetType(frmBasicEdit).GetMethod("SaveData", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
-        Using ano As New Timer With {.Interval = 150}
-            AddHandler ano.Tick, Sub()
-                                     For Each b In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).SelectMany(Function(x) x.Controls.OfType(Of Button)).Where(Function(x) x.Text.Contains("Yes") OrElse x.Text.Contains("Ano")).ToList()
-                                         b.PerformClick()
-                                     Next
-                                 End Sub
-            ano.Start()
-            Assert.True(CBool(ulozit.Invoke(f, {False})))
-            Assert.True(CBool(ulozit.Invoke(f, {False})))
-        End Using
+        Ano(Sub()
+                Assert.True(CBool(ulozit.Invoke(f, {False})))
+                Assert.True(CBool(ulozit.Invoke(f, {False})))
+            End Sub)
         f.Close()
         Dim kontakty = mod9.GetAnotherContext().KONTAKTs.Where(Function(k) k.KLIENT = klient).ToList()
         Assert.True(kontakty.Single(Function(k) k.ID = syn.ID).JEVYCHOZI)

@@ -247,16 +247,8 @@ Public Class KlientiPeceTests
 
             ' Delete on its row, the question answered Yes, takes it out of the plan; loading again puts it back
             f.grdTabulkaUkonyView.FocusedRowHandle = 0
-            Using ano As New Windows.Forms.Timer With {.Interval = 150}
-                AddHandler ano.Tick, Sub()
-                                         For Each b In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form).Where(Function(x) x.Modal).SelectMany(Function(x) x.Controls.OfType(Of Windows.Forms.Button)).Where(Function(x) x.Text.Contains("Yes") OrElse x.Text.Contains("Ano")).ToList()
-                                             b.PerformClick()
-                                         Next
-                                     End Sub
-                ano.Start()
-                Dim tabulka = f.grdTabulkaUkony.Controls.OfType(Of Windows.Forms.DataGridView)().Single()
-                GetType(Windows.Forms.Control).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(tabulka, {New Windows.Forms.KeyEventArgs(Windows.Forms.Keys.Delete)})
-            End Using
+            Dim tabulka = f.grdTabulkaUkony.Controls.OfType(Of Windows.Forms.DataGridView)().Single()
+            Dialogy.Ano(Sub() GetType(Windows.Forms.Control).GetMethod("OnKeyUp", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(tabulka, {New Windows.Forms.KeyEventArgs(Windows.Forms.Keys.Delete)}))
             Assert.Empty(ukony())
             Dialogy.Zavirej(Sub() f.btnNacist2.PerformClick())
             Assert.Equal({1}, ukony())
